@@ -1,0 +1,2 @@
+Partial Class DS_SP_GetFactReporteDiarioSELLIN
+End Class

@@ -1,0 +1,2 @@
+Partial Class DS_SecurityRightAssign
+End Class

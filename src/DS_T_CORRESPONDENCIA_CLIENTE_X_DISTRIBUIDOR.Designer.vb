@@ -1,0 +1,812 @@
+'''<summary>
+'''Represents a strongly typed in-memory cache of data.
+'''</summary>
+<Global.System.Serializable(),  _
+ Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
+ Global.System.ComponentModel.ToolboxItem(true),  _
+ Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedDataSetSchema"),  _
+ Global.System.Xml.Serialization.XmlRootAttribute("DS_T_CORRESPONDENCIA_CLIENTE_X_DISTRIBUIDOR"),  _
+ Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.DataSet")>  _
+Public Class DS_T_CORRESPONDENCIA_CLIENTE_X_DISTRIBUIDOR
+    Inherits Global.System.Data.DataSet
+    
+    Private tableT_CORRESPONDENCIA_CLIENTE_X_DISTRIBUIDOR As T_CORRESPONDENCIA_CLIENTE_X_DISTRIBUIDORDataTable
+    
+    Private _schemaSerializationMode As Global.System.Data.SchemaSerializationMode = Global.System.Data.SchemaSerializationMode.IncludeSchema
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Sub New()
+        MyBase.New
+        Me.BeginInit
+        Me.InitClass
+        Dim schemaChangedHandler As Global.System.ComponentModel.CollectionChangeEventHandler = AddressOf Me.SchemaChanged
+        AddHandler MyBase.Tables.CollectionChanged, schemaChangedHandler
+        AddHandler MyBase.Relations.CollectionChanged, schemaChangedHandler
+        Me.EndInit
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
+        MyBase.New(info, context, false)
+        If (Me.IsBinarySerialized(info, context) = true) Then
+            Me.InitVars(false)
+            Dim schemaChangedHandler1 As Global.System.ComponentModel.CollectionChangeEventHandler = AddressOf Me.SchemaChanged
+            AddHandler Me.Tables.CollectionChanged, schemaChangedHandler1
+            AddHandler Me.Relations.CollectionChanged, schemaChangedHandler1
+            Return
+        End If
+        Dim strSchema As String = CType(info.GetValue("XmlSchema", GetType(String)),String)
+        If (Me.DetermineSchemaSerializationMode(info, context) = Global.System.Data.SchemaSerializationMode.IncludeSchema) Then
+            Dim ds As Global.System.Data.DataSet = New Global.System.Data.DataSet
+            ds.ReadXmlSchema(New Global.System.Xml.XmlTextReader(New Global.System.IO.StringReader(strSchema)))
+            If (Not (ds.Tables("T_CORRESPONDENCIA_CLIENTE_X_DISTRIBUIDOR")) Is Nothing) Then
+                MyBase.Tables.Add(New T_CORRESPONDENCIA_CLIENTE_X_DISTRIBUIDORDataTable(ds.Tables("T_CORRESPONDENCIA_CLIENTE_X_DISTRIBUIDOR")))
+            End If
+            Me.DataSetName = ds.DataSetName
+            Me.Prefix = ds.Prefix
+            Me.Namespace = ds.Namespace
+            Me.Locale = ds.Locale
+            Me.CaseSensitive = ds.CaseSensitive
+            Me.EnforceConstraints = ds.EnforceConstraints
+            Me.Merge(ds, false, Global.System.Data.MissingSchemaAction.Add)
+            Me.InitVars
+        Else
+            Me.ReadXmlSchema(New Global.System.Xml.XmlTextReader(New Global.System.IO.StringReader(strSchema)))
+        End If
+        Me.GetSerializationData(info, context)
+        Dim schemaChangedHandler As Global.System.ComponentModel.CollectionChangeEventHandler = AddressOf Me.SchemaChanged
+        AddHandler MyBase.Tables.CollectionChanged, schemaChangedHandler
+        AddHandler Me.Relations.CollectionChanged, schemaChangedHandler
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0"),  _
+     Global.System.ComponentModel.Browsable(false),  _
+     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property T_CORRESPONDENCIA_CLIENTE_X_DISTRIBUIDOR() As T_CORRESPONDENCIA_CLIENTE_X_DISTRIBUIDORDataTable
+        Get
+            Return Me.tableT_CORRESPONDENCIA_CLIENTE_X_DISTRIBUIDOR
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0"),  _
+     Global.System.ComponentModel.BrowsableAttribute(true),  _
+     Global.System.ComponentModel.DesignerSerializationVisibilityAttribute(Global.System.ComponentModel.DesignerSerializationVisibility.Visible)>  _
+    Public Overrides Property SchemaSerializationMode() As Global.System.Data.SchemaSerializationMode
+        Get
+            Return Me._schemaSerializationMode
+        End Get
+        Set
+            Me._schemaSerializationMode = value
+        End Set
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0"),  _
+     Global.System.ComponentModel.DesignerSerializationVisibilityAttribute(Global.System.ComponentModel.DesignerSerializationVisibility.Hidden)>  _
+    Public Shadows ReadOnly Property Tables() As Global.System.Data.DataTableCollection
+        Get
+            Return MyBase.Tables
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0"),  _
+     Global.System.ComponentModel.DesignerSerializationVisibilityAttribute(Global.System.ComponentModel.DesignerSerializationVisibility.Hidden)>  _
+    Public Shadows ReadOnly Property Relations() As Global.System.Data.DataRelationCollection
+        Get
+            Return MyBase.Relations
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Protected Overrides Sub InitializeDerivedDataSet()
+        Me.BeginInit
+        Me.InitClass
+        Me.EndInit
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Overrides Function Clone() As Global.System.Data.DataSet
+        Dim cln As DS_T_CORRESPONDENCIA_CLIENTE_X_DISTRIBUIDOR = CType(MyBase.Clone,DS_T_CORRESPONDENCIA_CLIENTE_X_DISTRIBUIDOR)
+        cln.InitVars
+        cln.SchemaSerializationMode = Me.SchemaSerializationMode
+        Return cln
+    End Function
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Protected Overrides Function ShouldSerializeTables() As Boolean
+        Return false
+    End Function
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Protected Overrides Function ShouldSerializeRelations() As Boolean
+        Return false
+    End Function
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Protected Overrides Sub ReadXmlSerializable(ByVal reader As Global.System.Xml.XmlReader)
+        If (Me.DetermineSchemaSerializationMode(reader) = Global.System.Data.SchemaSerializationMode.IncludeSchema) Then
+            Me.Reset
+            Dim ds As Global.System.Data.DataSet = New Global.System.Data.DataSet
+            ds.ReadXml(reader)
+            If (Not (ds.Tables("T_CORRESPONDENCIA_CLIENTE_X_DISTRIBUIDOR")) Is Nothing) Then
+                MyBase.Tables.Add(New T_CORRESPONDENCIA_CLIENTE_X_DISTRIBUIDORDataTable(ds.Tables("T_CORRESPONDENCIA_CLIENTE_X_DISTRIBUIDOR")))
+            End If
+            Me.DataSetName = ds.DataSetName
+            Me.Prefix = ds.Prefix
+            Me.Namespace = ds.Namespace
+            Me.Locale = ds.Locale
+            Me.CaseSensitive = ds.CaseSensitive
+            Me.EnforceConstraints = ds.EnforceConstraints
+            Me.Merge(ds, false, Global.System.Data.MissingSchemaAction.Add)
+            Me.InitVars
+        Else
+            Me.ReadXml(reader)
+            Me.InitVars
+        End If
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Protected Overrides Function GetSchemaSerializable() As Global.System.Xml.Schema.XmlSchema
+        Dim stream As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream
+        Me.WriteXmlSchema(New Global.System.Xml.XmlTextWriter(stream, Nothing))
+        stream.Position = 0
+        Return Global.System.Xml.Schema.XmlSchema.Read(New Global.System.Xml.XmlTextReader(stream), Nothing)
+    End Function
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Friend Overloads Sub InitVars()
+        Me.InitVars(true)
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Friend Overloads Sub InitVars(ByVal initTable As Boolean)
+        Me.tableT_CORRESPONDENCIA_CLIENTE_X_DISTRIBUIDOR = CType(MyBase.Tables("T_CORRESPONDENCIA_CLIENTE_X_DISTRIBUIDOR"),T_CORRESPONDENCIA_CLIENTE_X_DISTRIBUIDORDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableT_CORRESPONDENCIA_CLIENTE_X_DISTRIBUIDOR) Is Nothing) Then
+                Me.tableT_CORRESPONDENCIA_CLIENTE_X_DISTRIBUIDOR.InitVars
+            End If
+        End If
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Private Sub InitClass()
+        Me.DataSetName = "DS_T_CORRESPONDENCIA_CLIENTE_X_DISTRIBUIDOR"
+        Me.Prefix = ""
+        Me.Namespace = "http://tempuri.org/DS_T_CORRESPONDENCIA_CLIENTE_X_DISTRIBUIDOR.xsd"
+        Me.EnforceConstraints = true
+        Me.SchemaSerializationMode = Global.System.Data.SchemaSerializationMode.IncludeSchema
+        Me.tableT_CORRESPONDENCIA_CLIENTE_X_DISTRIBUIDOR = New T_CORRESPONDENCIA_CLIENTE_X_DISTRIBUIDORDataTable
+        MyBase.Tables.Add(Me.tableT_CORRESPONDENCIA_CLIENTE_X_DISTRIBUIDOR)
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Private Function ShouldSerializeT_CORRESPONDENCIA_CLIENTE_X_DISTRIBUIDOR() As Boolean
+        Return false
+    End Function
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Private Sub SchemaChanged(ByVal sender As Object, ByVal e As Global.System.ComponentModel.CollectionChangeEventArgs)
+        If (e.Action = Global.System.ComponentModel.CollectionChangeAction.Remove) Then
+            Me.InitVars
+        End If
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Shared Function GetTypedDataSetSchema(ByVal xs As Global.System.Xml.Schema.XmlSchemaSet) As Global.System.Xml.Schema.XmlSchemaComplexType
+        Dim ds As DS_T_CORRESPONDENCIA_CLIENTE_X_DISTRIBUIDOR = New DS_T_CORRESPONDENCIA_CLIENTE_X_DISTRIBUIDOR
+        Dim type As Global.System.Xml.Schema.XmlSchemaComplexType = New Global.System.Xml.Schema.XmlSchemaComplexType
+        Dim sequence As Global.System.Xml.Schema.XmlSchemaSequence = New Global.System.Xml.Schema.XmlSchemaSequence
+        Dim any As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny
+        any.Namespace = ds.Namespace
+        sequence.Items.Add(any)
+        type.Particle = sequence
+        Dim dsSchema As Global.System.Xml.Schema.XmlSchema = ds.GetSchemaSerializable
+        If xs.Contains(dsSchema.TargetNamespace) Then
+            Dim s1 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream
+            Dim s2 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream
+            Try 
+                Dim schema As Global.System.Xml.Schema.XmlSchema = Nothing
+                dsSchema.Write(s1)
+                Dim schemas As Global.System.Collections.IEnumerator = xs.Schemas(dsSchema.TargetNamespace).GetEnumerator
+                Do While schemas.MoveNext
+                    schema = CType(schemas.Current,Global.System.Xml.Schema.XmlSchema)
+                    s2.SetLength(0)
+                    schema.Write(s2)
+                    If (s1.Length = s2.Length) Then
+                        s1.Position = 0
+                        s2.Position = 0
+                        
+                        Do While ((s1.Position <> s1.Length)  _
+                                    AndAlso (s1.ReadByte = s2.ReadByte))
+                            
+                            
+                        Loop
+                        If (s1.Position = s1.Length) Then
+                            Return type
+                        End If
+                    End If
+                    
+                Loop
+            Finally
+                If (Not (s1) Is Nothing) Then
+                    s1.Close
+                End If
+                If (Not (s2) Is Nothing) Then
+                    s2.Close
+                End If
+            End Try
+        End If
+        xs.Add(dsSchema)
+        Return type
+    End Function
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub T_CORRESPONDENCIA_CLIENTE_X_DISTRIBUIDORRowChangeEventHandler(ByVal sender As Object, ByVal e As T_CORRESPONDENCIA_CLIENTE_X_DISTRIBUIDORRowChangeEvent)
+    
+    '''<summary>
+    '''Represents the strongly named DataTable class.
+    '''</summary>
+    <Global.System.Serializable(),  _
+     Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
+    Public Class T_CORRESPONDENCIA_CLIENTE_X_DISTRIBUIDORDataTable
+        Inherits Global.System.Data.TypedTableBase(Of T_CORRESPONDENCIA_CLIENTE_X_DISTRIBUIDORRow)
+        
+        Private columnCOD_CANAL_DISTRIBUIDOR As Global.System.Data.DataColumn
+        
+        Private columnCOD_CLIDISTRIB As Global.System.Data.DataColumn
+        
+        Private columnDISTRIBUIDOR As Global.System.Data.DataColumn
+        
+        Private columnCANAL_DISTRIBUIDOR As Global.System.Data.DataColumn
+        
+        Private columnCOD_EMPRESA As Global.System.Data.DataColumn
+        
+        Private columnfechaTransaccion As Global.System.Data.DataColumn
+        
+        Private columnusuario As Global.System.Data.DataColumn
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "T_CORRESPONDENCIA_CLIENTE_X_DISTRIBUIDOR"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                Me.CaseSensitive = table.CaseSensitive
+            End If
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                Me.Locale = table.Locale
+            End If
+            If (table.Namespace <> table.DataSet.Namespace) Then
+                Me.Namespace = table.Namespace
+            End If
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
+            MyBase.New(info, context)
+            Me.InitVars
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property COD_CANAL_DISTRIBUIDORColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCOD_CANAL_DISTRIBUIDOR
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property COD_CLIDISTRIBColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCOD_CLIDISTRIB
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property DISTRIBUIDORColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDISTRIBUIDOR
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property CANAL_DISTRIBUIDORColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCANAL_DISTRIBUIDOR
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property COD_EMPRESAColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCOD_EMPRESA
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property fechaTransaccionColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnfechaTransaccion
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property usuarioColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnusuario
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0"),  _
+         Global.System.ComponentModel.Browsable(false)>  _
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Default ReadOnly Property Item(ByVal index As Integer) As T_CORRESPONDENCIA_CLIENTE_X_DISTRIBUIDORRow
+            Get
+                Return CType(Me.Rows(index),T_CORRESPONDENCIA_CLIENTE_X_DISTRIBUIDORRow)
+            End Get
+        End Property
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Event T_CORRESPONDENCIA_CLIENTE_X_DISTRIBUIDORRowChanging As T_CORRESPONDENCIA_CLIENTE_X_DISTRIBUIDORRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Event T_CORRESPONDENCIA_CLIENTE_X_DISTRIBUIDORRowChanged As T_CORRESPONDENCIA_CLIENTE_X_DISTRIBUIDORRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Event T_CORRESPONDENCIA_CLIENTE_X_DISTRIBUIDORRowDeleting As T_CORRESPONDENCIA_CLIENTE_X_DISTRIBUIDORRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Event T_CORRESPONDENCIA_CLIENTE_X_DISTRIBUIDORRowDeleted As T_CORRESPONDENCIA_CLIENTE_X_DISTRIBUIDORRowChangeEventHandler
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Overloads Sub AddT_CORRESPONDENCIA_CLIENTE_X_DISTRIBUIDORRow(ByVal row As T_CORRESPONDENCIA_CLIENTE_X_DISTRIBUIDORRow)
+            Me.Rows.Add(row)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Overloads Function AddT_CORRESPONDENCIA_CLIENTE_X_DISTRIBUIDORRow( _
+                    ByVal COD_CANAL_DISTRIBUIDOR As String,  _
+                    ByVal COD_CLIDISTRIB As String,  _
+                    ByVal DISTRIBUIDOR As String,  _
+                    ByVal CANAL_DISTRIBUIDOR As String,  _
+                    ByVal COD_EMPRESA As String,  _
+                    ByVal fechaTransaccion As Date,  _
+                    ByVal usuario As String) As T_CORRESPONDENCIA_CLIENTE_X_DISTRIBUIDORRow
+            Dim rowT_CORRESPONDENCIA_CLIENTE_X_DISTRIBUIDORRow As T_CORRESPONDENCIA_CLIENTE_X_DISTRIBUIDORRow = CType(Me.NewRow,T_CORRESPONDENCIA_CLIENTE_X_DISTRIBUIDORRow)
+            Dim columnValuesArray() As Object = New Object() {COD_CANAL_DISTRIBUIDOR, COD_CLIDISTRIB, DISTRIBUIDOR, CANAL_DISTRIBUIDOR, COD_EMPRESA, fechaTransaccion, usuario}
+            rowT_CORRESPONDENCIA_CLIENTE_X_DISTRIBUIDORRow.ItemArray = columnValuesArray
+            Me.Rows.Add(rowT_CORRESPONDENCIA_CLIENTE_X_DISTRIBUIDORRow)
+            Return rowT_CORRESPONDENCIA_CLIENTE_X_DISTRIBUIDORRow
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function FindByCOD_CANAL_DISTRIBUIDORCOD_CLIDISTRIBDISTRIBUIDOR(ByVal COD_CANAL_DISTRIBUIDOR As String, ByVal COD_CLIDISTRIB As String, ByVal DISTRIBUIDOR As String) As T_CORRESPONDENCIA_CLIENTE_X_DISTRIBUIDORRow
+            Return CType(Me.Rows.Find(New Object() {COD_CANAL_DISTRIBUIDOR, COD_CLIDISTRIB, DISTRIBUIDOR}),T_CORRESPONDENCIA_CLIENTE_X_DISTRIBUIDORRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As T_CORRESPONDENCIA_CLIENTE_X_DISTRIBUIDORDataTable = CType(MyBase.Clone,T_CORRESPONDENCIA_CLIENTE_X_DISTRIBUIDORDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New T_CORRESPONDENCIA_CLIENTE_X_DISTRIBUIDORDataTable
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Friend Sub InitVars()
+            Me.columnCOD_CANAL_DISTRIBUIDOR = MyBase.Columns("COD_CANAL_DISTRIBUIDOR")
+            Me.columnCOD_CLIDISTRIB = MyBase.Columns("COD_CLIDISTRIB")
+            Me.columnDISTRIBUIDOR = MyBase.Columns("DISTRIBUIDOR")
+            Me.columnCANAL_DISTRIBUIDOR = MyBase.Columns("CANAL_DISTRIBUIDOR")
+            Me.columnCOD_EMPRESA = MyBase.Columns("COD_EMPRESA")
+            Me.columnfechaTransaccion = MyBase.Columns("fechaTransaccion")
+            Me.columnusuario = MyBase.Columns("usuario")
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Private Sub InitClass()
+            Me.columnCOD_CANAL_DISTRIBUIDOR = New Global.System.Data.DataColumn("COD_CANAL_DISTRIBUIDOR", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCOD_CANAL_DISTRIBUIDOR)
+            Me.columnCOD_CLIDISTRIB = New Global.System.Data.DataColumn("COD_CLIDISTRIB", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCOD_CLIDISTRIB)
+            Me.columnDISTRIBUIDOR = New Global.System.Data.DataColumn("DISTRIBUIDOR", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDISTRIBUIDOR)
+            Me.columnCANAL_DISTRIBUIDOR = New Global.System.Data.DataColumn("CANAL_DISTRIBUIDOR", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCANAL_DISTRIBUIDOR)
+            Me.columnCOD_EMPRESA = New Global.System.Data.DataColumn("COD_EMPRESA", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCOD_EMPRESA)
+            Me.columnfechaTransaccion = New Global.System.Data.DataColumn("fechaTransaccion", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnfechaTransaccion)
+            Me.columnusuario = New Global.System.Data.DataColumn("usuario", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnusuario)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnCOD_CANAL_DISTRIBUIDOR, Me.columnCOD_CLIDISTRIB, Me.columnDISTRIBUIDOR}, true))
+            Me.columnCOD_CANAL_DISTRIBUIDOR.AllowDBNull = false
+            Me.columnCOD_CANAL_DISTRIBUIDOR.MaxLength = 40
+            Me.columnCOD_CLIDISTRIB.AllowDBNull = false
+            Me.columnCOD_CLIDISTRIB.MaxLength = 20
+            Me.columnDISTRIBUIDOR.AllowDBNull = false
+            Me.columnDISTRIBUIDOR.MaxLength = 40
+            Me.columnCANAL_DISTRIBUIDOR.MaxLength = 200
+            Me.columnCOD_EMPRESA.MaxLength = 10
+            Me.columnusuario.MaxLength = 12
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function NewT_CORRESPONDENCIA_CLIENTE_X_DISTRIBUIDORRow() As T_CORRESPONDENCIA_CLIENTE_X_DISTRIBUIDORRow
+            Return CType(Me.NewRow,T_CORRESPONDENCIA_CLIENTE_X_DISTRIBUIDORRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New T_CORRESPONDENCIA_CLIENTE_X_DISTRIBUIDORRow(builder)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(T_CORRESPONDENCIA_CLIENTE_X_DISTRIBUIDORRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanged(e)
+            If (Not (Me.T_CORRESPONDENCIA_CLIENTE_X_DISTRIBUIDORRowChangedEvent) Is Nothing) Then
+                RaiseEvent T_CORRESPONDENCIA_CLIENTE_X_DISTRIBUIDORRowChanged(Me, New T_CORRESPONDENCIA_CLIENTE_X_DISTRIBUIDORRowChangeEvent(CType(e.Row,T_CORRESPONDENCIA_CLIENTE_X_DISTRIBUIDORRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanging(e)
+            If (Not (Me.T_CORRESPONDENCIA_CLIENTE_X_DISTRIBUIDORRowChangingEvent) Is Nothing) Then
+                RaiseEvent T_CORRESPONDENCIA_CLIENTE_X_DISTRIBUIDORRowChanging(Me, New T_CORRESPONDENCIA_CLIENTE_X_DISTRIBUIDORRowChangeEvent(CType(e.Row,T_CORRESPONDENCIA_CLIENTE_X_DISTRIBUIDORRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleted(e)
+            If (Not (Me.T_CORRESPONDENCIA_CLIENTE_X_DISTRIBUIDORRowDeletedEvent) Is Nothing) Then
+                RaiseEvent T_CORRESPONDENCIA_CLIENTE_X_DISTRIBUIDORRowDeleted(Me, New T_CORRESPONDENCIA_CLIENTE_X_DISTRIBUIDORRowChangeEvent(CType(e.Row,T_CORRESPONDENCIA_CLIENTE_X_DISTRIBUIDORRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleting(e)
+            If (Not (Me.T_CORRESPONDENCIA_CLIENTE_X_DISTRIBUIDORRowDeletingEvent) Is Nothing) Then
+                RaiseEvent T_CORRESPONDENCIA_CLIENTE_X_DISTRIBUIDORRowDeleting(Me, New T_CORRESPONDENCIA_CLIENTE_X_DISTRIBUIDORRowChangeEvent(CType(e.Row,T_CORRESPONDENCIA_CLIENTE_X_DISTRIBUIDORRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub RemoveT_CORRESPONDENCIA_CLIENTE_X_DISTRIBUIDORRow(ByVal row As T_CORRESPONDENCIA_CLIENTE_X_DISTRIBUIDORRow)
+            Me.Rows.Remove(row)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Shared Function GetTypedTableSchema(ByVal xs As Global.System.Xml.Schema.XmlSchemaSet) As Global.System.Xml.Schema.XmlSchemaComplexType
+            Dim type As Global.System.Xml.Schema.XmlSchemaComplexType = New Global.System.Xml.Schema.XmlSchemaComplexType
+            Dim sequence As Global.System.Xml.Schema.XmlSchemaSequence = New Global.System.Xml.Schema.XmlSchemaSequence
+            Dim ds As DS_T_CORRESPONDENCIA_CLIENTE_X_DISTRIBUIDOR = New DS_T_CORRESPONDENCIA_CLIENTE_X_DISTRIBUIDOR
+            Dim any1 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny
+            any1.Namespace = "http://www.w3.org/2001/XMLSchema"
+            any1.MinOccurs = New Decimal(0)
+            any1.MaxOccurs = Decimal.MaxValue
+            any1.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+            sequence.Items.Add(any1)
+            Dim any2 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny
+            any2.Namespace = "urn:schemas-microsoft-com:xml-diffgram-v1"
+            any2.MinOccurs = New Decimal(1)
+            any2.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+            sequence.Items.Add(any2)
+            Dim attribute1 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute
+            attribute1.Name = "namespace"
+            attribute1.FixedValue = ds.Namespace
+            type.Attributes.Add(attribute1)
+            Dim attribute2 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute
+            attribute2.Name = "tableTypeName"
+            attribute2.FixedValue = "T_CORRESPONDENCIA_CLIENTE_X_DISTRIBUIDORDataTable"
+            type.Attributes.Add(attribute2)
+            type.Particle = sequence
+            Dim dsSchema As Global.System.Xml.Schema.XmlSchema = ds.GetSchemaSerializable
+            If xs.Contains(dsSchema.TargetNamespace) Then
+                Dim s1 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream
+                Dim s2 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream
+                Try 
+                    Dim schema As Global.System.Xml.Schema.XmlSchema = Nothing
+                    dsSchema.Write(s1)
+                    Dim schemas As Global.System.Collections.IEnumerator = xs.Schemas(dsSchema.TargetNamespace).GetEnumerator
+                    Do While schemas.MoveNext
+                        schema = CType(schemas.Current,Global.System.Xml.Schema.XmlSchema)
+                        s2.SetLength(0)
+                        schema.Write(s2)
+                        If (s1.Length = s2.Length) Then
+                            s1.Position = 0
+                            s2.Position = 0
+                            
+                            Do While ((s1.Position <> s1.Length)  _
+                                        AndAlso (s1.ReadByte = s2.ReadByte))
+                                
+                                
+                            Loop
+                            If (s1.Position = s1.Length) Then
+                                Return type
+                            End If
+                        End If
+                        
+                    Loop
+                Finally
+                    If (Not (s1) Is Nothing) Then
+                        s1.Close
+                    End If
+                    If (Not (s2) Is Nothing) Then
+                        s2.Close
+                    End If
+                End Try
+            End If
+            xs.Add(dsSchema)
+            Return type
+        End Function
+    End Class
+    
+    '''<summary>
+    '''Represents strongly named DataRow class.
+    '''</summary>
+    Public Class T_CORRESPONDENCIA_CLIENTE_X_DISTRIBUIDORRow
+        Inherits Global.System.Data.DataRow
+        
+        Private tableT_CORRESPONDENCIA_CLIENTE_X_DISTRIBUIDOR As T_CORRESPONDENCIA_CLIENTE_X_DISTRIBUIDORDataTable
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tableT_CORRESPONDENCIA_CLIENTE_X_DISTRIBUIDOR = CType(Me.Table,T_CORRESPONDENCIA_CLIENTE_X_DISTRIBUIDORDataTable)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property COD_CANAL_DISTRIBUIDOR() As String
+            Get
+                Return CType(Me(Me.tableT_CORRESPONDENCIA_CLIENTE_X_DISTRIBUIDOR.COD_CANAL_DISTRIBUIDORColumn),String)
+            End Get
+            Set
+                Me(Me.tableT_CORRESPONDENCIA_CLIENTE_X_DISTRIBUIDOR.COD_CANAL_DISTRIBUIDORColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property COD_CLIDISTRIB() As String
+            Get
+                Return CType(Me(Me.tableT_CORRESPONDENCIA_CLIENTE_X_DISTRIBUIDOR.COD_CLIDISTRIBColumn),String)
+            End Get
+            Set
+                Me(Me.tableT_CORRESPONDENCIA_CLIENTE_X_DISTRIBUIDOR.COD_CLIDISTRIBColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property DISTRIBUIDOR() As String
+            Get
+                Return CType(Me(Me.tableT_CORRESPONDENCIA_CLIENTE_X_DISTRIBUIDOR.DISTRIBUIDORColumn),String)
+            End Get
+            Set
+                Me(Me.tableT_CORRESPONDENCIA_CLIENTE_X_DISTRIBUIDOR.DISTRIBUIDORColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property CANAL_DISTRIBUIDOR() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableT_CORRESPONDENCIA_CLIENTE_X_DISTRIBUIDOR.CANAL_DISTRIBUIDORColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("El valor de la columna 'CANAL_DISTRIBUIDOR' de la tabla 'T_CORRESPONDENCIA_CLIENTE_X_DIS"& _ 
+                            "TRIBUIDOR' es DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableT_CORRESPONDENCIA_CLIENTE_X_DISTRIBUIDOR.CANAL_DISTRIBUIDORColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property COD_EMPRESA() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableT_CORRESPONDENCIA_CLIENTE_X_DISTRIBUIDOR.COD_EMPRESAColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("El valor de la columna 'COD_EMPRESA' de la tabla 'T_CORRESPONDENCIA_CLIENTE_X_DISTRIBUI"& _ 
+                            "DOR' es DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableT_CORRESPONDENCIA_CLIENTE_X_DISTRIBUIDOR.COD_EMPRESAColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property fechaTransaccion() As Date
+            Get
+                Try 
+                    Return CType(Me(Me.tableT_CORRESPONDENCIA_CLIENTE_X_DISTRIBUIDOR.fechaTransaccionColumn),Date)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("El valor de la columna 'fechaTransaccion' de la tabla 'T_CORRESPONDENCIA_CLIENTE_X_DIST"& _ 
+                            "RIBUIDOR' es DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableT_CORRESPONDENCIA_CLIENTE_X_DISTRIBUIDOR.fechaTransaccionColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property usuario() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableT_CORRESPONDENCIA_CLIENTE_X_DISTRIBUIDOR.usuarioColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("El valor de la columna 'usuario' de la tabla 'T_CORRESPONDENCIA_CLIENTE_X_DISTRIBUIDOR"& _ 
+                            "' es DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableT_CORRESPONDENCIA_CLIENTE_X_DISTRIBUIDOR.usuarioColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function IsCANAL_DISTRIBUIDORNull() As Boolean
+            Return Me.IsNull(Me.tableT_CORRESPONDENCIA_CLIENTE_X_DISTRIBUIDOR.CANAL_DISTRIBUIDORColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub SetCANAL_DISTRIBUIDORNull()
+            Me(Me.tableT_CORRESPONDENCIA_CLIENTE_X_DISTRIBUIDOR.CANAL_DISTRIBUIDORColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function IsCOD_EMPRESANull() As Boolean
+            Return Me.IsNull(Me.tableT_CORRESPONDENCIA_CLIENTE_X_DISTRIBUIDOR.COD_EMPRESAColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub SetCOD_EMPRESANull()
+            Me(Me.tableT_CORRESPONDENCIA_CLIENTE_X_DISTRIBUIDOR.COD_EMPRESAColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function IsfechaTransaccionNull() As Boolean
+            Return Me.IsNull(Me.tableT_CORRESPONDENCIA_CLIENTE_X_DISTRIBUIDOR.fechaTransaccionColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub SetfechaTransaccionNull()
+            Me(Me.tableT_CORRESPONDENCIA_CLIENTE_X_DISTRIBUIDOR.fechaTransaccionColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function IsusuarioNull() As Boolean
+            Return Me.IsNull(Me.tableT_CORRESPONDENCIA_CLIENTE_X_DISTRIBUIDOR.usuarioColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub SetusuarioNull()
+            Me(Me.tableT_CORRESPONDENCIA_CLIENTE_X_DISTRIBUIDOR.usuarioColumn) = Global.System.Convert.DBNull
+        End Sub
+    End Class
+    
+    '''<summary>
+    '''Row event argument class
+    '''</summary>
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Class T_CORRESPONDENCIA_CLIENTE_X_DISTRIBUIDORRowChangeEvent
+        Inherits Global.System.EventArgs
+        
+        Private eventRow As T_CORRESPONDENCIA_CLIENTE_X_DISTRIBUIDORRow
+        
+        Private eventAction As Global.System.Data.DataRowAction
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub New(ByVal row As T_CORRESPONDENCIA_CLIENTE_X_DISTRIBUIDORRow, ByVal action As Global.System.Data.DataRowAction)
+            MyBase.New
+            Me.eventRow = row
+            Me.eventAction = action
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property Row() As T_CORRESPONDENCIA_CLIENTE_X_DISTRIBUIDORRow
+            Get
+                Return Me.eventRow
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
+            Get
+                Return Me.eventAction
+            End Get
+        End Property
+    End Class
+End Class

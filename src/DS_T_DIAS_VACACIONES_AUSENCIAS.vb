@@ -1,0 +1,2 @@
+Partial Class DS_T_DIAS_VACACIONES_AUSENCIAS
+End Class

@@ -1,0 +1,2 @@
+Partial Public Class DS_V_APP_COLABORADOR360_SEGMENTOS
+End Class

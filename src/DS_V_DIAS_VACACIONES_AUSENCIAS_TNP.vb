@@ -1,0 +1,2 @@
+Partial Class DS_V_DIAS_VACACIONES_AUSENCIAS_TNP
+End Class

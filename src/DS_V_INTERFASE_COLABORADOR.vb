@@ -1,0 +1,2 @@
+Partial Class DS_V_INTERFASE_COLABORADOR
+End Class

@@ -1,0 +1,2 @@
+Partial Class DS_fechasDistintas_ROTACION_FACT
+End Class

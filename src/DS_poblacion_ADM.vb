@@ -1,0 +1,2 @@
+Partial Class DS_poblacion_ADM
+End Class

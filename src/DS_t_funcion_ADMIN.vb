@@ -1,0 +1,3 @@
+Option Explicit On
+Partial Class DS_t_funcion_ADMIN
+End Class

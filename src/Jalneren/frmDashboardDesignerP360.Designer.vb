@@ -1,0 +1,108 @@
+Imports Pharma360
+Namespace Global.Jalneren
+Partial Class frmDashboardDesignerP360
+    Inherits DevExpress.XtraBars.Ribbon.RibbonForm
+
+    <System.Diagnostics.DebuggerStepThrough()>
+    Private Sub InitializeComponentPart13()
+        Me.TextBoxEditorBarController1.BarItems.Add(Me.InsertTableRowAboveItem1)
+        Me.TextBoxEditorBarController1.BarItems.Add(Me.InsertTableRowBelowItem1)
+        Me.TextBoxEditorBarController1.BarItems.Add(Me.InsertTableColumnToLeftItem1)
+        Me.TextBoxEditorBarController1.BarItems.Add(Me.InsertTableColumnToRightItem1)
+        Me.TextBoxEditorBarController1.BarItems.Add(Me.MergeTableCellsItem1)
+        Me.TextBoxEditorBarController1.BarItems.Add(Me.ShowSplitTableCellsForm1)
+        Me.TextBoxEditorBarController1.BarItems.Add(Me.SplitTableItem1)
+        Me.TextBoxEditorBarController1.BarItems.Add(Me.ToggleTableAutoFitItem1)
+        Me.TextBoxEditorBarController1.BarItems.Add(Me.ToggleTableAutoFitContentsItem1)
+        Me.TextBoxEditorBarController1.BarItems.Add(Me.ToggleTableAutoFitWindowItem1)
+        Me.TextBoxEditorBarController1.BarItems.Add(Me.ToggleTableFixedColumnWidthItem1)
+        Me.TextBoxEditorBarController1.BarItems.Add(Me.ToggleTableCellsTopLeftAlignmentItem1)
+        Me.TextBoxEditorBarController1.BarItems.Add(Me.ToggleTableCellsMiddleLeftAlignmentItem1)
+        Me.TextBoxEditorBarController1.BarItems.Add(Me.ToggleTableCellsBottomLeftAlignmentItem1)
+        Me.TextBoxEditorBarController1.BarItems.Add(Me.ToggleTableCellsTopCenterAlignmentItem1)
+        Me.TextBoxEditorBarController1.BarItems.Add(Me.ToggleTableCellsMiddleCenterAlignmentItem1)
+        Me.TextBoxEditorBarController1.BarItems.Add(Me.ToggleTableCellsBottomCenterAlignmentItem1)
+        Me.TextBoxEditorBarController1.BarItems.Add(Me.ToggleTableCellsTopRightAlignmentItem1)
+        Me.TextBoxEditorBarController1.BarItems.Add(Me.ToggleTableCellsMiddleRightAlignmentItem1)
+        Me.TextBoxEditorBarController1.BarItems.Add(Me.ToggleTableCellsBottomRightAlignmentItem1)
+        Me.TextBoxEditorBarController1.BarItems.Add(Me.ShowTableOptionsFormItem1)
+        Me.TextBoxEditorBarController1.BarItems.Add(Me.ChangeFloatingObjectFillColorItem1)
+        Me.TextBoxEditorBarController1.BarItems.Add(Me.ChangeFloatingObjectOutlineColorItem1)
+        Me.TextBoxEditorBarController1.BarItems.Add(Me.ChangeFloatingObjectOutlineWeightItem1)
+        Me.TextBoxEditorBarController1.BarItems.Add(Me.ChangeFloatingObjectTextWrapTypeItem1)
+        Me.TextBoxEditorBarController1.BarItems.Add(Me.SetFloatingObjectInlineTextWrapTypeItem1)
+        Me.TextBoxEditorBarController1.BarItems.Add(Me.SetFloatingObjectSquareTextWrapTypeItem1)
+        Me.TextBoxEditorBarController1.BarItems.Add(Me.SetFloatingObjectTightTextWrapTypeItem1)
+        Me.TextBoxEditorBarController1.BarItems.Add(Me.SetFloatingObjectThroughTextWrapTypeItem1)
+        Me.TextBoxEditorBarController1.BarItems.Add(Me.SetFloatingObjectTopAndBottomTextWrapTypeItem1)
+        Me.TextBoxEditorBarController1.BarItems.Add(Me.SetFloatingObjectBehindTextWrapTypeItem1)
+        Me.TextBoxEditorBarController1.BarItems.Add(Me.SetFloatingObjectInFrontOfTextWrapTypeItem1)
+        Me.TextBoxEditorBarController1.BarItems.Add(Me.ChangeFloatingObjectAlignmentItem1)
+        Me.TextBoxEditorBarController1.BarItems.Add(Me.SetFloatingObjectTopLeftAlignmentItem1)
+        Me.TextBoxEditorBarController1.BarItems.Add(Me.SetFloatingObjectTopCenterAlignmentItem1)
+        Me.TextBoxEditorBarController1.BarItems.Add(Me.SetFloatingObjectTopRightAlignmentItem1)
+        Me.TextBoxEditorBarController1.BarItems.Add(Me.SetFloatingObjectMiddleLeftAlignmentItem1)
+        Me.TextBoxEditorBarController1.BarItems.Add(Me.SetFloatingObjectMiddleCenterAlignmentItem1)
+        Me.TextBoxEditorBarController1.BarItems.Add(Me.SetFloatingObjectMiddleRightAlignmentItem1)
+        Me.TextBoxEditorBarController1.BarItems.Add(Me.SetFloatingObjectBottomLeftAlignmentItem1)
+        Me.TextBoxEditorBarController1.BarItems.Add(Me.SetFloatingObjectBottomCenterAlignmentItem1)
+        Me.TextBoxEditorBarController1.BarItems.Add(Me.SetFloatingObjectBottomRightAlignmentItem1)
+        Me.TextBoxEditorBarController1.BarItems.Add(Me.FloatingObjectBringForwardSubItem1)
+        Me.TextBoxEditorBarController1.BarItems.Add(Me.FloatingObjectBringForwardItem1)
+        Me.TextBoxEditorBarController1.BarItems.Add(Me.FloatingObjectBringToFrontItem1)
+        Me.TextBoxEditorBarController1.BarItems.Add(Me.FloatingObjectBringInFrontOfTextItem1)
+        Me.TextBoxEditorBarController1.BarItems.Add(Me.FloatingObjectSendBackwardSubItem1)
+        Me.TextBoxEditorBarController1.BarItems.Add(Me.FloatingObjectSendBackwardItem1)
+        Me.TextBoxEditorBarController1.BarItems.Add(Me.FloatingObjectSendToBackItem1)
+        Me.TextBoxEditorBarController1.BarItems.Add(Me.FloatingObjectSendBehindTextItem1)
+        Me.TextBoxEditorBarController1.BarItems.Add(Me.RtlToggleBulletedListItem1)
+        Me.TextBoxEditorBarController1.BarItems.Add(Me.RtlToggleNumberingListItem1)
+        Me.TextBoxEditorBarController1.BarItems.Add(Me.RtlToggleMultiLevelListItem1)
+        Me.TextBoxEditorBarController1.BarItems.Add(Me.RtlDecreaseIndentItem1)
+        Me.TextBoxEditorBarController1.BarItems.Add(Me.RtlIncreaseIndentItem1)
+        Me.TextBoxEditorBarController1.BarItems.Add(Me.ToggleParagraphAlignmentArabicJustifyItem1)
+        Me.TextBoxEditorBarController1.BarItems.Add(Me.ToggleParagraphAlignmentJustifyLowItem1)
+        Me.TextBoxEditorBarController1.BarItems.Add(Me.ToggleParagraphAlignmentJustifyMediumItem1)
+        Me.TextBoxEditorBarController1.BarItems.Add(Me.ToggleParagraphAlignmentJustifyHighItem1)
+        Me.TextBoxEditorBarController1.BarItems.Add(Me.ToggleParagraphAlignmentArabicJustifyGroupItem1)
+        Me.TextBoxEditorBarController1.BarItems.Add(Me.ToggleParagraphAlignmentDistributeItem1)
+        Me.TextBoxEditorBarController1.BarItems.Add(Me.ToggleParagraphAlignmentThaiDistributeItem1)
+        Me.TextBoxEditorBarController1.BarItems.Add(Me.WatermarkItem1)
+        Me.TextBoxEditorBarController1.BarItems.Add(Me.DeleteWatermarkItem1)
+        Me.TextBoxEditorBarController1.Designer = Me.DashboardDesigner1
+        '
+        'P360DashboardCreator
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(7.0!, 16.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(1661, 983)
+        Me.Controls.Add(Me.DashboardDesigner1)
+        Me.Controls.Add(Me.DashboardBackstageViewControl1)
+        Me.Controls.Add(Me.RibbonControl1)
+        Me.Margin = New System.Windows.Forms.Padding(2)
+        Me.Name = "P360DashboardCreator"
+        Me.Ribbon = Me.RibbonControl1
+        Me.Text = "[P360° Dashboard Info Designer] Dashboards Interactivos Gerenciales"
+        Me.WindowState = System.Windows.Forms.FormWindowState.Maximized
+        CType(Me.DashboardDesigner1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.DashboardBarAndDockingController1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.RibbonControl1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.DashboardBackstageViewControl1, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.DashboardBackstageViewControl1.ResumeLayout(False)
+        Me.BackstageViewClientControl1.ResumeLayout(False)
+        CType(Me.RepositoryItemSpinEdit1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.RepositoryItemFontEdit1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.RepositoryItemRichEditFontSizeEdit1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.RepositoryItemBorderLineStyle1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.RepositoryItemBorderLineWeight1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.RepositoryItemFloatingObjectOutlineWeight1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.DashboardPopupMenu1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.DashboardBarController1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.TextBoxEditorBarController1, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+
+End Class
+End Namespace

@@ -1,0 +1,495 @@
+Imports Pharma360
+Imports System.Data.SqlClient
+Imports Seguridad
+
+Namespace Global.Jalneren
+Partial Public Class frmJalneren
+    Inherits DevExpress.XtraBars.Ribbon.RibbonForm
+
+    ''' <summary>
+    ''' Each editable table has a typed DataSet, a BindingSource and a TableAdapter. A save handler
+    ''' must call EndEdit on that BindingSource and Update on the adapter for the same DataSet, or
+    ''' the edits never reach the database.
+    ''' </summary>
+    Friend WithEvents DS_t_correspondencia_poblacion_x_distribuidor As Jalneren.DS_t_correspondencia_poblacion_x_distribuidor
+    Friend WithEvents TCORRESPONDENCIAPOBLACIONXDISTRIBUIDORBindingSource As BindingSource
+    Friend WithEvents T_CORRESPONDENCIA_POBLACION_X_DISTRIBUIDORTableAdapter As Jalneren.DS_t_correspondencia_poblacion_x_distribuidorTableAdapters.T_CORRESPONDENCIA_POBLACION_X_DISTRIBUIDORTableAdapter
+    Friend WithEvents DS_lineas_ADM As Jalneren.DS_lineas_ADM
+    Friend WithEvents TLINEASBindingSource3 As BindingSource
+    Friend WithEvents T_LINEASTableAdapter1 As Jalneren.DS_lineas_ADMTableAdapters.T_LINEASTableAdapter
+    Friend WithEvents DS_poblacion_ADM As Jalneren.DS_poblacion_ADM
+    Friend WithEvents TPOBLACIONBindingSource1 As BindingSource
+    Friend WithEvents T_POBLACIONTableAdapter As Jalneren.DS_poblacion_ADMTableAdapters.T_POBLACIONTableAdapter
+    Friend WithEvents DS_Segmentos_ADMIN As Jalneren.DS_Segmentos_ADMIN
+    Friend WithEvents TSEGMENTOSBindingSource As BindingSource
+    Friend WithEvents T_SEGMENTOSTableAdapter As Jalneren.DS_Segmentos_ADMINTableAdapters.T_SEGMENTOSTableAdapter
+    Friend WithEvents DS_t_peso_productos As Jalneren.DS_t_peso_productos
+    Friend WithEvents TPESOPRODUCTOSBindingSource As BindingSource
+    Friend WithEvents T_PESO_PRODUCTOSTableAdapter As Jalneren.DS_t_peso_productosTableAdapters.T_PESO_PRODUCTOSTableAdapter
+    ''' <summary>
+    ''' In this region the payment views, T_PESO_PRODUCTOS_MODACR and the mobile catalog are only
+    ''' filled, never saved, so none of them has a BindingSource here.
+    ''' </summary>
+    Friend WithEvents DS_v_version_pagos As Jalneren.DS_v_version_pagos
+    Friend WithEvents V_VERSION_PAGOSTableAdapter As Jalneren.DS_v_version_pagosTableAdapters.V_VERSION_PAGOSTableAdapter
+    Friend WithEvents DS_v_tabla_pagos As Jalneren.DS_v_tabla_pagos
+    Friend WithEvents V_TABLA_PAGOSTableAdapter As Jalneren.DS_v_tabla_pagosTableAdapters.V_TABLA_PAGOSTableAdapter
+    Friend WithEvents DS_t_tabla_pagos_ADMIN As Jalneren.DS_t_tabla_pagos_ADMIN
+    Friend WithEvents TTABLAPAGOSBindingSource1 As BindingSource
+    Friend WithEvents T_TABLA_PAGOSTableAdapter1 As Jalneren.DS_t_tabla_pagos_ADMINTableAdapters.T_TABLA_PAGOSTableAdapter
+    Friend WithEvents DS_t_version_pagos_ADMIN As Jalneren.DS_t_version_pagos_ADMIN
+    Friend WithEvents T_VERSION_PAGOSTableAdapter As Jalneren.DS_t_version_pagos_ADMINTableAdapters.T_VERSION_PAGOSTableAdapter
+    Friend WithEvents DS_t_pesoproductos_modacr As Jalneren.DS_t_pesoproductos_modacr
+    Friend WithEvents T_PESO_PRODUCTOS_MODACRTableAdapter As Jalneren.DS_t_pesoproductos_modacrTableAdapters.T_PESO_PRODUCTOS_MODACRTableAdapter
+    Friend WithEvents DS_V_CATALOGOS_MOBILE As Jalneren.DS_V_CATALOGOS_MOBILE
+    Friend WithEvents V_CATALOGOS_MOBILETableAdapter As Jalneren.DS_V_CATALOGOS_MOBILETableAdapters.V_CATALOGOS_MOBILETableAdapter
+
+#Region "VISTAS CONFIGURACION SISTEMA"
+
+    ''' <summary>
+    ''' Save pattern shared by the handlers below: log the attempt, check the permission, ask for
+    ''' confirmation, commit pending edits, then call Update on Yes or RejectChanges on No.
+    ''' </summary>
+    Private Sub ToolStripbtnGrabarPobxDistribuidor_Click(sender As Object, e As EventArgs) Handles btnGrabarPoblacionesxDistribuidor.Click
+
+        Try
+
+            ' This is logged before the permission check, so denied attempts are recorded as well.
+            registraLogConeccionyAccion(vg_usuario, "Grabó Poblaciones x Distribuidor")
+
+            ' Only operators with the OperadorGeneralSistemaFunc permission may save or reload
+            ' these tables.
+            If oRetrieveSecurity.CheckSecurityPermission2("OperadorGeneralSistemaFunc") Then
+
+                Dim pregunta As Integer
+                ' MsgBox returns a MsgBoxResult as an integer: 6 is Yes and 7 is No.
+                pregunta = MsgBox(My.Resources.mensaje_consultaGrabarInformacion, MsgBoxStyle.YesNo, My.Resources.mensaje_grabarInformacion)
+
+                Validate()
+                abrirP360WaitForm(My.Resources.mensaje_procesandoInformacion)
+                Focus()
+
+                ' Commits the row still being edited into the DataTable. Without this, that row's
+                ' last change would be missing from Update.
+                Me.TCORRESPONDENCIAPOBLACIONXDISTRIBUIDORBindingSource.EndEdit()
+
+                If pregunta = 6 Then
+                    ' Actualiza usando el TableAdapter
+                    T_CORRESPONDENCIA_POBLACION_X_DISTRIBUIDORTableAdapter.Update(DS_t_correspondencia_poblacion_x_distribuidor)
+
+                    ' GetCurrentMethod().Name writes the handler's own name into the log, so
+                    ' renaming the handler changes the logged text.
+                    registraLogConeccionyAccion(vg_usuario, "Ejecutó el proceso de registro de información: " & System.Reflection.MethodBase.GetCurrentMethod().Name)
+
+                    despliegaAlertaP360(Me, My.Resources.mensaje_informacionGrabadaexitosamente, My.Resources.mensaje_informacionGrabadaexitosamenteDetalle, String.Empty, My.Resources.DataGrabada_icon32)
+                ElseIf pregunta = 7 Then
+                    ' Discards every pending change in the DataSet, not only the current row. The
+                    ' grid goes back to the last loaded or saved values.
+                    DS_t_correspondencia_poblacion_x_distribuidor.RejectChanges()
+                End If
+                cerrarP360WaitForm()
+            Else
+                despliegaAlertaP360yMessageBox(Me, RetrieveSecurity.DataLayer.GetString("Mensaje Informativo"), RetrieveSecurity.DataLayer.GetString("No tiene Permiso para esta opción, Solicite acceso al Administrador"), String.Empty, "Alerta")
+            End If
+        Catch ex As SqlException
+            cerrarP360WaitForm()
+            ' SQL errors skip RejectChanges, so the pending edits stay in the DataSet and can be
+            ' corrected and saved again.
+            gestionaAlertasP360ExcepcionSQLSinPropagarExcepcion(Me, ex.Number, ex.Message, ex.Procedure)
+
+        Catch ex As Exception
+            cerrarP360WaitForm()
+            despliegaAlertaP360yMessageBox(Me, My.Resources.mensaje_errorEjecucionProceso, LeeExcepcion(ex), String.Empty, "Error")
+            ' Update accepts each row as it is written, so this only reverts rows not yet sent.
+            ' Rows saved before the failure stay in the database.
+            DS_t_correspondencia_poblacion_x_distribuidor.RejectChanges()
+        Finally
+            ' This runs on every path, including the denied one where no wait form was opened.
+            ' cerrarP360WaitForm must therefore tolerate being called with no form open, or twice.
+            cerrarP360WaitForm()
+        End Try
+
+    End Sub
+
+    Private Sub ToolStripbtnGrabarPoblaciones_Click(sender As Object, e As EventArgs) Handles btnGrabarPoblaciones.Click
+
+        Try
+            registraLogConeccionyAccion(vg_usuario, "Grabó poblaciones")
+
+            If oRetrieveSecurity.CheckSecurityPermission2("OperadorGeneralSistemaFunc") Then
+
+                Dim pregunta As Integer
+                pregunta = MsgBox(My.Resources.mensaje_consultaGrabarInformacion, MsgBoxStyle.YesNo, My.Resources.mensaje_grabarInformacion)
+
+                abrirP360WaitForm(My.Resources.mensaje_procesandoInformacion)
+                Focus()
+                Validate()
+
+                Me.TPOBLACIONBindingSource1.EndEdit()
+
+                If pregunta = 6 Then
+                    T_POBLACIONTableAdapter.Update(DS_poblacion_ADM)
+                    ' These run only after Update returns without error. If they throw, the catch
+                    ' blocks still call RejectChanges, but the rows Update already wrote stay
+                    ' saved.
+                    DB_CreaInformacionCatalogosCombosP360()
+                    refrescarDatosPoblaciones()
+
+                    registraLogConeccionyAccion(vg_usuario, "Ejecutó el proceso de registro de información: " & System.Reflection.MethodBase.GetCurrentMethod().Name)
+
+                    despliegaAlertaP360(Me, My.Resources.mensaje_informacionGrabadaexitosamente, My.Resources.mensaje_informacionGrabadaexitosamenteDetalle, String.Empty, My.Resources.DataGrabada_icon32)
+
+                ElseIf pregunta = 7 Then
+                    DS_poblacion_ADM.RejectChanges()
+                End If
+
+                cerrarP360WaitForm()
+
+            Else
+                despliegaAlertaP360yMessageBox(Me, RetrieveSecurity.DataLayer.GetString("Mensaje Informativo"), RetrieveSecurity.DataLayer.GetString("No tiene Permiso para esta opción, Solicite acceso al Administrador"), String.Empty, "Alerta")
+            End If
+
+        Catch ex As SqlException
+            cerrarP360WaitForm()
+            gestionaAlertasP360ExcepcionSQLSinPropagarExcepcion(Me, ex.Number, ex.Message, ex.Procedure)
+
+        Catch ex As Module_rutinasGlobalesJalneren.BusinessP360Exception
+            ' This clause must stay above the general Exception catch, because VB uses the first
+            ' matching Catch. It shows errorP360Mensaje instead of the LeeExcepcion text.
+            cerrarP360WaitForm()
+            despliegaAlertaP360yMessageBox(Me, My.Resources.mensaje_errorEjecucionProceso, ex.errorP360Mensaje, String.Empty, "error")
+            DS_poblacion_ADM.RejectChanges()
+
+        Catch ex As Exception
+            cerrarP360WaitForm()
+            despliegaAlertaP360yMessageBox(Me, My.Resources.mensaje_errorEjecucionProceso, LeeExcepcion(ex), String.Empty, "Error")
+            DS_poblacion_ADM.RejectChanges()
+        Finally
+            cerrarP360WaitForm()
+        End Try
+
+    End Sub
+
+    Private Sub btnRefreshPoblaciones_Click(sender As Object, e As EventArgs) Handles btnRefreshPoblaciones.Click
+
+        Try
+
+            If oRetrieveSecurity.CheckSecurityPermission2("OperadorGeneralSistemaFunc") Then
+                ' No wait form is opened on this path, yet Catch and Finally still close it.
+                refrescarDatosPoblaciones()
+            Else
+                despliegaAlertaP360yMessageBox(Me, RetrieveSecurity.DataLayer.GetString("Mensaje Informativo"), RetrieveSecurity.DataLayer.GetString("No tiene Permiso para esta opción, Solicite acceso al Administrador"), String.Empty, "Alerta")
+            End If
+
+        Catch ex As Exception
+            cerrarP360WaitForm()
+            despliegaAlertaP360yMessageBox(Me, My.Resources.mensaje_errorEjecucionProceso, LeeExcepcion(ex), String.Empty, "Error")
+        Finally
+            cerrarP360WaitForm()
+        End Try
+
+    End Sub
+
+    Private Sub btnRefreshLineas_Click(sender As Object, e As EventArgs) Handles btnRefreshLineas.Click
+
+        Try
+
+            If oRetrieveSecurity.CheckSecurityPermission2("OperadorGeneralSistemaFunc") Then
+
+                abrirP360WaitForm(My.Resources.mensaje_procesandoInformacion)
+                Focus()
+
+                ' Fill reloads T_LINEAS from the database, so unsaved edits in it are overwritten.
+                T_LINEASTableAdapter1.Fill(DS_lineas_ADM.T_LINEAS)
+
+                cerrarP360WaitForm()
+            Else
+                despliegaAlertaP360yMessageBox(Me, RetrieveSecurity.DataLayer.GetString("Mensaje Informativo"), RetrieveSecurity.DataLayer.GetString("No tiene Permiso para esta opción, Solicite acceso al Administrador"), String.Empty, "Alerta")
+            End If
+
+        Catch ex As Exception
+            cerrarP360WaitForm()
+            despliegaAlertaP360yMessageBox(Me, My.Resources.mensaje_errorEjecucionProceso, LeeExcepcion(ex), String.Empty, "Error")
+        Finally
+            cerrarP360WaitForm()
+        End Try
+
+    End Sub
+
+    Private Sub ToolStripBtnGrabarLineas_Click(sender As Object, e As EventArgs) Handles btnGrabarLineas.Click
+
+        Try
+
+            registraLogConeccionyAccion(vg_usuario, "Grabó líneas")
+
+            If oRetrieveSecurity.CheckSecurityPermission2("OperadorGeneralSistemaFunc") Then
+
+                Dim pregunta As Integer
+                pregunta = MsgBox(My.Resources.mensaje_consultaGrabarInformacion, MsgBoxStyle.YesNo, My.Resources.mensaje_grabarInformacion)
+
+                abrirP360WaitForm(My.Resources.mensaje_procesandoInformacion)
+                Focus()
+                Validate()
+
+                Me.TLINEASBindingSource3.EndEdit()
+
+                If pregunta = 6 Then
+                    ' Actualiza usando el TableAdapter
+                    T_LINEASTableAdapter1.Update(DS_lineas_ADM)
+
+                    ' Recarga el DataSet
+                    T_LINEASTableAdapter1.Fill(DS_lineas_ADM.T_LINEAS)
+
+                    registraLogConeccionyAccion(vg_usuario, "Ejecutó el proceso de registro de información: " & System.Reflection.MethodBase.GetCurrentMethod().Name)
+
+                    despliegaAlertaP360(Me, My.Resources.mensaje_informacionGrabadaexitosamente, My.Resources.mensaje_informacionGrabadaexitosamenteDetalle, String.Empty, My.Resources.DataGrabada_icon32)
+
+                ElseIf pregunta = 7 Then
+                    DS_lineas_ADM.RejectChanges()
+                End If
+
+                cerrarP360WaitForm()
+
+            Else
+                despliegaAlertaP360yMessageBox(Me, RetrieveSecurity.DataLayer.GetString("Mensaje Informativo"), RetrieveSecurity.DataLayer.GetString("No tiene Permiso para esta opción, Solicite acceso al Administrador"), String.Empty, "Alerta")
+            End If
+
+        Catch ex As SqlException
+            cerrarP360WaitForm()
+            gestionaAlertasP360ExcepcionSQLSinPropagarExcepcion(Me, ex.Number, ex.Message, ex.Procedure)
+
+        Catch ex As Exception
+            cerrarP360WaitForm()
+            despliegaAlertaP360yMessageBox(Me, My.Resources.mensaje_errorEjecucionProceso, LeeExcepcion(ex), String.Empty, "Error")
+            DS_lineas_ADM.RejectChanges()
+        Finally
+            cerrarP360WaitForm()
+        End Try
+
+    End Sub
+
+    Private Sub ToolStripbtnGrabarSegmentos_Click(sender As Object, e As EventArgs) Handles btnGrabarSegmentos.Click
+
+        Try
+
+            registraLogConeccionyAccion(vg_usuario, "Grabó segmentos competitivos")
+
+            If oRetrieveSecurity.CheckSecurityPermission2("OperadorGeneralSistemaFunc") Then
+
+                Dim pregunta As Integer
+                pregunta = MsgBox(My.Resources.mensaje_consultaGrabarInformacion, MsgBoxStyle.YesNo, My.Resources.mensaje_grabarInformacion)
+
+                Validate()
+                abrirP360WaitForm(My.Resources.mensaje_procesandoInformacion)
+                Focus()
+
+                Me.TSEGMENTOSBindingSource.EndEdit()
+
+                If pregunta = 6 Then
+                    T_SEGMENTOSTableAdapter.Update(DS_Segmentos_ADMIN)
+
+                    registraLogConeccionyAccion(vg_usuario, "Ejecutó el proceso de registro de información: " & System.Reflection.MethodBase.GetCurrentMethod().Name)
+
+                    despliegaAlertaP360(Me, My.Resources.mensaje_informacionGrabadaexitosamente, My.Resources.mensaje_informacionGrabadaexitosamenteDetalle, String.Empty, My.Resources.DataGrabada_icon32)
+
+                ElseIf pregunta = 7 Then
+                    DS_Segmentos_ADMIN.RejectChanges()
+                End If
+
+                cerrarP360WaitForm()
+
+            Else
+                despliegaAlertaP360yMessageBox(Me, RetrieveSecurity.DataLayer.GetString("Mensaje Informativo"), RetrieveSecurity.DataLayer.GetString("No tiene Permiso para esta opción, Solicite acceso al Administrador"), String.Empty, "Alerta")
+            End If
+
+        Catch ex As SqlException
+            cerrarP360WaitForm()
+            gestionaAlertasP360ExcepcionSQLSinPropagarExcepcion(Me, ex.Number, ex.Message, ex.Procedure)
+
+        Catch ex As Exception
+            cerrarP360WaitForm()
+            despliegaAlertaP360yMessageBox(Me, My.Resources.mensaje_errorEjecucionProceso, LeeExcepcion(ex), String.Empty, "Error")
+            DS_Segmentos_ADMIN.RejectChanges()
+        Finally
+            cerrarP360WaitForm()
+        End Try
+
+    End Sub
+
+    Private Sub btnRefrescarSegmentos_Click(sender As Object, e As EventArgs) Handles btnRefrescarSegmentos.Click
+
+        Try
+
+            If oRetrieveSecurity.CheckSecurityPermission2("OperadorGeneralSistemaFunc") Then
+
+                abrirP360WaitForm(My.Resources.mensaje_procesandoInformacion)
+                Focus()
+
+                'Refrescar los segmentos
+                V_CATALOGOS_MOBILETableAdapter.FillByCatalogTypeCode(DS_V_CATALOGOS_MOBILE.V_CATALOGOS_MOBILE, eCatalogosMobile.segmentosCompetitivos)
+                ' Both the competitive-segment catalog entries and T_SEGMENTOS are reloaded.
+                ' Pending segment edits are overwritten, and no RejectChanges is needed on
+                ' failure.
+                T_SEGMENTOSTableAdapter.Fill(DS_Segmentos_ADMIN.T_SEGMENTOS)
+
+                cerrarP360WaitForm()
+            Else
+                despliegaAlertaP360yMessageBox(Me, RetrieveSecurity.DataLayer.GetString("Mensaje Informativo"), RetrieveSecurity.DataLayer.GetString("No tiene Permiso para esta opción, Solicite acceso al Administrador"), String.Empty, "Alerta")
+            End If
+
+        Catch ex As Exception
+            cerrarP360WaitForm()
+            despliegaAlertaP360yMessageBox(Me, My.Resources.mensaje_errorEjecucionProceso, LeeExcepcion(ex), String.Empty, "Error")
+        Finally
+            cerrarP360WaitForm()
+        End Try
+
+    End Sub
+
+
+    ''' <summary>
+    ''' Unlike the other save handlers, this one logs only after a successful save. Denied or
+    ''' cancelled attempts leave no log entry.
+    ''' </summary>
+    Private Sub btnGrabarTablaPesosProductos_Click(sender As Object, e As EventArgs) Handles btnGrabarConfiguracionTablasCalculoModelo2_Incentivos.Click
+
+        Try
+
+            If oRetrieveSecurity.CheckSecurityPermission2("OperadorGeneralSistemaFunc") Then
+
+                Dim pregunta As Integer
+                pregunta = MsgBox(My.Resources.mensaje_consultaGrabarInformacion, MsgBoxStyle.YesNo, My.Resources.mensaje_grabarInformacion)
+
+                Validate()
+                abrirP360WaitForm(My.Resources.mensaje_procesandoInformacion)
+                Focus()
+
+                Me.TPESOPRODUCTOSBindingSource.EndEdit()
+
+                If pregunta = 6 Then
+                    T_PESO_PRODUCTOSTableAdapter.Update(DS_t_peso_productos)
+
+                    registraLogConeccionyAccion(vg_usuario, "Ejecutó el proceso de registro de información: " & System.Reflection.MethodBase.GetCurrentMethod().Name)
+
+                    despliegaAlertaP360(Me, My.Resources.mensaje_informacionGrabadaexitosamente, My.Resources.mensaje_informacionGrabadaexitosamenteDetalle, String.Empty, My.Resources.DataGrabada_icon32)
+
+                ElseIf pregunta = 7 Then
+                    DS_t_peso_productos.RejectChanges()
+                End If
+
+                cerrarP360WaitForm()
+            Else
+                despliegaAlertaP360yMessageBox(Me, RetrieveSecurity.DataLayer.GetString("Mensaje Informativo"), RetrieveSecurity.DataLayer.GetString("No tiene Permiso para esta opción, Solicite acceso al Administrador"), String.Empty, "Alerta")
+            End If
+
+        Catch ex As SqlException
+            cerrarP360WaitForm()
+            gestionaAlertasP360ExcepcionSQLSinPropagarExcepcion(Me, ex.Number, ex.Message, ex.Procedure)
+
+        Catch ex As Exception
+            cerrarP360WaitForm()
+            despliegaAlertaP360yMessageBox(Me, My.Resources.mensaje_errorEjecucionProceso, LeeExcepcion(ex), String.Empty, "Error")
+            DS_t_peso_productos.RejectChanges()
+        Finally
+            cerrarP360WaitForm()
+        End Try
+
+    End Sub
+
+
+    ''' <summary>
+    ''' Logs only after a successful save. Denied or cancelled attempts leave no log entry.
+    ''' </summary>
+    Private Sub btngrabarTablaPagos_Click(sender As Object, e As EventArgs) Handles btnGrabarTablasPagosIncentivos.Click
+
+        Try
+            If oRetrieveSecurity.CheckSecurityPermission2("OperadorGeneralSistemaFunc") Then
+
+                Dim pregunta As Integer
+                pregunta = MsgBox(My.Resources.mensaje_consultaGrabarInformacion, MsgBoxStyle.YesNo, My.Resources.mensaje_grabarInformacion)
+
+                abrirP360WaitForm(My.Resources.mensaje_procesandoInformacion)
+                Focus()
+                Validate()
+
+                Me.TTABLAPAGOSBindingSource1.EndEdit()
+
+                If pregunta = 6 Then
+                    ' Actualiza usando el TableAdapter
+                    T_TABLA_PAGOSTableAdapter1.Update(DS_t_tabla_pagos_ADMIN)
+
+                    registraLogConeccionyAccion(vg_usuario, "Ejecutó el proceso de registro de información: " & System.Reflection.MethodBase.GetCurrentMethod().Name)
+
+                    despliegaAlertaP360(Me, My.Resources.mensaje_informacionGrabadaexitosamente, My.Resources.mensaje_informacionGrabadaexitosamenteDetalle, String.Empty, My.Resources.DataGrabada_icon32)
+
+                ElseIf pregunta = 7 Then
+                    DS_t_tabla_pagos_ADMIN.RejectChanges()
+                End If
+
+                cerrarP360WaitForm()
+
+            Else
+                despliegaAlertaP360yMessageBox(Me, RetrieveSecurity.DataLayer.GetString("Mensaje Informativo"), RetrieveSecurity.DataLayer.GetString("No tiene Permiso para esta opción, Solicite acceso al Administrador"), String.Empty, "Alerta")
+            End If
+
+        Catch ex As SqlException
+            cerrarP360WaitForm()
+            gestionaAlertasP360ExcepcionSQLSinPropagarExcepcion(Me, ex.Number, ex.Message, ex.Procedure)
+
+        Catch ex As Exception
+            cerrarP360WaitForm()
+            despliegaAlertaP360yMessageBox(Me, My.Resources.mensaje_errorEjecucionProceso, LeeExcepcion(ex), String.Empty, "Error")
+            DS_t_tabla_pagos_ADMIN.RejectChanges()
+        Finally
+            cerrarP360WaitForm()
+        End Try
+
+    End Sub
+
+
+    ''' <summary>
+    ''' Reloads every payment table and view plus segments and both product-weight tables. Unsaved
+    ''' edits in any of them are overwritten.
+    ''' </summary>
+    Private Sub btnrefrescaVersionPagos_Click(sender As Object, e As EventArgs) Handles btnrefrescaVersionPagos.Click
+
+        Try
+
+            If oRetrieveSecurity.CheckSecurityPermission2("OperadorGeneralSistemaFunc") Then
+
+                abrirP360WaitForm(My.Resources.mensaje_procesandoInformacion)
+                Focus()
+
+                T_VERSION_PAGOSTableAdapter.Fill(DS_t_version_pagos_ADMIN.T_VERSION_PAGOS)
+                T_TABLA_PAGOSTableAdapter1.Fill(DS_t_tabla_pagos_ADMIN.T_TABLA_PAGOS)
+
+                V_TABLA_PAGOSTableAdapter.Fill(DS_v_tabla_pagos.V_TABLA_PAGOS)
+                V_VERSION_PAGOSTableAdapter.Fill(DS_v_version_pagos.V_VERSION_PAGOS)
+
+                T_PESO_PRODUCTOS_MODACRTableAdapter.Fill(DS_t_pesoproductos_modacr.T_PESO_PRODUCTOS_MODACR)
+
+                'Refrescar los segmentos
+                T_SEGMENTOSTableAdapter.Fill(DS_Segmentos_ADMIN.T_SEGMENTOS)
+
+                'Refrescar peso productos métrica ventas
+                T_PESO_PRODUCTOSTableAdapter.Fill(DS_t_peso_productos.T_PESO_PRODUCTOS)
+
+                cerrarP360WaitForm()
+            Else
+                despliegaAlertaP360yMessageBox(Me, RetrieveSecurity.DataLayer.GetString("Mensaje Informativo"), RetrieveSecurity.DataLayer.GetString("No tiene Permiso para esta opción, Solicite acceso al Administrador"), String.Empty, "Alerta")
+            End If
+
+        Catch ex As Exception
+            cerrarP360WaitForm()
+            despliegaAlertaP360yMessageBox(Me, My.Resources.mensaje_errorEjecucionProceso, LeeExcepcion(ex), String.Empty, "Error")
+        Finally
+            cerrarP360WaitForm()
+        End Try
+
+    End Sub
+
+
+#End Region
+
+End Class
+End Namespace

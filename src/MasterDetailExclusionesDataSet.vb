@@ -1,0 +1,6 @@
+Partial Class MasterDetailExclusionesDataSet
+
+End Class
+
+Namespace MasterDetailExclusionesDataSetTableAdapters
+End Namespace

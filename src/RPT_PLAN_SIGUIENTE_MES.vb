@@ -1,0 +1,5 @@
+Imports Pharma360.DS_V_PLAN_SIGUIENTE_MES
+
+Public Class RPT_PLAN_SIGUIENTE_MES
+
+End Class

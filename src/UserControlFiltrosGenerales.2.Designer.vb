@@ -1,0 +1,50 @@
+Partial Class UserControlFiltrosGenerales
+    Inherits DevExpress.XtraEditors.XtraUserControl
+
+    Friend WithEvents ImageCollection_FuerzaVentasIconos As DevExpress.Utils.ImageCollection
+    Friend WithEvents TreeList_SegmentosCompetitivos As DevExpress.XtraTreeList.TreeList
+    Friend WithEvents VPanelFuerzaVentasBindingSource As BindingSource
+    Friend WithEvents DS_V_PanelFuerzaVentas As DS_V_PanelFuerzaVentas
+    Friend WithEvents V_PanelFuerzaVentasTableAdapter As DS_V_PanelFuerzaVentasTableAdapters.V_PanelFuerzaVentasTableAdapter
+    Friend WithEvents VAPPJERARQUIASEGMENTOSCOMPETITIVOSBindingSource As BindingSource
+    Friend WithEvents DS_VAPP_JERARQUIASEGMENTOSCOMPETITIVOS As DS_VAPP_JERARQUIASEGMENTOSCOMPETITIVOS
+    Friend WithEvents VAPP_JERARQUIASEGMENTOSCOMPETITIVOSTableAdapter As DS_VAPP_JERARQUIASEGMENTOSCOMPETITIVOSTableAdapters.VAPP_JERARQUIASEGMENTOSCOMPETITIVOSTableAdapter
+    Friend WithEvents TreeList_EstructuraGeograficaPoblaciones As DevExpress.XtraTreeList.TreeList
+    Friend WithEvents VAPPJERARQUIAFECHASEJECUCIONBindingSource As BindingSource
+    Friend WithEvents DS_VAPPJERARQUIAFECHASEJECUCION As DS_VAPPJERARQUIAFECHASEJECUCION
+    Friend WithEvents VAPP_JERARQUIAFECHASEJECUCIONTableAdapter As DS_VAPPJERARQUIAFECHASEJECUCIONTableAdapters.VAPP_JERARQUIAFECHASEJECUCIONTableAdapter
+    Friend WithEvents RepositoryItemDateEditMes As DevExpress.XtraEditors.Repository.RepositoryItemDateEdit
+    Friend WithEvents TreeListColumn3 As DevExpress.XtraTreeList.Columns.TreeListColumn
+    Friend WithEvents TreeList_FechasEjecucionesProcesos As DevExpress.XtraTreeList.TreeList
+    Friend WithEvents ToolTipController1 As DevExpress.Utils.ToolTipController
+    Friend WithEvents TreeList_EstructuraFuerzaVentas As DevExpress.XtraTreeList.TreeList
+    Friend WithEvents colcolaborador As DevExpress.XtraTreeList.Columns.TreeListColumn
+    Friend WithEvents colcolaboradorfuncion As DevExpress.XtraTreeList.Columns.TreeListColumn
+    Friend WithEvents btnFiltroMercado As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnFiltroRX As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnFiltrosPlanVentasRotacion As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnFiltrosRotacion As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnFiltrosVentas As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents CheckedComboBoxEditTipoPlanaFiltrar As DevExpress.XtraEditors.RadioGroup
+    Friend WithEvents CheckEdit_EstructuraFuerzaVentas As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents CheckEdit_EstructuraGeograficaPoblaciones As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents CheckEdit_SegmentosCompetitivos As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents AlertControl1 As DevExpress.XtraBars.Alerter.AlertControl
+    Friend WithEvents VAPPJERARQUIAGEOGRAFICABindingSource1 As BindingSource
+    Friend WithEvents DS_VAPP_JERARQUIAGEOGRAFICA As DS_VAPP_JERARQUIAGEOGRAFICA
+    Friend WithEvents VAPP_JERARQUIAGEOGRAFICATableAdapter As DS_VAPP_JERARQUIAGEOGRAFICATableAdapters.VAPP_JERARQUIAGEOGRAFICATableAdapter
+    Friend WithEvents colCOD_SEG As DevExpress.XtraTreeList.Columns.TreeListColumn
+    Friend WithEvents colDESC_COMPLETASEGMENTOPRODUCTO As DevExpress.XtraTreeList.Columns.TreeListColumn
+    Friend WithEvents colLINEA As DevExpress.XtraTreeList.Columns.TreeListColumn
+    Friend WithEvents colTIPO As DevExpress.XtraTreeList.Columns.TreeListColumn
+    Friend WithEvents btnFiltroPharma360MIX As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnFiltroDashboards As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnmostrarColaboradoresHistoricos As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents OpcionesComparacionPeriodos As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents RadioGroupOpcionComparacionPeriodo As DevExpress.XtraEditors.RadioGroup
+    Friend WithEvents LabelControlDetalleSeleccion As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents CheckEdit_AgruparCubos As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents UserControlSliderDashboardsP360 As UserControlSliderDashboards
+    Friend WithEvents TreeList_EstructuraGeograficaPoblacion As DevExpress.XtraTreeList.Columns.TreeListColumn
+    Friend WithEvents SplitContainerControl_FiltrosPrincipalInferior As DevExpress.XtraEditors.SplitContainerControl
+End Class

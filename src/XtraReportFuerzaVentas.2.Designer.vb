@@ -1,0 +1,4 @@
+Partial Class XtraReportFuerzaVentas
+    Inherits DevExpress.XtraReports.UI.XtraReport
+
+End Class

@@ -1,0 +1,4 @@
+Partial Class XtraReportProductividadRecetaria
+    Inherits DevExpress.XtraReports.UI.XtraReport
+
+End Class

@@ -1,0 +1,73 @@
+Partial Class frmPharma360
+    Inherits DevExpress.XtraBars.Ribbon.RibbonForm
+
+    Friend WithEvents COD_COLABSpinEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents COD_FUNCIONSpinEdit As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents DefaultBarAndDockingController1 As DevExpress.XtraBars.DefaultBarAndDockingController
+    Friend WithEvents DefaultLookAndFeel1 As DevExpress.LookAndFeel.DefaultLookAndFeel
+    Friend WithEvents COD_FUNCION_ALTERNASpinEdit As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents fotoPictureEdit As DevExpress.XtraEditors.PictureEdit
+    Friend WithEvents ItemForfoto As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents fecha_nacimientoDateEdit As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents ItemForfecha_nacimiento As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents TextEdit1 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LayoutControlItem4 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents DS_Colaborador_ADMIN As Pharma360.DS_Colaborador_ADMIN
+    Friend WithEvents BindingSource_DS_Colaborador_admin As System.Windows.Forms.BindingSource
+    Friend WithEvents T_COLABORADORTableAdapter1 As Pharma360.DS_Colaborador_ADMINTableAdapters.T_COLABORADORTableAdapter
+    Friend WithEvents fechacreacionDateEdit As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents fecha_ingresoDateEdit As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents fecha_egresoDateEdit As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents fechaTransaccionDateEdit As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents ItemForfechacreacion As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents ItemForfechaTransaccion As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents ItemForfecha_ingreso As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents ItemForfecha_egreso As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents APLICAINCENTIVOS_DDDCheckEdit As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents APLICAINCENTIVOS_RXCheckEdit As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents ItemForAPLICAINCENTIVOS_DDD As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents ItemForAPLICAINCENTIVOS_RX As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents LayoutControlItem6 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents LayoutControlGroup_ColaboradorComisiones As DevExpress.XtraLayout.LayoutControlGroup
+    Friend WithEvents APLICAINCENTIVOS_VTAROTCheckEdit As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents APLICAINCENTIVOS_HOSPICheckEdit As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents ItemForAPLICAINCENTIVOS_HOSPI As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents ItemForAPLICAINCENTIVOS_VTAROT As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents SpinEdit1 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents EmptySpaceItem3 As DevExpress.XtraLayout.EmptySpaceItem
+    Friend WithEvents LayoutControlGroup5 As DevExpress.XtraLayout.LayoutControlGroup
+    Friend WithEvents EmptySpaceItem1 As DevExpress.XtraLayout.EmptySpaceItem
+    Friend WithEvents EmptySpaceItem2 As DevExpress.XtraLayout.EmptySpaceItem
+    Friend WithEvents DS_Regiones As Pharma360.DS_Regiones
+    Friend WithEvents TPOBLACIONBindingSource2 As System.Windows.Forms.BindingSource
+    Friend WithEvents T_POBLACIONTableAdapter1 As Pharma360.DS_RegionesTableAdapters.T_POBLACIONTableAdapter
+    Friend WithEvents fieldFactVentas_REPRESENTANTE As DevExpress.XtraPivotGrid.PivotGridField
+    Friend WithEvents fieldFactVentas_SUPERVISOR As DevExpress.XtraPivotGrid.PivotGridField
+
+    Friend WithEvents GroupBoxRedistribucionRotacion As System.Windows.Forms.GroupBox
+    Friend WithEvents Label38 As System.Windows.Forms.Label
+    Friend WithEvents cmbVersionDataSellOut_Redistribucion As System.Windows.Forms.ComboBox
+
+    Friend WithEvents Label39 As System.Windows.Forms.Label
+    Friend WithEvents cmbVersionDataSellIn_Redistribucion As System.Windows.Forms.ComboBox
+    Friend WithEvents SP_GetFactReporteSELLINPeriodosTableAdapter As Pharma360.DS_SP_GetFactReporteSELLINPeriodosTableAdapters.SP_GetFactReporteSELLINPeriodosTableAdapter
+    Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
+    Friend WithEvents xtp_MetasProductividad As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents btnRefrescarTrazadoMetas As System.Windows.Forms.Button
+    Friend WithEvents BindingNavigator2 As System.Windows.Forms.BindingNavigator
+    Friend WithEvents ToolStripButton98 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripLabel15 As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents ToolStripButton99 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButton100 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButton101 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator43 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripTextBox15 As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents ToolStripSeparator44 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripButton102 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButton103 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator45 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripButton104 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents btnGrabarTrazadoMetasProductividadRecetaria As System.Windows.Forms.ToolStripButton
+    Friend WithEvents GridControl3 As DevExpress.XtraGrid.GridControl
+    Friend WithEvents GridView19 As DevExpress.XtraGrid.Views.Grid.GridView
+End Class

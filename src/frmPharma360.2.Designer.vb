@@ -1,0 +1,74 @@
+Partial Class frmPharma360
+    Inherits DevExpress.XtraBars.Ribbon.RibbonForm
+
+    Friend WithEvents TableAdapterManager1 As Pharma360.DS_fechasDistintas_ROTACION_FACTTableAdapters.TableAdapterManager
+    Friend WithEvents DataGridViewTextBoxColumn25 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn26 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn27 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DS_V_PLAN_SIGUIENTE_MES As Pharma360.DS_V_PLAN_SIGUIENTE_MES
+    Friend WithEvents VPLANSIGUIENTEMESBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents V_PLAN_SIGUIENTE_MESTableAdapter As Pharma360.DS_V_PLAN_SIGUIENTE_MESTableAdapters.V_PLAN_SIGUIENTE_MESTableAdapter
+    Friend WithEvents V_TEMP_REP_PAGOSBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents ToolTip1 As System.Windows.Forms.ToolTip
+    Friend WithEvents XtraTab_MenuPrincipal As DevExpress.XtraTab.XtraTabControl
+    Friend WithEvents tp_Procesamiento As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents StatusBarInfo As System.Windows.Forms.Label
+    Friend WithEvents TabPage2 As System.Windows.Forms.TabPage
+    Friend WithEvents tp_VentaRotacion_Historica As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents TabCargasySimulacionTemporal As DevExpress.XtraTab.XtraTabControl
+    Friend WithEvents XtraTabControl_RotacionyVentas As DevExpress.XtraTab.XtraTabControl
+
+
+    Friend WithEvents calcHosp1FAC As DevExpress.XtraPivotGrid.PivotGridField
+    Friend WithEvents PivotGridField2 As DevExpress.XtraPivotGrid.PivotGridField
+    Friend WithEvents PivotGridField3 As DevExpress.XtraPivotGrid.PivotGridField
+    Friend WithEvents PivotGridField4 As DevExpress.XtraPivotGrid.PivotGridField
+    Friend WithEvents PivotGridField5 As DevExpress.XtraPivotGrid.PivotGridField
+    Friend WithEvents PivotGridField6 As DevExpress.XtraPivotGrid.PivotGridField
+    Friend WithEvents PivotGridField7 As DevExpress.XtraPivotGrid.PivotGridField
+    Friend WithEvents PivotGridField8 As DevExpress.XtraPivotGrid.PivotGridField
+    Friend WithEvents PivotGridField9 As DevExpress.XtraPivotGrid.PivotGridField
+    Friend WithEvents PivotGridField10 As DevExpress.XtraPivotGrid.PivotGridField
+    Friend WithEvents Field_Inst_fac_USD_TOTAL_PLAN As DevExpress.XtraPivotGrid.PivotGridField
+    Friend WithEvents Field_Inst_fac_USD_TOTAL_VENTA As DevExpress.XtraPivotGrid.PivotGridField
+    Friend WithEvents xtp_partHist_rot As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents xtp_partHist_plan As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents PivotGridControl_Plan As DevExpress.XtraPivotGrid.PivotGridControl
+    Friend WithEvents field_Plan_ANIO As DevExpress.XtraPivotGrid.PivotGridField
+    Friend WithEvents field_Plan_DISTRIBUIDOR As DevExpress.XtraPivotGrid.PivotGridField
+    Friend WithEvents field_Plan_DISTRITO As DevExpress.XtraPivotGrid.PivotGridField
+    Friend WithEvents field_Plan_LINEA As DevExpress.XtraPivotGrid.PivotGridField
+    Friend WithEvents field_Plan_MES As DevExpress.XtraPivotGrid.PivotGridField
+    Friend WithEvents field_Plan_POBLACION As DevExpress.XtraPivotGrid.PivotGridField
+    Friend WithEvents field_Plan_PRODUCTO As DevExpress.XtraPivotGrid.PivotGridField
+    Friend WithEvents field_Plan_PROVINCIA As DevExpress.XtraPivotGrid.PivotGridField
+    Friend WithEvents field_Plan_UNIDADES As DevExpress.XtraPivotGrid.PivotGridField
+    Friend WithEvents field_Plan_VALORES As DevExpress.XtraPivotGrid.PivotGridField
+    Friend WithEvents field_Plan_REPRESENTANTE As DevExpress.XtraPivotGrid.PivotGridField
+    Friend WithEvents field_Plan_PRESENTACION As DevExpress.XtraPivotGrid.PivotGridField
+    Friend WithEvents btnRefrescarPlan As System.Windows.Forms.Button
+    Friend WithEvents btnImprimeParticF As DevExpress.XtraEditors.CheckButton
+    Friend WithEvents tp_RX As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents XtraTabControl_RX As DevExpress.XtraTab.XtraTabControl
+    Friend WithEvents DSappprescripcionesresumidoBindingSource1 As System.Windows.Forms.BindingSource
+    Friend WithEvents DSappprescripcionesresumidoBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents DS_prescr_resumenPagos As Pharma360.DS_prescr_resumenPagos
+    Friend WithEvents VAPPPRESCRIPCIONESRESUMIDOBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents V_APP_PRESCRIPCIONES_RESUMIDOTableAdapter As Pharma360.DS_prescr_resumenPagosTableAdapters.V_APP_PRESCRIPCIONES_RESUMIDOTableAdapter
+    Friend WithEvents fieldAnio1 As DevExpress.XtraPivotGrid.PivotGridField
+    Friend WithEvents fieldMes3 As DevExpress.XtraPivotGrid.PivotGridField
+    Friend WithEvents fieldSegmento As DevExpress.XtraPivotGrid.PivotGridField
+    Friend WithEvents fieldTipocolaborador As DevExpress.XtraPivotGrid.PivotGridField
+    Friend WithEvents fieldFuncion As DevExpress.XtraPivotGrid.PivotGridField
+    Friend WithEvents field_RXEmpresaQ0 As DevExpress.XtraPivotGrid.PivotGridField
+    Friend WithEvents field_RXEmpresaQ1 As DevExpress.XtraPivotGrid.PivotGridField
+    Friend WithEvents field_RXMdoQ1 As DevExpress.XtraPivotGrid.PivotGridField
+    Friend WithEvents tp_ConfiguracionSistema As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents XT_configuracion As DevExpress.XtraTab.XtraTabControl
+    Friend WithEvents xtp_conf_st_ItemDistr As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents xtp_conf_st_empleados As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents xtp_conf_st_PoblacDistr As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents DS_funcion As Pharma360.DS_funcion
+    Friend WithEvents TFUNCIONBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents T_FUNCIONTableAdapter As Pharma360.DS_funcionTableAdapters.T_FUNCIONTableAdapter
+End Class

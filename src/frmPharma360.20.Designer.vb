@@ -1,0 +1,70 @@
+Imports DevExpress.XtraBars
+
+Partial Class frmPharma360
+    Inherits DevExpress.XtraBars.Ribbon.RibbonForm
+
+    Friend WithEvents RepositoryItemPopupContainerEdit9 As DevExpress.XtraEditors.Repository.RepositoryItemPopupContainerEdit
+    Friend WithEvents RepositoryItemCheckedComboBoxEdit31 As DevExpress.XtraEditors.Repository.RepositoryItemCheckedComboBoxEdit
+    Friend WithEvents RepositoryItemCheckedComboBoxEdit32 As DevExpress.XtraEditors.Repository.RepositoryItemCheckedComboBoxEdit
+    Friend WithEvents RepositoryItemCheckedComboBoxEdit33 As DevExpress.XtraEditors.Repository.RepositoryItemCheckedComboBoxEdit
+    Friend WithEvents RepositoryItemCheckedComboBoxEdit34 As DevExpress.XtraEditors.Repository.RepositoryItemCheckedComboBoxEdit
+    Friend WithEvents RepositoryItemCheckedComboBoxEdit60 As DevExpress.XtraEditors.Repository.RepositoryItemCheckedComboBoxEdit
+    Friend WithEvents RepositoryItemComboBox25 As DevExpress.XtraEditors.Repository.RepositoryItemComboBox
+    Friend WithEvents DS_T_PRESENTACION_RX As Pharma360.DS_T_PRESENTACION_RX
+    Friend WithEvents TPRESENTACIONRXBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents T_PRESENTACION_RXTableAdapter As Pharma360.DS_T_PRESENTACION_RXTableAdapters.T_PRESENTACION_RXTableAdapter
+    Friend WithEvents colcod_presentacionRX As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colcod_productoRX As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colproductoRX As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colpresentacionRX As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colcod_labRX As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents RepositoryItemCheckedComboBoxEdit104 As DevExpress.XtraEditors.Repository.RepositoryItemCheckedComboBoxEdit
+    Friend WithEvents DS_V_APP_LABORATORIOS_RX As Pharma360.DS_V_APP_LABORATORIOS_RX
+    Friend WithEvents VAPPLABORATORIOSRXBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents V_APP_LABORATORIOS_RXTableAdapter As Pharma360.DS_V_APP_LABORATORIOS_RXTableAdapters.V_APP_LABORATORIOS_RXTableAdapter
+    Friend WithEvents xtp_PresentacionesDDD As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents btnRefrescarPresentacionesDDD As System.Windows.Forms.Button
+    Friend WithEvents BindingNavigator18 As System.Windows.Forms.BindingNavigator
+    Friend WithEvents ToolStripButton164 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripLabel25 As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents ToolStripButton165 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButton166 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButton167 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator73 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripTextBox25 As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents ToolStripSeparator74 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripButton168 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButton169 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator75 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripButton170 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents btnGrabarPresentacionesDDD As System.Windows.Forms.ToolStripButton
+    Friend WithEvents GridControl_PresentacionesDDD As DevExpress.XtraGrid.GridControl
+    Friend WithEvents GridView14 As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents RepositoryItemCheckedComboBoxEdit105 As DevExpress.XtraEditors.Repository.RepositoryItemCheckedComboBoxEdit
+    Friend WithEvents RepositoryItemComboBox26 As DevExpress.XtraEditors.Repository.RepositoryItemComboBox
+    Friend WithEvents RepositoryItemPopupContainerEdit20 As DevExpress.XtraEditors.Repository.RepositoryItemPopupContainerEdit
+    Friend WithEvents RepositoryItemCheckedComboBoxEdit106 As DevExpress.XtraEditors.Repository.RepositoryItemCheckedComboBoxEdit
+    Friend WithEvents RepositoryItemCheckedComboBoxEdit107 As DevExpress.XtraEditors.Repository.RepositoryItemCheckedComboBoxEdit
+    Friend WithEvents RepositoryItemCheckedComboBoxEdit108 As DevExpress.XtraEditors.Repository.RepositoryItemCheckedComboBoxEdit
+    Friend WithEvents RepositoryItemCheckedComboBoxEdit109 As DevExpress.XtraEditors.Repository.RepositoryItemCheckedComboBoxEdit
+    Friend WithEvents RepositoryItemCheckedComboBoxEdit110 As DevExpress.XtraEditors.Repository.RepositoryItemCheckedComboBoxEdit
+    Friend WithEvents RepositoryItemComboBox27 As DevExpress.XtraEditors.Repository.RepositoryItemComboBox
+    Friend WithEvents RepositoryItemCheckedComboBoxEdit111 As DevExpress.XtraEditors.Repository.RepositoryItemCheckedComboBoxEdit
+    Friend WithEvents RepositoryItemCheckedComboBoxEdit112 As DevExpress.XtraEditors.Repository.RepositoryItemCheckedComboBoxEdit
+    Friend WithEvents RepositoryItemCheckedComboBoxEdit113 As DevExpress.XtraEditors.Repository.RepositoryItemCheckedComboBoxEdit
+    Friend WithEvents DS_T_PRESENTACION As Pharma360.DS_T_PRESENTACION
+    Friend WithEvents TPRESENTACIONBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents T_PRESENTACIONTableAdapter As Pharma360.DS_T_PRESENTACIONTableAdapters.T_PRESENTACIONTableAdapter
+    Friend WithEvents colcodpresDDD As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colcodprodDDD As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colprodDDD As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colPRESENTACIONDDD As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colCOD_LABDDD As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents RepositoryItemCheckedComboBoxEdit114 As DevExpress.XtraEditors.Repository.RepositoryItemCheckedComboBoxEdit
+    Friend WithEvents DS_V_APP_LABORATORIOS_DDD As Pharma360.DS_V_APP_LABORATORIOS_DDD
+    Friend WithEvents VAPPLABORATORIOSDDDBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents V_APP_LABORATORIOS_DDDTableAdapter As Pharma360.DS_V_APP_LABORATORIOS_DDDTableAdapters.V_APP_LABORATORIOS_DDDTableAdapter
+    Friend WithEvents RepositoryItemGridLookUpEdit_PRESENTACIONESXSEGMENTO_RX As DevExpress.XtraEditors.Repository.RepositoryItemGridLookUpEdit
+    Friend WithEvents RepositoryItemGridLookUpEdit4View As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents colpresentacion As DevExpress.XtraGrid.Columns.GridColumn
+End Class

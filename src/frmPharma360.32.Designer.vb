@@ -1,0 +1,53 @@
+Partial Class frmPharma360
+    Inherits DevExpress.XtraBars.Ribbon.RibbonForm
+
+    Friend WithEvents fieldFactRotacion_UNIDADESSTOCK As DevExpress.XtraPivotGrid.PivotGridField
+    Friend WithEvents fieldFactRotacion_VALORESSTOCK As DevExpress.XtraPivotGrid.PivotGridField
+    Friend WithEvents Calc_fieldFactRotacion_DiasInventario As DevExpress.XtraPivotGrid.PivotGridField
+    Friend WithEvents RepositoryItemCheckedComboBoxEdit_grupoClientes As DevExpress.XtraEditors.Repository.RepositoryItemCheckedComboBoxEdit
+    Friend WithEvents RepositoryItemCheckedComboBoxEdit_categoriaClientes As DevExpress.XtraEditors.Repository.RepositoryItemCheckedComboBoxEdit
+    Friend WithEvents RepositoryItemCheckedComboBoxEdit_grupocadenaClientes As DevExpress.XtraEditors.Repository.RepositoryItemCheckedComboBoxEdit
+    Friend WithEvents fieldFactVentas_CostoVentaMetodo1 As DevExpress.XtraPivotGrid.PivotGridField
+    Friend WithEvents fieldFactVentas_CostoVentaMetodo2 As DevExpress.XtraPivotGrid.PivotGridField
+    Friend WithEvents btnImprimeInformacionClientesDistribuidores As DevExpress.XtraEditors.CheckButton
+    Friend WithEvents btnImprimeInformacionItems As DevExpress.XtraEditors.CheckButton
+    Friend WithEvents PrintableComponentLink_GridControl_Items As DevExpress.XtraPrinting.PrintableComponentLink
+    Friend WithEvents PrintableComponentLink_GridControl_ClientesDistribuidores As DevExpress.XtraPrinting.PrintableComponentLink
+    Friend WithEvents Calc_fieldFactVentas_EditorExpresionesNumerico As DevExpress.XtraPivotGrid.PivotGridField
+    Friend WithEvents RepositoryItemButtonEdit1 As DevExpress.XtraEditors.Repository.RepositoryItemButtonEdit
+    Friend WithEvents PivotGridField17 As DevExpress.XtraPivotGrid.PivotGridField
+    Friend WithEvents Calc_fieldFactVentas_EditorExpresionesVariable As DevExpress.XtraPivotGrid.PivotGridField
+    Friend WithEvents btnReDistribuirVentas As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnCargasMasivas As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnProcesarRotacion As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnProcesaIncentivos As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnProcesaInformacionDDD As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnProcesaInformacionRX As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnValidacionintegral As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents Calc_fieldFactVentas_PorcMargenCosto1 As DevExpress.XtraPivotGrid.PivotGridField
+    Friend WithEvents Calc_fieldFactVentas_PorcMargenCosto2 As DevExpress.XtraPivotGrid.PivotGridField
+    Friend WithEvents Calc_fieldFactVentas_MargenCosto1 As DevExpress.XtraPivotGrid.PivotGridField
+    Friend WithEvents Calc_fieldFactVentas_MargenCosto2 As DevExpress.XtraPivotGrid.PivotGridField
+    Friend WithEvents PrintableComponentLinkGridControl_FicheroPanelMedico As DevExpress.XtraPrinting.PrintableComponentLink
+    Friend WithEvents RepositoryItemSearchLookUpEditItemsxDistribuidor As DevExpress.XtraEditors.Repository.RepositoryItemSearchLookUpEdit
+    Friend WithEvents RepositoryItemSearchLookUpEdit2View As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents colITEM2 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents RepositoryItemSearchLookUpEdit_PoblacionesxDistribuidor As DevExpress.XtraEditors.Repository.RepositoryItemSearchLookUpEdit
+    Friend WithEvents GridView7 As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents colPOBLACION3 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents RepositoryItemSearchLookUpEdit_MoludoSeguridadP360 As DevExpress.XtraEditors.Repository.RepositoryItemSearchLookUpEdit
+    Friend WithEvents GridView9 As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents colmodulo As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colPOBLACION4 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colSegmentosCompetitivosAPOYO As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colSegmentosCompetitivosUsuario As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents VINTERFASECOLABORADORES_ACTIVOSBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents btnColaborador360 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents LayoutControlItem8 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents rx_fieldPesoRXLab As DevExpress.XtraPivotGrid.PivotGridField
+    Friend WithEvents rx_fieldPesoRXMDO As DevExpress.XtraPivotGrid.PivotGridField
+    Friend WithEvents RepositoryItemSearchLookUpEditItemsSinDistribuir As DevExpress.XtraEditors.Repository.RepositoryItemSearchLookUpEdit
+    Friend WithEvents GridViewItemsEspejoPresupuestacionProductos_ItemaDistribuir As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents colItemaDistribuir As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents RepositoryItemSearchLookUpEditItemsBase As DevExpress.XtraEditors.Repository.RepositoryItemSearchLookUpEdit
+End Class

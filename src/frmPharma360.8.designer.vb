@@ -1,0 +1,75 @@
+Imports DevExpress.XtraGrid
+
+Partial Class frmPharma360
+    Inherits DevExpress.XtraBars.Ribbon.RibbonForm
+
+    Friend WithEvents ToolStripButton24 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButton25 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator10 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripTextBox4 As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents ToolStripSeparator11 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripButton26 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButton27 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator12 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripButton28 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents btnGrabarPoblaciones As ToolStripButton
+    Friend WithEvents GridControl_Poblaciones As GridControl
+    Friend WithEvents GridView_Poblaciones As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents RepositoryItemCheckedComboBoxEdit6 As DevExpress.XtraEditors.Repository.RepositoryItemCheckedComboBoxEdit
+    Friend WithEvents RepositoryItemComboBox10 As DevExpress.XtraEditors.Repository.RepositoryItemComboBox
+    Friend WithEvents RepositoryItemComboBox11 As DevExpress.XtraEditors.Repository.RepositoryItemComboBox
+    Friend WithEvents RepositoryItemComboBox12 As DevExpress.XtraEditors.Repository.RepositoryItemComboBox
+    Friend WithEvents RepositoryItemPopupContainerEdit4 As DevExpress.XtraEditors.Repository.RepositoryItemPopupContainerEdit
+    Friend WithEvents RepositoryItemCheckedComboBoxEdit7 As DevExpress.XtraEditors.Repository.RepositoryItemCheckedComboBoxEdit
+    Friend WithEvents RepositoryItemCheckedComboBoxEdit8 As DevExpress.XtraEditors.Repository.RepositoryItemCheckedComboBoxEdit
+    Friend WithEvents RepositoryItemComboBox13 As DevExpress.XtraEditors.Repository.RepositoryItemComboBox
+    Friend WithEvents RepositoryItemCheckedComboBoxEdit9 As DevExpress.XtraEditors.Repository.RepositoryItemCheckedComboBoxEdit
+    Friend WithEvents TPOBLACIONBindingSource As BindingSource
+    Friend WithEvents DStpoblacionADMINBindingSource As BindingSource
+    Friend WithEvents btnRefreshLineas As Button
+    Friend WithEvents BindingNavigato_lineas As BindingNavigator
+    Friend WithEvents ToolStripButton29 As ToolStripButton
+    Friend WithEvents ToolStripLabel5 As ToolStripLabel
+    Friend WithEvents ToolStripButton30 As ToolStripButton
+    Friend WithEvents ToolStripButton31 As ToolStripButton
+    Friend WithEvents ToolStripButton32 As ToolStripButton
+    Friend WithEvents ToolStripSeparator13 As ToolStripSeparator
+    Friend WithEvents ToolStripTextBox5 As ToolStripTextBox
+    Friend WithEvents ToolStripSeparator14 As ToolStripSeparator
+    Friend WithEvents ToolStripButton33 As ToolStripButton
+    Friend WithEvents ToolStripButton34 As ToolStripButton
+    Friend WithEvents ToolStripSeparator15 As ToolStripSeparator
+    Friend WithEvents ToolStripButton35 As ToolStripButton
+    Friend WithEvents btnGrabarLineas As ToolStripButton
+    Friend WithEvents GridControl_Lineas As GridControl
+    Friend WithEvents GridView_Lineas As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents DS_lineas_ADM As DS_lineas_ADM
+    Friend WithEvents TLINEASBindingSource3 As BindingSource
+    Friend WithEvents T_LINEASTableAdapter1 As DS_lineas_ADMTableAdapters.T_LINEASTableAdapter
+    Friend WithEvents colCOD_LINEA1 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colCOD_NEGOCIO As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colNOMBRE As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colISOPOOL As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colLINEAPAGA As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents DS_poblacion_ADM As DS_poblacion_ADM
+    Friend WithEvents TPOBLACIONBindingSource1 As BindingSource
+    Friend WithEvents T_POBLACIONTableAdapter As DS_poblacion_ADMTableAdapters.T_POBLACIONTableAdapter
+    Friend WithEvents colPOBL_COD1 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colPOBLACION As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colPAIS_COD As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colPAIS As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colREG_COD As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colREGION1 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colPROV_COD As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colPROVINCIA As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colCIU_COD As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colCIUDAD1 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colDIS_COD As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colDISTRITO As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colESTADO As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents xtp_conf_st_Segmentos As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents btnRefrescarSegmentos As Button
+    Friend WithEvents BindingNavigato_segmentosCompetitivos As BindingNavigator
+    Friend WithEvents ToolStripButton36 As ToolStripButton
+    Friend WithEvents ToolStripLabel6 As ToolStripLabel
+End Class
