@@ -1,0 +1,23 @@
+#!/usr/bin/env bash
+# Builds the program, its stand-ins and the tests, starts what the tests need (Xvfb where there
+# is no display, the database stand-in), runs the xunit tests under Mono and stops what it started.
+set -u
+cd "$(dirname "$0")/.."
+export MONO_IOMAP=all
+dotnet build tests/Pharma360.Tests/Pharma360.Tests.vbproj -nologo -v q -clp:NoSummary || exit 1
+pids=()
+if [ -z "${DISPLAY:-}" ]; then
+  Xvfb :97 -screen 0 1280x1024x24 -nolisten tcp >/dev/null 2>&1 & pids+=($!)
+  export DISPLAY=:97
+fi
+cleanup() { for p in "${pids[@]}"; do kill "$p" 2>/dev/null; done; }
+trap cleanup EXIT
+runner="$HOME/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe"
+out="tests/Pharma360.Tests/bin/Debug/net48"
+mono "$runner" "$out/Pharma360.Tests.dll" -noshadow "$@" | tee "$out/run.log"
+rc=${PIPESTATUS[0]}
+sed -n 's/.*Total: \([0-9]*\), Errors: \([0-9]*\), Failed: \([0-9]*\), Skipped: \([0-9]*\).*/\1 \2 \3 \4/p' "$out/run.log" |
+  while read -r total errors failed skipped; do
+    echo "$((total - failed - skipped)) passed, $((failed + errors)) failed, $skipped skipped"
+  done
+exit $rc
