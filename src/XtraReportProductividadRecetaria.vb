@@ -56,7 +56,7 @@ Partial Public Class XtraReportProductividadRecetaria
 
     End Sub
 
-    Private Sub XrPivotGrid_ProductividadRecetaria_CustomSummary(sender As Object, e As DevExpress.XtraReports.UI.PivotGrid.PivotGridCustomSummaryEventArgs) Handles XrPivotGrid_ProductividadRecetaria.CustomSummary
+    Private Sub XrPivotGrid_ProductividadRecetaria_CustomSummary(sender As Object, e As DevExpress.XtraReports.UI.PivotGrid.PivotGridCustomSummaryEventArgs) Handles XrPivotGrid_ProductividadRecetaria.CustomSummary, XrPivotGrid_ProductividadRecetariaCampana.CustomSummary
 
         Dim ls_nombreCampo As String
         Dim lmv_laboratorio As String
@@ -315,7 +315,7 @@ Partial Public Class XtraReportProductividadRecetaria
 
     End Sub
 
-    Private Sub XrPivotGrid_ProductividadRecetaria_PrintCell(sender As Object, e As DevExpress.XtraReports.UI.PivotGrid.CustomExportCellEventArgs) Handles XrPivotGrid_ProductividadRecetaria.PrintCell
+    Private Sub XrPivotGrid_ProductividadRecetaria_PrintCell(sender As Object, e As DevExpress.XtraReports.UI.PivotGrid.CustomExportCellEventArgs) Handles XrPivotGrid_ProductividadRecetaria.PrintCell, XrPivotGrid_ProductividadRecetariaCampana.PrintCell
 
         If e.DataField.Name.Contains("calcPartRXMes") Then
             ' Share is a ratio, such as 0.125 shown as 12.5% by "p1", so the target has to be on

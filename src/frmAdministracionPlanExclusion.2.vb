@@ -9,7 +9,7 @@ Partial Public Class frmAdministracionPlanExclusion
     ''' Checks an item row of a plan. An item needs its plan code, item code and reason before the
     ''' grid lets the row be committed.
     ''' </summary>
-    Private Sub DataGridView_planescomerciales_tabla_ValidateRow(sender As Object, e As DevExpress.XtraGrid.Views.Base.ValidateRowEventArgs)
+    Private Sub DataGridView_planescomerciales_tabla_ValidateRow(sender As Object, e As DevExpress.XtraGrid.Views.Base.ValidateRowEventArgs) Handles DataGridView_planescomerciales_tabla.ValidateRow
         Dim view As GridView = CType(sender, GridView)
         Dim oColumnaActualValidacion As GridColumn = Nothing
         Dim valorCelda As String
@@ -142,10 +142,10 @@ Partial Public Class frmAdministracionPlanExclusion
             cerrarP360WaitForm()
         End Try
     End Sub
-    Private Sub frmAdministracionPlanExclusion_Resize(sender As Object, e As EventArgs)
+    Private Sub frmAdministracionPlanExclusion_Resize(sender As Object, e As EventArgs) Handles Me.Resize
         oRedimensionarP360.ResizeAllControls(Me)
     End Sub
-    Private Sub btnGrabaCabeceraPlanExclusion_Click(sender As Object, e As EventArgs)
+    Private Sub btnGrabaCabeceraPlanExclusion_Click(sender As Object, e As EventArgs) Handles btnGrabaCabeceraPlanExclusion.Click
 
     End Sub
 End Class

@@ -117,5 +117,5 @@ Partial Class frmAdministracionPlanExclusion
     Friend WithEvents SplitContainerControlPlanesExclusion As DevExpress.XtraEditors.SplitContainerControl
     Friend WithEvents SplitContainerControlPlanesExclusion_A As DevExpress.XtraEditors.SplitContainerControl
 
-    Private oRedimensionarP360 As Module_ClasesP360.RedimensionarP360
+    Private oRedimensionarP360 As New Module_ClasesP360.RedimensionarP360
 End Class

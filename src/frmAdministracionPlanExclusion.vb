@@ -5,7 +5,7 @@ Imports DevExpress.XtraGrid.Views
 Partial Public Class frmAdministracionPlanExclusion
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Private Sub frmAdministracionPlanExclusion_Load(sender As Object, e As EventArgs)
+    Private Sub frmAdministracionPlanExclusion_Load(sender As Object, e As EventArgs) Handles Me.Load
         Try
             oRedimensionarP360.FindAllControls(Me)
             ' The access is logged before any data loads, so it is recorded even when loading
@@ -38,7 +38,7 @@ Partial Public Class frmAdministracionPlanExclusion
             cerrarP360WaitForm()
         End Try
     End Sub
-    Private Sub btnCopiar_Click(sender As Object, e As EventArgs)
+    Private Sub btnCopiar_Click(sender As Object, e As EventArgs) Handles btnCopiar.Click
         Try
             'validamos que se haya ingresado un valor en el textbox del plan exclusion origen, y controlamos el nombre del nuevo plan de exclusion a duplicar
             If String.IsNullOrEmpty(txb_copiaplanExclusionOrigen.Text) Or String.IsNullOrEmpty(txb_copiaplanExclusionDestino.Text) Then

@@ -73,7 +73,7 @@ Partial Public Class frmColaboradoresxBrickxSegmento
     ''' <summary>
     ''' Any exception here is discarded without an alert, and the grid keeps its previous contents.
     ''' </summary>
-    Private Sub paramColaborador_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub paramColaborador_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbColaboradorOrigenoPivot.SelectedIndexChanged
         Try
             v_colaboradorOrigenoPivot = cmbColaboradorOrigenoPivot.SelectedValue
             muestraBloquesTeritorialesxColaborador(v_colaboradorOrigenoPivot)
@@ -82,7 +82,7 @@ Partial Public Class frmColaboradoresxBrickxSegmento
         End Try
     End Sub
 
-    Private Sub btnCopiar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnCopiar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCopiarBricksDesdeRepoMes.Click
         abrirP360WaitForm("Duplicando versión...")
         Try
             ' SelectedValue.ToString throws when no representative is selected, and that happens
@@ -163,7 +163,7 @@ Partial Public Class frmColaboradoresxBrickxSegmento
         End Try
     End Sub
 
-    Private Sub btnBricksNoAsociados_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnBricksNoAsociados_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBricksNoAsociados.Click
         Try
             registraLogConeccionyAccion(vg_usuario, "Ingresa a opción de bloques territoriales no asociados")
             ' Both selectors must have a value or ToString throws. The origin period is passed as
@@ -177,7 +177,7 @@ Partial Public Class frmColaboradoresxBrickxSegmento
         End Try
     End Sub
 
-    Private Sub btnAdministrarSectoresLogicos_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnAdministrarSectoresLogicos_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAdministrarSectoresLogicos.Click
         Try
             registraLogConeccionyAccion(vg_usuario, "Ingresa a opción de administración de sectores lógicos")
             frmSectoresLogicosBricks.Show()
@@ -189,7 +189,7 @@ Partial Public Class frmColaboradoresxBrickxSegmento
         End Try
     End Sub
 
-    Private Sub cmbversionBricks_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmbversionBricks_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbversionAnioMesBricksOrigen.SelectedIndexChanged
         abrirP360WaitForm("Cargando la información de los bloques territoriales para la versión seleccionada...")
         Try
             ' The same month-year split as after duplication. An empty or dash-less selector text
@@ -206,15 +206,15 @@ Partial Public Class frmColaboradoresxBrickxSegmento
         End Try
     End Sub
 
-    Private Sub ComboBoxTipoVisita_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ComboBoxTipoVisita_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox_CopiaSectoresLogicos_TipoVisita.SelectedIndexChanged
         lblCopiaSectoresLogicos_Tipovisita.Text = ComboBox_CopiaSectoresLogicos_TipoVisita.Text
     End Sub
 
-    Private Sub paramProvincia_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub paramProvincia_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbTerritoriosNoAsociadosaReps_Provincia.SelectedIndexChanged
         lblTerritoriosNoAsociadosaReps_Provincia.Text = cmbTerritoriosNoAsociadosaReps_Provincia.Text
     End Sub
 
-    Private Sub btnCopiarBricksDesdeSectoresLogicos_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnCopiarBricksDesdeSectoresLogicos_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCopiarBricksDesdeSectoresLogicos.Click
         abrirP360WaitForm("Duplicando versión bloques territoriales...")
         Try
             Dim v_tipovisita As String = ComboBox_CopiaSectoresLogicos_TipoVisita.Text
@@ -270,7 +270,7 @@ Partial Public Class frmColaboradoresxBrickxSegmento
         End Try
     End Sub
 
-    Private Sub ComboBoxSegmento_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ComboBoxSegmento_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox_CopiaSectoresLogicos_SegmentosCompetitivos.SelectedIndexChanged
         lblCopiaSectoresLogicos_Segmento.Text = ComboBox_CopiaSectoresLogicos_SegmentosCompetitivos.Text
     End Sub
 

@@ -22,7 +22,7 @@ Partial Public Class frmColaboradoresxBrickxSegmento
 
 #Region "Rutinas de negocios"
 
-    Private Sub btnActualizarParametro_Click(sender As Object, e As EventArgs)
+    Private Sub btnActualizarParametro_Click(sender As Object, e As EventArgs) Handles btnActualizarParametro.Click
 
         Try
             ' Select Case False takes the first branch only when the condition is False, that is,
@@ -83,7 +83,7 @@ Partial Public Class frmColaboradoresxBrickxSegmento
     ''' A user without the permission still gets the new row, but with none of these defaults. That
     ''' row then fails ValidateRow, because ANIO, MES, USUARIO and TIPOVISITA stay empty.
     ''' </summary>
-    Private Sub GridViewAsignacionBricksxRepresentante_InitNewRow(sender As Object, e As DevExpress.XtraGrid.Views.Grid.InitNewRowEventArgs)
+    Private Sub GridViewAsignacionBricksxRepresentante_InitNewRow(sender As Object, e As DevExpress.XtraGrid.Views.Grid.InitNewRowEventArgs) Handles GridViewAsignacionBloquesTerritorialesFuerzaVentas.InitNewRow
         Try
             If oRetrieveSecurity.CheckSecurityPermission2("OperadorGeneralSistemaFunc") Then
                 abrirP360WaitForm(My.Resources.mensaje_recopilandoInformacion)
@@ -121,7 +121,7 @@ Partial Public Class frmColaboradoresxBrickxSegmento
     ''' row invalid. The checks run to the end so that all missing columns are marked in a single
     ''' pass.
     ''' </summary>
-    Private Sub GridViewAsignacionBricksxRepresentante_ValidateRow(sender As Object, e As ValidateRowEventArgs)
+    Private Sub GridViewAsignacionBricksxRepresentante_ValidateRow(sender As Object, e As ValidateRowEventArgs) Handles GridViewAsignacionBloquesTerritorialesFuerzaVentas.ValidateRow
         Dim view As GridView = CType(sender, GridView)
         Dim col As GridColumn = Nothing
         Try
@@ -188,7 +188,7 @@ Partial Public Class frmColaboradoresxBrickxSegmento
         oRedimensionarP360.ResizeAllControls(Me)
     End Sub
 
-    Private Sub btnGrabarBrickxSegmentoxColaborador_Click(sender As Object, e As EventArgs)
+    Private Sub btnGrabarBrickxSegmentoxColaborador_Click(sender As Object, e As EventArgs) Handles btnGrabarBrickxSegmentoxColaborador.Click
 
         Try
             ' Saving is only allowed up to the configured day of the month. Past that day the
@@ -243,7 +243,7 @@ Partial Public Class frmColaboradoresxBrickxSegmento
         End Try
     End Sub
 
-    Private Sub ToolStripButtonDeleteAllSelectedRows_Click(sender As Object, e As EventArgs)
+    Private Sub ToolStripButtonDeleteAllSelectedRows_Click(sender As Object, e As EventArgs) Handles ToolStripButtonDeleteAllSelectedRows.Click
         Try
             Dim retval As Integer
             retval = MsgBox(My.Resources.mensaje_eliminarInformacionMasivamenteDetalle, MsgBoxStyle.YesNo, My.Resources.mensaje_eliminarInformacionMasivamente)

@@ -11,7 +11,7 @@ Partial Public Class frmColaboradoresxBrickxSegmento
     ''' <summary>
     ''' Handles Ctrl+V on the grid by pasting clipboard rows into the view.
     ''' </summary>
-    Private Sub GridControlAsignacionBloquesTerritorialesFuerzaVentas_ProcessGridKey(sender As Object, e As KeyEventArgs)
+    Private Sub GridControlAsignacionBloquesTerritorialesFuerzaVentas_ProcessGridKey(sender As Object, e As KeyEventArgs) Handles GridControlAsignacionBloquesTerritorialesFuerzaVentas.ProcessGridKey
         Try
             ' Only when no cell editor is open, so Ctrl+V while editing a cell still pastes into
             ' that cell.

@@ -1,7 +1,7 @@
 Partial Public Class frmPesosPorcentualesDistribucionColaboradoresxPoblacion
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Private Sub frmPorcentajesDistribucionColaboradoresxPoblacion_Load(sender As Object, e As EventArgs)
+    Private Sub frmPorcentajesDistribucionColaboradoresxPoblacion_Load(sender As Object, e As EventArgs) Handles Me.Load
         Try
             ' The controls are registered with the resize helper before any data loads.
             Call oRedimensionarP360.FindAllControls(Me)
@@ -32,7 +32,7 @@ Partial Public Class frmPesosPorcentualesDistribucionColaboradoresxPoblacion
         End Try
     End Sub
 
-    Private Sub btnRefreshPesosPorcentuales_Click(sender As Object, e As EventArgs)
+    Private Sub btnRefreshPesosPorcentuales_Click(sender As Object, e As EventArgs) Handles btnRefreshPesosPorcentuales.Click
         Try
             abrirP360WaitForm(My.Resources.mensaje_procesandoInformacion)
             ' When checked, the data is only validated, not synchronized, and only the rows that
@@ -61,7 +61,7 @@ Partial Public Class frmPesosPorcentualesDistribucionColaboradoresxPoblacion
         End Try
     End Sub
 
-    Private Sub btnValidacionDistribucionPorcentual_Click(sender As Object, e As EventArgs)
+    Private Sub btnValidacionDistribucionPorcentual_Click(sender As Object, e As EventArgs) Handles btnValidacionDistribucionPorcentual.Click
         Dim vl_result As Integer
 
         Try
@@ -94,7 +94,7 @@ Partial Public Class frmPesosPorcentualesDistribucionColaboradoresxPoblacion
         End Try
     End Sub
 
-    Private Sub TipoGiraSegmentosApoyo_SelectedIndexChanged(sender As Object, e As EventArgs)
+    Private Sub TipoGiraSegmentosApoyo_SelectedIndexChanged(sender As Object, e As EventArgs) Handles TipoGiraSegmentosApoyo.SelectedIndexChanged
         Try
             ' The comparisons are exact and case-sensitive. Any other text gets the same
             ' description as "SEDE Y GIRA".
@@ -113,7 +113,7 @@ Partial Public Class frmPesosPorcentualesDistribucionColaboradoresxPoblacion
         End Try
     End Sub
 
-    Private Sub btnActualizacionPesosyPorcentajesDistribucionRepsxPoblacion_Click(sender As Object, e As EventArgs)
+    Private Sub btnActualizacionPesosyPorcentajesDistribucionRepsxPoblacion_Click(sender As Object, e As EventArgs) Handles btnActualizacionPesosyPorcentajesDistribucionRepsxPoblacion.Click
         Dim vl_result As Integer
         Dim vl_universoApoyoCalculo As String = "SOLO INCONSISTENCIAS"
 
@@ -157,7 +157,7 @@ Partial Public Class frmPesosPorcentualesDistribucionColaboradoresxPoblacion
         End Try
     End Sub
 
-    Private Sub btnImprimeVentas_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub btnImprimeVentas_CheckedChanged(sender As Object, e As EventArgs) Handles btnImprimeInformacionPesosSP_DistribuirPresupuestoyVenta.CheckedChanged
         Try
             If oRetrieveSecurity.CheckSecurityPermission2("OperadorGeneralSistemaFunc") = True Then
                 abrirP360WaitForm(My.Resources.mensaje_procesandoInformacion)
@@ -178,14 +178,14 @@ Partial Public Class frmPesosPorcentualesDistribucionColaboradoresxPoblacion
         End Try
     End Sub
 
-    Private Sub PrintableComponentLinkPivotGridConfiguracionPorcentajesPesosRepsPoblSegmentos_CreateMarginalHeaderArea(sender As Object, e As DevExpress.XtraPrinting.CreateAreaEventArgs)
+    Private Sub PrintableComponentLinkPivotGridConfiguracionPorcentajesPesosRepsPoblSegmentos_CreateMarginalHeaderArea(sender As Object, e As DevExpress.XtraPrinting.CreateAreaEventArgs) Handles PrintableComponentLinkPivotGridConfiguracionPorcentajesPesosRepsPoblSegmentos.CreateMarginalHeaderArea
         ' The title is rebuilt each time the header area is created, so it shows the version
         ' selected when printing.
         v_TituloReporte = My.Resources.recurso_titulo_Pivot_AjustesPesosApmSegPobl + " Versión: " + v_anioSegmentosxColaboradorxPoblacion + "/" + v_mesSegmentosxColaboradorxPoblacion + " - " + vg_laboratorio_implementacion
         CreaCabeceraReportePivots(v_TituloReporte, e)
     End Sub
 
-    Private Sub PrintableComponentLinkPivotGridConfiguracionPorcentajesPesosRepsPoblSegmentos_CreateMarginalFooterArea(sender As Object, e As DevExpress.XtraPrinting.CreateAreaEventArgs)
+    Private Sub PrintableComponentLinkPivotGridConfiguracionPorcentajesPesosRepsPoblSegmentos_CreateMarginalFooterArea(sender As Object, e As DevExpress.XtraPrinting.CreateAreaEventArgs) Handles PrintableComponentLinkPivotGridConfiguracionPorcentajesPesosRepsPoblSegmentos.CreateMarginalFooterArea
         v_MensajeReporte = (My.Resources.recurso_mensaje_Pivot_AjustesPesosApmSegPobl + " - " + vg_laboratorio_implementacion + " - " + My.Resources.recurso_Galteria_paginaWebGalteria)
         CreaPiepaginaReportePivots(v_MensajeReporte, e)
     End Sub
@@ -244,7 +244,7 @@ Partial Public Class frmPesosPorcentualesDistribucionColaboradoresxPoblacion
 
     End Sub
 
-    Private Sub cmbVersionPesosPorcentualesRedistribucion_SelectedIndexChanged(sender As Object, e As EventArgs)
+    Private Sub cmbVersionPesosPorcentualesRedistribucion_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbVersionPesosPorcentualesRedistribucion.SelectedIndexChanged
         Dim lstr_descripcionvalores As String = String.Empty
 
         Try
@@ -266,7 +266,7 @@ Partial Public Class frmPesosPorcentualesDistribucionColaboradoresxPoblacion
         End Try
     End Sub
 
-    Private Sub btnActualizarParametro_Click(sender As Object, e As EventArgs)
+    Private Sub btnActualizarParametro_Click(sender As Object, e As EventArgs) Handles btnActualizarParametro.Click
         Dim vl_result As Integer
 
         Try

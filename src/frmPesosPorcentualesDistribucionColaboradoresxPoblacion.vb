@@ -170,6 +170,6 @@ Partial Public Class frmPesosPorcentualesDistribucionColaboradoresxPoblacion
     ''' </summary>
     Private v_anioSegmentosxColaboradorxPoblacion As String
     Private v_mesSegmentosxColaboradorxPoblacion As String
-    Private oRedimensionarP360 As Module_ClasesP360.RedimensionarP360
+    Private oRedimensionarP360 As New Module_ClasesP360.RedimensionarP360
 
 End Class

@@ -609,7 +609,7 @@ Partial Public Class frmPharma360
 #Region "Plan - Subproceso x Segmento"
 
     'CARGA Y MUESTRA FORMA
-    Private Sub AdminFVentasbtnClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub AdminFVentasbtnClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AdminFVentas_btn.Click
 
         Try
 

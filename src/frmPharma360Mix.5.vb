@@ -284,14 +284,14 @@ Partial Public Class frmPharma360Mix
     ''' <summary>
     ''' Resizing scales the controls through the same oRedimensionarP360 instance that Load fills.
     ''' </summary>
-    Private Sub frmPharma360Mix_Resize(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub frmPharma360Mix_Resize(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Resize
         oRedimensionarP360.ResizeAllControls(Me)
     End Sub
 
     ''' <summary>
     ''' Exceptions are not caught here, unlike in the landing form.
     ''' </summary>
-    Private Sub frmPharma360Mix_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub frmPharma360Mix_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
         oRedimensionarP360.FindAllControls(Me)
     End Sub
 

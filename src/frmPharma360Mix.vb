@@ -58,8 +58,8 @@ Partial Public Class frmPharma360Mix
 
     ''' <summary>
     ''' Declared with Dim at class level, this field is Private and not WithEvents, so no Handles
-    ''' clause can bind to it. It stays Nothing until assigned, and any member access before then
-    ''' throws a NullReferenceException.
+    ''' clause can bind to it. It is created with the form, before Load and the first Resize use
+    ''' it.
     ''' </summary>
-    Dim oRedimensionarP360 As RedimensionarP360
+    Dim oRedimensionarP360 As New RedimensionarP360
 End Class

@@ -9,7 +9,7 @@ Imports DevExpress.XtraSpreadsheet
 Partial Class frmSectoresLogicosBricks
     Inherits DevExpress.XtraEditors.XtraForm
 
-   Private Sub frmSectoresLogicosBricks_Load(sender As Object, e As EventArgs)
+   Private Sub frmSectoresLogicosBricks_Load(sender As Object, e As EventArgs) Handles Me.Load
       Try
          oRedimensionarP360.FindAllControls(Me)
          ' The access is logged before the data load, so it is recorded even if loading fails.
@@ -23,7 +23,7 @@ Partial Class frmSectoresLogicosBricks
       End Try
    End Sub
 
-   Private Sub btnRefrescarSectoresBricks_Click(sender As Object, e As EventArgs)
+   Private Sub btnRefrescarSectoresBricks_Click(sender As Object, e As EventArgs) Handles btnRefrescarSectoresBricks.Click
       Try
          ' Without the permission the data is left as it is and only an alert is shown.
          If oRetrieveSecurity.CheckSecurityPermission2("OperadorGeneralSistemaFunc") = True Then
@@ -86,7 +86,7 @@ Partial Class frmSectoresLogicosBricks
 
 
   
-    Private Sub ToolStripButtonGrabarCruceSectoresLogicosxBricks_Click(sender As Object, e As EventArgs)
+    Private Sub ToolStripButtonGrabarCruceSectoresLogicosxBricks_Click(sender As Object, e As EventArgs) Handles ToolStripButtonGrabarCruceSectoresLogicosxBricks.Click
       Try
          If oRetrieveSecurity.CheckSecurityPermission2("OperadorGeneralSistemaFunc") = True Then
             Dim answer As Integer
@@ -141,7 +141,7 @@ Partial Class frmSectoresLogicosBricks
    ''' error mark, so one row can raise up to three alerts. Setting e.Valid to False keeps the user
    ''' on the row until it is completed.
    ''' </summary>
-   Private Sub GridViewSectoresLogicosBricks_ValidateRow(sender As Object, e As DevExpress.XtraGrid.Views.Base.ValidateRowEventArgs) 
+   Private Sub GridViewSectoresLogicosBricks_ValidateRow(sender As Object, e As DevExpress.XtraGrid.Views.Base.ValidateRowEventArgs) Handles GridViewSectoresLogicosBricks.ValidateRow
       Dim view As GridView = CType(sender, GridView)
       Dim columnItemName As DevExpress.XtraGrid.Columns.GridColumn = Nothing
       Try

@@ -27,7 +27,7 @@ Partial Public Class frmSectoresLogicosBricks
     ''' Each empty field raises its own alert, so a row missing both sector and brick shows two
     ''' alerts and marks both columns.
     ''' </summary>
-    Private Sub GridViewBricksxSectoresLogicos_ValidateRow(ByVal sender As System.Object, ByVal e As DevExpress.XtraGrid.Views.Base.ValidateRowEventArgs)
+    Private Sub GridViewBricksxSectoresLogicos_ValidateRow(ByVal sender As System.Object, ByVal e As DevExpress.XtraGrid.Views.Base.ValidateRowEventArgs) Handles GridViewBricksxSectoresLogicos.ValidateRow
         Dim view As GridView = CType(sender, GridView)
         Dim column As GridColumn = Nothing
         Try
@@ -66,7 +66,7 @@ Partial Public Class frmSectoresLogicosBricks
 
 #Region "Grabar y Eliminar Bodega de Territorios"
 
-    Private Sub ToolStripButtonGrabarSectoresLogicosBricks_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub ToolStripButtonGrabarSectoresLogicosBricks_Click(sender As System.Object, e As System.EventArgs) Handles ToolStripButtonGrabarSectoresLogicosBricks.Click
         Try
             If (oRetrieveSecurity.CheckSecurityPermission2("OperadorGeneralSistemaFunc")) Then
                 ' The answer is collected first; Validate and EndEdit then run whatever it is.
@@ -115,7 +115,7 @@ Partial Public Class frmSectoresLogicosBricks
 
 #Region "Redimensionar FRM"
 
-    Private Sub frmSectoresLogicosBricks_Resize(sender As System.Object, e As System.EventArgs)
+    Private Sub frmSectoresLogicosBricks_Resize(sender As System.Object, e As System.EventArgs) Handles Me.Resize
         ' oRedimensionarP360 must be assigned before the first Resize, or this throws
         ' NullReferenceException.
         oRedimensionarP360.ResizeAllControls(Me)

@@ -139,8 +139,8 @@ Partial Public Class frmSectoresLogicosBricks
 
     ''' <summary>
     ''' Class-level Dim is Private and, unlike the fields above, carries no WithEvents, so no
-    ''' Handles clause can bind to its events; it stays Nothing until some code assigns it.
+    ''' Handles clause can bind to its events; it is created with the form.
     ''' </summary>
-    Dim oRedimensionarP360 As Module_ClasesP360.RedimensionarP360
+    Dim oRedimensionarP360 As New Module_ClasesP360.RedimensionarP360
 
 End Class

@@ -1,29 +1,16 @@
-Imports Pharma360
 Imports DevExpress.XtraEditors
 Imports DevExpress.XtraGrid.Views.Grid
 
-Namespace Global.Jalneren
 Partial Public Class frmPesosPorcentualesDistribucionColaboradoresxPoblacion
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Private v_anioSegmentosxColaboradorxPoblacion As String
-    Private v_mesSegmentosxColaboradorxPoblacion As String
-
-    Friend WithEvents DataGridView_Porcentajes_tabla As DevExpress.XtraGrid.Views.Grid.GridView
-    Friend WithEvents TipoGiraSegmentosApoyo As DevExpress.XtraEditors.ComboBoxEdit
-    Friend WithEvents cmbVersionPesosPorcentualesRedistribucion As System.Windows.Forms.ComboBox
-    Friend WithEvents cmbMesDes As System.Windows.Forms.ComboBox
-    Friend WithEvents cmbAnioDes As System.Windows.Forms.ComboBox
-    Friend WithEvents DS_t_porcentajesdistribucion_repsxpoblacion As Jalneren.DS_t_porcentajesdistribucion_repsxpoblacion
-    Friend WithEvents TPORCENTAJESDISTRIBUCIONREPSXPOBLACIONBindingSource As System.Windows.Forms.BindingSource
-    Friend WithEvents T_PORCENTAJESDISTRIBUCION_REPSXPOBLACIONTableAdapter As Jalneren.DS_t_porcentajesdistribucion_repsxpoblacionTableAdapters.T_PORCENTAJESDISTRIBUCION_REPSXPOBLACIONTableAdapter
 
     ''' <summary>
     ''' Copies the selected source version (year and month held in the fields above) to the
     ''' destination month and year. It needs a selected version and a destination that differs from
     ''' it. Only a Yes answer to the prompt copies anything.
     ''' </summary>
-    Private Sub btnCopiar_Click(sender As Object, e As EventArgs)
+    Private Sub btnCopiar_Click(sender As Object, e As EventArgs) Handles btnCopiar.Click
         Try
             Dim mensaje As String
             If (String.IsNullOrEmpty(v_anioSegmentosxColaboradorxPoblacion) Or String.IsNullOrEmpty(v_mesSegmentosxColaboradorxPoblacion)) Then
@@ -82,7 +69,7 @@ Partial Public Class frmPesosPorcentualesDistribucionColaboradoresxPoblacion
     ''' because ValidateRow rejects a row where any of them is empty. Without the permission nothing
     ''' is filled in, so the new row fails validation on those columns.
     ''' </summary>
-    Private Sub DataGridView_Porcentajes_tabla_InitNewRow(sender As Object, e As InitNewRowEventArgs)
+    Private Sub DataGridView_Porcentajes_tabla_InitNewRow(sender As Object, e As InitNewRowEventArgs) Handles DataGridView_Porcentajes_tabla.InitNewRow
         Try
             If (oRetrieveSecurity.CheckSecurityPermission2("OperadorGeneralSistemaFunc")) Then
 
@@ -115,7 +102,7 @@ Partial Public Class frmPesosPorcentualesDistribucionColaboradoresxPoblacion
     ''' IsNullOrEmpty. A DBNull cell makes CStr throw, and the Catch then flags whichever column was
     ''' being read.
     ''' </summary>
-    Private Sub DataGridView_Porcentajes_tabla_ValidateRow(sender As Object, e As DevExpress.XtraGrid.Views.Base.ValidateRowEventArgs)
+    Private Sub DataGridView_Porcentajes_tabla_ValidateRow(sender As Object, e As DevExpress.XtraGrid.Views.Base.ValidateRowEventArgs) Handles DataGridView_Porcentajes_tabla.ValidateRow
         Dim view As GridView = CType(sender, GridView)
         Dim column As DevExpress.XtraGrid.Columns.GridColumn = Nothing
 
@@ -225,7 +212,7 @@ Partial Public Class frmPesosPorcentualesDistribucionColaboradoresxPoblacion
     ''' Yes, this pushes the cell being edited into the row so Update saves it. On No, that edit is
     ''' committed into the data set first so RejectChanges also undoes it.
     ''' </summary>
-    Private Sub btnGrabapesosporcentualesLineasApoyo_Click(sender As Object, e As EventArgs)
+    Private Sub btnGrabapesosporcentualesLineasApoyo_Click(sender As Object, e As EventArgs) Handles btnGrabapesosporcentualesLineasApoyo.Click
         Try
             ' MsgBoxResult.Yes and DialogResult.Yes both have the value 6, so the comparison below
             ' holds.
@@ -315,4 +302,3 @@ Partial Public Class frmPesosPorcentualesDistribucionColaboradoresxPoblacion
 
 End Class
 
-End Namespace

@@ -1,4 +1,3 @@
-Imports Pharma360
 Imports System.ComponentModel
 Imports System.Data.SqlClient
 Imports DevExpress.Spreadsheet
@@ -6,34 +5,21 @@ Imports DevExpress.XtraBars.Navigation
 Imports DevExpress.XtraCharts
 Imports SpreadsheetTableStyleElementType = DevExpress.Spreadsheet.TableStyleElementType
 Imports DevExpress.XtraSpreadsheet
-Namespace Global.Jalneren
 Partial Public Class frmAjustesForecastAccuracy
     Inherits DevExpress.XtraBars.Ribbon.RibbonForm
-    Dim v_modalidadActualConsultaTipo As String
-    Dim v_modalidadActualConsultaCodigo As String
-    Dim oRedimensionarP360 As Module_ClasesP360.RedimensionarP360
-    ''' <summary>
-    ''' ReadOnly, so it can only be assigned in a constructor or initializer. Otherwise it stays
-    ''' Color.Empty.
-    ''' </summary>
-    Private ReadOnly editableColorCeldasForecastAjustable As Color
-    Private ReadOnly borderColorCeldasForecast As Color
-    ''' <summary>
-    ''' The same forecastId is passed with every saved cell edit.
-    ''' </summary>
-    Private forecastId As Integer ' Declarar forecastId aquí
-    Private v_URIDashboardaEjecutar As String
 
-    Friend WithEvents ChartControlForecastAccuracy As DevExpress.XtraCharts.ChartControl
-    Friend WithEvents DS_V_FORECAST_ACCURACY_METRICS As Jalneren.DS_V_FORECAST_ACCURACY_METRICS
-    Friend WithEvents V_FORECAST_ACCURACY_METRICSTableAdapter As Jalneren.DS_V_FORECAST_ACCURACY_METRICSTableAdapters.V_FORECAST_ACCURACY_METRICSTableAdapter
-    Friend WithEvents XtraTabPageSubTabAjustesForecastAccuracyFormatoExcel As DevExpress.XtraTab.XtraTabPage
-    Friend WithEvents XtraTabPageSubTabAnaliticaForecastAccuracy As DevExpress.XtraTab.XtraTabPage
-    Friend WithEvents AccordionControlElementLineasNegocio As DevExpress.XtraBars.Navigation.AccordionControlElement
-    Friend WithEvents XtraTabPageSubTabAjustesForecastAccuracyFormatoDB As DevExpress.XtraTab.XtraTabPage
-    Friend WithEvents DS_T_FORECAST_ACCURACY_METRICS As Jalneren.DS_T_FORECAST_ACCURACY_METRICS
-    Friend WithEvents T_FORECAST_ACCURACY_METRICSTableAdapter As Jalneren.DS_T_FORECAST_ACCURACY_METRICSTableAdapters.T_FORECAST_ACCURACY_METRICSTableAdapter
-    Friend WithEvents BarButtonItemSaveData As DevExpress.XtraBars.BarButtonItem
+    Private Sub frmAjustesForecastAccuracy_Load(sender As Object, e As EventArgs) Handles Me.Load
+        Try
+            centrarPosicionFormulario()
+            cargainicialDatosformulario()
+            If DS_V_FORECAST_ACCURACY_METRICS.V_FORECAST_ACCURACY_METRICS.Rows.Count > 0 Then
+                CrearBotonesLineasNegocio(DS_V_FORECAST_ACCURACY_METRICS.V_FORECAST_ACCURACY_METRICS)
+            End If
+            ProcessDataAndBindSpreadsheetControl()
+        Catch ex As Exception
+            despliegaAlertaP360yMessageBox(Me, My.Resources.mensaje_errorEjecucionProceso, LeeExcepcion(ex), String.Empty, "Error")
+        End Try
+    End Sub
 
     Private Sub CrearBotonesLineasNegocio(dataTable As DataTable)
         Dim uniqueButtons As New HashSet(Of Tuple(Of String, String, Integer))
@@ -393,4 +379,3 @@ Partial Public Class frmAjustesForecastAccuracy
     End Sub
 
 End Class
-End Namespace
