@@ -1,8 +1,6 @@
 Option Strict Off
 Option Explicit On
 
-Imports Pharma360
-Namespace Global.Jalneren
 '''<summary>
 '''Represents a strongly typed in-memory cache of data.
 '''</summary>
@@ -815,4 +813,3 @@ Public Class DS_PoblacionxRepresentantes
     <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
     Public Delegate Sub T_POBLACIONXREPRESXVISITARowChangeEventHandler(ByVal sender As Object, ByVal e As T_POBLACIONXREPRESXVISITARowChangeEvent)
 End Class
-End Namespace

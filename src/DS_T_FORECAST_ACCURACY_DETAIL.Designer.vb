@@ -1,8 +1,6 @@
 Option Strict Off
 Option Explicit On
 
-Imports Pharma360
-Namespace Global.Jalneren
 '''<summary>
 '''Represents a strongly typed in-memory cache of data.
 '''</summary>
@@ -791,4 +789,3 @@ Public Class DS_T_FORECAST_ACCURACY_DETAIL
         End Property
     End Class
 End Class
-End Namespace

@@ -1,5 +1,3 @@
-Imports Pharma360
-Namespace Global.Jalneren
 '''<summary>
 '''Represents a strongly typed in-memory cache of data.
 '''</summary>
@@ -2483,4 +2481,3 @@ Public Class DS_V_REPORTE_HISTORICO_DESPACHOPEDIDOS
         End Property
     End Class
 End Class
-End Namespace

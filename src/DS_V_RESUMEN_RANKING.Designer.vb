@@ -1,5 +1,3 @@
-Imports Pharma360
-Namespace Global.Jalneren
 '''<summary>
 '''Represents a strongly typed in-memory cache of data.
 '''</summary>
@@ -1044,4 +1042,3 @@ Partial Public Class DS_V_RESUMEN_RANKING
         End Property
     End Class
 End Class
-End Namespace

@@ -1,5 +1,3 @@
-Imports Pharma360
-Namespace Global.Jalneren
 <System.Serializable(),  _
  System.ComponentModel.DesignerCategoryAttribute("code"),  _
  System.ComponentModel.ToolboxItem(true),  _
@@ -756,4 +754,3 @@ Public Class ItemsDataSet
         End Property
     End Class
 End Class
-End Namespace

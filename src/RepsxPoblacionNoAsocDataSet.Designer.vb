@@ -1,5 +1,3 @@
-Imports Pharma360
-Namespace Global.Jalneren
 '''<summary>
 '''Represents a strongly typed in-memory cache of data.
 '''</summary>
@@ -975,4 +973,3 @@ Public Class RepsxPoblacionNoAsocDataSet
         End Property
     End Class
 End Class
-End Namespace

@@ -1,4 +1,3 @@
-Imports Pharma360
 Imports System.Data.SqlClient
 Imports System.Linq
 Imports DevExpress.XtraEditors
@@ -37,30 +36,9 @@ Imports DevExpress.ClipboardSource.SpreadsheetML.Utils
 Imports System.Reflection
 Imports Seguridad
 
-Namespace Global.Jalneren
 Partial Public Class UserControlAnaliticsBIP360
     Inherits DevExpress.XtraEditors.XtraUserControl
 
-    Dim oFormularioContenedor As System.Windows.Forms.Form
-
-    Friend WithEvents Label_ListBox_CampanasMedicas_Reportes As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents Label_CheckBox_enviaMail_Reportes As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents ListBox_Regiones_Reportes As DevExpress.XtraEditors.CheckedListBoxControl
-    Friend WithEvents ListBox_LineasNegocio_Reportes As DevExpress.XtraEditors.CheckedListBoxControl
-    Friend WithEvents Label_ListBox_Regiones_Reportes As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents Label_ComboBox_periodo_Reportes As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents ComboBox_periodo_Reportes As DevExpress.XtraEditors.ComboBoxEdit
-    Friend WithEvents Label_ComboBox_fechaCorteInicio_Reportes As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents ComboBox_fechaCorteInicio_Reportes As DevExpress.XtraEditors.DateEdit
-    Friend WithEvents CheckBox_enviaMail_Reportes As System.Windows.Forms.CheckBox
-    Friend WithEvents ListBox_ColaboradoresContactosNotificaciones As DevExpress.XtraEditors.CheckedListBoxControl
-    Friend WithEvents ListBox_CampanasMedicas_Reportes As DevExpress.XtraEditors.CheckedListBoxControl
-    Friend WithEvents GroupControlColaboradoresContactosNotificaciones As DevExpress.XtraEditors.GroupControl
-    Friend WithEvents Label_ListBox_LineasNegocio_Reportes As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents ComboBox_fechaCorteFin_Reportes As DevExpress.XtraEditors.DateEdit
-    Friend WithEvents Label_ComboBox_fechaCorteFin_Reportes As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents Label_cmbVersionFicheroMedico_RX As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents cmbVersionFicheroMedico_RX As System.Windows.Forms.ComboBox
 
 #Region "Reportes"
 
@@ -368,4 +346,3 @@ Partial Public Class UserControlAnaliticsBIP360
 #End Region
 
 End Class
-End Namespace

@@ -1,4 +1,3 @@
-Imports Pharma360
 Imports System.ComponentModel
 Imports System.Windows.Forms
 Imports DevExpress.DataAccess.Native
@@ -7,41 +6,14 @@ Imports DevExpress.XtraPivotGrid
 Imports DevExpress.Data.PivotGrid
 Imports DevExpress.XtraReports.UI
 Imports DevExpress.XtraReports.UI.PivotGrid
-Imports Jalneren.DS_SP_GetFactReporteSELLINPeriodos
+Imports Pharma360.DS_SP_GetFactReporteSELLINPeriodos
 Imports System.Data.SqlClient
 Imports DevExpress.Utils
 Imports DevExpress.XtraTreeList.Data
 
-Namespace Global.Jalneren
 Partial Public Class XtraReport_Gerencial
     Inherits DevExpress.XtraReports.UI.XtraReport
 
-    ''' <summary>
-    ''' Each row must have a PRODUCTO column. Both chart builders add one pane and one set of cloned
-    ''' series per row, with no cap on the row count.
-    ''' </summary>
-    Dim oDataTableTop5Productos As DataTable
-
-    Friend WithEvents DS_SP_GetFactReporteSELLINPeriodos As DS_SP_GetFactReporteSELLINPeriodos
-    Friend WithEvents fieldPLANMES_mesVTA As DevExpress.XtraReports.UI.PivotGrid.XRPivotGridField
-    Friend WithEvents fieldVENTAMES_mesVTA As DevExpress.XtraReports.UI.PivotGrid.XRPivotGridField
-    ''' <summary>
-    ''' The calc fields carry no summed value of their own. The CustomSummary and CustomCellValue
-    ''' handlers below replace their cells with sales divided by plan.
-    ''' </summary>
-    Friend WithEvents calcCUMPmes_mesVTA As DevExpress.XtraReports.UI.PivotGrid.XRPivotGridField
-    Friend WithEvents fieldVALORPLAN_regROT As DevExpress.XtraReports.UI.PivotGrid.XRPivotGridField
-    Friend WithEvents fieldVALORPLAN_Mes_regROT As DevExpress.XtraReports.UI.PivotGrid.XRPivotGridField
-    Friend WithEvents fieldVALORVENTANETO_regROT As DevExpress.XtraReports.UI.PivotGrid.XRPivotGridField
-    Friend WithEvents fieldVALORVENTANETO_MES_regROT As DevExpress.XtraReports.UI.PivotGrid.XRPivotGridField
-    Friend WithEvents calcCump_regROT As DevExpress.XtraReports.UI.PivotGrid.XRPivotGridField
-    Friend WithEvents calcCump_regROT_mes As DevExpress.XtraReports.UI.PivotGrid.XRPivotGridField
-    Friend WithEvents fieldPLAN_linROT As DevExpress.XtraReports.UI.PivotGrid.XRPivotGridField
-    Friend WithEvents fieldPLANMES_linROT As DevExpress.XtraReports.UI.PivotGrid.XRPivotGridField
-    Friend WithEvents fieldVENTA_linROT As DevExpress.XtraReports.UI.PivotGrid.XRPivotGridField
-    Friend WithEvents fieldVENTAMES_linROT As DevExpress.XtraReports.UI.PivotGrid.XRPivotGridField
-    Friend WithEvents calcCUMP_linROT As DevExpress.XtraReports.UI.PivotGrid.XRPivotGridField
-    Friend WithEvents calcCUMPMES_linROT As DevExpress.XtraReports.UI.PivotGrid.XRPivotGridField
 
     ''' <summary>
     ''' Attainment is summed sales over summed plan across the cell's source rows, not an average of
@@ -397,4 +369,3 @@ Partial Public Class XtraReport_Gerencial
 
 End Class
 
-End Namespace

@@ -1,5 +1,3 @@
-Imports Pharma360
-Namespace Global.Jalneren
 Partial Class frmDashboardDesignerP360
     Inherits DevExpress.XtraBars.Ribbon.RibbonForm
 
@@ -105,4 +103,3 @@ Partial Class frmDashboardDesignerP360
     End Sub
 
 End Class
-End Namespace

@@ -1,4 +1,3 @@
-Imports Pharma360
 Imports System.Reflection
 Imports DevExpress.Utils.Menu
 Imports DevExpress.XtraGrid
@@ -6,7 +5,6 @@ Imports DevExpress.XtraPivotGrid
 Imports DevExpress.XtraPrinting
 Imports Seguridad
 
-Namespace Global.Jalneren
 Partial Public Class frmGestionPedidos
     Inherits DevExpress.XtraBars.FluentDesignSystem.FluentDesignForm
 
@@ -466,4 +464,3 @@ Partial Public Class frmGestionPedidos
 #End Region
 
 End Class
-End Namespace

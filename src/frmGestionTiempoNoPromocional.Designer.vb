@@ -1,5 +1,3 @@
-Imports Pharma360
-Namespace Global.Jalneren
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class frmGestionTiempoNoPromocional
     Inherits DevExpress.XtraBars.FluentDesignSystem.FluentDesignForm
@@ -33,13 +31,13 @@ Partial Class frmGestionTiempoNoPromocional
         Me.SplitContainerControl1 = New DevExpress.XtraEditors.SplitContainerControl()
         Me.GridControlGestionTiempoNoPromocional = New DevExpress.XtraGrid.GridControl()
         Me.TDIASVACACIONESAUSENCIASBindingSource = New System.Windows.Forms.BindingSource(Me.components)
-        Me.DS_T_DIAS_VACACIONES_AUSENCIAS = New Jalneren.DS_T_DIAS_VACACIONES_AUSENCIAS()
+        Me.DS_T_DIAS_VACACIONES_AUSENCIAS = New Pharma360.DS_T_DIAS_VACACIONES_AUSENCIAS()
         Me.GridViewGestionTiempoNoPromocional = New DevExpress.XtraGrid.Views.Grid.GridView()
         Me.colid_vacacion_ausencia1 = New DevExpress.XtraGrid.Columns.GridColumn()
         Me.colcod_colab1 = New DevExpress.XtraGrid.Columns.GridColumn()
         Me.RepositoryItemSearchLookUpEdit1 = New DevExpress.XtraEditors.Repository.RepositoryItemSearchLookUpEdit()
         Me.VINTERFASECOLABORADORBindingSource = New System.Windows.Forms.BindingSource(Me.components)
-        Me.DS_V_INTERFASE_COLABORADOR = New Jalneren.DS_V_INTERFASE_COLABORADOR()
+        Me.DS_V_INTERFASE_COLABORADOR = New Pharma360.DS_V_INTERFASE_COLABORADOR()
         Me.RepositoryItemSearchLookUpEdit1View = New DevExpress.XtraGrid.Views.Grid.GridView()
         Me.colcod_visita1 = New DevExpress.XtraGrid.Columns.GridColumn()
         Me.colfecha_inicio_vacacion_ausencia1 = New DevExpress.XtraGrid.Columns.GridColumn()
@@ -57,7 +55,7 @@ Partial Class frmGestionTiempoNoPromocional
         Me.RepositoryItemCheckedComboBoxEdit1 = New DevExpress.XtraEditors.Repository.RepositoryItemCheckedComboBoxEdit()
         Me.GridControlHistorialTiempoNoPromocional = New DevExpress.XtraGrid.GridControl()
         Me.VDIASVACACIONESAUSENCIASTNPBindingSource = New System.Windows.Forms.BindingSource(Me.components)
-        Me.DS_V_DIAS_VACACIONES_AUSENCIAS_TNP = New Jalneren.DS_V_DIAS_VACACIONES_AUSENCIAS_TNP()
+        Me.DS_V_DIAS_VACACIONES_AUSENCIAS_TNP = New Pharma360.DS_V_DIAS_VACACIONES_AUSENCIAS_TNP()
         Me.GridViewHistorialTiempoNoPromocional = New DevExpress.XtraGrid.Views.Grid.GridView()
         Me.colid_vacacion_ausencia = New DevExpress.XtraGrid.Columns.GridColumn()
         Me.colcod_colab = New DevExpress.XtraGrid.Columns.GridColumn()
@@ -87,9 +85,9 @@ Partial Class frmGestionTiempoNoPromocional
         Me.AccordionControlElementParent2 = New DevExpress.XtraBars.Navigation.AccordionControlElement()
         Me.AccordionControlElementDescargarPlantilla = New DevExpress.XtraBars.Navigation.AccordionControlElement()
         Me.FluentDesignFormControl1 = New DevExpress.XtraBars.FluentDesignSystem.FluentDesignFormControl()
-        Me.V_DIAS_VACACIONES_AUSENCIAS_TNPTableAdapter = New Jalneren.DS_V_DIAS_VACACIONES_AUSENCIAS_TNPTableAdapters.V_DIAS_VACACIONES_AUSENCIAS_TNPTableAdapter()
-        Me.T_DIAS_VACACIONES_AUSENCIASTableAdapter = New Jalneren.DS_T_DIAS_VACACIONES_AUSENCIASTableAdapters.T_DIAS_VACACIONES_AUSENCIASTableAdapter()
-        Me.V_INTERFASE_COLABORADORTableAdapter = New Jalneren.DS_V_INTERFASE_COLABORADORTableAdapters.V_INTERFASE_COLABORADORTableAdapter()
+        Me.V_DIAS_VACACIONES_AUSENCIAS_TNPTableAdapter = New Pharma360.DS_V_DIAS_VACACIONES_AUSENCIAS_TNPTableAdapters.V_DIAS_VACACIONES_AUSENCIAS_TNPTableAdapter()
+        Me.T_DIAS_VACACIONES_AUSENCIASTableAdapter = New Pharma360.DS_T_DIAS_VACACIONES_AUSENCIASTableAdapters.T_DIAS_VACACIONES_AUSENCIASTableAdapter()
+        Me.V_INTERFASE_COLABORADORTableAdapter = New Pharma360.DS_V_INTERFASE_COLABORADORTableAdapters.V_INTERFASE_COLABORADORTableAdapter()
         Me.ButtonEdit1 = New DevExpress.XtraEditors.ButtonEdit()
         Me.colduracion_horas_vacacion_ausencia = New DevExpress.XtraGrid.Columns.GridColumn()
         Me.FluentDesignFormContainer1.SuspendLayout()
@@ -739,7 +737,7 @@ Partial Class frmGestionTiempoNoPromocional
     Friend WithEvents GridViewHistorialTiempoNoPromocional As DevExpress.XtraGrid.Views.Grid.GridView
     Friend WithEvents DS_V_DIAS_VACACIONES_AUSENCIAS_TNP As DS_V_DIAS_VACACIONES_AUSENCIAS_TNP
     Friend WithEvents VDIASVACACIONESAUSENCIASTNPBindingSource As System.Windows.Forms.BindingSource
-    Friend WithEvents V_DIAS_VACACIONES_AUSENCIAS_TNPTableAdapter As Jalneren.DS_V_DIAS_VACACIONES_AUSENCIAS_TNPTableAdapters.V_DIAS_VACACIONES_AUSENCIAS_TNPTableAdapter
+    Friend WithEvents V_DIAS_VACACIONES_AUSENCIAS_TNPTableAdapter As Pharma360.DS_V_DIAS_VACACIONES_AUSENCIAS_TNPTableAdapters.V_DIAS_VACACIONES_AUSENCIAS_TNPTableAdapter
     Friend WithEvents colid_vacacion_ausencia As DevExpress.XtraGrid.Columns.GridColumn
     Friend WithEvents colcod_colab As DevExpress.XtraGrid.Columns.GridColumn
     Friend WithEvents colcod_sup As DevExpress.XtraGrid.Columns.GridColumn
@@ -758,7 +756,7 @@ Partial Class frmGestionTiempoNoPromocional
     Friend WithEvents colusuarioAprobacion As DevExpress.XtraGrid.Columns.GridColumn
     Friend WithEvents DS_T_DIAS_VACACIONES_AUSENCIAS As DS_T_DIAS_VACACIONES_AUSENCIAS
     Friend WithEvents TDIASVACACIONESAUSENCIASBindingSource As System.Windows.Forms.BindingSource
-    Friend WithEvents T_DIAS_VACACIONES_AUSENCIASTableAdapter As Jalneren.DS_T_DIAS_VACACIONES_AUSENCIASTableAdapters.T_DIAS_VACACIONES_AUSENCIASTableAdapter
+    Friend WithEvents T_DIAS_VACACIONES_AUSENCIASTableAdapter As Pharma360.DS_T_DIAS_VACACIONES_AUSENCIASTableAdapters.T_DIAS_VACACIONES_AUSENCIASTableAdapter
     Friend WithEvents colid_vacacion_ausencia1 As DevExpress.XtraGrid.Columns.GridColumn
     Friend WithEvents colcod_colab1 As DevExpress.XtraGrid.Columns.GridColumn
     Friend WithEvents colcod_visita1 As DevExpress.XtraGrid.Columns.GridColumn
@@ -776,7 +774,7 @@ Partial Class frmGestionTiempoNoPromocional
     Friend WithEvents RepositoryItemSearchLookUpEdit1View As DevExpress.XtraGrid.Views.Grid.GridView
     Friend WithEvents DS_V_INTERFASE_COLABORADOR As DS_V_INTERFASE_COLABORADOR
     Friend WithEvents VINTERFASECOLABORADORBindingSource As System.Windows.Forms.BindingSource
-    Friend WithEvents V_INTERFASE_COLABORADORTableAdapter As Jalneren.DS_V_INTERFASE_COLABORADORTableAdapters.V_INTERFASE_COLABORADORTableAdapter
+    Friend WithEvents V_INTERFASE_COLABORADORTableAdapter As Pharma360.DS_V_INTERFASE_COLABORADORTableAdapters.V_INTERFASE_COLABORADORTableAdapter
     Friend WithEvents AccordionControlElementGrabarInformacionTNP As DevExpress.XtraBars.Navigation.AccordionControlElement
     Friend WithEvents AccordionControlElementRefrescarInformacionTNP As DevExpress.XtraBars.Navigation.AccordionControlElement
     Friend WithEvents SimpleButtonGrabarInformacionTNP As DevExpress.XtraEditors.SimpleButton
@@ -794,4 +792,3 @@ Partial Class frmGestionTiempoNoPromocional
     Friend WithEvents AccordionControlSeparator2 As DevExpress.XtraBars.Navigation.AccordionControlSeparator
     Friend WithEvents colduracion_horas_vacacion_ausencia As DevExpress.XtraGrid.Columns.GridColumn
 End Class
-End Namespace

@@ -1,4 +1,3 @@
-Imports Pharma360
 Imports DevExpress.Utils
 Imports DevExpress.XtraEditors
 Imports DevExpress.XtraGrid
@@ -9,7 +8,6 @@ Imports DevExpress.XtraGrid.Views.Grid.ViewInfo
 Imports Seguridad
 Imports System.IO
 
-Namespace Global.Jalneren
 Public Class frmGestionTiempoNoPromocional
 
     Dim oRedimensionarP360 As New Module_ClasesP360.RedimensionarP360
@@ -238,7 +236,7 @@ Public Class frmGestionTiempoNoPromocional
 
         Catch ex As Exception
 
-            Module_rutinasGlobalesJalneren.despliegaAlertaP360yMessageBox(Me, My.Resources.mensaje_errorEjecucionProceso, Module_rutinasGlobalesJalneren.LeeExcepcion(ex), String.Empty, "Error")
+            Module_rutinasGlobalesPharma360.despliegaAlertaP360yMessageBox(Me, My.Resources.mensaje_errorEjecucionProceso, Module_rutinasGlobalesPharma360.LeeExcepcion(ex), String.Empty, "Error")
 
         Finally
 
@@ -301,7 +299,7 @@ Public Class frmGestionTiempoNoPromocional
 
     End Sub
 
-    Private Sub GridViewGestionTiempoNoPromocional_CellValueChanged(sender As Object, e As CellValueChangedEventArgs)
+    Private Sub GridViewGestionTiempoNoPromocional_CellValueChanged(sender As Object, e As CellValueChangedEventArgs) Handles GridViewGestionTiempoNoPromocional.CellValueChanged
         Dim view As GridView = CType(sender, GridView)
 
         ' --------------------------------------------------------------
@@ -1148,4 +1146,3 @@ Public Class frmGestionTiempoNoPromocional
         End Try
     End Sub
 End Class
-End Namespace

@@ -1,6 +1,4 @@
-Imports Pharma360
-Namespace Global.Jalneren
-Partial Class frmJalneren
+Partial Class frmPharma360
     Inherits DevExpress.XtraBars.Ribbon.RibbonForm
 
     Friend WithEvents RepositoryItemGridLookUpEdit4 As DevExpress.XtraEditors.Repository.RepositoryItemGridLookUpEdit
@@ -11,7 +9,6 @@ Partial Class frmJalneren
     Friend WithEvents chk_RemplazarItemsEspejo As System.Windows.Forms.CheckBox
     Friend WithEvents LabelControl24 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents xtp_partPlanVentasRotacion As DevExpress.XtraTab.XtraTabPage
-    Friend WithEvents PivotGridControl_PlanVentasRotacion As DevExpress.XtraPivotGrid.PivotGridControl
     Friend WithEvents field_Plan_NoDistrib_anio As DevExpress.XtraPivotGrid.PivotGridField
     Friend WithEvents field_Plan_NoDistrib_mes As DevExpress.XtraPivotGrid.PivotGridField
     Friend WithEvents field_Plan_NoDistrib_linea As DevExpress.XtraPivotGrid.PivotGridField
@@ -61,4 +58,3 @@ Partial Class frmJalneren
     Friend WithEvents TextBox_buscaNombreAPM As System.Windows.Forms.TextBox
     Friend WithEvents TextBox_buscaCodigoAPM As System.Windows.Forms.TextBox
 End Class
-End Namespace

@@ -1,6 +1,4 @@
-Imports Pharma360
-Namespace Global.Jalneren
-Partial Class frmJalneren
+Partial Class frmPharma360
     Inherits DevExpress.XtraBars.Ribbon.RibbonForm
 
     'NOTE: The following procedure is required by the Windows Form Designer
@@ -10,7 +8,7 @@ Partial Class frmJalneren
     Private Sub InitializeComponentPart8()
         Dim PivotGridCustomTotal8 As DevExpress.XtraPivotGrid.PivotGridCustomTotal = New DevExpress.XtraPivotGrid.PivotGridCustomTotal()
         Dim ExpressionDataBinding7 As DevExpress.XtraPivotGrid.ExpressionDataBinding = New DevExpress.XtraPivotGrid.ExpressionDataBinding()
-        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmJalneren))
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmPharma360))
         Dim PivotGridCustomTotal9 As DevExpress.XtraPivotGrid.PivotGridCustomTotal = New DevExpress.XtraPivotGrid.PivotGridCustomTotal()
         Dim ExpressionDataBinding8 As DevExpress.XtraPivotGrid.ExpressionDataBinding = New DevExpress.XtraPivotGrid.ExpressionDataBinding()
         Dim DataSourceColumnBinding13 As DevExpress.XtraPivotGrid.DataSourceColumnBinding = New DevExpress.XtraPivotGrid.DataSourceColumnBinding()
@@ -544,4 +542,3 @@ Partial Class frmJalneren
     End Sub
 
 End Class
-End Namespace

@@ -1,48 +1,9 @@
-Imports Pharma360
 Imports System.Data.SqlClient
 Imports Seguridad
 
-Namespace Global.Jalneren
-Partial Public Class frmJalneren
+Partial Public Class frmPharma360
     Inherits DevExpress.XtraBars.Ribbon.RibbonForm
 
-    ''' <summary>
-    ''' Each editable table has a typed DataSet, a BindingSource and a TableAdapter. A save handler
-    ''' must call EndEdit on that BindingSource and Update on the adapter for the same DataSet, or
-    ''' the edits never reach the database.
-    ''' </summary>
-    Friend WithEvents DS_t_correspondencia_poblacion_x_distribuidor As Jalneren.DS_t_correspondencia_poblacion_x_distribuidor
-    Friend WithEvents TCORRESPONDENCIAPOBLACIONXDISTRIBUIDORBindingSource As BindingSource
-    Friend WithEvents T_CORRESPONDENCIA_POBLACION_X_DISTRIBUIDORTableAdapter As Jalneren.DS_t_correspondencia_poblacion_x_distribuidorTableAdapters.T_CORRESPONDENCIA_POBLACION_X_DISTRIBUIDORTableAdapter
-    Friend WithEvents DS_lineas_ADM As Jalneren.DS_lineas_ADM
-    Friend WithEvents TLINEASBindingSource3 As BindingSource
-    Friend WithEvents T_LINEASTableAdapter1 As Jalneren.DS_lineas_ADMTableAdapters.T_LINEASTableAdapter
-    Friend WithEvents DS_poblacion_ADM As Jalneren.DS_poblacion_ADM
-    Friend WithEvents TPOBLACIONBindingSource1 As BindingSource
-    Friend WithEvents T_POBLACIONTableAdapter As Jalneren.DS_poblacion_ADMTableAdapters.T_POBLACIONTableAdapter
-    Friend WithEvents DS_Segmentos_ADMIN As Jalneren.DS_Segmentos_ADMIN
-    Friend WithEvents TSEGMENTOSBindingSource As BindingSource
-    Friend WithEvents T_SEGMENTOSTableAdapter As Jalneren.DS_Segmentos_ADMINTableAdapters.T_SEGMENTOSTableAdapter
-    Friend WithEvents DS_t_peso_productos As Jalneren.DS_t_peso_productos
-    Friend WithEvents TPESOPRODUCTOSBindingSource As BindingSource
-    Friend WithEvents T_PESO_PRODUCTOSTableAdapter As Jalneren.DS_t_peso_productosTableAdapters.T_PESO_PRODUCTOSTableAdapter
-    ''' <summary>
-    ''' In this region the payment views, T_PESO_PRODUCTOS_MODACR and the mobile catalog are only
-    ''' filled, never saved, so none of them has a BindingSource here.
-    ''' </summary>
-    Friend WithEvents DS_v_version_pagos As Jalneren.DS_v_version_pagos
-    Friend WithEvents V_VERSION_PAGOSTableAdapter As Jalneren.DS_v_version_pagosTableAdapters.V_VERSION_PAGOSTableAdapter
-    Friend WithEvents DS_v_tabla_pagos As Jalneren.DS_v_tabla_pagos
-    Friend WithEvents V_TABLA_PAGOSTableAdapter As Jalneren.DS_v_tabla_pagosTableAdapters.V_TABLA_PAGOSTableAdapter
-    Friend WithEvents DS_t_tabla_pagos_ADMIN As Jalneren.DS_t_tabla_pagos_ADMIN
-    Friend WithEvents TTABLAPAGOSBindingSource1 As BindingSource
-    Friend WithEvents T_TABLA_PAGOSTableAdapter1 As Jalneren.DS_t_tabla_pagos_ADMINTableAdapters.T_TABLA_PAGOSTableAdapter
-    Friend WithEvents DS_t_version_pagos_ADMIN As Jalneren.DS_t_version_pagos_ADMIN
-    Friend WithEvents T_VERSION_PAGOSTableAdapter As Jalneren.DS_t_version_pagos_ADMINTableAdapters.T_VERSION_PAGOSTableAdapter
-    Friend WithEvents DS_t_pesoproductos_modacr As Jalneren.DS_t_pesoproductos_modacr
-    Friend WithEvents T_PESO_PRODUCTOS_MODACRTableAdapter As Jalneren.DS_t_pesoproductos_modacrTableAdapters.T_PESO_PRODUCTOS_MODACRTableAdapter
-    Friend WithEvents DS_V_CATALOGOS_MOBILE As Jalneren.DS_V_CATALOGOS_MOBILE
-    Friend WithEvents V_CATALOGOS_MOBILETableAdapter As Jalneren.DS_V_CATALOGOS_MOBILETableAdapters.V_CATALOGOS_MOBILETableAdapter
 
 #Region "VISTAS CONFIGURACION SISTEMA"
 
@@ -153,7 +114,7 @@ Partial Public Class frmJalneren
             cerrarP360WaitForm()
             gestionaAlertasP360ExcepcionSQLSinPropagarExcepcion(Me, ex.Number, ex.Message, ex.Procedure)
 
-        Catch ex As Module_rutinasGlobalesJalneren.BusinessP360Exception
+        Catch ex As Module_rutinasGlobalesPharma360.BusinessP360Exception
             ' This clause must stay above the general Exception catch, because VB uses the first
             ' matching Catch. It shows errorP360Mensaje instead of the LeeExcepcion text.
             cerrarP360WaitForm()
@@ -492,4 +453,3 @@ Partial Public Class frmJalneren
 #End Region
 
 End Class
-End Namespace

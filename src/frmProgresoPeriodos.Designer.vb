@@ -1,5 +1,3 @@
-Imports Pharma360
-Namespace Global.Jalneren
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class frmProgresoPeriodos
     Inherits DevExpress.XtraEditors.XtraForm
@@ -37,4 +35,3 @@ Partial Class frmProgresoPeriodos
 
     End Sub
 End Class
-End Namespace

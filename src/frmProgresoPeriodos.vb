@@ -1,9 +1,7 @@
-Imports Pharma360
 Imports DevExpress.XtraEditors
 Imports DevExpress.XtraEditors.Controls
 Imports DevExpress.Utils
 
-Namespace Global.Jalneren
 Public Class frmProgresoPeriodos
     Inherits XtraForm
 
@@ -108,4 +106,3 @@ Public Class frmProgresoPeriodos
     End Sub
 
 End Class
-End Namespace

@@ -1,8 +1,7 @@
 Option Strict Off
 Option Explicit On
 
-Imports Pharma360
-Namespace Global.Jalneren.DS_t_clidistrib_ADMINTableAdapters
+Namespace DS_t_clidistrib_ADMINTableAdapters
     
     '''<summary>
     '''Represents the connection and commands used to retrieve and save data.
@@ -419,7 +418,7 @@ Namespace Global.Jalneren.DS_t_clidistrib_ADMINTableAdapters
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Private Sub InitConnection()
             Me._connection = New Global.System.Data.SqlClient.SqlConnection()
-            Me._connection.ConnectionString = My.Settings.JalnerenConnectionStringProduccion
+            Me._connection.ConnectionString = My.Settings.Pharma360ConnectionStringProduccion
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
