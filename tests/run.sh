@@ -4,6 +4,7 @@
 set -u
 cd "$(dirname "$0")/.."
 export MONO_IOMAP=all
+dotnet build stubs/SqlServer/SqlServer.vbproj -nologo -v q -clp:NoSummary || exit 1
 dotnet build tests/Pharma360.Tests/Pharma360.Tests.vbproj -nologo -v q -clp:NoSummary || exit 1
 pids=()
 if [ -z "${DISPLAY:-}" ]; then
@@ -12,6 +13,14 @@ if [ -z "${DISPLAY:-}" ]; then
 fi
 cleanup() { for p in "${pids[@]}"; do kill "$p" 2>/dev/null; done; }
 trap cleanup EXIT
+# The SQL Server stand-in on 127.0.0.1,14330, unless one is already listening; the tests' own
+# catalogue is rebuilt from src/Database on each run.
+if ! (exec 3<>/dev/tcp/127.0.0.1/14330) 2>/dev/null; then
+  mkdir -p .data/sql
+  rm -f .data/sql/pharma360_tests_sql.sqlite*
+  dotnet stubs/SqlServer/bin/Debug/net10.0/SqlServerStandIn.dll 14330 .data/sql src/Database >.data/sql/server.log 2>&1 & pids+=($!)
+  for _ in $(seq 50); do (exec 3<>/dev/tcp/127.0.0.1/14330) 2>/dev/null && break; sleep 0.2; done
+fi
 runner="$HOME/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe"
 out="tests/Pharma360.Tests/bin/Debug/net48"
 mono "$runner" "$out/Pharma360.Tests.dll" -noshadow "$@" | tee "$out/run.log"
