@@ -712,9 +712,10 @@ CREATE TABLE [prescr].[T_TRAZANDO_METAS_PRESCRIPCIONES] (
 GO
 
 CREATE TABLE [dbo].[t_catalogos] (
-    [tabla] varchar(50) NOT NULL,
+    [nombretabla] varchar(50) NOT NULL,
+    [nombrecampo] varchar(50) NOT NULL,
     [itemcombo] varchar(250) NOT NULL,
-    PRIMARY KEY ([tabla], [itemcombo])
+    PRIMARY KEY ([nombretabla], [nombrecampo], [itemcombo])
 )
 GO
 
