@@ -58,16 +58,6 @@ Namespace My
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.ConnectionString),  _
          Global.System.Configuration.DefaultSettingValueAttribute("Data Source=127.0.0.1,14330;Initial Catalog=Pharma360;User ID=sa;Password=P360Local;Encrypt=False")>  _
-        Public ReadOnly Property JalnerenConnectionStringProduccion() As String
-            Get
-                Return CType(Me("JalnerenConnectionStringProduccion"),String)
-            End Get
-        End Property
-
-        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
-         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.ConnectionString),  _
-         Global.System.Configuration.DefaultSettingValueAttribute("Data Source=127.0.0.1,14330;Initial Catalog=Pharma360;User ID=sa;Password=P360Local;Encrypt=False")>  _
         Public ReadOnly Property Pharma360ConnectionStringEntornoP360Produccion() As String
             Get
                 Return CType(Me("Pharma360ConnectionStringEntornoP360Produccion"),String)

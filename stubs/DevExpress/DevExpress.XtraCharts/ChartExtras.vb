@@ -1,0 +1,93 @@
+' Plain stand-in for DevExpress (DevExpress.XtraCharts): series views, diagram, crosshair parts the program reads and sets; not the vendor's product.
+Imports System.Drawing
+
+Namespace DevExpress.XtraCharts
+    Public Class XYDiagramSeriesViewBase
+        Inherits SeriesView
+        Public Property Pane As XYDiagramPane
+    End Class
+
+    Public Enum CrosshairLabelMode
+        ShowForEachSeries = 0
+        ShowForNearestSeries = 1
+        ShowCommonForAllSeries = 2
+    End Enum
+
+    Public Enum ChartTitleDockStyle
+        Top = 0
+        Bottom = 1
+        Left = 2
+        Right = 3
+    End Enum
+
+    Partial Public Class Series
+        Public Property ToolTipPointPattern As String = ""
+        Public Property ToolTipSeriesPattern As String = ""
+
+        Public Function Clone() As Object
+            Dim s = DirectCast(MemberwiseClone(), Series)
+            Return s
+        End Function
+    End Class
+
+    Public Class CrosshairElementPart
+        Public Property Text As String = ""
+        Public Property Font As Font
+        Public Property TextColor As Color
+        Public Property Visible As Boolean = True
+        Public Property BackColor As Color
+    End Class
+
+    Partial Public Class CrosshairElement
+        Public Property AxisLabelElement As New CrosshairElementPart()
+        Public Property LabelElement As New CrosshairElementPart()
+    End Class
+
+    Partial Public Class CrosshairElementGroup
+        Public Property HeaderElement As New CrosshairElementPart()
+    End Class
+
+    Partial Public Class XYDiagramPane
+        Public Sub New()
+        End Sub
+        Public Sub New(name As String)
+            Me.Name = name
+        End Sub
+        Public Property Name As String = ""
+        Public Property Title As New ChartTitle()
+        Public Property SizeMode As Object
+        Public Property Visible As Boolean = True
+        Public Property ScrollBarOptions As New ScrollBarOptions()
+    End Class
+
+    Partial Public Class XYDiagram
+        Public ReadOnly Property Panes As New DevExpress.Data.ItemCollection(Of XYDiagramPane)
+    End Class
+
+    Public Class ScrollBarOptions
+        Public Property BackColor As Color
+        Public Property BarColor As Color
+        Public Property BorderColor As Color
+        Public Property BarThickness As Integer
+        Public Property XAxisScrollBarVisible As Boolean = True
+        Public Property YAxisScrollBarVisible As Boolean = True
+        Public Property XAxisScrollBarAlignment As Object
+        Public Property YAxisScrollBarAlignment As Object
+    End Class
+
+    Public Class Axis2D
+        Public ReadOnly Property Range As New AxisRange()
+        Public ReadOnly Property VisualRange As New AxisRange()
+        Public ReadOnly Property WholeRange As New AxisRange()
+    End Class
+
+    Public Class AxisRange
+        Public Property MinValue As Object
+        Public Property MaxValue As Object
+        Public Property MinValueInternal As Double
+        Public Property MaxValueInternal As Double
+        Public Property Auto As Boolean = True
+        Public Property MinValueSerializable As String
+        Public Property MaxValueSerializable As String
+    End Class
+End Namespace
