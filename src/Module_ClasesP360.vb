@@ -32,6 +32,17 @@ Module Module_ClasesP360
             ctrlDict = New Dictionary(Of String, ControlInfo)()
         End Sub
 
+        ' Guarda, una vez en el Load, la posición y tamaño de cada control como fracción de su padre.
+        Public Sub FindAllControls(thisCtrl As Control)
+            For Each ctrl As Control In thisCtrl.Controls
+                If ctrl.Parent IsNot Nothing AndAlso ctrl.Parent.Width > 0 AndAlso ctrl.Parent.Height > 0 AndAlso Not ctrlDict.ContainsKey(ctrl.Name) Then
+                    Dim info As New ControlInfo With {.name = ctrl.Name, .parentName = ctrl.Parent.Name, .leftOffsetPercent = ctrl.Left / ctrl.Parent.Width, .topOffsetPercent = ctrl.Top / ctrl.Parent.Height, .widthPercent = ctrl.Width / ctrl.Parent.Width, .heightPercent = ctrl.Height / ctrl.Parent.Height, .originalWidth = ctrl.Width, .originalHeight = ctrl.Height, .originalFontSize = ctrl.Font.SizeInPoints}
+                    ctrlDict.Add(ctrl.Name, info)
+                End If
+                If ctrl.HasChildren Then FindAllControls(ctrl)
+            Next
+        End Sub
+
         '*********************************************************************
         ' Enumerate all the controls within the specified control (usually thisForm itself)
         ' For each visible control, find the information from the Resize table

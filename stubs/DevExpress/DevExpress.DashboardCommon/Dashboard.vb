@@ -146,18 +146,6 @@ Namespace DevExpress.DashboardCommon
         Public ReadOnly Property Panes As New List(Of Object)
     End Class
 
-    Public Class GridDashboardItem
-        Inherits DashboardItem
-    End Class
-
-    Public Class PivotDashboardItem
-        Inherits DashboardItem
-    End Class
-
-    Public Class CardDashboardItem
-        Inherits DashboardItem
-    End Class
-
     Public Class FlowDateTimePeriodLimit
         Public Sub New()
         End Sub

@@ -41,15 +41,4 @@ Namespace DevExpress.DataAccess.ConnectionParameters
         End Function
     End Class
 
-    Public Class CustomStringConnectionParameters
-        Inherits DataConnectionParametersBase
-        Public Sub New(connectionString As String)
-            Me.ConnectionString = connectionString
-        End Sub
-        Public Property ConnectionString As String
-        Public Overrides Function ToConnectionString() As String
-            Return ConnectionString
-        End Function
-    End Class
-
 End Namespace

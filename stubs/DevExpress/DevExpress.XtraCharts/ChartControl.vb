@@ -60,6 +60,16 @@ Namespace DevExpress.XtraCharts
         Public Property DataSource As Object
         Public ReadOnly Property Points As New List(Of SeriesPoint)
 
+        Private Function PassesFilters(rv As DataRowView) As Boolean
+            If DataFilters.Count = 0 Then Return True
+            Dim results = DataFilters.Select(Function(f)
+                                                 Dim eq = rv.DataView.Table.Columns.Contains(f.ColumnName) AndAlso Object.Equals(Convert.ToString(rv(f.ColumnName)), Convert.ToString(f.Value))
+                                                 Return If(f.Condition = DataFilterCondition.NotEqual, Not eq, eq)
+                                             End Function).ToList()
+            If Object.Equals(DataFiltersConjunctionMode, ConjunctionTypes.Or) Then Return results.Any(Function(x) x)
+            Return results.All(Function(x) x)
+        End Function
+
         ''' <summary>Points to draw: the data source's rows (argument member, first value member) or the own points.</summary>
         Public Function GetPoints(chartSource As Object) As List(Of SeriesPoint)
             Dim src = If(DataSource, chartSource)
@@ -68,6 +78,7 @@ Namespace DevExpress.XtraCharts
             Dim valueMember = ValueDataMembersSerializable.Split(";"c)(0)
             Dim r As New List(Of SeriesPoint)
             For Each rv As DataRowView In view
+                If Not PassesFilters(rv) Then Continue For
                 Dim v As Object = If(view.Table.Columns.Contains(valueMember), rv(valueMember), 0)
                 r.Add(New SeriesPoint(rv(ArgumentDataMember), v))
             Next

@@ -91,3 +91,48 @@ Namespace DevExpress.XtraCharts
         Public Property MaxValueSerializable As String
     End Class
 End Namespace
+
+Namespace DevExpress.XtraCharts
+    Public Enum ConjunctionTypes
+        [And] = 0
+        [Or] = 1
+    End Enum
+
+    Public Enum DataFilterCondition
+        Equal = 0
+        NotEqual = 1
+        GreaterThan = 2
+        LessThan = 3
+    End Enum
+
+    Public Enum PaneSizeMode
+        UseWeight = 0
+        UseSizeInPixels = 1
+    End Enum
+
+    Public Enum ScrollBarAlignment
+        Near = 0
+        Far = 1
+    End Enum
+
+    Public Enum CrosshairSnapMode
+        NearestArgument = 0
+        NearestValue = 1
+    End Enum
+
+    ''' <summary>Keeps a series' rows whose column equals (or not) a value.</summary>
+    Partial Public Class DataFilter
+        Public Sub New()
+        End Sub
+        Public Sub New(columnName As String, dataType As String, condition As DataFilterCondition, value As Object)
+            Me.ColumnName = columnName
+            Me.DataType = dataType
+            Me.Condition = condition
+            Me.Value = value
+        End Sub
+        Public Property ColumnName As String = ""
+        Public Property DataType As String = ""
+        Public Property Condition As DataFilterCondition
+        Public Property Value As Object
+    End Class
+End Namespace

@@ -411,9 +411,6 @@ Namespace DevExpress.XtraCharts
         [EaseInOut] = 1
     End Enum
 
-    Partial Public Class DataFilter
-    End Class
-
     Partial Public Class Diagram
     End Class
 

@@ -291,6 +291,7 @@ Namespace DevExpress.XtraEditors.Repository
         Public Property DropDownRows As Integer = 7
         Public Property ShowAllItemCaption As String
         Public Event ItemCheck As ItemCheckEventHandler
+        Public Event DrawItem As ListBoxDrawItemEventHandler
 
         Public Function GetCheckedItems() As Object
             Return String.Join(SeparatorChar & " ", Items.GetCheckedValues().Select(Function(v) Convert.ToString(v)))

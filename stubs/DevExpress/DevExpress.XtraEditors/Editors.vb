@@ -1152,14 +1152,29 @@ Namespace DevExpress.XtraEditors
     End Class
 
     ''' <summary>A colour chooser: a button showing the colour; a click opens the colour dialog.</summary>
-    Public Class ColorPickEdit
+    Public Class ColorEdit
         Inherits Button
-        Protected _props As RepositoryItem = New RepositoryItemColorPickEdit()
+        Protected _props As RepositoryItem
         Private _color As Color = Color.Empty
 
-        Public ReadOnly Property Properties As RepositoryItemColorPickEdit
+        Public Sub New()
+            _props = CreateRepositoryItem()
+        End Sub
+
+        Protected Overridable Function CreateRepositoryItem() As RepositoryItem
+            Return New RepositoryItemColorEdit()
+        End Function
+
+        Public ReadOnly Property Properties As RepositoryItemColorEdit
             Get
-                Return DirectCast(_props, RepositoryItemColorPickEdit)
+                Return DirectCast(_props, RepositoryItemColorEdit)
+            End Get
+        End Property
+
+        Private ReadOnly Property AutomaticColor As Color
+            Get
+                Dim p = TryCast(_props, RepositoryItemColorPickEdit)
+                Return If(p Is Nothing, Color.Black, p.AutomaticColor)
             End Get
         End Property
 
@@ -1216,12 +1231,24 @@ Namespace DevExpress.XtraEditors
 
         Protected Overrides Sub OnClick(e As EventArgs)
             MyBase.OnClick(e)
-            Using d As New ColorDialog() With {.Color = If(_color.IsEmpty, Properties.AutomaticColor, _color), .FullOpen = Properties.ShowCustomColors}
+            Using d As New ColorDialog() With {.Color = If(_color.IsEmpty, AutomaticColor, _color), .FullOpen = Properties.ShowCustomColors}
                 If d.ShowDialog(FindForm()) = DialogResult.OK Then Color = d.Color
             End Using
         End Sub
 
         Public Event EditValueChanged As EventHandler
+    End Class
+
+    Public Class ColorPickEdit
+        Inherits ColorEdit
+        Protected Overrides Function CreateRepositoryItem() As RepositoryItem
+            Return New RepositoryItemColorPickEdit()
+        End Function
+        Public Shadows ReadOnly Property Properties As RepositoryItemColorPickEdit
+            Get
+                Return DirectCast(_props, RepositoryItemColorPickEdit)
+            End Get
+        End Property
     End Class
 
     ''' <summary>A checked list bound to a DataSource (DisplayMember / ValueMember) or to its items.</summary>
@@ -1495,7 +1522,8 @@ Namespace DevExpress.XtraEditors
                 Case TypeOf ri Is RepositoryItemComboBox : c = New ComboBoxEdit()
                 Case TypeOf ri Is RepositoryItemDateEdit : c = New DateEdit()
                 Case TypeOf ri Is RepositoryItemSpinEdit : c = New SpinEdit()
-                Case TypeOf ri Is RepositoryItemColorEdit : c = New ColorPickEdit()
+                Case TypeOf ri Is RepositoryItemColorPickEdit : c = New ColorPickEdit()
+                Case TypeOf ri Is RepositoryItemColorEdit : c = New ColorEdit()
                 Case TypeOf ri Is RepositoryItemCheckEdit : c = New CheckEdit()
                 Case TypeOf ri Is RepositoryItemToggleSwitch : c = New ToggleSwitch()
                 Case TypeOf ri Is RepositoryItemRadioGroup : c = New RadioGroup()

@@ -164,12 +164,22 @@ Namespace DevExpress.XtraGrid.Views.Base
             Next
         End Sub
 
+        Private _ownNew As Object
+
+        ''' <summary>The rows: the data source's items, without a pending new item the grid opened but nobody filled.</summary>
         Public ReadOnly Property RowCount As Integer
             Get
                 If _bs Is Nothing Then Return 0
-                Return _bs.Count
+                Dim n = _bs.Count
+                If n > 0 AndAlso IsPhantom(_bs(n - 1)) Then n -= 1
+                Return n
             End Get
         End Property
+
+        Private Function IsPhantom(item As Object) As Boolean
+            Dim rv = TryCast(item, DataRowView)
+            Return rv IsNot Nothing AndAlso rv.IsNew AndAlso item IsNot _ownNew AndAlso (_ownNew Is Nothing OrElse Not rv.Equals(_ownNew))
+        End Function
 
         Public Overrides ReadOnly Property DataRowCount As Integer
             Get
@@ -219,7 +229,7 @@ Namespace DevExpress.XtraGrid.Views.Base
 
         Public Function GetRow(rowHandle As Integer) As Object
             If rowHandle = NewItemRowHandle AndAlso _dgv IsNot Nothing AndAlso _dgv.CurrentRow IsNot Nothing Then rowHandle = _dgv.CurrentRow.Index
-            If Not IsValidRowHandle(rowHandle) Then Return Nothing
+            If _bs Is Nothing OrElse rowHandle < 0 OrElse rowHandle >= _bs.Count Then Return Nothing
             Return _bs(rowHandle)
         End Function
 
@@ -281,7 +291,7 @@ Namespace DevExpress.XtraGrid.Views.Base
                 If t IsNot GetType(Object) AndAlso Not t.IsInstanceOfType(value) Then value = Convert.ChangeType(value, t)
             End If
             p.SetValue(item, value)
-            If _dgv IsNot Nothing Then _dgv.InvalidateRow(If(rowHandle = NewItemRowHandle AndAlso _dgv.CurrentRow IsNot Nothing, _dgv.CurrentRow.Index, rowHandle))
+            If _dgv IsNot Nothing Then _dgv.Invalidate()
             Dim col = If(TypeOf column Is GridColumn, DirectCast(column, GridColumn), _columns.ColumnByFieldName(FieldOf(column)))
             RaiseEvent CellValueChanged(Me, New CellValueChangedEventArgs(rowHandle, col, value))
         End Sub
@@ -330,7 +340,7 @@ Namespace DevExpress.XtraGrid.Views.Base
                     End If
                     Return
                 End If
-                If Not IsValidRowHandle(value) Then Return
+                If value < 0 OrElse _bs Is Nothing OrElse value >= _bs.Count Then Return
                 If _dgv IsNot Nothing AndAlso _dgv.Columns.Count > 0 AndAlso value < _dgv.Rows.Count Then
                     Try
                         _dgv.CurrentCell = _dgv.Rows(value).Cells(FirstVisibleCell())
@@ -394,8 +404,14 @@ Namespace DevExpress.XtraGrid.Views.Base
         Public Sub AddNewRow()
             If _bs Is Nothing Then Return
             EndEditing()
-            _bs.AddNew()
-            Dim h = _bs.Position
+            Dim n = _bs.Count
+            If n > 0 AndAlso IsPhantom(_bs(n - 1)) Then
+                _ownNew = _bs(n - 1)
+            Else
+                _ownNew = _bs.AddNew()
+            End If
+            Dim h = _bs.IndexOf(_ownNew)
+            If h >= 0 Then FocusedRowHandle = h
             RaiseEvent InitNewRow(Me, New DevExpress.XtraGrid.Views.Grid.InitNewRowEventArgs(h))
             _dirtyRow = h
             If _dgv IsNot Nothing Then _dgv.Refresh()
@@ -716,6 +732,8 @@ Namespace DevExpress.XtraGrid.Views.Base
         End Function
 
         Private Function GetUnboundValue(rowHandle As Integer, col As GridColumn) As Object
+            Dim rv = TryCast(GetRow(rowHandle), DataRowView)
+            If rv IsNot Nothing AndAlso Not String.IsNullOrEmpty(col.UnboundExpression) Then Return DevExpress.XtraPivotGrid.Data.PivotEngine.EvalExpression(rv, col.UnboundExpression)
             Dim e As New CustomColumnDataEventArgs(col, rowHandle, Nothing, True)
             RaiseEvent CustomUnboundColumnData(Me, e)
             Return e.Value
@@ -730,9 +748,31 @@ Namespace DevExpress.XtraGrid.Views.Base
             End If
         End Sub
 
+        Private _lastRowIndex As Integer = -1
+
         Private Sub Dgv_CurrentCellChanged(sender As Object, e As EventArgs)
             If _building Then Return
             If _dgv.CurrentCell IsNot Nothing Then FocusedColumn = ColumnOf(_dgv.CurrentCell.ColumnIndex)
+            Dim cur = If(_dgv.CurrentCell Is Nothing, -1, _dgv.CurrentCell.RowIndex)
+            Dim prev = _lastRowIndex
+            _lastRowIndex = cur
+            If prev >= 0 AndAlso prev <> cur AndAlso _dirtyRow = prev AndAlso prev < _dgv.Rows.Count Then
+                ' The row that was edited is left: validate it (ValidateRow) and write it, or go back to it.
+                If ValidateRowCore(prev) Then
+                    _dirtyRow = -1
+                    _dgv.Rows(prev).ErrorText = ""
+                    If _bs IsNot Nothing Then _bs.EndEdit()
+                    RaiseEvent RowUpdated(Me, New RowObjectEventArgs(prev, GetRow(prev)))
+                Else
+                    Dim col = If(_dgv.CurrentCell Is Nothing, 0, _dgv.CurrentCell.ColumnIndex)
+                    _dgv.BeginInvoke(New MethodInvoker(Sub()
+                                                            Try
+                                                                _dgv.CurrentCell = _dgv.Rows(prev).Cells(col)
+                                                            Catch ex As Exception
+                                                            End Try
+                                                        End Sub))
+                End If
+            End If
             CheckFocusedRow()
         End Sub
 
@@ -750,7 +790,9 @@ Namespace DevExpress.XtraGrid.Views.Base
 
         Private Sub Dgv_UserAddedRow(sender As Object, e As DataGridViewRowEventArgs)
             Dim h = e.Row.Index - 1
-            If h < 0 Then Return
+            If h < 0 OrElse _bs Is Nothing OrElse h >= _bs.Count Then Return
+            If _bs(h) Is _ownNew Then Return
+            _ownNew = _bs(h)
             _dirtyRow = h
             RaiseEvent InitNewRow(Me, New DevExpress.XtraGrid.Views.Grid.InitNewRowEventArgs(h))
         End Sub
@@ -758,6 +800,7 @@ Namespace DevExpress.XtraGrid.Views.Base
         Private Sub Dgv_RowValidating(sender As Object, e As DataGridViewCellCancelEventArgs)
             If _building OrElse e.RowIndex < 0 Then Return
             If e.RowIndex >= _dgv.Rows.Count OrElse _dgv.Rows(e.RowIndex).IsNewRow Then Return
+            If _dirtyRow <> e.RowIndex Then Return
             If _dirtyRow <> e.RowIndex AndAlso Not _dgv.IsCurrentRowDirty Then Return
             If _dgv.IsCurrentCellDirty Then _dgv.CommitEdit(DataGridViewDataErrorContexts.Commit)
             If Not ValidateRowCore(e.RowIndex) Then

@@ -48,7 +48,7 @@ Namespace DevExpress.XtraPivotGrid.Data
         End Function
 
         ''' <summary>Evaluates a field expression ([Field] names, + - * /) with the data table's own expression engine.</summary>
-        Private Shared Function EvalExpression(row As DataRowView, expr As String) As Object
+        Public Shared Function EvalExpression(row As DataRowView, expr As String) As Object
             Dim t = row.DataView.Table
             Dim key = t.GetHashCode() & "|" & expr
             Dim colName As String = Nothing
@@ -141,6 +141,7 @@ Namespace DevExpress.XtraPivotGrid.Data
             Dim colIdx As New Dictionary(Of Object(), Integer)(cmp)
             Dim rowsOf As New List(Of Tuple(Of Object(), Object(), DataRowView))
             For Each rv As DataRowView In view
+                If rv.IsNew Then Continue For
                 Dim rk = KeyOf(rv, RowFields), ck = KeyOf(rv, ColumnFields)
                 If Not rowIdx.ContainsKey(rk) Then rowIdx(rk) = rowIdx.Count
                 If Not colIdx.ContainsKey(ck) Then colIdx(ck) = colIdx.Count

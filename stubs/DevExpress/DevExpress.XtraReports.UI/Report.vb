@@ -89,6 +89,7 @@ Namespace DevExpress.XtraReports.UI
     ''' <summary>Base of report controls and bands.</summary>
     Public Class XRControl
         Inherits Component
+        Implements ISupportInitialize
 
         Public Sub New()
             _controls = New XRControlCollection(Me)
@@ -220,6 +221,11 @@ Namespace DevExpress.XtraReports.UI
             End Get
         End Property
 
+        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
+        End Sub
+        Public Sub EndInit() Implements ISupportInitialize.EndInit
+        End Sub
+
         Public Function FindControl(name As String, ignoreCase As Boolean) As XRControl
             For Each c As XRControl In Controls
                 If String.Equals(c.Name, name, If(ignoreCase, StringComparison.OrdinalIgnoreCase, StringComparison.Ordinal)) Then Return c
@@ -347,59 +353,6 @@ Namespace DevExpress.XtraReports.UI
         Public Property Html As String
     End Class
 
-    Public Class XRPageInfo
-        Inherits XRControl
-        Public Property PageInfo As DevExpress.XtraPrinting.PageInfo
-        Friend Overrides Sub Render(doc As PlainDocument, row As DataRowView)
-            If PageInfo = DevExpress.XtraPrinting.PageInfo.DateTime Then
-                doc.AddText(String.Format(If(String.IsNullOrEmpty(TextFormatString), "{0}", TextFormatString), DateTime.Now))
-            End If
-        End Sub
-    End Class
-
-    Public Class XRTable
-        Inherits XRControl
-        Public ReadOnly Property Rows As XRControlCollection
-            Get
-                Return Controls
-            End Get
-        End Property
-        Friend Overrides Sub Render(doc As PlainDocument, row As DataRowView)
-            For Each r As XRControl In Controls
-                If r.Visible AndAlso r.OnBeforePrint() Then
-                    Dim cells = r.Controls.Where(Function(c) c.Visible AndAlso c.OnBeforePrint()).Select(Function(c) c.PrintedText(row))
-                    doc.AddText(String.Join("   ", cells))
-                End If
-            Next
-        End Sub
-    End Class
-
-    Public Class XRTableRow
-        Inherits XRControl
-        Public ReadOnly Property Cells As XRControlCollection
-            Get
-                Return Controls
-            End Get
-        End Property
-    End Class
-
-    Public Class XRTableCell
-        Inherits XRControl
-        Public Property Weight As Double = 1
-    End Class
-
-    Public Class XRPanel
-        Inherits XRControl
-    End Class
-
-    Public Class XRSubreport
-        Inherits XRControl
-        Public Property ReportSource As XtraReport
-        Friend Overrides Sub Render(doc As PlainDocument, row As DataRowView)
-            If ReportSource IsNot Nothing Then ReportSource.RenderInto(doc)
-        End Sub
-    End Class
-
     Public Enum BandKind
         None
         TopMargin
@@ -474,13 +427,6 @@ Namespace DevExpress.XtraReports.UI
             MyBase.New(BandKind.GroupHeader)
         End Sub
         Public Property GroupFields As New List(Of Object)
-        Public Property GroupUnion As Object
-    End Class
-    Public Class GroupFooterBand
-        Inherits Band
-        Public Sub New()
-            MyBase.New(BandKind.GroupFooter)
-        End Sub
         Public Property GroupUnion As Object
     End Class
     Public Class DetailBand
@@ -683,39 +629,6 @@ Namespace DevExpress.XtraReports.UI
         End Sub
         Public Sub ExportToXlsx(stream As Stream, options As XlsxExportOptions)
             Document().WriteXlsx(stream)
-        End Sub
-    End Class
-
-    Public Class ReportExportOptions
-        Public Property Pdf As New PdfExportOptions()
-        Public Property Xlsx As New XlsxExportOptions()
-    End Class
-
-    ''' <summary>Previews or prints a report.</summary>
-    Public Class ReportPrintTool
-        Implements IDisposable
-        Private ReadOnly _report As XtraReport
-        Public Sub New(report As XtraReport)
-            _report = report
-        End Sub
-        Public ReadOnly Property Report As XtraReport
-            Get
-                Return _report
-            End Get
-        End Property
-        Public Sub ShowPreview()
-            _report.ShowPreview()
-        End Sub
-        Public Sub ShowPreviewDialog()
-            _report.ShowPreviewDialog()
-        End Sub
-        Public Sub ShowRibbonPreview()
-            _report.ShowPreview()
-        End Sub
-        Public Sub ShowRibbonPreviewDialog()
-            _report.ShowPreviewDialog()
-        End Sub
-        Public Sub Dispose() Implements IDisposable.Dispose
         End Sub
     End Class
 
