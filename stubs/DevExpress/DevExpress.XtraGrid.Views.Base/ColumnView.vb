@@ -589,7 +589,9 @@ Namespace DevExpress.XtraGrid.Views.Base
             BestFitColumns()
         End Sub
 
+        ''' <summary>The shown columns by VisibleIndex; a view whose columns carry no visibility (card layouts) shows them all.</summary>
         Public Function VisibleColumnsInOrder() As List(Of GridColumn)
+            If Not _columns.Any(Function(c) c.Visible) Then Return _columns.ToList()
             Return _columns.Where(Function(c) c.Visible).Select(Function(c, i) New With {c, i}).OrderBy(Function(x) x.c.VisibleIndex).ThenBy(Function(x) x.i).Select(Function(x) x.c).ToList()
         End Function
 

@@ -167,10 +167,37 @@ Namespace DevExpress.XtraPivotGrid.Data
             For Each kv In Cells
                 Dim ri = CInt(kv.Key \ 1000000L), ci = CInt(kv.Key Mod 1000000L)
                 For Each f In DataFields
+                    If TypeOf f.DataBinding Is PercentOfTotalBinding Then Continue For
                     kv.Value.Values(f) = Summarize(f, kv.Value.Rows, ri, ci, custom)
                 Next
             Next
+            ' Percent-of-total fields: the cell's sum of the source column over the sum of its partition.
+            For Each f In DataFields.Where(Function(x) TypeOf x.DataBinding Is PercentOfTotalBinding)
+                Dim pb = DirectCast(f.DataBinding, PercentOfTotalBinding)
+                Dim src = TryCast(pb.Source, DataSourceColumnBinding)
+                For Each kv In Cells
+                    Dim ri = CInt(kv.Key \ 1000000L), ci = CInt(kv.Key Mod 1000000L)
+                    Dim part As PivotCell = Nothing
+                    Select Case pb.PartitioningCriteria
+                        Case CalculationPartitioningCriteria.ColumnValue : Cells.TryGetValue(CellKey(gr, ci), part)
+                        Case CalculationPartitioningCriteria.RowValue : Cells.TryGetValue(CellKey(ri, gc), part)
+                        Case Else : Cells.TryGetValue(CellKey(gr, gc), part)
+                    End Select
+                    Dim num = SumColumn(kv.Value.Rows, src), den = If(part Is Nothing, 0D, SumColumn(part.Rows, src))
+                    kv.Value.Values(f) = If(den = 0D, Nothing, CObj(num / den))
+                Next
+            Next
         End Sub
+
+        Private Shared Function SumColumn(rows As List(Of DataRowView), src As DataSourceColumnBinding) As Decimal
+            If src Is Nothing OrElse rows.Count = 0 OrElse Not rows(0).DataView.Table.Columns.Contains(src.ColumnName) Then Return 0D
+            Dim t As Decimal = 0D
+            For Each r In rows
+                Dim v = r(src.ColumnName)
+                If v IsNot DBNull.Value AndAlso IsNumeric(v) Then t += Convert.ToDecimal(v)
+            Next
+            Return t
+        End Function
 
         Private Shared Function Summarize(f As PivotGridField, rows As List(Of DataRowView), ri As Integer, ci As Integer, custom As CustomSummaryHandler) As Object
             If f.SummaryType = PivotSummaryType.Custom Then

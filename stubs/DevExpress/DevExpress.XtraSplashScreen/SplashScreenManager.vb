@@ -50,6 +50,13 @@ Namespace DevExpress.XtraSplashScreen
             _form.ShowInTaskbar = False
             _form.TopMost = True
             _form.Show()
+            Paint()
+        End Sub
+
+        ''' <summary>Lets the window appear and repaint while the caller keeps the thread busy.</summary>
+        Private Sub Paint()
+            If _form Is Nothing OrElse _form.IsDisposed Then Return
+            Application.DoEvents()
             _form.Refresh()
         End Sub
 
@@ -65,12 +72,12 @@ Namespace DevExpress.XtraSplashScreen
 
         Public Sub SetWaitFormCaption(caption As String)
             Dim w = TryCast(_form, DevExpress.XtraWaitForm.WaitForm)
-            If w IsNot Nothing Then w.SetCaption(caption) : w.Refresh()
+            If w IsNot Nothing Then w.SetCaption(caption) : Paint()
         End Sub
 
         Public Sub SetWaitFormDescription(description As String)
             Dim w = TryCast(_form, DevExpress.XtraWaitForm.WaitForm)
-            If w IsNot Nothing Then w.SetDescription(description) : w.Refresh()
+            If w IsNot Nothing Then w.SetDescription(description) : Paint()
         End Sub
 
         Public Sub SendCommand(cmd As [Enum], arg As Object)
@@ -96,7 +103,7 @@ Namespace DevExpress.XtraSplashScreen
             _form.StartPosition = FormStartPosition.CenterScreen
             _form.TopMost = True
             _form.Show()
-            _form.Refresh()
+            Paint()
         End Sub
 
         Private Shared ReadOnly _default As New SplashScreenManager()
