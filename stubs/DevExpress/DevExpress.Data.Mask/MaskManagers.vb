@@ -12,8 +12,4 @@ Namespace DevExpress.Data.Mask
         Inherits MaskManager
     End Class
 
-    Public Class DateTimeMaskManager
-        Inherits MaskManager
-    End Class
-
 End Namespace

@@ -52,9 +52,6 @@ Namespace DevExpress.Drawing
             End Get
         End Property
 
-        Public Function ToFont() As System.Drawing.Font
-            Return New System.Drawing.Font(Name, Size, CType(CInt(Style), System.Drawing.FontStyle), CType(CInt(Unit), System.Drawing.GraphicsUnit))
-        End Function
 
         Public Shared Widening Operator CType(f As System.Drawing.Font) As DXFont
             If f Is Nothing Then Return Nothing

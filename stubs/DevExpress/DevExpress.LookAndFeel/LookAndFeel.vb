@@ -18,9 +18,6 @@ Namespace DevExpress.LookAndFeel
         Public Property SkinName As String = ""
         Public Property Style As LookAndFeelStyle = LookAndFeelStyle.Skin
         Public Property UseDefaultLookAndFeel As Boolean = True
-        Public Property UseWindowsXPTheme As Boolean
-        Public Property SkinMaskColor As Color
-        Public Property SkinMaskColor2 As Color
         Public Event StyleChanged As EventHandler
 
         Public Sub SetSkinStyle(skinName As String)
@@ -33,12 +30,6 @@ Namespace DevExpress.LookAndFeel
             SetSkinStyle(skinName)
         End Sub
 
-        Public ReadOnly Property ActiveSkinName As String
-            Get
-                If UseDefaultLookAndFeel AndAlso Me IsNot _default Then Return [Default].SkinName
-                Return SkinName
-            End Get
-        End Property
 
         Private Shared ReadOnly _default As New UserLookAndFeel()
         Public Shared ReadOnly Property [Default] As UserLookAndFeel
@@ -68,16 +59,8 @@ Namespace DevExpress.LookAndFeel
             Public Shared ReadOnly Property Warning As Color = Color.FromArgb(214, 130, 0)
             Public Shared ReadOnly Property Critical As Color = Color.FromArgb(200, 30, 30)
             Public Shared ReadOnly Property Information As Color = Color.FromArgb(0, 128, 0)
-            Public Shared ReadOnly Property DisabledText As Color = SystemColors.GrayText
             Public Shared ReadOnly Property WindowText As Color = SystemColors.WindowText
             Public Shared ReadOnly Property ControlText As Color = SystemColors.ControlText
-        End Class
-        Public NotInheritable Class FillColors
-            Public Shared ReadOnly Property Question As Color = Color.FromArgb(0, 114, 198)
-            Public Shared ReadOnly Property Warning As Color = Color.FromArgb(255, 200, 80)
-            Public Shared ReadOnly Property Danger As Color = Color.FromArgb(230, 80, 80)
-            Public Shared ReadOnly Property Success As Color = Color.FromArgb(80, 180, 80)
-            Public Shared ReadOnly Property Primary As Color = Color.FromArgb(0, 114, 198)
         End Class
     End Class
 

@@ -46,9 +46,6 @@ Namespace DevExpress.Skins
             Next
         End Sub
 
-        Public Sub RegisterSkin(name As String)
-            If Skins(name) Is Nothing Then Skins.Add(New SkinContainer(name))
-        End Sub
 
         Public Shared Sub EnableFormSkins()
         End Sub

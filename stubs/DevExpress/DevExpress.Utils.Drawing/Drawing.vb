@@ -32,9 +32,6 @@ Namespace DevExpress.Utils.Drawing
             Graphics = e.Graphics
         End Sub
         Public ReadOnly Property Graphics As System.Drawing.Graphics
-        Public Function GetSolidBrush(c As System.Drawing.Color) As System.Drawing.Brush
-            Return New System.Drawing.SolidBrush(c)
-        End Function
         Public Sub FillRectangle(b As System.Drawing.Brush, r As System.Drawing.Rectangle)
             Graphics.FillRectangle(b, r)
         End Sub

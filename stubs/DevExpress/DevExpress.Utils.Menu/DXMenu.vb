@@ -40,21 +40,6 @@ Namespace DevExpress.Utils.Menu
         End Function
     End Class
 
-    Public Class DXMenuCheckItem
-        Inherits DXMenuItem
-        Public Sub New()
-        End Sub
-        Public Sub New(caption As String)
-            MyBase.New(caption)
-        End Sub
-        Public Sub New(caption As String, check As Boolean)
-            MyBase.New(caption)
-            Checked = check
-        End Sub
-        Public Property Checked As Boolean
-        Public Event CheckedChanged As EventHandler
-    End Class
-
     Public Class DXMenuItemCollection
         Inherits System.Collections.ObjectModel.Collection(Of DXMenuItem)
     End Class

@@ -18,11 +18,6 @@ Namespace DevExpress.Utils.Svg
         Public Property Width As Double = 16
         Public Property Height As Double = 16
 
-        Public Shared Function FromFile(path As String) As SvgImage
-            Using fs = System.IO.File.OpenRead(path)
-                Return New SvgImage(fs)
-            End Using
-        End Function
 
         Public Shared Function FromStream(stream As System.IO.Stream) As SvgImage
             Return New SvgImage(stream)

@@ -98,7 +98,6 @@ Namespace DevExpress.Utils
         Public Property VAlignment As VertAlignment = VertAlignment.Default
         Public Property WordWrap As WordWrap = WordWrap.Default
         Public Property Trimming As Trimming = Trimming.Default
-        Public Property HotkeyPrefix As Integer
     End Class
 
     <TypeConverter(GetType(ExpandableObjectConverter))>
@@ -126,7 +125,6 @@ Namespace DevExpress.Utils
         Public Property GradientMode As System.Drawing.Drawing2D.LinearGradientMode
         Public Property Image As Image
         Public Property FontStyleDelta As FontStyle
-        Public Property FontSizeDelta As Integer
 
         Public Property Font As Font
             Get
@@ -198,9 +196,6 @@ Namespace DevExpress.Utils
             Return New SolidBrush(If(_fore.IsEmpty, SystemColors.ControlText, _fore))
         End Function
 
-        Public Function GetBackBrush(cache As Object) As Brush
-            Return New SolidBrush(If(_back.IsEmpty, Color.White, _back))
-        End Function
 
         Public Sub DrawString(cache As Object, text As String, r As Rectangle)
             Dim g = GraphicsOf(cache)
@@ -225,15 +220,7 @@ Namespace DevExpress.Utils
         End Sub
     End Class
 
-    Public Class AppearanceObjectEx
-        Inherits AppearanceObject
-    End Class
-
     Public Class SerializableAppearanceObject
-        Inherits AppearanceObject
-    End Class
-
-    Public Class AppearanceDefault
         Inherits AppearanceObject
     End Class
 

@@ -54,7 +54,6 @@ Namespace DevExpress.Utils
         Public Property SvgImage As Svg.SvgImage
         Public Property SvgImageSize As Size
         Public Property ImageIndex As Integer = -1
-        Public Property ImageUri As Object
         Public Property Images As Object
         Public Property SvgImageColorizationMode As SvgImageColorizationMode
         Public Property AllowGlyphSkinning As DefaultBoolean
@@ -92,22 +91,12 @@ Namespace DevExpress.Utils
             MyBase.Add(t)
             Return t
         End Function
-        Public Function AddTitle(text As String) As ToolTipTitleItem
-            Dim t As New ToolTipTitleItem With {.Text = text}
-            MyBase.Add(t)
-            Return t
-        End Function
-        Public Sub AddSeparator()
-            MyBase.Add(New ToolTipSeparatorItem())
-        End Sub
     End Class
 
     ''' <summary>A tool tip made of items; shown as the plain text of its items.</summary>
     Public Class SuperToolTip
         Public Property Items As New ToolTipItemCollection()
         Public Property AllowHtmlText As DefaultBoolean = DefaultBoolean.Default
-        Public Property MaxWidth As Integer
-        Public Property FixedTooltipWidth As Boolean
 
         Public Overrides Function ToString() As String
             Dim parts As New List(Of String)
@@ -171,16 +160,12 @@ Namespace DevExpress.Utils
         Public Event GetActiveObjectInfo As ToolTipControllerGetActiveObjectInfoEventHandler
 
         Public Property Appearance As New AppearanceObject()
-        Public Property AppearanceTitle As New AppearanceObject()
         Public Property AllowHtmlText As Boolean
         Public Property ToolTipType As ToolTipType
         Public Property Rounded As Boolean
-        Public Property ShowBeak As Boolean
         Public Property IconType As ToolTipIconType
         Public Property IconSize As ToolTipIconSize
         Public Property KeepWhileHovered As Boolean
-        Public Property CloseOnClick As DefaultBoolean
-        Public Property ToolTipLocation As Integer
         Public Property AutoPopDelay As Integer
             Get
                 Return _tip.AutoPopDelay
@@ -227,10 +212,6 @@ Namespace DevExpress.Utils
         End Sub
         Public Sub ShowHint(info As ToolTipControlInfo)
             ShowHint(info.Text)
-        End Sub
-        Public Sub HideHint()
-            Dim f = Form.ActiveForm
-            If f IsNot Nothing Then _tip.Hide(f)
         End Sub
 
         Protected Friend Sub OnGetActiveObjectInfo(e As ToolTipControllerGetActiveObjectInfoEventArgs)
@@ -362,12 +343,6 @@ Namespace DevExpress.Utils
             Images.Add(img)
         End Sub
         Public Sub AddImage(img As Image, name As String)
-            Images.Add(img, name)
-        End Sub
-        Public Sub InsertImage(img As Image, name As String, resType As Type, resName As String, index As Integer)
-            Images.Add(img, name)
-        End Sub
-        Public Sub InsertGalleryImage(name As String, path As String, img As Image, index As Integer)
             Images.Add(img, name)
         End Sub
 

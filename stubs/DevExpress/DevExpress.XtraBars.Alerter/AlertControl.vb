@@ -96,11 +96,7 @@ Namespace DevExpress.XtraBars.Alerter
         Public ReadOnly Property Buttons As New List(Of AlertButton)
         Public Property AutoFormDelay As Integer = 7000
         Public Property AllowHtmlText As Boolean
-        Public Property ShowPinButton As Boolean = True
         Public Property ShowCloseButton As Boolean = True
-        Public Property FormShowingEffect As Integer
-        Public Property FormLocation As Integer
-        Public Property FormMaxCount As Integer
         Public ReadOnly Property AppearanceCaption As New DevExpress.Utils.AppearanceObject()
         Public ReadOnly Property AppearanceText As New DevExpress.Utils.AppearanceObject()
         Public Event ButtonClick As AlertButtonClickEventHandler

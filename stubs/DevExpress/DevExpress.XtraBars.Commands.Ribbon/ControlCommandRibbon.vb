@@ -6,12 +6,4 @@ Namespace DevExpress.XtraBars.Commands.Ribbon
         Public Property Control As TControl
     End Class
 
-    Public Class ControlCommandBasedRibbonPage
-        Inherits DevExpress.XtraBars.Ribbon.RibbonPage
-    End Class
-
-    Public Class ControlCommandBasedRibbonPageGroup
-        Inherits DevExpress.XtraBars.Ribbon.RibbonPageGroup
-    End Class
-
 End Namespace

@@ -22,7 +22,6 @@ Namespace DevExpress.XtraBars.Docking
         Public Property Form As Control
         Public Property MenuManager As Object
         Public ReadOnly Property TopZIndexControls As New StringList()
-        Public ReadOnly Property RootPanels As New List(Of Control)
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
         End Sub
         Public Sub EndInit() Implements ISupportInitialize.EndInit

@@ -107,7 +107,6 @@ Namespace DevExpress.XtraBars.Navigation
         Public Property HeaderVisible As Boolean = True
         Public Property VisibleInFooter As Boolean = True
         Public Property HeaderControl As Control
-        Public Property ContentContainer As Control
         Public ReadOnly Property HeaderTemplate As New HeaderElementInfoCollection()
         Public ReadOnly Property Elements As New AccordionControlElementCollection()
         Public Event Click As EventHandler
@@ -140,10 +139,6 @@ Namespace DevExpress.XtraBars.Navigation
         Public Property ViewType As AccordionControlViewType
         Public Property ScrollBarMode As ScrollBarMode
         Public Property RootDisplayMode As AccordionControlRootDisplayMode
-        Public Property AllowItemSelection As Boolean
-        Public Property ExpandElementMode As Integer
-        Public Property ShowFilterControl As Integer
-        Public Property OptionsMinimizing As New Object()
         Public Event ElementClick As EventHandler
 
         Protected Overrides Sub OnCreateControl()

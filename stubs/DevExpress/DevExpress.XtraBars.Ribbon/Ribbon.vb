@@ -80,12 +80,10 @@ Namespace DevExpress.XtraBars.Ribbon
         Public Property Visible As Boolean = True
         Public Property CaptionButtonVisible As DefaultBoolean
         Public Property AllowTextClipping As Boolean = True
-        Public Property ShowCaptionButton As Boolean
         Public Property Tag As Object
         Public Property KeyTip As String
         Public ReadOnly Property ImageOptions As New ImageOptionsBase()
         Public ReadOnly Property ItemLinks As New BarItemLinkCollection()
-        Public Event CaptionButtonClick As EventHandler
     End Class
 
     Public Class RibbonPageGroupCollection
@@ -114,7 +112,6 @@ Namespace DevExpress.XtraBars.Ribbon
         Public ReadOnly Property Appearance As New AppearanceObject()
         Public ReadOnly Property Groups As New RibbonPageGroupCollection()
         Public ReadOnly Property ReduceOperations As New List(Of ReduceOperation)
-        Public Property Category As RibbonPageCategory
         Friend TabPage As TabPage
     End Class
 
@@ -175,8 +172,6 @@ Namespace DevExpress.XtraBars.Ribbon
             MyBase.New(container)
         End Sub
         Public Property Name As String = ""
-        Public Property RightPaneControlContainer As Object
-        Public Property ShowRightPane As Boolean
     End Class
 
     Public Class BackstageViewClientControl
@@ -202,7 +197,6 @@ Namespace DevExpress.XtraBars.Ribbon
 
     Public Class BackstageViewTabItem
         Inherits BackstageViewItemBase
-        Public Property ContentControl As BackstageViewClientControl
         Public Property Selected As Boolean
     End Class
 
@@ -220,15 +214,12 @@ Namespace DevExpress.XtraBars.Ribbon
         Inherits Panel
         Public ReadOnly Property Items As New BackstageViewItemCollection()
         Public Property Ribbon As RibbonControl
-        Public Property OwnerControl As Control
         Public Property SelectedTab As BackstageViewTabItem
-        Public Property VisibleInDesignTime As Boolean
     End Class
 
     Public Class RecentItemControl
         Inherits Panel
         Public Property Title As String
-        Public Property DefaultContentPanel As Object
         Public Property SelectedTab As Object
     End Class
 
@@ -252,7 +243,6 @@ Namespace DevExpress.XtraBars.Ribbon
 
     Public Class GalleryItemImageOptions
         Inherits ImageOptionsBase
-        Public Property HoverImage As Image
     End Class
 
     Public Class GalleryItemCollection
@@ -293,7 +283,6 @@ Namespace DevExpress.XtraBars.Ribbon
     ''' <summary>The items of a gallery, by groups; kept as set.</summary>
     Public Class BaseGallery
         Public Property ImageSize As Size
-        Public Property HoverImageSize As Size
         Public Property ColumnCount As Integer
         Public Property RowCount As Integer
         Public Property ShowScrollBar As Gallery.ShowScrollBar
@@ -305,8 +294,6 @@ Namespace DevExpress.XtraBars.Ribbon
         Public Property ItemImageLocation As Locations
         Public Property ItemImageLayout As DevExpress.Utils.Drawing.ImageLayoutMode
         Public Property ItemCheckMode As Gallery.ItemCheckMode
-        Public Property ShowItemText As Boolean
-        Public Property ShowGroupCaption As Boolean = True
         Public ReadOnly Property Groups As New GalleryItemGroupCollection()
         Public ReadOnly Property Appearance As New GalleryAppearances()
         Public Event ItemClick As GalleryItemClickEventHandler
@@ -331,14 +318,6 @@ Namespace DevExpress.XtraBars.Ribbon
     End Class
 
     Public Class GalleryAppearances
-        Public ReadOnly Property ItemCaptionAppearance As New GalleryItemAppearances()
-        Public ReadOnly Property ItemDescriptionAppearance As New GalleryItemAppearances()
-    End Class
-
-    Public Class GalleryItemAppearances
-        Public ReadOnly Property Normal As New AppearanceObject()
-        Public ReadOnly Property Hovered As New AppearanceObject()
-        Public ReadOnly Property Pressed As New AppearanceObject()
     End Class
 
 
@@ -361,11 +340,6 @@ Namespace DevExpress.XtraBars.Ribbon
             Items.Clear()
             ItemLinks.FillInto(Items, False)
         End Sub
-    End Class
-
-    Public Class RibbonQuickAccessToolbar
-        Public ReadOnly Property ItemLinks As New BarItemLinkCollection()
-        Public Property ShowCustomizeItem As Boolean
     End Class
 
     Public Class RibbonSearchEditItem
@@ -392,34 +366,20 @@ Namespace DevExpress.XtraBars.Ribbon
         Public ReadOnly Property RepositoryItems As New RepositoryItemCollection()
         Public ReadOnly Property MiniToolbars As New List(Of RibbonMiniToolbar)
         Public ReadOnly Property QuickToolbarItemLinks As New BarItemLinkCollection()
-        Public ReadOnly Property Toolbar As New RibbonQuickAccessToolbar()
         Public ReadOnly Property ExpandCollapseItem As New BarButtonItem()
         Public ReadOnly Property SearchEditItem As New RibbonSearchEditItem()
         Public ReadOnly Property LookAndFeel As New DevExpress.LookAndFeel.UserLookAndFeel()
         Public Property MaxItemId As Integer
         Public Property ApplicationCaption As String
         Public Property ApplicationDocumentCaption As String
-        Public Property ApplicationButtonText As String
-        Public Property ApplicationButtonDropDownControl As Object
         Public Property RibbonStyle As RibbonControlStyle
         Public Property StatusBar As RibbonStatusBar
-        Public Property ShowApplicationButton As DefaultBoolean
-        Public Property ShowToolbarCustomizeItem As Boolean
         Public Property ShowPageHeadersMode As ShowPageHeadersMode
-        Public Property ShowExpandCollapseButton As DefaultBoolean
-        Public Property ShowQatLocationSelector As Boolean
-        Public Property ShowDisplayOptionsMenuButton As DefaultBoolean
-        Public Property ShowSearchItem As Boolean
         Public Property Minimized As Boolean
-        Public Property AllowMinimizeRibbon As Boolean = True
-        Public Property AllowKeyTips As Boolean = True
         Public Property Images As Object
         Public Property LargeImages As Object
         Public Property Controller As Object
         Public Property ToolTipController As ToolTipController
-        Public Property OptionsMenuMinWidth As Integer
-        Public Property OptionsPageCategories As Object
-        Public Property ApplicationIcon As Bitmap
         Public Event SelectedPageChanged As EventHandler
         Public Event ItemClick As ItemClickEventHandler
 
@@ -486,9 +446,6 @@ Namespace DevExpress.XtraBars.Ribbon
         End Sub
         Public Sub ForceInitialize()
         End Sub
-        Public Sub MinimizeRibbon()
-            Minimized = True
-        End Sub
     End Class
 
     ''' <summary>A form with a ribbon at its top.</summary>
@@ -497,8 +454,6 @@ Namespace DevExpress.XtraBars.Ribbon
         Public Property Ribbon As RibbonControl
         Public Property StatusBar As RibbonStatusBar
         Public Property RibbonVisibility As RibbonVisibility
-        Public Property AllowDisplayRibbon As Boolean = True
-        Public Property AllowRibbonFormDwm As Boolean
 
         Protected Overrides Sub OnLoad(e As EventArgs)
             If Ribbon IsNot Nothing AndAlso RibbonVisibility = RibbonVisibility.Hidden Then Ribbon.Visible = False

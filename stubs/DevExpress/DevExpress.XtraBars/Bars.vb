@@ -78,7 +78,6 @@ Namespace DevExpress.XtraBars
         Inherits ImageOptionsBase
         Public Property LargeImage As Image
         Public Property LargeImageIndex As Integer = -1
-        Public Property DisabledImage As Image
         Public Property AllowGlyphSkinning As DefaultBoolean
     End Class
 
@@ -116,20 +115,13 @@ Namespace DevExpress.XtraBars
         Public Property RibbonStyle As Ribbon.RibbonItemStyles = Ribbon.RibbonItemStyles.All
         Public Property ItemShortcut As BarShortcut
         Public Property AllowHtmlText As DefaultBoolean
-        Public Property CategoryGuid As Guid
         Public Property Manager As Object
-        Public Property VisibleInSearchMenu As Boolean = True
-        Public Property SearchTags As String
-        Public Property MergeOrder As Integer
-        Public Property MergeType As Integer
         Public Property Border As Integer
         Public Property Size As Size
         Public Property Width As Integer
-        Public Property AllowRightClickInMenu As Boolean = True
         Public Property ImageIndex As Integer = -1
         Public Property LargeImageIndex As Integer = -1
         Public ReadOnly Property ImageOptions As New BarItemImageOptions()
-        Public ReadOnly Property ItemAppearance As New BarItemAppearances()
         Public ReadOnly Property Appearance As New AppearanceObject()
         Public ReadOnly Property Links As New List(Of BarItemLink)
 
@@ -142,14 +134,6 @@ Namespace DevExpress.XtraBars
             End Set
         End Property
 
-        Public Property LargeGlyph As Image
-            Get
-                Return ImageOptions.LargeImage
-            End Get
-            Set(value As Image)
-                ImageOptions.LargeImage = value
-            End Set
-        End Property
 
         Public Property Caption As String
             Get
@@ -195,7 +179,6 @@ Namespace DevExpress.XtraBars
 
         Public Event ItemClick As ItemClickEventHandler
         Public Event ItemPress As ItemClickEventHandler
-        Public Event ItemDoubleClick As ItemClickEventHandler
 
         Public Overridable Sub PerformClick()
             OnClick(Links.FirstOrDefault())
@@ -211,9 +194,6 @@ Namespace DevExpress.XtraBars
             If r IsNot Nothing Then r.RaiseItemClick(e)
         End Sub
 
-        Public Sub ResetSuperTip()
-            SuperTip = Nothing
-        End Sub
 
         Public Sub Refresh()
         End Sub
@@ -247,13 +227,6 @@ Namespace DevExpress.XtraBars
         End Function
     End Class
 
-    Public Class BarItemAppearances
-        Public ReadOnly Property Normal As New AppearanceObject()
-        Public ReadOnly Property Hovered As New AppearanceObject()
-        Public ReadOnly Property Pressed As New AppearanceObject()
-        Public ReadOnly Property Disabled As New AppearanceObject()
-    End Class
-
     ''' <summary>One place where an item shows (a bar, a ribbon group, a menu).</summary>
     Public Class BarItemLink
         Public Sub New(item As BarItem)
@@ -272,7 +245,6 @@ Namespace DevExpress.XtraBars
         End Property
         Public Property Visible As Boolean = True
         Public Property KeyTip As String
-        Public Property UserCaption As String
         Public Property Data As Object
     End Class
 
@@ -370,16 +342,8 @@ Namespace DevExpress.XtraBars
         End Sub
         Public Property ButtonStyle As BarButtonStyle
         Public Property DropDownControl As Object
-        Public Property DropDownEnabled As Boolean = True
-        Public Property ActAsDropDown As Boolean
-        Public Property AllowAllUp As Boolean
         Public Property GroupIndex As Integer
-        Public Property RememberLastCommand As Boolean
         Public Property Down As Boolean
-    End Class
-
-    Public Class BarLargeButtonItem
-        Inherits BarButtonItem
     End Class
 
     Public Class BarCheckItem
@@ -418,10 +382,6 @@ Namespace DevExpress.XtraBars
         End Function
     End Class
 
-    Public Class BarToggleSwitchItem
-        Inherits BarCheckItem
-    End Class
-
     Public Class BarStaticItem
         Inherits BarItem
         Public Property TextAlignment As StringAlignment
@@ -431,17 +391,12 @@ Namespace DevExpress.XtraBars
         End Function
     End Class
 
-    Public Class BarHeaderItem
-        Inherits BarStaticItem
-    End Class
-
     ''' <summary>A menu item whose links show as a drop-down.</summary>
     Public Class BarSubItem
         Inherits BarItem
         Public ReadOnly Property ItemLinks As New BarItemLinkCollection()
         Public ReadOnly Property LinksPersistInfo As New LinksInfo()
         Public Property MenuCaption As String
-        Public Property ShowMenuCaption As Boolean
         Public Event Popup As EventHandler
 
         Public Sub AddItem(item As BarItem)
@@ -475,15 +430,6 @@ Namespace DevExpress.XtraBars
         End Function
     End Class
 
-    Public Class BarLinkContainerItem
-        Inherits BarSubItem
-    End Class
-
-    Public Class BarListItem
-        Inherits BarSubItem
-        Public Property Strings As New List(Of String)
-    End Class
-
     Public Class BarDockingMenuItem
         Inherits BarSubItem
     End Class
@@ -508,10 +454,6 @@ Namespace DevExpress.XtraBars
         Inherits BarItem
     End Class
 
-    Public Class SkinBarSubItem
-        Inherits BarSubItem
-    End Class
-
     ''' <summary>A bar item that hosts an editor made from its repository item; EditValue is the editor's value.</summary>
     Public Class BarEditItem
         Inherits BarItem
@@ -520,13 +462,9 @@ Namespace DevExpress.XtraBars
 
         Public Property Edit As RepositoryItem
         Public Property EditWidth As Integer = 100
-        Public Property EditHeight As Integer
         Public Property VisibleWhenVertical As Boolean
-        Public Property CaptionAlignment As HorzAlignment
-        Public Property AutoFillWidth As Boolean
         Public Event EditValueChanged As EventHandler
         Public Event ShowingEditor As ItemClickEventHandler
-        Public Event HiddenEditor As ItemClickEventHandler
 
         Public Property EditValue As Object
             Get
@@ -564,7 +502,6 @@ Namespace DevExpress.XtraBars
     Public Class RibbonGalleryBarItem
         Inherits BarItem
         Public ReadOnly Property Gallery As New Ribbon.BaseGallery()
-        Public Property GalleryDropDown As Object
         Protected Friend Overrides Function CreateView(link As BarItemLink, inMenu As Boolean) As ToolStripItem
             Dim d As New ToolStripDropDownButton(Caption)
             For Each g In Gallery.Groups
@@ -598,12 +535,6 @@ Namespace DevExpress.XtraBars
         Public Property DrawDragBorder As Boolean = True
         Public Property UseWholeRow As Boolean
         Public Property MultiLine As Boolean
-        Public Property DrawSizeGrip As Boolean
-        Public Property AllowCollapse As Boolean
-        Public Property DisableCustomization As Boolean
-        Public Property DisableClose As Boolean
-        Public Property RotateWhenVertical As Boolean
-        Public Property StretchWhenVertical As Boolean
     End Class
 
     ''' <summary>A toolbar of a bar manager, shown as a tool strip on the manager's form.</summary>
@@ -625,7 +556,6 @@ Namespace DevExpress.XtraBars
         Public Property CanDockStyle As BarCanDockStyle = BarCanDockStyle.All
         Public Property StandaloneBarDockControl As Object
         Public Property Visible As Boolean = True
-        Public Property FloatLocation As Point
         Public ReadOnly Property OptionsBar As New BarOptions()
         Public ReadOnly Property ItemLinks As New BarItemLinkCollection()
         Public ReadOnly Property LinksPersistInfo As New LinksInfo()
@@ -676,7 +606,6 @@ Namespace DevExpress.XtraBars
         Public ReadOnly Property Bars As New Bars()
         Public ReadOnly Property Items As New BarItems()
         Public ReadOnly Property DockControls As New List(Of BarDockControl)
-        Public ReadOnly Property Categories As New List(Of Object)
         Public ReadOnly Property RepositoryItems As New RepositoryItemCollection()
         Public Property MaxItemId As Integer
         Public Property MainMenu As Bar
@@ -687,8 +616,6 @@ Namespace DevExpress.XtraBars
         Public Property DockManager As Object
         Public Property AllowCustomization As Boolean
         Public Property AllowQuickCustomization As Boolean
-        Public Property AllowShowToolbarsPopup As Boolean
-        Public Property ShowFullMenus As Boolean
         Public Property ToolTipController As ToolTipController
         Public Event ItemClick As ItemClickEventHandler
 
@@ -735,8 +662,6 @@ Namespace DevExpress.XtraBars
         Public Sub ForceInitialize()
             BuildBars()
         End Sub
-        Public Sub SetPopupContextMenu(c As Control, menu As Object)
-        End Sub
     End Class
 
     ''' <summary>The place at a form's edge where bars dock; an empty strip here.</summary>
@@ -764,21 +689,13 @@ Namespace DevExpress.XtraBars
         Public Sub New(container As IContainer)
             If container IsNot Nothing Then container.Add(Me)
         End Sub
-        Public ReadOnly Property PropertiesBar As New BarControllerProperties()
         Public ReadOnly Property PropertiesDocking As New BarControllerProperties()
-        Public ReadOnly Property AppearancesBar As New BarItemAppearances()
         Public ReadOnly Property LookAndFeel As New DevExpress.LookAndFeel.UserLookAndFeel()
     End Class
 
     Public Class BarControllerProperties
-        Public Property AllowLinkLighting As Boolean
-        Public Property DefaultGlyphSize As Size
-        Public Property DefaultLargeGlyphSize As Size
         Public Property ViewStyle As Docking2010.Views.DockingViewStyle
-        Public Property ShowCaptionImage As Boolean
-        Public Property ShowAutoHideButton As Boolean
         Public Property ShowCloseButton As Boolean
-        Public Property ShowMaximizeButton As Boolean
     End Class
 
     Public Class DefaultBarAndDockingController
@@ -824,8 +741,6 @@ Namespace DevExpress.XtraBars
             ItemLinks.FillInto(m.Items, True)
             AddHandler m.Closed, Sub(s, e) RaiseEvent CloseUp(Me, EventArgs.Empty)
             m.Show(screenPoint)
-        End Sub
-        Public Sub HidePopup()
         End Sub
     End Class
 

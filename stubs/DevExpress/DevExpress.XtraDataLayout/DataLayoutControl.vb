@@ -6,8 +6,6 @@ Namespace DevExpress.XtraDataLayout
         Inherits DevExpress.XtraLayout.LayoutControl
         Public Property DataSource As Object
         Public Property DataMember As String
-        Public Property AutoRetrieveFields As Boolean
-        Public Property AllowGeneratingNestedGroups As DevExpress.Utils.DefaultBoolean
     End Class
 
 End Namespace

@@ -5,7 +5,6 @@ Namespace DevExpress.XtraEditors.Container
     Public Class EditorContainer
         Inherits System.Windows.Forms.UserControl
         Public ReadOnly Property RepositoryItems As New DevExpress.XtraEditors.Repository.RepositoryItemCollection()
-        Public Property ExternalRepository As DevExpress.XtraEditors.Repository.PersistentRepository
         Public Property MenuManager As Object
         Public Property ToolTipController As DevExpress.Utils.ToolTipController
         Public ReadOnly Property LookAndFeel As New DevExpress.LookAndFeel.UserLookAndFeel()

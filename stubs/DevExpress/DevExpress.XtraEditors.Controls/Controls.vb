@@ -169,7 +169,6 @@ Namespace DevExpress.XtraEditors.Controls
         Public Property NewValue As Object
     End Class
 
-    Public Delegate Sub ChangingEventHandler(sender As Object, e As ChangingEventArgs)
 
     ''' <summary>An item of a combo box list: a value with its description.</summary>
     Public Class ListBoxItem
@@ -220,24 +219,6 @@ Namespace DevExpress.XtraEditors.Controls
                 CheckState = If(value, System.Windows.Forms.CheckState.Checked, System.Windows.Forms.CheckState.Unchecked)
             End Set
         End Property
-    End Class
-
-    Public Class ImageComboBoxItem
-        Inherits ListBoxItem
-        Public Sub New()
-        End Sub
-        Public Sub New(value As Object)
-            MyBase.New(value)
-        End Sub
-        Public Sub New(description As String, value As Object)
-            MyBase.New(value)
-            Me.Description = description
-        End Sub
-        Public Sub New(description As String, value As Object, imageIndex As Integer)
-            Me.New(description, value)
-            Me.ImageIndex = imageIndex
-        End Sub
-        Public Property ImageIndex As Integer = -1
     End Class
 
     Public Class ImageListBoxItemImageOptions
@@ -353,16 +334,6 @@ Namespace DevExpress.XtraEditors.Controls
 
     Public Delegate Sub ItemCheckEventHandler(sender As Object, e As ItemCheckEventArgs)
 
-    Public Class ItemCheckingEventArgs
-        Inherits CancelEventArgs
-        Public Sub New(index As Integer, newValue As System.Windows.Forms.CheckState, oldValue As System.Windows.Forms.CheckState)
-            Me.Index = index : Me.NewValue = newValue : Me.OldValue = oldValue
-        End Sub
-        Public ReadOnly Property Index As Integer
-        Public Property NewValue As System.Windows.Forms.CheckState
-        Public ReadOnly Property OldValue As System.Windows.Forms.CheckState
-    End Class
-
     Public Class BaseContainerValidateEditorEventArgs
         Inherits CancelEventArgs
         Public Sub New(value As Object)
@@ -373,7 +344,6 @@ Namespace DevExpress.XtraEditors.Controls
         Public Property Valid As Boolean = True
     End Class
 
-    Public Delegate Sub BaseContainerValidateEditorEventHandler(sender As Object, e As BaseContainerValidateEditorEventArgs)
 
     Public Class ImageChangedEventArgs
         Inherits EventArgs
@@ -384,23 +354,5 @@ Namespace DevExpress.XtraEditors.Controls
     End Class
 
     Public Delegate Sub ImageChangedEventHandler(sender As Object, e As ImageChangedEventArgs)
-
-    Public Class ConvertEditValueEventArgs
-        Inherits EventArgs
-        Public Sub New(value As Object)
-            Me.Value = value
-        End Sub
-        Public Property Value As Object
-        Public Property Handled As Boolean
-    End Class
-
-    Public Class CustomDisplayTextEventArgs
-        Inherits EventArgs
-        Public Sub New(value As Object, displayText As String)
-            Me.Value = value : Me.DisplayText = displayText
-        End Sub
-        Public ReadOnly Property Value As Object
-        Public Property DisplayText As String
-    End Class
 
 End Namespace

@@ -100,9 +100,6 @@ Namespace DevExpress.XtraEditors.Controls
             End If
         End Sub
 
-        Public Sub SetCurrentImageIndex(index As Integer)
-            CurrentImageIndex = index
-        End Sub
 
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
         End Sub

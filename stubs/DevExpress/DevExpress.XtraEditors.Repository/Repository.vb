@@ -17,14 +17,6 @@ Namespace DevExpress.XtraEditors.Repository
             _values.TryGetValue(name, v)
             Return v
         End Function
-        Public Property MaskExpression As String
-            Get
-                Return CStr([Get]("mask"))
-            End Get
-            Set(value As String)
-                [Set]("mask", value)
-            End Set
-        End Property
     End Class
 
     ''' <summary>Settings of an editor; an editor control or a grid column keeps them here.</summary>
@@ -34,15 +26,23 @@ Namespace DevExpress.XtraEditors.Repository
 
         Public Property Name As String = ""
         Public Property AutoHeight As Boolean = True
+        Private _readOnly As Boolean
         Public Property [ReadOnly] As Boolean
+            Get
+                Return _readOnly
+            End Get
+            Set(value As Boolean)
+                _readOnly = value
+                RaiseEvent PropertiesChanged(Me, EventArgs.Empty)
+            End Set
+        End Property
+        Public Event PropertiesChanged As EventHandler
         Public Property Enabled As Boolean = True
         Public Property Tag As Object
         Public Property AccessibleName As String
         Public Property AccessibleDescription As String
         Public Property BorderStyle As BorderStyles
-        Public Property AllowFocused As Boolean = True
         Public Property AllowHtmlDraw As DefaultBoolean
-        Public Property AllowMouseWheel As Boolean = True
         Public Property ExportMode As Integer
         Public Property Appearance As New AppearanceObject()
         Public Property AppearanceDisabled As New AppearanceObject()
@@ -54,13 +54,9 @@ Namespace DevExpress.XtraEditors.Repository
         Public Property NullText As String = ""
         Public Property UseReadOnlyAppearance As Boolean = True
         Public Property EditValueChangedFiringMode As EditValueChangedFiringMode
-        Public Property EditValueChangedDelay As Integer
 
         Public Event EditValueChanged As EventHandler
-        Public Event EditValueChanging As ChangingEventHandler
-        Public Event CustomDisplayText As EventHandler(Of CustomDisplayTextEventArgs)
         Public Event Click As EventHandler
-        Public Event Leave As EventHandler
 
         ''' <summary>The text that shows a value, by the display format.</summary>
         Public Overridable Function GetDisplayText(editValue As Object) As String
@@ -83,14 +79,12 @@ Namespace DevExpress.XtraEditors.Repository
         Public Property MaskSettings As New MaskSettings()
         Public Property MaxLength As Integer
         Public Property PasswordChar As Char
-        Public Property UseSystemPasswordChar As Boolean
         Public Property NullValuePrompt As String
         Public Property NullValuePromptShowForEmptyValue As Boolean
         Public Property CharacterCasing As System.Windows.Forms.CharacterCasing
         Public Property ValidateOnEnterKey As Boolean
         Public Property ContextImageOptions As New ImageOptionsBase()
         Public Property AllowGlyphSkinning As DefaultBoolean
-        Public Property AllowNullInput As DefaultBoolean
     End Class
 
     Public Class RepositoryItemMemoEdit
@@ -119,7 +113,6 @@ Namespace DevExpress.XtraEditors.Repository
     Public Class RepositoryItemHyperLinkEdit
         Inherits RepositoryItemButtonEdit
         Public Property Caption As String
-        Public Event OpenLink As EventHandler
     End Class
 
     Public Class RepositoryItemSpinEdit
@@ -127,7 +120,6 @@ Namespace DevExpress.XtraEditors.Repository
         Public Property IsFloatValue As Boolean = True
         Public Property MinValue As Decimal
         Public Property MaxValue As Decimal = 100
-        Public Property Increment As Decimal = 1
     End Class
 
     Public Class RepositoryItemPopupBase
@@ -138,16 +130,10 @@ Namespace DevExpress.XtraEditors.Repository
         End Sub
         Public Property AppearanceDropDown As New AppearanceObject()
         Public Property PopupSizeable As Boolean = True
-        Public Property ShowPopupShadow As Boolean = True
         Public Property PopupBorderStyle As PopupBorderStyles
-        Public Property PopupFormSize As Size
-        Public Property PopupFormMinSize As Size
-        Public Property ShowDropDown As Integer
-        Public Property CloseUpKey As KeyShortcut
         Public Property AllowDropDownWhenReadOnly As DefaultBoolean
         Public Event Popup As EventHandler
         Public Event CloseUp As EventHandler
-        Public Event QueryPopUp As CancelEventHandler
     End Class
 
     Public Class ComboBoxItemCollection
@@ -195,7 +181,6 @@ Namespace DevExpress.XtraEditors.Repository
         Public Property AutoComplete As Boolean = True
         Public Property ImmediatePopup As Boolean
         Public Event SelectedIndexChanged As EventHandler
-        Public Event SelectedValueChanged As EventHandler
     End Class
 
     Public Class RepositoryItemImageComboBox
@@ -203,10 +188,6 @@ Namespace DevExpress.XtraEditors.Repository
         Public Property SmallImages As Object
         Public Property LargeImages As Object
         Public Property GlyphAlignment As HorzAlignment
-    End Class
-
-    Public Class RepositoryItemMRUEdit
-        Inherits RepositoryItemComboBox
     End Class
 
     Public Class RepositoryItemDateEdit
@@ -218,12 +199,6 @@ Namespace DevExpress.XtraEditors.Repository
         Public Property CalendarTimeProperties As New RepositoryItemTimeEdit()
         Public Property MinValue As Date = Date.MinValue
         Public Property MaxValue As Date = Date.MaxValue
-        Public Property VistaDisplayMode As DefaultBoolean
-        Public Property VistaEditTime As DefaultBoolean
-        Public Property CalendarView As Integer
-        Public Property VistaCalendarViewStyle As Integer
-        Public Property ShowToday As Boolean = True
-        Public Property ShowClear As Boolean = True
     End Class
 
     Public Class RepositoryItemTimeEdit
@@ -239,15 +214,11 @@ Namespace DevExpress.XtraEditors.Repository
         Inherits RepositoryItemPopupBase
         Public Property StoreColorAsInteger As Boolean
         Public Property ShowCustomColors As Boolean = True
-        Public Property ShowSystemColors As Boolean = True
-        Public Property ShowWebColors As Boolean = True
-        Public Property ColorAlignment As HorzAlignment
     End Class
 
     Public Class RepositoryItemColorPickEdit
         Inherits RepositoryItemColorEdit
         Public Property AutomaticColor As Color = Color.Black
-        Public Property ShowMoreColorsButton As Boolean = True
     End Class
 
     Public Class RepositoryItemFontEdit
@@ -261,10 +232,6 @@ Namespace DevExpress.XtraEditors.Repository
 
     Public Class RepositoryItemPopupContainerEdit
         Inherits RepositoryItemPopupBase
-        Public Property PopupControl As System.Windows.Forms.Control
-        Public Property CloseOnOuterMouseClick As Boolean = True
-        Public Event QueryResultValue As EventHandler
-        Public Event QueryDisplayText As EventHandler
     End Class
 
     Public Class RepositoryItemPopupGalleryEdit
@@ -287,11 +254,8 @@ Namespace DevExpress.XtraEditors.Repository
         Public Property ForceUpdateEditValue As DefaultBoolean
         Public Property HighlightedItemStyle As HighlightStyle
         Public Property ShowButtons As Boolean = True
-        Public Property EditValueType As Integer
         Public Property DropDownRows As Integer = 7
-        Public Property ShowAllItemCaption As String
         Public Event ItemCheck As ItemCheckEventHandler
-        Public Event DrawItem As ListBoxDrawItemEventHandler
 
         Public Function GetCheckedItems() As Object
             Return String.Join(SeparatorChar & " ", Items.GetCheckedValues().Select(Function(v) Convert.ToString(v)))
@@ -374,11 +338,8 @@ Namespace DevExpress.XtraEditors.Repository
         Inherits RepositoryItemLookUpEditBase
         Public Property Columns As New LookUpColumnInfoCollection()
         Public Property SearchMode As SearchMode
-        Public Property ShowHeader As Boolean = True
         Public Property ShowFooter As Boolean = True
         Public Property DropDownRows As Integer = 7
-        Public Property AutoSearchColumnIndex As Integer
-        Public Property HeaderClickMode As Integer
     End Class
 
     Public Enum GridLookUpViewType
@@ -428,7 +389,6 @@ Namespace DevExpress.XtraEditors.Repository
         Public Property ValueUnchecked As Object = False
         Public Property ValueGrayed As Object
         Public Property GlyphAlignment As HorzAlignment
-        Public Property AllowGrayed As Boolean
         Public Property CheckStyle As Integer
         Public Event CheckedChanged As EventHandler
     End Class
@@ -452,12 +412,6 @@ Namespace DevExpress.XtraEditors.Repository
                 Add(i)
             Next
         End Sub
-        Public Function GetItemIndexByValue(value As Object) As Integer
-            For i = 0 To Count - 1
-                If Object.Equals(Me(i).Value, value) Then Return i
-            Next
-            Return -1
-        End Function
         Protected Overrides Sub InsertItem(index As Integer, item As RadioGroupItem)
             MyBase.InsertItem(index, item)
             RaiseEvent CollectionChanged(Me, EventArgs.Empty)
@@ -477,8 +431,6 @@ Namespace DevExpress.XtraEditors.Repository
         Public Property Items As New RadioGroupItemCollection()
         Public Property Columns As Integer
         Public Property GlyphAlignment As HorzAlignment
-        Public Property ItemsLayout As Integer
-        Public Property EnableFocusRect As Boolean
     End Class
 
     Public Class RepositoryItemPictureEdit
@@ -486,12 +438,9 @@ Namespace DevExpress.XtraEditors.Repository
         Public Property SizeMode As PictureSizeMode
         Public Property PictureStoreMode As PictureStoreMode
         Public Property InitialImageOptions As New ImageOptionsBase()
-        Public Property ErrorImageOptions As New ImageOptionsBase()
         Public Property ShowCameraMenuItem As CameraMenuItemVisibility
         Public Property ShowMenu As Boolean = True
-        Public Property ShowZoomSubMenu As DefaultBoolean
         Public Property PictureAlignment As ContentAlignment = ContentAlignment.MiddleCenter
-        Public Property ZoomAccelerationFactor As Double = 1
         Public Property PictureInterpolationMode As System.Drawing.Drawing2D.InterpolationMode
     End Class
 
@@ -500,7 +449,6 @@ Namespace DevExpress.XtraEditors.Repository
         Public Property Minimum As Integer
         Public Property Maximum As Integer = 100
         Public Property ShowTitle As Boolean
-        Public Property PercentView As Boolean = True
         Public Property [Step] As Integer = 10
     End Class
 
@@ -523,8 +471,6 @@ Namespace DevExpress.XtraEditors.Repository
 
     Public Class RepositoryItemSearchControl
         Inherits RepositoryItemComboBox
-        Public Property FindDelay As Integer
-        Public Property ShowSearchButton As Boolean = True
         Public Property ShowClearButton As Boolean = True
     End Class
 
@@ -532,12 +478,6 @@ Namespace DevExpress.XtraEditors.Repository
         Inherits RepositoryItemTextEdit
         Public Property LabelFormat As String
         Public Property Orientation As System.Windows.Forms.Orientation
-    End Class
-
-    Public Class RepositoryItemZoomTrackBar
-        Inherits RepositoryItem
-        Public Property Minimum As Integer
-        Public Property Maximum As Integer = 100
     End Class
 
     Public Class SearchButton
@@ -566,16 +506,6 @@ Namespace DevExpress.XtraEditors.Repository
                 Return Me.FirstOrDefault(Function(r) r.Name = name)
             End Get
         End Property
-    End Class
-
-    Public Class PersistentRepository
-        Inherits Component
-        Public Sub New()
-        End Sub
-        Public Sub New(container As IContainer)
-            If container IsNot Nothing Then container.Add(Me)
-        End Sub
-        Public ReadOnly Property Items As New RepositoryItemCollection()
     End Class
 
     ''' <summary>Reads rows and members of a bound list (DataTable, DataView, BindingSource, IList).</summary>

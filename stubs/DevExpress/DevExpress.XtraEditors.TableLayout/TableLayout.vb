@@ -16,14 +16,6 @@ Namespace DevExpress.XtraEditors.TableLayout
     Public Class TableRowDefinition
         Public ReadOnly Property Length As New TableDefinitionLength()
         Public Property AutoHeight As Boolean
-        Public Property PaddingTop As Integer
-        Public Property PaddingBottom As Integer
-    End Class
-
-    Public Class TableColumnDefinition
-        Public ReadOnly Property Length As New TableDefinitionLength()
-        Public Property PaddingLeft As Integer
-        Public Property PaddingRight As Integer
     End Class
 
 End Namespace

@@ -19,6 +19,7 @@ Namespace DevExpress.XtraEditors
         Public Sub New()
             _props = CreateRepositoryItem()
             AppearanceLink.Link(_props.Appearance, Me)
+            AddHandler _props.PropertiesChanged, Sub(s, e) MyBase.ReadOnly = _props.ReadOnly
         End Sub
 
         Protected Overridable Function CreateRepositoryItem() As RepositoryItem
@@ -103,9 +104,6 @@ Namespace DevExpress.XtraEditors
 
         Public Event EditValueChanged As EventHandler
 
-        Public Sub SelectAll2()
-            SelectAll()
-        End Sub
     End Class
 
     ''' <summary>A text editor with buttons; ButtonClick is raised on a double click or F4.</summary>
@@ -524,8 +522,16 @@ Namespace DevExpress.XtraEditors
         End Sub
 
         ''' <summary>Rows of the bound list become items (value by ValueMember, text by DisplayMember).</summary>
+        Private _builtFrom As Object
         Private Sub EnsureItems()
-            If _built Then Return
+            Dim src = Properties.DataSource
+            If src IsNot Nothing Then
+                Dim n = ListHelper.AsList(src)?.Count
+                If _built AndAlso src Is _builtFrom AndAlso n = Properties.Items.Count Then Return
+            ElseIf _built Then
+                Return
+            End If
+            _builtFrom = src
             If Properties.DataSource IsNot Nothing Then
                 Dim list = ListHelper.AsList(Properties.DataSource)
                 Dim wasChecked = CheckedValues()
@@ -624,9 +630,6 @@ Namespace DevExpress.XtraEditors
             UpdateFromList()
         End Sub
 
-        Public Sub SetEditValue(v As Object)
-            EditValue = v
-        End Sub
 
         Public Sub RefreshEditValue()
             _built = False
@@ -777,9 +780,6 @@ Namespace DevExpress.XtraEditors
             Return MyBase.SelectedItem
         End Function
 
-        Public Function GetColumnValue(fieldName As String) As Object
-            Return ListHelper.GetMemberValue(GetSelectedDataRow(), fieldName)
-        End Function
 
         Protected Overrides Sub OnSelectedIndexChanged(e As EventArgs)
             If _binding Then Return
@@ -1314,9 +1314,6 @@ Namespace DevExpress.XtraEditors
             Return ListHelper.GetMemberValue(row, ValueMember)
         End Function
 
-        Public Function GetItemText2(index As Integer) As String
-            Return GetItemText(MyBase.Items(index))
-        End Function
 
         Public Shadows Sub SetItemChecked(index As Integer, value As Boolean)
             MyBase.SetItemChecked(index, value)
@@ -1490,22 +1487,13 @@ Namespace DevExpress.XtraEditors
     ''' <summary>Program-wide editor settings; kept, drawing stays Windows Forms'.</summary>
     Public NotInheritable Class WindowsFormsSettings
         Public Shared Property DefaultFont As Font
-        Public Shared Property AllowDpiScale As Boolean = True
-        Public Shared Property TouchUIMode As DefaultBoolean
-        Public Shared Property AnimationMode As Integer
-        Public Shared Property FormThickBorder As Boolean
-        Public Shared Property UseDXDialogs As DefaultBoolean
         Public Shared Sub ForceDirectXPaint()
-        End Sub
-        Public Shared Sub ForceGDIPlusPaint()
         End Sub
         Public Shared Sub EnableFormSkins()
         End Sub
         Public Shared Sub SetDPIAware()
         End Sub
         Public Shared Sub SetPerMonitorDpiAware()
-        End Sub
-        Public Shared Sub LoadApplicationSettings()
         End Sub
     End Class
 

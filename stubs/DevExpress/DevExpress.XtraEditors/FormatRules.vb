@@ -28,17 +28,6 @@ Namespace DevExpress.XtraEditors
         Greater = 1
     End Enum
 
-    Public Enum FormatConditionTopBottomType
-        Top = 0
-        Bottom = 1
-    End Enum
-
-    Public Enum FormatConditionRankType
-        Automatic = 0
-        Number = 1
-        Percent = 2
-    End Enum
-
     Public Class FormatRuleAppearance
         Inherits AppearanceObject
     End Class
@@ -61,16 +50,12 @@ Namespace DevExpress.XtraEditors
     Public Class FormatConditionRuleValue
         Inherits FormatConditionRuleAppearanceBase
         Public Property Condition As FormatCondition
-        Public Property Value1 As Object
-        Public Property Value2 As Object
         Public Property Expression As String = ""
     End Class
 
     Public Class FormatConditionRuleTopBottom
         Inherits FormatConditionRuleAppearanceBase
         Public Property Rank As Decimal = 10
-        Public Property RankType As FormatConditionRankType
-        Public Property TopBottom As FormatConditionTopBottomType
     End Class
 
     Public Class FormatConditionIconSetIcon
@@ -90,11 +75,6 @@ Namespace DevExpress.XtraEditors
     Public Class FormatConditionRuleIconSet
         Inherits FormatConditionRuleBase
         Public Property IconSet As FormatConditionIconSet
-    End Class
-
-    Public Class FormatConditionRuleDataBar
-        Inherits FormatConditionRuleBase
-        Public Property PredefinedName As String
     End Class
 
 End Namespace

@@ -91,17 +91,10 @@ Namespace DevExpress.XtraEditors
         Squeeze = 7
     End Enum
 
-    Public Enum PopupCloseMode
-        Normal = 0
-        Cancel = 1
-        Immediate = 2
-    End Enum
-
     Public Class SimpleButtonImageOptions
         Inherits ImageOptionsBase
         Public Property Location As ImageLocation
         Public Property ImageToTextAlignment As ImageAlignToText
-        Public Property ImageToTextIndent As Integer = -1
         Public Property AllowGlyphSkinning As DefaultBoolean
     End Class
 
@@ -109,7 +102,6 @@ Namespace DevExpress.XtraEditors
         Public Property Icon As Icon
         Public Property Image As Image
         Public Property SvgImage As Svg.SvgImage
-        Public Property ShowIcon As Boolean = True
     End Class
 
     Friend Module AppearanceLink
@@ -130,12 +122,12 @@ Namespace DevExpress.XtraEditors
         Public ReadOnly Property Appearance As New AppearanceObject()
         Public ReadOnly Property LookAndFeel As New UserLookAndFeel()
         Public ReadOnly Property IconOptions As New FormIconOptions()
+
+        Protected Overrides Sub OnLoad(e As EventArgs)
+            If IconOptions.Icon IsNot Nothing Then Icon = IconOptions.Icon
+            MyBase.OnLoad(e)
+        End Sub
         Public Property FormBorderEffect As FormBorderEffect
-        Public Property ShowMdiChildCaptionInParentTitle As Boolean
-        Public Property AllowFormGlass As DefaultBoolean
-        Public Property InactiveGlowColor As Color
-        Public Property ActiveGlowColor As Color
-        Public Property HtmlText As String
     End Class
 
     Public Class XtraUserControl
@@ -145,15 +137,6 @@ Namespace DevExpress.XtraEditors
             AppearanceLink.Link(Appearance, Me)
         End Sub
 
-        Public ReadOnly Property Appearance As New AppearanceObject()
-        Public ReadOnly Property LookAndFeel As New UserLookAndFeel()
-    End Class
-
-    Public Class XtraScrollableControl
-        Inherits ScrollableControl
-        Public Sub New()
-            AppearanceLink.Link(Appearance, Me)
-        End Sub
         Public ReadOnly Property Appearance As New AppearanceObject()
         Public ReadOnly Property LookAndFeel As New UserLookAndFeel()
     End Class
@@ -173,8 +156,6 @@ Namespace DevExpress.XtraEditors
 
         Public ReadOnly Property Appearance As New AppearanceObject()
         Public ReadOnly Property LookAndFeel As New UserLookAndFeel()
-        Public Property ContentImage As Image
-        Public Property ContentImageAlignment As ContentAlignment
         Public Property AllowTouchScroll As Boolean
         Public Property FireScrollEventOnMouseWheel As Boolean
         Private _border As Global.DevExpress.XtraEditors.Controls.BorderStyles = Global.DevExpress.XtraEditors.Controls.BorderStyles.Default
@@ -212,7 +193,6 @@ Namespace DevExpress.XtraEditors
         Public Property FireScrollEventOnMouseWheel As Boolean
         Public Property CaptionLocation As Locations
         Public Event CustomButtonClick As Global.DevExpress.XtraBars.Docking2010.BaseButtonEventHandler
-        Public Event CustomButtonChecked As Global.DevExpress.XtraBars.Docking2010.BaseButtonEventHandler
 
         Private _showCaption As Boolean = True
         Private _caption As String = ""
@@ -277,8 +257,6 @@ Namespace DevExpress.XtraEditors
         Public Property LineOrientation As LabelLineOrientation
         Public Property LineStyle As System.Drawing.Drawing2D.DashStyle
         Public Property LineVisible As Boolean
-        Public Property LineColor As Color
-        Public Property ShowLineShadow As Boolean
         Public Property ToolTipController As ToolTipController
         Public Property SuperTip As SuperToolTip
         Public Property StyleController As Object
@@ -313,8 +291,6 @@ Namespace DevExpress.XtraEditors
         Public Property PaintStyle As Global.DevExpress.XtraEditors.Controls.PaintStyles
         Public Property AllowFocus As Boolean = True
         Public Property AllowHtmlDraw As DefaultBoolean
-        Public Property AutoWidthInLayoutControl As Boolean
-        Public Property ShowFocusRectangle As DefaultBoolean
         Public Property StyleController As Object
         Public Property ToolTip As String
         Public Property ToolTipTitle As String
@@ -328,11 +304,12 @@ Namespace DevExpress.XtraEditors
                 Image = ImageOptions.Image
                 TextImageRelation = TextImageRelation.ImageBeforeText
             End If
+            If SuperTip IsNot Nothing Then
+                ToolTipController.DefaultController.SetSuperTip(Me, SuperTip)
+            ElseIf Not String.IsNullOrEmpty(ToolTip) Then
+                ToolTipController.DefaultController.SetToolTip(Me, ToolTip)
+            End If
         End Sub
-    End Class
-
-    Public Class DropDownButton
-        Inherits SimpleButton
     End Class
 
     ''' <summary>A toggle button: a check box shown as a button.</summary>
@@ -353,7 +330,6 @@ Namespace DevExpress.XtraEditors
         Public Property ButtonStyle As Global.DevExpress.XtraEditors.Controls.BorderStyles
         Public Property PaintStyle As Global.DevExpress.XtraEditors.Controls.PaintStyles
         Public Property GroupIndex As Integer = -1
-        Public Property AllowAllUnchecked As Boolean
         Public Property StyleController As Object
         Public Property ToolTip As String
         Public Property ToolTipController As ToolTipController
@@ -364,6 +340,11 @@ Namespace DevExpress.XtraEditors
             If ImageOptions.Image IsNot Nothing AndAlso Image Is Nothing Then
                 Image = ImageOptions.Image
                 TextImageRelation = TextImageRelation.ImageBeforeText
+            End If
+            If SuperTip IsNot Nothing Then
+                ToolTipController.DefaultController.SetSuperTip(Me, SuperTip)
+            ElseIf Not String.IsNullOrEmpty(ToolTip) Then
+                ToolTipController.DefaultController.SetToolTip(Me, ToolTip)
             End If
         End Sub
     End Class
@@ -438,8 +419,6 @@ Namespace DevExpress.XtraEditors
         Public ReadOnly Property LookAndFeel As New UserLookAndFeel()
         Public Property ToolTipController As ToolTipController
         Public Property ShowCaption As Boolean
-        Public Property ShowSplitGlyph As DefaultBoolean
-        Public Property AlwaysScrollActiveControlIntoView As Boolean
 
         Public Property Horizontal As Boolean
             Get
@@ -463,19 +442,7 @@ Namespace DevExpress.XtraEditors
         End Property
 
         Private _visibility As SplitPanelVisibility
-        Public Property PanelVisibility As SplitPanelVisibility
-            Get
-                Return _visibility
-            End Get
-            Set(value As SplitPanelVisibility)
-                _visibility = value
-                Panel1Collapsed = (value = SplitPanelVisibility.Panel2)
-                Panel2Collapsed = (value = SplitPanelVisibility.Panel1)
-            End Set
-        End Property
 
-        Public Property Collapsed As Boolean
-        Public Property CollapsePanel As SplitFixedPanel
 
         Public Property SplitterPosition As Integer
             Get
@@ -514,7 +481,6 @@ Namespace DevExpress.XtraEditors
     ''' <summary>Message boxes, shown as Windows Forms message boxes.</summary>
     Public NotInheritable Class XtraMessageBox
         Public Shared Property AllowHtmlText As Boolean
-        Public Shared Property SmartTextWrap As Boolean
 
         Public Shared Function Show(text As String) As DialogResult
             Return MessageBox.Show(text)
@@ -575,7 +541,6 @@ Namespace DevExpress.XtraEditors
         Public Property Caption As String
         Public Property Buttons As DialogResult()
         Public Property AllowHtmlText As DefaultBoolean
-        Public Property AutoCloseOptions As New Object()
     End Class
 
 End Namespace

@@ -66,6 +66,5 @@ Namespace DevExpress.XtraEditors
         Public Property Handled As Boolean
     End Class
 
-    Public Delegate Sub ListBoxDrawItemEventHandler(sender As Object, e As ListBoxDrawItemEventArgs)
 
 End Namespace

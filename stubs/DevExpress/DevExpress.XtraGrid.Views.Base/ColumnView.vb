@@ -644,6 +644,7 @@ Namespace DevExpress.XtraGrid.Views.Base
             AddHandler _dgv.Click, AddressOf Dgv_Click
             AddHandler _dgv.KeyDown, AddressOf Dgv_KeyDown
             AddHandler _dgv.CellEnter, AddressOf Dgv_CellEnter
+            AddHandler _dgv.CellPainting, AddressOf Dgv_CellPainting
             Rebuild()
         End Sub
 
@@ -816,6 +817,20 @@ Namespace DevExpress.XtraGrid.Views.Base
                                                     If _bs IsNot Nothing Then _bs.EndEdit()
                                                     RaiseEvent RowUpdated(Me, New RowObjectEventArgs(h, GetRow(h)))
                                                 End Sub))
+        End Sub
+
+        Public Event CustomDrawCell As EventHandler(Of RowCellCustomDrawEventArgs)
+
+        ' Lets the program paint a cell itself; Handled skips the default painting.
+        Private Sub Dgv_CellPainting(sender As Object, e As DataGridViewCellPaintingEventArgs)
+            If e.RowIndex < 0 OrElse e.ColumnIndex < 0 Then Return
+            Dim gc = ColumnOf(e.ColumnIndex)
+            If gc Is Nothing Then Return
+            Dim ev As New RowCellCustomDrawEventArgs With {.RowHandle = e.RowIndex, .Column = gc, .CellValue = e.Value, .DisplayText = Convert.ToString(e.FormattedValue), .Bounds = e.CellBounds, .Graphics = e.Graphics}
+            e.PaintBackground(e.CellBounds, True)
+            RaiseEvent CustomDrawCell(Me, ev)
+            If Not ev.Handled Then e.PaintContent(e.CellBounds)
+            e.Handled = True
         End Sub
 
         Private Sub Dgv_CellFormatting(sender As Object, e As DataGridViewCellFormattingEventArgs)

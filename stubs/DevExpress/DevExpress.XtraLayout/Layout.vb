@@ -32,8 +32,6 @@ Namespace DevExpress.XtraLayout
         Public Property ToolTip As String
         Public Property ToolTipTitle As String
         Public Property ToolTipIconType As ToolTipIconType
-        Public Property IconToolTip As String
-        Public Property EnableIconToolTip As Boolean
     End Class
 
     Public Class LayoutItemImageOptions
@@ -63,11 +61,8 @@ Namespace DevExpress.XtraLayout
         Public Property Visibility As LayoutVisibility
         Public Property Spacing As Utils.Padding
         Public Property Padding As Utils.Padding
-        Public Property MaxSize As Size
         Public Property MinSize As Size
         Public Property SizeConstraintsType As SizeConstraintsType
-        Public Property AllowHotTrack As Boolean
-        Public Property AllowHide As Boolean = True
         Public Property Tag As Object
         Public Property Parent As LayoutGroup
         Public ReadOnly Property AppearanceItemCaption As New AppearanceObject()
@@ -101,8 +96,6 @@ Namespace DevExpress.XtraLayout
         Inherits BaseLayoutItem
         Public Property Control As Control
         Public Property ControlAlignment As ContentAlignment
-        Public Property ContentVisible As Boolean = True
-        Public Property FillControlToClientArea As Boolean = True
     End Class
 
     Public Class EmptySpaceItem
@@ -146,10 +139,8 @@ Namespace DevExpress.XtraLayout
         Public Property EnableIndentsWithoutBorders As DefaultBoolean
         Public Property AllowDrawBackground As Boolean = True
         Public Property Expanded As Boolean = True
-        Public Property ExpandButtonVisible As Boolean
         Public Property LayoutMode As Integer
         Public Property CaptionImageOptions As New ImageOptionsBase()
-        Public ReadOnly Property AppearanceGroup As New AppearanceObject()
         Public ReadOnly Property OptionsItemText As New OptionsItemText()
         Public ReadOnly Property AppearanceTabPage As New AppearanceObject()
 
@@ -210,9 +201,6 @@ Namespace DevExpress.XtraLayout
 
     Public Class OptionsCustomizationForm
         Public Property DesignTimeCustomizationFormPositionAndSize As Rectangle?
-        Public Property ShowPropertyGrid As Boolean
-        Public Property ShowLoadButton As Boolean
-        Public Property ShowSaveButton As Boolean
     End Class
 
     ''' <summary>A panel that places its controls where its layout items say, each with its caption on the left.</summary>
@@ -233,7 +221,6 @@ Namespace DevExpress.XtraLayout
         Public ReadOnly Property LookAndFeel As New DevExpress.LookAndFeel.UserLookAndFeel()
         Public Property AllowCustomization As Boolean
         Public Property OptionsView As New Object()
-        Public Property OptionsFocus As New Object()
         Public Property MenuManager As Object
         Public Property ToolTipController As ToolTipController
 

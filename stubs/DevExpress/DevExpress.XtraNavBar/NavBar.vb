@@ -21,7 +21,6 @@ Namespace DevExpress.XtraNavBar
         Public Property LargeImage As Image
         Public Property SmallImageSize As Size
         Public Property LargeImageSize As Size
-        Public Property SmallImageIndex As Integer = -1
         Public Property LargeImageIndex As Integer = -1
     End Class
 
@@ -56,7 +55,6 @@ Namespace DevExpress.XtraNavBar
             Me.Caption = caption
         End Sub
         Public Property Enabled As Boolean = True
-        Public Property CanDrag As Boolean
         Public Event LinkClicked As NavBarLinkEventHandler
         Public Event LinkPressed As NavBarLinkEventHandler
 
@@ -108,7 +106,6 @@ Namespace DevExpress.XtraNavBar
         Public Property Expanded As Boolean = True
         Public Property GroupStyle As NavBarGroupStyle
         Public Property TopVisibleLinkIndex As Integer
-        Public Property GroupClientHeight As Integer
         Public Property ControlContainer As Control
         Public ReadOnly Property ItemLinks As New NavLinkCollection()
     End Class
@@ -133,9 +130,6 @@ Namespace DevExpress.XtraNavBar
 
     Public Class OptionsNavPane
         Public Property ExpandedWidth As Integer
-        Public Property ShowOverflowPanel As Boolean
-        Public Property ShowExpandButton As Boolean
-        Public Property NavPaneState As Integer
     End Class
 
     ''' <summary>Shows its groups top-down, each caption followed by link labels of its items.</summary>
@@ -156,9 +150,7 @@ Namespace DevExpress.XtraNavBar
         Public ReadOnly Property LookAndFeel As New DevExpress.LookAndFeel.UserLookAndFeel()
         Public Property ActiveGroup As NavBarGroup
         Public Property StoreDefaultPaintStyleName As Boolean
-        Public Property PaintStyleKind As Integer
         Public Property View As Object
-        Public Property LinkSelectionMode As Integer
         Public Property SmallImages As Object
         Public Property LargeImages As Object
         Public Property ToolTipController As ToolTipController
@@ -200,8 +192,6 @@ Namespace DevExpress.XtraNavBar
     Public Class NavBarAppearances
         Public ReadOnly Property GroupHeader As New AppearanceObject()
         Public ReadOnly Property Item As New AppearanceObject()
-        Public ReadOnly Property ItemHotTracked As New AppearanceObject()
-        Public ReadOnly Property Background As New AppearanceObject()
     End Class
 
 End Namespace

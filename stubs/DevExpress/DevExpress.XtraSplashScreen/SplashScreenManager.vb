@@ -5,8 +5,6 @@ Namespace DevExpress.XtraSplashScreen
 
     Public Class SplashFormProperties
         Public Property UseFadeInEffect As Boolean
-        Public Property UseFadeOutEffect As Boolean
-        Public Property AllowGlowEffect As Boolean
     End Class
 
     Public Enum SplashFormStartPosition
@@ -80,14 +78,7 @@ Namespace DevExpress.XtraSplashScreen
             If w IsNot Nothing Then w.SetDescription(description) : Paint()
         End Sub
 
-        Public Sub SendCommand(cmd As [Enum], arg As Object)
-            Dim w = TryCast(_form, DevExpress.XtraWaitForm.WaitForm)
-            If w IsNot Nothing Then w.ProcessCommand(cmd, arg)
-        End Sub
 
-        Public Shared Sub ShowForm(formType As Type)
-            [Default].ShowFormOf(formType)
-        End Sub
 
         Public Shared Sub CloseForm()
             [Default].CloseWaitForm()

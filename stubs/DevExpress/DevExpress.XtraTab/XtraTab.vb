@@ -32,13 +32,6 @@ Namespace DevExpress.XtraTab
         Vertical = 2
     End Enum
 
-    Public Enum TabButtonShowMode
-        [Default] = 0
-        Always = 1
-        Never = 2
-        WhenNeeded = 3
-    End Enum
-
     Public Class TabPageChangedEventArgs
         Inherits EventArgs
         Public Sub New(prevPage As XtraTabPage, page As XtraTabPage)
@@ -63,9 +56,6 @@ Namespace DevExpress.XtraTab
     Public Class PageAppearance
         Public ReadOnly Property Header As New AppearanceObject()
         Public ReadOnly Property HeaderActive As New AppearanceObject()
-        Public ReadOnly Property HeaderDisabled As New AppearanceObject()
-        Public ReadOnly Property HeaderHotTracked As New AppearanceObject()
-        Public ReadOnly Property PageClient As New AppearanceObject()
     End Class
 
     Public Class TransitionOptions
@@ -86,7 +76,6 @@ Namespace DevExpress.XtraTab
         Public ReadOnly Property Appearance As New PageAppearance()
         Public ReadOnly Property ImageOptions As New ImageOptionsBase()
         Public Property SuperTip As SuperToolTip
-        Public Property Tooltip As String
         Public Property ShowCloseButton As DefaultBoolean
         Public Property TabPageWidth As Integer
 
@@ -132,12 +121,8 @@ Namespace DevExpress.XtraTab
         Public Property BorderStyle As DevExpress.XtraEditors.Controls.BorderStyles
         Public Property BorderStylePage As DevExpress.XtraEditors.Controls.BorderStyles
         Public Property HeaderButtons As TabButtons
-        Public Property HeaderButtonsShowMode As TabButtonShowMode
-        Public Property ClosePageButtonShowMode As Integer
         Public Property ShowHeaderFocus As DefaultBoolean
-        Public Property HeaderAutoFill As DefaultBoolean
         Public Property MultiLine As DefaultBoolean
-        Public Property PageImagePosition As Integer
         Public Property Images As Object
         Public Property TabPageWidth As Integer
 
@@ -210,7 +195,6 @@ Namespace DevExpress.XtraTab
 
         Public Event SelectedPageChanged As TabPageChangedEventHandler
         Public Event SelectedPageChanging As TabPageChangingEventHandler
-        Public Event CloseButtonClick As EventHandler
 
         Protected Overrides Sub OnControlAdded(e As ControlEventArgs)
             MyBase.OnControlAdded(e)

@@ -20,16 +20,9 @@ Namespace DevExpress.XtraWaitForm
 
         Public ReadOnly Property Appearance As New DevExpress.Utils.AppearanceObject()
         Public ReadOnly Property AppearanceCaption As New DevExpress.Utils.AppearanceObject()
-        Public ReadOnly Property AppearanceDescription As New DevExpress.Utils.AppearanceObject()
         Public Property AutoHeight As Boolean
-        Public Property AnimationToTextDistance As Integer
         Public Property ShowCaption As Boolean = True
-        Public Property ShowDescription As Boolean = True
-        Public Property WaitAnimationType As Integer
         Public Property ContentAlignment As System.Drawing.ContentAlignment
-        Public Property LineAnimationElementType As Integer
-        Public Property BarAnimationElementThickness As Integer
-        Public Property ImageHorzOffset As Integer
 
         Public Property Caption As String
             Get
@@ -61,7 +54,6 @@ Namespace DevExpress.XtraWaitForm
             StartPosition = FormStartPosition.CenterScreen
         End Sub
 
-        Public Property ShowOnTopMode As Integer
 
         Public Overridable Sub SetCaption(caption As String)
             Text = caption

@@ -62,7 +62,6 @@ Namespace DevExpress.XtraWizard
         Public Property AllowNext As Boolean = True
         Public Property AllowBack As Boolean = True
         Public Property AllowCancel As Boolean = True
-        Public Property AllowFinish As Boolean = True
         Public Property DescriptionText As String
         Public Event PageInit As EventHandler
         Public Event PageCommit As EventHandler
@@ -89,7 +88,6 @@ Namespace DevExpress.XtraWizard
 
     Public Class WelcomeWizardPage
         Inherits BaseWizardPage
-        Public Property IntroductionText As String
         Public Property ProceedText As String
     End Class
 
@@ -115,9 +113,7 @@ Namespace DevExpress.XtraWizard
 
     Public Class WizardAppearanceCollection
         Public ReadOnly Property AeroWizardTitle As New AppearanceObject()
-        Public ReadOnly Property PageTitle As New AppearanceObject()
         Public ReadOnly Property Page As New AppearanceObject()
-        Public ReadOnly Property ExteriorPage As New AppearanceObject()
     End Class
 
     Public Class WizardImageOptions
@@ -158,11 +154,7 @@ Namespace DevExpress.XtraWizard
         Public ReadOnly Property ImageOptions As New WizardImageOptions()
         Public ReadOnly Property HeaderImageOptions As New ImageOptionsBase()
         Public ReadOnly Property TitleImageOptions As New ImageOptionsBase()
-        Public Property WizardStyle As Integer
-        Public Property NextText As String
-        Public Property PreviousText As String
         Public Property FinishText As String
-        Public Property CancelText As String
         Public Event NextClick As WizardCommandButtonClickEventHandler
         Public Event PrevClick As WizardCommandButtonClickEventHandler
         Public Event FinishClick As CancelEventHandler
@@ -207,14 +199,6 @@ Namespace DevExpress.XtraWizard
             End Set
         End Property
 
-        Public Property SelectedPageIndex As Integer
-            Get
-                Return Pages.IndexOf(_selected)
-            End Get
-            Set(value As Integer)
-                If value >= 0 AndAlso value < Pages.Count Then SelectedPage = Pages(value)
-            End Set
-        End Property
 
         Private Sub ShowTitle()
             Dim t = If(_selected IsNot Nothing AndAlso Not String.IsNullOrEmpty(_selected.Text), _selected.Text, MyBase.Text)
@@ -248,12 +232,6 @@ Namespace DevExpress.XtraWizard
             If i >= 0 AndAlso i < Pages.Count Then SelectedPage = Pages(i)
         End Sub
 
-        Public Sub SetNextPage()
-            StepPage(+1)
-        End Sub
-        Public Sub SetPreviousPage()
-            StepPage(-1)
-        End Sub
 
         Protected Overrides Sub OnCreateControl()
             MyBase.OnCreateControl()

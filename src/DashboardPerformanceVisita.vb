@@ -1,0 +1,17 @@
+' Report class of DashboardPerformanceVisita.rpt, in the shape Crystal generates for a report of the project.
+Public Class DashboardPerformanceVisita
+    Inherits Global.CrystalDecisions.CrystalReports.Engine.ReportClass
+
+    Public Sub New()
+        MyBase.New()
+    End Sub
+
+    Public Overrides Property ResourceName() As String
+        Get
+            Return "DashboardPerformanceVisita.rpt"
+        End Get
+        Set(ByVal value As String)
+            'Do nothing
+        End Set
+    End Property
+End Class

@@ -1,0 +1,17 @@
+' Report class of rpt_IncentivoPreviewResumenModeloNORREFEN_MDO.rpt, in the shape Crystal generates for a report of the project.
+Public Class rpt_IncentivoPreviewResumenModeloNORREFEN_MDO
+    Inherits Global.CrystalDecisions.CrystalReports.Engine.ReportClass
+
+    Public Sub New()
+        MyBase.New()
+    End Sub
+
+    Public Overrides Property ResourceName() As String
+        Get
+            Return "rpt_IncentivoPreviewResumenModeloNORREFEN_MDO.rpt"
+        End Get
+        Set(ByVal value As String)
+            'Do nothing
+        End Set
+    End Property
+End Class

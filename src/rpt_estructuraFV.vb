@@ -1,0 +1,17 @@
+' Report class of rpt_estructuraFV.rpt, in the shape Crystal generates for a report of the project.
+Public Class rpt_estructuraFV
+    Inherits Global.CrystalDecisions.CrystalReports.Engine.ReportClass
+
+    Public Sub New()
+        MyBase.New()
+    End Sub
+
+    Public Overrides Property ResourceName() As String
+        Get
+            Return "rpt_estructuraFV.rpt"
+        End Get
+        Set(ByVal value As String)
+            'Do nothing
+        End Set
+    End Property
+End Class

@@ -1,0 +1,37 @@
+' Stand-in for Crystal Reports (CrystalDecisions.Windows.Forms): not the vendor's product.
+' The viewer shows its report's title, parameter values and data as plain text.
+
+Namespace CrystalDecisions.Windows.Forms
+
+    Public Class CrystalReportViewer
+        Inherits System.Windows.Forms.UserControl
+
+        Private ReadOnly _texto As New System.Windows.Forms.TextBox() With {.Multiline = True, .ReadOnly = True, .WordWrap = False,
+            .ScrollBars = System.Windows.Forms.ScrollBars.Both, .Dock = System.Windows.Forms.DockStyle.Fill,
+            .Font = New System.Drawing.Font(System.Drawing.FontFamily.GenericMonospace, 9)}
+        Private _reportSource As Object
+
+        Public Sub New()
+            Controls.Add(_texto)
+        End Sub
+
+        Public Property ActiveViewIndex As Integer
+
+        ''' <summary>The ReportDocument shown.</summary>
+        Public Property ReportSource As Object
+            Get
+                Return _reportSource
+            End Get
+            Set(value As Object)
+                _reportSource = value
+                RefreshReport()
+            End Set
+        End Property
+
+        Public Sub RefreshReport()
+            Dim doc = TryCast(_reportSource, CrystalDecisions.CrystalReports.Engine.ReportDocument)
+            _texto.Text = If(doc Is Nothing, "", doc.ToDocument().ToAlignedText())
+        End Sub
+    End Class
+
+End Namespace
