@@ -224,7 +224,7 @@ Partial Public Class XtraReport_Gerencial
                 serieventaAnt_Nueva.LegendText = tmp_NomProducto
                 ' Color.FromName with a name that is not a known color gives a color whose ARGB
                 ' value is 0, which draws fully transparent.
-                serieventaAnt_Nueva.View.Color = Drawing.Color.FromName(vg_color_ChartSELLIN_SerieVentaAnterior_DashboardsandReportsP360)
+                serieventaAnt_Nueva.View.Color = System.Drawing.Color.FromName(vg_color_ChartSELLIN_SerieVentaAnterior_DashboardsandReportsP360)
                 grafica.Series.Add(serieventaAnt_Nueva)
                 view1 = CType(serieventaAnt_Nueva.View, XYDiagramSeriesViewBase)
 
@@ -235,7 +235,7 @@ Partial Public Class XtraReport_Gerencial
                 serieventa_Nueva.DataFilters.Clear()
                 serieventa_Nueva.DataFilters.AddRange(New DataFilter() {tmp_filtro})
                 serieventa_Nueva.LegendText = tmp_NomProducto
-                serieventa_Nueva.View.Color = Drawing.Color.FromName(vg_color_ChartSELLIN_SerieVentaActual_DashboardsandReportsP360)
+                serieventa_Nueva.View.Color = System.Drawing.Color.FromName(vg_color_ChartSELLIN_SerieVentaActual_DashboardsandReportsP360)
                 grafica.Series.Add(serieventa_Nueva)
                 view2 = CType(serieventa_Nueva.View, XYDiagramSeriesViewBase)
 
@@ -246,7 +246,7 @@ Partial Public Class XtraReport_Gerencial
                 serieventaPlan_Nueva.DataFilters.Clear()
                 serieventaPlan_Nueva.DataFilters.AddRange(New DataFilter() {tmp_filtro})
                 serieventaPlan_Nueva.LegendText = tmp_NomProducto
-                serieventaPlan_Nueva.View.Color = Drawing.Color.FromName(vg_color_ChartSELLIN_SeriePlan_DashboardsandReportsP360)
+                serieventaPlan_Nueva.View.Color = System.Drawing.Color.FromName(vg_color_ChartSELLIN_SeriePlan_DashboardsandReportsP360)
                 grafica.Series.Add(serieventaPlan_Nueva)
                 view3 = CType(serieventaPlan_Nueva.View, XYDiagramSeriesViewBase)
 
@@ -316,7 +316,7 @@ Partial Public Class XtraReport_Gerencial
                 serieventa_Nueva.DataFilters.Clear()
                 serieventa_Nueva.DataFilters.AddRange(New DataFilter() {tmp_filtro})
                 serieventa_Nueva.LegendText = tmp_NomProducto
-                serieventa_Nueva.View.Color = Drawing.Color.FromName(vg_color_ChartSELLIN_SerieVentaActual_DashboardsandReportsP360)
+                serieventa_Nueva.View.Color = System.Drawing.Color.FromName(vg_color_ChartSELLIN_SerieVentaActual_DashboardsandReportsP360)
                 grafica.Series.Add(serieventa_Nueva)
                 view2 = CType(serieventa_Nueva.View, XYDiagramSeriesViewBase)
 
@@ -329,7 +329,7 @@ Partial Public Class XtraReport_Gerencial
                 serieRota_Nueva.DataFilters.Clear()
                 serieRota_Nueva.DataFilters.AddRange(New DataFilter() {tmp_filtro})
                 serieRota_Nueva.LegendText = tmp_NomProducto
-                serieRota_Nueva.View.Color = Drawing.Color.FromName(vg_color_ChartSELLOUT_SerieVentaActual_DashboardsandReportsP360)
+                serieRota_Nueva.View.Color = System.Drawing.Color.FromName(vg_color_ChartSELLOUT_SerieVentaActual_DashboardsandReportsP360)
                 grafica.Series.Add(serieRota_Nueva)
                 view3 = CType(serieRota_Nueva.View, XYDiagramSeriesViewBase)
 

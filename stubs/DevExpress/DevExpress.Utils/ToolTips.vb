@@ -35,6 +35,15 @@ Namespace DevExpress.Utils
         WindLogo = 8
     End Enum
 
+    Friend Module HtmlText
+        ''' <summary>The text of a string with simple formatting tags (b, i, u, color, br), tags dropped.</summary>
+        Public Function Strip(s As String) As String
+            If String.IsNullOrEmpty(s) OrElse s.IndexOf("<"c) < 0 Then Return s
+            s = System.Text.RegularExpressions.Regex.Replace(s, "<br\s*/?>", Environment.NewLine, System.Text.RegularExpressions.RegexOptions.IgnoreCase)
+            Return System.Text.RegularExpressions.Regex.Replace(s, "</?[a-zA-Z][^<>]*>", "")
+        End Function
+    End Module
+
     Public Class KeyShortcut
         Public Sub New()
         End Sub
@@ -102,7 +111,7 @@ Namespace DevExpress.Utils
             Dim parts As New List(Of String)
             For Each i In Items
                 Dim t = TryCast(i, ToolTipItem)
-                If t IsNot Nothing AndAlso Not String.IsNullOrEmpty(t.Text) Then parts.Add(t.Text)
+                If t IsNot Nothing AndAlso Not String.IsNullOrEmpty(t.Text) Then parts.Add(HtmlText.Strip(t.Text))
             Next
             Return String.Join(Environment.NewLine, parts)
         End Function

@@ -472,27 +472,21 @@ Namespace DevExpress.XtraEditors
         End Property
     End Class
 
-    ''' <summary>A combo whose drop-down is a list of check boxes; its value is the checked values joined by the separator.</summary>
+    ''' <summary>A box showing the checked items; a click (or F4) drops down a list of check boxes. Its value is the checked values joined by the separator.</summary>
     Public Class CheckedComboBoxEdit
-        Inherits ComboBox
+        Inherits TextBox
         Protected _props As RepositoryItem = New RepositoryItemCheckedComboBoxEdit()
-        Private ReadOnly _list As New CheckedListBox()
-        Private ReadOnly _host As ToolStripControlHost
-        Private ReadOnly _drop As New ToolStripDropDown()
+        Private _popup As Form
+        Private _list As CheckedListBox
         Private _built As Boolean
         Private _updating As Boolean
+        Private _lastValue As String = ""
 
         Public Sub New()
-            DropDownStyle = ComboBoxStyle.DropDownList
-            DropDownHeight = 1
+            MyBase.ReadOnly = True
+            BackColor = SystemColors.Window
+            Cursor = Cursors.Default
             AppearanceLink.Link(_props.Appearance, Me)
-            _list.CheckOnClick = True
-            _list.BorderStyle = System.Windows.Forms.BorderStyle.None
-            _host = New ToolStripControlHost(_list) With {.AutoSize = False, .Margin = Padding.Empty, .Padding = Padding.Empty}
-            _drop.Padding = Padding.Empty
-            _drop.Items.Add(_host)
-            AddHandler _list.ItemCheck, AddressOf ListItemCheck
-            AddHandler _drop.Closed, Sub(s, e) UpdateFromList()
             AddHandler Properties.Items.CollectionChanged, Sub(s, e) _built = False
         End Sub
 
@@ -519,6 +513,7 @@ Namespace DevExpress.XtraEditors
         Friend Sub UseProperties(ri As RepositoryItem)
             _props = ri
             AppearanceLink.Link(ri.Appearance, Me)
+            AddHandler Properties.Items.CollectionChanged, Sub(s, e) _built = False
         End Sub
 
         ''' <summary>Rows of the bound list become items (value by ValueMember, text by DisplayMember).</summary>
@@ -532,9 +527,9 @@ Namespace DevExpress.XtraEditors
                 Return
             End If
             _builtFrom = src
-            If Properties.DataSource IsNot Nothing Then
-                Dim list = ListHelper.AsList(Properties.DataSource)
-                Dim wasChecked = CheckedValues()
+            If src IsNot Nothing Then
+                Dim list = ListHelper.AsList(src)
+                Dim wasChecked = Properties.Items.GetCheckedValues()
                 Properties.Items.Clear()
                 If list IsNot Nothing Then
                     For Each row In list
@@ -547,50 +542,30 @@ Namespace DevExpress.XtraEditors
             _built = True
         End Sub
 
-        Private Function CheckedValues() As List(Of Object)
-            Return Properties.Items.GetCheckedValues()
+        Private Function ValueText() As String
+            Return String.Join(Properties.SeparatorChar & " ", Properties.Items.GetCheckedValues().Select(Function(v) Convert.ToString(v)))
         End Function
 
-        Private Sub FillList()
-            _updating = True
-            Try
-                _list.Items.Clear()
-                For Each i In Properties.Items
-                    _list.Items.Add(i, i.CheckState = CheckState.Checked)
-                Next
-            Finally
-                _updating = False
-            End Try
-        End Sub
+        Private Function DisplayText() As String
+            Return String.Join(Properties.SeparatorChar & " ", Properties.Items.Where(Function(i) i.CheckState = CheckState.Checked).Select(Function(i) i.ToString()))
+        End Function
 
-        Private Sub ListItemCheck(sender As Object, e As System.Windows.Forms.ItemCheckEventArgs)
-            If _updating Then Return
-            Dim item = DirectCast(_list.Items(e.Index), CheckedListBoxItem)
-            item.CheckState = e.NewValue
-            RaiseEvent ItemCheck(Me, New Global.DevExpress.XtraEditors.Controls.ItemCheckEventArgs(e.Index, e.NewValue))
-            BeginInvoke(New MethodInvoker(AddressOf UpdateFromList))
-        End Sub
-
-        Private Sub UpdateFromList()
-            UpdateText()
+        ''' <summary>Shows the checked items and raises EditValueChanged when the checked values changed.</summary>
+        Private Sub Changed()
+            MyBase.Text = DisplayText()
+            Dim v = ValueText()
+            If v = _lastValue Then Return
+            _lastValue = v
+            IsModified = True
             RaiseEvent EditValueChanged(Me, EventArgs.Empty)
             _props.RaiseEditValueChanged(Me)
-        End Sub
-
-        Private Sub UpdateText()
-            Dim t = String.Join(Properties.SeparatorChar & " ", Properties.Items.Where(Function(i) i.CheckState = CheckState.Checked).Select(Function(i) i.ToString()))
-            MyBase.Items.Clear()
-            If t <> "" Then
-                MyBase.Items.Add(t)
-                MyBase.SelectedIndex = 0
-            End If
         End Sub
 
         ''' <summary>The checked values, joined with the separator (as the program reads it).</summary>
         Public Property EditValue As Object
             Get
                 EnsureItems()
-                Return String.Join(Properties.SeparatorChar & " ", CheckedValues().Select(Function(v) Convert.ToString(v)))
+                Return ValueText()
             End Get
             Set(v As Object)
                 EnsureItems()
@@ -608,14 +583,14 @@ Namespace DevExpress.XtraEditors
                 For Each i In Properties.Items
                     i.CheckState = If(parts.Contains(Convert.ToString(i.Value)), CheckState.Checked, CheckState.Unchecked)
                 Next
-                UpdateFromList()
+                Changed()
             End Set
         End Property
 
         Public Overrides Property Text As String
             Get
                 EnsureItems()
-                Return String.Join(Properties.SeparatorChar & " ", Properties.Items.Where(Function(i) i.CheckState = CheckState.Checked).Select(Function(i) i.ToString()))
+                Return DisplayText()
             End Get
             Set(value As String)
                 EditValue = value
@@ -627,35 +602,62 @@ Namespace DevExpress.XtraEditors
             For Each i In Properties.Items
                 i.CheckState = CheckState.Checked
             Next
-            UpdateFromList()
+            Changed()
         End Sub
-
 
         Public Sub RefreshEditValue()
             _built = False
             EnsureItems()
-            UpdateText()
+            MyBase.Text = DisplayText()
         End Sub
 
+        ''' <summary>Drops down a borderless window with a check box per item under the editor.</summary>
         Public Sub ShowPopup()
+            If _popup IsNot Nothing Then Return
             EnsureItems()
-            FillList()
-            _list.Width = Math.Max(Width, 150)
-            _list.Height = Math.Min(Math.Max(_list.ItemHeight * Math.Max(1, _list.Items.Count) + 6, 20), 300)
-            _host.Size = _list.Size
-            _drop.Show(Me, New Point(0, Height))
+            _list = New CheckedListBox With {.CheckOnClick = True, .Dock = DockStyle.Fill, .IntegralHeight = False}
+            _updating = True
+            For Each i In Properties.Items
+                _list.Items.Add(i, i.CheckState = CheckState.Checked)
+            Next
+            _updating = False
+            AddHandler _list.ItemCheck, AddressOf ListItemCheck
+            _popup = New Form With {.FormBorderStyle = FormBorderStyle.FixedSingle, .ControlBox = False, .Text = "", .ShowInTaskbar = False, .StartPosition = FormStartPosition.Manual,
+                .TopMost = True, .Location = PointToScreen(New Point(0, Height)),
+                .ClientSize = New Size(Math.Max(Width, 150), Math.Min(Math.Max(_list.ItemHeight + 4, 1) * Math.Max(1, _list.Items.Count) + 6, 300))}
+            _popup.Controls.Add(_list)
+            AddHandler _popup.Deactivate, Sub(s, e) ClosePopup()
+            AddHandler _list.KeyDown, Sub(s, e) If e.KeyCode = Keys.Escape OrElse e.KeyCode = Keys.Enter Then ClosePopup()
+            _popup.Show(FindForm())
         End Sub
 
         Public Sub ClosePopup()
-            _drop.Close()
+            Dim p = _popup
+            If p Is Nothing Then Return
+            _popup = Nothing
+            p.Close()
+            p.Dispose()
+            Changed()
         End Sub
 
-        Protected Overrides Sub OnDropDown(e As EventArgs)
-            MyBase.OnDropDown(e)
-            BeginInvoke(New MethodInvoker(Sub()
-                                              DroppedDown = False
-                                              ShowPopup()
-                                          End Sub))
+        Private Sub ListItemCheck(sender As Object, e As System.Windows.Forms.ItemCheckEventArgs)
+            If _updating Then Return
+            Dim item = DirectCast(_list.Items(e.Index), CheckedListBoxItem)
+            item.CheckState = e.NewValue
+            RaiseEvent ItemCheck(Me, New Global.DevExpress.XtraEditors.Controls.ItemCheckEventArgs(e.Index, e.NewValue))
+            Changed()
+        End Sub
+
+        Protected Overrides Sub OnMouseDown(e As MouseEventArgs)
+            MyBase.OnMouseDown(e)
+            If Enabled AndAlso e.Button = MouseButtons.Left Then
+                If _popup Is Nothing Then ShowPopup() Else ClosePopup()
+            End If
+        End Sub
+
+        Protected Overrides Sub OnKeyDown(e As KeyEventArgs)
+            MyBase.OnKeyDown(e)
+            If e.KeyCode = Keys.F4 OrElse (e.Alt AndAlso e.KeyCode = Keys.Down) Then ShowPopup()
         End Sub
 
         Public Event EditValueChanged As EventHandler

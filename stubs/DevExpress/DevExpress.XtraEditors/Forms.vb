@@ -252,6 +252,18 @@ Namespace DevExpress.XtraEditors
         Public ReadOnly Property LookAndFeel As New UserLookAndFeel()
         Public ReadOnly Property ImageOptions As New ImageOptionsBase()
         Public Property AllowHtmlString As Boolean
+
+        Private _raw As String = ""
+        ''' <summary>The text as set; with AllowHtmlString its formatting tags are not shown.</summary>
+        Public Overrides Property Text As String
+            Get
+                Return _raw
+            End Get
+            Set(value As String)
+                _raw = If(value, "")
+                MyBase.Text = If(AllowHtmlString, HtmlText.Strip(_raw), _raw)
+            End Set
+        End Property
         Public Property ImageAlignToText As ImageAlignToText
         Public Property LineLocation As LineLocation
         Public Property LineOrientation As LabelLineOrientation
