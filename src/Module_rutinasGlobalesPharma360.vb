@@ -600,4 +600,17 @@ Public Module Module_rutinasGlobalesPharma360
     End Function
 #End Region
 
+#Region "Encabezado y pie de impresión de las asignaciones"
+    ' Los formularios de asignaciones fijan el título y el mensaje antes de construir la vista previa;
+    ' sus manejadores de encabezado y pie de página los leen.
+    Public CorporateMsg As String = String.Empty
+    Public ReportTitle As String = String.Empty
+
+    ' Logo mediano del laboratorio para el encabezado de las impresiones (en blanco si aún no se cargó).
+    Public Function LogoEmpresaBrick() As DevExpress.XtraReports.UI.XRPictureBox
+        Dim logo As Image = If(vg_imagen_mediana_logo_empresarial_laboratorio_implementacion, New Bitmap(1, 1))
+        Return New DevExpress.XtraReports.UI.XRPictureBox With {.Image = logo, .SizeF = New SizeF(logo.Width, logo.Height)}
+    End Function
+#End Region
+
 End Module

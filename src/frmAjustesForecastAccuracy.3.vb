@@ -18,7 +18,7 @@ Partial Public Class frmAjustesForecastAccuracy
             v_modalidadActualConsultaCodigo = String.Empty
 
             ' The parameter's value is read on every load before any data is filled.
-            vg_meses_seguridad_forecast = getParametrosSistemaDB("MESES_SEGURIDAD_FORECAST")("MESES_SEGURIDAD_FORECAST")
+            vg_meses_seguridad_forecast = getParametrosSistemaDB({"MESES_SEGURIDAD_FORECAST"})("MESES_SEGURIDAD_FORECAST")
 
             ' Se carga los Items de Forecast 
             V_ITEMS_FORECAST_ACCURACYTableAdapter.Fill(DS_V_ITEMS_FORECAST_ACCURACY.V_ITEMS_FORECAST_ACCURACY)

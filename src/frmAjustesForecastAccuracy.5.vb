@@ -120,7 +120,7 @@ Partial Public Class frmAjustesForecastAccuracy
             ProcessDataAndBindSpreadsheetControl()
 
             ' Muestra mensaje de confirmación con timer para auto close
-            despliegaAlertaP360(Me, My.Resources.mensaje_informacionGrabadaexitosamente, mensaje, , My.Resources.info_icon32)
+            despliegaAlertaP360(Me, My.Resources.mensaje_informacionGrabadaexitosamente, mensaje, "", My.Resources.info_icon32)
         Catch ex As Exception
         End Try
     End Sub
@@ -374,7 +374,7 @@ Partial Public Class frmAjustesForecastAccuracy
             ' The dashboard form receives the same definition path used by the refresh.
             oFrm.Show(v_URIDashboardaEjecutar)
         Catch ex As Exception
-            despliegaAlertaP360(Me.Container, My.Resources.mensaje_errorEjecucionProceso, My.Resources.mensaje_errorConeccionBaseDatos, , My.Resources.error_icon32)
+            despliegaAlertaP360(Me.Container, My.Resources.mensaje_errorEjecucionProceso, My.Resources.mensaje_errorConeccionBaseDatos, "", My.Resources.error_icon32)
         End Try
     End Sub
 

@@ -102,7 +102,7 @@ Partial Public Class frmPerfil360Colaborador
                     ' The row value is used as the image bytes. The stream is deliberately left
                     ' open, because GDI+ needs the stream of an image made by Image.FromStream for
                     ' as long as the image lives.
-                    VarMemoryStream = New MemoryStream(DatosFila("FOTO"))
+                    VarMemoryStream = New MemoryStream(CType(DatosFila("FOTO"), Byte()))
                     FotoColaboradorOrigen.Image = Image.FromStream(VarMemoryStream)
                 End If
             End If
@@ -132,7 +132,7 @@ Partial Public Class frmPerfil360Colaborador
                     Dim VarMemoryStream As MemoryStream
                     ' The stream stays open for the same reason as for the origin photo: the image
                     ' from Image.FromStream depends on it.
-                    VarMemoryStream = New MemoryStream(DatosFila("FOTO"))
+                    VarMemoryStream = New MemoryStream(CType(DatosFila("FOTO"), Byte()))
                     FotoColaboradorDestino.Image = Image.FromStream(VarMemoryStream)
                 End If
 

@@ -30,7 +30,7 @@ Partial Public Class frmPharma360
         Try
             Dim valorUmbralConfianza As Integer = 25 'Establecido como valor por defecto para que cuando se cargue el formulario
             'el campo no permita el paso del foco, se cambia con el procedimiento almacenado que trae los parámetros del sistema
-            Dim oDicParametrosGral As Dictionary(Of String, Object) = getParametrosSistemaDB({"UMBRAL_FORECAST"})
+            Dim oDicParametrosGral As Dictionary(Of String, String) = getParametrosSistemaDB({"UMBRAL_FORECAST"})
 
             ' The database value replaces the default of 25. If "UMBRAL_FORECAST" is missing or
             ' not numeric, the lookup or CInt throws and the error is shown. The editor then never

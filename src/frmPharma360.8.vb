@@ -107,7 +107,7 @@ Partial Public Class frmPharma360
 
                 ' Show is non-modal, so the handler returns at once and the wait form closes while
                 ' the viewer stays open.
-                frmVisualizadorReportesCrystalReports.Show()
+                CType(frmVisualizadorReportesCrystalReports, Form).Show()
 
             Else
                 'NO TENEMOS LOS PRIVILEGIOS PARA ACCEDER AL MODULO

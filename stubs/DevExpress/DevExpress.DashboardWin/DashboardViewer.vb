@@ -41,6 +41,11 @@ Namespace DevExpress.DashboardWin
             Controls.Add(_panel)
         End Sub
 
+        Public Sub New(container As IContainer)
+            Me.New()
+            If container IsNot Nothing Then container.Add(Me)
+        End Sub
+
         Public ReadOnly Property Appearance As New Global.DevExpress.Utils.AppearanceObject()
         Public Property AsyncMode As Boolean
         Public Property DashboardSource As Object

@@ -454,6 +454,8 @@ Namespace DevExpress.XtraBars.Ribbon
         Public Property Ribbon As RibbonControl
         Public Property StatusBar As RibbonStatusBar
         Public Property RibbonVisibility As RibbonVisibility
+        ' The side navigation (an accordion) the form shows beside its ribbon.
+        Public Property NavigationControl As Control
 
         Protected Overrides Sub OnLoad(e As EventArgs)
             If Ribbon IsNot Nothing AndAlso RibbonVisibility = RibbonVisibility.Hidden Then Ribbon.Visible = False
