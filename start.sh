@@ -5,6 +5,7 @@ cd "$(dirname "$0")"
 export MONO_IOMAP=all
 dotnet build src/Pharma360.vbproj -nologo -v q -clp:NoSummary || exit 1
 dotnet build stubs/SqlServer/SqlServer.vbproj -nologo -v q -clp:NoSummary || exit 1
+dotnet build stubs/WebServices/WebServices.vbproj -nologo -v q -clp:NoSummary || exit 1
 # The SQL Server stand-in on 127.0.0.1,14330 (data in .data/sql), unless one is already listening.
 if ! (exec 3<>/dev/tcp/127.0.0.1/14330) 2>/dev/null; then
   mkdir -p .data/sql
@@ -13,9 +14,31 @@ if ! (exec 3<>/dev/tcp/127.0.0.1/14330) 2>/dev/null; then
   trap 'kill $sqlpid 2>/dev/null' EXIT
   for _ in $(seq 50); do (exec 3<>/dev/tcp/127.0.0.1/14330) 2>/dev/null && break; sleep 0.2; done
 fi
+# The web-services stand-in on 127.0.0.1:18080, unless one is already listening.
+if ! (exec 3<>/dev/tcp/127.0.0.1/18080) 2>/dev/null; then
+  mkdir -p .data/ws
+  dotnet stubs/WebServices/bin/Debug/net10.0/WebServicesStandIn.dll http://127.0.0.1:18080/ >>.data/ws/server.log 2>&1 &
+  wspid=$!
+  trap 'kill ${sqlpid:-} ${wspid:-} ${smtppid:-} 2>/dev/null' EXIT
+  for _ in $(seq 50); do (exec 3<>/dev/tcp/127.0.0.1/18080) 2>/dev/null && break; sleep 0.2; done
+fi
+# The SMTP server (Debian's python3-aiosmtpd) on 127.0.0.1:2525, unless one is already listening: it
+# delivers every message to the Maildir .data/mail/maildir and relays nothing.
+if ! (exec 3<>/dev/tcp/127.0.0.1/2525) 2>/dev/null; then
+  mkdir -p .data/mail
+  /usr/bin/python3 -m aiosmtpd -n -l 127.0.0.1:2525 -c aiosmtpd.handlers.Mailbox .data/mail/maildir >>.data/mail/server.log 2>&1 &
+  smtppid=$!
+  trap 'kill ${sqlpid:-} ${wspid:-} ${smtppid:-} 2>/dev/null' EXIT
+  for _ in $(seq 50); do (exec 3<>/dev/tcp/127.0.0.1/2525) 2>/dev/null && break; sleep 0.2; done
+fi
 if [ -z "${DISPLAY:-}" ]; then
   Xvfb :99 -screen 0 1280x1024x24 -nolisten tcp >/dev/null 2>&1 &
+  xvfbpid=$!
+  trap 'kill ${sqlpid:-} ${wspid:-} ${smtppid:-} ${xvfbpid:-} 2>/dev/null' EXIT
   export DISPLAY=:99
   sleep 1
 fi
+# The instance's main connection (on Windows the machine variable P360_CONNECTION_PRINCIPAL; without it
+# the program asks for an instance code): the database stand-in above.
+export P360_CONNECTION_PRINCIPAL="${P360_CONNECTION_PRINCIPAL:-Data Source=127.0.0.1,14330;Initial Catalog=Pharma360;User ID=sa;Password=P360Local;Encrypt=False}"
 mono src/bin/Debug/net48/Pharma360.exe "$@"

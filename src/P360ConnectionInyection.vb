@@ -47,9 +47,9 @@ Public Module P360ConnectionInyection
         ' remaining App.config values are kept.
         Try
             ' Leer variables de entorno del sistema
-            Dim connPrincipal As String = System.Environment.GetEnvironmentVariable(ENV_CONNECTION_PRINCIPAL, System.EnvironmentVariableTarget.Machine)
-            Dim connPruebas As String = System.Environment.GetEnvironmentVariable(ENV_CONNECTION_PRUEBAS, System.EnvironmentVariableTarget.Machine)
-            Dim connSeguridad As String = System.Environment.GetEnvironmentVariable(ENV_CONNECTION_SEGURIDAD, System.EnvironmentVariableTarget.Machine)
+            Dim connPrincipal As String = If(System.Environment.GetEnvironmentVariable(ENV_CONNECTION_PRINCIPAL, System.EnvironmentVariableTarget.Machine), System.Environment.GetEnvironmentVariable(ENV_CONNECTION_PRINCIPAL))
+            Dim connPruebas As String = If(System.Environment.GetEnvironmentVariable(ENV_CONNECTION_PRUEBAS, System.EnvironmentVariableTarget.Machine), System.Environment.GetEnvironmentVariable(ENV_CONNECTION_PRUEBAS))
+            Dim connSeguridad As String = If(System.Environment.GetEnvironmentVariable(ENV_CONNECTION_SEGURIDAD, System.EnvironmentVariableTarget.Machine), System.Environment.GetEnvironmentVariable(ENV_CONNECTION_SEGURIDAD))
 
             ' Solo procesar si existen variables de entorno
             If Not String.IsNullOrEmpty(connPrincipal) Then
@@ -168,7 +168,7 @@ Public Module P360ConnectionInyection
     Public Sub GarantizarConfiguracionConexiones()
         ' The principal variable alone decides whether to prompt. If it is set, missing test or
         ' security variables are not filled in.
-        Dim connPrincipal As String = System.Environment.GetEnvironmentVariable(ENV_CONNECTION_PRINCIPAL, System.EnvironmentVariableTarget.Machine)
+        Dim connPrincipal As String = If(System.Environment.GetEnvironmentVariable(ENV_CONNECTION_PRINCIPAL, System.EnvironmentVariableTarget.Machine), System.Environment.GetEnvironmentVariable(ENV_CONNECTION_PRINCIPAL))
 
         If String.IsNullOrEmpty(connPrincipal) Then
             ' InputBox returns an empty string on Cancel, so Cancel, blank and whitespace-only
