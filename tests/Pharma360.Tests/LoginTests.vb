@@ -1,0 +1,66 @@
+Imports System.Windows.Forms
+
+' El login (frmLogin) contra el sustituto de SQL Server, en el ambiente de pruebas: catálogos propios
+' de estas pruebas creados desde src/Database, con el administrador sembrado (admin / Pharma360!).
+Public Class LoginTests
+
+    Private Shared Function NuevoLogin(usuario As String, clave As String) As Pharma360.frmLogin
+        Pharma360.My.MySettings.Default("Pharma360ConnectionStringEntornoP360Pruebas") = "Data Source=127.0.0.1,14330;Initial Catalog=Pharma360_Tests_Login;User ID=sa;Password=P360Local;Encrypt=False"
+        Pharma360.My.MySettings.Default("Pharma360SeguridadConnectionString") = "Data Source=127.0.0.1,14330;Initial Catalog=Pharma360_Tests_LoginSeguridad;User ID=sa;Password=P360Local;Encrypt=False"
+        Dim login As New Pharma360.frmLogin()
+        login.ToggleSwitchAmbienteProduccion.IsOn = False
+        login.TextEditUsuario.Text = usuario
+        login.TextEditClave.Text = clave
+        Return login
+    End Function
+
+    ' El login espera la carga de las variables globales en el hilo de la interfaz, como en la aplicación.
+    Private Shared Function Espera(tarea As Task(Of Boolean)) As Boolean
+        While Not tarea.IsCompleted
+            Application.DoEvents()
+            Threading.Thread.Sleep(10)
+        End While
+        Return tarea.Result
+    End Function
+
+    <Fact>
+    Public Sub ElAdministradorEntraConSusPermisosYLasVariablesDelAmbiente()
+        Using login As Pharma360.frmLogin = NuevoLogin("admin", "Pharma360!")
+            Dim conectado As Boolean = Espera(login.conectarseaP360Async())
+            Pharma360.cerrarP360WaitForm()
+            Assert.True(conectado)
+        End Using
+        Assert.Equal("admin", Pharma360.vg_usuario)
+        Assert.Equal("admin", CStr(Pharma360.vg_user_info_hash_table("UserName")))
+        Assert.True(Pharma360.oRetrieveSecurity.CheckSecurityPermission2("MenuPrincipalFunc"))
+        Assert.False(Pharma360.vg_ambiente_produccion_conectar)
+        Assert.Contains("Pharma360_Tests_Login;", Pharma360.vg_connectionStringP360)
+        Assert.Equal(Date.Now.Day, Pharma360.vg_day)
+        ' cargadas de T_PARAMETROS del ambiente conectado
+        Assert.True(Pharma360.vg_variablesGlobalesConfiguradasP360)
+        Assert.Equal("LOCAL", Pharma360.vg_laboratorio_implementacion)
+        Assert.Equal(31, Pharma360.vg_dia_maximo_cambio)
+        Assert.Equal("http://127.0.0.1:18080", Pharma360.vg_url_ws_coneccion_p360desktop_p360mobile_backend)
+    End Sub
+
+    <Fact>
+    Public Sub UnaClaveErroneaSeRechazaConLaAlerta()
+        ' La alerta es modal: se cierra sola para que la prueba siga.
+        Dim cerrados As Integer = 0
+        Using login As Pharma360.frmLogin = NuevoLogin("admin", "clave-erronea"), reloj As New Timer() With {.Interval = 300}
+            AddHandler reloj.Tick, Sub()
+                                       For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                                           f.Close()
+                                           cerrados += 1
+                                       Next
+                                   End Sub
+            reloj.Start()
+            Dim conectado As Boolean = Espera(login.conectarseaP360Async())
+            reloj.Stop()
+            Assert.False(conectado)
+            Assert.Equal(String.Empty, login.TextEditClave.Text)
+        End Using
+        Assert.True(cerrados > 0, "no se mostró la alerta de clave no válida")
+    End Sub
+
+End Class
