@@ -1271,6 +1271,8 @@ Namespace DevExpress.XtraEditors
         Public ReadOnly Property LookAndFeel As New UserLookAndFeel()
         Public Property IncrementalSearch As Boolean
         Public Property CheckStyle As Integer
+        ' Kept, not handed to the CheckedListBox, which refuses multi-selection.
+        Public Shadows Property SelectionMode As SelectionMode
         Public Property HotTrackItems As Boolean
 
         Public Shadows Property DataSource As Object

@@ -46,7 +46,7 @@ Namespace DevExpress.XtraGauges.Win.Gauges.Linear
 
     Partial Public Class LinearScaleRangeBarComponent
         Inherits DevExpress.XtraGauges.Core.Model.LinearScaleRangeBar
-        Public Property AppearanceRangeBar As Object
+        Public Property AppearanceRangeBar As Object = New DevExpress.XtraGauges.Core.Drawing.BaseShapeAppearance()
     End Class
 
     Partial Public Class LinearScaleComponentAppearanceMajorTickmark

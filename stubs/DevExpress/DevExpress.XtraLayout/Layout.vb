@@ -171,9 +171,9 @@ Namespace DevExpress.XtraLayout
 
     Public Class LayoutControlGroupCollection
         Inherits System.Collections.ObjectModel.Collection(Of LayoutControlGroup)
-        Public Sub AddRange(groups As LayoutControlGroup())
+        Public Sub AddRange(groups As BaseLayoutItem())
             For Each g In groups
-                Add(g)
+                If TypeOf g Is LayoutControlGroup Then Add(DirectCast(g, LayoutControlGroup))
             Next
         End Sub
     End Class

@@ -88,7 +88,7 @@ Namespace DevExpress.XtraPivotGrid.Data
             Public Overloads Function GetHashCode(obj() As Object) As Integer Implements IEqualityComparer(Of Object()).GetHashCode
                 Dim h = 17
                 For Each o In obj
-                    h = h * 31 + If(o Is Nothing OrElse o Is DBNull.Value, 0, o.GetHashCode())
+                    h = CInt((h * 31L + If(o Is Nothing OrElse o Is DBNull.Value, 0, o.GetHashCode())) Mod Integer.MaxValue)
                 Next
                 Return h
             End Function

@@ -119,6 +119,11 @@ Namespace DevExpress.XtraPivotGrid
     End Class
 
     Public MustInherit Class DataBindingBase
+        Implements System.ComponentModel.ISupportInitialize
+        Private Sub BeginInitX() Implements System.ComponentModel.ISupportInitialize.BeginInit
+        End Sub
+        Private Sub EndInitX() Implements System.ComponentModel.ISupportInitialize.EndInit
+        End Sub
     End Class
 
     Public Class DataSourceColumnBinding

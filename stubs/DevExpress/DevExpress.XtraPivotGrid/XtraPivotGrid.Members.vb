@@ -113,6 +113,11 @@ Namespace DevExpress.XtraPivotGrid
     End Class
 
     Partial Public Class PivotGridFieldAppearance
+        Implements System.ComponentModel.ISupportInitialize
+        Private Sub BeginInitX() Implements System.ComponentModel.ISupportInitialize.BeginInit
+        End Sub
+        Private Sub EndInitX() Implements System.ComponentModel.ISupportInitialize.EndInit
+        End Sub
         Public Property Cell As New Global.DevExpress.Utils.AppearanceObject()
         Public Property CellGrandTotal As New Global.DevExpress.Utils.AppearanceObject()
         Public Property CellTotal As New Global.DevExpress.Utils.AppearanceObject()
