@@ -493,13 +493,13 @@ Public Module Module_rutinasGlobalesPharma360
     End Function
 
     ''' <summary>
-    ''' La versión del programa debe ser igual o mayor que el parámetro de sistema VERSION_PHARMA360;
+    ''' La versión del programa debe ser igual o mayor que el parámetro de sistema VERSIONPHARMA360;
     ''' sin ese parámetro no se exige versión mínima.
     ''' </summary>
     Public Function validaVersionActualizadaPharma360() As Boolean
-        Dim parametros As Dictionary(Of String, String) = getParametrosSistemaDB({"VERSION_PHARMA360"})
+        Dim parametros As Dictionary(Of String, String) = getParametrosSistemaDB({"VERSIONPHARMA360"})
         Dim v_versionMinima As String = Nothing
-        If Not parametros.TryGetValue("VERSION_PHARMA360", v_versionMinima) OrElse String.IsNullOrWhiteSpace(v_versionMinima) Then Return True
+        If Not parametros.TryGetValue("VERSIONPHARMA360", v_versionMinima) OrElse String.IsNullOrWhiteSpace(v_versionMinima) Then Return True
         Dim vMinima As System.Version = Nothing, vActual As System.Version = Nothing
         If System.Version.TryParse(v_versionMinima.Trim(), vMinima) AndAlso System.Version.TryParse(My.Resources.versionPharma360.Trim(), vActual) Then
             Return vActual >= vMinima
