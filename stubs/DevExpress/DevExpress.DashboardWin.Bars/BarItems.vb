@@ -123,7 +123,14 @@ Namespace DevExpress.DashboardWin.Bars
         Public Property ServiceProvider As Object
     End Class
 
-    Public Class DashboardBackstageViewControl : Inherits Global.DevExpress.XtraBars.Ribbon.BackstageViewControl : End Class
+    Public Class DashboardBackstageViewControl
+        Inherits Global.DevExpress.XtraBars.Ribbon.BackstageViewControl
+        Implements System.ComponentModel.ISupportInitialize
+        Public Sub BeginInit() Implements System.ComponentModel.ISupportInitialize.BeginInit
+        End Sub
+        Public Sub EndInit() Implements System.ComponentModel.ISupportInitialize.EndInit
+        End Sub
+    End Class
     Public Class DashboardColorSchemeBarItem : Inherits Global.DevExpress.XtraBars.BarButtonItem : End Class
     Public Class DashboardItemDesignRibbonPage : Inherits Global.DevExpress.XtraBars.Ribbon.RibbonPage : End Class
     Public Class DashboardParametersBarItem : Inherits Global.DevExpress.XtraBars.BarButtonItem : End Class

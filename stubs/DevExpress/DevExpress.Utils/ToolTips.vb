@@ -66,6 +66,7 @@ Namespace DevExpress.Utils
         Public Property Images As Object
         Public Property SvgImageColorizationMode As SvgImageColorizationMode
         Public Property AllowGlyphSkinning As DefaultBoolean
+        Public ReadOnly Property ItemNormal As New ImageCollectionImageOptions()
     End Class
 
     Public Class ToolTipItemImageOptions
@@ -273,6 +274,7 @@ Namespace DevExpress.Utils
     Public Class ImageCollectionImageOptions
         Public Property Image As Image
         Public Property SvgImage As Svg.SvgImage
+        Public Property SvgImageSize As Size
     End Class
 
     ''' <summary>Images of an image collection, by index and key.</summary>

@@ -14,8 +14,8 @@ Namespace DevExpress.XtraGrid
     Partial Public Class GridSplitContainer
         Inherits System.Windows.Forms.SplitContainer
         Public Property Grid As Object
-        Public Property Panel1 As Object
-        Public Property Panel2 As Object
+        Public Shadows ReadOnly Property Panel1 As New Global.DevExpress.XtraEditors.SplitGroupPanel()
+        Public Shadows ReadOnly Property Panel2 As New Global.DevExpress.XtraEditors.SplitGroupPanel()
     End Class
 
     Partial Public Class StyleFormatCondition
