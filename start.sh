@@ -41,4 +41,5 @@ fi
 # The instance's main connection (on Windows the machine variable P360_CONNECTION_PRINCIPAL; without it
 # the program asks for an instance code): the database stand-in above.
 export P360_CONNECTION_PRINCIPAL="${P360_CONNECTION_PRINCIPAL:-Data Source=127.0.0.1,14330;Initial Catalog=Pharma360;User ID=sa;Password=P360Local;Encrypt=False}"
-mono src/bin/Debug/net48/Pharma360.exe "$@"
+# The program reads its templates and dashboards relative to its own folder.
+(cd src/bin/Debug/net48 && mono Pharma360.exe "$@")

@@ -9,8 +9,11 @@ dotnet build stubs/WebServices/WebServices.vbproj -nologo -v q -clp:NoSummary ||
 dotnet build tests/Pharma360.Tests/Pharma360.Tests.vbproj -nologo -v q -clp:NoSummary || exit 1
 pids=()
 if [ -z "${DISPLAY:-}" ]; then
-  Xvfb :97 -screen 0 1280x1024x24 -nolisten tcp >/dev/null 2>&1 & pids+=($!)
-  export DISPLAY=:97
+  # Xvfb picks a free display number and writes it to the file.
+  mkdir -p .data; rm -f .data/xvfb.display
+  Xvfb -displayfd 3 -screen 0 1280x1024x24 -nolisten tcp 3>.data/xvfb.display >/dev/null 2>&1 & pids+=($!)
+  for _ in $(seq 50); do [ -s .data/xvfb.display ] && break; sleep 0.1; done
+  export DISPLAY=":$(cat .data/xvfb.display)"
 fi
 cleanup() { for p in "${pids[@]}"; do kill "$p" 2>/dev/null; done; }
 trap cleanup EXIT

@@ -40,3 +40,11 @@ GO
 
 INSERT INTO dbo.T_CONTROLCARGAVENTAS (PROCESANDO, fechaTransaccion, usuario) VALUES (0, GETDATE(), 'SISTEMA')
 GO
+
+-- Dashboards del programa: archivos de src/Dashboards copiados junto al ejecutable (ruta relativa a la carpeta del programa).
+INSERT INTO dashboards.T_DASHBOARDS_P360 (DASHBOARD_URI, DASHBOARD_NOMBRE, DASHBOARD_DETALLE, LOGO_SMALL, LOGO, TIPO, ORDEN) VALUES ('Dashboards/dashboardLineas.xml', 'Ventas por Línea', 'Venta (sell-in) mensual en valores y unidades: año actual, año anterior y plan; total por línea de negocio', NULL, NULL, 'P360_DASHBOARD', 1)
+INSERT INTO dashboards.T_DASHBOARDS_P360 (DASHBOARD_URI, DASHBOARD_NOMBRE, DASHBOARD_DETALLE, LOGO_SMALL, LOGO, TIPO, ORDEN) VALUES ('Dashboards/dashboardGeografico.xml', 'Ventas Geográfico', 'Venta (sell-in) mensual en valores: año actual, año anterior y plan; total por región, provincia y ciudad', NULL, NULL, 'P360_DASHBOARD', 2)
+INSERT INTO dashboards.T_DASHBOARDS_P360 (DASHBOARD_URI, DASHBOARD_NOMBRE, DASHBOARD_DETALLE, LOGO_SMALL, LOGO, TIPO, ORDEN) VALUES ('Dashboards/dashboardFuerzaVentas.xml', 'Ventas por Fuerza de Ventas', 'Venta (sell-in) mensual en valores y unidades; total por colaborador', NULL, NULL, 'P360_DASHBOARD', 3)
+INSERT INTO dashboards.T_DASHBOARDS_P360 (DASHBOARD_URI, DASHBOARD_NOMBRE, DASHBOARD_DETALLE, LOGO_SMALL, LOGO, TIPO, ORDEN) VALUES ('Dashboards/dashboardLineasSellOut.xml', 'Rotación por Línea', 'Rotación (sell-out) mensual en valores y unidades: año actual y año anterior; total por línea de negocio', NULL, NULL, 'P360_DASHBOARD', 4)
+INSERT INTO dashboards.T_DASHBOARDS_P360 (DASHBOARD_URI, DASHBOARD_NOMBRE, DASHBOARD_DETALLE, LOGO_SMALL, LOGO, TIPO, ORDEN) VALUES ('Dashboards/dashboardForecastAccuracy.xml', 'Forecast Accuracy', 'Unidades de sell-in, forecast sugerido y ajustado por mes; accuracy por línea e ítem', NULL, NULL, 'P360_DASHBOARD', 5)
+GO
