@@ -41,7 +41,7 @@ Public Class DashboardsTests
         Dim linea As String = "Línea " & n
         Ejecutar("INSERT INTO dbo.T_LINEAS (COD_LINEA, NOMBRE) VALUES (@p0, @p1)", n.ToString("X5"), linea)
         Ejecutar("INSERT INTO ddd.T_SEGMENTOS (COD_SEG, DES_SEGMENTO, COD_LINEA) VALUES (@p0, 'SEG', @p1)", n, n.ToString("X5"))
-        Ejecutar("INSERT INTO dbo.T_ITEMS (ITEM_ID, ITEM, DES_COD, COD_PRODUCTO) VALUES (@p0, 'ITEM', 'D', @p1)", "I" & n, n)
+        Ejecutar("INSERT INTO dbo.T_ITEMS (ITEM_COD, ITEM_ID, ITEM, DES_COD, COD_PRODUCTO) VALUES (@p0, @p0, 'ITEM', 'D', @p1)", "I" & n, n)
         Ejecutar("INSERT INTO dbo.T_VENTASREAL (fecha_ord, ANIO, MES, COD_ITEM, COD_CLIDISTRIB, UNIDADES, VALOR_VENTA_NETO) VALUES ('2026-03-01', 2026, 'Marzo', @p0, 'C', 7, 1234.5)", "I" & n)
         Dim uri = CStr(Pharma360.ObtieneValorEscalarPorFiltro("DASHBOARDS.V_DASHBOARDS_P360", "DASHBOARD_URI", "DASHBOARD_NOMBRE", "Ventas por Línea"))
         Dim frm = Abre(uri)
