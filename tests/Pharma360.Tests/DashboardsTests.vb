@@ -49,7 +49,7 @@ Public Class DashboardsTests
             Assert.True(frm.UserControlDashboardViewerP360.DashboardCargado, "el dashboard no se cargó: " & uri)
             Dim filas = TodosLosControles(frm).OfType(Of DataGridView)().
                 Select(Function(g) TryCast(g.DataSource, DataTable)).Where(Function(t) t IsNot Nothing AndAlso t.Columns.Contains("LINEA")).
-                SelectMany(Function(t) t.Rows.Cast(Of DataRow)()).Where(Function(r) CStr(r("LINEA")) = linea).ToList()
+                SelectMany(Function(t) t.Rows.Cast(Of DataRow)()).Where(Function(r) r("LINEA").ToString() = linea).ToList()
             Assert.Single(filas)
             Assert.Equal(1234.5D, Convert.ToDecimal(filas(0)("VALOR_VENTA_NETO")))
         Finally

@@ -222,15 +222,15 @@ CREATE TABLE [dbo].[T_LOG_CONECCIONYACCIONES] (
 GO
 
 CREATE TABLE [dbo].[T_NUR_Y_COSTO_VENTAS] (
-    [ANIO] int NOT NULL,
-    [ITEM_ID] varchar(20) NOT NULL,
-    [NUR_PRESUPUESTO] decimal(18,4),
-    [NUR_VENTA] decimal(18,4),
-    [NUR_ROTACION] decimal(18,4),
-    [COSTO_UNITARIO_VENTA_METODO2] decimal(18,4),
+    [anio] int NOT NULL,
+    [item_id] varchar(20) NOT NULL,
+    [nur_presupuesto] decimal(18,4),
+    [nur_venta] decimal(18,4),
+    [nur_rotacion] decimal(18,4),
+    [costo_unitario_venta_metodo2] decimal(18,4),
     [usuario] varchar(12),
     [MES] varchar(12),
-    PRIMARY KEY ([ANIO], [ITEM_ID])
+    PRIMARY KEY ([anio], [item_id])
 )
 GO
 
@@ -596,21 +596,21 @@ CREATE TABLE [incentivosModAcr].[T_PESO_PRODUCTOS_MODACR] (
 GO
 
 CREATE TABLE [incentivosModAcr].[T_PESOS_RELATIVOS_INCENTIVOS_COLABORADORXSEGMENTO] (
-    [ANIO] int NOT NULL,
-    [MES] varchar(10) NOT NULL,
-    [COD_COLAB] int NOT NULL,
-    [COD_PRODUCTO] int NOT NULL,
-    [PESO_RELATIVO_VENTA_BASE] decimal(20,17),
-    [PESO_RELATIVO_VENTA_GIRA] decimal(20,17),
-    [PESO_RELATIVO_AUDITORIA_RX] decimal(20,17),
-    [PESO_RELATIVO_AUDITORIA_MDO] decimal(20,17),
-    [USUARIO] varchar(20),
+    [anio] int NOT NULL,
+    [mes] varchar(10) NOT NULL,
+    [cod_colab] int NOT NULL,
+    [cod_producto] int NOT NULL,
+    [peso_relativo_venta_base] decimal(20,17),
+    [peso_relativo_venta_gira] decimal(20,17),
+    [peso_relativo_auditoria_rx] decimal(20,17),
+    [peso_relativo_auditoria_mdo] decimal(20,17),
+    [usuario] varchar(20),
     [PESO_RELATIVO_VENTA_BASE_NORMAL] decimal(20,17),
     [PESO_RELATIVO_VENTA_GIRA_NORMAL] decimal(20,17),
     [PESO_RELATIVO_RXoMDO_NORMAL] decimal(20,17),
     [VALIDACION] int,
     [FECHATRANSACCION] datetime,
-    PRIMARY KEY ([ANIO], [MES], [COD_COLAB], [COD_PRODUCTO])
+    PRIMARY KEY ([anio], [mes], [cod_colab], [cod_producto])
 )
 GO
 
@@ -947,13 +947,13 @@ CREATE TABLE [distrib].[T_porcentajes_distribucion] (
 GO
 
 CREATE TABLE [distrib].[T_PLAN_VENTAS] (
-    [PLAN] varchar(20) NOT NULL,
-    [ANIO] int NOT NULL,
-    [MES] varchar(12) NOT NULL,
-    [FECHA_ORD] datetime NOT NULL,
-    [ITM_COD] varchar(20) NOT NULL,
-    [QTY] decimal(18,4),
-    [NUR] decimal(18,4),
+    [plan] varchar(20) NOT NULL,
+    [anio] int NOT NULL,
+    [mes] varchar(12) NOT NULL,
+    [fecha_ord] datetime NOT NULL,
+    [itm_cod] varchar(20) NOT NULL,
+    [qty] decimal(18,4),
+    [nur] decimal(18,4),
     [QTY_AJUSTADO] decimal(18,4),
     [USD_AJUSTADO] decimal(18,4),
     [METODO_AJUSTE] varchar(30),
@@ -961,27 +961,27 @@ CREATE TABLE [distrib].[T_PLAN_VENTAS] (
     [PRESUPUESTO_COSTO_VENTAS] decimal(18,4),
     [PRESUPUESTO_COSTO_VENTAS_AJUSTADO] decimal(18,4),
     [DISTRIBUIDO] bit NOT NULL DEFAULT 0,
-    PRIMARY KEY ([PLAN], [ANIO], [MES], [ITM_COD])
+    PRIMARY KEY ([plan], [anio], [mes], [itm_cod])
 )
 GO
 
 CREATE TABLE [distrib].[T_PRESUPUESTO_DISTRIBUIDO] (
-    [PLAN] varchar(20) NOT NULL,
-    [ANIO] int NOT NULL,
-    [MES] varchar(30) NOT NULL,
-    [FECHA_ORD] datetime NOT NULL,
-    [COD_ITEM] varchar(20) NOT NULL,
-    [COD_CLIDISTRIB] varchar(20) NOT NULL,
-    [COD_POB] varchar(12) NOT NULL,
+    [plan] varchar(20) NOT NULL,
+    [anio] int NOT NULL,
+    [mes] varchar(30) NOT NULL,
+    [fecha_ord] datetime NOT NULL,
+    [cod_item] varchar(20) NOT NULL,
+    [cod_clidistrib] varchar(20) NOT NULL,
+    [cod_pob] varchar(12) NOT NULL,
     [PORCENTAJE_UNIDADES] decimal(38,18),
     [PORCENTAJE_VALORES] decimal(38,18),
-    [UNIDADES] decimal(18,4),
-    [VALORES] decimal(18,4),
-    [NUR] decimal(18,4),
+    [unidades] decimal(18,4),
+    [valores] decimal(18,4),
+    [nur] decimal(18,4),
     [UNIDADES_ANIO_N_1] decimal(18,4) NOT NULL DEFAULT 0,
     [VALORES_ANIO_N_1] decimal(18,4) NOT NULL DEFAULT 0,
     [PRESUPUESTO_COSTO_VENTAS] decimal(18,4),
-    PRIMARY KEY ([PLAN], [ANIO], [MES], [COD_ITEM], [COD_CLIDISTRIB], [COD_POB])
+    PRIMARY KEY ([plan], [anio], [mes], [cod_item], [cod_clidistrib], [cod_pob])
 )
 GO
 
@@ -1064,8 +1064,8 @@ CREATE TABLE [mobile].[T_CATALOGOS_MOBILE] (
 GO
 
 CREATE TABLE [mobile].[T_TMP_PLANIFICACIONRUTERO] (
-    [ANIO] int NOT NULL,
-    [MES] varchar(12) NOT NULL,
+    [anio] int NOT NULL,
+    [mes] varchar(12) NOT NULL,
     [cod_colab] int NOT NULL,
     [tipo_visita] varchar(1) NOT NULL,
     [cod_visitado] varchar(50) NOT NULL,

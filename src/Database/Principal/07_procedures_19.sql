@@ -5,44 +5,44 @@
 IF OBJECT_ID('dbo.T_CARGA_SELLOUT_STOCK') IS NULL
 CREATE TABLE [dbo].[T_CARGA_SELLOUT_STOCK] (
     [fecha_ord] datetime NOT NULL,
-    [COD_ITEM] varchar(40) NOT NULL,
-    [COD_CLIDISTRIB] varchar(40) NOT NULL,
-    [POBL_COD] varchar(40),
-    [UNIDADES] decimal(18,4),
-    [VALORES] decimal(18,4),
-    [UNIDADES_STOCK] decimal(18,4),
-    [DISTRIBUIDOR] varchar(40)
+    [cod_item] varchar(40) NOT NULL,
+    [cod_clidistrib] varchar(40) NOT NULL,
+    [pobl_cod] varchar(40),
+    [unidades] decimal(18,4),
+    [valores] decimal(18,4),
+    [unidades_stock] decimal(18,4),
+    [distribuidor] varchar(40)
 )
 GO
 
 IF OBJECT_ID('dbo.T_CARGA_SELLIN') IS NULL
 CREATE TABLE [dbo].[T_CARGA_SELLIN] (
     [fecha_ord] datetime NOT NULL,
-    [COD_ITEM] varchar(20) NOT NULL,
-    [COD_CLIDISTRIB] varchar(20) NOT NULL,
-    [POBL_COD] varchar(12),
-    [COD_COLAB] int,
-    [UNIDADES] decimal(18,4),
-    [VALOR_VENTA_NETO] decimal(18,4)
+    [cod_item] varchar(20) NOT NULL,
+    [cod_clidistrib] varchar(20) NOT NULL,
+    [pobl_cod] varchar(12),
+    [cod_colab] int,
+    [unidades] decimal(18,4),
+    [valor_venta_neto] decimal(18,4)
 )
 GO
 
 IF OBJECT_ID('prescr.T_CARGA_RX') IS NULL
 CREATE TABLE [prescr].[T_CARGA_RX] (
-    [fecha_ord] datetime NOT NULL,
+    [periodo] varchar(6) NOT NULL,
     [cod_medico_auditoria] varchar(20) NOT NULL,
     [cod_presentacion_auditoria] varchar(20) NOT NULL,
-    [PRESCRIPCIONES] decimal(18,4)
+    [prescripciones] decimal(18,4)
 )
 GO
 
 IF OBJECT_ID('ddd.T_CARGA_MDO') IS NULL
 CREATE TABLE [ddd].[T_CARGA_MDO] (
-    [fecha_ord] datetime NOT NULL,
+    [periodo] varchar(6) NOT NULL,
     [cod_brick] varchar(20) NOT NULL,
     [cod_presentacion_auditoria] varchar(20) NOT NULL,
-    [UNIDADES] decimal(18,4),
-    [VALORES] decimal(18,4)
+    [unidades] decimal(18,4),
+    [valores] decimal(18,4)
 )
 GO
 
@@ -326,7 +326,7 @@ BEGIN
         IF @p_codigo_fuente = 'RX'
         BEGIN
             SELECT @errores = COUNT(*) FROM prescr.T_CARGA_RX
-            WHERE YEAR(fecha_ord) = @p_anio AND MONTH(fecha_ord) = @mes
+            WHERE periodo = CAST(@p_anio AS varchar(4)) + RIGHT('0' + CAST(@mes AS varchar(2)), 2)
               AND cod_presentacion_auditoria NOT IN (SELECT cod_presentacion_auditoria FROM prescr.T_PRESENTACION_RX WHERE cod_presentacion_auditoria IS NOT NULL)
             IF @errores > 0
             BEGIN
@@ -337,14 +337,14 @@ BEGIN
             DELETE FROM prescr.T_DATA_AUDITRX WHERE ANIO = @p_anio AND MES = dbo.fn_nombreMesP360(@mes)
             INSERT INTO prescr.T_DATA_AUDITRX (ANIO, MES, fecha_ord, cod_medico_auditoria, cod_presentacion_auditoria, PRESCRIPCIONES, usuario)
             SELECT @p_anio, dbo.fn_nombreMesP360(@mes), DATEFROMPARTS(@p_anio, @mes, 1), cod_medico_auditoria, cod_presentacion_auditoria, SUM(PRESCRIPCIONES), @p_usuario
-            FROM prescr.T_CARGA_RX WHERE YEAR(fecha_ord) = @p_anio AND MONTH(fecha_ord) = @mes
+            FROM prescr.T_CARGA_RX WHERE periodo = CAST(@p_anio AS varchar(4)) + RIGHT('0' + CAST(@mes AS varchar(2)), 2)
             GROUP BY cod_medico_auditoria, cod_presentacion_auditoria
             EXEC dbo.SP_RegistrarEjecucionProceso 'DATA_RX', @p_anio, @mes, @p_usuario
         END
         ELSE
         BEGIN
             SELECT @errores = COUNT(*) FROM ddd.T_CARGA_MDO
-            WHERE YEAR(fecha_ord) = @p_anio AND MONTH(fecha_ord) = @mes
+            WHERE periodo = CAST(@p_anio AS varchar(4)) + RIGHT('0' + CAST(@mes AS varchar(2)), 2)
               AND (cod_presentacion_auditoria NOT IN (SELECT cod_presentacion_auditoria FROM ddd.T_PRESENTACION_DDD WHERE cod_presentacion_auditoria IS NOT NULL)
                    OR cod_brick NOT IN (SELECT cod_brick FROM ddd.T_BRICK_DDD))
             IF @errores > 0
@@ -356,7 +356,7 @@ BEGIN
             DELETE FROM ddd.T_DATA_AUDITVTA WHERE ANIO = @p_anio AND MES = dbo.fn_nombreMesP360(@mes)
             INSERT INTO ddd.T_DATA_AUDITVTA (ANIO, MES, fecha_ord, cod_brick, cod_presentacion_auditoria, UNIDADES, VALORES, usuario)
             SELECT @p_anio, dbo.fn_nombreMesP360(@mes), DATEFROMPARTS(@p_anio, @mes, 1), cod_brick, cod_presentacion_auditoria, SUM(UNIDADES), SUM(VALORES), @p_usuario
-            FROM ddd.T_CARGA_MDO WHERE YEAR(fecha_ord) = @p_anio AND MONTH(fecha_ord) = @mes
+            FROM ddd.T_CARGA_MDO WHERE periodo = CAST(@p_anio AS varchar(4)) + RIGHT('0' + CAST(@mes AS varchar(2)), 2)
             GROUP BY cod_brick, cod_presentacion_auditoria
             EXEC dbo.SP_RegistrarEjecucionProceso 'DATA_DDD', @p_anio, @mes, @p_usuario
         END
