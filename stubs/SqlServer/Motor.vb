@@ -133,6 +133,9 @@ Public Class Motor
 
     Private Sub AbrirCn()
         Cn.Open()
+        Dim r As Integer
+        SQLitePCL.raw.sqlite3_db_config(Cn.Handle, SQLitePCL.raw.SQLITE_DBCONFIG_DQS_DML, 0, r)
+        SQLitePCL.raw.sqlite3_db_config(Cn.Handle, SQLitePCL.raw.SQLITE_DBCONFIG_DQS_DDL, 0, r)
         Dim cmd = Cn.CreateCommand()
         cmd.CommandText = "PRAGMA foreign_keys=ON; PRAGMA busy_timeout=20000;"
         cmd.ExecuteNonQuery()
@@ -663,8 +666,19 @@ CREATE VIEW ""sys.types"" AS SELECT substr(nombre, instr(nombre, '.') + 1) AS na
 
     Private Function Columnas(rd As SqliteDataReader, decl As List(Of TipoSql), filas As List(Of Object())) As List(Of ColumnaRes)
         Dim r As New List(Of ColumnaRes)
+        Dim esquema As DataTable = Nothing
         For i = 0 To rd.FieldCount - 1
-            Dim t = If(decl(i), Inferir(filas, i))
+            Dim t = decl(i)
+            If t Is Nothing AndAlso filas.Count = 0 Then
+                ' no rows to infer from: the type of the table column it comes from (also through views)
+                Try
+                    If esquema Is Nothing Then esquema = rd.GetSchemaTable()
+                    Dim base = TipoColumna(CStr(esquema.Rows(i)("BaseTableName")), CStr(esquema.Rows(i)("BaseColumnName")))
+                    If base IsNot Nothing Then t = TipoSql.Desde(base)
+                Catch
+                End Try
+            End If
+            If t Is Nothing Then t = Inferir(filas, i)
             If t.Nombre = "sysname" Then t = TipoSql.Desde("nvarchar(128)")
             If t.Escala = -1 Then
                 t.Prec = 38 : t.Escala = 0
@@ -704,7 +718,14 @@ CREATE VIEW ""sys.types"" AS SELECT substr(nombre, instr(nombre, '.') + 1) AS na
 
     Private Sub EjecutarSql(toks As List(Of Tok), m As Marco)
         Dim u = toks(0).Up
-        If u = "SELECT" OrElse u = "WITH" Then
+        If u = "WITH" Then ' the statement after the common table expressions
+            Dim p = 0
+            For j = 1 To toks.Count - 1
+                If toks(j).Tipo = TT.Simbolo Then p += If(toks(j).Texto = "(", 1, If(toks(j).Texto = ")", -1, 0))
+                If p = 0 AndAlso toks(j).Es("SELECT", "INSERT", "UPDATE", "DELETE") AndAlso toks(j - 1).Texto = ")" Then u = toks(j).Up : Exit For
+            Next
+        End If
+        If u = "SELECT" Then
             ' SELECT ... INTO #t FROM ...
             Dim into = -1, prof = 0
             For j = 1 To toks.Count - 2
@@ -767,7 +788,8 @@ CREATE VIEW ""sys.types"" AS SELECT substr(nombre, instr(nombre, '.') + 1) AS na
             Case msg.StartsWith("no such table")
                 Return New ErrorSql(208, "Invalid object name '" & det & "'.")
             Case msg.StartsWith("no such column")
-                Return New ErrorSql(207, "Invalid column name '" & det & "'.")
+                Dim col = det.Split({" - "}, StringSplitOptions.None)(0).Trim(""""c)
+                Return New ErrorSql(207, "Invalid column name '" & col.Substring(col.LastIndexOf("."c) + 1) & "'.")
             Case msg.StartsWith("no such function")
                 Return New ErrorSql(195, "'" & det & "' is not a recognized built-in function name.", 15)
             Case msg.Contains("syntax error")
@@ -867,6 +889,14 @@ CREATE VIEW ""sys.types"" AS SELECT substr(nombre, instr(nombre, '.') + 1) AS na
     ''' <summary>Index of the select list after SELECT [DISTINCT] [TOP n | TOP (n)].</summary>
     Public Shared Function InicioLista(toks As List(Of Tok)) As Integer
         Dim i = 1
+        If toks.Count > 0 AndAlso toks(0).Es("WITH") Then ' after the common table expressions
+            Dim p = 0
+            While i < toks.Count AndAlso Not (p = 0 AndAlso toks(i).Es("SELECT") AndAlso toks(i - 1).Texto = ")")
+                If toks(i).Tipo = TT.Simbolo Then p += If(toks(i).Texto = "(", 1, If(toks(i).Texto = ")", -1, 0))
+                i += 1
+            End While
+            i += 1
+        End If
         If i < toks.Count AndAlso toks(i).Es("DISTINCT") Then i += 1
         If i < toks.Count AndAlso toks(i).Es("TOP") Then
             i += 1
@@ -1018,7 +1048,7 @@ CREATE VIEW ""sys.types"" AS SELECT substr(nombre, instr(nombre, '.') + 1) AS na
                 identidad = nombre
                 partes.Add(Q(nombre) & " INTEGER PRIMARY KEY AUTOINCREMENT")
             Else
-                partes.Add(Q(nombre) & " " & tipo.ToString() & If(noNulo, " NOT NULL", "") & If(esPk, " PRIMARY KEY", "") & If(tipo.EsTexto() OrElse tipo.Nombre = "uniqueidentifier", " COLLATE NOCASE", "") &
+                partes.Add(Q(nombre) & " " & tipo.ToString() & If(noNulo, " NOT NULL", "") & If(esPk, " PRIMARY KEY", "") & If(tipo.EsTexto() OrElse tipo.Nombre = "uniqueidentifier", " COLLATE NOCASE", If(TiposFecha.Contains(tipo.Nombre), " COLLATE FECHA", "")) &
                            If(resto.Count > 0, " " & String.Join(" ", resto), ""))
             End If
             cols?.Add({nombre, tipo.ToString(), Not noNulo AndAlso Not esPk AndAlso Not esId, esId})
@@ -1103,9 +1133,12 @@ CREATE VIEW ""sys.types"" AS SELECT substr(nombre, instr(nombre, '.') + 1) AS na
                         For Each c In PartirComas(toks.Skip(i + 1).ToList())
                             Sql("ALTER TABLE " & t & " ADD COLUMN " & DefinicionColumnas(c, cols, t))
                         Next
+                        Canonicos(t, cols)
                         GuardarColumnas(esq, n, cols, True)
                     ElseIf toks(i).Es("DROP") AndAlso toks(i + 1).Es("COLUMN") Then
+                        For Each ev In {".i", ".u"} : Sql("DROP TRIGGER IF EXISTS " & Q("__" & t.Trim(""""c) & "." & toks(i + 2).Texto & ev)) : Next
                         Sql("ALTER TABLE " & t & " DROP COLUMN " & Q(toks(i + 2).Texto))
+                        Sql("DELETE FROM __columnas WHERE tabla = '" & t.Trim(""""c).Replace("'", "''") & "' AND columna = '" & toks(i + 2).Texto.Replace("'", "''") & "'")
                     End If
                     Return
                 End If
@@ -1114,6 +1147,7 @@ CREATE VIEW ""sys.types"" AS SELECT substr(nombre, instr(nombre, '.') + 1) AS na
                 Dim lista As New List(Of Object())
                 Dim defs = DefinicionColumnas(Grupo(toks, i), lista, nombreSql)
                 Sql("CREATE " & If(temporal, "TEMP ", "") & "TABLE " & nombreSql & " (" & defs & ")")
+                Canonicos(nombreSql, lista)
                 If Not temporal Then GuardarColumnas(esq, n, lista, False)
                 Dim sem = RegularExpressions.Regex.Match(Texto(toks), "IDENTITY \( (\d+)")
                 If sem.Success AndAlso sem.Groups(1).Value <> "1" Then Sql("INSERT INTO sqlite_sequence (name, seq) VALUES ('" & (If(esq.ToLower() = "dbo", "", esq & ".") & n).Replace("'", "''") & "', " & (CLng(sem.Groups(1).Value) - 1) & ")")
@@ -1130,6 +1164,19 @@ CREATE VIEW ""sys.types"" AS SELECT substr(nombre, instr(nombre, '.') + 1) AS na
                     cmd.ExecuteNonQuery()
                 End Using
         End Select
+    End Sub
+
+    ''' <summary>Triggers that keep decimals rounded to the column's scale and dates in one text form (as TextoFecha writes them).</summary>
+    Private Sub Canonicos(tabla As String, cols As List(Of Object()))
+        For Each c In cols
+            Dim t = TipoSql.Desde(CStr(c(1)))
+            If Not TiposFecha.Contains(t.Nombre) AndAlso Not {"decimal", "numeric", "money", "smallmoney"}.Contains(t.Nombre) Then Continue For
+            Dim col = Q(CStr(c(0))), conv = "tsql_cast(NEW." & col & ", '" & t.ToString() & "')"
+            For Each ev In {".i", ".u"}
+                Sql("CREATE TRIGGER IF NOT EXISTS " & Q("__" & tabla.Trim(""""c) & "." & CStr(c(0)) & ev) & " AFTER " & If(ev = ".i", "INSERT", "UPDATE OF " & col) & " ON " & tabla &
+                    " WHEN NEW." & col & " COLLATE BINARY <> " & conv & " BEGIN UPDATE " & tabla & " SET " & col & " = " & conv & " WHERE rowid = NEW.rowid; END")
+            Next
+        Next
     End Sub
 
     Private Sub GuardarColumnas(esq As String, n As String, cols As List(Of Object()), agregar As Boolean)
@@ -1179,6 +1226,8 @@ CREATE VIEW ""sys.types"" AS SELECT substr(nombre, instr(nombre, '.') + 1) AS na
                     cmd.ExecuteNonQuery()
                 End Using
                 If tipo = "F" Then registradas.Remove(normal) : RegistrarFunciones()
+                TSql.Origen = normal & ": "
+                Try : Definicion(texto) : Finally : TSql.Origen = Nothing : End Try
         End Select
     End Sub
 End Class

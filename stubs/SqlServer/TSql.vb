@@ -33,6 +33,7 @@ Public Class Sentencia
 End Class
 
 Public Module TSql
+    <ThreadStatic> Public Origen As String
     Public Function Tokenizar(s As String) As List(Of Tok)
         Dim r As New List(Of Tok)
         Dim i = 0, linea = 1, n = s.Length
@@ -140,7 +141,7 @@ Public Module TSql
             Dim r As New List(Of Tok)
             Dim prof = 0, casos = 0
             Dim primero = If(I < T.Count, T(I).Up, "")
-            Dim vistoSet = False, vistoSel = False
+            Dim vistoSet = False, vistoSel = False, vistoValues = False
             While I < T.Count
                 Dim k = T(I)
                 If k.Tipo = TT.Simbolo Then
@@ -154,17 +155,20 @@ Public Module TSql
                 ElseIf k.Tipo = TT.Palabra AndAlso prof = 0 Then
                     Dim u = k.Up
                     If u = "CASE" Then casos += 1
+                    If u = "VALUES" Then vistoValues = True
                     If u = "END" AndAlso casos > 0 Then
                         casos -= 1
                     ElseIf r.Count > 0 AndAlso Inicio.Contains(u) AndAlso Not (u = "ELSE" AndAlso casos > 0) Then
                         Dim prev = r(r.Count - 1).Up
                         Dim sigue = False
+                        If primero = "WITH" AndAlso prev = ")" AndAlso Not esExpr AndAlso {"SELECT", "INSERT", "UPDATE", "DELETE"}.Contains(u) Then sigue = True : primero = u
                         If u = "SELECT" AndAlso (prev = "UNION" OrElse prev = "ALL" OrElse prev = "INTERSECT" OrElse prev = "EXCEPT") Then sigue = True
-                        If u = "SELECT" AndAlso primero = "INSERT" AndAlso Not vistoSel AndAlso Not esExpr Then sigue = True : vistoSel = True
+                        If u = "SELECT" AndAlso primero = "INSERT" AndAlso Not vistoSel AndAlso Not vistoValues AndAlso Not esExpr Then sigue = True : vistoSel = True
                         If u = "SET" AndAlso primero = "UPDATE" AndAlso Not vistoSet AndAlso Not esExpr Then sigue = True : vistoSet = True
                         If u = "WITH" AndAlso Ver(1).Texto = "(" Then sigue = True
                         If u = "DELETE" AndAlso (prev = "ON" OrElse prev = "DELETE") Then sigue = True
                         If u = "UPDATE" AndAlso prev = "ON" Then sigue = True
+                        If u = "DROP" AndAlso primero = "ALTER" Then sigue = True
                         If Not sigue Then Exit While
                     End If
                 End If
@@ -230,14 +234,14 @@ Public Module TSql
                     s.Tipo = "DDL" : s.Toks = Tomar(False) : Return s
             End Select
             If k.Tipo <> TT.Palabra OrElse Not Inicio.Contains(u) OrElse u = "END" OrElse u = "ELSE" Then
-                Console.Error.WriteLine("skipped token '" & k.Texto & "' line " & k.Linea)
+                Console.Error.WriteLine(Origen & "skipped token '" & k.Texto & "' line " & k.Linea)
                 I += 1 : Return Nothing
             End If
             s.Toks = Tomar(False)
             Dim li = Motor.InicioLista(s.Toks)
-            If u = "SELECT" AndAlso s.Toks.Count > li + 1 AndAlso s.Toks(li).Tipo = TT.Variable AndAlso s.Toks(li + 1).Es("=", "+=") Then s.Tipo = "SELASIG"
-            If u = "INSERT" OrElse u = "UPDATE" OrElse u = "DELETE" OrElse u = "MERGE" OrElse u = "WITH" Then s.Tipo = "SQL"
-            If u = "SELECT" AndAlso s.Tipo <> "SELASIG" Then s.Tipo = "SQL"
+            If (u = "SELECT" OrElse u = "WITH") AndAlso s.Toks.Count > li + 1 AndAlso s.Toks(li).Tipo = TT.Variable AndAlso s.Toks(li + 1).Es("=", "+=") Then s.Tipo = "SELASIG"
+            If u = "INSERT" OrElse u = "UPDATE" OrElse u = "DELETE" OrElse u = "MERGE" Then s.Tipo = "SQL"
+            If (u = "SELECT" OrElse u = "WITH") AndAlso s.Tipo <> "SELASIG" Then s.Tipo = "SQL"
             Return s
         End Function
 
@@ -351,7 +355,8 @@ Public Class Traductor
             Dim nd = ns(i)
             Dim sigGrupo = i + 1 < ns.Count AndAlso ns(i + 1).Hijos IsNot Nothing
             If nd.Hijos IsNot Nothing Then
-                ps.Add(New Pieza With {.Texto = "(" & Nivel(nd.Hijos) & ")", .Operando = True}) : i += 1 : Continue While
+                Dim fecha = ps.Count > 0 AndAlso ps(ps.Count - 1).EsFuncion AndAlso {"tsql_getdate", "tsql_eomonth", "tsql_datefromparts"}.Contains(ps(ps.Count - 1).Texto)
+                ps.Add(New Pieza With {.Texto = "(" & Nivel(nd.Hijos) & ")" & If(fecha, " COLLATE FECHA", ""), .Operando = True}) : i += 1 : Continue While
             End If
             Dim k = nd.K
             Select Case k.Tipo
@@ -373,13 +378,13 @@ Public Class Traductor
                                 If j2 >= 0 Then estilo = Nivel(resto.Skip(j2 + 1).ToList())
                             End If
                             Dim tipoTexto = String.Join("", tipo.Select(Function(h) If(h.Hijos IsNot Nothing, "(" & String.Join(",", h.Hijos.Where(Function(x) x.K IsNot Nothing AndAlso x.K.Texto <> ",").Select(Function(x) x.K.Texto)) & ")", h.K.Texto)))
-                            ps.Add(New Pieza With {.Texto = If(estilo Is Nothing, "tsql_cast(", "tsql_convert(") & Nivel(expr) & ", '" & tipoTexto & "'" & If(estilo Is Nothing, "", ", " & estilo) & ")", .Operando = True})
+                            ps.Add(New Pieza With {.Texto = If(estilo Is Nothing, "tsql_cast(", "tsql_convert(") & Nivel(expr) & ", '" & tipoTexto & "'" & If(estilo Is Nothing, "", ", " & estilo) & ")" & If(TiposFecha.Contains(TipoSql.Desde(tipoTexto).Nombre), " COLLATE FECHA", ""), .Operando = True})
                             i += 2 : Continue While
                         End If
                         If ConParte.Contains(u) Then
                             Dim h2 = New List(Of Nodo)(hijos)
                             If h2.Count > 0 AndAlso h2(0).K IsNot Nothing Then h2(0) = New Nodo With {.K = New Tok With {.Tipo = TT.Cadena, .Texto = h2(0).K.Texto}}
-                            ps.Add(New Pieza With {.Texto = "tsql_" & u.ToLowerInvariant() & "(" & Nivel(h2) & ")", .Operando = True})
+                            ps.Add(New Pieza With {.Texto = "tsql_" & u.ToLowerInvariant() & "(" & Nivel(h2) & ")" & If(u = "DATEADD", " COLLATE FECHA", ""), .Operando = True})
                             i += 2 : Continue While
                         End If
                         If u = "STRING_SPLIT" Then
@@ -436,7 +441,9 @@ Public Class Traductor
                     Else
                         Dim p = If(v.StartsWith("@@"), "@__" & v.Substring(2), v)
                         Usadas.Add(p)
-                        ps.Add(New Pieza With {.Texto = p, .Operando = True})
+                        Dim var As Variable = Nothing
+                        Dim fecha = Marco IsNot Nothing AndAlso Marco.Vars.TryGetValue(v, var) AndAlso var.Tipo IsNot Nothing AndAlso TiposFecha.Contains(var.Tipo.Nombre)
+                        ps.Add(New Pieza With {.Texto = p & If(fecha, " COLLATE FECHA", ""), .Operando = True})
                     End If
                 Case TT.Cadena
                     Dim lit = k.Texto

@@ -17,12 +17,26 @@ Public Module Valores
     Private ReadOnly Dias As String() = {"Domingo", "Lunes", "Martes", "Miércoles", "Jueves", "Viernes", "Sábado"}
     Private ReadOnly Formatos As String() = {"yyyy-MM-dd HH:mm:ss.FFFFFFF", "yyyy-MM-dd HH:mm:ss", "yyyy-MM-dd", "yyyyMMdd", "yyyy-MM-ddTHH:mm:ss.FFFFFFF", "yyyy-MM-dd HH:mm", "yyyy-M-d", "d/M/yyyy", "d/M/yyyy H:mm:ss", "M/d/yyyy H:mm:ss", "M/d/yyyy h:mm:ss tt", "d/M/yyyy h:mm:ss tt"}
 
+    Public ReadOnly TiposFecha As String() = {"date", "datetime", "datetime2", "smalldatetime"}
+
+    ''' <summary>Date text in one comparable form (collation FECHA): '2025-12-31' equals '2025-12-31 00:00:00'.</summary>
+    Public Function NormalFecha(s As String) As String
+        If s IsNot Nothing AndAlso s.Length = 8 AndAlso s.All(AddressOf Char.IsDigit) Then s = s.Substring(0, 4) & "-" & s.Substring(4, 2) & "-" & s.Substring(6)
+        If s Is Nothing OrElse s.Length < 10 OrElse s(4) <> "-"c OrElse s(7) <> "-"c Then Return s
+        If s.Length = 10 Then Return s & " 00:00:00"
+        If s(10) = "T"c Then s = s.Substring(0, 10) & " " & s.Substring(11).TrimEnd("Z"c)
+        If s.Length = 16 Then Return s & ":00"
+        If s.Length > 19 AndAlso s(19) = "."c Then s = s.TrimEnd("0"c).TrimEnd("."c)
+        Return s
+    End Function
+
     Public Function TextoFecha(f As DateTime) As String
         Return f.ToString(If(f.Millisecond <> 0, "yyyy-MM-dd HH:mm:ss.fff", "yyyy-MM-dd HH:mm:ss"), Inv)
     End Function
 
     Public Function AFecha(v As Object) As DateTime
         If TypeOf v Is DateTime Then Return CDate(v)
+        If TypeOf v Is Long AndAlso CLng(v) > 10000100 Then v = v.ToString() ' 'yyyyMMdd' turned into a number by the column's affinity
         If TypeOf v Is Long OrElse TypeOf v Is Double Then Return New DateTime(1900, 1, 1).AddDays(CDbl(v))
         Dim s = CStr(v).Trim()
         Dim f As DateTime
@@ -218,10 +232,15 @@ Public Module Valores
 
     ''' <summary>Registers the T-SQL built-ins on a SQLite connection.</summary>
     Public Sub Registrar(cn As SqliteConnection, m As Motor)
+        cn.CreateCollation("FECHA", New Comparison(Of String)(Function(a, b) String.CompareOrdinal(NormalFecha(a), NormalFecha(b))))
         cn.CreateFunction(Of Object, Object, Object)("tsql_add", Function(a, b) Sumar(a, b))
         cn.CreateFunction(Of Object, String, Object)("tsql_cast", Function(v, t) Convertir(v, t))
         cn.CreateFunction(Of Object, String, Object, Object)("tsql_convert", Function(v, t, s) ConvertirEstilo(v, t, s))
-        cn.CreateFunction(Of Object)("tsql_getdate", Function() TextoFecha(DateTime.Now))
+        ' GETDATE es datetime: redondeado a 1/300 s, como lo lee y lo devuelve el protocolo.
+        cn.CreateFunction(Of Object)("tsql_getdate", Function()
+                                                         Dim a = DateTime.Now
+                                                         Return TextoFecha(a.Date.AddMilliseconds(Math.Round(Math.Round(a.TimeOfDay.TotalMilliseconds * 0.3) / 0.3)))
+                                                     End Function)
         cn.CreateFunction(Of Object)("tsql_newid", Function() Guid.NewGuid().ToString())
         cn.CreateFunction(Of Object, Object, Object, Object)("tsql_dateadd", Function(p, n, f) DateAdd(p, n, f))
         cn.CreateFunction(Of Object, Object, Object, Object)("tsql_datediff", Function(p, a, b) DateDiff(p, a, b))

@@ -2,7 +2,19 @@ Imports System.Windows.Forms
 
 ' El login (frmLogin) contra el sustituto de SQL Server, en el ambiente de pruebas: catálogos propios
 ' de estas pruebas creados desde src/Database, con el administrador sembrado (admin / Pharma360!).
+<Collection("VariablesGlobalesP360")>
 Public Class LoginTests
+    Implements IDisposable
+
+    Private ReadOnly pruebas As String = CStr(Pharma360.My.MySettings.Default("Pharma360ConnectionStringEntornoP360Pruebas"))
+    Private ReadOnly seguridad As String = CStr(Pharma360.My.MySettings.Default("Pharma360SeguridadConnectionString"))
+
+    ' Las demás pruebas siguen en el ambiente productivo, como tras un login normal.
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Pharma360.My.MySettings.Default("Pharma360ConnectionStringEntornoP360Pruebas") = pruebas
+        Pharma360.My.MySettings.Default("Pharma360SeguridadConnectionString") = seguridad
+        Pharma360.vg_connectionStringP360 = Pharma360.GetConnectionStringySeteaAmbienteP360(True)
+    End Sub
 
     Private Shared Function NuevoLogin(usuario As String, clave As String) As Pharma360.frmLogin
         Pharma360.My.MySettings.Default("Pharma360ConnectionStringEntornoP360Pruebas") = "Data Source=127.0.0.1,14330;Initial Catalog=Pharma360_Tests_Login;User ID=sa;Password=P360Local;Encrypt=False"

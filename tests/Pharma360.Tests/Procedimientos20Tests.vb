@@ -3,6 +3,7 @@
 ' SQL Server en 127.0.0.1,14330 (catálogo de My.Settings), sobre filas propias de cada prueba (año 2031, códigos únicos).
 Imports System.Data.SqlClient
 
+<Collection("VariablesGlobalesP360")>
 Public Class Procedimientos20Tests
 
     Private ReadOnly n As Integer = 100000 + Math.Abs(Guid.NewGuid().GetHashCode() Mod 800000)
@@ -11,6 +12,7 @@ Public Class Procedimientos20Tests
     Private ReadOnly lin As String, pob As String, prov As String, item As String, cli As String, brick As String
 
     Sub New()
+        Pharma360.vg_connectionStringP360 = Pharma360.GetConnectionStringySeteaAmbienteP360(True)
         colab = n : sup = n + 1
         lin = n.ToString("X5") : pob = "TP" & n : prov = "PV" & n : item = "TI" & n : cli = "TC" & n : brick = "TB" & n
     End Sub

@@ -113,12 +113,31 @@ Public Class SqlServerStandInTests
     End Sub
 
     <Fact>
+    Public Sub LosValoresGuardadosSeComparanYTipificanComoEnSqlServer()
+        Ejecutar("IF OBJECT_ID('dbo.T_PRUEBA_TIPOS_STANDIN') IS NULL CREATE TABLE dbo.T_PRUEBA_TIPOS_STANDIN (id int IDENTITY(1,1) PRIMARY KEY, lote varchar(40), monto decimal(18,2), fecha date)")
+        Ejecutar("IF OBJECT_ID('dbo.V_PRUEBA_TIPOS_STANDIN') IS NULL EXEC('CREATE VIEW dbo.V_PRUEBA_TIPOS_STANDIN AS SELECT id, lote, monto FROM dbo.T_PRUEBA_TIPOS_STANDIN')")
+        Ejecutar("IF TYPE_ID('dbo.TipoPruebaStandIn') IS NULL CREATE TYPE dbo.TipoPruebaStandIn AS TABLE (codigo int, monto decimal(18,2))")
+        Dim clave = Lote()
+        Dim vacia As New DataTable()
+        Using da As New SqlDataAdapter("SELECT id, monto FROM dbo.V_PRUEBA_TIPOS_STANDIN WHERE lote = @lote", Cadena)
+            da.SelectCommand.Parameters.AddWithValue("@lote", clave)
+            da.Fill(vacia)
+        End Using
+        Assert.Equal(GetType(Integer), vacia.Columns("id").DataType)
+        Assert.Equal(GetType(Decimal), vacia.Columns("monto").DataType)
+        Ejecutar("INSERT INTO dbo.T_PRUEBA_TIPOS_STANDIN (lote, monto, fecha) VALUES (@p0, @p1, @p2)", clave, 1.23456D, #12/31/2025#)
+        Assert.Equal(1, Ejecutar("SELECT COUNT(*) FROM dbo.T_PRUEBA_TIPOS_STANDIN WHERE lote = @p0 AND monto = @p1 AND fecha <= '2025-12-31'", clave, 1.23D))
+        Assert.Equal(2.5D, Convert.ToDecimal(Ejecutar("DECLARE @t dbo.TipoPruebaStandIn" & vbCrLf & "INSERT INTO @t (codigo, monto) VALUES (1, 2.5)" & vbCrLf & "SELECT SUM(monto) FROM @t")))
+    End Sub
+
+    <Fact>
     Public Sub LosErroresLleganComoLosDeSqlServer()
         Ejecutar("IF OBJECT_ID('dbo.T_PRUEBA_CLAVE_STANDIN') IS NULL CREATE TABLE dbo.T_PRUEBA_CLAVE_STANDIN (clave varchar(40) PRIMARY KEY)")
         Dim clave = Lote()
         Ejecutar("INSERT INTO dbo.T_PRUEBA_CLAVE_STANDIN (clave) VALUES (@p0)", clave)
         Assert.Equal(2627, Assert.Throws(Of SqlException)(Sub() Ejecutar("INSERT INTO dbo.T_PRUEBA_CLAVE_STANDIN (clave) VALUES (@p0)", clave)).Number)
         Assert.Equal(208, Assert.Throws(Of SqlException)(Sub() Ejecutar("SELECT * FROM dbo.T_NO_EXISTE")).Number)
+        Assert.Equal(207, Assert.Throws(Of SqlException)(Sub() Ejecutar("SELECT [no_existe] FROM dbo.T_PRUEBA_CLAVE_STANDIN WHERE clave = @p0", clave)).Number)
         Dim ex = Assert.Throws(Of SqlException)(Sub() Ejecutar("RAISERROR('Falla %s', 16, 1, 'controlada')"))
         Assert.Equal(50000, ex.Number)
         Assert.Equal("Falla controlada", ex.Errors(0).Message)

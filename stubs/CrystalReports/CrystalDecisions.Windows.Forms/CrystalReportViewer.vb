@@ -15,6 +15,16 @@ Namespace CrystalDecisions.Windows.Forms
             Controls.Add(_texto)
         End Sub
 
+        Private _liberando As Boolean
+
+        ' Disposes once, as a Windows Forms control does on .NET: the viewer form disposes the viewer again from its
+        ' Disposed handler.
+        Protected Overrides Sub Dispose(disposing As Boolean)
+            If _liberando Then Return
+            _liberando = True
+            MyBase.Dispose(disposing)
+        End Sub
+
         Public Property ActiveViewIndex As Integer
 
         ''' <summary>The ReportDocument shown.</summary>

@@ -980,8 +980,32 @@ Namespace DevExpress.XtraEditors
 
         Public Sub New()
             AppearanceLink.Link(_props.Appearance, Me)
-            AddHandler Properties.Items.CollectionChanged, Sub(s, e) BuildButtons()
+            AddHandler Properties.Items.CollectionChanged, Sub(s, e)
+                                                               ' a value set before the items (designer order) selects its item once it is there
+                                                               If _index < 0 AndAlso _pendiente IsNot Nothing Then _index = IndiceDe(_pendiente)
+                                                               BuildButtons()
+                                                           End Sub
         End Sub
+
+        Private _pendiente As Object
+
+        Private Function IndiceDe(v As Object) As Integer
+            For i = 0 To Properties.Items.Count - 1
+                If Object.Equals(Properties.Items(i).Value, v) OrElse (v IsNot Nothing AndAlso Convert.ToString(Properties.Items(i).Value) = Convert.ToString(v)) Then Return i
+            Next
+            Return -1
+        End Function
+
+        ''' <summary>The display text of the selected item.</summary>
+        Public Overrides Property Text As String
+            Get
+                If _index < 0 OrElse _index >= Properties.Items.Count Then Return String.Empty
+                Return Convert.ToString(Properties.Items(_index).Description)
+            End Get
+            Set(value As String)
+                MyBase.Text = value
+            End Set
+        End Property
 
         Public ReadOnly Property Properties As RepositoryItemRadioGroup
             Get
@@ -1067,10 +1091,8 @@ Namespace DevExpress.XtraEditors
                 Return Properties.Items(_index).Value
             End Get
             Set(v As Object)
-                Dim idx = -1
-                For i = 0 To Properties.Items.Count - 1
-                    If Object.Equals(Properties.Items(i).Value, v) OrElse (v IsNot Nothing AndAlso Convert.ToString(Properties.Items(i).Value) = Convert.ToString(v)) Then idx = i : Exit For
-                Next
+                Dim idx = IndiceDe(v)
+                _pendiente = If(idx < 0, v, Nothing)
                 SelectedIndex = idx
             End Set
         End Property
@@ -1280,9 +1302,31 @@ Namespace DevExpress.XtraEditors
                 Return MyBase.DataSource
             End Get
             Set(value As Object)
+                Dim bs = TryCast(value, BindingSource)
+                If bs IsNot Nothing Then
+                    AddHandler bs.DataMemberChanged, Sub() If bs.DataMember <> "" Then _miembro = bs.DataMember
+                    AddHandler bs.DataSourceChanged, Sub() ResuelveMiembro(bs)
+                End If
                 MyBase.DataSource = value
             End Set
         End Property
+
+        Private _miembro As String = ""
+
+        ' Mono's BindingSource drops a DataMember that names a table of the DataSet behind another BindingSource
+        ' (.NET keeps it and lists that table): the table is then bound from the DataSet itself.
+        Private Sub ResuelveMiembro(bs As BindingSource)
+            Dim interno = TryCast(bs.DataSource, BindingSource)
+            If interno Is Nothing OrElse bs.DataMember <> "" OrElse _miembro = "" Then Return
+            Dim aplica = Sub()
+                             If interno.DataMember = "" AndAlso TypeOf interno.DataSource Is System.Data.DataSet AndAlso bs.DataSource Is interno Then
+                                 bs.DataSource = interno.DataSource
+                                 bs.DataMember = _miembro
+                             End If
+                         End Sub
+            AddHandler interno.DataSourceChanged, Sub() aplica()
+            aplica()
+        End Sub
 
         Public Shadows Property DisplayMember As String
             Get

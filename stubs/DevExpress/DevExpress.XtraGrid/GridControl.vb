@@ -128,7 +128,8 @@ Namespace DevExpress.XtraGrid
         End Sub
 
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
-            _init += 1
+            ' a flag, not a count: the main window's designer parts begin some grids twice and end them once
+            _init = 1
         End Sub
 
         Public Sub EndInit() Implements ISupportInitialize.EndInit
