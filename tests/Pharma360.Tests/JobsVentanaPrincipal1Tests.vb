@@ -123,6 +123,22 @@ Public Class JobsVentanaPrincipal1Tests
         Assert.False(f.btnVisualiza.Enabled)
     End Sub
 
+    ' Líneas y segmentos (manejadores unidos desde src/Jalneren): el refresco trae lo de la base y la edición se graba.
+    <Fact>
+    Public Sub LineasYSegmentos_RefrescanYGraban()
+        Pulsar(f.btnRefreshLineas)
+        Dim linea = f.DS_lineas_ADM.T_LINEAS.Select("COD_LINEA = '" & fx.Linea & "'").Single()
+        linea("NOMBRE") = "Linea editada " & n
+        Responder(Sub() f.btnGrabarLineas.PerformClick())
+        Assert.Equal("Linea editada " & n, Ejecutar("SELECT NOMBRE FROM dbo.T_LINEAS WHERE COD_LINEA = @p0", fx.Linea))
+        Ejecutar("INSERT INTO ddd.T_SEGMENTOS (COD_SEG, DES_SEGMENTO, COD_LINEA) VALUES (@p0, 'SEG', @p1)", n, fx.Linea)
+        Pulsar(f.btnRefrescarSegmentos)
+        Dim segmento = f.DS_Segmentos_ADMIN.T_SEGMENTOS.Select("COD_SEG = " & n).Single()
+        segmento("DES_SEGMENTO") = "SEG " & n
+        Responder(Sub() f.btnGrabarSegmentos.PerformClick())
+        Assert.Equal("SEG " & n, Ejecutar("SELECT DES_SEGMENTO FROM ddd.T_SEGMENTOS WHERE COD_SEG = @p0", n))
+    End Sub
+
     ' J15: una versión de pagos nueva se graba en incentivos.T_VERSION_PAGOS al confirmar.
     <Fact>
     Public Sub VersionPagos_GrabaLaVersionNueva()
