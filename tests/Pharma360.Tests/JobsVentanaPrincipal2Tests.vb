@@ -373,6 +373,39 @@ Public Class JobsVentanaPrincipal2Tests
         Assert.NotNull(mensaje)
         Assert.Matches("(?im)^content-type: application/pdf", mensaje)
     End Sub
+
+    ' Cada reporte del centro de reportes que arma ejecutaReporteDevexpress produce su documento y lo envía en PDF.
+    <Theory>
+    <InlineData("recurso_reporte_Cyritia2_nombre")>
+    <InlineData("recurso_reporte_FuerzaVentasPanelProductos_nombre")>
+    <InlineData("recurso_reporte_FuerzaVentasPanelProductos_sinDDD_nombre")>
+    <InlineData("recurso_reporte_ProductividadRecetaria_nombre")>
+    Public Sub ReporteDevexpress_CadaReporteSeEnviaEnPdf(recurso As String)
+        Dim reporte = Pharma360.My.Resources.ResourceManager.GetString(recurso)
+        Pharma360.tablaFiltrosSeleccionadosenUserControlAnaliticsBIP360 = Pharma360.Module_FiltrosReportes.crearTablaFiltroReportes()
+        Dim contactos As New DataTable()
+        For Each c In {"CODIGO", "NOMBRE", "email", "EMAIL_SUPERVISOR"} : contactos.Columns.Add(c) : Next
+        contactos.Rows.Add("1", "Gerente " & n, "reporte" & n & "@localhost", "")
+        Pharma360.vg_array_colaboradoresaenviarmail = New DataRowView() {New DataView(contactos).Item(0)}
+        Dim antes = Application.OpenForms.Cast(Of Form)().ToList()
+        Dim directorio = Environment.CurrentDirectory
+        Environment.CurrentDirectory = AppDomain.CurrentDomain.BaseDirectory
+        Try
+            Responder(Sub() Pharma360.ejecutaReporteCrystaloDevexpress("Devexpress", reporte, #3/20/2031#, #3/20/2031#, "MAT", True))
+        Finally
+            Environment.CurrentDirectory = directorio
+            Pharma360.vg_array_colaboradoresaenviarmail = Nothing
+        End Try
+        For Each vista In Application.OpenForms.Cast(Of Form)().Except(antes).ToList() : vista.Close() : Next
+        Dim mensaje As String = Nothing
+        For intento = 1 To 50
+            mensaje = If(IO.Directory.Exists(Buzon), IO.Directory.GetFiles(Buzon).Select(Function(f) IO.File.ReadAllText(f)).FirstOrDefault(Function(m) m.Contains("reporte" & n & "@localhost")), Nothing)
+            If mensaje IsNot Nothing Then Exit For
+            Threading.Thread.Sleep(100)
+        Next
+        Assert.NotNull(mensaje)
+        Assert.Matches("(?im)^content-type: application/pdf", mensaje)
+    End Sub
 #End Region
 
 #Region "Gestión de pedidos"
