@@ -571,9 +571,70 @@ BEGIN
 END
 GO
 
--- Gráfico del reporte de fuerza de ventas (prescripciones): por mes del periodo (@p_periodo MTD, QTD, YTD o MAT hasta @p_fechaCorte) y
--- colaborador (@p_agrupamiento: código o nombre, vacío = todos; un supervisor incluye su equipo), cantidades del laboratorio
--- y del mercado del mes (q_0) y del mismo mes del año anterior (q_1), crecimientos, participaciones e índice de evolución.
+-- Reporte de fuerza de ventas sobre una auditoría (@p_fuente 'RX': prescripciones; 'VTA': unidades de mercado): por mes
+-- del periodo (@p_periodo MTD, QTD, YTD o MAT hasta @p_fechaCorte) y colaborador (@p_agrupamiento: código o nombre,
+-- vacío = todos; un supervisor incluye su equipo), cantidades del laboratorio y del mercado del mes (q_0) y del mismo mes
+-- del año anterior (q_1). @p_porSegmento 0 devuelve el gráfico (crecimientos, participaciones e índice de evolución por
+-- mes y colaborador); 1, la tabla de cantidades por mes, colaborador y segmento.
+CREATE PROCEDURE [dbo].[SP_ReporteFuerzaVentasAuditoria]
+    @p_fuente varchar(3),
+    @p_fechaCorte datetime,
+    @p_agrupamiento varchar(100),
+    @p_periodo varchar(20),
+    @p_porSegmento bit
+AS
+BEGIN
+    SET NOCOUNT ON;
+    DECLARE @kFin int, @kIni int, @colab int;
+    EXEC dbo.SP_VentanaReportes @p_fechaCorte, @p_periodo, @p_agrupamiento, @kIni OUTPUT, @kFin OUTPUT, @colab OUTPUT;
+    IF @kIni IS NULL RETURN;
+    IF OBJECT_ID('tempdb..#h') IS NOT NULL OR OBJECT_ID('#h') IS NOT NULL DROP TABLE #h;
+    IF OBJECT_ID('tempdb..#r') IS NOT NULL OR OBJECT_ID('#r') IS NOT NULL DROP TABLE #r;
+    -- Hechos de la fuente en el periodo o en el mismo periodo del año anterior (k = año * 12 + mes).
+    CREATE TABLE #h (fecha_ord datetime, cod_colab int, cod_seg int, k int, lq decimal(18,4), mq decimal(18,4));
+    IF @p_fuente = 'RX'
+        INSERT INTO #h (fecha_ord, cod_colab, cod_seg, k, lq, mq)
+        SELECT DATEFROMPARTS(YEAR(f.fecha_ord), MONTH(f.fecha_ord), 1), f.COD_COLAB, f.COD_SEG, YEAR(f.fecha_ord) * 12 + MONTH(f.fecha_ord),
+               CASE WHEN f.cod_presentacion IN (SELECT COD_PRESENTACION_RX FROM dbo.T_ITEMS WHERE COD_PRESENTACION_RX IS NOT NULL) THEN f.PRESCRIPCIONES ELSE 0 END, f.PRESCRIPCIONES
+        FROM prescr.T_FACT_AUDITRX f;
+    ELSE
+        INSERT INTO #h (fecha_ord, cod_colab, cod_seg, k, lq, mq)
+        SELECT DATEFROMPARTS(YEAR(f.fecha_ord), MONTH(f.fecha_ord), 1), f.COD_COLAB, f.COD_SEG, YEAR(f.fecha_ord) * 12 + MONTH(f.fecha_ord),
+               CASE WHEN f.cod_presentacion IN (SELECT COD_PRESENTACION_DDD FROM dbo.T_ITEMS WHERE COD_PRESENTACION_DDD IS NOT NULL) THEN f.UNIDADES ELSE 0 END, f.UNIDADES
+        FROM ddd.T_FACT_AUDITVTA f;
+    DELETE FROM #h WHERE NOT (k BETWEEN @kIni AND @kFin OR k + 12 BETWEEN @kIni AND @kFin)
+        OR (@colab IS NOT NULL AND cod_colab NOT IN (SELECT COD_COLAB FROM dbo.T_COLABORADOR WHERE COD_COLAB = @colab OR T_C_COD_COLAB = @colab));
+    CREATE TABLE #r (fecha_ord datetime, cod_colab int, cod_seg int, lq_0 decimal(18,4), mq_0 decimal(18,4), lq_1 decimal(18,4), mq_1 decimal(18,4));
+    INSERT INTO #r (fecha_ord, cod_colab, cod_seg, lq_0, mq_0)
+    SELECT fecha_ord, cod_colab, cod_seg, lq, mq FROM #h WHERE k BETWEEN @kIni AND @kFin;
+    INSERT INTO #r (fecha_ord, cod_colab, cod_seg, lq_1, mq_1)
+    SELECT DATEADD(year, 1, fecha_ord), cod_colab, cod_seg, lq, mq FROM #h WHERE k + 12 BETWEEN @kIni AND @kFin;
+    IF @p_porSegmento = 0
+        SELECT g.fecha_ord, YEAR(g.fecha_ord) AS anio, DATENAME(month, g.fecha_ord) AS mes, ISNULL(co.NOMBRE, '') AS colaborador,
+               g.lq_0, g.mq_0, g.lq_1, g.mq_1,
+               CASE WHEN ISNULL(g.mq_1, 0) <> 0 THEN 100.0 * (ISNULL(g.mq_0, 0) - g.mq_1) / g.mq_1 ELSE 0 END AS crecimientomercado,
+               CASE WHEN ISNULL(g.lq_1, 0) <> 0 THEN 100.0 * (ISNULL(g.lq_0, 0) - g.lq_1) / g.lq_1 ELSE 0 END AS crecimientolaboratorio,
+               CASE WHEN ISNULL(g.mq_0, 0) <> 0 THEN 100.0 * ISNULL(g.lq_0, 0) / g.mq_0 ELSE 0 END AS participacion_q0,
+               CASE WHEN ISNULL(g.mq_1, 0) <> 0 THEN 100.0 * ISNULL(g.lq_1, 0) / g.mq_1 ELSE 0 END AS participacion_q1,
+               CASE WHEN ISNULL(g.mq_0, 0) <> 0 AND ISNULL(g.lq_1, 0) <> 0 THEN 100.0 * (1.0 * g.lq_0 / g.mq_0) / (1.0 * g.lq_1 / g.mq_1) ELSE 0 END AS ie
+        FROM (SELECT fecha_ord, cod_colab, SUM(lq_0) AS lq_0, SUM(mq_0) AS mq_0, SUM(lq_1) AS lq_1, SUM(mq_1) AS mq_1
+              FROM #r GROUP BY fecha_ord, cod_colab) g
+        LEFT JOIN dbo.T_COLABORADOR co ON co.COD_COLAB = g.cod_colab
+        ORDER BY g.fecha_ord, colaborador;
+    ELSE
+        SELECT g.fecha_ord, ISNULL(co.NOMBRE, '') AS colaborador, YEAR(g.fecha_ord) AS anio, DATENAME(month, g.fecha_ord) AS mes,
+               s.DES_SEGMENTO AS segmento, g.lq_0, g.mq_0, g.lq_1, g.mq_1
+        FROM (SELECT fecha_ord, cod_colab, cod_seg, SUM(lq_0) AS lq_0, SUM(mq_0) AS mq_0, SUM(lq_1) AS lq_1, SUM(mq_1) AS mq_1
+              FROM #r GROUP BY fecha_ord, cod_colab, cod_seg) g
+        LEFT JOIN dbo.T_COLABORADOR co ON co.COD_COLAB = g.cod_colab
+        LEFT JOIN ddd.T_SEGMENTOS s ON s.COD_SEG = g.cod_seg
+        ORDER BY g.fecha_ord, colaborador, segmento;
+    DROP TABLE #r;
+    DROP TABLE #h;
+END
+GO
+
+-- Gráfico del reporte de fuerza de ventas (prescripciones).
 CREATE PROCEDURE [dbo].[SP_GetFactAuditRXReporteGrafico]
     @p_fechaCorte datetime,
     @p_agrupamiento varchar(100),
@@ -581,33 +642,7 @@ CREATE PROCEDURE [dbo].[SP_GetFactAuditRXReporteGrafico]
 AS
 BEGIN
     SET NOCOUNT ON;
-    DECLARE @kFin int, @kIni int, @colab int;
-    EXEC dbo.SP_VentanaReportes @p_fechaCorte, @p_periodo, @p_agrupamiento, @kIni OUTPUT, @kFin OUTPUT, @colab OUTPUT;
-    IF @kIni IS NULL RETURN;
-    IF OBJECT_ID('tempdb..#r') IS NOT NULL OR OBJECT_ID('#r') IS NOT NULL DROP TABLE #r;
-    CREATE TABLE #r (fecha_ord datetime, cod_colab int, cod_seg int, lq_0 decimal(18,4), mq_0 decimal(18,4), lq_1 decimal(18,4), mq_1 decimal(18,4));
-    INSERT INTO #r (fecha_ord, cod_colab, cod_seg, lq_0, mq_0)
-    SELECT DATEFROMPARTS(YEAR(f.fecha_ord), MONTH(f.fecha_ord), 1), f.COD_COLAB, f.COD_SEG, CASE WHEN f.cod_presentacion IN (SELECT COD_PRESENTACION_RX FROM dbo.T_ITEMS WHERE COD_PRESENTACION_RX IS NOT NULL) THEN f.PRESCRIPCIONES ELSE 0 END, f.PRESCRIPCIONES
-    FROM prescr.T_FACT_AUDITRX f
-    WHERE YEAR(f.fecha_ord) * 12 + MONTH(f.fecha_ord) BETWEEN @kIni AND @kFin
-      AND (@colab IS NULL OR f.COD_COLAB IN (SELECT COD_COLAB FROM dbo.T_COLABORADOR WHERE COD_COLAB = @colab OR T_C_COD_COLAB = @colab));
-    INSERT INTO #r (fecha_ord, cod_colab, cod_seg, lq_1, mq_1)
-    SELECT DATEFROMPARTS(YEAR(f.fecha_ord) + 1, MONTH(f.fecha_ord), 1), f.COD_COLAB, f.COD_SEG, CASE WHEN f.cod_presentacion IN (SELECT COD_PRESENTACION_RX FROM dbo.T_ITEMS WHERE COD_PRESENTACION_RX IS NOT NULL) THEN f.PRESCRIPCIONES ELSE 0 END, f.PRESCRIPCIONES
-    FROM prescr.T_FACT_AUDITRX f
-    WHERE YEAR(f.fecha_ord) * 12 + MONTH(f.fecha_ord) + 12 BETWEEN @kIni AND @kFin
-      AND (@colab IS NULL OR f.COD_COLAB IN (SELECT COD_COLAB FROM dbo.T_COLABORADOR WHERE COD_COLAB = @colab OR T_C_COD_COLAB = @colab));
-    SELECT g.fecha_ord, YEAR(g.fecha_ord) AS anio, DATENAME(month, g.fecha_ord) AS mes, ISNULL(co.NOMBRE, '') AS colaborador,
-           g.lq_0, g.mq_0, g.lq_1, g.mq_1,
-           CASE WHEN ISNULL(g.mq_1, 0) <> 0 THEN 100.0 * (ISNULL(g.mq_0, 0) - g.mq_1) / g.mq_1 ELSE 0 END AS crecimientomercado,
-           CASE WHEN ISNULL(g.lq_1, 0) <> 0 THEN 100.0 * (ISNULL(g.lq_0, 0) - g.lq_1) / g.lq_1 ELSE 0 END AS crecimientolaboratorio,
-           CASE WHEN ISNULL(g.mq_0, 0) <> 0 THEN 100.0 * ISNULL(g.lq_0, 0) / g.mq_0 ELSE 0 END AS participacion_q0,
-           CASE WHEN ISNULL(g.mq_1, 0) <> 0 THEN 100.0 * ISNULL(g.lq_1, 0) / g.mq_1 ELSE 0 END AS participacion_q1,
-           CASE WHEN ISNULL(g.mq_0, 0) <> 0 AND ISNULL(g.lq_1, 0) <> 0 THEN 100.0 * (1.0 * g.lq_0 / g.mq_0) / (1.0 * g.lq_1 / g.mq_1) ELSE 0 END AS ie
-    FROM (SELECT fecha_ord, cod_colab, SUM(lq_0) AS lq_0, SUM(mq_0) AS mq_0, SUM(lq_1) AS lq_1, SUM(mq_1) AS mq_1
-          FROM #r GROUP BY fecha_ord, cod_colab) g
-    LEFT JOIN dbo.T_COLABORADOR co ON co.COD_COLAB = g.cod_colab
-    ORDER BY g.fecha_ord, colaborador;
-    DROP TABLE #r;
+    EXEC dbo.SP_ReporteFuerzaVentasAuditoria 'RX', @p_fechaCorte, @p_agrupamiento, @p_periodo, 0;
 END
 GO
 
@@ -619,35 +654,11 @@ CREATE PROCEDURE [dbo].[SP_GetFactAuditRXReporteStandard]
 AS
 BEGIN
     SET NOCOUNT ON;
-    DECLARE @kFin int, @kIni int, @colab int;
-    EXEC dbo.SP_VentanaReportes @p_fechaCorte, @p_periodo, @p_agrupamiento, @kIni OUTPUT, @kFin OUTPUT, @colab OUTPUT;
-    IF @kIni IS NULL RETURN;
-    IF OBJECT_ID('tempdb..#r') IS NOT NULL OR OBJECT_ID('#r') IS NOT NULL DROP TABLE #r;
-    CREATE TABLE #r (fecha_ord datetime, cod_colab int, cod_seg int, lq_0 decimal(18,4), mq_0 decimal(18,4), lq_1 decimal(18,4), mq_1 decimal(18,4));
-    INSERT INTO #r (fecha_ord, cod_colab, cod_seg, lq_0, mq_0)
-    SELECT DATEFROMPARTS(YEAR(f.fecha_ord), MONTH(f.fecha_ord), 1), f.COD_COLAB, f.COD_SEG, CASE WHEN f.cod_presentacion IN (SELECT COD_PRESENTACION_RX FROM dbo.T_ITEMS WHERE COD_PRESENTACION_RX IS NOT NULL) THEN f.PRESCRIPCIONES ELSE 0 END, f.PRESCRIPCIONES
-    FROM prescr.T_FACT_AUDITRX f
-    WHERE YEAR(f.fecha_ord) * 12 + MONTH(f.fecha_ord) BETWEEN @kIni AND @kFin
-      AND (@colab IS NULL OR f.COD_COLAB IN (SELECT COD_COLAB FROM dbo.T_COLABORADOR WHERE COD_COLAB = @colab OR T_C_COD_COLAB = @colab));
-    INSERT INTO #r (fecha_ord, cod_colab, cod_seg, lq_1, mq_1)
-    SELECT DATEFROMPARTS(YEAR(f.fecha_ord) + 1, MONTH(f.fecha_ord), 1), f.COD_COLAB, f.COD_SEG, CASE WHEN f.cod_presentacion IN (SELECT COD_PRESENTACION_RX FROM dbo.T_ITEMS WHERE COD_PRESENTACION_RX IS NOT NULL) THEN f.PRESCRIPCIONES ELSE 0 END, f.PRESCRIPCIONES
-    FROM prescr.T_FACT_AUDITRX f
-    WHERE YEAR(f.fecha_ord) * 12 + MONTH(f.fecha_ord) + 12 BETWEEN @kIni AND @kFin
-      AND (@colab IS NULL OR f.COD_COLAB IN (SELECT COD_COLAB FROM dbo.T_COLABORADOR WHERE COD_COLAB = @colab OR T_C_COD_COLAB = @colab));
-    SELECT g.fecha_ord, ISNULL(co.NOMBRE, '') AS colaborador, YEAR(g.fecha_ord) AS anio, DATENAME(month, g.fecha_ord) AS mes,
-           s.DES_SEGMENTO AS segmento, g.lq_0, g.mq_0, g.lq_1, g.mq_1
-    FROM (SELECT fecha_ord, cod_colab, cod_seg, SUM(lq_0) AS lq_0, SUM(mq_0) AS mq_0, SUM(lq_1) AS lq_1, SUM(mq_1) AS mq_1
-          FROM #r GROUP BY fecha_ord, cod_colab, cod_seg) g
-    LEFT JOIN dbo.T_COLABORADOR co ON co.COD_COLAB = g.cod_colab
-    LEFT JOIN ddd.T_SEGMENTOS s ON s.COD_SEG = g.cod_seg
-    ORDER BY g.fecha_ord, colaborador, segmento;
-    DROP TABLE #r;
+    EXEC dbo.SP_ReporteFuerzaVentasAuditoria 'RX', @p_fechaCorte, @p_agrupamiento, @p_periodo, 1;
 END
 GO
 
--- Gráfico del reporte de fuerza de ventas (unidades de mercado): por mes del periodo (@p_periodo MTD, QTD, YTD o MAT hasta @p_fechaCorte) y
--- colaborador (@p_agrupamiento: código o nombre, vacío = todos; un supervisor incluye su equipo), cantidades del laboratorio
--- y del mercado del mes (q_0) y del mismo mes del año anterior (q_1), crecimientos, participaciones e índice de evolución.
+-- Gráfico del reporte de fuerza de ventas (unidades de mercado).
 CREATE PROCEDURE [dbo].[SP_GetFactAuditVTAReporteGrafico]
     @p_fechaCorte datetime,
     @p_agrupamiento varchar(100),
@@ -655,33 +666,7 @@ CREATE PROCEDURE [dbo].[SP_GetFactAuditVTAReporteGrafico]
 AS
 BEGIN
     SET NOCOUNT ON;
-    DECLARE @kFin int, @kIni int, @colab int;
-    EXEC dbo.SP_VentanaReportes @p_fechaCorte, @p_periodo, @p_agrupamiento, @kIni OUTPUT, @kFin OUTPUT, @colab OUTPUT;
-    IF @kIni IS NULL RETURN;
-    IF OBJECT_ID('tempdb..#r') IS NOT NULL OR OBJECT_ID('#r') IS NOT NULL DROP TABLE #r;
-    CREATE TABLE #r (fecha_ord datetime, cod_colab int, cod_seg int, lq_0 decimal(18,4), mq_0 decimal(18,4), lq_1 decimal(18,4), mq_1 decimal(18,4));
-    INSERT INTO #r (fecha_ord, cod_colab, cod_seg, lq_0, mq_0)
-    SELECT DATEFROMPARTS(YEAR(f.fecha_ord), MONTH(f.fecha_ord), 1), f.COD_COLAB, f.COD_SEG, CASE WHEN f.cod_presentacion IN (SELECT COD_PRESENTACION_DDD FROM dbo.T_ITEMS WHERE COD_PRESENTACION_DDD IS NOT NULL) THEN f.UNIDADES ELSE 0 END, f.UNIDADES
-    FROM ddd.T_FACT_AUDITVTA f
-    WHERE YEAR(f.fecha_ord) * 12 + MONTH(f.fecha_ord) BETWEEN @kIni AND @kFin
-      AND (@colab IS NULL OR f.COD_COLAB IN (SELECT COD_COLAB FROM dbo.T_COLABORADOR WHERE COD_COLAB = @colab OR T_C_COD_COLAB = @colab));
-    INSERT INTO #r (fecha_ord, cod_colab, cod_seg, lq_1, mq_1)
-    SELECT DATEFROMPARTS(YEAR(f.fecha_ord) + 1, MONTH(f.fecha_ord), 1), f.COD_COLAB, f.COD_SEG, CASE WHEN f.cod_presentacion IN (SELECT COD_PRESENTACION_DDD FROM dbo.T_ITEMS WHERE COD_PRESENTACION_DDD IS NOT NULL) THEN f.UNIDADES ELSE 0 END, f.UNIDADES
-    FROM ddd.T_FACT_AUDITVTA f
-    WHERE YEAR(f.fecha_ord) * 12 + MONTH(f.fecha_ord) + 12 BETWEEN @kIni AND @kFin
-      AND (@colab IS NULL OR f.COD_COLAB IN (SELECT COD_COLAB FROM dbo.T_COLABORADOR WHERE COD_COLAB = @colab OR T_C_COD_COLAB = @colab));
-    SELECT g.fecha_ord, YEAR(g.fecha_ord) AS anio, DATENAME(month, g.fecha_ord) AS mes, ISNULL(co.NOMBRE, '') AS colaborador,
-           g.lq_0, g.mq_0, g.lq_1, g.mq_1,
-           CASE WHEN ISNULL(g.mq_1, 0) <> 0 THEN 100.0 * (ISNULL(g.mq_0, 0) - g.mq_1) / g.mq_1 ELSE 0 END AS crecimientomercado,
-           CASE WHEN ISNULL(g.lq_1, 0) <> 0 THEN 100.0 * (ISNULL(g.lq_0, 0) - g.lq_1) / g.lq_1 ELSE 0 END AS crecimientolaboratorio,
-           CASE WHEN ISNULL(g.mq_0, 0) <> 0 THEN 100.0 * ISNULL(g.lq_0, 0) / g.mq_0 ELSE 0 END AS participacion_q0,
-           CASE WHEN ISNULL(g.mq_1, 0) <> 0 THEN 100.0 * ISNULL(g.lq_1, 0) / g.mq_1 ELSE 0 END AS participacion_q1,
-           CASE WHEN ISNULL(g.mq_0, 0) <> 0 AND ISNULL(g.lq_1, 0) <> 0 THEN 100.0 * (1.0 * g.lq_0 / g.mq_0) / (1.0 * g.lq_1 / g.mq_1) ELSE 0 END AS ie
-    FROM (SELECT fecha_ord, cod_colab, SUM(lq_0) AS lq_0, SUM(mq_0) AS mq_0, SUM(lq_1) AS lq_1, SUM(mq_1) AS mq_1
-          FROM #r GROUP BY fecha_ord, cod_colab) g
-    LEFT JOIN dbo.T_COLABORADOR co ON co.COD_COLAB = g.cod_colab
-    ORDER BY g.fecha_ord, colaborador;
-    DROP TABLE #r;
+    EXEC dbo.SP_ReporteFuerzaVentasAuditoria 'VTA', @p_fechaCorte, @p_agrupamiento, @p_periodo, 0;
 END
 GO
 
@@ -693,29 +678,7 @@ CREATE PROCEDURE [dbo].[SP_GetFactAuditVTAReporteStandard]
 AS
 BEGIN
     SET NOCOUNT ON;
-    DECLARE @kFin int, @kIni int, @colab int;
-    EXEC dbo.SP_VentanaReportes @p_fechaCorte, @p_periodo, @p_agrupamiento, @kIni OUTPUT, @kFin OUTPUT, @colab OUTPUT;
-    IF @kIni IS NULL RETURN;
-    IF OBJECT_ID('tempdb..#r') IS NOT NULL OR OBJECT_ID('#r') IS NOT NULL DROP TABLE #r;
-    CREATE TABLE #r (fecha_ord datetime, cod_colab int, cod_seg int, lq_0 decimal(18,4), mq_0 decimal(18,4), lq_1 decimal(18,4), mq_1 decimal(18,4));
-    INSERT INTO #r (fecha_ord, cod_colab, cod_seg, lq_0, mq_0)
-    SELECT DATEFROMPARTS(YEAR(f.fecha_ord), MONTH(f.fecha_ord), 1), f.COD_COLAB, f.COD_SEG, CASE WHEN f.cod_presentacion IN (SELECT COD_PRESENTACION_DDD FROM dbo.T_ITEMS WHERE COD_PRESENTACION_DDD IS NOT NULL) THEN f.UNIDADES ELSE 0 END, f.UNIDADES
-    FROM ddd.T_FACT_AUDITVTA f
-    WHERE YEAR(f.fecha_ord) * 12 + MONTH(f.fecha_ord) BETWEEN @kIni AND @kFin
-      AND (@colab IS NULL OR f.COD_COLAB IN (SELECT COD_COLAB FROM dbo.T_COLABORADOR WHERE COD_COLAB = @colab OR T_C_COD_COLAB = @colab));
-    INSERT INTO #r (fecha_ord, cod_colab, cod_seg, lq_1, mq_1)
-    SELECT DATEFROMPARTS(YEAR(f.fecha_ord) + 1, MONTH(f.fecha_ord), 1), f.COD_COLAB, f.COD_SEG, CASE WHEN f.cod_presentacion IN (SELECT COD_PRESENTACION_DDD FROM dbo.T_ITEMS WHERE COD_PRESENTACION_DDD IS NOT NULL) THEN f.UNIDADES ELSE 0 END, f.UNIDADES
-    FROM ddd.T_FACT_AUDITVTA f
-    WHERE YEAR(f.fecha_ord) * 12 + MONTH(f.fecha_ord) + 12 BETWEEN @kIni AND @kFin
-      AND (@colab IS NULL OR f.COD_COLAB IN (SELECT COD_COLAB FROM dbo.T_COLABORADOR WHERE COD_COLAB = @colab OR T_C_COD_COLAB = @colab));
-    SELECT g.fecha_ord, ISNULL(co.NOMBRE, '') AS colaborador, YEAR(g.fecha_ord) AS anio, DATENAME(month, g.fecha_ord) AS mes,
-           s.DES_SEGMENTO AS segmento, g.lq_0, g.mq_0, g.lq_1, g.mq_1
-    FROM (SELECT fecha_ord, cod_colab, cod_seg, SUM(lq_0) AS lq_0, SUM(mq_0) AS mq_0, SUM(lq_1) AS lq_1, SUM(mq_1) AS mq_1
-          FROM #r GROUP BY fecha_ord, cod_colab, cod_seg) g
-    LEFT JOIN dbo.T_COLABORADOR co ON co.COD_COLAB = g.cod_colab
-    LEFT JOIN ddd.T_SEGMENTOS s ON s.COD_SEG = g.cod_seg
-    ORDER BY g.fecha_ord, colaborador, segmento;
-    DROP TABLE #r;
+    EXEC dbo.SP_ReporteFuerzaVentasAuditoria 'VTA', @p_fechaCorte, @p_agrupamiento, @p_periodo, 1;
 END
 GO
 
