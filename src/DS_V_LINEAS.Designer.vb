@@ -122,6 +122,8 @@ Partial Public Class DS_V_LINEAS
         
         Private columnLINEA As Global.System.Data.DataColumn
         
+        Private columnCOLORGRAFICA As Global.System.Data.DataColumn
+        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "18.0.0.0")>  _
         Public Sub New()
@@ -168,6 +170,14 @@ Partial Public Class DS_V_LINEAS
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "18.0.0.0")>  _
+        Public ReadOnly Property COLORGRAFICAColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCOLORGRAFICA
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "18.0.0.0")>  _
          <Global.System.ComponentModel.Browsable(false)>  _
         Public ReadOnly Property Count() As Integer
             Get
@@ -203,9 +213,9 @@ Partial Public Class DS_V_LINEAS
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "18.0.0.0")>  _
-        Public Overloads Function AddV_LINEASRow(ByVal COD_LINEA As String, ByVal LINEA As String) As V_LINEASRow
+        Public Overloads Function AddV_LINEASRow(ByVal COD_LINEA As String, ByVal LINEA As String, ByVal COLORGRAFICA As Integer) As V_LINEASRow
             Dim rowV_LINEASRow As V_LINEASRow = CType(Me.NewRow,V_LINEASRow)
-            Dim columnValuesArray() As Object = New Object() {COD_LINEA, LINEA}
+            Dim columnValuesArray() As Object = New Object() {COD_LINEA, LINEA, COLORGRAFICA}
             rowV_LINEASRow.ItemArray = columnValuesArray
             Me.Rows.Add(rowV_LINEASRow)
             Return rowV_LINEASRow
@@ -230,6 +240,7 @@ Partial Public Class DS_V_LINEAS
         Friend Sub InitVars()
             Me.columnCOD_LINEA = MyBase.Columns("COD_LINEA")
             Me.columnLINEA = MyBase.Columns("LINEA")
+            Me.columnCOLORGRAFICA = MyBase.Columns("COLORGRAFICA")
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -239,6 +250,8 @@ Partial Public Class DS_V_LINEAS
             MyBase.Columns.Add(Me.columnCOD_LINEA)
             Me.columnLINEA = New Global.System.Data.DataColumn("LINEA", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnLINEA)
+            Me.columnCOLORGRAFICA = New Global.System.Data.DataColumn("COLORGRAFICA", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCOLORGRAFICA)
             Me.columnCOD_LINEA.AllowDBNull = false
             Me.columnCOD_LINEA.MaxLength = 5
             Me.columnLINEA.MaxLength = 100
@@ -340,6 +353,21 @@ Partial Public Class DS_V_LINEAS
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "18.0.0.0")>  _
+        Public Property COLORGRAFICA() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableV_LINEAS.COLORGRAFICAColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'COLORGRAFICA' in table 'V_LINEAS' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableV_LINEAS.COLORGRAFICAColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "18.0.0.0")>  _
         Public Function IsLINEANull() As Boolean
             Return Me.IsNull(Me.tableV_LINEAS.LINEAColumn)
         End Function
@@ -348,6 +376,18 @@ Partial Public Class DS_V_LINEAS
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "18.0.0.0")>  _
         Public Sub SetLINEANull()
             Me(Me.tableV_LINEAS.LINEAColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "18.0.0.0")>  _
+        Public Function IsCOLORGRAFICANull() As Boolean
+            Return Me.IsNull(Me.tableV_LINEAS.COLORGRAFICAColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "18.0.0.0")>  _
+        Public Sub SetCOLORGRAFICANull()
+            Me(Me.tableV_LINEAS.COLORGRAFICAColumn) = Global.System.Convert.DBNull
         End Sub
         
     End Class

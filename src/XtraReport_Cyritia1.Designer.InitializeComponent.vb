@@ -902,6 +902,10 @@ Partial Public Class XtraReport_Cyritia1
         '
         'XrChart_PastelLinea10
         '
+        Dim XrChart_PastelLinea10_SerieTipo_Ciudad As New DevExpress.XtraCharts.Series("SerieTipo_Ciudad", DevExpress.XtraCharts.ViewType.Pie)
+        XrChart_PastelLinea10_SerieTipo_Ciudad.ArgumentDataMember = "ciudad"
+        XrChart_PastelLinea10_SerieTipo_Ciudad.ValueDataMembersSerializable = "valor_venta_neto"
+        Me.XrChart_PastelLinea10.Series.Add(XrChart_PastelLinea10_SerieTipo_Ciudad)
         Me.XrChart_PastelLinea10.LocationFloat = New System.Drawing.PointF(0!, 182!)
         Me.XrChart_PastelLinea10.Name = "XrChart_PastelLinea10"
         Me.XrChart_PastelLinea10.SizeF = New System.Drawing.SizeF(1050!, 260!)
@@ -920,6 +924,7 @@ Partial Public Class XtraReport_Cyritia1
         '
         Me.GroupHeaderLinea10.HeightF = 706!
         Me.GroupHeaderLinea10.Name = "GroupHeaderLinea10"
+        Me.GroupHeaderLinea10.Visible = False
         '
         'GroupHeaderLinea9
         '
@@ -992,6 +997,10 @@ Partial Public Class XtraReport_Cyritia1
         '
         'XrChart_PastelLinea9
         '
+        Dim XrChart_PastelLinea9_SerieTipo_Ciudad As New DevExpress.XtraCharts.Series("SerieTipo_Ciudad", DevExpress.XtraCharts.ViewType.Pie)
+        XrChart_PastelLinea9_SerieTipo_Ciudad.ArgumentDataMember = "ciudad"
+        XrChart_PastelLinea9_SerieTipo_Ciudad.ValueDataMembersSerializable = "valor_venta_neto"
+        Me.XrChart_PastelLinea9.Series.Add(XrChart_PastelLinea9_SerieTipo_Ciudad)
         Me.XrChart_PastelLinea9.LocationFloat = New System.Drawing.PointF(0!, 182!)
         Me.XrChart_PastelLinea9.Name = "XrChart_PastelLinea9"
         Me.XrChart_PastelLinea9.SizeF = New System.Drawing.SizeF(1050!, 260!)
@@ -1010,6 +1019,7 @@ Partial Public Class XtraReport_Cyritia1
         '
         Me.GroupHeaderLinea9.HeightF = 706!
         Me.GroupHeaderLinea9.Name = "GroupHeaderLinea9"
+        Me.GroupHeaderLinea9.Visible = False
         '
         'GroupHeaderLinea8
         '
@@ -1082,6 +1092,10 @@ Partial Public Class XtraReport_Cyritia1
         '
         'XrChart_PastelLinea8
         '
+        Dim XrChart_PastelLinea8_SerieTipo_Ciudad As New DevExpress.XtraCharts.Series("SerieTipo_Ciudad", DevExpress.XtraCharts.ViewType.Pie)
+        XrChart_PastelLinea8_SerieTipo_Ciudad.ArgumentDataMember = "ciudad"
+        XrChart_PastelLinea8_SerieTipo_Ciudad.ValueDataMembersSerializable = "valor_venta_neto"
+        Me.XrChart_PastelLinea8.Series.Add(XrChart_PastelLinea8_SerieTipo_Ciudad)
         Me.XrChart_PastelLinea8.LocationFloat = New System.Drawing.PointF(0!, 182!)
         Me.XrChart_PastelLinea8.Name = "XrChart_PastelLinea8"
         Me.XrChart_PastelLinea8.SizeF = New System.Drawing.SizeF(1050!, 260!)
@@ -1100,6 +1114,7 @@ Partial Public Class XtraReport_Cyritia1
         '
         Me.GroupHeaderLinea8.HeightF = 706!
         Me.GroupHeaderLinea8.Name = "GroupHeaderLinea8"
+        Me.GroupHeaderLinea8.Visible = False
         '
         'GroupHeaderLinea7
         '
@@ -1172,6 +1187,10 @@ Partial Public Class XtraReport_Cyritia1
         '
         'XrChart_PastelLinea7
         '
+        Dim XrChart_PastelLinea7_SerieTipo_Ciudad As New DevExpress.XtraCharts.Series("SerieTipo_Ciudad", DevExpress.XtraCharts.ViewType.Pie)
+        XrChart_PastelLinea7_SerieTipo_Ciudad.ArgumentDataMember = "ciudad"
+        XrChart_PastelLinea7_SerieTipo_Ciudad.ValueDataMembersSerializable = "valor_venta_neto"
+        Me.XrChart_PastelLinea7.Series.Add(XrChart_PastelLinea7_SerieTipo_Ciudad)
         Me.XrChart_PastelLinea7.LocationFloat = New System.Drawing.PointF(0!, 182!)
         Me.XrChart_PastelLinea7.Name = "XrChart_PastelLinea7"
         Me.XrChart_PastelLinea7.SizeF = New System.Drawing.SizeF(1050!, 260!)
@@ -1190,6 +1209,7 @@ Partial Public Class XtraReport_Cyritia1
         '
         Me.GroupHeaderLinea7.HeightF = 706!
         Me.GroupHeaderLinea7.Name = "GroupHeaderLinea7"
+        Me.GroupHeaderLinea7.Visible = False
         '
         'GroupHeaderLinea6
         '
@@ -1262,6 +1282,10 @@ Partial Public Class XtraReport_Cyritia1
         '
         'XrChart_PastelLinea6
         '
+        Dim XrChart_PastelLinea6_SerieTipo_Ciudad As New DevExpress.XtraCharts.Series("SerieTipo_Ciudad", DevExpress.XtraCharts.ViewType.Pie)
+        XrChart_PastelLinea6_SerieTipo_Ciudad.ArgumentDataMember = "ciudad"
+        XrChart_PastelLinea6_SerieTipo_Ciudad.ValueDataMembersSerializable = "valor_venta_neto"
+        Me.XrChart_PastelLinea6.Series.Add(XrChart_PastelLinea6_SerieTipo_Ciudad)
         Me.XrChart_PastelLinea6.LocationFloat = New System.Drawing.PointF(0!, 182!)
         Me.XrChart_PastelLinea6.Name = "XrChart_PastelLinea6"
         Me.XrChart_PastelLinea6.SizeF = New System.Drawing.SizeF(1050!, 260!)
@@ -1280,6 +1304,7 @@ Partial Public Class XtraReport_Cyritia1
         '
         Me.GroupHeaderLinea6.HeightF = 706!
         Me.GroupHeaderLinea6.Name = "GroupHeaderLinea6"
+        Me.GroupHeaderLinea6.Visible = False
         '
         'GroupHeaderLinea5
         '
@@ -1352,6 +1377,10 @@ Partial Public Class XtraReport_Cyritia1
         '
         'XrChart_PastelLinea5
         '
+        Dim XrChart_PastelLinea5_SerieTipo_Ciudad As New DevExpress.XtraCharts.Series("SerieTipo_Ciudad", DevExpress.XtraCharts.ViewType.Pie)
+        XrChart_PastelLinea5_SerieTipo_Ciudad.ArgumentDataMember = "ciudad"
+        XrChart_PastelLinea5_SerieTipo_Ciudad.ValueDataMembersSerializable = "valor_venta_neto"
+        Me.XrChart_PastelLinea5.Series.Add(XrChart_PastelLinea5_SerieTipo_Ciudad)
         Me.XrChart_PastelLinea5.LocationFloat = New System.Drawing.PointF(0!, 182!)
         Me.XrChart_PastelLinea5.Name = "XrChart_PastelLinea5"
         Me.XrChart_PastelLinea5.SizeF = New System.Drawing.SizeF(1050!, 260!)
@@ -1370,6 +1399,7 @@ Partial Public Class XtraReport_Cyritia1
         '
         Me.GroupHeaderLinea5.HeightF = 706!
         Me.GroupHeaderLinea5.Name = "GroupHeaderLinea5"
+        Me.GroupHeaderLinea5.Visible = False
         '
         'GroupHeaderLinea4
         '
@@ -1548,6 +1578,10 @@ Partial Public Class XtraReport_Cyritia1
         '
         'XrChart_PastelLinea4
         '
+        Dim XrChart_PastelLinea4_SerieTipo_Ciudad As New DevExpress.XtraCharts.Series("SerieTipo_Ciudad", DevExpress.XtraCharts.ViewType.Pie)
+        XrChart_PastelLinea4_SerieTipo_Ciudad.ArgumentDataMember = "ciudad"
+        XrChart_PastelLinea4_SerieTipo_Ciudad.ValueDataMembersSerializable = "valor_venta_neto"
+        Me.XrChart_PastelLinea4.Series.Add(XrChart_PastelLinea4_SerieTipo_Ciudad)
         Me.XrChart_PastelLinea4.LocationFloat = New System.Drawing.PointF(0!, 182!)
         Me.XrChart_PastelLinea4.Name = "XrChart_PastelLinea4"
         Me.XrChart_PastelLinea4.SizeF = New System.Drawing.SizeF(1050!, 260!)
@@ -1566,6 +1600,7 @@ Partial Public Class XtraReport_Cyritia1
         '
         Me.GroupHeaderLinea4.HeightF = 706!
         Me.GroupHeaderLinea4.Name = "GroupHeaderLinea4"
+        Me.GroupHeaderLinea4.Visible = False
         '
         'GroupHeaderLinea3
         '
@@ -1644,6 +1679,10 @@ Partial Public Class XtraReport_Cyritia1
         '
         'XrChart_PastelLinea3
         '
+        Dim XrChart_PastelLinea3_SerieTipo_Ciudad As New DevExpress.XtraCharts.Series("SerieTipo_Ciudad", DevExpress.XtraCharts.ViewType.Pie)
+        XrChart_PastelLinea3_SerieTipo_Ciudad.ArgumentDataMember = "ciudad"
+        XrChart_PastelLinea3_SerieTipo_Ciudad.ValueDataMembersSerializable = "valor_venta_neto"
+        Me.XrChart_PastelLinea3.Series.Add(XrChart_PastelLinea3_SerieTipo_Ciudad)
         Me.XrChart_PastelLinea3.LocationFloat = New System.Drawing.PointF(0!, 444!)
         Me.XrChart_PastelLinea3.Name = "XrChart_PastelLinea3"
         Me.XrChart_PastelLinea3.SizeF = New System.Drawing.SizeF(1050!, 260!)
@@ -1662,6 +1701,7 @@ Partial Public Class XtraReport_Cyritia1
         '
         Me.GroupHeaderLinea3.HeightF = 968!
         Me.GroupHeaderLinea3.Name = "GroupHeaderLinea3"
+        Me.GroupHeaderLinea3.Visible = False
         '
         'GroupHeaderLinea2
         '
@@ -1734,6 +1774,10 @@ Partial Public Class XtraReport_Cyritia1
         '
         'XrChart_PastelLinea2
         '
+        Dim XrChart_PastelLinea2_SerieTipo_Ciudad As New DevExpress.XtraCharts.Series("SerieTipo_Ciudad", DevExpress.XtraCharts.ViewType.Pie)
+        XrChart_PastelLinea2_SerieTipo_Ciudad.ArgumentDataMember = "ciudad"
+        XrChart_PastelLinea2_SerieTipo_Ciudad.ValueDataMembersSerializable = "valor_venta_neto"
+        Me.XrChart_PastelLinea2.Series.Add(XrChart_PastelLinea2_SerieTipo_Ciudad)
         Me.XrChart_PastelLinea2.LocationFloat = New System.Drawing.PointF(0!, 182!)
         Me.XrChart_PastelLinea2.Name = "XrChart_PastelLinea2"
         Me.XrChart_PastelLinea2.SizeF = New System.Drawing.SizeF(1050!, 260!)
@@ -1752,6 +1796,7 @@ Partial Public Class XtraReport_Cyritia1
         '
         Me.GroupHeaderLinea2.HeightF = 706!
         Me.GroupHeaderLinea2.Name = "GroupHeaderLinea2"
+        Me.GroupHeaderLinea2.Visible = False
         '
         'GroupHeaderLinea1
         '
@@ -1769,6 +1814,10 @@ Partial Public Class XtraReport_Cyritia1
         '
         'XrChart_PastelLinea1
         '
+        Dim XrChart_PastelLinea1_SerieTipo_Ciudad As New DevExpress.XtraCharts.Series("SerieTipo_Ciudad", DevExpress.XtraCharts.ViewType.Pie)
+        XrChart_PastelLinea1_SerieTipo_Ciudad.ArgumentDataMember = "ciudad"
+        XrChart_PastelLinea1_SerieTipo_Ciudad.ValueDataMembersSerializable = "valor_venta_neto"
+        Me.XrChart_PastelLinea1.Series.Add(XrChart_PastelLinea1_SerieTipo_Ciudad)
         Me.XrChart_PastelLinea1.LocationFloat = New System.Drawing.PointF(0!, 262!)
         Me.XrChart_PastelLinea1.Name = "XrChart_PastelLinea1"
         Me.XrChart_PastelLinea1.SizeF = New System.Drawing.SizeF(1050!, 260!)
@@ -1777,6 +1826,7 @@ Partial Public Class XtraReport_Cyritia1
         '
         Me.GroupHeaderLinea1.HeightF = 524!
         Me.GroupHeaderLinea1.Name = "GroupHeaderLinea1"
+        Me.GroupHeaderLinea1.Visible = False
         '
         'p_fechaCorteReporte
         '

@@ -21,7 +21,7 @@ Partial Public Class frmPharma360
     ''' The debugger steps over this handler and mnuExit_Click rather than into them.
     ''' </summary>
     <System.Diagnostics.DebuggerStepThrough()>
-    Private Sub mnuAbout_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub mnuAbout_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BarStaticItem4.ItemClick
         'CARGA Y MUESTRA FORMA ACERCA DE
         With New frmAbout()
             .ShowDialog(Me)

@@ -18,11 +18,10 @@ fi
 cleanup() { for p in "${pids[@]}"; do kill "$p" 2>/dev/null; done; }
 trap cleanup EXIT
 # The SQL Server stand-in on 127.0.0.1,14330, unless one is already listening; the tests' own
-# catalogue is rebuilt from src/Database on each run.
+# catalogues (.data/sqltests) are rebuilt from src/Database on each run.
 if ! (exec 3<>/dev/tcp/127.0.0.1/14330) 2>/dev/null; then
-  mkdir -p .data/sql
-  rm -f .data/sql/pharma360_tests_sql.sqlite*
-  dotnet stubs/SqlServer/bin/Debug/net10.0/SqlServerStandIn.dll 14330 .data/sql src/Database >.data/sql/server.log 2>&1 & pids+=($!)
+  rm -rf .data/sqltests; mkdir -p .data/sqltests
+  dotnet stubs/SqlServer/bin/Debug/net10.0/SqlServerStandIn.dll 14330 .data/sqltests src/Database >.data/sqltests/server.log 2>&1 & pids+=($!)
   for _ in $(seq 50); do (exec 3<>/dev/tcp/127.0.0.1/14330) 2>/dev/null && break; sleep 0.2; done
 fi
 # The web-services stand-in on 127.0.0.1:18080, unless one is already listening.

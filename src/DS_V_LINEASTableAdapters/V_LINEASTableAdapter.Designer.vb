@@ -132,6 +132,7 @@ Namespace DS_V_LINEASTableAdapters
             tableMapping.DataSetTable = "V_LINEAS"
             tableMapping.ColumnMappings.Add("COD_LINEA", "COD_LINEA")
             tableMapping.ColumnMappings.Add("LINEA", "LINEA")
+            tableMapping.ColumnMappings.Add("COLORGRAFICA", "COLORGRAFICA")
             Me._adapter.TableMappings.Add(tableMapping)
         End Sub
         
@@ -148,7 +149,7 @@ Namespace DS_V_LINEASTableAdapters
             Me._commandCollection = New Global.System.Data.SqlClient.SqlCommand(0) {}
             Me._commandCollection(0) = New Global.System.Data.SqlClient.SqlCommand()
             Me._commandCollection(0).Connection = Me.Connection
-            Me._commandCollection(0).CommandText = "SELECT COD_LINEA, LINEA FROM dbo.V_LINEAS"
+            Me._commandCollection(0).CommandText = "SELECT COD_LINEA, LINEA, COLORGRAFICA FROM dbo.V_LINEAS"
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
         End Sub
         

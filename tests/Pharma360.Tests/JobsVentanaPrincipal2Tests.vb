@@ -136,6 +136,13 @@ Public Class JobsVentanaPrincipal2Tests
     End Sub
 
     ' Clientes/Farmacias: el cliente nuevo de la grilla (tipo y usuario puestos al crearlo) se graba en T_CLIDISTRIB.
+    ' Acerca de: el derecho de autor de la barra de estado abre la ventana con el producto y su versión.
+    <Fact>
+    Public Sub AcercaDe_SeAbreDesdeLaBarraDeEstado()
+        Dim vistos = Responder(Sub() P.BarStaticItem4.PerformClick(), DialogResult.OK, Sub(f) Assert.Contains("Versión " & Pharma360.My.Application.Info.Version.ToString(), CType(f, Pharma360.frmAbout).LabelControlVersion.Text))
+        Assert.Equal({"Acerca de Pharma360°: "}, vistos)
+    End Sub
+
     <Fact>
     Public Sub Clientes_GrabaElClienteNuevoConTipoYUsuario()
         Responder(Sub() P.ButtonRefresh_ClientesDistribuidores.PerformClick())
@@ -376,13 +383,41 @@ Public Class JobsVentanaPrincipal2Tests
 
     ' Cada reporte del centro de reportes que arma ejecutaReporteDevexpress produce su documento y lo envía en PDF.
     <Theory>
-    <InlineData("recurso_reporte_Cyritia2_nombre")>
     <InlineData("recurso_reporte_FuerzaVentasPanelProductos_nombre")>
     <InlineData("recurso_reporte_FuerzaVentasPanelProductos_sinDDD_nombre")>
     <InlineData("recurso_reporte_ProductividadRecetaria_nombre")>
     Public Sub ReporteDevexpress_CadaReporteSeEnviaEnPdf(recurso As String)
-        Dim reporte = Pharma360.My.Resources.ResourceManager.GetString(recurso)
         Pharma360.tablaFiltrosSeleccionadosenUserControlAnaliticsBIP360 = Pharma360.Module_FiltrosReportes.crearTablaFiltroReportes()
+        EnviarReporteEnPdf(recurso)
+    End Sub
+
+    ' Los reportes de venta por línea, con la línea y la región elegidas en el centro de reportes y venta propia de la
+    ' prueba, se generan sin ninguna alerta y llegan en PDF.
+    <Theory>
+    <InlineData("recurso_reporte_Gerencial_nombre")>
+    <InlineData("recurso_reporte_Cyritia1_nombre")>
+    <InlineData("recurso_reporte_Cyritia2_nombre")>
+    Public Sub ReporteDevexpress_ReportesPorLineaSeGeneranSinAlertas(recurso As String)
+        Dim item = "LI" & n, lin = n.ToString("X5"), pob = "LP" & n
+        Dim seg = CInt(Ejecutar("INSERT INTO dbo.T_LINEAS (COD_LINEA, NOMBRE) VALUES (@p0, 'LINEA ' + @p0); INSERT INTO ddd.T_SEGMENTOS (CORE, APOYO, DES_SEGMENTO, COD_LINEA) VALUES (1, 0, 'SEG ' + @p0, @p0); SELECT CAST(SCOPE_IDENTITY() AS int)", lin))
+        Ejecutar("INSERT INTO dbo.T_ITEMS (ITEM_COD, ITEM_ID, ITEM, DES_COD, COD_PRODUCTO) VALUES (@p0, @p0, 'ITEM ' + @p0, 'D', @p1)", item, seg)
+        Ejecutar("INSERT INTO dbo.T_POBLACION (POBL_COD, POBLACION, PAIS, REGION, PROV_COD, PROVINCIA, CIUDAD, DISTRITO) VALUES (@p0, 'POB ' + @p0, 'PAIS', 'REGION ' + @p0, 'PV', 'PROV', 'CIU ' + @p0, 'D')", pob)
+        Ejecutar("INSERT INTO dbo.T_VENTASREAL (fecha_ord, ANIO, MES, COD_ITEM, COD_CLIDISTRIB, POBL_COD, UNIDADES, VALOR_VENTA_NETO) VALUES (@p0, 2031, 'Marzo', @p1, 'C', @p2, 10, 100)", #3/1/2031#, item, pob)
+        Dim lineas As New Pharma360.DS_V_LINEAS()
+        Call New Pharma360.DS_V_LINEASTableAdapters.V_LINEASTableAdapter().Fill(lineas.V_LINEAS)
+        Pharma360.vg_array_LineasaGraficar = New DataView(lineas.V_LINEAS, "COD_LINEA = '" & lin & "'", "", DataViewRowState.CurrentRows).Cast(Of DataRowView)().ToArray()
+        Pharma360.vg_codigosLineas_ReportesP360 = "'" & lin & "'"
+        Pharma360.vg_etiquetaLineas_ReportesP360 = "Líneas:    LINEA " & lin
+        Pharma360.vg_region_ReportesP360 = "'REGION " & pob & "'"
+        Pharma360.vg_etiquetaRegiones_ReportesP360 = "Regiones: REGION " & pob
+        Pharma360.tablaFiltrosSeleccionadosenUserControlAnaliticsBIP360 = Pharma360.Module_FiltrosReportes.crearTablaFiltroReportes()
+        Pharma360.Module_FiltrosGeneralesCubos.registraCampoenTablaFiltroReportesDesdeCampo(1, Pharma360.tablaFiltrosSeleccionadosenUserControlAnaliticsBIP360, "cod_linea", lin)
+        Assert.Empty(EnviarReporteEnPdf(recurso))
+    End Sub
+
+    ' Genera el reporte para un contacto elegido, cierra sus vistas previas, comprueba que el PDF le llegó y devuelve las alertas vistas.
+    Private Function EnviarReporteEnPdf(recurso As String) As List(Of String)
+        Dim reporte = Pharma360.My.Resources.ResourceManager.GetString(recurso)
         Dim contactos As New DataTable()
         For Each c In {"CODIGO", "NOMBRE", "email", "EMAIL_SUPERVISOR"} : contactos.Columns.Add(c) : Next
         contactos.Rows.Add("1", "Gerente " & n, "reporte" & n & "@localhost", "")
@@ -390,8 +425,9 @@ Public Class JobsVentanaPrincipal2Tests
         Dim antes = Application.OpenForms.Cast(Of Form)().ToList()
         Dim directorio = Environment.CurrentDirectory
         Environment.CurrentDirectory = AppDomain.CurrentDomain.BaseDirectory
+        Dim vistos As List(Of String)
         Try
-            Responder(Sub() Pharma360.ejecutaReporteCrystaloDevexpress("Devexpress", reporte, #3/20/2031#, #3/20/2031#, "MAT", True))
+            vistos = Responder(Sub() Pharma360.ejecutaReporteCrystaloDevexpress("Devexpress", reporte, #3/20/2031#, #3/20/2031#, "MAT", True))
         Finally
             Environment.CurrentDirectory = directorio
             Pharma360.vg_array_colaboradoresaenviarmail = Nothing
@@ -405,7 +441,8 @@ Public Class JobsVentanaPrincipal2Tests
         Next
         Assert.NotNull(mensaje)
         Assert.Matches("(?im)^content-type: application/pdf", mensaje)
-    End Sub
+        Return vistos
+    End Function
 #End Region
 
 #Region "Gestión de pedidos"

@@ -36,6 +36,9 @@ Namespace DevExpress.XtraCharts
 
     Public Class SeriesView
         Public Property Color As Color = Color.Empty
+        Friend Function Copia() As SeriesView
+            Return DirectCast(MemberwiseClone(), SeriesView)
+        End Function
     End Class
 
     Public Class SeriesBase
@@ -52,9 +55,11 @@ Namespace DevExpress.XtraCharts
         Inherits SeriesBase
         Public Sub New()
         End Sub
+        ''' <summary>A series of a view type has that type's view: an XY view, or a plain one for a pie.</summary>
         Public Sub New(name As String, viewType As ViewType)
             Me.Name = name
             Me.ViewType = viewType
+            Me.View = If(viewType = ViewType.Pie, New SeriesView(), New XYDiagramSeriesViewBase())
         End Sub
         Public Property ViewType As ViewType
         Public Property DataSource As Object

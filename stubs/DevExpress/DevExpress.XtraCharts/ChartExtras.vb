@@ -4,7 +4,8 @@ Imports System.Drawing
 Namespace DevExpress.XtraCharts
     Public Class XYDiagramSeriesViewBase
         Inherits SeriesView
-        Public Property Pane As XYDiagramPane
+        ''' <summary>The pane the series is drawn in: the diagram's default pane until another is given.</summary>
+        Public Property Pane As XYDiagramPane = New XYDiagramDefaultPane()
     End Class
 
     Public Enum CrosshairLabelMode
@@ -25,7 +26,12 @@ Namespace DevExpress.XtraCharts
         Public Property ToolTipSeriesPattern As String = ""
 
         Public Function Clone() As Object
+            ' The copy has its own filters, points and view, so changing it leaves the original as it was.
             Dim s = DirectCast(MemberwiseClone(), Series)
+            s._DataFilters = New Global.DevExpress.Data.ItemCollection(Of DataFilter)()
+            s._DataFilters.AddRange(DataFilters.ToArray())
+            s._Points = New List(Of SeriesPoint)(Points)
+            If View IsNot Nothing Then s.View = View.Copia()
             Return s
         End Function
     End Class

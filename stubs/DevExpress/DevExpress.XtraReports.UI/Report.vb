@@ -227,7 +227,10 @@ Namespace DevExpress.XtraReports.UI
         End Sub
 
         Public Function FindControl(name As String, ignoreCase As Boolean) As XRControl
-            For Each c As XRControl In Controls
+            ' A report's bands are among its controls.
+            Dim hijos As IEnumerable(Of XRControl) = Controls.Cast(Of XRControl)()
+            If TypeOf Me Is XtraReport Then hijos = DirectCast(Me, XtraReport).Bands.Cast(Of XRControl)().Concat(hijos)
+            For Each c As XRControl In hijos
                 If String.Equals(c.Name, name, If(ignoreCase, StringComparison.OrdinalIgnoreCase, StringComparison.Ordinal)) Then Return c
                 Dim r = c.FindControl(name, ignoreCase)
                 If r IsNot Nothing Then Return r

@@ -13,7 +13,17 @@ Namespace DevExpress.XtraReports.UI
         Public Property DataSource As Object
         Public Property DataMember As String
         Public Property DataAdapter As Object
+        Private _diagram As Object
+        ''' <summary>The chart's diagram; a chart of XY series has an XY diagram from the start.</summary>
         Public Property Diagram As Object
+            Get
+                If _diagram Is Nothing AndAlso Series.Any(Function(s) s.ViewType <> ViewType.Pie) Then _diagram = New XYDiagram()
+                Return _diagram
+            End Get
+            Set(value As Object)
+                _diagram = value
+            End Set
+        End Property
         Public Property PaletteName As String
         Public Property Legend As Object
         Public Property SeriesTemplate As Object
