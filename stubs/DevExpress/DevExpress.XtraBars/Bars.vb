@@ -386,8 +386,11 @@ Namespace DevExpress.XtraBars
         Inherits BarItem
         Public Property TextAlignment As StringAlignment
         Public Property AutoSize As Integer
+        ''' <summary>A label that raises ItemClick when clicked, like any bar item.</summary>
         Protected Friend Overrides Function CreateView(link As BarItemLink, inMenu As Boolean) As ToolStripItem
-            Return Decorate(New ToolStripLabel(Caption))
+            Dim l As New ToolStripLabel(Caption)
+            AddHandler l.Click, Sub(s, e) OnClick(link)
+            Return Decorate(l)
         End Function
     End Class
 
