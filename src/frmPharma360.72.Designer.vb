@@ -15,7 +15,6 @@ Partial Class frmPharma360
         Dim StyleFormatCondition10 As DevExpress.XtraGrid.GridFormatRule = New DevExpress.XtraGrid.GridFormatRule()
         Dim FormatConditionRuleValue8 As DevExpress.XtraEditors.FormatConditionRuleValue = New DevExpress.XtraEditors.FormatConditionRuleValue()
         CType(Me.BindingNavigator19, System.ComponentModel.ISupportInitialize).BeginInit()
-        Me.BindingNavigator19.SuspendLayout()
         CType(Me.TPANELMEDICOBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.DS_panel_medico, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.GridControl_PanelMedico, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -37,18 +36,12 @@ Partial Class frmPharma360
         CType(Me.DS_V_ESPECIALIDADES_MEDICAS, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.GridViewEspecialidadesMedicas, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.GridView42, System.ComponentModel.ISupportInitialize).BeginInit()
-        Me.xtp_PresentacionesRX.SuspendLayout()
         CType(Me.SplitContainerControl_MaestroPresentaciones, System.ComponentModel.ISupportInitialize).BeginInit()
-        Me.SplitContainerControl_MaestroPresentaciones.Panel1.SuspendLayout()
-        Me.SplitContainerControl_MaestroPresentaciones.Panel2.SuspendLayout()
-        Me.SplitContainerControl_MaestroPresentaciones.SuspendLayout()
         CType(Me.BindingNavigator17, System.ComponentModel.ISupportInitialize).BeginInit()
-        Me.BindingNavigator17.SuspendLayout()
         CType(Me.TPRESENTACIONRXBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.DS_T_PRESENTACION_RX, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.GridControl_PresentacionesRX, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.GridView13, System.ComponentModel.ISupportInitialize).BeginInit()
-        Me.SuspendLayout()
         '
         'BindingNavigator19
         '

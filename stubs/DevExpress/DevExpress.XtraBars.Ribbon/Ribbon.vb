@@ -461,6 +461,18 @@ Namespace DevExpress.XtraBars.Ribbon
             If Ribbon IsNot Nothing AndAlso RibbonVisibility = RibbonVisibility.Hidden Then Ribbon.Visible = False
             MyBase.OnLoad(e)
         End Sub
+
+        ''' <summary>
+        ''' The form keeps the size of its window, and its docked ribbon, pages and status bar fill it:
+        ''' under Mono a form that sizes itself to docked contents grows past the screen at each layout.
+        ''' </summary>
+        Public Overrides Property AutoSize As Boolean
+            Get
+                Return False
+            End Get
+            Set(value As Boolean)
+            End Set
+        End Property
     End Class
 
 End Namespace
