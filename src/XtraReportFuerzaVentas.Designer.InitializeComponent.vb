@@ -873,7 +873,7 @@ Partial Public Class XtraReportFuerzaVentas
         Me.auditVtas_labq0.Area = DevExpress.XtraPivotGrid.PivotArea.DataArea
         Me.auditVtas_labq0.AreaIndex = 1
         Me.auditVtas_labq0.Caption = "auditVtas_labq0"
-        Me.auditVtas_labq0.FieldName = "auditvtas"
+        Me.auditVtas_labq0.FieldName = "lq_0"
         Me.auditVtas_labq0.Name = "auditVtas_labq0"
         '
         'auditVtas_labq1
@@ -881,7 +881,7 @@ Partial Public Class XtraReportFuerzaVentas
         Me.auditVtas_labq1.Area = DevExpress.XtraPivotGrid.PivotArea.DataArea
         Me.auditVtas_labq1.AreaIndex = 2
         Me.auditVtas_labq1.Caption = "auditVtas_labq1"
-        Me.auditVtas_labq1.FieldName = "auditvtas"
+        Me.auditVtas_labq1.FieldName = "lq_1"
         Me.auditVtas_labq1.Name = "auditVtas_labq1"
         '
         'fieldanio_DDD
@@ -897,7 +897,7 @@ Partial Public Class XtraReportFuerzaVentas
         Me.auditVtas_mdoq1.Area = DevExpress.XtraPivotGrid.PivotArea.DataArea
         Me.auditVtas_mdoq1.AreaIndex = 3
         Me.auditVtas_mdoq1.Caption = "auditVtas_mdoq1"
-        Me.auditVtas_mdoq1.FieldName = "auditvtas"
+        Me.auditVtas_mdoq1.FieldName = "mq_1"
         Me.auditVtas_mdoq1.Name = "auditVtas_mdoq1"
         '
         'auditVtas_mdoq0
@@ -905,7 +905,7 @@ Partial Public Class XtraReportFuerzaVentas
         Me.auditVtas_mdoq0.Area = DevExpress.XtraPivotGrid.PivotArea.DataArea
         Me.auditVtas_mdoq0.AreaIndex = 4
         Me.auditVtas_mdoq0.Caption = "auditVtas_mdoq0"
-        Me.auditVtas_mdoq0.FieldName = "auditvtas"
+        Me.auditVtas_mdoq0.FieldName = "mq_0"
         Me.auditVtas_mdoq0.Name = "auditVtas_mdoq0"
         '
         'dddParticq1
@@ -993,7 +993,7 @@ Partial Public Class XtraReportFuerzaVentas
         Me.rx_fieldventaslabq1.Area = DevExpress.XtraPivotGrid.PivotArea.DataArea
         Me.rx_fieldventaslabq1.AreaIndex = 1
         Me.rx_fieldventaslabq1.Caption = "rx_fieldventaslabq1"
-        Me.rx_fieldventaslabq1.FieldName = "valor_venta_neto"
+        Me.rx_fieldventaslabq1.FieldName = "lq_1"
         Me.rx_fieldventaslabq1.Name = "rx_fieldventaslabq1"
         '
         'rx_fieldventaslabq0
@@ -1001,7 +1001,7 @@ Partial Public Class XtraReportFuerzaVentas
         Me.rx_fieldventaslabq0.Area = DevExpress.XtraPivotGrid.PivotArea.DataArea
         Me.rx_fieldventaslabq0.AreaIndex = 2
         Me.rx_fieldventaslabq0.Caption = "rx_fieldventaslabq0"
-        Me.rx_fieldventaslabq0.FieldName = "valor_venta_neto"
+        Me.rx_fieldventaslabq0.FieldName = "lq_0"
         Me.rx_fieldventaslabq0.Name = "rx_fieldventaslabq0"
         '
         'rx_fieldventasmdoq1
@@ -1009,7 +1009,7 @@ Partial Public Class XtraReportFuerzaVentas
         Me.rx_fieldventasmdoq1.Area = DevExpress.XtraPivotGrid.PivotArea.DataArea
         Me.rx_fieldventasmdoq1.AreaIndex = 3
         Me.rx_fieldventasmdoq1.Caption = "rx_fieldventasmdoq1"
-        Me.rx_fieldventasmdoq1.FieldName = "valor_venta_neto"
+        Me.rx_fieldventasmdoq1.FieldName = "mq_1"
         Me.rx_fieldventasmdoq1.Name = "rx_fieldventasmdoq1"
         '
         'rx_fieldventasmdoq0
@@ -1017,7 +1017,7 @@ Partial Public Class XtraReportFuerzaVentas
         Me.rx_fieldventasmdoq0.Area = DevExpress.XtraPivotGrid.PivotArea.DataArea
         Me.rx_fieldventasmdoq0.AreaIndex = 4
         Me.rx_fieldventasmdoq0.Caption = "rx_fieldventasmdoq0"
-        Me.rx_fieldventasmdoq0.FieldName = "valor_venta_neto"
+        Me.rx_fieldventasmdoq0.FieldName = "mq_0"
         Me.rx_fieldventasmdoq0.Name = "rx_fieldventasmdoq0"
         '
         'rxParticq1

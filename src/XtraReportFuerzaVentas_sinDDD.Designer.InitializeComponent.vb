@@ -850,7 +850,7 @@ Partial Public Class XtraReportFuerzaVentas_sinDDD
         Me.rx_fieldventaslabq1.Area = DevExpress.XtraPivotGrid.PivotArea.DataArea
         Me.rx_fieldventaslabq1.AreaIndex = 1
         Me.rx_fieldventaslabq1.Caption = "rx_fieldventaslabq1"
-        Me.rx_fieldventaslabq1.FieldName = "valor_venta_neto"
+        Me.rx_fieldventaslabq1.FieldName = "lq_1"
         Me.rx_fieldventaslabq1.Name = "rx_fieldventaslabq1"
         '
         'rx_fieldventaslabq0
@@ -858,7 +858,7 @@ Partial Public Class XtraReportFuerzaVentas_sinDDD
         Me.rx_fieldventaslabq0.Area = DevExpress.XtraPivotGrid.PivotArea.DataArea
         Me.rx_fieldventaslabq0.AreaIndex = 2
         Me.rx_fieldventaslabq0.Caption = "rx_fieldventaslabq0"
-        Me.rx_fieldventaslabq0.FieldName = "valor_venta_neto"
+        Me.rx_fieldventaslabq0.FieldName = "lq_0"
         Me.rx_fieldventaslabq0.Name = "rx_fieldventaslabq0"
         '
         'rx_fieldventasmdoq1
@@ -866,7 +866,7 @@ Partial Public Class XtraReportFuerzaVentas_sinDDD
         Me.rx_fieldventasmdoq1.Area = DevExpress.XtraPivotGrid.PivotArea.DataArea
         Me.rx_fieldventasmdoq1.AreaIndex = 3
         Me.rx_fieldventasmdoq1.Caption = "rx_fieldventasmdoq1"
-        Me.rx_fieldventasmdoq1.FieldName = "valor_venta_neto"
+        Me.rx_fieldventasmdoq1.FieldName = "mq_1"
         Me.rx_fieldventasmdoq1.Name = "rx_fieldventasmdoq1"
         '
         'rx_fieldventasmdoq0
@@ -874,7 +874,7 @@ Partial Public Class XtraReportFuerzaVentas_sinDDD
         Me.rx_fieldventasmdoq0.Area = DevExpress.XtraPivotGrid.PivotArea.DataArea
         Me.rx_fieldventasmdoq0.AreaIndex = 4
         Me.rx_fieldventasmdoq0.Caption = "rx_fieldventasmdoq0"
-        Me.rx_fieldventasmdoq0.FieldName = "valor_venta_neto"
+        Me.rx_fieldventasmdoq0.FieldName = "mq_0"
         Me.rx_fieldventasmdoq0.Name = "rx_fieldventasmdoq0"
         '
         'rxParticq1

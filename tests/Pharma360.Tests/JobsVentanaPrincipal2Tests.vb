@@ -381,28 +381,26 @@ Public Class JobsVentanaPrincipal2Tests
         Assert.Matches("(?im)^content-type: application/pdf", mensaje)
     End Sub
 
-    ' Cada reporte del centro de reportes que arma ejecutaReporteDevexpress produce su documento y lo envía en PDF.
-    <Theory>
-    <InlineData("recurso_reporte_FuerzaVentasPanelProductos_nombre")>
-    <InlineData("recurso_reporte_FuerzaVentasPanelProductos_sinDDD_nombre")>
-    <InlineData("recurso_reporte_ProductividadRecetaria_nombre")>
-    Public Sub ReporteDevexpress_CadaReporteSeEnviaEnPdf(recurso As String)
-        Pharma360.tablaFiltrosSeleccionadosenUserControlAnaliticsBIP360 = Pharma360.Module_FiltrosReportes.crearTablaFiltroReportes()
-        EnviarReporteEnPdf(recurso)
-    End Sub
-
-    ' Los reportes de venta por línea, con la línea y la región elegidas en el centro de reportes y venta propia de la
-    ' prueba, se generan sin ninguna alerta y llegan en PDF.
+    ' Cada reporte del centro de reportes que arma ejecutaReporteDevexpress, con la línea y la región elegidas en el centro
+    ' de reportes, venta y rotación propias de la prueba y un colaborador como destinatario, se genera sin ninguna alerta y
+    ' llega en PDF.
     <Theory>
     <InlineData("recurso_reporte_Gerencial_nombre")>
     <InlineData("recurso_reporte_Cyritia1_nombre")>
     <InlineData("recurso_reporte_Cyritia2_nombre")>
-    Public Sub ReporteDevexpress_ReportesPorLineaSeGeneranSinAlertas(recurso As String)
+    <InlineData("recurso_reporte_FuerzaVentasPanelProductos_nombre")>
+    <InlineData("recurso_reporte_FuerzaVentasPanelProductos_sinDDD_nombre")>
+    <InlineData("recurso_reporte_ProductividadRecetaria_nombre")>
+    Public Sub ReporteDevexpress_CadaReporteSeGeneraSinAlertasYSeEnviaEnPdf(recurso As String)
         Dim item = "LI" & n, lin = n.ToString("X5"), pob = "LP" & n
         Dim seg = CInt(Ejecutar("INSERT INTO dbo.T_LINEAS (COD_LINEA, NOMBRE) VALUES (@p0, 'LINEA ' + @p0); INSERT INTO ddd.T_SEGMENTOS (CORE, APOYO, DES_SEGMENTO, COD_LINEA) VALUES (1, 0, 'SEG ' + @p0, @p0); SELECT CAST(SCOPE_IDENTITY() AS int)", lin))
         Ejecutar("INSERT INTO dbo.T_ITEMS (ITEM_COD, ITEM_ID, ITEM, DES_COD, COD_PRODUCTO) VALUES (@p0, @p0, 'ITEM ' + @p0, 'D', @p1)", item, seg)
         Ejecutar("INSERT INTO dbo.T_POBLACION (POBL_COD, POBLACION, PAIS, REGION, PROV_COD, PROVINCIA, CIUDAD, DISTRITO) VALUES (@p0, 'POB ' + @p0, 'PAIS', 'REGION ' + @p0, 'PV', 'PROV', 'CIU ' + @p0, 'D')", pob)
         Ejecutar("INSERT INTO dbo.T_VENTASREAL (fecha_ord, ANIO, MES, COD_ITEM, COD_CLIDISTRIB, POBL_COD, UNIDADES, VALOR_VENTA_NETO) VALUES (@p0, 2031, 'Marzo', @p1, 'C', @p2, 10, 100)", #3/1/2031#, item, pob)
+        Ejecutar("INSERT INTO dbo.T_COLABORADOR (COD_COLAB, T_C_COD_COLAB, NOMBRE, COD_TIPO, email) VALUES (@p0, @p0, @p1, 1, @p2)", n, "Gerente " & n, "reporte" & n & "@localhost")
+        Ejecutar("INSERT INTO dbo.T_POBLACIONXREPRESXVISITA (ANIO, MES, COD_SUP, COD_COLAB, COD_POB, TIPO) SELECT CAST(a.valor AS int), m.valor, @p0, @p0, @p1, 'V' FROM dbo.T_PARAMETROS a, dbo.T_PARAMETROS m WHERE a.parametro = 'ANIO_POBLACIONES_X_COLABORADOR_VIGENTE' AND m.parametro = 'MES_POBLACIONES_X_COLABORADOR_VIGENTE'", n, pob)
+        Ejecutar("INSERT INTO dbo.T_ROTACION_FACT (ANIO, MES, fecha_ord, COD_ITEM, COD_CLIDISTRIB, POBL_COD, UNIDADES, VALORES) VALUES (2031, 'Marzo', @p0, @p1, 'C', @p2, 5, 50)", #3/1/2031#, item, pob)
+        Ejecutar("INSERT INTO prescr.T_FACT_AUDITRX (ANIO, MES, fecha_ord, cod_medico_auditoria, cod_presentacion, COD_SEG, COD_COLAB, PRESCRIPCIONES) VALUES (2031, 'Marzo', @p0, 'M', @p1, @p1, @p2, 6)", #3/1/2031#, seg, n)
         Dim lineas As New Pharma360.DS_V_LINEAS()
         Call New Pharma360.DS_V_LINEASTableAdapters.V_LINEASTableAdapter().Fill(lineas.V_LINEAS)
         Pharma360.vg_array_LineasaGraficar = New DataView(lineas.V_LINEAS, "COD_LINEA = '" & lin & "'", "", DataViewRowState.CurrentRows).Cast(Of DataRowView)().ToArray()
@@ -415,12 +413,12 @@ Public Class JobsVentanaPrincipal2Tests
         Assert.Empty(EnviarReporteEnPdf(recurso))
     End Sub
 
-    ' Genera el reporte para un contacto elegido, cierra sus vistas previas, comprueba que el PDF le llegó y devuelve las alertas vistas.
+    ' Genera el reporte para el colaborador elegido, cierra sus vistas previas, comprueba que el PDF le llegó y devuelve las alertas vistas.
     Private Function EnviarReporteEnPdf(recurso As String) As List(Of String)
         Dim reporte = Pharma360.My.Resources.ResourceManager.GetString(recurso)
         Dim contactos As New DataTable()
         For Each c In {"CODIGO", "NOMBRE", "email", "EMAIL_SUPERVISOR"} : contactos.Columns.Add(c) : Next
-        contactos.Rows.Add("1", "Gerente " & n, "reporte" & n & "@localhost", "")
+        contactos.Rows.Add(n.ToString(), "Gerente " & n, "reporte" & n & "@localhost", "")
         Pharma360.vg_array_colaboradoresaenviarmail = New DataRowView() {New DataView(contactos).Item(0)}
         Dim antes = Application.OpenForms.Cast(Of Form)().ToList()
         Dim directorio = Environment.CurrentDirectory

@@ -574,7 +574,7 @@ GO
 -- Reporte de fuerza de ventas sobre una auditoría (@p_fuente 'RX': prescripciones; 'VTA': unidades de mercado): por mes
 -- del periodo (@p_periodo MTD, QTD, YTD o MAT hasta @p_fechaCorte) y colaborador (@p_agrupamiento: código o nombre,
 -- vacío = todos; un supervisor incluye su equipo), cantidades del laboratorio y del mercado del mes (q_0) y del mismo mes
--- del año anterior (q_1). @p_porSegmento 0 devuelve el gráfico (crecimientos, participaciones e índice de evolución por
+-- del año anterior (q_1), 0 donde no los hay. @p_porSegmento 0 devuelve el gráfico (crecimientos, participaciones e índice de evolución por
 -- mes y colaborador); 1, la tabla de cantidades por mes, colaborador y segmento.
 CREATE PROCEDURE [dbo].[SP_ReporteFuerzaVentasAuditoria]
     @p_fuente varchar(3),
@@ -605,10 +605,10 @@ BEGIN
     DELETE FROM #h WHERE NOT (k BETWEEN @kIni AND @kFin OR k + 12 BETWEEN @kIni AND @kFin)
         OR (@colab IS NOT NULL AND cod_colab NOT IN (SELECT COD_COLAB FROM dbo.T_COLABORADOR WHERE COD_COLAB = @colab OR T_C_COD_COLAB = @colab));
     CREATE TABLE #r (fecha_ord datetime, cod_colab int, cod_seg int, lq_0 decimal(18,4), mq_0 decimal(18,4), lq_1 decimal(18,4), mq_1 decimal(18,4));
-    INSERT INTO #r (fecha_ord, cod_colab, cod_seg, lq_0, mq_0)
-    SELECT fecha_ord, cod_colab, cod_seg, lq, mq FROM #h WHERE k BETWEEN @kIni AND @kFin;
-    INSERT INTO #r (fecha_ord, cod_colab, cod_seg, lq_1, mq_1)
-    SELECT DATEADD(year, 1, fecha_ord), cod_colab, cod_seg, lq, mq FROM #h WHERE k + 12 BETWEEN @kIni AND @kFin;
+    INSERT INTO #r (fecha_ord, cod_colab, cod_seg, lq_0, mq_0, lq_1, mq_1)
+    SELECT fecha_ord, cod_colab, cod_seg, lq, mq, 0, 0 FROM #h WHERE k BETWEEN @kIni AND @kFin;
+    INSERT INTO #r (fecha_ord, cod_colab, cod_seg, lq_0, mq_0, lq_1, mq_1)
+    SELECT DATEADD(year, 1, fecha_ord), cod_colab, cod_seg, 0, 0, lq, mq FROM #h WHERE k + 12 BETWEEN @kIni AND @kFin;
     IF @p_porSegmento = 0
         SELECT g.fecha_ord, YEAR(g.fecha_ord) AS anio, DATENAME(month, g.fecha_ord) AS mes, ISNULL(co.NOMBRE, '') AS colaborador,
                g.lq_0, g.mq_0, g.lq_1, g.mq_1,
@@ -730,7 +730,7 @@ END
 GO
 
 -- Tabla del reporte de fuerza de ventas (rotación): rotación y plan por mes, región, ciudad, línea, producto y representante,
--- con los del año anterior y los del mes de corte (mtd).
+-- con los del año anterior y los del mes de corte (mtd); plan y rotación del periodo son 0 donde no los hay.
 CREATE PROCEDURE [dbo].[SP_GetFactSELLOUTReporteStandard]
     @p_fechaCorte datetime,
     @p_agrupamiento varchar(100),
@@ -765,7 +765,7 @@ BEGIN
     IF @colab IS NOT NULL DELETE FROM #r WHERE cod_colab IS NULL OR cod_colab NOT IN (SELECT COD_COLAB FROM dbo.T_COLABORADOR WHERE COD_COLAB = @colab OR T_C_COD_COLAB = @colab);
     SELECT g.fecha_ord, CAST(YEAR(g.fecha_ord) AS varchar(4)) AS anio, DATENAME(month, g.fecha_ord) AS mes, g.region, g.ciudad,
            ISNULL(l.NOMBRE, '') AS linea, ISNULL(s.DES_SEGMENTO, '') AS producto, ISNULL(co.NOMBRE, '') AS representante,
-           g.vp AS valor_plan, g.vn AS valor_venta_neto, g.up AS unidades_plan, g.un AS unidades_venta_neto, g.vn_ant AS valor_venta_neto_anterior,
+           ISNULL(g.vp, 0) AS valor_plan, ISNULL(g.vn, 0) AS valor_venta_neto, g.up AS unidades_plan, g.un AS unidades_venta_neto, g.vn_ant AS valor_venta_neto_anterior,
            g.vp_ant AS valor_plan_anterior, g.vn_mtd_ant AS valor_venta_mtd_anterior, g.vp_mtd AS valor_plan_mtd, g.vn_mtd AS valor_venta_mtd
     FROM (SELECT r.fecha_ord, p.REGION AS region, p.CIUDAD AS ciudad, i.COD_PRODUCTO AS cod_seg, r.cod_colab, SUM(r.vp) AS vp, SUM(r.vn) AS vn,
                  SUM(r.up) AS up, SUM(r.un) AS un, SUM(r.vn_ant) AS vn_ant, SUM(r.vp_ant) AS vp_ant, SUM(r.vn_mtd_ant) AS vn_mtd_ant,
