@@ -135,7 +135,6 @@ Public Class JobsVentanaPrincipal2Tests
         Assert.True(v.UpdateCurrentRow())
     End Sub
 
-    ' Clientes/Farmacias: el cliente nuevo de la grilla (tipo y usuario puestos al crearlo) se graba en T_CLIDISTRIB.
     ' Acerca de: el derecho de autor de la barra de estado abre la ventana con el producto y su versión.
     <Fact>
     Public Sub AcercaDe_SeAbreDesdeLaBarraDeEstado()
@@ -143,6 +142,7 @@ Public Class JobsVentanaPrincipal2Tests
         Assert.Equal({"Acerca de Pharma360°: "}, vistos)
     End Sub
 
+    ' Clientes/Farmacias: el cliente nuevo de la grilla (tipo y usuario puestos al crearlo) se graba en T_CLIDISTRIB.
     <Fact>
     Public Sub Clientes_GrabaElClienteNuevoConTipoYUsuario()
         Responder(Sub() P.ButtonRefresh_ClientesDistribuidores.PerformClick())
@@ -333,18 +333,24 @@ Public Class JobsVentanaPrincipal2Tests
 #End Region
 
 #Region "Centro de reportes"
-    Private Shared ReadOnly Buzon As String = IO.Path.GetFullPath(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", "..", "..", ".data", "mail", "maildir", "new"))
+    ' Venta propia de la prueba: línea (LINEA lin), su segmento, el ítem, la población (región REGION pob, ciudad CIU pob) con
+    ' un cliente y una venta de marzo de 2031, y el colaborador n (reporte<n>@localhost); devuelve el segmento.
+    Private Function VentaDeLinea(lin As String, item As String, pob As String) As Integer
+        Dim seg = CInt(Ejecutar("INSERT INTO dbo.T_LINEAS (COD_LINEA, NOMBRE) VALUES (@p0, 'LINEA ' + @p0); INSERT INTO ddd.T_SEGMENTOS (CORE, APOYO, DES_SEGMENTO, COD_LINEA) VALUES (1, 0, 'SEG ' + @p0, @p0); SELECT CAST(SCOPE_IDENTITY() AS int)", lin))
+        Ejecutar("INSERT INTO dbo.T_ITEMS (ITEM_COD, ITEM_ID, ITEM, DES_COD, COD_PRODUCTO) VALUES (@p0, @p0, 'ITEM ' + @p0, 'D', @p1)", item, seg)
+        Ejecutar("INSERT INTO dbo.T_POBLACION (POBL_COD, POBLACION, PAIS, REGION, PROV_COD, PROVINCIA, CIUDAD, DISTRITO) VALUES (@p0, 'POB ' + @p0, 'PAIS', 'REGION ' + @p0, 'PV', 'PROV', 'CIU ' + @p0, 'D')", pob)
+        Ejecutar("INSERT INTO dbo.T_CLIDISTRIB (COD_CLIDISTRIB, CODIGO, NOMBRE, TIPO, COD_NEGOCIO, POBL_COD) VALUES (@p0, @p0, 'CLI ' + @p0, 'F', 1, @p1)", "C" & pob, pob)
+        Ejecutar("INSERT INTO dbo.T_VENTASREAL (fecha_ord, ANIO, MES, COD_ITEM, COD_CLIDISTRIB, POBL_COD, UNIDADES, VALOR_VENTA_NETO) VALUES (@p0, 2031, 'Marzo', @p1, @p2, @p3, 10, 100)", #3/1/2031#, item, "C" & pob, pob)
+        Ejecutar("INSERT INTO dbo.T_COLABORADOR (COD_COLAB, T_C_COD_COLAB, NOMBRE, COD_TIPO, email) VALUES (@p0, @p0, @p1, 1, @p2)", n, "Gerente " & n, "reporte" & n & "@localhost")
+        Return seg
+    End Function
 
     ' Reporte estratégico de venta directa: con la venta propia de una población filtrada, la vista previa muestra su región
     ' y el PDF del reporte llega por correo al contacto elegido; sin destinatarios elegidos no se genera nada.
     <Fact>
     Public Sub ReporteDevexpress_GeneraElReporteDeLaVentaYLoEnviaEnPdf()
-        Dim pob = "RP" & n, item = "RI" & n, cli = "RC" & n, lin = n.ToString("X5")
-        Dim seg = CInt(Ejecutar("INSERT INTO dbo.T_LINEAS (COD_LINEA, NOMBRE) VALUES (@p0, 'LINEA ' + @p0); INSERT INTO ddd.T_SEGMENTOS (CORE, APOYO, DES_SEGMENTO, COD_LINEA) VALUES (1, 0, 'SEG ' + @p0, @p0); SELECT CAST(SCOPE_IDENTITY() AS int)", lin))
-        Ejecutar("INSERT INTO dbo.T_ITEMS (ITEM_COD, ITEM_ID, ITEM, DES_COD, COD_PRODUCTO) VALUES (@p0, @p0, 'ITEM ' + @p0, 'D', @p1)", item, seg)
-        Ejecutar("INSERT INTO dbo.T_POBLACION (POBL_COD, POBLACION, PAIS, REGION, PROV_COD, PROVINCIA, CIUDAD, DISTRITO) VALUES (@p0, 'POB ' + @p0, 'PAIS', 'REGION ' + @p0, 'PV', 'PROV', 'CIU', 'D')", pob)
-        Ejecutar("INSERT INTO dbo.T_CLIDISTRIB (COD_CLIDISTRIB, CODIGO, NOMBRE, TIPO, COD_NEGOCIO, POBL_COD) VALUES (@p0, @p0, 'CLI ' + @p0, 'F', 1, @p1)", cli, pob)
-        Ejecutar("INSERT INTO dbo.T_VENTASREAL (fecha_ord, ANIO, MES, COD_ITEM, COD_CLIDISTRIB, POBL_COD, UNIDADES, VALOR_VENTA_NETO) VALUES (@p0, 2031, 'Marzo', @p1, @p2, @p3, 10, 100)", #3/1/2031#, item, cli, pob)
+        Dim pob = "RP" & n
+        VentaDeLinea(n.ToString("X5"), "RI" & n, pob)
         Dim filtro = Pharma360.Module_FiltrosReportes.crearTablaFiltroReportes()
         Pharma360.Module_FiltrosGeneralesCubos.registraCampoenTablaFiltroReportesDesdeCampo(1, filtro, "cod_poblacion", pob)
         Pharma360.tablaFiltrosSeleccionadosenUserControlAnaliticsBIP360 = filtro
@@ -354,31 +360,9 @@ Public Class JobsVentanaPrincipal2Tests
         Dim vistos = Responder(Sub() Pharma360.ejecutaReporteCrystaloDevexpress("Devexpress", reporte, #3/20/2031#, #3/20/2031#, "MAT", True))
         Assert.Contains(vistos, Function(t) t.Contains("Seleccione los destinatarios"))
 
-        Dim contactos As New DataTable()
-        For Each c In {"CODIGO", "NOMBRE", "email", "EMAIL_SUPERVISOR"} : contactos.Columns.Add(c) : Next
-        contactos.Rows.Add("1", "Gerente " & n, "gerente" & n & "@localhost", "")
-        Pharma360.vg_array_colaboradoresaenviarmail = New DataRowView() {New DataView(contactos).Item(0)}
-        Dim antes = Application.OpenForms.Cast(Of Form)().ToList()
-        Dim directorio = Environment.CurrentDirectory
-        Environment.CurrentDirectory = AppDomain.CurrentDomain.BaseDirectory
-        Try
-            Responder(Sub() Pharma360.ejecutaReporteCrystaloDevexpress("Devexpress", reporte, #3/20/2031#, #3/20/2031#, "MAT", True))
-        Finally
-            Environment.CurrentDirectory = directorio
-            Pharma360.vg_array_colaboradoresaenviarmail = Nothing
-        End Try
-        Dim vista = Application.OpenForms.Cast(Of Form)().Except(antes).Single()
-        Dim texto = vista.Controls(0).Text
-        vista.Close()
-        Assert.Contains("REGION " & pob, texto)
-        Dim mensaje As String = Nothing
-        For intento = 1 To 50
-            mensaje = If(IO.Directory.Exists(Buzon), IO.Directory.GetFiles(Buzon).Select(Function(f) IO.File.ReadAllText(f)).FirstOrDefault(Function(m) m.Contains("gerente" & n & "@localhost")), Nothing)
-            If mensaje IsNot Nothing Then Exit For
-            Threading.Thread.Sleep(100)
-        Next
-        Assert.NotNull(mensaje)
-        Assert.Matches("(?im)^content-type: application/pdf", mensaje)
+        Dim vistas As New List(Of String)
+        EnviarReporteEnPdf(reporte, vistas)
+        Assert.Contains("REGION " & pob, vistas.Single())
     End Sub
 
     ' Cada reporte del centro de reportes que arma ejecutaReporteDevexpress, con la línea y la región elegidas en el centro
@@ -393,11 +377,7 @@ Public Class JobsVentanaPrincipal2Tests
     <InlineData("recurso_reporte_ProductividadRecetaria_nombre")>
     Public Sub ReporteDevexpress_CadaReporteSeGeneraSinAlertasYSeEnviaEnPdf(recurso As String)
         Dim item = "LI" & n, lin = n.ToString("X5"), pob = "LP" & n
-        Dim seg = CInt(Ejecutar("INSERT INTO dbo.T_LINEAS (COD_LINEA, NOMBRE) VALUES (@p0, 'LINEA ' + @p0); INSERT INTO ddd.T_SEGMENTOS (CORE, APOYO, DES_SEGMENTO, COD_LINEA) VALUES (1, 0, 'SEG ' + @p0, @p0); SELECT CAST(SCOPE_IDENTITY() AS int)", lin))
-        Ejecutar("INSERT INTO dbo.T_ITEMS (ITEM_COD, ITEM_ID, ITEM, DES_COD, COD_PRODUCTO) VALUES (@p0, @p0, 'ITEM ' + @p0, 'D', @p1)", item, seg)
-        Ejecutar("INSERT INTO dbo.T_POBLACION (POBL_COD, POBLACION, PAIS, REGION, PROV_COD, PROVINCIA, CIUDAD, DISTRITO) VALUES (@p0, 'POB ' + @p0, 'PAIS', 'REGION ' + @p0, 'PV', 'PROV', 'CIU ' + @p0, 'D')", pob)
-        Ejecutar("INSERT INTO dbo.T_VENTASREAL (fecha_ord, ANIO, MES, COD_ITEM, COD_CLIDISTRIB, POBL_COD, UNIDADES, VALOR_VENTA_NETO) VALUES (@p0, 2031, 'Marzo', @p1, 'C', @p2, 10, 100)", #3/1/2031#, item, pob)
-        Ejecutar("INSERT INTO dbo.T_COLABORADOR (COD_COLAB, T_C_COD_COLAB, NOMBRE, COD_TIPO, email) VALUES (@p0, @p0, @p1, 1, @p2)", n, "Gerente " & n, "reporte" & n & "@localhost")
+        Dim seg = VentaDeLinea(lin, item, pob)
         Ejecutar("INSERT INTO dbo.T_POBLACIONXREPRESXVISITA (ANIO, MES, COD_SUP, COD_COLAB, COD_POB, TIPO) SELECT CAST(a.valor AS int), m.valor, @p0, @p0, @p1, 'V' FROM dbo.T_PARAMETROS a, dbo.T_PARAMETROS m WHERE a.parametro = 'ANIO_POBLACIONES_X_COLABORADOR_VIGENTE' AND m.parametro = 'MES_POBLACIONES_X_COLABORADOR_VIGENTE'", n, pob)
         Ejecutar("INSERT INTO dbo.T_ROTACION_FACT (ANIO, MES, fecha_ord, COD_ITEM, COD_CLIDISTRIB, POBL_COD, UNIDADES, VALORES) VALUES (2031, 'Marzo', @p0, @p1, 'C', @p2, 5, 50)", #3/1/2031#, item, pob)
         Ejecutar("INSERT INTO prescr.T_FACT_AUDITRX (ANIO, MES, fecha_ord, cod_medico_auditoria, cod_presentacion, COD_SEG, COD_COLAB, PRESCRIPCIONES) VALUES (2031, 'Marzo', @p0, 'M', @p1, @p1, @p2, 6)", #3/1/2031#, seg, n)
@@ -410,12 +390,12 @@ Public Class JobsVentanaPrincipal2Tests
         Pharma360.vg_etiquetaRegiones_ReportesP360 = "Regiones: REGION " & pob
         Pharma360.tablaFiltrosSeleccionadosenUserControlAnaliticsBIP360 = Pharma360.Module_FiltrosReportes.crearTablaFiltroReportes()
         Pharma360.Module_FiltrosGeneralesCubos.registraCampoenTablaFiltroReportesDesdeCampo(1, Pharma360.tablaFiltrosSeleccionadosenUserControlAnaliticsBIP360, "cod_linea", lin)
-        Assert.Empty(EnviarReporteEnPdf(recurso))
+        Assert.Empty(EnviarReporteEnPdf(Pharma360.My.Resources.ResourceManager.GetString(recurso)))
     End Sub
 
-    ' Genera el reporte para el colaborador elegido, cierra sus vistas previas, comprueba que el PDF le llegó y devuelve las alertas vistas.
-    Private Function EnviarReporteEnPdf(recurso As String) As List(Of String)
-        Dim reporte = Pharma360.My.Resources.ResourceManager.GetString(recurso)
+    ' Genera el reporte para el colaborador n elegido, cierra sus vistas previas (guarda su texto en vistas si se pide),
+    ' comprueba que el PDF le llegó y devuelve las alertas vistas.
+    Private Function EnviarReporteEnPdf(reporte As String, Optional vistas As List(Of String) = Nothing) As List(Of String)
         Dim contactos As New DataTable()
         For Each c In {"CODIGO", "NOMBRE", "email", "EMAIL_SUPERVISOR"} : contactos.Columns.Add(c) : Next
         contactos.Rows.Add(n.ToString(), "Gerente " & n, "reporte" & n & "@localhost", "")
@@ -430,13 +410,11 @@ Public Class JobsVentanaPrincipal2Tests
             Environment.CurrentDirectory = directorio
             Pharma360.vg_array_colaboradoresaenviarmail = Nothing
         End Try
-        For Each vista In Application.OpenForms.Cast(Of Form)().Except(antes).ToList() : vista.Close() : Next
-        Dim mensaje As String = Nothing
-        For intento = 1 To 50
-            mensaje = If(IO.Directory.Exists(Buzon), IO.Directory.GetFiles(Buzon).Select(Function(f) IO.File.ReadAllText(f)).FirstOrDefault(Function(m) m.Contains("reporte" & n & "@localhost")), Nothing)
-            If mensaje IsNot Nothing Then Exit For
-            Threading.Thread.Sleep(100)
+        For Each vista In Application.OpenForms.Cast(Of Form)().Except(antes).ToList()
+            If vistas IsNot Nothing Then vistas.Add(vista.Controls(0).Text)
+            vista.Close()
         Next
+        Dim mensaje = MailTests.CorreoRecibido("reporte" & n & "@localhost")
         Assert.NotNull(mensaje)
         Assert.Matches("(?im)^content-type: application/pdf", mensaje)
         Return vistos

@@ -9,6 +9,16 @@ Public Class MailTests
 
     Private Shared ReadOnly Buzon As String = Path.GetFullPath(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", "..", "..", ".data", "mail", "maildir", "new"))
 
+    ' El mensaje del buzón que contiene el texto dado, esperado hasta cinco segundos; Nothing si no llega.
+    Friend Shared Function CorreoRecibido(contiene As String) As String
+        For intento = 1 To 50
+            Dim mensaje = If(Directory.Exists(Buzon), Directory.GetFiles(Buzon).Select(Function(f) File.ReadAllText(f)).FirstOrDefault(Function(m) m.Contains(contiene)), Nothing)
+            If mensaje IsNot Nothing Then Return mensaje
+            Threading.Thread.Sleep(100)
+        Next
+        Return Nothing
+    End Function
+
     Public Sub New()
         Prepara()
     End Sub
@@ -46,12 +56,7 @@ Public Class MailTests
         ventas.Rows.Add("Amoxicilina 500", 120) : ventas.Rows.Add("Ibuprofeno 400", 75)
         EnviaReporte(titulo, ventas)
 
-        Dim mensaje As String = Nothing
-        For intento = 1 To 50
-            mensaje = If(Directory.Exists(Buzon), Directory.GetFiles(Buzon).Select(Function(f) File.ReadAllText(f)).FirstOrDefault(Function(m) m.Contains(titulo)), Nothing)
-            If mensaje IsNot Nothing Then Exit For
-            Threading.Thread.Sleep(100)
-        Next
+        Dim mensaje = CorreoRecibido(titulo)
         Assert.NotNull(mensaje)
         Assert.Matches("(?im)^To: .*contacto@localhost", mensaje)
         Assert.Matches("(?im)^From: .*pharma360@localhost", mensaje)

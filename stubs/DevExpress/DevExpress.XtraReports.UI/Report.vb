@@ -226,11 +226,15 @@ Namespace DevExpress.XtraReports.UI
         Public Sub EndInit() Implements ISupportInitialize.EndInit
         End Sub
 
+        ''' <summary>The controls FindControl looks in: a control's own; a report adds its bands.</summary>
+        Protected Overridable ReadOnly Property Hijos As IEnumerable(Of XRControl)
+            Get
+                Return Controls.Cast(Of XRControl)()
+            End Get
+        End Property
+
         Public Function FindControl(name As String, ignoreCase As Boolean) As XRControl
-            ' A report's bands are among its controls.
-            Dim hijos As IEnumerable(Of XRControl) = Controls.Cast(Of XRControl)()
-            If TypeOf Me Is XtraReport Then hijos = DirectCast(Me, XtraReport).Bands.Cast(Of XRControl)().Concat(hijos)
-            For Each c As XRControl In hijos
+            For Each c As XRControl In Hijos
                 If String.Equals(c.Name, name, If(ignoreCase, StringComparison.OrdinalIgnoreCase, StringComparison.Ordinal)) Then Return c
                 Dim r = c.FindControl(name, ignoreCase)
                 If r IsNot Nothing Then Return r
@@ -511,6 +515,12 @@ Namespace DevExpress.XtraReports.UI
         Public Sub AddBand(b As Band)
             Bands.Add(b)
         End Sub
+
+        Protected Overrides ReadOnly Property Hijos As IEnumerable(Of XRControl)
+            Get
+                Return Bands.Cast(Of XRControl)().Concat(MyBase.Hijos)
+            End Get
+        End Property
 
         ''' <summary>Runs BeforePrint and lays out every band into a fresh printout.</summary>
         Public Sub CreateDocument()
