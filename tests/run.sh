@@ -1,6 +1,6 @@
 #!/usr/bin/env bash
 # Builds the program, its stand-ins and the tests, starts what the tests need (Xvfb where there
-# is no display, the database stand-in), runs the xunit tests under Mono and stops what it started.
+# is no display that answers, the database stand-in), runs the xunit tests under Mono and stops what it started.
 set -u
 cd "$(dirname "$0")/.."
 export MONO_IOMAP=all
@@ -8,12 +8,19 @@ dotnet build stubs/SqlServer/SqlServer.vbproj -nologo -v q -clp:NoSummary || exi
 dotnet build stubs/WebServices/WebServices.vbproj -nologo -v q -clp:NoSummary || exit 1
 dotnet build tests/Pharma360.Tests/Pharma360.Tests.vbproj -nologo -v q -clp:NoSummary || exit 1
 pids=()
-if [ -z "${DISPLAY:-}" ]; then
+# A display the tests can use: DISPLAY's X server answers on its socket.
+display_ok() {
+  [ -n "${DISPLAY:-}" ] && python3 -c 'import socket, sys
+s = socket.socket(socket.AF_UNIX)
+s.connect("/tmp/.X11-unix/X" + sys.argv[1].split(":")[-1].split(".")[0])' "$DISPLAY" 2>/dev/null
+}
+if ! display_ok; then
   # Xvfb picks a free display number and writes it to the file.
   mkdir -p .data; rm -f .data/xvfb.display
-  Xvfb -displayfd 3 -screen 0 1280x1024x24 -nolisten tcp 3>.data/xvfb.display >/dev/null 2>&1 & pids+=($!)
-  for _ in $(seq 50); do [ -s .data/xvfb.display ] && break; sleep 0.1; done
+  Xvfb -displayfd 3 -screen 0 1280x1024x24 -nolisten tcp 3>.data/xvfb.display >.data/xvfb.log 2>&1 & pids+=($!)
+  for _ in $(seq 300); do [ -s .data/xvfb.display ] && break; sleep 0.1; done
   export DISPLAY=":$(cat .data/xvfb.display)"
+  display_ok || { echo "Xvfb gave no display ($DISPLAY):"; cat .data/xvfb.log; kill "${pids[@]}"; exit 1; }
 fi
 cleanup() { for p in "${pids[@]}"; do kill "$p" 2>/dev/null; done; }
 trap cleanup EXIT
