@@ -24,25 +24,28 @@ if ! display_ok; then
 fi
 cleanup() { for p in "${pids[@]}"; do kill "$p" 2>/dev/null; done; }
 trap cleanup EXIT
+# Whether something listens on 127.0.0.1:PORT; waiting for it up to 30 s.
+listening() { (exec 3<>/dev/tcp/127.0.0.1/"$1") 2>/dev/null; }
+wait_listening() { for _ in $(seq 150); do listening "$1" && return; sleep 0.2; done; }
 # The SQL Server stand-in on 127.0.0.1,14330, unless one is already listening; the tests' own
 # catalogues (.data/sqltests) are rebuilt from src/Database on each run.
-if ! (exec 3<>/dev/tcp/127.0.0.1/14330) 2>/dev/null; then
+if ! listening 14330; then
   rm -rf .data/sqltests; mkdir -p .data/sqltests
   dotnet stubs/SqlServer/bin/Debug/net10.0/SqlServerStandIn.dll 14330 .data/sqltests src/Database >.data/sqltests/server.log 2>&1 & pids+=($!)
-  for _ in $(seq 150); do (exec 3<>/dev/tcp/127.0.0.1/14330) 2>/dev/null && break; sleep 0.2; done
+  wait_listening 14330
 fi
 # The web-services stand-in on 127.0.0.1:18080, unless one is already listening.
-if ! (exec 3<>/dev/tcp/127.0.0.1/18080) 2>/dev/null; then
+if ! listening 18080; then
   mkdir -p .data/ws
   dotnet stubs/WebServices/bin/Debug/net10.0/WebServicesStandIn.dll http://127.0.0.1:18080/ >.data/ws/server.log 2>&1 & pids+=($!)
-  for _ in $(seq 150); do (exec 3<>/dev/tcp/127.0.0.1/18080) 2>/dev/null && break; sleep 0.2; done
+  wait_listening 18080
 fi
 # The SMTP server (Debian's python3-aiosmtpd) on 127.0.0.1:2525, unless one is already listening: it
 # delivers every message to the Maildir .data/mail/maildir and relays nothing.
-if ! (exec 3<>/dev/tcp/127.0.0.1/2525) 2>/dev/null; then
+if ! listening 2525; then
   mkdir -p .data/mail
   /usr/bin/python3 -m aiosmtpd -n -l 127.0.0.1:2525 -c aiosmtpd.handlers.Mailbox .data/mail/maildir >.data/mail/server.log 2>&1 & pids+=($!)
-  for _ in $(seq 150); do (exec 3<>/dev/tcp/127.0.0.1/2525) 2>/dev/null && break; sleep 0.2; done
+  wait_listening 2525
 fi
 runner="$HOME/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe"
 out="tests/Pharma360.Tests/bin/Debug/net48"
