@@ -758,7 +758,7 @@ Partial Public Class XtraReportProductividadRecetaria
         '
         'fieldcodcolab
         '
-        Me.fieldcodcolab.Area = DevExpress.XtraPivotGrid.PivotArea.DataArea
+        Me.fieldcodcolab.Area = DevExpress.XtraPivotGrid.PivotArea.FilterArea
         Me.fieldcodcolab.AreaIndex = 0
         Me.fieldcodcolab.Caption = "codcolab"
         Me.fieldcodcolab.FieldName = "codcolab"
@@ -786,7 +786,7 @@ Partial Public Class XtraReportProductividadRecetaria
         Me.fieldprescripcionesq0.Area = DevExpress.XtraPivotGrid.PivotArea.DataArea
         Me.fieldprescripcionesq0.AreaIndex = 2
         Me.fieldprescripcionesq0.Caption = "prescripcionesq0"
-        Me.fieldprescripcionesq0.FieldName = "prescripcionesq0"
+        Me.fieldprescripcionesq0.FieldName = "prescripciones_q0"
         Me.fieldprescripcionesq0.Name = "fieldprescripcionesq0"
         '
         'fieldprescripcionesm0
@@ -794,7 +794,7 @@ Partial Public Class XtraReportProductividadRecetaria
         Me.fieldprescripcionesm0.Area = DevExpress.XtraPivotGrid.PivotArea.DataArea
         Me.fieldprescripcionesm0.AreaIndex = 3
         Me.fieldprescripcionesm0.Caption = "prescripcionesm0"
-        Me.fieldprescripcionesm0.FieldName = "prescripcionesm0"
+        Me.fieldprescripcionesm0.FieldName = "prescripciones_m0"
         Me.fieldprescripcionesm0.Name = "fieldprescripcionesm0"
         '
         'fieldparticipacionq0
@@ -802,7 +802,7 @@ Partial Public Class XtraReportProductividadRecetaria
         Me.fieldparticipacionq0.Area = DevExpress.XtraPivotGrid.PivotArea.DataArea
         Me.fieldparticipacionq0.AreaIndex = 4
         Me.fieldparticipacionq0.Caption = "participacionq0"
-        Me.fieldparticipacionq0.FieldName = "participacionq0"
+        Me.fieldparticipacionq0.FieldName = "participacion_q0"
         Me.fieldparticipacionq0.Name = "fieldparticipacionq0"
         '
         'calcRXLaboratorioMesInicial
@@ -828,7 +828,7 @@ Partial Public Class XtraReportProductividadRecetaria
         Me.fieldparticipacionobjetivo.Area = DevExpress.XtraPivotGrid.PivotArea.DataArea
         Me.fieldparticipacionobjetivo.AreaIndex = 7
         Me.fieldparticipacionobjetivo.Caption = "participacionobjetivo"
-        Me.fieldparticipacionobjetivo.FieldName = "participacionobjetivo"
+        Me.fieldparticipacionobjetivo.FieldName = "participacion_objetivo"
         Me.fieldparticipacionobjetivo.Name = "fieldparticipacionobjetivo"
         '
         'calcPartRXMes2
@@ -1301,7 +1301,7 @@ Partial Public Class XtraReportProductividadRecetaria
         '
         'fieldcodcolab_ci
         '
-        Me.fieldcodcolab_ci.Area = DevExpress.XtraPivotGrid.PivotArea.DataArea
+        Me.fieldcodcolab_ci.Area = DevExpress.XtraPivotGrid.PivotArea.FilterArea
         Me.fieldcodcolab_ci.AreaIndex = 0
         Me.fieldcodcolab_ci.Caption = "codcolab_ci"
         Me.fieldcodcolab_ci.FieldName = "codcolab"
@@ -1328,7 +1328,7 @@ Partial Public Class XtraReportProductividadRecetaria
         Me.fieldprescripcionesq0_ci.Area = DevExpress.XtraPivotGrid.PivotArea.DataArea
         Me.fieldprescripcionesq0_ci.AreaIndex = 1
         Me.fieldprescripcionesq0_ci.Caption = "prescripcionesq0_ci"
-        Me.fieldprescripcionesq0_ci.FieldName = "prescripcionesq0"
+        Me.fieldprescripcionesq0_ci.FieldName = "prescripciones_q0"
         Me.fieldprescripcionesq0_ci.Name = "fieldprescripcionesq0_ci"
         '
         'fieldprescripcionesm0_ci
@@ -1336,7 +1336,7 @@ Partial Public Class XtraReportProductividadRecetaria
         Me.fieldprescripcionesm0_ci.Area = DevExpress.XtraPivotGrid.PivotArea.DataArea
         Me.fieldprescripcionesm0_ci.AreaIndex = 2
         Me.fieldprescripcionesm0_ci.Caption = "prescripcionesm0_ci"
-        Me.fieldprescripcionesm0_ci.FieldName = "prescripcionesm0"
+        Me.fieldprescripcionesm0_ci.FieldName = "prescripciones_m0"
         Me.fieldprescripcionesm0_ci.Name = "fieldprescripcionesm0_ci"
         '
         'fieldparticipacionq0_ci
@@ -1344,7 +1344,7 @@ Partial Public Class XtraReportProductividadRecetaria
         Me.fieldparticipacionq0_ci.Area = DevExpress.XtraPivotGrid.PivotArea.DataArea
         Me.fieldparticipacionq0_ci.AreaIndex = 3
         Me.fieldparticipacionq0_ci.Caption = "participacionq0_ci"
-        Me.fieldparticipacionq0_ci.FieldName = "participacionq0"
+        Me.fieldparticipacionq0_ci.FieldName = "participacion_q0"
         Me.fieldparticipacionq0_ci.Name = "fieldparticipacionq0_ci"
         '
         'calcRXMercadoMesInicial_ci
@@ -1379,7 +1379,7 @@ Partial Public Class XtraReportProductividadRecetaria
         Me.fieldparticipacionobjetivo_ci.Area = DevExpress.XtraPivotGrid.PivotArea.DataArea
         Me.fieldparticipacionobjetivo_ci.AreaIndex = 7
         Me.fieldparticipacionobjetivo_ci.Caption = "participacionobjetivo_ci"
-        Me.fieldparticipacionobjetivo_ci.FieldName = "participacionobjetivo"
+        Me.fieldparticipacionobjetivo_ci.FieldName = "participacion_objetivo"
         Me.fieldparticipacionobjetivo_ci.Name = "fieldparticipacionobjetivo_ci"
         '
         'calcPartRXMes_ci2
