@@ -376,7 +376,7 @@ Public Module Module_rutinasGlobalesPharma360
                 p_vista.AddNewRow()
                 For Each par As KeyValuePair(Of Integer, String) In p_mapaColumnas
                     If par.Key < valores.Length Then
-                        p_vista.SetRowCellValue(GridControl.NewItemRowHandle, p_vista.Columns(par.Value), valores(par.Key).Trim())
+                        p_vista.SetRowCellValue(GridControl.NewItemRowHandle, p_vista.Columns(par.Value), If(valores(par.Key).Trim() = "", CObj(DBNull.Value), valores(par.Key).Trim()))
                     End If
                 Next
                 p_vista.UpdateCurrentRow()
