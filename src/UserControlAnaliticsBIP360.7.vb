@@ -296,9 +296,6 @@ Partial Public Class UserControlAnaliticsBIP360
             ListBox_CampanasMedicas_Reportes.Visible = v_habilita
             Label_ListBox_CampanasMedicas_Reportes.Visible = v_habilita
 
-            GroupControlColaboradoresContactosNotificaciones.Visible = v_habilita
-            GroupControlColaboradoresContactosNotificaciones.Enabled = v_habilita
-
         Catch ex As Exception
             ' The method signature is appended to the message so the caller's error text names
             ' where the failure happened.
