@@ -1,7 +1,8 @@
 ' Stand-in for Crystal Reports (CrystalDecisions.CrystalReports.Engine): not the vendor's product.
 ' A report here prints the data set on it (SetDataSource) and its parameter values, through the
-' DevExpress stand-in's PlainDocument (PDF export, plain viewer). Crystal's .rpt files are not read:
-' Load of a missing file raises FileNotFoundException, of any other file an Exception.
+' DevExpress stand-in's PlainDocument (PDF export, plain viewer). Crystal's own .rpt format is not read: Load
+' reads this stand-in's plain report file (its first line FormatoArchivo, its second the report's name); a missing
+' file raises FileNotFoundException, any other file an Exception.
 Imports System.IO
 Imports CrystalDecisions.Shared
 Imports DevExpress.XtraPrinting
@@ -11,7 +12,11 @@ Namespace CrystalDecisions.CrystalReports.Engine
     Public Class ReportDocument
         Inherits System.ComponentModel.Component
 
+        ''' <summary>The first line of a report file of this stand-in.</summary>
+        Private Const FormatoArchivo As String = "Crystal Reports stand-in report"
+
         Private _data As Object
+        Private _nombre As String
         Private ReadOnly _parametros As New List(Of KeyValuePair(Of String, Object))
         Private ReadOnly _database As New Database()
         Private ReadOnly _definition As New ReportDefinition()
@@ -20,10 +25,14 @@ Namespace CrystalDecisions.CrystalReports.Engine
         End Sub
 
         Public Overridable Sub Load(filename As String)
-            If Not File.Exists(filename) Then
+            ' The program names its reports with Windows separators (Reportes\name.rpt).
+            Dim ruta As String = filename.Replace("\"c, Path.DirectorySeparatorChar)
+            If Not File.Exists(ruta) Then
                 Throw New FileNotFoundException("Load report failed: file not found.", filename)
             End If
-            Throw New Exception("Load report failed: " & filename & " is a Crystal Reports file, which this stand-in does not read.")
+            Dim lineas = File.ReadAllLines(ruta)
+            If lineas.Length < 2 OrElse lineas(0).Trim() <> FormatoArchivo Then Throw New Exception("Load report failed: " & filename & " is not a report file of this stand-in.")
+            _nombre = lineas(1).Trim()
         End Sub
 
         ''' <summary>The data the report prints: a DataSet (each table), DataTable, DataView or list.</summary>
@@ -74,7 +83,7 @@ Namespace CrystalDecisions.CrystalReports.Engine
 
         Friend Overridable ReadOnly Property Titulo As String
             Get
-                Return Me.GetType().Name
+                Return If(_nombre, Me.GetType().Name)
             End Get
         End Property
 
