@@ -32,7 +32,7 @@ Public Class JobsVentanaPrincipal2Tests
 
     Private ReadOnly principal As VentanaPrincipal
 
-    Private ReadOnly n As Integer = 100000 + Math.Abs(Guid.NewGuid().GetHashCode() Mod 800000)
+    Friend ReadOnly n As Integer = 100000 + Math.Abs(Guid.NewGuid().GetHashCode() Mod 800000)
     Private Shared conectado As Boolean
 
     Sub New(principal As VentanaPrincipal)
@@ -56,7 +56,7 @@ Public Class JobsVentanaPrincipal2Tests
         Pharma360.vg_connectionStringP360 = Pharma360.GetConnectionStringySeteaAmbienteP360(True)
     End Sub
 
-    Private Shared Function Ejecutar(sql As String, ParamArray valores As Object()) As Object
+    Friend Shared Function Ejecutar(sql As String, ParamArray valores As Object()) As Object
         Using cn As New SqlConnection(Pharma360.My.MySettings.Default.Pharma360ConnectionStringProduccion), cmd As New SqlCommand(sql, cn)
             For i = 0 To valores.Length - 1
                 cmd.Parameters.AddWithValue("@p" & i, valores(i))
@@ -68,7 +68,7 @@ Public Class JobsVentanaPrincipal2Tests
 
     ' Ejecuta una acción del usuario respondiendo a cada cuadro de mensaje con la respuesta dada; un diálogo propio
     ' del programa lo llena "preparar" como el usuario y se acepta (OK); devuelve los títulos y textos de los cuadros mostrados.
-    Private Shared Function Responder(accion As Action, Optional respuesta As DialogResult = DialogResult.Yes, Optional preparar As Action(Of Form) = Nothing) As List(Of String)
+    Friend Shared Function Responder(accion As Action, Optional respuesta As DialogResult = DialogResult.Yes, Optional preparar As Action(Of Form) = Nothing) As List(Of String)
         Dim vistos As New List(Of String)
         Using reloj As New Timer() With {.Interval = 200}
             AddHandler reloj.Tick, Sub()
@@ -92,7 +92,7 @@ Public Class JobsVentanaPrincipal2Tests
         Return vistos
     End Function
 
-    Private Shared Sub Llamar(objeto As Object, nombre As String, ParamArray args As Object())
+    Friend Shared Sub Llamar(objeto As Object, nombre As String, ParamArray args As Object())
         objeto.GetType().GetMethod(nombre, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance).Invoke(objeto, args)
     End Sub
 
@@ -115,7 +115,7 @@ Public Class JobsVentanaPrincipal2Tests
     End Property
 
     ' El usuario abre las pestañas que contienen el control.
-    Private Shared Sub MostrarPagina(c As Control)
+    Friend Shared Sub MostrarPagina(c As Control)
         Dim x = c
         While x.Parent IsNot Nothing
             If TypeOf x Is TabPage AndAlso TypeOf x.Parent Is TabControl Then CType(x.Parent, TabControl).SelectedTab = CType(x, TabPage)
@@ -335,7 +335,7 @@ Public Class JobsVentanaPrincipal2Tests
 #Region "Centro de reportes"
     ' Venta propia de la prueba: línea (LINEA lin), su segmento, el ítem, la población (región REGION pob, ciudad CIU pob) con
     ' un cliente y una venta de marzo de 2031, y el colaborador n (reporte<n>@localhost); devuelve el segmento.
-    Private Function VentaDeLinea(lin As String, item As String, pob As String) As Integer
+    Friend Function VentaDeLinea(lin As String, item As String, pob As String) As Integer
         Dim seg = CInt(Ejecutar("INSERT INTO dbo.T_LINEAS (COD_LINEA, NOMBRE) VALUES (@p0, 'LINEA ' + @p0); INSERT INTO ddd.T_SEGMENTOS (CORE, APOYO, DES_SEGMENTO, COD_LINEA) VALUES (1, 0, 'SEG ' + @p0, @p0); SELECT CAST(SCOPE_IDENTITY() AS int)", lin))
         Ejecutar("INSERT INTO dbo.T_ITEMS (ITEM_COD, ITEM_ID, ITEM, DES_COD, COD_PRODUCTO) VALUES (@p0, @p0, 'ITEM ' + @p0, 'D', @p1)", item, seg)
         Ejecutar("INSERT INTO dbo.T_POBLACION (POBL_COD, POBLACION, PAIS, REGION, PROV_COD, PROVINCIA, CIUDAD, DISTRITO) VALUES (@p0, 'POB ' + @p0, 'PAIS', 'REGION ' + @p0, 'PV', 'PROV', 'CIU ' + @p0, 'D')", pob)
@@ -395,7 +395,7 @@ Public Class JobsVentanaPrincipal2Tests
 
     ' Genera el reporte para el colaborador n elegido, cierra sus vistas previas (guarda su texto en vistas si se pide),
     ' comprueba que el PDF le llegó y devuelve las alertas vistas.
-    Private Function EnviarReporteEnPdf(reporte As String, Optional vistas As List(Of String) = Nothing) As List(Of String)
+    Friend Function EnviarReporteEnPdf(reporte As String, Optional vistas As List(Of String) = Nothing) As List(Of String)
         Dim contactos As New DataTable()
         For Each c In {"CODIGO", "NOMBRE", "email", "EMAIL_SUPERVISOR"} : contactos.Columns.Add(c) : Next
         contactos.Rows.Add(n.ToString(), "Gerente " & n, "reporte" & n & "@localhost", "")

@@ -1,0 +1,125 @@
+Imports System.Windows.Forms
+Imports Pharma360.Tests.JobsVentanaPrincipal2Tests
+
+' Centro de reportes (Analytics BI › Plataforma de Reportes), reporte de productividad recetaria y pegado desde Excel
+' en la ventana principal, por su propio código como los une el programa, con el administrador conectado, sobre filas
+' propias de cada prueba (las de venta, línea y colaborador de JobsVentanaPrincipal2Tests).
+<Collection("VariablesGlobalesP360")>
+Public Class JobsReportesHubTests
+    Implements IClassFixture(Of VentanaPrincipal)
+
+    Private ReadOnly principal As VentanaPrincipal
+    Private ReadOnly v As JobsVentanaPrincipal2Tests
+    Private ReadOnly n As Integer
+
+    Sub New(principal As VentanaPrincipal)
+        Me.principal = principal
+        v = New JobsVentanaPrincipal2Tests(principal)
+        n = v.n
+    End Sub
+
+    Private ReadOnly Property P As Pharma360.frmPharma360
+        Get
+            Return principal.Ventana
+        End Get
+    End Property
+
+    ' El texto que muestra un control, con el de sus controles hijos.
+    Private Shared Function Texto(c As Control) As String
+        Return c.Text & vbLf & String.Join(vbLf, c.Controls.Cast(Of Control)().Select(AddressOf Texto))
+    End Function
+
+    Private Shared Sub Marcar(lista As DevExpress.XtraEditors.CheckedListBoxControl, columna As String, valor As Object)
+        Dim i = lista.Items.Cast(Of DataRowView)().ToList().FindIndex(Function(r) Convert.ToString(r(columna)) = Convert.ToString(valor))
+        Assert.True(i >= 0, valor & " no está en la lista")
+        lista.SetItemChecked(i, True)
+    End Sub
+
+    ' En la plataforma de reportes el usuario elige el reporte, ve su botón de ejecución, marca al colaborador n, el
+    ' corte de marzo de 2031 y el envío por correo (y lo que "elegir" marque) y lo ejecuta; cierra las vistas previas y
+    ' devuelve su texto, y comprueba que el PDF le llegó al colaborador.
+    Private Function EjecutarEnHub(reporte As DevExpress.XtraNavBar.NavBarItem, Optional elegir As Action = Nothing) As List(Of String)
+        Dim uc = P.UserControlAnaliticsBIP3601
+        Ejecutar("INSERT INTO prescr.T_FICHERO (nombre, descripcion, valido_desde, valido_hasta, vigente) VALUES (@p0, 'F', @p1, @p1, 1)", "Fichero " & n, #3/1/2031#)
+        MostrarPagina(uc)
+        Responder(Sub() uc.ButtonRefresh.PerformClick())
+        Responder(Sub() Call New DevExpress.XtraNavBar.NavBarItemLink(reporte).PerformClick())
+        Assert.True(uc.btnCentralEjecucionReportes.Visible, "el botón de ejecución no se muestra")
+        uc.ComboBox_fechaCorteInicio_Reportes.Text = #3/20/2031#.ToShortDateString()
+        Marcar(uc.ListBox_ColaboradoresContactosNotificaciones, "CODIGO", n)
+        uc.CheckBox_enviaMail_Reportes.Checked = True
+        elegir?.Invoke()
+        Dim antes = Application.OpenForms.Cast(Of Form)().ToList()
+        Dim directorio = Environment.CurrentDirectory
+        Environment.CurrentDirectory = AppDomain.CurrentDomain.BaseDirectory
+        Try
+            Assert.Contains(Responder(Sub() uc.btnCentralEjecucionReportes.PerformClick()), Function(t) t.Contains(Pharma360.My.Resources.mensaje_mensaje_informacionEnviadaexitosamenteDetalle))
+        Finally
+            Environment.CurrentDirectory = directorio
+        End Try
+        Dim vistas As New List(Of String)
+        For Each vista In Application.OpenForms.Cast(Of Form)().Except(antes).ToList()
+            vistas.Add(Texto(vista))
+            vista.Close()
+        Next
+        Dim mensaje = MailTests.CorreoRecibido("reporte" & n & "@localhost")
+        Assert.NotNull(mensaje)
+        Assert.Matches("(?im)^content-type: application/pdf", mensaje)
+        Return vistas
+    End Function
+
+    ' Reporte gerencial desde la plataforma de reportes: se muestra su botón de ejecución y, con la línea y la región de
+    ' la venta propia marcadas, se genera y llega en PDF al colaborador.
+    <Fact>
+    Public Sub Hub_ReporteGerencialSeEjecutaYSeEnviaEnPdf()
+        Dim lin = n.ToString("X5"), pob = "HP" & n
+        v.VentaDeLinea(lin, "HI" & n, pob)
+        Dim uc = P.UserControlAnaliticsBIP3601
+        Dim vistas = EjecutarEnHub(uc.NavBar_Item_ReporteGerencialVentasRotacion, Sub()
+                                                                                     Marcar(uc.ListBox_LineasNegocio_Reportes, "COD_LINEA", lin)
+                                                                                     Marcar(uc.ListBox_Regiones_Reportes, "REGION", "REGION " & pob)
+                                                                                 End Sub)
+        Assert.Contains(vistas, Function(t) t.Contains("Regiones: REGION " & pob))
+    End Sub
+
+    ' Comisiones por colaborador (Crystal) desde la plataforma de reportes: el reporte de ventas del colaborador se carga
+    ' de su archivo, muestra su nombre y los parámetros que le da el programa y llega en PDF.
+    <Fact>
+    Public Sub Hub_ReporteCrystalDeComisionesSeMuestraConSusParametrosYSeEnvia()
+        v.VentaDeLinea(n.ToString("X5"), "CI" & n, "CP" & n)
+        Dim vistas = EjecutarEnHub(P.UserControlAnaliticsBIP3601.NavBar_Item_ReporteFFVVComisionesColaboradores_Modelo3)
+        Dim ventas = vistas.Single(Function(t) t.Contains("rpt_IncentivoPreviewResumenModeloNORREFEN_VentasxColaborador"))
+        Assert.Contains("p_codColaborador: " & n, ventas)
+        Assert.Contains("p_anio: 2031", ventas)
+        Assert.Contains("p_mes: Marzo", ventas)
+    End Sub
+
+    ' Productividad recetaria: el reporte del colaborador imprime por médico sus prescripciones del laboratorio (3) y del
+    ' mercado (3 + 9); el código del colaborador no se suma como una medida.
+    <Fact>
+    Public Sub ProductividadRecetaria_ImprimeLasPrescripcionesDelColaborador()
+        Dim seg = v.VentaDeLinea(n.ToString("X5"), "RI" & n, "RP" & n)
+        Ejecutar("UPDATE dbo.T_ITEMS SET COD_PRESENTACION_RX = @p1 WHERE ITEM_COD = @p0", "RI" & n, n)
+        For Each par In {({n, 3}), ({-n, 9})}
+            Ejecutar("INSERT INTO prescr.T_FACT_AUDITRX (ANIO, MES, fecha_ord, cod_medico_auditoria, cod_presentacion, COD_SEG, COD_COLAB, PRESCRIPCIONES) VALUES (2031, 'Marzo', @p0, @p1, @p2, @p3, @p4, @p5)", #3/1/2031#, "MD" & n, par(0), seg, n, par(1))
+        Next
+        Dim vistas As New List(Of String)
+        v.EnviarReporteEnPdf(Pharma360.My.Resources.recurso_reporte_ProductividadRecetaria_nombre, vistas)
+        Assert.Matches("MD" & n & " +0 +3 +12 ", vistas.Single())
+        Assert.DoesNotContain("codcolab", vistas.Single())
+    End Sub
+
+    ' Pegar desde Excel (Ctrl+V en la grilla de ítems): la fila copiada con la celda numérica COD_PRODUCTO vacía se pega
+    ' entera y "Grabar" la guarda.
+    <Fact>
+    Public Sub PegarDesdeExcel_LaFilaConUnaCeldaVaciaSeGraba()
+        MostrarPagina(P.GridControl_Items)
+        Clipboard.SetText(String.Join(vbTab, "PX" & n, "PX" & n, "Pegado " & n, "", "", "", "D"))
+        Dim vistos = Responder(Sub() Llamar(P, "GridControl_Items_ProcessGridKey", P.GridControl_Items, New KeyEventArgs(Keys.Control Or Keys.V)))
+        Assert.Empty(vistos)
+        Responder(Sub() P.btnGrabarPresentacionesItems.PerformClick())
+        Assert.Equal("Pegado " & n, CStr(Ejecutar("SELECT ITEM FROM dbo.T_ITEMS WHERE ITEM_COD = @p0", "PX" & n)))
+        Assert.True(IsDBNull(Ejecutar("SELECT COD_PRODUCTO FROM dbo.T_ITEMS WHERE ITEM_COD = @p0", "PX" & n)))
+    End Sub
+
+End Class
