@@ -6,12 +6,12 @@ Partial Public Class XtraReportProductividadRecetaria
     Private Const sqlPrescripcionesxMedico As String =
         "SELECT f.fecha_ord, YEAR(f.fecha_ord) AS anio, DATENAME(month, f.fecha_ord) AS mes, f.COD_COLAB AS codcolab, " &
         "f.cod_medico_auditoria AS cod_medico, ISNULL(m.nombre_medico, f.cod_medico_auditoria) AS medico, " &
-        "CASE WHEN f.cod_presentacion IN (SELECT COD_PRESENTACION_RX FROM dbo.T_ITEMS WHERE COD_PRESENTACION_RX IS NOT NULL) THEN f.PRESCRIPCIONES ELSE 0 END AS prescripciones_q0, " &
-        "f.PRESCRIPCIONES AS prescripciones_m0 " &
+        "SUM(CASE WHEN f.cod_presentacion IN (SELECT COD_PRESENTACION_RX FROM dbo.T_ITEMS WHERE COD_PRESENTACION_RX IS NOT NULL) THEN f.PRESCRIPCIONES ELSE 0 END) AS prescripciones_q0, " &
+        "SUM(f.PRESCRIPCIONES) AS prescripciones_m0 " &
         "FROM prescr.T_FACT_AUDITRX f LEFT JOIN dbo.T_PANEL_MEDICO m ON m.cod_medico_auditoria = f.cod_medico_auditoria " &
         "WHERE f.fecha_ord >= @p_desde AND f.fecha_ord < @p_hasta " &
         "AND f.COD_COLAB IN (SELECT COD_COLAB FROM dbo.T_COLABORADOR WHERE COD_COLAB = @p_colaborador OR T_C_COD_COLAB = @p_colaborador) " &
-        "ORDER BY f.fecha_ord"
+        "GROUP BY f.fecha_ord, f.COD_COLAB, f.cod_medico_auditoria, m.nombre_medico ORDER BY f.fecha_ord"
 
     Private Const sqlParticipacionObjetivo As String =
         "SELECT participacion_objetivo FROM prescr.T_TRAZANDO_METAS_PRESCRIPCIONES WHERE COD_COLAB = @p_colaborador AND ANIO = @p_anio"

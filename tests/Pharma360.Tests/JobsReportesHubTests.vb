@@ -105,7 +105,7 @@ Public Class JobsReportesHubTests
         Next
         Dim vistas As New List(Of String)
         v.EnviarReporteEnPdf(Pharma360.My.Resources.recurso_reporte_ProductividadRecetaria_nombre, vistas)
-        Assert.Matches("MD" & n & " +0 +3 +12 ", vistas.Single())
+        Assert.Matches("MD" & n & " +0 +3 +12 +0[.,]25 ", vistas.Single())
         Assert.DoesNotContain("codcolab", vistas.Single())
     End Sub
 
