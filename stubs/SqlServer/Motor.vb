@@ -12,6 +12,7 @@ Public Class Catalogo
     Public Procs As New Dictionary(Of String, String)(StringComparer.OrdinalIgnoreCase)
     Public Funciones As New Dictionary(Of String, String)(StringComparer.OrdinalIgnoreCase)
     Public Tipos As New Dictionary(Of String, String())(StringComparer.OrdinalIgnoreCase)
+    Public Disparadores As New Dictionary(Of String, String())(StringComparer.OrdinalIgnoreCase)
 
     Public Shared Function Abrir(nombre As String) As Catalogo
         SyncLock Todos
@@ -42,7 +43,12 @@ Public Class Catalogo
             Using r = cmd.ExecuteReader() : While r.Read() : Esquemas.Add(r.GetString(0)) : End While : End Using
             cmd.CommandText = "SELECT nombre, tipo, texto FROM __procs"
             Using r = cmd.ExecuteReader()
-                While r.Read() : If r.GetString(1) = "F" Then Funciones(r.GetString(0)) = r.GetString(2) Else Procs(r.GetString(0)) = r.GetString(2)
+                While r.Read()
+                    Select Case r.GetString(1)
+                        Case "F" : Funciones(r.GetString(0)) = r.GetString(2)
+                        Case "TR" : RegistrarDisparador(r.GetString(0), r.GetString(2))
+                        Case Else : Procs(r.GetString(0)) = r.GetString(2)
+                    End Select
                 End While
             End Using
             cmd.CommandText = "SELECT nombre, definicion, columnas FROM __tipos"
@@ -68,6 +74,15 @@ Public Class Catalogo
     Public Function NombreFuncion(n As String) As String
         Return "udf_" & Normal(n).Replace(".", "_").ToLowerInvariant()
     End Function
+    ''' <summary>A CREATE TRIGGER text under its name: {table as SQLite names it, text, " events "}.</summary>
+    Public Sub RegistrarDisparador(nombre As String, texto As String)
+        Dim toks = TSql.Tokenizar(texto)
+        Dim i = toks.FindIndex(Function(k) k.Es("ON")) + 1, fin = toks.FindIndex(Function(k) k.Es("AS"))
+        Dim partes As New List(Of String) From {toks(i).Texto}
+        While toks(i + 1).Tipo = TT.Simbolo AndAlso toks(i + 1).Texto = "." : i += 2 : partes.Add(toks(i).Texto) : End While
+        Disparadores(nombre) = {NombreTabla(If(partes.Count > 1, partes(partes.Count - 2), "dbo"), partes.Last()), texto,
+                                " " & String.Join(" ", toks.Skip(i + 1).Take(fin - i - 1).Select(Function(k) k.Up)) & " "}
+    End Sub
     Public Function TipoTabla(n As String) As String()
         Dim r As String() = Nothing
         Tipos.TryGetValue(Normal(n), r)
@@ -758,13 +773,56 @@ CREATE VIEW ""sys.types"" AS SELECT substr(nombre, instr(nombre, '.') + 1) AS na
         Using cmd = Comando(sql2, usadas2, m)
             Dim n As Integer
             Try
-                n = cmd.ExecuteNonQuery()
+                ConDisparadores(toks, u, m, Sub() n = cmd.ExecuteNonQuery())
             Catch ex As SqliteException
                 Throw Mapear(ex)
             End Try
             m.RowCount = n
             Salida?.FinSentencia(If(u = "INSERT", &HC3, If(u = "DELETE", &HC4, &HC5)), n, Not m.NoCount)
         End Using
+    End Sub
+
+    ''' <summary>Runs an INSERT, UPDATE or DELETE (escribir) and then the AFTER triggers of the table it writes, with the rows
+    ''' it touched in the temporary tables inserted and deleted; trigger bodies send nothing to the client.</summary>
+    Private Sub ConDisparadores(toks As List(Of Tok), u As String, m As Marco, escribir As Action)
+        Dim i = If(toks.Count > 1 AndAlso toks(1).Es("INTO", "FROM"), 2, 1), i0 = i
+        Dim esq As String = Nothing, tabla As String = Nothing
+        If Cat.Disparadores.Count > 0 AndAlso toks(0).Up = u Then
+            Dim n = NombreObjeto(toks, i, esq)
+            tabla = Cat.NombreTabla(esq, n)
+        End If
+        Dim disp = Cat.Disparadores.Where(Function(d) d.Value(0).Equals(tabla, StringComparison.OrdinalIgnoreCase) AndAlso d.Value(2).Contains(" " & u & " ")).ToList()
+        If disp.Count = 0 Then escribir() : Return
+        For Each t In {"inserted", "deleted", "__filas"} : Sql("DROP TABLE IF EXISTS temp." & Q(t)) : Next
+        If u = "INSERT" Then
+            Sql("CREATE TEMP TABLE __filas AS SELECT ifnull(max(rowid), 0) AS r FROM " & tabla)
+            Sql("CREATE TEMP TABLE deleted AS SELECT * FROM " & tabla & " WHERE 0")
+        Else
+            Dim w = toks.Count, prof = 0
+            For j = i To toks.Count - 1
+                If toks(j).Tipo = TT.Simbolo Then prof += If(toks(j).Texto = "(", 1, If(toks(j).Texto = ")", -1, 0))
+                If prof = 0 AndAlso toks(j).Es("WHERE") Then w = j : Exit For
+            Next
+            Dim usadas As HashSet(Of String) = Nothing
+            Dim sel = Traducir(TSql.Tokenizar("SELECT rowid AS r FROM").Concat(toks.Skip(i0).Take(i - i0)).Concat(toks.Skip(w)).ToList(), m, usadas)
+            Using cmd = Comando("CREATE TEMP TABLE __filas AS " & sel, usadas, m) : cmd.ExecuteNonQuery() : End Using
+            Sql("CREATE TEMP TABLE deleted AS SELECT * FROM " & tabla & " WHERE rowid IN (SELECT r FROM __filas)")
+        End If
+        escribir()
+        Sql("CREATE TEMP TABLE inserted AS SELECT * FROM " & tabla & If(u = "DELETE", " WHERE 0", If(u = "INSERT", " WHERE rowid > (SELECT r FROM __filas)", " WHERE rowid IN (SELECT r FROM __filas)")))
+        silencio += 1
+        Try
+            For Each d In disp
+                Dim toksD = TSql.Tokenizar(d.Value(1))
+                Dim md As New Marco With {.Proc = d.Key}
+                For Each s In TSql.Analizar(toksD.Skip(toksD.FindIndex(Function(k) k.Es("AS")) + 1).ToList())
+                    If Ejecutar(s, md) = Flujo.Retornar Then Exit For
+                Next
+            Next
+        Finally
+            silencio -= 1
+            For Each t In {"inserted", "deleted", "__filas"} : Sql("DROP TABLE IF EXISTS temp." & Q(t)) : Next
+        End Try
     End Sub
 
     Private Function Mapear(ex As SqliteException) As ErrorSql
@@ -1213,19 +1271,20 @@ CREATE VIEW ""sys.types"" AS SELECT substr(nombre, instr(nombre, '.') + 1) AS na
                 Dim sel = New Traductor With {.Motor = Me}.Traducir(toks.Skip(i + 1).ToList())
                 Sql("DROP VIEW IF EXISTS " & Cat.NombreTabla(esq, n))
                 Sql("CREATE VIEW " & Cat.NombreTabla(esq, n) & " AS " & sel)
-            Case "PROC", "PROCEDURE", "FUNCTION"
+            Case "PROC", "PROCEDURE", "FUNCTION", "TRIGGER"
                 Dim texto = TSql.Texto(toks)
-                Dim tipo = If(obj = "FUNCTION", "F", "P")
+                Dim tipo = If(obj = "FUNCTION", "F", If(obj = "TRIGGER", "TR", "P"))
                 If tipo = "F" AndAlso RegularExpressions.Regex.IsMatch(texto, "RETURNS\s+(@\w+\s+)?TABLE", RegularExpressions.RegexOptions.IgnoreCase) Then
                     Console.Error.WriteLine("table-valued function not supported: " & normal) : Return
                 End If
-                If tipo = "F" Then Cat.Funciones(normal) = texto Else Cat.Procs(normal) = texto
+                If tipo = "TR" Then Cat.RegistrarDisparador(normal, texto) Else If tipo = "F" Then Cat.Funciones(normal) = texto Else Cat.Procs(normal) = texto
                 Using cmd = Cn.CreateCommand()
                     cmd.CommandText = "INSERT OR REPLACE INTO __procs (nombre, tipo, texto) VALUES (@n, @t, @x)"
                     cmd.Parameters.AddWithValue("@n", normal) : cmd.Parameters.AddWithValue("@t", tipo) : cmd.Parameters.AddWithValue("@x", texto)
                     cmd.ExecuteNonQuery()
                 End Using
                 If tipo = "F" Then registradas.Remove(normal) : RegistrarFunciones()
+                If tipo = "TR" Then Return
                 TSql.Origen = normal & ": "
                 Try : Definicion(texto) : Finally : TSql.Origen = Nothing : End Try
         End Select

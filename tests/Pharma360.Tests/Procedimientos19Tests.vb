@@ -154,7 +154,7 @@ Public Class Procedimientos19Tests
         Ejecutar("INSERT INTO prescr.T_PRESENTACIONESXSEGMENTO_RX (ANIO, MES, cod_seg, cod_presentacion) SELECT @p0, 'Enero', @p1, cod_presentacion FROM prescr.T_PRESENTACION_RX WHERE cod_presentacion_auditoria = @p2", anio, seg, "R" & n)
         Ejecutar("INSERT INTO dbo.T_PANEL_MEDICO (cod_medico_auditoria, cod_medico_fichero, nombre_medico) VALUES (@p0, @p1, 'MED')", "MA" & n, "MF" & n)
         Dim fichero = CInt(Numero("INSERT INTO prescr.T_FICHERO (nombre, descripcion, valido_desde, valido_hasta, vigente) VALUES (@p0, 'F', '2026-01-01', '2026-12-31', 1); SELECT SCOPE_IDENTITY()", "F" & n))
-        Ejecutar("INSERT INTO prescr.T_CRUCE_FICHERO (cod_fichero, cod_visitado, tipo_visitado, cod_colab, frecuencia) VALUES (@p0, @p1, 'MEDICO', @p2, 1)", fichero, "MF" & n, rep2)
+        Ejecutar("INSERT INTO prescr.T_CRUCE_FICHERO (cod_fichero, cod_visitado, tipo_visitado, cod_colab, frecuencia) VALUES (@p0, @p1, 'MEDICO', @p2, 1)", fichero, "MA" & n, rep2)
         Pharma360.DB_SP_PrepararCargaInformacion("RX", "")
         Ejecutar("INSERT INTO prescr.T_CARGA_RX (periodo, cod_medico_auditoria, cod_presentacion_auditoria, PRESCRIPCIONES) VALUES (CAST(@p0 AS varchar(4)) + '02', @p1, @p2, 7)", anio, "MA" & n, "R" & n)
         Pharma360.DB_SP_ProcesarCargaInformacion("RX", "", anio, "Febrero")
@@ -324,7 +324,7 @@ Public Class Procedimientos19Tests
         Pharma360.DB_DesHabilitamodoCopiaBulk_PobRep()
         Assert.Equal(0D, Numero("SELECT COUNT(*) FROM dbo.T_POBLACIONXREPRESXVISITA_AUDIT WHERE ANIO = @p0 AND COD_COLAB = @p1", b, rep1))
         Pharma360.DB_DuplicarPlanRP(anio.ToString, "Enero", b, "Mayo")
-        Assert.Equal(1D, Numero("SELECT COUNT(*) FROM dbo.T_POBLACIONXREPRESXVISITA_AUDIT WHERE ANIO = @p0 AND COD_COLAB = @p1", b, rep1))
+        Assert.Equal(1D, Numero("SELECT COUNT(*) FROM dbo.T_POBLACIONXREPRESXVISITA_AUDIT WHERE ANIO = @p0 AND COD_COLAB = @p1 AND OPERACION = 'INSERTADO'", b, rep1))
     End Sub
 
 End Class

@@ -304,7 +304,7 @@ SELECT m.cedula, m.nombre_medico, e.especialidad_nombre AS especialidad, m.corre
        c.COD_FUNCION AS cod_funcion_colaborador, c.T_C_COD_COLAB AS cod_sup, sp.COD_FUNCION AS cod_funcion_supervisor,
        m.cod_medico_auditoria, m.cod_medico_fichero, m.pobl_cod, m.cod_brick
 FROM prescr.T_CRUCE_FICHERO x
-INNER JOIN dbo.T_PANEL_MEDICO m ON m.cod_medico_fichero = x.cod_visitado
+INNER JOIN dbo.T_PANEL_MEDICO m ON m.cod_medico_auditoria = x.cod_visitado
 LEFT JOIN dbo.T_ESPECIALIDADES_MEDICAS e ON e.especialidad_id = m.especialidad_id
 LEFT JOIN dbo.T_POBLACION p ON p.POBL_COD = m.pobl_cod
 LEFT JOIN ddd.T_BRICK_DDD b ON b.cod_brick = m.cod_brick
@@ -320,7 +320,7 @@ SELECT x.cod_colab AS COD_COLAB, x.cod_visitado AS COD_MEDICO, c.NOMBRE AS COLAB
        p.REGION, p.PROVINCIA, p.CIUDAD, ISNULL(p.POBLACION, '') + ' (' + ISNULL(m.pobl_cod, '') + ')' AS POBLACION,
        c.T_C_COD_COLAB AS COD_SUP, sp.NOMBRE AS SUPERVISOR, x.cod_fichero AS COD_FICHERO, x.tipo_visitado AS TIPO_VISITADO
 FROM prescr.T_CRUCE_FICHERO x
-INNER JOIN dbo.T_PANEL_MEDICO m ON m.cod_medico_fichero = x.cod_visitado
+INNER JOIN dbo.T_PANEL_MEDICO m ON m.cod_medico_auditoria = x.cod_visitado
 LEFT JOIN dbo.T_ESPECIALIDADES_MEDICAS e ON e.especialidad_id = m.especialidad_id
 INNER JOIN dbo.T_POBLACION p ON p.POBL_COD = m.pobl_cod
 LEFT JOIN dbo.T_COLABORADOR c ON c.COD_COLAB = x.cod_colab
@@ -372,9 +372,15 @@ LEFT JOIN dbo.T_COLABORADOR c ON c.COD_COLAB = r.cod_colab
 LEFT JOIN dbo.T_FUNCION f ON f.COD_FUNCION = c.COD_FUNCION
 GO
 
+-- Estado de los procesos: cada ejecución que registran (T_EJECUCIONES_PROCESOS, status 0) y cada inconsistencia que deja
+-- la validación integral (t_validaciones_Integrales_procesos, status 2).
 CREATE VIEW [dbo].[V_APP_InformacionValidacionProcesos] AS
-SELECT Proceso, DetalleProceso, DatosProceso, AccionaEjecutar, validacion, imagen
-FROM dbo.T_PROCESOS_VALIDACION
+SELECT PROCESO AS Proceso, 'Periodo ' + CAST(ANIO AS varchar(4)) + '-' + MES AS DetalleProceso,
+       ISNULL(CONVERT(varchar(19), fechaTransaccion, 120), '') + ' ' + ISNULL(usuario, '') AS DatosProceso, 'Ninguna' AS AccionaEjecutar, 0 AS validacion, CAST(NULL AS varbinary(max)) AS imagen
+FROM dbo.T_EJECUCIONES_PROCESOS
+UNION ALL
+SELECT ISNULL(categoria, ''), LEFT(ISNULL(observaciones, ''), 100), ISNULL(valor_descriptivo, ''), ISNULL(accion, ''), 2, NULL
+FROM dbo.t_validaciones_Integrales_procesos
 GO
 
 CREATE VIEW [dbo].[V_DETALLE_COMBOSYPACKS] AS

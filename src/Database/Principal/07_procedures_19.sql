@@ -553,7 +553,7 @@ BEGIN
     DELETE FROM prescr.T_FACT_AUDITRX WHERE ANIO = @anio AND MES = @nombreMes
     INSERT INTO prescr.T_FACT_AUDITRX (ANIO, MES, fecha_ord, cod_medico_auditoria, cod_presentacion, COD_SEG, COD_COLAB, PRESCRIPCIONES, fechaTransaccion, usuario)
     SELECT d.ANIO, d.MES, d.fecha_ord, d.cod_medico_auditoria, p.cod_presentacion, ps.cod_seg,
-           (SELECT MIN(cf.cod_colab) FROM prescr.T_CRUCE_FICHERO cf INNER JOIN dbo.T_PANEL_MEDICO m ON m.cod_medico_fichero = cf.cod_visitado
+           (SELECT MIN(cf.cod_colab) FROM prescr.T_CRUCE_FICHERO cf INNER JOIN dbo.T_PANEL_MEDICO m ON m.cod_medico_auditoria = cf.cod_visitado
             WHERE cf.cod_fichero = @p_cod_fichero_proceso_rx AND m.cod_medico_auditoria = d.cod_medico_auditoria
               AND cf.cod_colab IN (SELECT sc.COD_COLAB FROM ddd.T_SEGMENTOSXCOLABORADOR sc WHERE sc.COD_SEG = ps.cod_seg AND sc.ANIO = @anioS AND sc.MES = @mesS)),
            d.PRESCRIPCIONES, GETDATE(), @p_usuario
@@ -658,9 +658,13 @@ BEGIN
 END
 GO
 
--- Modelo de comisiones del mes: cumplimiento de venta (sell in sin los ítems del plan de exclusión) frente al plan de
--- venta directa de las poblaciones de cada colaborador, y su porcentaje de pago según el rango de su tabla de pagos;
--- registra FACT_COMISIONES.
+-- Modelo de comisiones del mes para la versión de pagos y el tipo de proceso elegidos (reemplaza sus resultados anteriores).
+-- Por colaborador: VTA, cumplimiento del sell in (sin los ítems del plan de exclusión) frente al plan de venta directa de sus
+-- poblaciones; VTA_BASE y VTA_GIRA (cumplimiento en sus poblaciones de sede y de gira), RX y MDO (índice de evolución de
+-- prescripciones y de mercado frente al mismo mes del año anterior) por segmento, ponderados con sus pesos por rubro de la versión
+-- vigente de pesos de comisiones. Cada rubro paga el porcentaje del rango de la tabla de pagos del colaborador; MODELO2 pondera
+-- los pagos MDO y RX de cada segmento con los pesos de producto del modelo 2 y MODELO3 los rubros con los pesos del modelo 3,
+-- con el monto (VALOR_REAL) sobre su base fija (VALOR_PLAN). Registra FACT_COMISIONES.
 CREATE PROCEDURE [incentivos].[SP_CalcularModelosComisiones]
     @p_anio varchar(4),
     @p_mes varchar(20),
@@ -670,40 +674,105 @@ CREATE PROCEDURE [incentivos].[SP_CalcularModelosComisiones]
     @p_codigo_planExclusion int
 AS
 BEGIN
-    DECLARE @anio int, @mes int, @nombreMes varchar(12), @anioV int, @mesV varchar(12)
+    DECLARE @anio int, @mes int, @nombreMes varchar(12), @anioV int, @mesV varchar(12), @anioP int, @mesP varchar(12)
     SET @anio = CAST(@p_anio AS int)
     SET @mes = dbo.fn_numeroMesP360(@p_mes)
     SET @nombreMes = dbo.fn_nombreMesP360(@mes)
     SELECT @anioV = CAST(valor AS int) FROM dbo.T_PARAMETROS WHERE parametro = 'ANIO_POBLACIONES_X_COLABORADOR_VIGENTE'
     SELECT @mesV = valor FROM dbo.T_PARAMETROS WHERE parametro = 'MES_POBLACIONES_X_COLABORADOR_VIGENTE'
+    SELECT @anioP = CAST(valor AS int) FROM dbo.T_PARAMETROS WHERE parametro = 'ANIO_PESOS_TABLA_COMISIONES_VIGENTE'
+    SELECT @mesP = valor FROM dbo.T_PARAMETROS WHERE parametro = 'MES_PESOS_TABLA_COMISIONES_VIGENTE'
     IF NOT EXISTS (SELECT 1 FROM incentivos.T_VERSION_PAGOS WHERE cod_versionpagos = @p_codigo_versionPagos)
     BEGIN
         RAISERROR('No existe la versión de pagos %d.', 16, 1, @p_codigo_versionPagos)
         RETURN
     END
-    IF OBJECT_ID('tempdb..#r') IS NOT NULL OR OBJECT_ID('#r') IS NOT NULL DROP TABLE #r
-    CREATE TABLE #r (cod_colab int, valor_real decimal(18,4), valor_plan decimal(18,4))
-    INSERT INTO #r (cod_colab, valor_real)
-    SELECT v.COD_COLAB, SUM(v.VALOR_VENTA_NETO) FROM dbo.T_VENTASREAL v
+    -- hechos del mes (y del mismo mes del año anterior) por colaborador, segmento, tipo de visita y fuente
+    IF OBJECT_ID('tempdb..#u') IS NOT NULL OR OBJECT_ID('#u') IS NOT NULL DROP TABLE #u
+    CREATE TABLE #u (cod_colab int, cod_seg int, gira int, ant int, lab int, fuente varchar(3), valor decimal(18,4))
+    INSERT INTO #u (cod_colab, cod_seg, gira, ant, lab, fuente, valor)
+    SELECT v.COD_COLAB, i.COD_PRODUCTO, CASE WHEN EXISTS (SELECT 1 FROM dbo.T_POBLACIONXREPRESXVISITA x WHERE x.COD_COLAB = v.COD_COLAB AND x.COD_POB = v.POBL_COD
+                                                         AND x.ANIO = @anioV AND x.MES = @mesV AND x.TIPO = 'GIRA') THEN 1 ELSE 0 END, 0, 1, 'VR', v.VALOR_VENTA_NETO
+    FROM dbo.T_VENTASREAL v LEFT JOIN dbo.T_ITEMS i ON i.ITEM_ID = v.COD_ITEM
     WHERE YEAR(v.fecha_ord) = @anio AND MONTH(v.fecha_ord) = @mes AND v.COD_COLAB IS NOT NULL
       AND v.COD_ITEM NOT IN (SELECT d.ITEM_COD FROM dbo.T_PLANEXCLUSION_ITEMS_DET d WHERE d.COD_EXCLUSION = @p_codigo_planExclusion)
-    GROUP BY v.COD_COLAB
-    UPDATE #r SET valor_plan = (SELECT SUM(p.VALORES) FROM distrib.T_PRESUPUESTO_DISTRIBUIDO p
-                                WHERE p.[PLAN] = 'VENTA DIRECTA' AND YEAR(p.FECHA_ORD) = @anio AND MONTH(p.FECHA_ORD) = @mes
-                                  AND p.COD_ITEM NOT IN (SELECT d.ITEM_COD FROM dbo.T_PLANEXCLUSION_ITEMS_DET d WHERE d.COD_EXCLUSION = @p_codigo_planExclusion)
-                                  AND p.COD_POB IN (SELECT x.COD_POB FROM dbo.T_POBLACIONXREPRESXVISITA x WHERE x.COD_COLAB = #r.cod_colab AND x.ANIO = @anioV AND x.MES = @mesV))
-    DELETE FROM incentivos.T_RESULTADO_COMISIONES WHERE ANIO = @anio AND MES = @nombreMes AND RUBRO = 'VTA'
+    INSERT INTO #u (cod_colab, cod_seg, gira, ant, lab, fuente, valor)
+    SELECT x.COD_COLAB, i.COD_PRODUCTO, CASE WHEN x.TIPO = 'GIRA' THEN 1 ELSE 0 END, 0, 1, 'VP', p.VALORES
+    FROM distrib.T_PRESUPUESTO_DISTRIBUIDO p
+    INNER JOIN dbo.T_POBLACIONXREPRESXVISITA x ON x.COD_POB = p.COD_POB AND x.ANIO = @anioV AND x.MES = @mesV
+    LEFT JOIN dbo.T_ITEMS i ON i.ITEM_ID = p.COD_ITEM
+    WHERE p.[PLAN] = 'VENTA DIRECTA' AND YEAR(p.FECHA_ORD) = @anio AND MONTH(p.FECHA_ORD) = @mes
+      AND p.COD_ITEM NOT IN (SELECT d.ITEM_COD FROM dbo.T_PLANEXCLUSION_ITEMS_DET d WHERE d.COD_EXCLUSION = @p_codigo_planExclusion)
+    INSERT INTO #u (cod_colab, cod_seg, gira, ant, lab, fuente, valor)
+    SELECT f.COD_COLAB, f.COD_SEG, 0, @anio - YEAR(f.fecha_ord),
+           CASE WHEN f.cod_presentacion IN (SELECT COD_PRESENTACION_RX FROM dbo.T_ITEMS WHERE COD_PRESENTACION_RX IS NOT NULL) THEN 1 ELSE 0 END, 'RX', f.PRESCRIPCIONES
+    FROM prescr.T_FACT_AUDITRX f WHERE f.COD_COLAB IS NOT NULL AND MONTH(f.fecha_ord) = @mes AND YEAR(f.fecha_ord) IN (@anio, @anio - 1)
+    INSERT INTO #u (cod_colab, cod_seg, gira, ant, lab, fuente, valor)
+    SELECT f.COD_COLAB, f.COD_SEG, 0, @anio - YEAR(f.fecha_ord),
+           CASE WHEN f.cod_presentacion IN (SELECT COD_PRESENTACION_DDD FROM dbo.T_ITEMS WHERE COD_PRESENTACION_DDD IS NOT NULL) THEN 1 ELSE 0 END, 'MDO', f.UNIDADES
+    FROM ddd.T_FACT_AUDITVTA f WHERE f.COD_COLAB IS NOT NULL AND MONTH(f.fecha_ord) = @mes AND YEAR(f.fecha_ord) IN (@anio, @anio - 1)
+    -- por colaborador y segmento: venta y plan de sede (b) y de gira (g), prescripciones (r) y mercado (d) del laboratorio (l) y
+    -- de todo el mercado (m), del mes (a) y del año anterior (b); cumplimientos, índices de evolución y sus pagos
+    IF OBJECT_ID('tempdb..#s') IS NOT NULL OR OBJECT_ID('#s') IS NOT NULL DROP TABLE #s
+    CREATE TABLE #s (cod_colab int, cod_seg int, tipo varchar(50), vrb decimal(18,4), vpb decimal(18,4), vrg decimal(18,4), vpg decimal(18,4), rla decimal(18,4), rlb decimal(18,4),
+                     rma decimal(18,4), rmb decimal(18,4), dla decimal(18,4), dlb decimal(18,4), dma decimal(18,4), dmb decimal(18,4), cb float, cg float, ier float, ied float, prx float, pdd float)
+    INSERT INTO #s (cod_colab, cod_seg, vrb, vpb, vrg, vpg, rla, rlb, rma, rmb, dla, dlb, dma, dmb)
+    SELECT cod_colab, cod_seg, SUM(CASE WHEN fuente = 'VR' AND gira = 0 THEN valor ELSE 0 END), SUM(CASE WHEN fuente = 'VP' AND gira = 0 THEN valor ELSE 0 END),
+           SUM(CASE WHEN fuente = 'VR' AND gira = 1 THEN valor ELSE 0 END), SUM(CASE WHEN fuente = 'VP' AND gira = 1 THEN valor ELSE 0 END),
+           SUM(CASE WHEN fuente = 'RX' AND lab = 1 AND ant = 0 THEN valor ELSE 0 END), SUM(CASE WHEN fuente = 'RX' AND lab = 1 AND ant = 1 THEN valor ELSE 0 END),
+           SUM(CASE WHEN fuente = 'RX' AND ant = 0 THEN valor ELSE 0 END), SUM(CASE WHEN fuente = 'RX' AND ant = 1 THEN valor ELSE 0 END),
+           SUM(CASE WHEN fuente = 'MDO' AND lab = 1 AND ant = 0 THEN valor ELSE 0 END), SUM(CASE WHEN fuente = 'MDO' AND lab = 1 AND ant = 1 THEN valor ELSE 0 END),
+           SUM(CASE WHEN fuente = 'MDO' AND ant = 0 THEN valor ELSE 0 END), SUM(CASE WHEN fuente = 'MDO' AND ant = 1 THEN valor ELSE 0 END)
+    FROM #u GROUP BY cod_colab, cod_seg
+    UPDATE #s SET cb = CASE WHEN vpb = 0 THEN 0 ELSE vrb * 100.0 / vpb END, cg = CASE WHEN vpg = 0 THEN 0 ELSE vrg * 100.0 / vpg END,
+                  ier = CASE WHEN rlb = 0 OR rmb = 0 OR rma = 0 THEN 0 ELSE rla * rmb * 100.0 / (rlb * rma) END,
+                  ied = CASE WHEN dlb = 0 OR dmb = 0 OR dma = 0 THEN 0 ELSE dla * dmb * 100.0 / (dlb * dma) END,
+                  tipo = (SELECT t.descripcionCorta FROM dbo.T_COLABORADOR c INNER JOIN incentivos.T_TABLA_PAGOS t ON t.cod_tablapagos = c.cod_tablapagos WHERE c.COD_COLAB = #s.cod_colab)
+    UPDATE #s SET prx = (SELECT MAX(g.rx) FROM dbo.T_RANGOS_PAGOS g WHERE g.tipo = #s.tipo AND #s.ier >= g.rangoinferior AND #s.ier < g.rangosuperior),
+                  pdd = (SELECT MAX(g.ddd) FROM dbo.T_RANGOS_PAGOS g WHERE g.tipo = #s.tipo AND #s.ied >= g.rangoinferior AND #s.ied < g.rangosuperior)
+    DELETE FROM incentivos.T_RESULTADO_COMISIONES WHERE ANIO = @anio AND MES = @nombreMes AND cod_versionpagos = @p_codigo_versionPagos AND TIPO_PROCESO = @p_tipoProceso
     INSERT INTO incentivos.T_RESULTADO_COMISIONES (ANIO, MES, fecha_ord, COD_COLAB, RUBRO, cod_versionpagos, cod_exclusion, TIPO_PROCESO, VALOR_REAL, VALOR_PLAN,
                                                    CUMPLIMIENTO, PORCENTAJE_PAGO, fechaTransaccion, usuario)
-    SELECT @anio, @nombreMes, DATEFROMPARTS(@anio, @mes, 1), r.cod_colab, 'VTA', @p_codigo_versionPagos, @p_codigo_planExclusion, @p_tipoProceso,
-           r.valor_real, r.valor_plan, CASE WHEN ISNULL(r.valor_plan, 0) = 0 THEN NULL ELSE r.valor_real * 100.0 / r.valor_plan END, NULL, GETDATE(), @p_usuario
-    FROM #r r
+    SELECT @anio, @nombreMes, DATEFROMPARTS(@anio, @mes, 1), cod_colab, 'VTA', @p_codigo_versionPagos, @p_codigo_planExclusion, @p_tipoProceso,
+           SUM(vrb + vrg), SUM(vpb + vpg), CASE WHEN SUM(vpb + vpg) = 0 THEN NULL ELSE SUM(vrb + vrg) * 100.0 / SUM(vpb + vpg) END, NULL, GETDATE(), @p_usuario
+    FROM #s GROUP BY cod_colab HAVING SUM(vrb + vrg) <> 0 OR SUM(vpb + vpg) <> 0
+    INSERT INTO incentivos.T_RESULTADO_COMISIONES (ANIO, MES, fecha_ord, COD_COLAB, RUBRO, cod_versionpagos, cod_exclusion, TIPO_PROCESO, VALOR_REAL, VALOR_PLAN,
+                                                   CUMPLIMIENTO, PORCENTAJE_PAGO, fechaTransaccion, usuario)
+    SELECT @anio, @nombreMes, DATEFROMPARTS(@anio, @mes, 1), s.cod_colab, r.rubro, @p_codigo_versionPagos, @p_codigo_planExclusion, @p_tipoProceso,
+           SUM(CASE r.rubro WHEN 'VTA_BASE' THEN s.vrb WHEN 'VTA_GIRA' THEN s.vrg WHEN 'RX' THEN s.rla ELSE s.dla END),
+           SUM(CASE r.rubro WHEN 'VTA_BASE' THEN s.vpb WHEN 'VTA_GIRA' THEN s.vpg WHEN 'RX' THEN s.rlb ELSE s.dlb END),
+           SUM(CASE r.rubro WHEN 'VTA_BASE' THEN w.PESO_RELATIVO_VENTA_BASE * s.cb WHEN 'VTA_GIRA' THEN w.PESO_RELATIVO_VENTA_GIRA * s.cg
+                            WHEN 'RX' THEN w.PESO_RELATIVO_AUDITORIA_RX * s.ier ELSE w.PESO_RELATIVO_AUDITORIA_MDO * s.ied END) / 100.0, NULL, GETDATE(), @p_usuario
+    FROM #s s
+    CROSS JOIN (SELECT 'VTA_BASE' AS rubro UNION ALL SELECT 'VTA_GIRA' UNION ALL SELECT 'RX' UNION ALL SELECT 'MDO') r
+    LEFT JOIN incentivosModAcr.T_PESOS_RELATIVOS_INCENTIVOS_COLABORADORXSEGMENTO w ON w.COD_COLAB = s.cod_colab AND w.COD_PRODUCTO = s.cod_seg AND w.ANIO = @anioP AND w.MES = @mesP
+    GROUP BY s.cod_colab, r.rubro
     UPDATE incentivos.T_RESULTADO_COMISIONES
-    SET PORCENTAJE_PAGO = (SELECT MAX(g.porc) FROM dbo.T_RANGOS_PAGOS g INNER JOIN dbo.T_COLABORADOR c ON c.COD_COLAB = incentivos.T_RESULTADO_COMISIONES.COD_COLAB
+    SET PORCENTAJE_PAGO = (SELECT TOP 1 CASE incentivos.T_RESULTADO_COMISIONES.RUBRO WHEN 'VTA' THEN g.porc WHEN 'VTA_BASE' THEN g.porc_sede WHEN 'VTA_GIRA' THEN g.porc_gira
+                                                                                   WHEN 'RX' THEN g.rx ELSE g.ddd END
+                           FROM dbo.T_RANGOS_PAGOS g INNER JOIN dbo.T_COLABORADOR c ON c.COD_COLAB = incentivos.T_RESULTADO_COMISIONES.COD_COLAB
                            INNER JOIN incentivos.T_TABLA_PAGOS t ON t.cod_tablapagos = c.cod_tablapagos
                            WHERE g.tipo = t.descripcionCorta AND incentivos.T_RESULTADO_COMISIONES.CUMPLIMIENTO >= g.rangoinferior
                              AND incentivos.T_RESULTADO_COMISIONES.CUMPLIMIENTO < g.rangosuperior)
-    WHERE ANIO = @anio AND MES = @nombreMes AND RUBRO = 'VTA'
+    WHERE ANIO = @anio AND MES = @nombreMes AND cod_versionpagos = @p_codigo_versionPagos AND TIPO_PROCESO = @p_tipoProceso
+    INSERT INTO incentivos.T_RESULTADO_COMISIONES (ANIO, MES, fecha_ord, COD_COLAB, RUBRO, cod_versionpagos, cod_exclusion, TIPO_PROCESO, PORCENTAJE_PAGO, fechaTransaccion, usuario)
+    SELECT @anio, @nombreMes, DATEFROMPARTS(@anio, @mes, 1), s.cod_colab, 'MODELO2', @p_codigo_versionPagos, @p_codigo_planExclusion, @p_tipoProceso,
+           SUM(p.pesosegmento * (p.pesorelativo_ie_ddd * ISNULL(s.pdd, 0) + ISNULL(p.pesorelativo_ie_rx, 0) * ISNULL(s.prx, 0))) / 10000.0, GETDATE(), @p_usuario
+    FROM #s s INNER JOIN dbo.T_COLABORADOR c ON c.COD_COLAB = s.cod_colab
+    INNER JOIN incentivos.T_PESO_PRODUCTOS p ON p.cod_versionpagos = @p_codigo_versionPagos AND p.cod_tablapagos = c.cod_tablapagos AND p.cod_seg = s.cod_seg
+    GROUP BY s.cod_colab
+    INSERT INTO incentivos.T_RESULTADO_COMISIONES (ANIO, MES, fecha_ord, COD_COLAB, RUBRO, cod_versionpagos, cod_exclusion, TIPO_PROCESO, VALOR_PLAN, PORCENTAJE_PAGO, fechaTransaccion, usuario)
+    SELECT @anio, @nombreMes, DATEFROMPARTS(@anio, @mes, 1), r.COD_COLAB, 'MODELO3', @p_codigo_versionPagos, @p_codigo_planExclusion, @p_tipoProceso, m.baseFijaIncentivos,
+           (ISNULL(m.pesoPorcentual_Ventas, 0) * (m.SubPesoPorcentualSede_Ventas * SUM(CASE WHEN r.RUBRO = 'VTA_BASE' THEN ISNULL(r.PORCENTAJE_PAGO, 0) ELSE 0 END)
+                                                  + m.SubPesoPorcentualGira_Ventas * SUM(CASE WHEN r.RUBRO = 'VTA_GIRA' THEN ISNULL(r.PORCENTAJE_PAGO, 0) ELSE 0 END)) / 100.0
+            + ISNULL(m.pesoPorcentual_RX, 0) * SUM(CASE WHEN r.RUBRO = 'RX' THEN ISNULL(r.PORCENTAJE_PAGO, 0) ELSE 0 END)
+            + ISNULL(m.pesoPorcentual_MDO, 0) * SUM(CASE WHEN r.RUBRO = 'MDO' THEN ISNULL(r.PORCENTAJE_PAGO, 0) ELSE 0 END)) / 100.0, GETDATE(), @p_usuario
+    FROM incentivos.T_RESULTADO_COMISIONES r INNER JOIN dbo.T_COLABORADOR c ON c.COD_COLAB = r.COD_COLAB
+    INNER JOIN incentivosModAcr.T_PESO_PRODUCTOS_MODACR m ON m.cod_versionpagos = @p_codigo_versionPagos AND m.cod_tablapagos = c.cod_tablapagos
+    WHERE r.ANIO = @anio AND r.MES = @nombreMes AND r.cod_versionpagos = @p_codigo_versionPagos AND r.TIPO_PROCESO = @p_tipoProceso
+    GROUP BY r.COD_COLAB, m.baseFijaIncentivos, m.pesoPorcentual_Ventas, m.SubPesoPorcentualSede_Ventas, m.SubPesoPorcentualGira_Ventas, m.pesoPorcentual_RX, m.pesoPorcentual_MDO
+    UPDATE incentivos.T_RESULTADO_COMISIONES SET VALOR_REAL = VALOR_PLAN * PORCENTAJE_PAGO / 100.0
+    WHERE ANIO = @anio AND MES = @nombreMes AND cod_versionpagos = @p_codigo_versionPagos AND TIPO_PROCESO = @p_tipoProceso AND RUBRO = 'MODELO3'
     EXEC dbo.SP_RegistrarEjecucionProceso 'FACT_COMISIONES', @anio, @mes, @p_usuario
 END
 GO
@@ -1011,7 +1080,7 @@ BEGIN
 END
 GO
 
--- Modo de copia masiva: mientras está activo, las copias de versiones no dejan rastro fila a fila en
+-- Modo de copia masiva: mientras está activo, los cambios de T_POBLACIONXREPRESXVISITA no dejan rastro fila a fila en
 -- T_POBLACIONXREPRESXVISITA_AUDIT (parámetro MODO_COPIA_BULK_COLABORADORXPOBLACION).
 CREATE PROCEDURE [dbo].[SP_HabilitarModoCopiarBulkColaboradorxPoblacion]
     @p_usuario varchar(50)
@@ -1030,6 +1099,21 @@ BEGIN
     DELETE FROM dbo.T_PARAMETROS WHERE parametro = 'MODO_COPIA_BULK_COLABORADORXPOBLACION'
     INSERT INTO dbo.T_PARAMETROS (parametro, valor, descripcion, fechaTransaccion, EditableInterfase)
     VALUES ('MODO_COPIA_BULK_COLABORADORXPOBLACION', 'False', 'Sin copia masiva en curso (' + ISNULL(@p_usuario, '') + ')', GETDATE(), 0)
+END
+GO
+
+-- La tabla audita sus cambios (grilla de regiones, copias de versiones) en T_POBLACIONXREPRESXVISITA_AUDIT con el usuario de
+-- la fila y la fecha: la fila eliminada, la insertada y, en una modificación, el valor anterior y el nuevo (que anota el anterior).
+CREATE TRIGGER [dbo].[TR_POBLACIONXREPRESXVISITA_AUDIT] ON [dbo].[T_POBLACIONXREPRESXVISITA]
+AFTER INSERT, UPDATE, DELETE
+AS
+BEGIN
+    SET NOCOUNT ON
+    IF EXISTS (SELECT 1 FROM dbo.T_PARAMETROS WHERE parametro = 'MODO_COPIA_BULK_COLABORADORXPOBLACION' AND valor = 'True') RETURN
+    INSERT INTO dbo.T_POBLACIONXREPRESXVISITA_AUDIT (ANIO, MES, COD_COLAB, COD_POB, TIPO, OPERACION, FECHA, USUARIO)
+    SELECT ANIO, MES, COD_COLAB, COD_POB, ISNULL(TIPO, ''), CASE WHEN EXISTS (SELECT 1 FROM inserted) THEN 'MODIFICADO (VALOR ANTERIOR)' ELSE 'ELIMINADO' END, GETDATE(), USUARIO FROM deleted
+    INSERT INTO dbo.T_POBLACIONXREPRESXVISITA_AUDIT (ANIO, MES, COD_COLAB, COD_POB, TIPO, OPERACION, FECHA, USUARIO)
+    SELECT ANIO, MES, COD_COLAB, COD_POB, ISNULL(TIPO, ''), ISNULL('MODIFICADO, ANTES: ' + (SELECT MAX(d.COD_POB + ' ' + ISNULL(d.TIPO, '')) FROM deleted d), 'INSERTADO'), GETDATE(), USUARIO FROM inserted
 END
 GO
 
@@ -1161,9 +1245,6 @@ BEGIN
     DELETE FROM dbo.T_POBLACIONXREPRESXVISITA WHERE ANIO = @p_anioD AND MES = @p_mesD
     INSERT INTO dbo.T_POBLACIONXREPRESXVISITA (ANIO, MES, COD_SUP, COD_COLAB, COD_POB, TIPO, fechaTransaccion, USUARIO)
     SELECT @p_anioD, @p_mesD, COD_SUP, COD_COLAB, COD_POB, TIPO, GETDATE(), @p_usuario FROM dbo.T_POBLACIONXREPRESXVISITA WHERE ANIO = @p_anioO AND MES = @p_mesO
-    IF NOT EXISTS (SELECT 1 FROM dbo.T_PARAMETROS WHERE parametro = 'MODO_COPIA_BULK_COLABORADORXPOBLACION' AND valor = 'True')
-        INSERT INTO dbo.T_POBLACIONXREPRESXVISITA_AUDIT (ANIO, MES, COD_COLAB, COD_POB, TIPO, OPERACION, FECHA, USUARIO)
-        SELECT ANIO, MES, COD_COLAB, COD_POB, ISNULL(TIPO, ''), 'COPIA VERSION', GETDATE(), @p_usuario FROM dbo.T_POBLACIONXREPRESXVISITA WHERE ANIO = @p_anioD AND MES = @p_mesD
 END
 GO
 
