@@ -87,10 +87,23 @@ Namespace DevExpress.XtraBars.Navigation
 
     Public Class AccordionControlElementCollection
         Inherits System.Collections.ObjectModel.Collection(Of AccordionControlElement)
+        Friend Event Changed As EventHandler
         Public Sub AddRange(items As AccordionControlElement())
             For Each i In items
                 Add(i)
             Next
+        End Sub
+        Protected Overrides Sub InsertItem(index As Integer, item As AccordionControlElement)
+            MyBase.InsertItem(index, item)
+            RaiseEvent Changed(Me, EventArgs.Empty)
+        End Sub
+        Protected Overrides Sub RemoveItem(index As Integer)
+            MyBase.RemoveItem(index)
+            RaiseEvent Changed(Me, EventArgs.Empty)
+        End Sub
+        Protected Overrides Sub ClearItems()
+            MyBase.ClearItems()
+            RaiseEvent Changed(Me, EventArgs.Empty)
         End Sub
     End Class
 
@@ -146,7 +159,9 @@ Namespace DevExpress.XtraBars.Navigation
             Rebuild()
         End Sub
 
+        ''' <summary>Shows the elements; again whenever elements are added to or removed from it or one of its groups.</summary>
         Public Sub Rebuild()
+            Watch(Elements)
             SuspendLayout()
             For Each c In Controls.Cast(Of Control)().ToList()
                 If TypeOf c.Tag Is AccordionControlElement Then Controls.Remove(c)
@@ -155,6 +170,18 @@ Namespace DevExpress.XtraBars.Navigation
                 AddElement(e, 0)
             Next
             ResumeLayout()
+        End Sub
+
+        Private Sub Watch(c As AccordionControlElementCollection)
+            RemoveHandler c.Changed, AddressOf Elements_Changed
+            AddHandler c.Changed, AddressOf Elements_Changed
+            For Each e In c
+                Watch(e.Elements)
+            Next
+        End Sub
+
+        Private Sub Elements_Changed(sender As Object, e As EventArgs)
+            Rebuild()
         End Sub
 
         Private Sub AddElement(e As AccordionControlElement, level As Integer)

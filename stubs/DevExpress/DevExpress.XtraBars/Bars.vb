@@ -441,8 +441,23 @@ Namespace DevExpress.XtraBars
         Inherits BarSubItem
     End Class
 
+    ''' <summary>Lists the skins the stand-in knows (the current one ticked); the one picked becomes the program's skin.</summary>
     Public Class SkinRibbonGalleryBarItem
         Inherits BarItem
+        Protected Friend Overrides Function CreateView(link As BarItemLink, inMenu As Boolean) As ToolStripItem
+            Dim d As ToolStripDropDownItem
+            If inMenu Then d = New ToolStripMenuItem(Caption) Else d = New ToolStripDropDownButton(Caption)
+            For Each s In DevExpress.Skins.SkinManager.Default.Skins
+                Dim nombre = s.SkinName
+                d.DropDownItems.Add(nombre, Nothing, Sub() DevExpress.LookAndFeel.UserLookAndFeel.Default.SetSkinStyle(nombre))
+            Next
+            AddHandler d.DropDownOpening, Sub()
+                                              For Each mi As ToolStripMenuItem In d.DropDownItems
+                                                  mi.Checked = mi.Text = DevExpress.LookAndFeel.UserLookAndFeel.Default.SkinName
+                                              Next
+                                          End Sub
+            Return Decorate(d)
+        End Function
     End Class
 
     Public Class SkinPaletteRibbonGalleryBarItem
@@ -450,7 +465,7 @@ Namespace DevExpress.XtraBars
     End Class
 
     Public Class SkinDropDownButtonItem
-        Inherits BarItem
+        Inherits SkinRibbonGalleryBarItem
     End Class
 
     Public Class SkinPaletteDropDownButtonItem

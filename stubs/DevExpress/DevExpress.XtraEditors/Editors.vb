@@ -669,7 +669,6 @@ Namespace DevExpress.XtraEditors
         Inherits ComboBox
         Protected _props As RepositoryItem
         Private _binding As Boolean
-        Private _pending As Object
 
         Public Sub New()
             _props = CreateRepositoryItem()
@@ -712,29 +711,50 @@ Namespace DevExpress.XtraEditors
             AppearanceLink.Link(ri.Appearance, Me)
         End Sub
 
+        ' The list shows the rows of the data source as they are; the selected row is the one whose key is EditValue,
+        ' so filling the list selects nothing and a value the list does not hold is kept as it is.
         Private _boundTo As Object
+        Private _watched As IBindingList
+        Private _stale As Boolean
+        Private _value As Object
         Private Sub EnsureBound()
             Dim p = LookupProperties
-            If p.DataSource Is _boundTo Then Return
+            If p.DataSource Is _boundTo AndAlso Not _stale Then Return
+            If _watched IsNot Nothing Then RemoveHandler _watched.ListChanged, AddressOf List_Changed
+            _boundTo = p.DataSource
+            _watched = TryCast(ListHelper.AsList(_boundTo), IBindingList)
+            If _watched IsNot Nothing Then AddHandler _watched.ListChanged, AddressOf List_Changed
+            _stale = False
             _binding = True
             Try
-                _boundTo = p.DataSource
-                MyBase.DataSource = Nothing
-                If p.DataSource IsNot Nothing Then
-                    MyBase.DataSource = p.DataSource
-                    If Not String.IsNullOrEmpty(p.DisplayMember) Then MyBase.DisplayMember = p.DisplayMember
-                    If Not String.IsNullOrEmpty(p.ValueMember) Then MyBase.ValueMember = p.ValueMember
-                    MyBase.SelectedIndex = -1
+                MyBase.Items.Clear()
+                MyBase.DisplayMember = p.DisplayMember
+                Dim list = ListHelper.AsList(_boundTo)
+                If list IsNot Nothing Then
+                    For Each r In list
+                        MyBase.Items.Add(r)
+                    Next
                 End If
+                MyBase.SelectedIndex = IndexOfValue(_value)
             Finally
                 _binding = False
             End Try
-            If _pending IsNot Nothing Then
-                Dim v = _pending
-                _pending = Nothing
-                EditValue = v
-            End If
         End Sub
+
+        Private Sub List_Changed(sender As Object, e As ListChangedEventArgs)
+            If _stale Then Return
+            _stale = True
+            If IsHandleCreated Then BeginInvoke(New MethodInvoker(AddressOf EnsureBound))
+        End Sub
+
+        Private Function IndexOfValue(v As Object) As Integer
+            If v Is Nothing Then Return -1
+            For i = 0 To MyBase.Items.Count - 1
+                Dim k = ListHelper.GetMemberValue(MyBase.Items(i), LookupProperties.ValueMember)
+                If Object.Equals(k, v) OrElse Convert.ToString(k) = Convert.ToString(v) Then Return i
+            Next
+            Return -1
+        End Function
 
         Protected Overrides Sub OnCreateControl()
             MyBase.OnCreateControl()
@@ -748,32 +768,19 @@ Namespace DevExpress.XtraEditors
 
         Public Property EditValue As Object
             Get
-                EnsureBound()
-                If MyBase.SelectedIndex < 0 Then Return _pending
-                If String.IsNullOrEmpty(LookupProperties.ValueMember) Then Return MyBase.SelectedItem
-                Return MyBase.SelectedValue
+                Return _value
             End Get
             Set(v As Object)
-                EnsureBound()
                 If TypeOf v Is DBNull Then v = Nothing
-                If MyBase.DataSource Is Nothing Then
-                    _pending = v
-                    Return
-                End If
-                _pending = Nothing
-                If v Is Nothing Then
-                    MyBase.SelectedIndex = -1
-                    Return
-                End If
-                Dim list = ListHelper.AsList(MyBase.DataSource)
-                For i = 0 To list.Count - 1
-                    Dim k = ListHelper.GetMemberValue(list(i), LookupProperties.ValueMember)
-                    If Object.Equals(k, v) OrElse Convert.ToString(k) = Convert.ToString(v) Then
-                        MyBase.SelectedIndex = i
-                        Return
-                    End If
-                Next
-                MyBase.SelectedIndex = -1
+                Dim changed = Not Object.Equals(v, _value)
+                _value = v
+                EnsureBound()
+                _binding = True
+                MyBase.SelectedIndex = IndexOfValue(v)
+                _binding = False
+                If Not changed Then Return
+                RaiseEvent EditValueChanged(Me, EventArgs.Empty)
+                _props.RaiseEditValueChanged(Me)
             End Set
         End Property
 
@@ -786,8 +793,7 @@ Namespace DevExpress.XtraEditors
         Protected Overrides Sub OnSelectedIndexChanged(e As EventArgs)
             If _binding Then Return
             MyBase.OnSelectedIndexChanged(e)
-            RaiseEvent EditValueChanged(Me, EventArgs.Empty)
-            _props.RaiseEditValueChanged(Me)
+            EditValue = If(MyBase.SelectedIndex < 0, Nothing, ListHelper.GetMemberValue(MyBase.SelectedItem, LookupProperties.ValueMember))
         End Sub
 
         Public Event EditValueChanged As EventHandler
@@ -996,11 +1002,11 @@ Namespace DevExpress.XtraEditors
             Return -1
         End Function
 
-        ''' <summary>The display text of the selected item.</summary>
+        ''' <summary>The selected item's value as text.</summary>
         Public Overrides Property Text As String
             Get
                 If _index < 0 OrElse _index >= Properties.Items.Count Then Return String.Empty
-                Return Convert.ToString(Properties.Items(_index).Description)
+                Return Convert.ToString(Properties.Items(_index).Value)
             End Get
             Set(value As String)
                 MyBase.Text = value

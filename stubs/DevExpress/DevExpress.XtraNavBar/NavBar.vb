@@ -39,7 +39,18 @@ Namespace DevExpress.XtraNavBar
         Public Property Name As String = ""
         Public Property Caption As String = ""
         Public Property Hint As String
-        Public Property Visible As Boolean = True
+        Private _visible As Boolean = True
+        Friend Event VisibleChanged As EventHandler
+        Public Property Visible As Boolean
+            Get
+                Return _visible
+            End Get
+            Set(value As Boolean)
+                If value = _visible Then Return
+                _visible = value
+                RaiseEvent VisibleChanged(Me, EventArgs.Empty)
+            End Set
+        End Property
         Public Property Tag As Object
         Public Property SuperTip As SuperToolTip
         Public ReadOnly Property ImageOptions As New NavBarImageOptions()
@@ -161,7 +172,12 @@ Namespace DevExpress.XtraNavBar
             Rebuild()
         End Sub
 
+        ''' <summary>Shows the groups and links; again whenever one of them is shown or hidden.</summary>
         Public Sub Rebuild()
+            For Each el In Groups.Cast(Of NavElement)().Concat(Items)
+                RemoveHandler el.VisibleChanged, AddressOf Element_VisibleChanged
+                AddHandler el.VisibleChanged, AddressOf Element_VisibleChanged
+            Next
             SuspendLayout()
             Controls.Clear()
             Dim w = Math.Max(80, ClientSize.Width - 8)
@@ -181,6 +197,10 @@ Namespace DevExpress.XtraNavBar
                 Next
             Next
             ResumeLayout()
+        End Sub
+
+        Private Sub Element_VisibleChanged(sender As Object, e As EventArgs)
+            Rebuild()
         End Sub
 
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit

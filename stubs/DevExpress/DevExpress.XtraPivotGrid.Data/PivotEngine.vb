@@ -48,15 +48,16 @@ Namespace DevExpress.XtraPivotGrid.Data
         End Function
 
         ''' <summary>Evaluates a field expression ([Field] names, + - * /) with the data table's own expression engine.</summary>
-        Public Shared Function EvalExpression(row As DataRowView, expr As String) As Object
+        Public Shared Function EvalExpression(row As DataRowView, expr As String, Optional type As Type = Nothing) As Object
             Dim t = row.DataView.Table
-            Dim key = t.GetHashCode() & "|" & expr
+            type = If(type, GetType(Double))
+            Dim key = t.GetHashCode() & "|" & type.Name & "|" & expr
             Dim colName As String = Nothing
             SyncLock _exprCache
                 If Not _exprCache.TryGetValue(key, colName) Then
                     colName = "__expr" & _exprCache.Count
                     Try
-                        Dim c As New DataColumn(colName, GetType(Double), expr.Replace("Iif(", "IIF(").Replace("iif(", "IIF("))
+                        Dim c As New DataColumn(colName, type, expr.Replace("Iif(", "IIF(").Replace("iif(", "IIF("))
                         t.Columns.Add(c)
                     Catch ex As Exception
                         colName = ""
@@ -168,6 +169,10 @@ Namespace DevExpress.XtraPivotGrid.Data
                 Dim ri = CInt(kv.Key \ 1000000L), ci = CInt(kv.Key Mod 1000000L)
                 For Each f In DataFields
                     If TypeOf f.DataBinding Is PercentOfTotalBinding Then Continue For
+                    If SummaryCall.IsMatch(f.ExpressionText) Then
+                        kv.Value.Values(f) = EvalSummaryExpression(f.ExpressionText, kv.Value.Rows, fields)
+                        Continue For
+                    End If
                     kv.Value.Values(f) = Summarize(f, kv.Value.Rows, ri, ci, custom)
                 Next
             Next
@@ -188,6 +193,34 @@ Namespace DevExpress.XtraPivotGrid.Data
                 Next
             Next
         End Sub
+
+        ' A summary expression: Sum(x) or CountDistinct(x) of a field, a column or a row expression, inside a formula.
+        Private Shared ReadOnly SummaryCall As New Text.RegularExpressions.Regex("\b(Sum|CountDistinct)\(((?>[^()]+|\((?<n>)|\)(?<-n>))*(?(n)(?!)))\)", Text.RegularExpressions.RegexOptions.IgnoreCase)
+
+        ''' <summary>Evaluates a summary expression over a cell's rows: each aggregate over the rows, then the formula around them.</summary>
+        Private Shared Function EvalSummaryExpression(expr As String, rows As List(Of DataRowView), fields As IEnumerable(Of PivotGridField)) As Object
+            Dim formula = SummaryCall.Replace(expr, Function(m) SummaryOf(m, rows, fields))
+            Try
+                Dim v = New DataTable().Compute(Text.RegularExpressions.Regex.Replace(formula, "\bToDecimal\(", "(", Text.RegularExpressions.RegexOptions.IgnoreCase).Replace("Iif(", "IIF("), "")
+                Return If(v Is DBNull.Value, Nothing, CObj(Convert.ToDecimal(v)))
+            Catch ex As Exception
+                Return Nothing
+            End Try
+        End Function
+
+        ''' <summary>One aggregate of a summary expression over the rows, as a number literal ([name] of a field reads its column).</summary>
+        Private Shared Function SummaryOf(m As Text.RegularExpressions.Match, rows As List(Of DataRowView), fields As IEnumerable(Of PivotGridField)) As String
+            Dim inner = Text.RegularExpressions.Regex.Replace(m.Groups(2).Value, "\[([^\]]+)\]",
+                Function(n)
+                    Dim f = fields.FirstOrDefault(Function(x) x.Name = n.Groups(1).Value)
+                    Return If(f Is Nothing OrElse f.ExpressionText <> "", n.Value, "[" & f.DataColumnName & "]")
+                End Function)
+            Dim vals = rows.Select(Function(r) EvalExpression(r, inner, GetType(Object))).Where(Function(v) v IsNot Nothing AndAlso v IsNot DBNull.Value).ToList()
+            Dim total = If(m.Groups(1).Value.ToLowerInvariant() = "sum", vals.Sum(Function(v) Convert.ToDouble(v)), vals.Distinct().Count())
+            ' in exponent form the expression engine reads a Double, so a division by a zero sum gives no error
+            Dim lit = total.ToString("R", Globalization.CultureInfo.InvariantCulture)
+            Return If(lit.Contains("E"), lit, lit & "E0")
+        End Function
 
         Private Shared Function SumColumn(rows As List(Of DataRowView), src As DataSourceColumnBinding) As Decimal
             If src Is Nothing OrElse rows.Count = 0 OrElse Not rows(0).DataView.Table.Columns.Contains(src.ColumnName) Then Return 0D

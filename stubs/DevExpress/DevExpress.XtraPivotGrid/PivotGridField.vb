@@ -41,9 +41,28 @@ Namespace DevExpress.XtraPivotGrid
         Public Property Name As String = ""
         Public Property FieldName As String = ""
         Public Property UnboundFieldName As String = ""
-        Public Property Caption As String = ""
+        Private _caption As String = ""
+        Public Property Caption As String
+            Get
+                Return _caption
+            End Get
+            Set(value As String)
+                _caption = value
+                If PivotGrid IsNot Nothing Then PivotGrid.ScheduleRefresh()
+            End Set
+        End Property
         Public Property Visible As Boolean = True
-        Public Property AreaIndex As Integer = -1
+        Private _areaIndex As Integer = -1
+        ''' <summary>The field's place in its area; placing a hidden field shows it.</summary>
+        Public Property AreaIndex As Integer
+            Get
+                Return _areaIndex
+            End Get
+            Set(value As Integer)
+                _areaIndex = value
+                If value >= 0 Then Visible = True
+            End Set
+        End Property
         Public Property SummaryType As PivotSummaryType = PivotSummaryType.Sum
         Public Property SortOrder As PivotSortOrder = PivotSortOrder.Ascending
         Public Property GroupInterval As PivotGroupInterval = PivotGroupInterval.Default

@@ -52,6 +52,7 @@ Namespace DevExpress.XtraTreeList
         Public Sub Build()
             _roots.Clear()
             _tv.Nodes.Clear()
+            _tv.CheckBoxes = OptionsSelection.MultiSelect
             Dim list = TryCast(If(TypeOf _dataSource Is IListSource, DirectCast(_dataSource, IListSource).GetList(), _dataSource), IList)
             If list Is Nothing Then Return
             Dim byKey As New Dictionary(Of String, TreeListNode)
@@ -101,11 +102,22 @@ Namespace DevExpress.XtraTreeList
             _tv.SelectedNode = If(node Is Nothing, Nothing, node.ViewNode)
         End Sub
 
+        ''' <summary>The selected nodes: with MultiSelect every node whose box the user ticked, and the focused node.</summary>
         Public ReadOnly Property Selection As TreeListSelection
             Get
-                Return New TreeListSelection(If(FocusedNode Is Nothing, New List(Of TreeListNode), New List(Of TreeListNode) From {FocusedNode}))
+                Dim nodes As New List(Of TreeListNode)
+                If OptionsSelection.MultiSelect Then AddChecked(_tv.Nodes, nodes)
+                If FocusedNode IsNot Nothing AndAlso Not nodes.Contains(FocusedNode) Then nodes.Add(FocusedNode)
+                Return New TreeListSelection(nodes)
             End Get
         End Property
+
+        Private Shared Sub AddChecked(views As TreeNodeCollection, nodes As List(Of TreeListNode))
+            For Each t As TreeNode In views
+                If t.Checked Then nodes.Add(DirectCast(t.Tag, TreeListNode))
+                AddChecked(t.Nodes, nodes)
+            Next
+        End Sub
 
         Public Sub ExpandAll()
             _tv.ExpandAll()

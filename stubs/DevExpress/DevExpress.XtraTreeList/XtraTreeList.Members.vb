@@ -46,11 +46,6 @@ Namespace DevExpress.XtraTreeList
         Public Property ShowIndicator As Boolean
     End Class
 
-    Partial Public Class TreeListSelection
-        Public Property Count As Object
-        Public Property Expanded As Boolean
-    End Class
-
     Public Enum ShowButtonModeEnum
         [ShowAlways] = 1
         [ShowForFocusedCell] = 2
