@@ -44,5 +44,6 @@ fi
 # The instance's main connection (on Windows the machine variable P360_CONNECTION_PRINCIPAL; without it
 # the program asks for an instance code): the database stand-in above.
 export P360_CONNECTION_PRINCIPAL="${P360_CONNECTION_PRINCIPAL:-Data Source=127.0.0.1,14330;Initial Catalog=Pharma360;User ID=sa;Password=P360Local;Encrypt=False}"
-# The program reads its templates and dashboards relative to its own folder.
-(cd src/bin/Debug/net48 && mono Pharma360.exe "$@")
+# The program reads its templates and dashboards relative to its own folder, and runs in the Spanish (Ecuador)
+# culture, as on the Spanish-language Windows it was made for: it reads and parses Spanish month names.
+(cd src/bin/Debug/net48 && LC_ALL=es_EC.UTF-8 mono Pharma360.exe "$@")

@@ -65,6 +65,13 @@ Partial Module Module_VariablesGlobalesP360
         vg_URL_logo_empresarial_laboratorio_implementacion = valorParametroP360(p, "URL_LOGO_EMPRESARIAL_LABORATORIO", vg_URL_logo_empresarial_laboratorio_implementacion)
         vg_URL_logo_empresarial_galteria = valorParametroP360(p, "URL_LOGO_EMPRESARIAL_PROVEEDOR", vg_URL_logo_empresarial_galteria)
 
+        'versiones vigentes de la configuración de la fuerza de ventas (mes-año), como las fija el perfil 360 del colaborador
+        vg_segmentos_competitivos_version_vigente_por_colaborador = versionVigenteP360(p, "SEGMENTOS_X_COLABORADOR", vg_segmentos_competitivos_version_vigente_por_colaborador)
+        vg_regiones_visita_version_vigente_por_colaborador = versionVigenteP360(p, "POBLACIONES_X_COLABORADOR", vg_regiones_visita_version_vigente_por_colaborador)
+        vg_bricks_version_vigente_por_colaborador = versionVigenteP360(p, "BRICKS_X_COLABORADOR", vg_bricks_version_vigente_por_colaborador)
+        vg_pesos_porcentuales_segmentos_version_vigente_por_poblacion_por_colaborador = versionVigenteP360(p, "PESOS_REDISTRIBUCION_PLAN", vg_pesos_porcentuales_segmentos_version_vigente_por_poblacion_por_colaborador)
+        vg_pesos_rubros_comisiones_version_vigente_por_segmento_por_colaborador = versionVigenteP360(p, "PESOS_TABLA_COMISIONES", vg_pesos_rubros_comisiones_version_vigente_por_segmento_por_colaborador)
+
         'fichero médico vigente (0 mientras no haya uno marcado como vigente)
         Try
             vg_codigo_fichero_medico_version_vigente = Await Task.Run(Function() DB_ObtenerCodigoFicheroVigente()).ConfigureAwait(False)
@@ -91,12 +98,25 @@ Partial Module Module_VariablesGlobalesP360
         Return valorPorDefecto
     End Function
 
+    ''' <summary>Versión vigente "mes-año" de los parámetros MES_/ANIO_&lt;entidad&gt;_VIGENTE; sin alguno de ellos queda la anterior.</summary>
+    Private Function versionVigenteP360(p As Dictionary(Of String, String), entidad As String, valorPorDefecto As String) As String
+        Dim mes As String = valorParametroP360(p, "MES_" & entidad & "_VIGENTE", String.Empty)
+        Dim anio As String = valorParametroP360(p, "ANIO_" & entidad & "_VIGENTE", String.Empty)
+        If mes = String.Empty OrElse anio = String.Empty Then Return valorPorDefecto
+        Return mes & "-" & anio
+    End Function
+
     Private Function leeParametrosImplementacionP360() As Dictionary(Of String, String)
         Return getParametrosSistemaDB({"LABORATORIO_IMPLEMENTACION", "APLICA_FUNCIONALIDAD_MSU", "APLICA_MODULO_VTA", "APLICA_MODULO_ROT",
                                        "APLICA_MODULO_MDO", "APLICA_MODULO_RX", "LABORATORIO_CARGA_EXTERNA_VENTA_MENSUAL_DIARIA",
                                        "DIA_MAXIMO_CAMBIO", "PERIODO_FISCAL_INICIO", "MAIL_ADMINISTRADOR_LABORATORIO",
                                        "URL_WS_P360MOBILE_BACKEND", "URL_WS_P360MOBILE_SECURITY", "PERMITE_CONECCION_P360MOBILE",
-                                       "APLICA_ENVIO_NOTIFICACIONES_P360MOBILE", "URL_LOGO_EMPRESARIAL_LABORATORIO", "URL_LOGO_EMPRESARIAL_PROVEEDOR"})
+                                       "APLICA_ENVIO_NOTIFICACIONES_P360MOBILE", "URL_LOGO_EMPRESARIAL_LABORATORIO", "URL_LOGO_EMPRESARIAL_PROVEEDOR",
+                                       "MES_SEGMENTOS_X_COLABORADOR_VIGENTE", "ANIO_SEGMENTOS_X_COLABORADOR_VIGENTE",
+                                       "MES_POBLACIONES_X_COLABORADOR_VIGENTE", "ANIO_POBLACIONES_X_COLABORADOR_VIGENTE",
+                                       "MES_BRICKS_X_COLABORADOR_VIGENTE", "ANIO_BRICKS_X_COLABORADOR_VIGENTE",
+                                       "MES_PESOS_REDISTRIBUCION_PLAN_VIGENTE", "ANIO_PESOS_REDISTRIBUCION_PLAN_VIGENTE",
+                                       "MES_PESOS_TABLA_COMISIONES_VIGENTE", "ANIO_PESOS_TABLA_COMISIONES_VIGENTE"})
     End Function
 
     Private Async Function descargaImagenP360Async(url As String) As Task(Of Image)

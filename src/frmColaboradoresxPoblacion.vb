@@ -205,11 +205,12 @@ Public Class frmColaboradoresxPoblacion
 
     Private Sub paramColaborador_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles paramColaborador.SelectedIndexChanged
         Try
-            If paramColaborador.SelectedValue IsNot Nothing Then
+            ' Until a version is chosen (the collaborator list is hidden until then) there is
+            ' nothing to refill; the list's own binding selects its first row while the form loads.
+            If paramColaborador.SelectedValue IsNot Nothing AndAlso Not String.IsNullOrEmpty(v_anioPoblacionesxColaborador) Then
 
                 ' The grid is refilled for this collaborator only, replacing the version-wide
-                ' rows. If no version has been chosen yet, CInt of the empty year throws and the
-                ' Catch reports it.
+                ' rows.
                 T_POBLACIONXREPRESXVISITATableAdapter.FillBy_Colaborador(DS_PoblacionxRepresentantes.T_POBLACIONXREPRESXVISITA, CInt(paramColaborador.SelectedValue), CInt(v_anioPoblacionesxColaborador), v_mesPoblacionesxColaborador)
 
                 ' Cached here so InitNewRow can default COD_SUP without another query.

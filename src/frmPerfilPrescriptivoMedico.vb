@@ -7,8 +7,9 @@ Public Class frmPerfilPrescriptivoMedico
 
 #Region " --- C O N S T A N T E S   D E   D A S H B O A R D ---"
 
+    ' Archivo de src/Dashboards copiado junto al ejecutable (ruta relativa a la carpeta del programa).
     Private Const DASHBOARD_URL As String = _
-        "https://media.example/dashboardsP360/dashboardPerfilPrescriptivo.xml"
+        "Dashboards/dashboardPerfilPrescriptivo.xml"
 
 #End Region
 

@@ -18,7 +18,7 @@ Public Class JobsVentanaPrincipal2Tests
             Get
                 If _ventana Is Nothing Then
                     _ventana = New Pharma360.frmPharma360()
-                    _ventana.Show()
+                    CierreDeVentanas.AbrirCerrandoCuadros(_ventana)
                     Application.DoEvents()
                     Pharma360.cerrarP360WaitForm()
                 End If

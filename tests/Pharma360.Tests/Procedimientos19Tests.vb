@@ -151,7 +151,7 @@ Public Class Procedimientos19Tests
         Assert.Equal(1, Ejecuciones("FACT_DDD"))
 
         Ejecutar("INSERT INTO prescr.T_PRESENTACION_RX (cod_presentacion_auditoria, producto, presentacion) VALUES (@p0, 'PROD', 'PRES')", "R" & n)
-        Ejecutar("INSERT INTO prescr.T_PRESENTACIONESXSEGMENTO_RX (ANIO, MES, cod_seg, cod_presentacion) SELECT @p0, 'Enero', @p1, cod_presentacion FROM prescr.T_PRESENTACION_RX WHERE cod_presentacion_auditoria = @p2", anio, seg, "R" & n)
+        Ejecutar("INSERT INTO prescr.T_PRESENTACIONESXSEGMENTO_RX (ANIO, MES, cod_seg, cod_presentacion, presentacion) SELECT @p0, 'Enero', @p1, cod_presentacion, presentacion FROM prescr.T_PRESENTACION_RX WHERE cod_presentacion_auditoria = @p2", anio, seg, "R" & n)
         Ejecutar("INSERT INTO dbo.T_PANEL_MEDICO (cod_medico_auditoria, cod_medico_fichero, nombre_medico) VALUES (@p0, @p1, 'MED')", "MA" & n, "MF" & n)
         Dim fichero = CInt(Numero("INSERT INTO prescr.T_FICHERO (nombre, descripcion, valido_desde, valido_hasta, vigente) VALUES (@p0, 'F', '2026-01-01', '2026-12-31', 1); SELECT SCOPE_IDENTITY()", "F" & n))
         Ejecutar("INSERT INTO prescr.T_CRUCE_FICHERO (cod_fichero, cod_visitado, tipo_visitado, cod_colab, frecuencia) VALUES (@p0, @p1, 'MEDICO', @p2, 1)", fichero, "MF" & n, rep2)

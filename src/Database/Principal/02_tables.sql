@@ -499,8 +499,8 @@ CREATE TABLE [forecast].[T_FORECAST_ACCURACY_DETAIL] (
     [fecha_ord] date NOT NULL,
     [item_id] varchar(20) NOT NULL,
     [unidades] int,
-    [fechaTransaccion] datetime,
-    [usuario] varchar(12),
+    [fechaTransaccion] datetime NOT NULL,
+    [usuario] varchar(12) NOT NULL,
     PRIMARY KEY ([forecast_id], [fuente], [fecha_ord], [item_id])
 )
 GO
@@ -697,7 +697,7 @@ CREATE TABLE [prescr].[T_PRESENTACIONESXSEGMENTO_RX] (
     [MES] varchar(12) NOT NULL,
     [cod_seg] int NOT NULL,
     [cod_presentacion] int NOT NULL,
-    [presentacion] varchar(80),
+    [presentacion] varchar(80) NOT NULL,
     [usuario] varchar(12),
     PRIMARY KEY ([ANIO], [MES], [cod_seg], [cod_presentacion])
 )

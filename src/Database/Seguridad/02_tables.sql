@@ -39,7 +39,7 @@ CREATE TABLE [dbo].[Users] (
     [FirstName] varchar(50) NOT NULL,
     [LastName] varchar(50) NOT NULL,
     [Citizenship] varchar(50),
-    [CodigoEmpresa] varchar(10),
+    [CodigoEmpresa] varchar(10) NOT NULL,
     PRIMARY KEY ([UserId]),
     UNIQUE ([UserName])
 )

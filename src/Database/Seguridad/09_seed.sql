@@ -2,7 +2,7 @@
 -- Usuario: admin / clave inicial: Pharma360! (se guarda como GenerateSHA512String de la clave: SHA-512 en hexadecimal).
 
 INSERT INTO dbo.Users (UserName, Password, FirstName, LastName, Citizenship, CodigoEmpresa)
-VALUES ('admin', '8A050CA26D939746A107A2E5A67342A6206B01325B77F5D93FD5A9C8FA862C8E5A64ECF940EE929478345A96AA1AB26BC2EC8BAB46C58CA4A78ED410A383F69F', 'Administrador', 'Pharma360', NULL, NULL)
+VALUES ('admin', '8A050CA26D939746A107A2E5A67342A6206B01325B77F5D93FD5A9C8FA862C8E5A64ECF940EE929478345A96AA1AB26BC2EC8BAB46C58CA4A78ED410A383F69F', 'Administrador', 'Pharma360', NULL, 'LOCAL')
 GO
 
 INSERT INTO dbo.SecurityGroups (Name, DisplayName) VALUES ('Administradores', 'Administradores del sistema')
