@@ -19,19 +19,4 @@ Public Class CierreDeVentanas
         GC.Collect()
         GC.WaitForPendingFinalizers()
     End Sub
-
-    ' Abre una ventana cerrando los cuadros modales que muestre al abrirse: la lista "Módulos P360" de la ventana principal
-    ' (sustituto de DevExpress) elige su primer módulo al llenarse y muestra un error al volver a "Ninguno".
-    Public Shared Sub AbrirCerrandoCuadros(ventana As System.Windows.Forms.Form)
-        Using reloj As New System.Windows.Forms.Timer() With {.Interval = 200}
-            AddHandler reloj.Tick, Sub()
-                                       For Each f In System.Windows.Forms.Application.OpenForms.Cast(Of System.Windows.Forms.Form)().Where(Function(x) x.Modal).ToList()
-                                           f.Close()
-                                       Next
-                                   End Sub
-            reloj.Start()
-            ventana.Show()
-            reloj.Stop()
-        End Using
-    End Sub
 End Class

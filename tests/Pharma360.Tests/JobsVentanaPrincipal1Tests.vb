@@ -23,7 +23,7 @@ Public Class VentanaPrincipal1Fixture
         End Using
         JobsVentanaPrincipal1Tests.Ejecutar("INSERT INTO dbo.T_LINEAS (COD_LINEA, NOMBRE) VALUES (@p0, @p1)", Linea, "Linea " & Linea)
         Form = New Pharma360.frmPharma360()
-        CierreDeVentanas.AbrirCerrandoCuadros(Form)
+        Form.Show()
         Application.DoEvents()
     End Sub
 

@@ -18,7 +18,7 @@ Public Class JobsVentanaPrincipal2Tests
             Get
                 If _ventana Is Nothing Then
                     _ventana = New Pharma360.frmPharma360()
-                    CierreDeVentanas.AbrirCerrandoCuadros(_ventana)
+                    _ventana.Show()
                     Application.DoEvents()
                     Pharma360.cerrarP360WaitForm()
                 End If
