@@ -11,6 +11,9 @@ Partial Public Class frmAdministracionPlanExclusion
             ' The access is logged before any data loads, so it is recorded even when loading
             ' fails.
             registraLogConeccionyAccion(vg_usuario, "Configuración Planes de exclusión")
+            ' Mono empties this relation DataMember in InitializeComponent, where its parent BindingSource
+            ' is not bound yet; set again here, the items grid shows the items of the chosen plan.
+            FKTPLANEXCCODE5555A4F4BindingSource.DataMember = "FK__T_PLANEXC__COD_E__5555A4F4"
             PopulateFiltrosSimulacion()
         Catch ex As Exception
             despliegaAlertaP360yMessageBox(Me, My.Resources.mensaje_errorEjecucionProceso, LeeExcepcion(ex), String.Empty, "Error")
@@ -70,6 +73,11 @@ Partial Public Class frmAdministracionPlanExclusion
             Call despliegaAlertaP360yMessageBox(Me, My.Resources.mensaje_errorEjecucionProceso, LeeExcepcion(ex), String.Empty, "Error")
         Finally : cerrarP360WaitForm()
         End Try
+    End Sub
+    ' "Add new" of the items navigator: under Mono BindingSource.AddNew leaves the position on the item shown, so
+    ' the new item is made the current row, as on .NET, and what the user types goes into it.
+    Private Sub FKTPLANEXCCODE5555A4F4BindingSource_ListChanged(sender As Object, e As System.ComponentModel.ListChangedEventArgs) Handles FKTPLANEXCCODE5555A4F4BindingSource.ListChanged
+        If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded AndAlso CType(FKTPLANEXCCODE5555A4F4BindingSource(e.NewIndex), DataRowView).IsNew Then FKTPLANEXCCODE5555A4F4BindingSource.Position = e.NewIndex
     End Sub
     Private Sub desHabilitamodoCopiaPlanExclusion()
         txb_copiaplanExclusionDestino.Text = String.Empty

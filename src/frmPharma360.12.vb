@@ -336,6 +336,12 @@ Partial Public Class frmPharma360
 
     End Sub
 
+    ' "Add new" of the navigator: under Mono BindingSource.AddNew leaves the position on the record shown, so the
+    ' new row is made the current one, as on .NET, and the bound fields show it.
+    Private Sub BindingSource_DS_Colaborador_admin_ListChanged(sender As Object, e As System.ComponentModel.ListChangedEventArgs) Handles BindingSource_DS_Colaborador_admin.ListChanged
+        If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded AndAlso CType(BindingSource_DS_Colaborador_admin(e.NewIndex), DataRowView).IsNew Then BindingSource_DS_Colaborador_admin.Position = e.NewIndex
+    End Sub
+
     Private Sub ToolStripButtonRefrescarProductosEspejp_Click(sender As Object, e As EventArgs) Handles ToolStripButtonRefrescarProductosEspejp.Click
 
         Try

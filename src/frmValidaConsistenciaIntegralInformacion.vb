@@ -25,6 +25,9 @@ Public Class frmValidaConsistenciaIntegralInformacion
 
             'trace de acceso a esta opción
             registraLogConeccionyAccion(vg_usuario, "Validación Consistencia Integral Información")
+            ' Mono empties this DataMember in InitializeComponent, where its parent BindingSource is not
+            ' bound yet; set again here, the grid shows the rows of the table.
+            TvalidacionesIntegralesprocesosBindingSource.DataMember = "t_validaciones_Integrales_procesos"
             ' The table must be filled before validarInformacionInterfase, which sets the status
             ' line from its row count. ClearBeforeFill is set, so each Fill replaces the rows
             ' instead of adding to them.

@@ -1,0 +1,137 @@
+Imports System.Data.SqlClient
+Imports System.Windows.Forms
+
+' Pantallas cuyos enlaces de datos (BindingSource) se rompen bajo Mono: la grilla de ítems del plan de exclusión
+' (maestro-detalle), la grilla de la ventana de validación integral (QA) y "Agregar" en el formulario enlazado de
+' colaboradores; por la propia pantalla, con el administrador conectado, sobre filas propias de cada prueba.
+<Collection("VariablesGlobalesP360")>
+Public Class JobsEnlacesDatosTests
+    Implements IClassFixture(Of JobsVentanaPrincipal2Tests.VentanaPrincipal)
+
+    Private ReadOnly principal As JobsVentanaPrincipal2Tests.VentanaPrincipal
+    Private ReadOnly n As Integer = 100000 + Math.Abs(Guid.NewGuid().GetHashCode() Mod 800000)
+    Private Shared conectado As Boolean
+
+    Sub New(principal As JobsVentanaPrincipal2Tests.VentanaPrincipal)
+        Me.principal = principal
+        If Not conectado Then
+            Pharma360.My.MySettings.Default("Pharma360SeguridadConnectionString") = "Data Source=127.0.0.1,14330;Initial Catalog=Pharma360Seguridad;User ID=sa;Password=P360Local;Encrypt=False"
+            Using login As New Pharma360.frmLogin()
+                login.ToggleSwitchAmbienteProduccion.IsOn = True
+                login.TextEditUsuario.Text = "admin"
+                login.TextEditClave.Text = "Pharma360!"
+                Dim tarea = login.conectarseaP360Async()
+                While Not tarea.IsCompleted
+                    Application.DoEvents()
+                    Threading.Thread.Sleep(10)
+                End While
+                Pharma360.cerrarP360WaitForm()
+                conectado = tarea.Result
+            End Using
+        End If
+        Assert.True(conectado, "el administrador no pudo conectarse")
+        Pharma360.vg_connectionStringP360 = Pharma360.GetConnectionStringySeteaAmbienteP360(True)
+    End Sub
+
+    Private Shared Function Ejecutar(sql As String, ParamArray valores As Object()) As Object
+        Using cn As New SqlConnection(Pharma360.My.MySettings.Default.Pharma360ConnectionStringProduccion), cmd As New SqlCommand(sql, cn)
+            For i = 0 To valores.Length - 1
+                cmd.Parameters.AddWithValue("@p" & i, valores(i))
+            Next
+            cn.Open()
+            Return cmd.ExecuteScalar()
+        End Using
+    End Function
+
+    ' Ejecuta una acción del usuario respondiendo Sí a cada cuadro modal.
+    Private Shared Sub Responder(accion As Action)
+        Using reloj As New Timer() With {.Interval = 200}
+            AddHandler reloj.Tick, Sub()
+                                       For Each f As Form In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.Modal).ToList()
+                                           f.DialogResult = DialogResult.Yes
+                                           f.Close()
+                                       Next
+                                   End Sub
+            reloj.Start()
+            accion()
+            reloj.Stop()
+        End Using
+    End Sub
+
+    ' El usuario abre las pestañas que contienen el control.
+    Private Shared Sub MostrarPagina(c As Control)
+        While c IsNot Nothing
+            If TypeOf c Is TabPage AndAlso TypeOf c.Parent Is TabControl Then CType(c.Parent, TabControl).SelectedTab = CType(c, TabPage)
+            c = c.Parent
+        End While
+        Application.DoEvents()
+    End Sub
+
+    Private Shared Function Valores(v As DevExpress.XtraGrid.Views.Grid.GridView, columna As String) As List(Of String)
+        Return Enumerable.Range(0, v.RowCount).Select(Function(h) Convert.ToString(v.GetRowCellValue(h, columna))).ToList()
+    End Function
+
+    ' Planes de exclusión: la grilla de ítems muestra los del plan elegido; dos ítems agregados con "Add new" y escritos
+    ' en ella se graban.
+    <Fact>
+    Public Sub PlanExclusion_GrabaDosItemsEscritosEnSuGrilla()
+        Ejecutar("INSERT INTO dbo.T_PLANEXCLUSION_ITEMS (COD_EXCLUSION, VERSION, DESCRIPCION) VALUES (@p0, 'V', 'Plan')", n)
+        Using f As New Pharma360.frmAdministracionPlanExclusion()
+            Responder(Sub() f.Show())
+            Dim planes = f.GridViewControlPlanesExclusion
+            planes.FocusedRowHandle = Valores(planes, "COD_EXCLUSION").IndexOf(n.ToString())
+            Dim v = f.DataGridView_planescomerciales_tabla
+            For Each item In {"IA" & n, "IB" & n}
+                f.ToolStripButton50.PerformClick()
+                v.SetRowCellValue(v.FocusedRowHandle, "ITEM_COD", item)
+                v.SetRowCellValue(v.FocusedRowHandle, "MOTIVO", "Motivo " & n)
+                Dim valida As Boolean
+                Responder(Sub() valida = v.UpdateCurrentRow())
+                Assert.True(valida)
+            Next
+            Assert.Equal({"IA" & n, "IB" & n}, Valores(v, "ITEM_COD"))
+            Responder(Sub() f.btngrabarDetallePlanExclusion.PerformClick())
+        End Using
+        Assert.Equal(2, CInt(Ejecutar("SELECT COUNT(*) FROM dbo.T_PLANEXCLUSION_ITEMS_DET WHERE COD_EXCLUSION = @p0 AND MOTIVO = @p1", n, "Motivo " & n)))
+    End Sub
+
+    ' Validación integral (ventana principal): la grilla de la ventana QA lista al cliente sin población.
+    <Fact>
+    Public Sub ValidacionIntegral_LaGrillaQAListaAlClienteSinPoblacion()
+        Dim cli = "Q" & n
+        Ejecutar("INSERT INTO dbo.T_CLIDISTRIB (COD_CLIDISTRIB, CODIGO, NOMBRE, TIPO, COD_NEGOCIO, POBL_COD, DISTRIBUIDOR) VALUES (@p0, @p0, 'CLI', 'F', 1, 'NOEXISTE', 'D' + @p0)", cli)
+        Try
+            MostrarPagina(principal.Ventana.btnValidacionintegral)
+            principal.Ventana.chk_sincronizacion.Checked = False
+            Responder(Sub() principal.Ventana.btnValidacionintegral.PerformClick())
+            Dim qa = Application.OpenForms.Cast(Of Form)().OfType(Of Pharma360.frmValidaConsistenciaIntegralInformacion)().Single()
+            Assert.Contains(cli, Valores(qa.GridView_ValidacionIntegralInformacion, "valor_descriptivo"))
+            qa.Close()
+        Finally
+            Ejecutar("DELETE FROM dbo.T_CLIDISTRIB WHERE COD_CLIDISTRIB = @p0", cli)
+        End Try
+    End Sub
+
+    ' Estructura comercial equipos: "Agregar" deja los campos en el colaborador nuevo, que se graba como fila nueva
+    ' sin tocar al colaborador mostrado antes.
+    <Fact>
+    Public Sub Colaboradores_AgregarGrabaUnaFilaNuevaSinTocarLaMostrada()
+        Ejecutar("INSERT INTO dbo.T_COLABORADOR (COD_COLAB, T_C_COD_COLAB, CODIGO, NOMBRE, COD_TIPO) VALUES (@p0, @p0, @p1, 'Antes', 1)", n, "K" & n)
+        Dim p = principal.Ventana
+        MostrarPagina(p.NOMBRETextEdit)
+        Responder(Sub() p.TextBox_buscaCodigoAPM.Text = "K" & n)
+        Assert.Equal("Antes", p.NOMBRETextEdit.Text)
+        p.ToolStripButton78.PerformClick()
+        Assert.Equal("", p.NOMBRETextEdit.Text)
+        ' El usuario escribe en cada campo y pasa al siguiente.
+        For Each campo In New Dictionary(Of Control, String) From {{p.COD_COLABSpinEdit, CStr(n + 1)}, {p.T_C_COD_COLABSpinEdit, CStr(n + 1)}, {p.CODIGOTextEdit, "L" & n}, {p.NOMBRETextEdit, "Nuevo"}}
+            p.ActiveControl = campo.Key
+            campo.Key.Text = campo.Value
+        Next
+        p.ActiveControl = p.TextBox_buscaNombreAPM
+        Responder(Sub() p.btnGrabarColaboradores.PerformClick())
+        Assert.Equal("Nuevo", CStr(Ejecutar("SELECT NOMBRE FROM dbo.T_COLABORADOR WHERE COD_COLAB = @p0 AND CODIGO = @p1", n + 1, "L" & n)))
+        Assert.Equal("Antes", CStr(Ejecutar("SELECT NOMBRE FROM dbo.T_COLABORADOR WHERE COD_COLAB = @p0 AND CODIGO = @p1", n, "K" & n)))
+    End Sub
+
+End Class
