@@ -327,6 +327,8 @@ Namespace DevExpress.XtraBars.Ribbon
         Private _built As Boolean
         Public Sub New()
             Dock = DockStyle.Bottom
+            ' This layout keeps right-aligned items at the right edge (Mono's status strip layout ignores Alignment).
+            LayoutStyle = ToolStripLayoutStyle.HorizontalStackWithOverflow
             AddHandler ItemLinks.Changed, Sub(s, e) If _built Then Rebuild()
         End Sub
         Public Property Ribbon As RibbonControl
@@ -335,10 +337,18 @@ Namespace DevExpress.XtraBars.Ribbon
             MyBase.OnCreateControl()
             Rebuild()
         End Sub
+        ''' <summary>
+        ''' The right-aligned items go first, the last one outermost, so they keep their place at the right edge and in
+        ''' their order; left items that do not fit are the ones left out.
+        ''' </summary>
         Private Sub Rebuild()
             _built = True
             Items.Clear()
             ItemLinks.FillInto(Items, False)
+            For Each i In Items.Cast(Of ToolStripItem)().Where(Function(x) x.Alignment = ToolStripItemAlignment.Right).ToList()
+                Items.Remove(i)
+                Items.Insert(0, i)
+            Next
         End Sub
     End Class
 

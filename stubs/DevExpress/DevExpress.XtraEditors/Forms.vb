@@ -128,6 +128,19 @@ Namespace DevExpress.XtraEditors
             MyBase.OnLoad(e)
         End Sub
         Public Property FormBorderEffect As FormBorderEffect
+
+        ''' <summary>A maximized form takes the screen's working area itself: with no window manager nothing else does.</summary>
+        Protected Overrides Sub SetBoundsCore(x As Integer, y As Integer, width As Integer, height As Integer, specified As BoundsSpecified)
+            If WindowState = FormWindowState.Maximized Then
+                Dim r = Screen.FromControl(Me).WorkingArea
+                x = r.X : y = r.Y : width = r.Width : height = r.Height
+            End If
+            MyBase.SetBoundsCore(x, y, width, height, specified)
+        End Sub
+
+        Public Shadows Function Validate() As Boolean
+            Return ActiveEditor.Commit(Me)
+        End Function
     End Class
 
     Public Class XtraUserControl
@@ -139,7 +152,33 @@ Namespace DevExpress.XtraEditors
 
         Public ReadOnly Property Appearance As New AppearanceObject()
         Public ReadOnly Property LookAndFeel As New UserLookAndFeel()
+
+        Public Shadows Function Validate() As Boolean
+            Return ActiveEditor.Commit(Me)
+        End Function
     End Class
+
+    ''' <summary>
+    ''' Validate of the stand-in forms and user controls (Mono does not implement ContainerControl.Validate): the value of
+    ''' the active editor is written to the data it is bound to; a grid posts its open cell editor.
+    ''' </summary>
+    Friend Module ActiveEditor
+        Public Function Commit(container As ContainerControl) As Boolean
+            Dim c = container.ActiveControl
+            While TypeOf c Is ContainerControl AndAlso DirectCast(c, ContainerControl).ActiveControl IsNot Nothing
+                c = DirectCast(c, ContainerControl).ActiveControl
+            End While
+            While c IsNot Nothing AndAlso c IsNot container
+                For Each b As Binding In c.DataBindings
+                    b.WriteValue()
+                Next
+                Dim v = If(TypeOf c Is DevExpress.XtraGrid.GridControl, TryCast(DirectCast(c, DevExpress.XtraGrid.GridControl).MainView, DevExpress.XtraGrid.Views.Base.ColumnView), Nothing)
+                If v IsNot Nothing Then v.CloseEditor()
+                c = c.Parent
+            End While
+            Return True
+        End Function
+    End Module
 
     ''' <summary>A panel that keeps its appearance and border settings.</summary>
     Public Class PanelControl

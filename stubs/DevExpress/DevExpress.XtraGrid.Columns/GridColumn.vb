@@ -164,12 +164,38 @@ End Namespace
 
 Namespace DevExpress.XtraGrid.Columns
     Partial Public Class GridColumn
-        Public Property OptionsColumn As New GridColumnOptionsColumn()
+        Public Property OptionsColumn As New GridColumnOptionsColumn(Me)
     End Class
 
+    ''' <summary>A column's options; ReadOnly and AllowEdit reach the grid's cells when set while it shows.</summary>
     Public Class GridColumnOptionsColumn
-        Public Property AllowEdit As Boolean = True
+        Private ReadOnly _column As GridColumn
+        Private _allowEdit As Boolean = True
+        Private _readOnly As Boolean
+
+        Friend Sub New(column As GridColumn)
+            _column = column
+        End Sub
+
+        Public Property AllowEdit As Boolean
+            Get
+                Return _allowEdit
+            End Get
+            Set(value As Boolean)
+                _allowEdit = value
+                If _column.View IsNot Nothing Then _column.View.ColumnOptionsChanged(_column)
+            End Set
+        End Property
+
         Public Property [ReadOnly] As Boolean
+            Get
+                Return _readOnly
+            End Get
+            Set(value As Boolean)
+                _readOnly = value
+                If _column.View IsNot Nothing Then _column.View.ColumnOptionsChanged(_column)
+            End Set
+        End Property
         Public Property AllowFocus As Boolean = True
     End Class
 End Namespace

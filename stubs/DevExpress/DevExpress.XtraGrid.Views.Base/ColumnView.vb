@@ -98,7 +98,26 @@ Namespace DevExpress.XtraGrid.Views.Base
         Public ReadOnly Property SortInfo As New ItemCollection(Of GridColumnSortInfo)
         Public ReadOnly Property FormatConditions As New ItemCollection(Of DevExpress.XtraGrid.StyleFormatCondition)
         Public ReadOnly Property FormatRules As New ItemCollection(Of DevExpress.XtraGrid.GridFormatRule)
+        Private _focusedColumn As GridColumn
+
+        ''' <summary>The focused column; setting it moves the focused row's focused cell to it.</summary>
         Public Property FocusedColumn As GridColumn
+            Get
+                Return _focusedColumn
+            End Get
+            Set(value As GridColumn)
+                _focusedColumn = value
+                If _dgv Is Nothing OrElse _dgv.CurrentRow Is Nothing Then Return
+                For Each c As DataGridViewColumn In _dgv.Columns
+                    If c.Tag Is value AndAlso c.Visible Then
+                        Try
+                            _dgv.CurrentCell = _dgv.CurrentRow.Cells(c.Index)
+                        Catch ex As InvalidOperationException
+                        End Try
+                    End If
+                Next
+            End Set
+        End Property
 
         Public Event FocusedRowChanged As EventHandler(Of FocusedRowChangedEventArgs)
         Public Event CellValueChanged As EventHandler(Of CellValueChangedEventArgs)
@@ -125,14 +144,30 @@ Namespace DevExpress.XtraGrid.Views.Base
                 _bs = New BindingSource(dataSource, If(dataMember, ""))
             End If
             If _bs IsNot Nothing Then AddHandler _bs.ListChanged, AddressOf Bs_ListChanged
+            If _table IsNot Nothing Then RemoveHandler _table.TableClearing, AddressOf Table_Clearing
+            _table = If(_bs Is Nothing OrElse Not TypeOf _bs.List Is DataView, Nothing, DirectCast(_bs.List, DataView).Table)
+            If _table IsNot Nothing Then AddHandler _table.TableClearing, AddressOf Table_Clearing
             ApplyFilter()
             Rebuild()
         End Sub
 
         Private _missingProps As Boolean
+        Private _table As DataTable
+
+        ' The table is about to be cleared (a reload): an open cell editor closes first, as under DevExpress; under Mono
+        ' the inner grid that keeps it open through the clear shows none of the rows loaded after.
+        Private Sub Table_Clearing(sender As Object, e As DataTableClearEventArgs)
+            If _dgv IsNot Nothing AndAlso _dgv.IsCurrentCellInEditMode Then _dgv.CancelEdit() : _dgv.EndEdit()
+        End Sub
 
         Private Sub Bs_ListChanged(sender As Object, e As ListChangedEventArgs)
             RaiseEvent LayoutRebuilt(Me, EventArgs.Empty)
+            ' A new row that others add to the data source (a navigator's "Add new", BindingSource.AddNew) is initialized
+            ' here and focused (under .NET AddNew makes it the current item; Mono's BindingSource leaves the position).
+            If e.ListChangedType = ListChangedType.ItemAdded AndAlso Not _addingOwn AndAlso e.NewIndex >= 0 AndAlso e.NewIndex < _bs.Count AndAlso IsPendingNew(_bs(e.NewIndex)) AndAlso Not (_dgv IsNot Nothing AndAlso _dgv.AllowUserToAddRows) Then
+                RaiseEvent InitNewRow(Me, New DevExpress.XtraGrid.Views.Grid.InitNewRowEventArgs(e.NewIndex))
+                FocusedRowHandle = e.NewIndex
+            End If
             Select Case e.ListChangedType
                 Case ListChangedType.PropertyDescriptorAdded, ListChangedType.PropertyDescriptorChanged, ListChangedType.PropertyDescriptorDeleted, ListChangedType.Reset
                     If e.ListChangedType = ListChangedType.Reset AndAlso Not _missingProps AndAlso _columns.Count > 0 Then Return
@@ -165,6 +200,7 @@ Namespace DevExpress.XtraGrid.Views.Base
         End Sub
 
         Private _ownNew As Object
+        Private _addingOwn As Boolean
 
         ''' <summary>The rows: the data source's items, without a pending new item the grid opened but nobody filled.</summary>
         Public ReadOnly Property RowCount As Integer
@@ -177,9 +213,38 @@ Namespace DevExpress.XtraGrid.Views.Base
         End Property
 
         Private Function IsPhantom(item As Object) As Boolean
+            Return IsPendingNew(item) AndAlso _dgv IsNot Nothing AndAlso _dgv.AllowUserToAddRows
+        End Function
+
+        ' A pending new row of the data source that the view did not add itself.
+        Private Function IsPendingNew(item As Object) As Boolean
             Dim rv = TryCast(item, DataRowView)
             Return rv IsNot Nothing AndAlso rv.IsNew AndAlso item IsNot _ownNew AndAlso (_ownNew Is Nothing OrElse Not rv.Equals(_ownNew))
         End Function
+
+        ' The row AddNewRow added has the new-item row handle until its edit ends, as under DevExpress.
+        Private Function IsNewItem(item As Object) As Boolean
+            Dim rv = TryCast(item, DataRowView)
+            Return _ownNew IsNot Nothing AndAlso item IsNot Nothing AndAlso (item Is _ownNew OrElse item.Equals(_ownNew)) AndAlso (rv Is Nothing OrElse rv.IsNew)
+        End Function
+
+        Private Function NewItemIndex() As Integer
+            If _bs Is Nothing OrElse _ownNew Is Nothing Then Return -1
+            Dim i = _bs.IndexOf(_ownNew)
+            Return If(i >= 0 AndAlso IsNewItem(_bs(i)), i, -1)
+        End Function
+
+        Private Function HandleOf(index As Integer) As Integer
+            If _bs IsNot Nothing AndAlso index >= 0 AndAlso index < _bs.Count AndAlso IsNewItem(_bs(index)) Then Return NewItemRowHandle
+            Return index
+        End Function
+
+        ' Ends the edit of this row, not of the data source's current item (which may be another new row).
+        Private Sub EndRowEdit(item As Object)
+            If IsNewItem(item) Then _ownNew = Nothing
+            Dim ed = TryCast(item, IEditableObject)
+            If ed IsNot Nothing Then ed.EndEdit()
+        End Sub
 
         Public Overrides ReadOnly Property DataRowCount As Integer
             Get
@@ -228,6 +293,7 @@ Namespace DevExpress.XtraGrid.Views.Base
         End Function
 
         Public Function GetRow(rowHandle As Integer) As Object
+            If rowHandle = NewItemRowHandle AndAlso NewItemIndex() >= 0 Then rowHandle = NewItemIndex()
             If rowHandle = NewItemRowHandle AndAlso _dgv IsNot Nothing AndAlso _dgv.CurrentRow IsNot Nothing Then rowHandle = _dgv.CurrentRow.Index
             If _bs Is Nothing OrElse rowHandle < 0 OrElse rowHandle >= _bs.Count Then Return Nothing
             Return _bs(rowHandle)
@@ -322,12 +388,13 @@ Namespace DevExpress.XtraGrid.Views.Base
             Get
                 If _dgv IsNot Nothing AndAlso _dgv.CurrentRow IsNot Nothing Then
                     If _dgv.CurrentRow.IsNewRow Then Return NewItemRowHandle
-                    Return _dgv.CurrentRow.Index
+                    Return HandleOf(_dgv.CurrentRow.Index)
                 End If
                 If _bs Is Nothing OrElse _bs.Count = 0 Then Return InvalidRowHandle
-                Return _bs.Position
+                Return HandleOf(_bs.Position)
             End Get
             Set(value As Integer)
+                If value = NewItemRowHandle AndAlso NewItemIndex() >= 0 Then value = NewItemIndex()
                 If value = NewItemRowHandle Then
                     If _dgv IsNot Nothing AndAlso _dgv.AllowUserToAddRows AndAlso _dgv.Rows.Count > 0 Then
                         Dim r = _dgv.Rows(_dgv.Rows.Count - 1)
@@ -408,11 +475,16 @@ Namespace DevExpress.XtraGrid.Views.Base
             If n > 0 AndAlso IsPhantom(_bs(n - 1)) Then
                 _ownNew = _bs(n - 1)
             Else
-                _ownNew = _bs.AddNew()
+                _addingOwn = True
+                Try
+                    _ownNew = _bs.AddNew()
+                Finally
+                    _addingOwn = False
+                End Try
             End If
             Dim h = _bs.IndexOf(_ownNew)
             If h >= 0 Then FocusedRowHandle = h
-            RaiseEvent InitNewRow(Me, New DevExpress.XtraGrid.Views.Grid.InitNewRowEventArgs(h))
+            RaiseEvent InitNewRow(Me, New DevExpress.XtraGrid.Views.Grid.InitNewRowEventArgs(NewItemRowHandle))
             _dirtyRow = h
             If _dgv IsNot Nothing Then _dgv.Refresh()
         End Sub
@@ -467,10 +539,10 @@ Namespace DevExpress.XtraGrid.Views.Base
         Public Function UpdateCurrentRow() As Boolean
             CloseEditor()
             Dim h = FocusedRowHandle
-            If h = NewItemRowHandle AndAlso _dgv IsNot Nothing AndAlso _dgv.CurrentRow IsNot Nothing Then h = _dgv.CurrentRow.Index
             If Not ValidateRowCore(h) Then Return False
-            If _bs IsNot Nothing Then _bs.EndEdit()
-            RaiseEvent RowUpdated(Me, New RowObjectEventArgs(h, GetRow(h)))
+            Dim item = GetRow(h)
+            EndRowEdit(item)
+            RaiseEvent RowUpdated(Me, New RowObjectEventArgs(h, item))
             _dirtyRow = -1
             Return True
         End Function
@@ -478,6 +550,7 @@ Namespace DevExpress.XtraGrid.Views.Base
         Private Function ValidateRowCore(h As Integer) As Boolean
             Dim e As New ValidateRowEventArgs(h, GetRow(h))
             RaiseEvent ValidateRow(Me, e)
+            If h = NewItemRowHandle Then h = NewItemIndex()
             If Not e.Valid AndAlso _dgv IsNot Nothing AndAlso h >= 0 AndAlso h < _dgv.Rows.Count Then _dgv.Rows(h).ErrorText = e.ErrorText
             Return e.Valid
         End Function
@@ -634,6 +707,7 @@ Namespace DevExpress.XtraGrid.Views.Base
             AddHandler _dgv.UserAddedRow, AddressOf Dgv_UserAddedRow
             AddHandler _dgv.RowValidating, AddressOf Dgv_RowValidating
             AddHandler _dgv.CellFormatting, AddressOf Dgv_CellFormatting
+            AddHandler _dgv.CellParsing, AddressOf Dgv_CellParsing
             AddHandler _dgv.CellBeginEdit, AddressOf Dgv_CellBeginEdit
             AddHandler _dgv.CellValidating, AddressOf Dgv_CellValidating
             AddHandler _dgv.DataError, AddressOf Dgv_DataError
@@ -655,6 +729,7 @@ Namespace DevExpress.XtraGrid.Views.Base
             RemoveHandler _dgv.UserAddedRow, AddressOf Dgv_UserAddedRow
             RemoveHandler _dgv.RowValidating, AddressOf Dgv_RowValidating
             RemoveHandler _dgv.CellFormatting, AddressOf Dgv_CellFormatting
+            RemoveHandler _dgv.CellParsing, AddressOf Dgv_CellParsing
             RemoveHandler _dgv.CellBeginEdit, AddressOf Dgv_CellBeginEdit
             RemoveHandler _dgv.CellValidating, AddressOf Dgv_CellValidating
             RemoveHandler _dgv.DataError, AddressOf Dgv_DataError
@@ -755,17 +830,18 @@ Namespace DevExpress.XtraGrid.Views.Base
 
         Private Sub Dgv_CurrentCellChanged(sender As Object, e As EventArgs)
             If _building Then Return
-            If _dgv.CurrentCell IsNot Nothing Then FocusedColumn = ColumnOf(_dgv.CurrentCell.ColumnIndex)
+            If _dgv.CurrentCell IsNot Nothing Then _focusedColumn = ColumnOf(_dgv.CurrentCell.ColumnIndex)
             Dim cur = If(_dgv.CurrentCell Is Nothing, -1, _dgv.CurrentCell.RowIndex)
             Dim prev = _lastRowIndex
             _lastRowIndex = cur
             If prev >= 0 AndAlso prev <> cur AndAlso _dirtyRow = prev AndAlso prev < _dgv.Rows.Count Then
                 ' The row that was edited is left: validate it (ValidateRow) and write it, or go back to it.
-                If ValidateRowCore(prev) Then
+                If ValidateRowCore(HandleOf(prev)) Then
                     _dirtyRow = -1
                     _dgv.Rows(prev).ErrorText = ""
-                    If _bs IsNot Nothing Then _bs.EndEdit()
-                    RaiseEvent RowUpdated(Me, New RowObjectEventArgs(prev, GetRow(prev)))
+                    Dim item = GetRow(prev)
+                    EndRowEdit(item)
+                    RaiseEvent RowUpdated(Me, New RowObjectEventArgs(prev, item))
                 Else
                     Dim col = If(_dgv.CurrentCell Is Nothing, 0, _dgv.CurrentCell.ColumnIndex)
                     _dgv.BeginInvoke(New MethodInvoker(Sub()
@@ -781,7 +857,7 @@ Namespace DevExpress.XtraGrid.Views.Base
 
         Private Sub Dgv_CellEnter(sender As Object, e As DataGridViewCellEventArgs)
             If _building Then Return
-            FocusedColumn = ColumnOf(e.ColumnIndex)
+            _focusedColumn = ColumnOf(e.ColumnIndex)
         End Sub
 
         Private Sub Dgv_CellValueChanged(sender As Object, e As DataGridViewCellEventArgs)
@@ -797,7 +873,7 @@ Namespace DevExpress.XtraGrid.Views.Base
             If _bs(h) Is _ownNew Then Return
             _ownNew = _bs(h)
             _dirtyRow = h
-            RaiseEvent InitNewRow(Me, New DevExpress.XtraGrid.Views.Grid.InitNewRowEventArgs(h))
+            RaiseEvent InitNewRow(Me, New DevExpress.XtraGrid.Views.Grid.InitNewRowEventArgs(NewItemRowHandle))
         End Sub
 
         Private Sub Dgv_RowValidating(sender As Object, e As DataGridViewCellCancelEventArgs)
@@ -806,16 +882,16 @@ Namespace DevExpress.XtraGrid.Views.Base
             If _dirtyRow <> e.RowIndex Then Return
             If _dirtyRow <> e.RowIndex AndAlso Not _dgv.IsCurrentRowDirty Then Return
             If _dgv.IsCurrentCellDirty Then _dgv.CommitEdit(DataGridViewDataErrorContexts.Commit)
-            If Not ValidateRowCore(e.RowIndex) Then
+            If Not ValidateRowCore(HandleOf(e.RowIndex)) Then
                 e.Cancel = True
                 Return
             End If
             _dgv.Rows(e.RowIndex).ErrorText = ""
             _dirtyRow = -1
-            Dim h = e.RowIndex
+            Dim h = e.RowIndex, item = GetRow(h)
             _dgv.BeginInvoke(New MethodInvoker(Sub()
-                                                    If _bs IsNot Nothing Then _bs.EndEdit()
-                                                    RaiseEvent RowUpdated(Me, New RowObjectEventArgs(h, GetRow(h)))
+                                                    EndRowEdit(item)
+                                                    RaiseEvent RowUpdated(Me, New RowObjectEventArgs(h, item))
                                                 End Sub))
         End Sub
 
@@ -841,7 +917,7 @@ Namespace DevExpress.XtraGrid.Views.Base
                 e.Value = GetUnboundValue(e.RowIndex, gc)
             End If
             If TypeOf _dgv.Columns(e.ColumnIndex) Is DataGridViewCheckBoxColumn Then Return
-            Dim text As String = gc.DisplayFormat.GetDisplayText(e.Value)
+            Dim text As String = If(LookUpMember(gc, e.Value, False), gc.DisplayFormat.GetDisplayText(e.Value))
             Dim ev As New CustomColumnDisplayTextEventArgs(gc, e.Value, text, e.RowIndex)
             RaiseEvent CustomColumnDisplayText(Me, ev)
             e.Value = ev.DisplayText
@@ -903,6 +979,41 @@ Namespace DevExpress.XtraGrid.Views.Base
             Next
             Return String.Join("    ", parts)
         End Function
+
+        ''' <summary>
+        ''' In a look-up column (a look-up editor in ColumnEdit), the display member of the editor's row whose value member is
+        ''' the given value (toValue False), or the value member of the row whose display member is the given text (toValue True).
+        ''' </summary>
+        Private Shared Function LookUpMember(gc As GridColumn, v As Object, toValue As Boolean) As String
+            Dim ri = TryCast(gc.ColumnEdit, DevExpress.XtraEditors.Repository.RepositoryItemLookUpEditBase)
+            If ri Is Nothing OrElse v Is Nothing OrElse v Is DBNull.Value Then Return Nothing
+            Dim rows = DevExpress.XtraEditors.Repository.ListHelper.AsList(ri.DataSource)
+            If rows Is Nothing Then Return Nothing
+            For Each r In rows
+                Dim value = Convert.ToString(DevExpress.XtraEditors.Repository.ListHelper.GetMemberValue(r, ri.ValueMember))
+                Dim display = Convert.ToString(DevExpress.XtraEditors.Repository.ListHelper.GetMemberValue(r, ri.DisplayMember))
+                If toValue AndAlso display = Convert.ToString(v) Then Return value
+                If Not toValue AndAlso value = Convert.ToString(v) Then Return display
+            Next
+            Return Nothing
+        End Function
+
+        ' A name typed in a look-up column is stored as its value.
+        Private Sub Dgv_CellParsing(sender As Object, e As DataGridViewCellParsingEventArgs)
+            Dim gc = ColumnOf(e.ColumnIndex)
+            Dim value = If(gc Is Nothing, Nothing, LookUpMember(gc, e.Value, True))
+            If value Is Nothing Then Return
+            e.Value = Convert.ChangeType(value, If(Nullable.GetUnderlyingType(e.DesiredType), e.DesiredType))
+            e.ParsingApplied = True
+        End Sub
+
+        ''' <summary>Column options changed while the grid shows: the column's cells follow its ReadOnly / AllowEdit.</summary>
+        Friend Sub ColumnOptionsChanged(gc As GridColumn)
+            If _dgv Is Nothing Then Return
+            For Each dc As DataGridViewColumn In _dgv.Columns
+                If dc.Tag Is gc Then dc.ReadOnly = String.IsNullOrEmpty(dc.DataPropertyName) OrElse Not IsEditable OrElse Not ColumnEditable(gc)
+            Next
+        End Sub
 
         Protected Overridable Sub OnCellStyle(rowHandle As Integer, column As GridColumn, style As DataGridViewCellStyle)
         End Sub

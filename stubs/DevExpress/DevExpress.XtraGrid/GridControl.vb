@@ -24,7 +24,7 @@ Namespace DevExpress.XtraGrid
         Private _init As Integer
 
         Public Sub New()
-            _dgv = New DataGridView() With {
+            _dgv = New InnerGrid() With {
                 .Dock = DockStyle.Fill,
                 .AutoGenerateColumns = False,
                 .SelectionMode = DataGridViewSelectionMode.FullRowSelect,
@@ -208,6 +208,21 @@ Namespace DevExpress.XtraGrid
         Public Sub ShowRibbonPrintPreview()
             ShowPrintPreview()
         End Sub
+    End Class
+
+    ''' <summary>
+    ''' The grid inside: a key pressed with Ctrl opens no cell editor (under Mono a Ctrl+letter did, and the editor kept
+    ''' the key), so the grid's key handlers see Ctrl+V with no editor open, as under DevExpress.
+    ''' </summary>
+    Friend Class InnerGrid
+        Inherits DataGridView
+        Protected Overrides Function ProcessKeyEventArgs(ByRef m As Message) As Boolean
+            If EditingControl Is Nothing AndAlso (ModifierKeys And Keys.Control) = Keys.Control Then
+                If m.Msg = &H100 Then OnKeyDown(New KeyEventArgs(CType(m.WParam.ToInt32(), Keys) Or ModifierKeys))
+                Return True
+            End If
+            Return MyBase.ProcessKeyEventArgs(m)
+        End Function
     End Class
 
     Public Class GridControlNavigator

@@ -1,0 +1,317 @@
+Imports System.Data.SqlClient
+Imports System.Reflection
+Imports System.Runtime.InteropServices
+Imports System.Windows.Forms
+
+' Trabajos de las pantallas que se apoyan en las grillas, formularios y barra de estado del sustituto de
+' DevExpress (filas nuevas del navegador y de la grilla, recarga de la lista, columnas editables, Ctrl+V,
+' columnas de búsqueda, Validate antes de grabar, ventana maximizada), hechos como el usuario con el
+' administrador conectado, contra el sustituto de SQL Server, sobre filas propias de cada prueba.
+<Collection("VariablesGlobalesP360")>
+Public Class JobsGrillasTests
+    Implements IClassFixture(Of JobsVentanaPrincipal2Tests.VentanaPrincipal)
+
+    Private ReadOnly principal As JobsVentanaPrincipal2Tests.VentanaPrincipal
+    Private ReadOnly n As Integer = 100000 + Math.Abs(Guid.NewGuid().GetHashCode() Mod 800000)
+    Private Shared conectado As Boolean
+
+    Sub New(principal As JobsVentanaPrincipal2Tests.VentanaPrincipal)
+        Me.principal = principal
+        If Not conectado Then
+            Pharma360.My.MySettings.Default("Pharma360SeguridadConnectionString") = "Data Source=127.0.0.1,14330;Initial Catalog=Pharma360Seguridad;User ID=sa;Password=P360Local;Encrypt=False"
+            Using login As New Pharma360.frmLogin()
+                login.ToggleSwitchAmbienteProduccion.IsOn = True
+                login.TextEditUsuario.Text = "admin"
+                login.TextEditClave.Text = "Pharma360!"
+                Dim tarea = login.conectarseaP360Async()
+                While Not tarea.IsCompleted
+                    Application.DoEvents()
+                    Threading.Thread.Sleep(10)
+                End While
+                Pharma360.cerrarP360WaitForm()
+                conectado = tarea.Result
+            End Using
+        End If
+        Assert.True(conectado, "el administrador no pudo conectarse")
+        Pharma360.vg_connectionStringP360 = Pharma360.GetConnectionStringySeteaAmbienteP360(True)
+    End Sub
+
+    Private ReadOnly Property P As Pharma360.frmPharma360
+        Get
+            Return principal.Ventana
+        End Get
+    End Property
+
+    Private Shared Function Ejecutar(sql As String, ParamArray valores As Object()) As Object
+        Return EjecutarEn(Pharma360.My.MySettings.Default.Pharma360ConnectionStringProduccion, sql, valores)
+    End Function
+
+    Private Shared Function EjecutarEn(cadena As String, sql As String, ParamArray valores As Object()) As Object
+        Using cn As New SqlConnection(cadena), cmd As New SqlCommand(sql, cn)
+            For i = 0 To valores.Length - 1
+                cmd.Parameters.AddWithValue("@p" & i, valores(i))
+            Next
+            cn.Open()
+            Return cmd.ExecuteScalar()
+        End Using
+    End Function
+
+    ' Ejecuta la acción del usuario respondiendo Sí a cada cuadro de mensaje; un diálogo propio del programa lo llena
+    ' "preparar" y se acepta; devuelve los títulos y textos de los cuadros mostrados.
+    Private Shared Function Responder(accion As Action, Optional preparar As Action(Of Form) = Nothing) As List(Of String)
+        Dim vistos As New List(Of String)
+        Using reloj As New Timer() With {.Interval = 200}
+            AddHandler reloj.Tick, Sub()
+                                       For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                                           If Not f.Modal Then Continue For
+                                           Dim campo = f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
+                                           vistos.Add(f.Text & ": " & If(campo Is Nothing, "", CStr(campo.GetValue(f))))
+                                           If campo Is Nothing AndAlso preparar IsNot Nothing Then preparar(f)
+                                           f.DialogResult = If(campo Is Nothing, DialogResult.OK, DialogResult.Yes)
+                                           f.Close()
+                                       Next
+                                   End Sub
+            reloj.Start()
+            accion()
+            reloj.Stop()
+        End Using
+        Return vistos
+    End Function
+
+    Private Shared Function Abrir(Of T As Form)(f As T) As T
+        Responder(Sub()
+                      f.Show()
+                      Application.DoEvents()
+                  End Sub)
+        Return f
+    End Function
+
+    ' El usuario abre las pestañas que contienen el control.
+    Private Shared Sub MostrarPagina(c As Control)
+        Dim x = c
+        While x.Parent IsNot Nothing
+            If TypeOf x Is TabPage AndAlso TypeOf x.Parent Is TabControl Then CType(x.Parent, TabControl).SelectedTab = CType(x, TabPage)
+            x = x.Parent
+        End While
+        Application.DoEvents()
+    End Sub
+
+    ' La grilla que el usuario ve dentro del control de DevExpress.
+    Private Shared Function Celdas(g As DevExpress.XtraGrid.GridControl) As DataGridView
+        Return g.Controls.OfType(Of DataGridView)().Single()
+    End Function
+
+    ' El usuario se pone en la celda de la fila enfocada, abre su editor y escribe el texto.
+    Private Shared Sub Escribir(v As DevExpress.XtraGrid.Views.Grid.GridView, campo As String, texto As String)
+        v.FocusedColumn = v.Columns(campo)
+        v.ShowEditor()
+        Assert.True(v.ActiveEditor IsNot Nothing, "la celda " & campo & " no se deja editar")
+        v.ActiveEditor.Text = texto
+    End Sub
+
+    ' Usuarios (Settings › Seguridad): el usuario agregado con "Add new" del navegador se graba con la clave por defecto.
+    <Fact>
+    Public Sub Usuarios_ElUsuarioDelNavegadorSeGrabaConLaClavePorDefecto()
+        MostrarPagina(P.GridControl_Seguridad_Usuarios)
+        Responder(Sub() P.btnrefrescar_Seguridad_Usuarios.PerformClick())
+        Responder(Sub() P.ToolStripButton147.PerformClick())
+        Dim v = P.GridView_SeguridadUsuarios
+        v.SetFocusedRowCellValue("UserName", "u" & n)
+        v.SetFocusedRowCellValue("FirstName", "Nombre " & n)
+        v.SetFocusedRowCellValue("LastName", "Apellido " & n)
+        Dim vistos = Responder(Sub() P.btnGrabarSeguridad_Usuarios.PerformClick())
+        Dim clave = EjecutarEn(CStr(Pharma360.My.MySettings.Default("Pharma360SeguridadConnectionString")), "SELECT Password FROM dbo.Users WHERE UserName = @p0", "u" & n)
+        Assert.True(Pharma360.GenerateSHA512String(Pharma360.My.Resources.claveDefaultNuevoUsuarioP360).Equals(clave), String.Join(" | ", vistos))
+    End Sub
+
+    ' Pedido registrado propio de la prueba con una línea.
+    Private Function Pedido() As Integer
+        Dim cod = CInt(Ejecutar("INSERT INTO mobile.T_CABECERAPEDIDO_PED0001 (fecha_pedido, cod_colab, tipo_visitado, cod_visitado, despachador, estado_pedido) VALUES (@p0, 1, 'C', @p1, 'D', 'registrado'); SELECT SCOPE_IDENTITY()", Date.Today, "K" & n))
+        Ejecutar("INSERT INTO mobile.T_DETALLEPEDIDO_PED0002 (cod_pedido, item_cod, unidades_reales, unidades_bonificadas) VALUES (@p0, @p1, 10, 2)", cod, "PA" & n)
+        Return cod
+    End Function
+
+    ' Pedidos: el usuario elige el último pedido de la lista con el botón derecho (sobre su celda) y lo anula; la
+    ' lista se recarga con los demás.
+    <Fact>
+    Public Sub Pedidos_LaListaSeRecargaTrasAnularElUltimoPedido()
+        Pedido() : Pedido()
+        Dim motivo = CInt(Ejecutar("INSERT INTO mobile.T_CATALOGOS_MOBILE (Catalog_type_code, Catalog_type, Catalog_name) VALUES (@p0, 'ANULACION', @p1); SELECT SCOPE_IDENTITY()", Pharma360.vg_catalogTypeCodeMotivosAnulacionPedido, "Motivo " & n))
+        Using f = Abrir(New Pharma360.frmGestionPedidos())
+            Dim v = f.GridViewPedidos, filas = v.RowCount, grilla = Celdas(f.GridControlPedidos)
+            Dim celda = grilla.GetCellDisplayRectangle(2, filas - 1, False)
+            Dim vistos = Responder(Sub()
+                                       For Each clic In {"MouseDown", "MouseUp"}
+                                           Dim e As New MouseEventArgs(MouseButtons.Right, 1, celda.X + 5, celda.Y + 5, 0)
+                                           grilla.GetType().GetMethod("On" & clic, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grilla, {e})
+                                       Next
+                                       CType(f.GetType().GetField("menuContextualVisualizacionReportes", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f), ContextMenuStrip).Close()
+                                       f.GetType().GetMethod("CambiarEstadoPedido_Click", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, {New ToolStripMenuItem() With {.Name = "opcionMenuContextuaAnularPedido"}, EventArgs.Empty})
+                                       Application.DoEvents()
+                                   End Sub, Sub(dlg) CType(dlg, Pharma360.frmMotivosAnulacionDevolucion).LookUpEditMotivo.EditValue = motivo)
+            Assert.True(filas - 1 = v.RowCount AndAlso filas - 1 = grilla.Rows.Count, String.Join(" | ", vistos))
+        End Using
+    End Sub
+
+    ' Ausencias: la fila creada con "Crear" se escribe en la grilla (colaborador, fechas, tipo, motivo) y se graba;
+    ' el motivo, escrito justo antes de grabar, queda en la fila.
+    <Fact>
+    Public Sub Ausencias_LaFilaCreadaSeEscribeYSeGraba()
+        Ejecutar("INSERT INTO dbo.T_COLABORADOR (COD_COLAB, CODIGO, NOMBRE) VALUES (@p0, @p1, @p2)", n, "A" & n, "Visitador " & n)
+        Dim diaMaximo = Pharma360.vg_dia_maximo_cambio
+        Pharma360.vg_dia_maximo_cambio = 31
+        Try
+            Using f = Abrir(New Pharma360.frmGestionTiempoNoPromocional())
+                Responder(Sub() f.SimpleButtonCrearInformacionTNP.PerformClick())
+                Dim v = f.GridViewGestionTiempoNoPromocional
+                Escribir(v, "cod_colab", n.ToString())
+                Escribir(v, "fecha_inicio_vacacion_ausencia", #3/2/2031#.ToShortDateString())
+                Escribir(v, "fecha_fin_vacacion_ausencia", #3/6/2031#.ToShortDateString())
+                Escribir(v, "tipo_vacacion_ausencia", "VACACION")
+                Escribir(v, "motivo_vacacion_ausencia", "Descanso " & n)
+                Dim vistos = Responder(Sub() f.SimpleButtonGrabarInformacionTNP.PerformClick())
+                Assert.True(1 = CInt(Ejecutar("SELECT COUNT(*) FROM calendarsP360.T_DIAS_VACACIONES_AUSENCIAS WHERE cod_colab = @p0 AND motivo_vacacion_ausencia = @p1", n, "Descanso " & n)), String.Join(" | ", vistos))
+            End Using
+        Finally
+            Pharma360.vg_dia_maximo_cambio = diaMaximo
+        End Try
+    End Sub
+
+    ' Ítems (Settings): las filas copiadas de Excel se pegan en la grilla con Ctrl+V tecleado sobre ella.
+    <Fact>
+    Public Sub Items_CtrlVPegaLasFilasCopiadas()
+        MostrarPagina(P.GridControl_Items)
+        Clipboard.SetText(String.Join(vbCrLf, {"V1" & n, "V2" & n}.Select(Function(c) c & vbTab & c & vbTab & "Item " & c)))
+        Dim grilla = Celdas(P.GridControl_Items)
+        grilla.Focus()
+        Dim vistos = Responder(Sub() TeclearCtrl(grilla, "v"c))
+        Dim t = P.DS_t_items_ADMIN.T_ITEMS
+        Try
+            Assert.True(t.Select("ITEM_ID IN ('V1" & n & "', 'V2" & n & "')").Length = 2, String.Join(" | ", vistos))
+        Finally
+            t.RejectChanges()
+        End Try
+    End Sub
+
+    ' Barra de estado: la llave queda dentro de la barra y abre el cambio de clave.
+    <Fact>
+    Public Sub BarraDeEstado_LaLlaveAbreElCambioDeClave()
+        Dim barra = P.RibbonStatusBar1
+        Application.DoEvents()
+        Dim llave = barra.Items.Cast(Of ToolStripItem)().Single(Function(i) i.Tag Is P.BarButtonItemUserPassword)
+        Assert.True(llave.Visible AndAlso barra.ClientRectangle.Contains(llave.Bounds), llave.Bounds.ToString() & " en " & barra.ClientRectangle.ToString())
+        Dim vistos = Responder(Sub() llave.PerformClick())
+        Dim cambio = Application.OpenForms.OfType(Of Pharma360.frmCambiarPassword)().ToList()
+        Assert.True(cambio.Count = 1, String.Join(" | ", vistos))
+        cambio(0).Close()
+    End Sub
+
+    ' Segmentos por colaborador: las columnas de colaborador y segmento muestran sus nombres, no los códigos.
+    <Fact>
+    Public Sub ColaboradoresxSegmento_LaGrillaMuestraLosNombres()
+        Dim anio = 3000 + n Mod 5000
+        Ejecutar("INSERT INTO dbo.T_COLABORADOR (COD_COLAB, CODIGO, NOMBRE) VALUES (@p0, @p1, @p2)", n, "S" & n, "Visitadora " & n)
+        Dim seg = CInt(Ejecutar("INSERT INTO ddd.T_SEGMENTOS (DES_SEGMENTO) VALUES (@p0); SELECT SCOPE_IDENTITY()", "Segmento " & n))
+        Ejecutar("INSERT INTO ddd.T_SEGMENTOSXCOLABORADOR (COD_SEG, COD_COLAB, ANIO, MES) VALUES (@p0, @p1, @p2, 'Marzo')", seg, n, anio)
+        Using f = Abrir(New Pharma360.frmColaboradoresxSegmento())
+            Dim combo = f.cmbVersionSegmentosCompetitivosFuerzaVentas
+            Responder(Sub() combo.SelectedIndex = combo.FindStringExact("Marzo-" & anio))
+            Dim fila = Celdas(f.GridControlAsignacionSegmentosFuerzaVentas).Rows(0)
+            Dim textos = fila.Cells.Cast(Of DataGridViewCell)().Select(Function(c) Convert.ToString(c.FormattedValue)).ToList()
+            Assert.Contains("Visitadora " & n, textos)
+            Assert.Contains("Segmento " & n & " (" & seg & ")", textos)
+        End Using
+    End Sub
+
+    ' Colaboradores (Settings): el nombre escrito en su campo justo antes de "Grabar" se graba.
+    <Fact>
+    Public Sub Colaboradores_GrabaElNombreEscritoAntesDeGrabar()
+        Ejecutar("INSERT INTO dbo.T_COLABORADOR (COD_COLAB, CODIGO, NOMBRE) VALUES (@p0, @p1, @p2)", n, "C" & n, "Antes " & n)
+        MostrarPagina(P.NOMBRETextEdit)
+        Responder(Sub() P.btnRefreshColaboradores.PerformClick())
+        P.BindingSource_DS_Colaborador_admin.Position = P.BindingSource_DS_Colaborador_admin.Find("COD_COLAB", n)
+        P.NOMBRETextEdit.Focus()
+        P.NOMBRETextEdit.Text = "Despues " & n
+        Responder(Sub() P.btnGrabarColaboradores.PerformClick())
+        Assert.Equal("Despues " & n, CStr(Ejecutar("SELECT NOMBRE FROM dbo.T_COLABORADOR WHERE COD_COLAB = @p0", n)))
+    End Sub
+
+    ' Cubo MIX: la ventana, maximizada, ocupa el área de trabajo de la pantalla.
+    <Fact>
+    Public Sub Mix_LaVentanaMaximizadaOcupaLaPantalla()
+        Using m As New Pharma360.frmPharma360Mix()
+            Responder(Sub() m.Show(Pharma360.Module_FiltrosReportes.crearTablaFiltroReportes(), "PHARMA360_MIX", "MAT", False))
+            Assert.Equal(Screen.FromControl(m).WorkingArea, m.Bounds)
+        End Using
+    End Sub
+
+    ' Ciclos del fichero: dos ciclos nuevos creados uno tras otro, con sus fechas escritas en la grilla, se graban los dos.
+    <Fact>
+    Public Sub CiclosFichero_DosCiclosNuevosSeguidosSeGraban()
+        Dim inicios = {#1/1/2100#.AddDays(n Mod 9000), #1/1/2100#.AddDays(n Mod 9000 + 30)}
+        Using f = Abrir(New Pharma360.frmGestionCiclosFichero())
+            Dim v = f.GridViewGestionarCiclosFichero
+            For Each inicio In inicios
+                Dim vistos = Responder(Sub()
+                                           f.BarButtonItemCrearNuevoCiclo.PerformClick()
+                                           Escribir(v, "valido_desde", inicio.ToShortDateString())
+                                           Escribir(v, "valido_hasta", inicio.AddDays(20).ToShortDateString())
+                                       End Sub)
+                Assert.True(vistos.Count = 0, String.Join(" | ", vistos))
+            Next
+            Dim grabado = Responder(Sub() f.BarButtonItemGrabarInformacion.PerformClick())
+            Assert.True(2 = CInt(Ejecutar("SELECT COUNT(*) FROM prescr.T_FICHERO WHERE valido_desde IN (@p0, @p1)", inicios(0), inicios(1))), String.Join(" | ", grabado))
+        End Using
+    End Sub
+
+#Region "Teclado"
+    ' Un evento de tecla de X (XKeyEvent, dentro de los 24 long de un XEvent).
+    <StructLayout(LayoutKind.Sequential)>
+    Private Structure EventoTecla
+        Public Tipo, Serie As IntPtr
+        Public Enviado As IntPtr
+        Public Pantalla, Ventana, Raiz, Subventana, Tiempo As IntPtr
+        Public X, Y, XRaiz, YRaiz As Integer
+        Public Estado, Codigo, MismaPantalla As Integer
+        <MarshalAs(UnmanagedType.ByValArray, SizeConst:=12)> Public Relleno As IntPtr()
+    End Structure
+
+    <DllImport("libX11.so.6")> Private Shared Function XOpenDisplay(nombre As IntPtr) As IntPtr
+    End Function
+    <DllImport("libX11.so.6")> Private Shared Function XCloseDisplay(d As IntPtr) As Integer
+    End Function
+    <DllImport("libX11.so.6")> Private Shared Function XKeysymToKeycode(d As IntPtr, keysym As IntPtr) As Byte
+    End Function
+    <DllImport("libX11.so.6")> Private Shared Function XDefaultRootWindow(d As IntPtr) As IntPtr
+    End Function
+    <DllImport("libX11.so.6")> Private Shared Function XFlush(d As IntPtr) As Integer
+    End Function
+    <DllImport("libX11.so.6")> Private Shared Function XSendEvent(d As IntPtr, w As IntPtr, propagar As Boolean, mascara As IntPtr, ByRef e As EventoTecla) As Integer
+    End Function
+
+    ' Teclea Ctrl+letra en la ventana del control como llega del teclado (eventos de tecla de X: Ctrl abajo, letra,
+    ' Ctrl arriba); el programa los recibe en el control que tiene el foco.
+    Private Shared Sub TeclearCtrl(c As Control, letra As Char)
+        Dim d = XOpenDisplay(IntPtr.Zero)
+        Try
+            For Each paso In {(&HFFE3, 2, 0), (AscW(letra), 2, 4), (AscW(letra), 3, 4), (&HFFE3, 3, 4)}
+                Dim e As New EventoTecla With {.Tipo = New IntPtr(paso.Item2), .Enviado = New IntPtr(1), .Pantalla = d, .Ventana = c.FindForm().Handle, .Raiz = XDefaultRootWindow(d), .X = 1, .Y = 1, .XRaiz = 1, .YRaiz = 1,
+                                               .Estado = paso.Item3, .Codigo = XKeysymToKeycode(d, New IntPtr(paso.Item1)), .MismaPantalla = 1, .Relleno = New IntPtr(11) {}}
+                XSendEvent(d, e.Ventana, True, New IntPtr(3), e)
+                XFlush(d)
+                For i = 1 To 10
+                    Application.DoEvents()
+                    Threading.Thread.Sleep(10)
+                Next
+            Next
+        Finally
+            XCloseDisplay(d)
+        End Try
+        For i = 1 To 50
+            Application.DoEvents()
+            Threading.Thread.Sleep(10)
+        Next
+    End Sub
+#End Region
+
+End Class
