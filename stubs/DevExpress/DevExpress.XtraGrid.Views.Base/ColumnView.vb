@@ -903,7 +903,8 @@ Namespace DevExpress.XtraGrid.Views.Base
             Dim gc = ColumnOf(e.ColumnIndex)
             If gc Is Nothing Then Return
             Dim ev As New RowCellCustomDrawEventArgs With {.RowHandle = e.RowIndex, .Column = gc, .CellValue = e.Value, .DisplayText = Convert.ToString(e.FormattedValue), .Bounds = e.CellBounds, .Graphics = e.Graphics}
-            e.PaintBackground(e.CellBounds, True)
+            ' Everything but the text (Mono's PaintBackground leaves out the selected row's colour, whose white text then vanishes).
+            e.Paint(e.CellBounds, DataGridViewPaintParts.All And Not DataGridViewPaintParts.ContentForeground)
             RaiseEvent CustomDrawCell(Me, ev)
             If Not ev.Handled Then e.PaintContent(e.CellBounds)
             e.Handled = True
