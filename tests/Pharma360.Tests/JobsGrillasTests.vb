@@ -119,6 +119,7 @@ Public Class JobsGrillasTests
         v.SetFocusedRowCellValue("UserName", "u" & n)
         v.SetFocusedRowCellValue("FirstName", "Nombre " & n)
         v.SetFocusedRowCellValue("LastName", "Apellido " & n)
+        v.SetFocusedRowCellValue("CodigoEmpresa", Pharma360.vg_laboratorio_implementacion)
         Dim vistos = Responder(Sub() P.btnGrabarSeguridad_Usuarios.PerformClick())
         Dim clave = EjecutarEn(CStr(Pharma360.My.MySettings.Default("Pharma360SeguridadConnectionString")), "SELECT Password FROM dbo.Users WHERE UserName = @p0", "u" & n)
         Assert.True(Pharma360.GenerateSHA512String(Pharma360.My.Resources.claveDefaultNuevoUsuarioP360).Equals(clave), String.Join(" | ", vistos))
