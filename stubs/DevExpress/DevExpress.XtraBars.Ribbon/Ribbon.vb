@@ -427,9 +427,12 @@ Namespace DevExpress.XtraBars.Ribbon
                 For Each g In p.Groups
                     If Not g.Visible Then Continue For
                     Dim gb As New GroupBox With {.Text = g.Text, .AutoSize = True, .AutoSizeMode = AutoSizeMode.GrowAndShrink, .Padding = New Padding(2, 2, 2, 2)}
-                    Dim ts As New ToolStrip With {.GripStyle = ToolStripGripStyle.Hidden, .Dock = DockStyle.Fill, .AutoSize = True, .LayoutStyle = ToolStripLayoutStyle.HorizontalStackWithOverflow}
+                    ' The strip takes the width of all its items side by side and the group box grows to it (a strip filling the
+                    ' box kept the box's first width under Mono, and the items past it went to the strip's overflow).
+                    Dim ts As New ToolStrip With {.GripStyle = ToolStripGripStyle.Hidden, .Dock = DockStyle.None, .AutoSize = True, .LayoutStyle = ToolStripLayoutStyle.HorizontalStackWithOverflow}
                     g.ItemLinks.FillInto(ts.Items, False)
                     gb.Controls.Add(ts)
+                    ts.Location = gb.DisplayRectangle.Location
                     flow.Controls.Add(gb)
                 Next
                 tp.Controls.Add(flow)

@@ -142,9 +142,16 @@ Namespace DevExpress.XtraBars
             Set(value As String)
                 _caption = value
                 For Each v In Views
-                    v.Text = value
+                    v.Text = ShownCaption
                 Next
             End Set
+        End Property
+
+        ' The caption as shown: with AllowHtmlText its formatting tags (<b>, <size=..>, <color=..>) are left out.
+        Private ReadOnly Property ShownCaption As String
+            Get
+                Return If(AllowHtmlText = DefaultBoolean.True, System.Text.RegularExpressions.Regex.Replace(_caption, "<[^>]*>", ""), _caption)
+            End Get
         End Property
 
         Public Property Enabled As Boolean
@@ -211,7 +218,7 @@ Namespace DevExpress.XtraBars
         End Function
 
         Protected Function Decorate(b As ToolStripItem) As ToolStripItem
-            b.Text = Caption
+            b.Text = ShownCaption
             b.Enabled = Enabled
             b.Visible = IsShown
             b.Image = If(ImageOptions.Image, ImageOptions.LargeImage)
