@@ -2,7 +2,7 @@
 # Starts Pharma360: builds it, starts Xvfb where there is no display, then the program under Mono.
 set -u
 cd "$(dirname "$0")"
-export MONO_IOMAP=all
+export MONO_IOMAP=all FONTCONFIG_FILE="$PWD/fonts.conf"
 dotnet build src/Pharma360.vbproj -nologo -v q -clp:NoSummary || exit 1
 dotnet build stubs/SqlServer/SqlServer.vbproj -nologo -v q -clp:NoSummary || exit 1
 dotnet build stubs/WebServices/WebServices.vbproj -nologo -v q -clp:NoSummary || exit 1
