@@ -766,6 +766,12 @@ Namespace DevExpress.XtraEditors
             MyBase.OnDropDown(e)
         End Sub
 
+        ' A click on the editor opens its list: Mono's combo box drops down only a list that already holds rows.
+        Protected Overrides Sub OnMouseDown(e As MouseEventArgs)
+            EnsureBound()
+            MyBase.OnMouseDown(e)
+        End Sub
+
         Public Property EditValue As Object
             Get
                 Return _value

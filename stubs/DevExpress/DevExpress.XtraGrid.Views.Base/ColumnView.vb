@@ -902,12 +902,32 @@ Namespace DevExpress.XtraGrid.Views.Base
             If e.RowIndex < 0 OrElse e.ColumnIndex < 0 Then Return
             Dim gc = ColumnOf(e.ColumnIndex)
             If gc Is Nothing Then Return
-            Dim ev As New RowCellCustomDrawEventArgs With {.RowHandle = e.RowIndex, .Column = gc, .CellValue = e.Value, .DisplayText = Convert.ToString(e.FormattedValue), .Bounds = e.CellBounds, .Graphics = e.Graphics}
+            Dim v = If(String.IsNullOrEmpty(_dgv.Columns(e.ColumnIndex).DataPropertyName) AndAlso Not _dgv.Rows(e.RowIndex).IsNewRow, GetUnboundValue(e.RowIndex, gc), e.Value)
+            Dim ev As New RowCellCustomDrawEventArgs With {.RowHandle = e.RowIndex, .Column = gc, .CellValue = v, .DisplayText = Convert.ToString(e.FormattedValue), .Bounds = e.CellBounds, .Graphics = e.Graphics}
             ' Everything but the text (Mono's PaintBackground leaves out the selected row's colour, whose white text then vanishes).
             e.Paint(e.CellBounds, DataGridViewPaintParts.All And Not DataGridViewPaintParts.ContentForeground)
             RaiseEvent CustomDrawCell(Me, ev)
-            If Not ev.Handled Then e.PaintContent(e.CellBounds)
+            If Not ev.Handled Then e.PaintContent(e.CellBounds) : DrawPicture(e.Graphics, e.CellBounds, gc, v)
             e.Handled = True
+        End Sub
+
+        ' An image cell (an image, or the bytes of a picture editor's column) shows its picture fitted in the cell, not as text.
+        Private Shared Function IsPictureCell(gc As GridColumn, v As Object) As Boolean
+            Return TypeOf v Is Image OrElse TypeOf gc.ColumnEdit Is DevExpress.XtraEditors.Repository.RepositoryItemPictureEdit
+        End Function
+
+        Private Shared Sub DrawPicture(g As Graphics, r As Rectangle, gc As GridColumn, v As Object)
+            Dim img = TryCast(v, Image), b = TryCast(v, Byte())
+            If Not IsPictureCell(gc, v) OrElse (img Is Nothing AndAlso (b Is Nothing OrElse b.Length = 0)) Then Return
+            Try
+                If img Is Nothing Then img = Image.FromStream(New IO.MemoryStream(b))
+            Catch ex As ArgumentException
+                Return
+            End Try
+            Dim k = Math.Min(1.0, Math.Min((r.Width - 2) / img.Width, (r.Height - 2) / img.Height))
+            Dim w = CInt(img.Width * k), h = CInt(img.Height * k)
+            g.DrawImage(img, r.X + (r.Width - w) \ 2, r.Y + (r.Height - h) \ 2, w, h)
+            If b IsNot Nothing Then img.Dispose()
         End Sub
 
         Private Sub Dgv_CellFormatting(sender As Object, e As DataGridViewCellFormattingEventArgs)
@@ -918,7 +938,7 @@ Namespace DevExpress.XtraGrid.Views.Base
                 e.Value = GetUnboundValue(e.RowIndex, gc)
             End If
             If TypeOf _dgv.Columns(e.ColumnIndex) Is DataGridViewCheckBoxColumn Then Return
-            Dim text As String = If(LookUpMember(gc, e.Value, False), gc.DisplayFormat.GetDisplayText(e.Value))
+            Dim text As String = If(IsPictureCell(gc, e.Value), "", If(LookUpMember(gc, e.Value, False), gc.DisplayFormat.GetDisplayText(e.Value)))
             Dim ev As New CustomColumnDisplayTextEventArgs(gc, e.Value, text, e.RowIndex)
             RaiseEvent CustomColumnDisplayText(Me, ev)
             e.Value = ev.DisplayText
