@@ -162,7 +162,7 @@ Namespace DevExpress.XtraGrid.Views.Base
 
         Private Sub Bs_ListChanged(sender As Object, e As ListChangedEventArgs)
             RaiseEvent LayoutRebuilt(Me, EventArgs.Empty)
-            If e.ListChangedType = ListChangedType.ItemAdded AndAlso _dgv IsNot Nothing AndAlso _dgv.IsHandleCreated Then _dgv.BeginInvoke(New MethodInvoker(AddressOf DropExtraRows))
+            If e.ListChangedType = ListChangedType.ItemAdded Then DropExtraRow()
             ' A new row that others add to the data source (a navigator's "Add new", BindingSource.AddNew) is initialized
             ' here and focused (under .NET AddNew makes it the current item; Mono's BindingSource leaves the position).
             If e.ListChangedType = ListChangedType.ItemAdded AndAlso Not _addingOwn AndAlso e.NewIndex >= 0 AndAlso e.NewIndex < _bs.Count AndAlso IsPendingNew(_bs(e.NewIndex)) AndAlso Not (_dgv IsNot Nothing AndAlso _dgv.AllowUserToAddRows) Then
@@ -177,9 +177,11 @@ Namespace DevExpress.XtraGrid.Views.Base
         End Sub
 
         ' A new row committed into an empty table is reported as added twice, and Mono's grid (unlike .NET's) then shows a
-        ' blank row more than the list holds until the next reload: the grid lays out the list's rows again.
-        Private Sub DropExtraRows()
-            If _dgv IsNot Nothing AndAlso _bs IsNot Nothing AndAlso _dgv.Rows.Cast(Of DataGridViewRow)().Count(Function(r) Not r.IsNewRow) > _bs.Count Then _bs.ResetBindings(False)
+        ' blank row more than the list holds until the next reload: that last row goes.
+        Private Sub DropExtraRow()
+            If _dgv Is Nothing OrElse _dgv.Rows.Count = 0 Then Return
+            Dim n = _dgv.Rows.Count - If(_dgv.Rows(_dgv.Rows.Count - 1).IsNewRow, 1, 0)
+            If n > _bs.Count Then _dgv.Rows.RemoveAt(n - 1)
         End Sub
 
         Public ReadOnly Property DataSource As Object
