@@ -1,20 +1,18 @@
 ' Carga masiva por contrato de archivo (frmCargaInformacionProcesos): el archivo se lee con el contrato de
 ' src/EstructuraContratoServiciosETL.json, se copia a la tabla destino de la fuente y se procesa, contra el sustituto de
 ' SQL Server en 127.0.0.1,14330 (catálogo de My.Settings).
-Imports System.Data.SqlClient
 
 <Collection("VariablesGlobalesP360")>
 Public Class CargaInformacionTests
     Implements IDisposable
 
-    Private ReadOnly n As Integer = 100000 + Math.Abs(Guid.NewGuid().GetHashCode() Mod 800000)
+    Private ReadOnly n As Integer = NumeroUnico()
     Private ReadOnly anio As Integer = 6000 + n Mod 3000
     Private ReadOnly item As String = "EI" & n, cli As String = "EC" & n, pob As String = "EP" & n
     Private ReadOnly carpeta As String = Path.Combine(Path.GetTempPath(), "carga-etl-" & n)
 
     Sub New()
-        Pharma360.vg_connectionStringP360 = Pharma360.My.MySettings.Default.Pharma360ConnectionStringProduccion
-        Pharma360.vg_usuario = "pruebaetl"
+        TrabajarComo("pruebaetl")
         Pharma360.GestorConfigETL.Inicializar(Path.GetFullPath(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", "..", "..", "src", "EstructuraContratoServiciosETL.json")))
         Directory.CreateDirectory(carpeta)
     End Sub
@@ -23,16 +21,6 @@ Public Class CargaInformacionTests
         Pharma360.GestorConfigETL.Inicializar(Nothing)
         Directory.Delete(carpeta, True)
     End Sub
-
-    Private Shared Function Ejecutar(sql As String, ParamArray valores As Object()) As Object
-        Using cn As New SqlConnection(Pharma360.My.MySettings.Default.Pharma360ConnectionStringProduccion), cmd As New SqlCommand(sql, cn)
-            For i = 0 To valores.Length - 1
-                cmd.Parameters.AddWithValue("@p" & i, valores(i))
-            Next
-            cn.Open()
-            Return cmd.ExecuteScalar()
-        End Using
-    End Function
 
     ' Lo que hace la pantalla: previsualizar el archivo con el contrato y grabar (preparar, copia masiva, procesar).
     Private Sub Cargar(codigo As String, archivo As String, contenido As String)

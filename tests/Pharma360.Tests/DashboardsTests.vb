@@ -1,27 +1,15 @@
 ' Dashboards del programa (src/Dashboards, filas de dashboards.T_DASHBOARDS_P360 del seed) abiertos por frmDashboardsP360
 ' contra el sustituto de SQL Server (catálogo de My.Settings), sobre filas propias de cada prueba.
-Imports System.Data.SqlClient
 Imports System.Windows.Forms
 
 <Collection("VariablesGlobalesP360")>
 Public Class DashboardsTests
 
-    Private ReadOnly n As Integer = 100000 + Math.Abs(Guid.NewGuid().GetHashCode() Mod 800000)
+    Private ReadOnly n As Integer = NumeroUnico()
 
     Sub New()
-        Pharma360.vg_connectionStringP360 = Pharma360.My.MySettings.Default.Pharma360ConnectionStringProduccion
-        Pharma360.vg_usuario = "pruebasDashboards"
+        TrabajarComo("pruebasDashboards")
     End Sub
-
-    Private Shared Function Ejecutar(sql As String, ParamArray valores As Object()) As Object
-        Using cn As New SqlConnection(Pharma360.My.MySettings.Default.Pharma360ConnectionStringProduccion), cmd As New SqlCommand(sql, cn)
-            For i = 0 To valores.Length - 1
-                cmd.Parameters.AddWithValue("@p" & i, valores(i))
-            Next
-            cn.Open()
-            Return cmd.ExecuteScalar()
-        End Using
-    End Function
 
     ' Abre el dashboard en frmDashboardsP360 (ruta relativa a la carpeta del programa) y espera a que termine la carga o
     ' aparezca la alerta de error del programa.
@@ -75,15 +63,6 @@ Public Class DashboardsTests
     ''' <summary>Alertas P360° (no modales) abiertas.</summary>
     Private Shared Function Alertas() As List(Of Form)
         Return Application.OpenForms.Cast(Of Form)().Where(Function(f) f.FormBorderStyle = FormBorderStyle.FixedToolWindow).ToList()
-    End Function
-
-    Private Shared Iterator Function TodosLosControles(c As Control) As IEnumerable(Of Control)
-        For Each h As Control In c.Controls
-            Yield h
-            For Each x In TodosLosControles(h)
-                Yield x
-            Next
-        Next
     End Function
 
 End Class

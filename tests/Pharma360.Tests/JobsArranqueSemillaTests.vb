@@ -1,5 +1,3 @@
-Imports System.Data.SqlClient
-Imports System.Reflection
 Imports System.Windows.Forms
 
 ' Lo que los procesos necesitan del arranque y de la semilla: la lista de módulos y el catálogo de dashboards, la cultura
@@ -11,42 +9,15 @@ Public Class JobsArranqueSemillaTests
     Implements IClassFixture(Of JobsVentanaPrincipal2Tests.VentanaPrincipal)
 
     Private ReadOnly principal As JobsVentanaPrincipal2Tests.VentanaPrincipal
-    Private ReadOnly n As Integer = 100000 + Math.Abs(Guid.NewGuid().GetHashCode() Mod 800000)
+    Private ReadOnly n As Integer = NumeroUnico()
     Private Shared conectado As Boolean
     ' La carpeta del programa, desde la que start.sh lo ejecuta (rutas relativas de dashboards y archivos B2B).
     Private Shared ReadOnly carpetaPrograma As String = Path.GetFullPath(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", "..", "..", "src", "bin", "Debug", "net48"))
 
     Sub New(principal As JobsVentanaPrincipal2Tests.VentanaPrincipal)
         Me.principal = principal
-        If Not conectado Then
-            Pharma360.My.MySettings.Default("Pharma360SeguridadConnectionString") = "Data Source=127.0.0.1,14330;Initial Catalog=Pharma360Seguridad;User ID=sa;Password=P360Local;Encrypt=False"
-            Using login As New Pharma360.frmLogin()
-                login.ToggleSwitchAmbienteProduccion.IsOn = True
-                login.TextEditUsuario.Text = "admin"
-                login.TextEditClave.Text = "Pharma360!"
-                Dim tarea = login.conectarseaP360Async()
-                Esperar(Function() tarea.IsCompleted)
-                Pharma360.cerrarP360WaitForm()
-                conectado = tarea.Result
-            End Using
-        End If
-        Assert.True(conectado, "el administrador no pudo conectarse")
-        Pharma360.vg_connectionStringP360 = Pharma360.GetConnectionStringySeteaAmbienteP360(True)
+        ConectarAdministrador(conectado)
     End Sub
-
-    Private Shared Function Ejecutar(sql As String, ParamArray valores As Object()) As Object
-        Return EjecutarEn(Pharma360.My.MySettings.Default.Pharma360ConnectionStringProduccion, sql, valores)
-    End Function
-
-    Private Shared Function EjecutarEn(conexion As String, sql As String, ParamArray valores As Object()) As Object
-        Using cn As New SqlConnection(conexion), cmd As New SqlCommand(sql, cn)
-            For i = 0 To valores.Length - 1
-                cmd.Parameters.AddWithValue("@p" & i, valores(i))
-            Next
-            cn.Open()
-            Return cmd.ExecuteScalar()
-        End Using
-    End Function
 
     Private Shared Sub Esperar(condicion As Func(Of Boolean), Optional segundos As Integer = 20)
         Dim fin = DateTime.Now.AddSeconds(segundos)
@@ -55,25 +26,6 @@ Public Class JobsArranqueSemillaTests
             Threading.Thread.Sleep(10)
         End While
     End Sub
-
-    ' Ejecuta una acción del usuario respondiendo Sí a cada cuadro modal; devuelve los títulos y textos mostrados.
-    Private Shared Function Responder(accion As Action) As List(Of String)
-        Dim vistos As New List(Of String)
-        Using reloj As New Timer() With {.Interval = 200}
-            AddHandler reloj.Tick, Sub()
-                                       For Each f As Form In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.Modal).ToList()
-                                           Dim campo = f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
-                                           vistos.Add(f.Text & ": " & If(campo Is Nothing, "", CStr(campo.GetValue(f))))
-                                           f.DialogResult = DialogResult.Yes
-                                           f.Close()
-                                       Next
-                                   End Sub
-            reloj.Start()
-            accion()
-            reloj.Stop()
-        End Using
-        Return vistos
-    End Function
 
     ' La acción en la cultura con la que start.sh corre el programa (es-EC) y desde la carpeta del programa.
     Private Shared Sub ComoStartSh(accion As Action)
@@ -90,31 +42,17 @@ Public Class JobsArranqueSemillaTests
 
     ' El usuario abre las pestañas que contienen el control y lo pulsa.
     Private Shared Sub Pulsar(boton As Control)
-        Dim x = boton
-        While x.Parent IsNot Nothing
-            If TypeOf x Is TabPage AndAlso TypeOf x.Parent Is TabControl Then CType(x.Parent, TabControl).SelectedTab = CType(x, TabPage)
-            x = x.Parent
-        End While
-        Application.DoEvents()
+        MostrarPagina(boton)
         CType(boton, IButtonControl).PerformClick()
     End Sub
 
     ' Manejador de un botón de una página del asistente que no está a la vista.
     Private Shared Sub Clic(objeto As Object, nombre As String)
-        objeto.GetType().GetMethod(nombre, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(objeto, {objeto, EventArgs.Empty})
+        Llamar(objeto, nombre, objeto, EventArgs.Empty)
     End Sub
 
     Private Shared Function Abierta(nombreTipo As String) As Form
         Return Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(x) x.GetType().Name = nombreTipo)
-    End Function
-
-    Private Shared Iterator Function TodosLosControles(c As Control) As IEnumerable(Of Control)
-        For Each h As Control In c.Controls
-            Yield h
-            For Each x In TodosLosControles(h)
-                Yield x
-            Next
-        Next
     End Function
 
     ' Lista "Módulos P360" de una base nueva: cada formulario de la semilla se abre por su nombre, como lo hace la lista;

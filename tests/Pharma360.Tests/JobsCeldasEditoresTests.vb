@@ -6,38 +6,22 @@ Imports System.Windows.Forms
 <Collection("VariablesGlobalesP360")>
 Public Class JobsCeldasEditoresTests
 
-    Private ReadOnly n As Integer = 100000 + Math.Abs(Guid.NewGuid().GetHashCode() Mod 800000)
+    Private ReadOnly n As Integer = NumeroUnico()
     Private Shared conectado As Boolean
 
     Sub New()
-        If Not conectado Then
-            Pharma360.My.MySettings.Default("Pharma360SeguridadConnectionString") = "Data Source=127.0.0.1,14330;Initial Catalog=Pharma360Seguridad;User ID=sa;Password=P360Local;Encrypt=False"
-            Using login As New Pharma360.frmLogin()
-                login.ToggleSwitchAmbienteProduccion.IsOn = True
-                login.TextEditUsuario.Text = "admin"
-                login.TextEditClave.Text = "Pharma360!"
-                Dim tarea = login.conectarseaP360Async()
-                While Not tarea.IsCompleted
-                    Application.DoEvents()
-                    Threading.Thread.Sleep(10)
-                End While
-                Pharma360.cerrarP360WaitForm()
-                conectado = tarea.Result
-            End Using
-        End If
-        Assert.True(conectado, "el administrador no pudo conectarse")
-        Pharma360.vg_connectionStringP360 = Pharma360.GetConnectionStringySeteaAmbienteP360(True)
+        ConectarAdministrador(conectado)
     End Sub
 
     ' Anular un pedido: un clic en el motivo abre su lista con los motivos de anulación.
     <Fact>
     Public Sub MotivoAnulacion_UnClicAbreLaListaDeMotivos()
-        JobsVentanaPrincipal2Tests.Ejecutar("INSERT INTO mobile.T_CATALOGOS_MOBILE (Catalog_type_code, Catalog_type, Catalog_name) VALUES (@p0, 'ANULACION', @p1)", Pharma360.vg_catalogTypeCodeMotivosAnulacionPedido, "Motivo " & n)
+        Ejecutar("INSERT INTO mobile.T_CATALOGOS_MOBILE (Catalog_type_code, Catalog_type, Catalog_name) VALUES (@p0, 'ANULACION', @p1)", Pharma360.vg_catalogTypeCodeMotivosAnulacionPedido, "Motivo " & n)
         Using f As New Pharma360.frmMotivosAnulacionDevolucion("anulado")
             f.Show()
             Application.DoEvents()
             Dim motivo = f.LookUpEditMotivo
-            JobsVentanaPrincipal2Tests.Llamar(motivo, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, motivo.Width - 8, motivo.Height \ 2, 0))
+            Llamar(motivo, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, motivo.Width - 8, motivo.Height \ 2, 0))
             Assert.True(motivo.DroppedDown, "la lista de motivos no se abrió")
             Assert.Contains("Motivo " & n, motivo.Items.Cast(Of Object)().Select(Function(c) motivo.GetItemText(c)))
             motivo.DroppedDown = False
@@ -47,21 +31,21 @@ Public Class JobsCeldasEditoresTests
     ' Planes de exclusión: el primer ítem de un plan, grabado, es la única fila de la grilla de ítems (sin fila en blanco).
     <Fact>
     Public Sub PlanExclusion_ElPrimerItemGrabadoNoDejaFilaEnBlanco()
-        JobsVentanaPrincipal2Tests.Ejecutar("INSERT INTO dbo.T_PLANEXCLUSION_ITEMS (COD_EXCLUSION, VERSION, DESCRIPCION) VALUES (@p0, 'V', 'Plan')", n)
+        Ejecutar("INSERT INTO dbo.T_PLANEXCLUSION_ITEMS (COD_EXCLUSION, VERSION, DESCRIPCION) VALUES (@p0, 'V', 'Plan')", n)
         Using f As New Pharma360.frmAdministracionPlanExclusion()
-            JobsVentanaPrincipal2Tests.Responder(Sub() f.Show())
+            Responder(Sub() f.Show())
             Dim planes = f.GridViewControlPlanesExclusion
             planes.FocusedRowHandle = Enumerable.Range(0, planes.RowCount).First(Function(h) CInt(planes.GetRowCellValue(h, "COD_EXCLUSION")) = n)
             Dim v = f.DataGridView_planescomerciales_tabla
             f.ToolStripButton50.PerformClick()
             v.SetRowCellValue(v.FocusedRowHandle, "ITEM_COD", "IA" & n)
             v.SetRowCellValue(v.FocusedRowHandle, "MOTIVO", "Motivo " & n)
-            JobsVentanaPrincipal2Tests.Responder(Sub() v.UpdateCurrentRow())
-            JobsVentanaPrincipal2Tests.Responder(Sub() f.btngrabarDetallePlanExclusion.PerformClick())
+            Responder(Sub() v.UpdateCurrentRow())
+            Responder(Sub() f.btngrabarDetallePlanExclusion.PerformClick())
             Application.DoEvents()
             Assert.Equal(1, f.GridControlControlPlanesExclusionItemsaExcluir.Controls.OfType(Of DataGridView)().Single().Rows.Count)
         End Using
-        Assert.Equal(1, CInt(JobsVentanaPrincipal2Tests.Ejecutar("SELECT COUNT(*) FROM dbo.T_PLANEXCLUSION_ITEMS_DET WHERE COD_EXCLUSION = @p0", n)))
+        Assert.Equal(1, CInt(Ejecutar("SELECT COUNT(*) FROM dbo.T_PLANEXCLUSION_ITEMS_DET WHERE COD_EXCLUSION = @p0", n)))
     End Sub
 
 End Class

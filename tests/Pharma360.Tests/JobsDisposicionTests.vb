@@ -9,26 +9,14 @@ Public Class JobsDisposicionTests
 
     Sub New(principal As JobsVentanaPrincipal2Tests.VentanaPrincipal)
         Me.principal = principal
-        Using login As New Pharma360.frmLogin()
-            login.ToggleSwitchAmbienteProduccion.IsOn = True
-            login.TextEditUsuario.Text = "admin"
-            login.TextEditClave.Text = "Pharma360!"
-            Dim tarea = login.conectarseaP360Async()
-            While Not tarea.IsCompleted : Application.DoEvents() : Threading.Thread.Sleep(10) : End While
-            Pharma360.cerrarP360WaitForm()
-            Assert.True(tarea.Result, "el administrador no pudo conectarse")
-        End Using
+        EntrarComoAdministrador()
     End Sub
-
-    Private Shared Function Descendientes(c As Control) As IEnumerable(Of Control)
-        Return c.Controls.Cast(Of Control)().SelectMany(Function(h) {h}.Concat(Descendientes(h)))
-    End Function
 
     ' Información Procesos: el clic en el centro del botón de refrescar llega al botón (su etiqueta, en Tahoma, no lo cubre).
     <Fact>
     Public Sub InformacionProcesos_ElBotonRefrescarRecibeElClic()
         Dim b = principal.Ventana.btnRefrescarInformacionProcesos
-        JobsVentanaPrincipal2Tests.MostrarPagina(b)
+        MostrarPagina(b)
         Assert.Same(b, b.Parent.GetChildAtPoint(New Drawing.Point(b.Left + b.Width \ 2, b.Top + b.Height \ 2)))
     End Sub
 
@@ -38,7 +26,7 @@ Public Class JobsDisposicionTests
         Using f As New Pharma360.frmGestionCiclosFichero()
             f.Show()
             Application.DoEvents()
-            Dim items = Descendientes(f.RibbonControl1).OfType(Of ToolStrip)().SelectMany(Function(t) t.Items.Cast(Of ToolStripItem)()).ToList()
+            Dim items = TodosLosControles(f.RibbonControl1).OfType(Of ToolStrip)().SelectMany(Function(t) t.Items.Cast(Of ToolStripItem)()).ToList()
             For Each texto In {"Crear nuevo ciclo", "Grabar información"}
                 Assert.Equal(ToolStripItemPlacement.Main, items.Single(Function(i) i.Text = texto).Placement)
             Next

@@ -1,4 +1,3 @@
-Imports System.Data.SqlClient
 Imports System.Windows.Forms
 
 ' Pantallas cuyos enlaces de datos (BindingSource) se rompen bajo Mono: la grilla de ítems del plan de exclusión
@@ -9,62 +8,12 @@ Public Class JobsEnlacesDatosTests
     Implements IClassFixture(Of JobsVentanaPrincipal2Tests.VentanaPrincipal)
 
     Private ReadOnly principal As JobsVentanaPrincipal2Tests.VentanaPrincipal
-    Private ReadOnly n As Integer = 100000 + Math.Abs(Guid.NewGuid().GetHashCode() Mod 800000)
+    Private ReadOnly n As Integer = NumeroUnico()
     Private Shared conectado As Boolean
 
     Sub New(principal As JobsVentanaPrincipal2Tests.VentanaPrincipal)
         Me.principal = principal
-        If Not conectado Then
-            Pharma360.My.MySettings.Default("Pharma360SeguridadConnectionString") = "Data Source=127.0.0.1,14330;Initial Catalog=Pharma360Seguridad;User ID=sa;Password=P360Local;Encrypt=False"
-            Using login As New Pharma360.frmLogin()
-                login.ToggleSwitchAmbienteProduccion.IsOn = True
-                login.TextEditUsuario.Text = "admin"
-                login.TextEditClave.Text = "Pharma360!"
-                Dim tarea = login.conectarseaP360Async()
-                While Not tarea.IsCompleted
-                    Application.DoEvents()
-                    Threading.Thread.Sleep(10)
-                End While
-                Pharma360.cerrarP360WaitForm()
-                conectado = tarea.Result
-            End Using
-        End If
-        Assert.True(conectado, "el administrador no pudo conectarse")
-        Pharma360.vg_connectionStringP360 = Pharma360.GetConnectionStringySeteaAmbienteP360(True)
-    End Sub
-
-    Private Shared Function Ejecutar(sql As String, ParamArray valores As Object()) As Object
-        Using cn As New SqlConnection(Pharma360.My.MySettings.Default.Pharma360ConnectionStringProduccion), cmd As New SqlCommand(sql, cn)
-            For i = 0 To valores.Length - 1
-                cmd.Parameters.AddWithValue("@p" & i, valores(i))
-            Next
-            cn.Open()
-            Return cmd.ExecuteScalar()
-        End Using
-    End Function
-
-    ' Ejecuta una acción del usuario respondiendo Sí a cada cuadro modal.
-    Private Shared Sub Responder(accion As Action)
-        Using reloj As New Timer() With {.Interval = 200}
-            AddHandler reloj.Tick, Sub()
-                                       For Each f As Form In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.Modal).ToList()
-                                           f.DialogResult = DialogResult.Yes
-                                           f.Close()
-                                       Next
-                                   End Sub
-            reloj.Start()
-            accion()
-            reloj.Stop()
-        End Using
-    End Sub
-
-    ' El usuario abre las pestañas que contienen el control.
-    Private Shared Sub MostrarPagina(c As Control)
-        While c IsNot Nothing
-            If TypeOf c Is TabPage AndAlso TypeOf c.Parent Is TabControl Then CType(c.Parent, TabControl).SelectedTab = CType(c, TabPage)
-            c = c.Parent
-        End While
-        Application.DoEvents()
+        ConectarAdministrador(conectado)
     End Sub
 
     Private Shared Function Valores(v As DevExpress.XtraGrid.Views.Grid.GridView, columna As String) As List(Of String)

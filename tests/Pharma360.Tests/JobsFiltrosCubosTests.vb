@@ -8,55 +8,23 @@ Public Class JobsFiltrosCubosTests
     Implements IClassFixture(Of VentanaPrincipal1Fixture)
 
     Private ReadOnly f As Pharma360.frmPharma360
-    Private ReadOnly n As Integer = 100000 + Math.Abs(Guid.NewGuid().GetHashCode() Mod 800000)
+    Private ReadOnly n As Integer = NumeroUnico()
 
     Sub New(fixture As VentanaPrincipal1Fixture)
         f = fixture.Form
     End Sub
 
-    Private Shared Function Ejecutar(sql As String, ParamArray valores As Object()) As Object
-        Return JobsVentanaPrincipal1Tests.Ejecutar(sql, valores)
-    End Function
-
     ' Ejecuta la acción aceptando cada cuadro modal; devuelve título y texto de los cuadros vistos.
     Private Shared Function Responder(accion As Action) As List(Of String)
-        Dim vistos As New List(Of String)
-        Using reloj As New Timer() With {.Interval = 200}
-            AddHandler reloj.Tick, Sub()
-                                       For Each m As Form In Application.OpenForms.Cast(Of Form)().ToList()
-                                           If Not m.Modal Then Continue For
-                                           Dim campo = m.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-                                           vistos.Add(m.Text & ": " & If(campo Is Nothing, "", CStr(campo.GetValue(m))))
-                                           m.DialogResult = DialogResult.OK
-                                           m.Close()
-                                       Next
-                                   End Sub
-            reloj.Start()
-            accion()
-            Application.DoEvents()
-            reloj.Stop()
-        End Using
-        Return vistos
+        Return AyudasComunes.Responder(Sub()
+                                           accion()
+                                           Application.DoEvents()
+                                       End Sub, DialogResult.OK)
     End Function
-
-    ' Los controles de un contenedor y de todos sus hijos.
-    Private Shared Function Controles(c As Control) As IEnumerable(Of Control)
-        Return c.Controls.Cast(Of Control)().SelectMany(Function(h) {h}.Concat(Controles(h)))
-    End Function
-
-    ' Abre las pestañas que contienen al control.
-    Private Shared Sub Mostrar(c As Control)
-        Dim x = c
-        While x.Parent IsNot Nothing
-            If TypeOf x Is TabPage AndAlso TypeOf x.Parent Is TabControl Then CType(x.Parent, TabControl).SelectedTab = CType(x, TabPage)
-            x = x.Parent
-        End While
-        Application.DoEvents()
-    End Sub
 
     ' Marca en el árbol del panel de filtros, como el usuario, el nodo cuyo campo tiene el valor dado.
     Private Shared Sub Marcar(arbol As Control, campo As String, valor As Object)
-        Dim tv = Controles(arbol).OfType(Of TreeView)().Single()
+        Dim tv = TodosLosControles(arbol).OfType(Of TreeView)().Single()
         Dim nodos = tv.Nodes.Cast(Of TreeNode)().SelectMany(Function(t) {t}.Concat(t.Nodes.Cast(Of TreeNode)()))
         nodos.Single(Function(t) Equals(CType(t.Tag, DevExpress.XtraTreeList.Nodes.TreeListNode).GetValue(campo), valor)).Checked = True
     End Sub
@@ -74,7 +42,7 @@ Public Class JobsFiltrosCubosTests
                                        p.Show()
                                    End Sub))
             Assert.Empty(pedidos().Except(antes))
-            Dim lista = CType(Controles(p).OfType(Of ToolStrip)().SelectMany(Function(t) t.Items.OfType(Of ToolStripControlHost)()).First(Function(h) h.Tag Is p.BarEditItemP360ModulesList).Control, ComboBox)
+            Dim lista = CType(TodosLosControles(p).OfType(Of ToolStrip)().SelectMany(Function(t) t.Items.OfType(Of ToolStripControlHost)()).First(Function(h) h.Tag Is p.BarEditItemP360ModulesList).Control, ComboBox)
             Assert.Empty(Responder(Sub() lista.SelectedIndex = lista.FindStringExact("Pedidos " & n)))
             Assert.Single(pedidos().Except(antes))
         Finally
@@ -86,7 +54,7 @@ Public Class JobsFiltrosCubosTests
     ' Barra de estado, apariencias: la elegida en la galería pasa a ser la del programa.
     <Fact>
     Public Sub Apariencias_LaElegidaEnLaBarraDeEstadoSeAplica()
-        Dim galeria = Controles(f).OfType(Of ToolStrip)().SelectMany(Function(t) t.Items.OfType(Of ToolStripDropDownItem)()).First(Function(i) i.Tag Is f.SkinRibbonGalleryBarItemLookandFeelP360)
+        Dim galeria = TodosLosControles(f).OfType(Of ToolStrip)().SelectMany(Function(t) t.Items.OfType(Of ToolStripDropDownItem)()).First(Function(i) i.Tag Is f.SkinRibbonGalleryBarItemLookandFeelP360)
         Dim otra = galeria.DropDownItems.Cast(Of ToolStripItem)().First(Function(i) i.Text <> DevExpress.LookAndFeel.UserLookAndFeel.Default.SkinName)
         otra.PerformClick()
         Assert.Equal(otra.Text, DevExpress.LookAndFeel.UserLookAndFeel.Default.SkinName)
@@ -103,7 +71,7 @@ Public Class JobsFiltrosCubosTests
                 ventana.Controls.Add(centro)
                 Responder(Sub() ventana.Show())
                 Dim b2b = centro.NavBar_Item_GeneracionInformacionB2B
-                Dim enlace = Controles(centro.barraNavegacionReportes).OfType(Of LinkLabel)().Single(Function(l) l.Text = b2b.Caption)
+                Dim enlace = TodosLosControles(centro.barraNavegacionReportes).OfType(Of LinkLabel)().Single(Function(l) l.Text = b2b.Caption)
                 Responder(Sub() CType(enlace.Tag, DevExpress.XtraNavBar.NavBarItemLink).PerformClick())
                 Assert.Equal(b2b.Caption, centro.LabelControlNombreReporteVigente.Text)
             End Using
@@ -120,7 +88,7 @@ Public Class JobsFiltrosCubosTests
         Ejecutar("INSERT INTO prescr.T_CRUCE_FICHERO (cod_fichero, cod_visitado, tipo_visitado, cod_colab) VALUES (@p0, @p1, 'MEDICO', 1)", cod, "FM" & n)
         Using v As New Pharma360.frmGestionFicherosPanelyCiclos()
             Responder(Sub() v.Show())
-            Dim boton = Controles(v).OfType(Of Button)().Single(Function(b) b.Text = "Panel " & n & " [" & cod & "]")
+            Dim boton = TodosLosControles(v).OfType(Of Button)().Single(Function(b) b.Text = "Panel " & n & " [" & cod & "]")
             Responder(Sub() boton.PerformClick())
             Assert.Equal("Dra. " & n, v.GridView_FicheroPanelMedico.GetRowCellValue(0, "nombre_medico"))
             Assert.Equal(1, v.GridView_FicheroPanelMedico.RowCount)
@@ -145,7 +113,7 @@ Public Class JobsFiltrosCubosTests
             Ejecutar("INSERT INTO dbo.T_EJECUCIONES_PROCESOS (PROCESO, ANIO, MES, fecha_ord) VALUES ('FACT_VENTAS', @p0, @p1, @p2)", anio, mes.ToString("00"), New Date(anio, mes, 1))
         Next
         Dim uc = f.UserControlFiltrosGeneralesPrincipal
-        Mostrar(uc)
+        MostrarPagina(uc)
         uc.CargaDatosArbolesComunes()
         Responder(Sub() uc.btnFiltrosVentas.PerformClick())
         Marcar(uc.TreeList_FechasEjecucionesProcesos, "FECHAHIJA", New Date(anio, 3, 1))

@@ -1,4 +1,3 @@
-Imports System.Data.SqlClient
 Imports System.Windows.Forms
 
 ' Procesos de las pantallas de mantenimiento (funciones FFVV, packs, NUR, códigos de ítems, planes de exclusión,
@@ -8,63 +7,15 @@ Imports System.Windows.Forms
 <Collection("VariablesGlobalesP360")>
 Public Class JobsFormulariosATests
 
-    Private ReadOnly n As Integer = 100000 + Math.Abs(Guid.NewGuid().GetHashCode() Mod 800000)
+    Private ReadOnly n As Integer = NumeroUnico()
     Private Shared conectado As Boolean
 
     Sub New()
-        If Not conectado Then
-            Pharma360.My.MySettings.Default("Pharma360SeguridadConnectionString") = "Data Source=127.0.0.1,14330;Initial Catalog=Pharma360Seguridad;User ID=sa;Password=P360Local;Encrypt=False"
-            Using login As New Pharma360.frmLogin()
-                login.ToggleSwitchAmbienteProduccion.IsOn = True
-                login.TextEditUsuario.Text = "admin"
-                login.TextEditClave.Text = "Pharma360!"
-                Dim tarea = login.conectarseaP360Async()
-                While Not tarea.IsCompleted
-                    Application.DoEvents()
-                    Threading.Thread.Sleep(10)
-                End While
-                Pharma360.cerrarP360WaitForm()
-                conectado = tarea.Result
-            End Using
-        End If
-        Assert.True(conectado, "el administrador no pudo conectarse")
-        Pharma360.vg_connectionStringP360 = Pharma360.GetConnectionStringySeteaAmbienteP360(True)
+        ConectarAdministrador(conectado)
     End Sub
 
-    Private Shared Function Ejecutar(sql As String, ParamArray valores As Object()) As Object
-        Using cn As New SqlConnection(Pharma360.My.MySettings.Default.Pharma360ConnectionStringProduccion), cmd As New SqlCommand(sql, cn)
-            For i = 0 To valores.Length - 1
-                cmd.Parameters.AddWithValue("@p" & i, valores(i))
-            Next
-            cn.Open()
-            Return cmd.ExecuteScalar()
-        End Using
-    End Function
-
-    ' Ejecuta una acción del usuario respondiendo a cada cuadro modal (MsgBox, MessageBox) con la respuesta dada;
-    ' devuelve los títulos y textos de los cuadros mostrados.
-    Private Shared Function Responder(accion As Action, Optional respuesta As DialogResult = DialogResult.Yes) As List(Of String)
-        Dim vistos As New List(Of String)
-        Using reloj As New Timer() With {.Interval = 200}
-            AddHandler reloj.Tick, Sub()
-                                       For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
-                                           If Not f.Modal Then Continue For
-                                           Dim campo = f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-                                           vistos.Add(f.Text & ": " & If(campo Is Nothing, "", CStr(campo.GetValue(f))))
-                                           f.DialogResult = respuesta
-                                           f.Close()
-                                       Next
-                                   End Sub
-            reloj.Start()
-            accion()
-            reloj.Stop()
-        End Using
-        Return vistos
-    End Function
-
     Private Shared Sub Clic(control As Object, nombre As String)
-        Dim m = control.GetType().GetMethod(nombre, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.Instance)
-        m.Invoke(control, {control, EventArgs.Empty})
+        Llamar(control, nombre, control, EventArgs.Empty)
     End Sub
 
     ' Termina la edición de la fila enfocada como al salir de ella: la valida (una alerta de validación la rechaza).
@@ -73,15 +24,6 @@ Public Class JobsFormulariosATests
         Dim alertas = Responder(Sub() valida = v.UpdateCurrentRow())
         Assert.True(valida, String.Join(" | ", alertas))
     End Sub
-
-    ' Abre la pantalla como el programa (Show); las alertas que muestre al cargar se cierran.
-    Private Shared Function Abrir(Of T As Form)(f As T) As T
-        Responder(Sub()
-                      f.Show()
-                      Application.DoEvents()
-                  End Sub)
-        Return f
-    End Function
 
     ' Funciones FFVV: una función nueva escrita en la grilla se graba en T_FUNCION al confirmar.
     <Fact>

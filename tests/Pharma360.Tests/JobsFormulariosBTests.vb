@@ -1,4 +1,3 @@
-Imports System.Data.SqlClient
 Imports System.Windows.Forms
 
 ' Trabajos de las pantallas de ficheros, perfiles, pesos, planes, sectores, validación integral, campos
@@ -8,10 +7,10 @@ Imports System.Windows.Forms
 Public Class JobsFormulariosBTests
 
     Private Shared conectado As Boolean
-    Private ReadOnly n As Integer = 100000 + Math.Abs(Guid.NewGuid().GetHashCode() Mod 800000)
+    Private ReadOnly n As Integer = NumeroUnico()
 
     Sub New()
-        If Not conectado Then Conecta(True)
+        If Not conectado Then EntrarComoAdministrador()
         conectado = True
         Dim cadena As String = Pharma360.My.MySettings.Default.Pharma360ConnectionStringEntornoP360Produccion
         Pharma360.My.MySettings.Default("Pharma360ConnectionStringProduccion") = cadena
@@ -19,33 +18,15 @@ Public Class JobsFormulariosBTests
         Pharma360.vg_usuario = "admin"
     End Sub
 
-    ' El admin entra por frmLogin al ambiente indicado; al cambiar de ambiente se recarga la configuración global.
-    Private Shared Sub Conecta(produccion As Boolean)
-        Using login As New Pharma360.frmLogin()
-            login.ToggleSwitchAmbienteProduccion.IsOn = produccion
-            login.TextEditUsuario.Text = "admin"
-            login.TextEditClave.Text = "Pharma360!"
-            Dim t = login.conectarseaP360Async()
-            While Not t.IsCompleted : Application.DoEvents() : Threading.Thread.Sleep(10) : End While
-            Pharma360.cerrarP360WaitForm()
-            Assert.True(t.Result, "no se pudo conectar al admin")
-        End Using
-    End Sub
-
-    ' Vuelve a entrar para que la configuración global (fichero vigente) se cargue con las filas de la prueba.
+    ' Vuelve a entrar (al ambiente de pruebas y al productivo): al cambiar de ambiente se recarga la configuración global
+    ' (fichero vigente) con las filas de la prueba.
     Private Shared Sub Reconecta()
-        Conecta(False)
-        Conecta(True)
+        EntrarComoAdministrador(False)
+        EntrarComoAdministrador(True)
     End Sub
 
     Private Shared Function Sql(texto As String, ParamArray valores As Object()) As Object
-        Using cn As New SqlConnection(Pharma360.My.MySettings.Default.Pharma360ConnectionStringProduccion), cmd As New SqlCommand(texto, cn)
-            For i = 0 To valores.Length - 1
-                cmd.Parameters.AddWithValue("@p" & i, valores(i))
-            Next
-            cn.Open()
-            Return cmd.ExecuteScalar()
-        End Using
+        Return Ejecutar(texto, valores)
     End Function
 
     ''' <summary>
@@ -54,22 +35,17 @@ Public Class JobsFormulariosBTests
     ''' </summary>
     Private Shared Function Responde(accion As Action, ParamArray respuestas As DialogResult()) As List(Of String)
         Dim vistos As New List(Of String)
-        Using reloj As New Timer() With {.Interval = 200}
-            AddHandler reloj.Tick, Sub()
-                                       For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
-                                           If Not f.Modal OrElse Not f.GetType().Name.Contains("MessageBox") Then Continue For
-                                           Dim campo = f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-                                           Dim respuesta As DialogResult = If(respuestas.Length = 0, DialogResult.Yes, respuestas(Math.Min(vistos.Count, respuestas.Length - 1)))
-                                           vistos.Add(f.Text & ": " & If(campo Is Nothing, "", CStr(campo.GetValue(f))))
-                                           Dim botones = f.Controls.OfType(Of Button)().ToList()
-                                           Dim boton = If(botones.FirstOrDefault(Function(b) b.DialogResult = respuesta), botones.FirstOrDefault(Function(b) b.DialogResult = DialogResult.OK))
-                                           If boton IsNot Nothing Then boton.PerformClick() Else f.DialogResult = respuesta
-                                       Next
-                                   End Sub
-            reloj.Start()
-            accion()
-            reloj.Stop()
-        End Using
+        ConReloj(200, Sub()
+                          For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                              If Not f.Modal OrElse Not f.GetType().Name.Contains("MessageBox") Then Continue For
+                              Dim campo = f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+                              Dim respuesta As DialogResult = If(respuestas.Length = 0, DialogResult.Yes, respuestas(Math.Min(vistos.Count, respuestas.Length - 1)))
+                              vistos.Add(f.Text & ": " & If(campo Is Nothing, "", CStr(campo.GetValue(f))))
+                              Dim botones = f.Controls.OfType(Of Button)().ToList()
+                              Dim boton = If(botones.FirstOrDefault(Function(b) b.DialogResult = respuesta), botones.FirstOrDefault(Function(b) b.DialogResult = DialogResult.OK))
+                              If boton IsNot Nothing Then boton.PerformClick() Else f.DialogResult = respuesta
+                          Next
+                      End Sub, accion)
         Return vistos
     End Function
 

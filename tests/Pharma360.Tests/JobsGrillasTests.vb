@@ -1,4 +1,3 @@
-Imports System.Data.SqlClient
 Imports System.Reflection
 Imports System.Runtime.InteropServices
 Imports System.Windows.Forms
@@ -12,28 +11,12 @@ Public Class JobsGrillasTests
     Implements IClassFixture(Of JobsVentanaPrincipal2Tests.VentanaPrincipal)
 
     Private ReadOnly principal As JobsVentanaPrincipal2Tests.VentanaPrincipal
-    Private ReadOnly n As Integer = 100000 + Math.Abs(Guid.NewGuid().GetHashCode() Mod 800000)
+    Private ReadOnly n As Integer = NumeroUnico()
     Private Shared conectado As Boolean
 
     Sub New(principal As JobsVentanaPrincipal2Tests.VentanaPrincipal)
         Me.principal = principal
-        If Not conectado Then
-            Pharma360.My.MySettings.Default("Pharma360SeguridadConnectionString") = "Data Source=127.0.0.1,14330;Initial Catalog=Pharma360Seguridad;User ID=sa;Password=P360Local;Encrypt=False"
-            Using login As New Pharma360.frmLogin()
-                login.ToggleSwitchAmbienteProduccion.IsOn = True
-                login.TextEditUsuario.Text = "admin"
-                login.TextEditClave.Text = "Pharma360!"
-                Dim tarea = login.conectarseaP360Async()
-                While Not tarea.IsCompleted
-                    Application.DoEvents()
-                    Threading.Thread.Sleep(10)
-                End While
-                Pharma360.cerrarP360WaitForm()
-                conectado = tarea.Result
-            End Using
-        End If
-        Assert.True(conectado, "el administrador no pudo conectarse")
-        Pharma360.vg_connectionStringP360 = Pharma360.GetConnectionStringySeteaAmbienteP360(True)
+        ConectarAdministrador(conectado)
     End Sub
 
     Private ReadOnly Property P As Pharma360.frmPharma360
@@ -42,59 +25,11 @@ Public Class JobsGrillasTests
         End Get
     End Property
 
-    Private Shared Function Ejecutar(sql As String, ParamArray valores As Object()) As Object
-        Return EjecutarEn(Pharma360.My.MySettings.Default.Pharma360ConnectionStringProduccion, sql, valores)
-    End Function
-
-    Private Shared Function EjecutarEn(cadena As String, sql As String, ParamArray valores As Object()) As Object
-        Using cn As New SqlConnection(cadena), cmd As New SqlCommand(sql, cn)
-            For i = 0 To valores.Length - 1
-                cmd.Parameters.AddWithValue("@p" & i, valores(i))
-            Next
-            cn.Open()
-            Return cmd.ExecuteScalar()
-        End Using
-    End Function
-
     ' Ejecuta la acción del usuario respondiendo Sí a cada cuadro de mensaje; un diálogo propio del programa lo llena
     ' "preparar" y se acepta; devuelve los títulos y textos de los cuadros mostrados.
     Private Shared Function Responder(accion As Action, Optional preparar As Action(Of Form) = Nothing) As List(Of String)
-        Dim vistos As New List(Of String)
-        Using reloj As New Timer() With {.Interval = 200}
-            AddHandler reloj.Tick, Sub()
-                                       For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
-                                           If Not f.Modal Then Continue For
-                                           Dim campo = f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
-                                           vistos.Add(f.Text & ": " & If(campo Is Nothing, "", CStr(campo.GetValue(f))))
-                                           If campo Is Nothing AndAlso preparar IsNot Nothing Then preparar(f)
-                                           f.DialogResult = If(campo Is Nothing, DialogResult.OK, DialogResult.Yes)
-                                           f.Close()
-                                       Next
-                                   End Sub
-            reloj.Start()
-            accion()
-            reloj.Stop()
-        End Using
-        Return vistos
+        Return AyudasComunes.Responder(accion, preparar:=preparar, aceptarDialogos:=True)
     End Function
-
-    Private Shared Function Abrir(Of T As Form)(f As T) As T
-        Responder(Sub()
-                      f.Show()
-                      Application.DoEvents()
-                  End Sub)
-        Return f
-    End Function
-
-    ' El usuario abre las pestañas que contienen el control.
-    Private Shared Sub MostrarPagina(c As Control)
-        Dim x = c
-        While x.Parent IsNot Nothing
-            If TypeOf x Is TabPage AndAlso TypeOf x.Parent Is TabControl Then CType(x.Parent, TabControl).SelectedTab = CType(x, TabPage)
-            x = x.Parent
-        End While
-        Application.DoEvents()
-    End Sub
 
     ' La grilla que el usuario ve dentro del control de DevExpress.
     Private Shared Function Celdas(g As DevExpress.XtraGrid.GridControl) As DataGridView
@@ -138,7 +73,7 @@ Public Class JobsGrillasTests
     Public Sub Pedidos_LaListaSeRecargaTrasAnularElUltimoPedido()
         Pedido() : Pedido()
         Dim motivo = CInt(Ejecutar("INSERT INTO mobile.T_CATALOGOS_MOBILE (Catalog_type_code, Catalog_type, Catalog_name) VALUES (@p0, 'ANULACION', @p1); SELECT SCOPE_IDENTITY()", Pharma360.vg_catalogTypeCodeMotivosAnulacionPedido, "Motivo " & n))
-        Using f = Abrir(New Pharma360.frmGestionPedidos())
+        Using f = Abrir(New Pharma360.frmGestionPedidos(), aceptarDialogos:=True)
             Dim v = f.GridViewPedidos, filas = v.RowCount, grilla = Celdas(f.GridControlPedidos)
             Dim celda = grilla.GetCellDisplayRectangle(2, filas - 1, False)
             Dim vistos = Responder(Sub()
@@ -162,7 +97,7 @@ Public Class JobsGrillasTests
         Dim diaMaximo = Pharma360.vg_dia_maximo_cambio
         Pharma360.vg_dia_maximo_cambio = 31
         Try
-            Using f = Abrir(New Pharma360.frmGestionTiempoNoPromocional())
+            Using f = Abrir(New Pharma360.frmGestionTiempoNoPromocional(), aceptarDialogos:=True)
                 Responder(Sub() f.SimpleButtonCrearInformacionTNP.PerformClick())
                 Dim v = f.GridViewGestionTiempoNoPromocional
                 Escribir(v, "cod_colab", n.ToString())
@@ -214,7 +149,7 @@ Public Class JobsGrillasTests
         Ejecutar("INSERT INTO dbo.T_COLABORADOR (COD_COLAB, CODIGO, NOMBRE) VALUES (@p0, @p1, @p2)", n, "S" & n, "Visitadora " & n)
         Dim seg = CInt(Ejecutar("INSERT INTO ddd.T_SEGMENTOS (DES_SEGMENTO) VALUES (@p0); SELECT SCOPE_IDENTITY()", "Segmento " & n))
         Ejecutar("INSERT INTO ddd.T_SEGMENTOSXCOLABORADOR (COD_SEG, COD_COLAB, ANIO, MES) VALUES (@p0, @p1, @p2, 'Marzo')", seg, n, anio)
-        Using f = Abrir(New Pharma360.frmColaboradoresxSegmento())
+        Using f = Abrir(New Pharma360.frmColaboradoresxSegmento(), aceptarDialogos:=True)
             Dim combo = f.cmbVersionSegmentosCompetitivosFuerzaVentas
             Responder(Sub() combo.SelectedIndex = combo.FindStringExact("Marzo-" & anio))
             Dim fila = Celdas(f.GridControlAsignacionSegmentosFuerzaVentas).Rows(0)
@@ -250,7 +185,7 @@ Public Class JobsGrillasTests
     <Fact>
     Public Sub CiclosFichero_DosCiclosNuevosSeguidosSeGraban()
         Dim inicios = {#1/1/2100#.AddDays(n Mod 9000), #1/1/2100#.AddDays(n Mod 9000 + 30)}
-        Using f = Abrir(New Pharma360.frmGestionCiclosFichero())
+        Using f = Abrir(New Pharma360.frmGestionCiclosFichero(), aceptarDialogos:=True)
             Dim v = f.GridViewGestionarCiclosFichero
             For Each inicio In inicios
                 Dim vistos = Responder(Sub()

@@ -1,4 +1,3 @@
-Imports System.Data.SqlClient
 Imports System.Windows.Forms
 
 ' Una sola ventana principal por clase: se abre tras conectar al administrador sembrado como lo hace frmLogin.
@@ -8,20 +7,8 @@ Public Class VentanaPrincipal1Fixture
     Public ReadOnly Linea As String = "L" & (1000 + Math.Abs(Guid.NewGuid().GetHashCode() Mod 9000))
 
     Sub New()
-        Pharma360.My.MySettings.Default("Pharma360SeguridadConnectionString") = Pharma360.My.MySettings.Default.Pharma360ConnectionStringProduccion.Replace("Catalog=Pharma360;", "Catalog=Pharma360Seguridad;")
-        Using login As New Pharma360.frmLogin()
-            login.ToggleSwitchAmbienteProduccion.IsOn = True
-            login.TextEditUsuario.Text = "admin"
-            login.TextEditClave.Text = "Pharma360!"
-            Dim tarea = login.conectarseaP360Async()
-            While Not tarea.IsCompleted
-                Application.DoEvents()
-                Threading.Thread.Sleep(10)
-            End While
-            Pharma360.cerrarP360WaitForm()
-            If Not tarea.Result Then Throw New InvalidOperationException("el administrador no pudo conectarse")
-        End Using
-        JobsVentanaPrincipal1Tests.Ejecutar("INSERT INTO dbo.T_LINEAS (COD_LINEA, NOMBRE) VALUES (@p0, @p1)", Linea, "Linea " & Linea)
+        EntrarComoAdministrador()
+        Ejecutar("INSERT INTO dbo.T_LINEAS (COD_LINEA, NOMBRE) VALUES (@p0, @p1)", Linea, "Linea " & Linea)
         Form = New Pharma360.frmPharma360()
         Form.Show()
         Application.DoEvents()
@@ -41,42 +28,12 @@ Public Class JobsVentanaPrincipal1Tests
 
     Private ReadOnly fx As VentanaPrincipal1Fixture
     Private ReadOnly f As Pharma360.frmPharma360
-    Private ReadOnly n As Integer = 100000 + Math.Abs(Guid.NewGuid().GetHashCode() Mod 800000)
+    Private ReadOnly n As Integer = NumeroUnico()
 
     Sub New(fixture As VentanaPrincipal1Fixture)
         fx = fixture
         f = fixture.Form
     End Sub
-
-    Friend Shared Function Ejecutar(sql As String, ParamArray valores As Object()) As Object
-        Using cn As New SqlConnection(Pharma360.My.MySettings.Default.Pharma360ConnectionStringProduccion), cmd As New SqlCommand(sql, cn)
-            For i = 0 To valores.Length - 1
-                cmd.Parameters.AddWithValue("@p" & i, valores(i))
-            Next
-            cn.Open()
-            Return cmd.ExecuteScalar()
-        End Using
-    End Function
-
-    ' Ejecuta la acción respondiendo a cada cuadro modal con la respuesta dada; devuelve título y texto de los cuadros.
-    Private Shared Function Responder(accion As Action, Optional respuesta As DialogResult = DialogResult.Yes) As List(Of String)
-        Dim vistos As New List(Of String)
-        Using reloj As New Timer() With {.Interval = 200}
-            AddHandler reloj.Tick, Sub()
-                                       For Each m As Form In Application.OpenForms.Cast(Of Form)().ToList()
-                                           If Not m.Modal Then Continue For
-                                           Dim campo = m.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-                                           vistos.Add(m.Text & ": " & If(campo Is Nothing, "", CStr(campo.GetValue(m))))
-                                           m.DialogResult = respuesta
-                                           m.Close()
-                                       Next
-                                   End Sub
-            reloj.Start()
-            accion()
-            reloj.Stop()
-        End Using
-        Return vistos
-    End Function
 
     ' Como el usuario: abre las pestañas que contienen al control y lo pulsa.
     Private Shared Sub Pulsar(boton As Control)

@@ -1,4 +1,3 @@
-Imports System.Data.SqlClient
 Imports System.Reflection
 Imports System.Windows.Forms
 
@@ -32,70 +31,15 @@ Public Class JobsVentanaPrincipal2Tests
 
     Private ReadOnly principal As VentanaPrincipal
 
-    Friend ReadOnly n As Integer = 100000 + Math.Abs(Guid.NewGuid().GetHashCode() Mod 800000)
+    Friend ReadOnly n As Integer = NumeroUnico()
     Private Shared conectado As Boolean
 
     Sub New(principal As VentanaPrincipal)
         Me.principal = principal
-        If Not conectado Then
-            Pharma360.My.MySettings.Default("Pharma360SeguridadConnectionString") = "Data Source=127.0.0.1,14330;Initial Catalog=Pharma360Seguridad;User ID=sa;Password=P360Local;Encrypt=False"
-            Using login As New Pharma360.frmLogin()
-                login.ToggleSwitchAmbienteProduccion.IsOn = True
-                login.TextEditUsuario.Text = "admin"
-                login.TextEditClave.Text = "Pharma360!"
-                Dim tarea = login.conectarseaP360Async()
-                While Not tarea.IsCompleted
-                    Application.DoEvents()
-                    Threading.Thread.Sleep(10)
-                End While
-                Pharma360.cerrarP360WaitForm()
-                conectado = tarea.Result
-            End Using
-        End If
-        Assert.True(conectado, "el administrador no pudo conectarse")
-        Pharma360.vg_connectionStringP360 = Pharma360.GetConnectionStringySeteaAmbienteP360(True)
+        ConectarAdministrador(conectado)
     End Sub
 
-    Friend Shared Function Ejecutar(sql As String, ParamArray valores As Object()) As Object
-        Using cn As New SqlConnection(Pharma360.My.MySettings.Default.Pharma360ConnectionStringProduccion), cmd As New SqlCommand(sql, cn)
-            For i = 0 To valores.Length - 1
-                cmd.Parameters.AddWithValue("@p" & i, valores(i))
-            Next
-            cn.Open()
-            Return cmd.ExecuteScalar()
-        End Using
-    End Function
-
-    ' Ejecuta una acción del usuario respondiendo a cada cuadro de mensaje con la respuesta dada; un diálogo propio
-    ' del programa lo llena "preparar" como el usuario y se acepta (OK); devuelve los títulos y textos de los cuadros mostrados.
-    Friend Shared Function Responder(accion As Action, Optional respuesta As DialogResult = DialogResult.Yes, Optional preparar As Action(Of Form) = Nothing) As List(Of String)
-        Dim vistos As New List(Of String)
-        Using reloj As New Timer() With {.Interval = 200}
-            AddHandler reloj.Tick, Sub()
-                                       For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
-                                           If Not f.Modal Then Continue For
-                                           Dim campo = f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
-                                           vistos.Add(f.Text & ": " & If(campo Is Nothing, "", CStr(campo.GetValue(f))))
-                                           If preparar IsNot Nothing AndAlso campo Is Nothing Then
-                                               preparar(f)
-                                               f.DialogResult = DialogResult.OK
-                                           Else
-                                               f.DialogResult = respuesta
-                                           End If
-                                           f.Close()
-                                       Next
-                                   End Sub
-            reloj.Start()
-            accion()
-            reloj.Stop()
-        End Using
-        Return vistos
-    End Function
-
-    Friend Shared Sub Llamar(objeto As Object, nombre As String, ParamArray args As Object())
-        objeto.GetType().GetMethod(nombre, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance).Invoke(objeto, args)
-    End Sub
-
+    ' Abre la pantalla (Show) sin responder a sus cuadros: donde se esperan, la prueba la abre dentro de Responder y los cuenta.
     Private Shared Function Abrir(Of T As Form)(f As T) As T
         f.Show()
         Application.DoEvents()
@@ -113,16 +57,6 @@ Public Class JobsVentanaPrincipal2Tests
             Return principal.Ventana
         End Get
     End Property
-
-    ' El usuario abre las pestañas que contienen el control.
-    Friend Shared Sub MostrarPagina(c As Control)
-        Dim x = c
-        While x.Parent IsNot Nothing
-            If TypeOf x Is TabPage AndAlso TypeOf x.Parent Is TabControl Then CType(x.Parent, TabControl).SelectedTab = CType(x, TabPage)
-            x = x.Parent
-        End While
-        Application.DoEvents()
-    End Sub
 
     ' Fila nueva en la grilla como la escribe el usuario.
     Private Shared Sub FilaNueva(v As DevExpress.XtraGrid.Views.Grid.GridView, ParamArray valores As Object())

@@ -1,5 +1,3 @@
-Imports System.Windows.Forms
-
 ' El login (frmLogin) contra el sustituto de SQL Server, en el ambiente de pruebas: catálogos propios
 ' de estas pruebas creados desde src/Database, con el administrador sembrado (admin / Pharma360!).
 <Collection("VariablesGlobalesP360")>
@@ -26,19 +24,10 @@ Public Class LoginTests
         Return login
     End Function
 
-    ' El login espera la carga de las variables globales en el hilo de la interfaz, como en la aplicación.
-    Private Shared Function Espera(tarea As Task(Of Boolean)) As Boolean
-        While Not tarea.IsCompleted
-            Application.DoEvents()
-            Threading.Thread.Sleep(10)
-        End While
-        Return tarea.Result
-    End Function
-
     <Fact>
     Public Sub ElAdministradorEntraConSusPermisosYLasVariablesDelAmbiente()
         Using login As Pharma360.frmLogin = NuevoLogin("admin", "Pharma360!")
-            Dim conectado As Boolean = Espera(login.conectarseaP360Async())
+            Dim conectado As Boolean = EsperarTarea(login.conectarseaP360Async())
             Pharma360.cerrarP360WaitForm()
             Assert.True(conectado)
         End Using
@@ -58,17 +47,9 @@ Public Class LoginTests
     <Fact>
     Public Sub UnaClaveErroneaSeRechazaConLaAlerta()
         ' La alerta es modal: se cierra sola para que la prueba siga.
-        Dim cerrados As Integer = 0
-        Using login As Pharma360.frmLogin = NuevoLogin("admin", "clave-erronea"), reloj As New Timer() With {.Interval = 300}
-            AddHandler reloj.Tick, Sub()
-                                       For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
-                                           f.Close()
-                                           cerrados += 1
-                                       Next
-                                   End Sub
-            reloj.Start()
-            Dim conectado As Boolean = Espera(login.conectarseaP360Async())
-            reloj.Stop()
+        Dim cerrados As Integer, conectado As Boolean
+        Using login As Pharma360.frmLogin = NuevoLogin("admin", "clave-erronea")
+            cerrados = CerrarVentanasDurante(Sub() conectado = EsperarTarea(login.conectarseaP360Async()))
             Assert.False(conectado)
             Assert.Equal(String.Empty, login.TextEditClave.Text)
         End Using

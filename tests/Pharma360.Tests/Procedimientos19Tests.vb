@@ -1,32 +1,20 @@
 ' Procedimientos de procesamiento de cargas, validación integral, copias de versiones y sincronizaciones
 ' (src/Database/Principal/07_procedures_19.sql), llamados por las rutinas de Module_CapaAccesoDatos contra el sustituto de
 ' SQL Server en 127.0.0.1,14330 (catálogo de My.Settings), sobre filas propias de cada prueba (año y códigos únicos).
-Imports System.Data.SqlClient
 
 <Collection("VariablesGlobalesP360")>
 Public Class Procedimientos19Tests
 
     Private Shared siguienteAnio As Integer = 8300 + New Random().Next(700) * 2
     Private ReadOnly anio As Integer = Threading.Interlocked.Add(siguienteAnio, 2)
-    Private ReadOnly n As Integer = 100000 + Math.Abs(Guid.NewGuid().GetHashCode() Mod 800000)
+    Private ReadOnly n As Integer = NumeroUnico()
     Private ReadOnly seg As Integer = n, sup As Integer = n, rep1 As Integer = n + 1, rep2 As Integer = n + 2
     Private ReadOnly lin As String = n.ToString("X5"), item As String = "I" & n, cli As String = "C" & n
     Private ReadOnly pob1 As String = "P" & n, pob2 As String = "Q" & n, brick As String = "B" & n
 
     Sub New()
-        Pharma360.vg_connectionStringP360 = Pharma360.My.MySettings.Default.Pharma360ConnectionStringProduccion
-        Pharma360.vg_usuario = "pruebas19"
+        TrabajarComo("pruebas19")
     End Sub
-
-    Private Shared Function Ejecutar(sql As String, ParamArray valores As Object()) As Object
-        Using cn As New SqlConnection(Pharma360.My.MySettings.Default.Pharma360ConnectionStringProduccion), cmd As New SqlCommand(sql, cn)
-            For i = 0 To valores.Length - 1
-                cmd.Parameters.AddWithValue("@p" & i, valores(i))
-            Next
-            cn.Open()
-            Return cmd.ExecuteScalar()
-        End Using
-    End Function
 
     Private Shared Function Numero(sql As String, ParamArray valores As Object()) As Decimal
         Dim v = Ejecutar(sql, valores)

@@ -6,7 +6,7 @@ Imports System.Data.SqlClient
 <Collection("VariablesGlobalesP360")>
 Public Class Procedimientos20Tests
 
-    Private ReadOnly n As Integer = 100000 + Math.Abs(Guid.NewGuid().GetHashCode() Mod 800000)
+    Private ReadOnly n As Integer = NumeroUnico()
     Private ReadOnly colab As Integer, sup As Integer
     Private seg As Integer
     Private ReadOnly lin As String, pob As String, prov As String, item As String, cli As String, brick As String
@@ -16,16 +16,6 @@ Public Class Procedimientos20Tests
         colab = n : sup = n + 1
         lin = n.ToString("X5") : pob = "TP" & n : prov = "PV" & n : item = "TI" & n : cli = "TC" & n : brick = "TB" & n
     End Sub
-
-    Private Shared Function Ejecutar(sql As String, ParamArray valores As Object()) As Object
-        Using cn As New SqlConnection(Pharma360.My.MySettings.Default.Pharma360ConnectionStringProduccion), cmd As New SqlCommand(sql, cn)
-            For i = 0 To valores.Length - 1
-                cmd.Parameters.AddWithValue("@p" & i, valores(i))
-            Next
-            cn.Open()
-            Return cmd.ExecuteScalar()
-        End Using
-    End Function
 
     ' Línea, segmento, ítem propio, población, supervisor y colaborador (que visita la población en la versión vigente) y cliente.
     Private Sub Maestros()

@@ -1,32 +1,20 @@
 ' Procedimientos de distribución del presupuesto, forecast accuracy y despacho de pedidos
 ' (src/Database/Principal/07_procedures_21.sql), llamados por las rutinas de Module_CapaAccesoDatos contra el sustituto de
 ' SQL Server en 127.0.0.1,14330 (catálogo de My.Settings), sobre filas propias de cada prueba (años y códigos únicos).
-Imports System.Data.SqlClient
 
 <Collection("VariablesGlobalesP360")>
 Public Class Procedimientos21Tests
 
     Private Const Plan As String = "VENTA DIRECTA"
-    Private ReadOnly n As Integer = 100000 + Math.Abs(Guid.NewGuid().GetHashCode() Mod 800000)
+    Private ReadOnly n As Integer = NumeroUnico()
     ' Años base y de plan propios de cada prueba: los procedimientos trabajan sobre todo el año.
     Private Shared siguienteAnio As Integer = 2200 + New Random().Next(3000) * 2
     Private ReadOnly base As Integer = Threading.Interlocked.Add(siguienteAnio, 2), anio As Integer = base + 1
     Private ReadOnly itemA As String = "TA" & n, itemB As String = "TB" & n
 
     Sub New()
-        Pharma360.vg_connectionStringP360 = Pharma360.My.MySettings.Default.Pharma360ConnectionStringProduccion
-        Pharma360.vg_usuario = "pruebas21"
+        TrabajarComo("pruebas21")
     End Sub
-
-    Private Shared Function Ejecutar(sql As String, ParamArray valores As Object()) As Object
-        Using cn As New SqlConnection(Pharma360.My.MySettings.Default.Pharma360ConnectionStringProduccion), cmd As New SqlCommand(sql, cn)
-            For i = 0 To valores.Length - 1
-                cmd.Parameters.AddWithValue("@p" & i, valores(i))
-            Next
-            cn.Open()
-            Return cmd.ExecuteScalar()
-        End Using
-    End Function
 
     Private Shared Function Anios(ParamArray lista As Integer()) As DataTable
         Dim t = Pharma360.Module_FiltrosReportes.crearTablaFiltroReportes()

@@ -1,4 +1,3 @@
-Imports System.Data.SqlClient
 Imports System.Windows.Forms
 
 ' Vistas y procedimientos de src/Database cuyos resultados muestran las pantallas (estado de procesos, comisiones,
@@ -7,7 +6,7 @@ Imports System.Windows.Forms
 <Collection("VariablesGlobalesP360")>
 Public Class ProcedimientosResultadosTests
 
-    Private ReadOnly n As Integer = 100000 + Math.Abs(Guid.NewGuid().GetHashCode() Mod 800000)
+    Private ReadOnly n As Integer = NumeroUnico()
 
     Sub New()
         Entrar(True)
@@ -21,57 +20,19 @@ Public Class ProcedimientosResultadosTests
     End Sub
 
     Private Shared Sub Entrar(produccion As Boolean)
-        Pharma360.My.MySettings.Default("Pharma360SeguridadConnectionString") = "Data Source=127.0.0.1,14330;Initial Catalog=Pharma360Seguridad;User ID=sa;Password=P360Local;Encrypt=False"
-        Using login As New Pharma360.frmLogin()
-            login.ToggleSwitchAmbienteProduccion.IsOn = produccion
-            login.TextEditUsuario.Text = "admin"
-            login.TextEditClave.Text = "Pharma360!"
-            Dim tarea = login.conectarseaP360Async()
-            While Not tarea.IsCompleted : Application.DoEvents() : Threading.Thread.Sleep(10) : End While
-            Pharma360.cerrarP360WaitForm()
-            Assert.True(tarea.Result, "el administrador no pudo conectarse")
-        End Using
+        EntrarComoAdministrador(produccion)
         Pharma360.vg_connectionStringP360 = Pharma360.GetConnectionStringySeteaAmbienteP360(True)
     End Sub
-
-    Private Shared Function Ejecutar(sql As String, ParamArray valores As Object()) As Object
-        Using cn As New SqlConnection(Pharma360.My.MySettings.Default.Pharma360ConnectionStringProduccion), cmd As New SqlCommand(sql, cn)
-            For i = 0 To valores.Length - 1
-                cmd.Parameters.AddWithValue("@p" & i, valores(i))
-            Next
-            cn.Open()
-            Return cmd.ExecuteScalar()
-        End Using
-    End Function
 
     ' Ejecuta la acción del usuario respondiendo Sí/OK a cada cuadro modal; devuelve las alertas P360° (no modales) que abrió.
     Private Shared Function Responder(accion As Action) As List(Of String)
         Dim antes = Application.OpenForms.Cast(Of Form)().ToList()
-        Using reloj As New Timer() With {.Interval = 200}
-            AddHandler reloj.Tick, Sub()
-                                       For Each f In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.Modal).ToList()
-                                           f.DialogResult = DialogResult.Yes
-                                           f.Close()
-                                       Next
-                                   End Sub
-            reloj.Start()
-            accion()
-            reloj.Stop()
-        End Using
+        AyudasComunes.Responder(accion)
         Dim alertas = Application.OpenForms.Cast(Of Form)().Except(antes).Where(Function(f) f.FormBorderStyle = FormBorderStyle.FixedToolWindow).ToList()
         Dim textos = alertas.Select(Function(f) f.Text & ": " & String.Join(" ", f.Controls.OfType(Of Label)().Select(Function(l) l.Text))).ToList()
         alertas.ForEach(Sub(f) f.Close())
         Return textos
     End Function
-
-    ' El usuario abre las pestañas que contienen el control.
-    Private Shared Sub MostrarPagina(c As Control)
-        While c.Parent IsNot Nothing
-            If TypeOf c Is TabPage AndAlso TypeOf c.Parent Is TabControl Then CType(c.Parent, TabControl).SelectedTab = CType(c, TabPage)
-            c = c.Parent
-        End While
-        Application.DoEvents()
-    End Sub
 
     Private ReadOnly Property Anio As Integer
         Get

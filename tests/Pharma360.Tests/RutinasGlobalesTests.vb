@@ -1,5 +1,3 @@
-Imports System.Windows.Forms
-
 ' Reglas de Module_rutinasGlobalesPharma360 de las que dependen los procesos: el texto de error que
 ' ve el usuario, la alerta de errores SQL que no relanza y el hash con que se guardan las claves.
 Public Class RutinasGlobalesTests
@@ -16,19 +14,9 @@ Public Class RutinasGlobalesTests
     <Fact>
     Public Sub LaAlertaDeErrorSqlNoRelanzaLaExcepcion()
         ' El cuadro de mensaje es modal: se cierra solo para que la prueba siga.
-        Dim cerrados As Integer = 0
-        Using reloj As New Timer() With {.Interval = 300}
-            AddHandler reloj.Tick, Sub()
-                                       For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
-                                           f.Close()
-                                           cerrados += 1
-                                       Next
-                                   End Sub
-            reloj.Start()
-            Dim ex As Exception = Record.Exception(Sub() Pharma360.gestionaAlertasP360ExcepcionSQLSinPropagarExcepcion(Nothing, "547", "Conflicto con la restricción FOREIGN KEY", "SP_EliminaBrick"))
-            reloj.Stop()
-            Assert.Null(ex)
-        End Using
+        Dim ex As Exception = Nothing
+        Dim cerrados = CerrarVentanasDurante(Sub() ex = Record.Exception(Sub() Pharma360.gestionaAlertasP360ExcepcionSQLSinPropagarExcepcion(Nothing, "547", "Conflicto con la restricción FOREIGN KEY", "SP_EliminaBrick")))
+        Assert.Null(ex)
         Assert.True(cerrados > 0, "no se mostró el mensaje de error")
     End Sub
 

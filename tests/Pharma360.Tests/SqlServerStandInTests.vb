@@ -7,13 +7,7 @@ Public Class SqlServerStandInTests
     Private Const Cadena As String = "Data Source=127.0.0.1,14330;Initial Catalog=Pharma360_Tests_Sql;User ID=pharma360;Password=pharma360;Encrypt=False"
 
     Private Shared Function Ejecutar(sql As String, ParamArray valores As Object()) As Object
-        Using cn As New SqlConnection(Cadena), cmd As New SqlCommand(sql, cn)
-            For i = 0 To valores.Length - 1
-                cmd.Parameters.AddWithValue("@p" & i, valores(i))
-            Next
-            cn.Open()
-            Return cmd.ExecuteScalar()
-        End Using
+        Return EjecutarEn(Cadena, sql, valores)
     End Function
 
     Private Shared Function Lote() As String

@@ -41,20 +41,10 @@ Public Class TableAdaptersTests
         End Using
     End Function
 
-    Private Shared Sub Ejecutar(sql As String, ParamArray valores As Object())
-        Using cn As New SqlConnection(Pharma360.My.MySettings.Default.Pharma360ConnectionStringProduccion), cmd As New SqlCommand(sql, cn)
-            For i = 0 To valores.Length - 1
-                cmd.Parameters.AddWithValue("@p" & i, valores(i))
-            Next
-            cn.Open()
-            cmd.ExecuteNonQuery()
-        End Using
-    End Sub
-
     ' Filas propias que las vistas deben leer sin romper las restricciones de sus DataSets: un supervisor sin supervisor
     ' y un colaborador con él, ambos sin CODIGO; una población asignada al colaborador, auditada dos veces (meses largos).
     Private Shared Sub FilasPropias()
-        Dim n = 100000 + Math.Abs(Guid.NewGuid().GetHashCode() Mod 800000), anio = 3000 + n Mod 6000, pob = "TA" & n
+        Dim n = NumeroUnico(), anio = 3000 + n Mod 6000, pob = "TA" & n
         Ejecutar("INSERT INTO dbo.T_COLABORADOR (COD_COLAB, NOMBRE, COD_TIPO) VALUES (@p0, 'SUP TA', 2)", n)
         Ejecutar("INSERT INTO dbo.T_COLABORADOR (COD_COLAB, T_C_COD_COLAB, NOMBRE, COD_TIPO) VALUES (@p0, @p1, 'REP TA', 1)", n + 1, n)
         Ejecutar("INSERT INTO dbo.T_POBLACION (POBL_COD, POBLACION) VALUES (@p0, 'POB TA')", pob)
