@@ -35,7 +35,7 @@ if ! listening 2525; then
   wait_listening 2525
 fi
 if [ -z "${DISPLAY:-}" ]; then
-  Xvfb :99 -screen 0 1680x1050x24 -nolisten tcp >/dev/null 2>&1 &
+  Xvfb :99 -screen 0 1920x1080x24 -nolisten tcp >/dev/null 2>&1 &
   xvfbpid=$!
   trap 'kill ${sqlpid:-} ${wspid:-} ${smtppid:-} ${xvfbpid:-} 2>/dev/null' EXIT
   export DISPLAY=:99
