@@ -248,12 +248,22 @@ Namespace DevExpress.XtraGrid.Views.Base
             Return index
         End Function
 
-        ' Ends the edit of this row, not of the data source's current item (which may be another new row).
-        Private Sub EndRowEdit(item As Object)
+        ' Ends the edit of this row, not of the data source's current item (which may be another new row), and tells RowUpdated.
+        ' A row the data source refuses (a NOT NULL column left blank) is not written: as under DevExpress (InvalidRowException,
+        ' DisplayError), the error is shown asking whether to correct the value; Yes keeps the row as typed (False), No cancels its edit.
+        Private Function EndRowEdit(h As Integer, item As Object) As Boolean
+            Dim nuevo = _ownNew, ed = TryCast(item, IEditableObject)
             If IsNewItem(item) Then _ownNew = Nothing
-            Dim ed = TryCast(item, IEditableObject)
-            If ed IsNot Nothing Then ed.EndEdit()
-        End Sub
+            Try
+                If ed IsNot Nothing Then ed.EndEdit()
+            Catch ex As Exception
+                If MessageBox.Show(ex.Message & vbCrLf & vbCrLf & "Do you want to correct the value?", "Error", MessageBoxButtons.YesNo, MessageBoxIcon.Error) = DialogResult.Yes Then _ownNew = nuevo : Return False
+                ed.CancelEdit()
+                Return True
+            End Try
+            RaiseEvent RowUpdated(Me, New RowObjectEventArgs(h, item))
+            Return True
+        End Function
 
         Public Overrides ReadOnly Property DataRowCount As Integer
             Get
@@ -548,10 +558,7 @@ Namespace DevExpress.XtraGrid.Views.Base
         Public Function UpdateCurrentRow() As Boolean
             CloseEditor()
             Dim h = FocusedRowHandle
-            If Not ValidateRowCore(h) Then Return False
-            Dim item = GetRow(h)
-            EndRowEdit(item)
-            RaiseEvent RowUpdated(Me, New RowObjectEventArgs(h, item))
+            If Not ValidateRowCore(h) OrElse Not EndRowEdit(h, GetRow(h)) Then Return False
             _dirtyRow = -1
             Return True
         End Function
@@ -845,12 +852,9 @@ Namespace DevExpress.XtraGrid.Views.Base
             _lastRowIndex = cur
             If prev >= 0 AndAlso prev <> cur AndAlso _dirtyRow = prev AndAlso prev < _dgv.Rows.Count Then
                 ' The row that was edited is left: validate it (ValidateRow) and write it, or go back to it.
-                If ValidateRowCore(HandleOf(prev)) Then
+                If ValidateRowCore(HandleOf(prev)) AndAlso EndRowEdit(prev, GetRow(prev)) Then
                     _dirtyRow = -1
-                    _dgv.Rows(prev).ErrorText = ""
-                    Dim item = GetRow(prev)
-                    EndRowEdit(item)
-                    RaiseEvent RowUpdated(Me, New RowObjectEventArgs(prev, item))
+                    If prev < _dgv.Rows.Count Then _dgv.Rows(prev).ErrorText = ""
                 Else
                     Dim col = If(_dgv.CurrentCell Is Nothing, 0, _dgv.CurrentCell.ColumnIndex)
                     _dgv.BeginInvoke(New MethodInvoker(Sub()
@@ -896,12 +900,8 @@ Namespace DevExpress.XtraGrid.Views.Base
                 Return
             End If
             _dgv.Rows(e.RowIndex).ErrorText = ""
-            _dirtyRow = -1
-            Dim h = e.RowIndex, item = GetRow(h)
-            _dgv.BeginInvoke(New MethodInvoker(Sub()
-                                                    EndRowEdit(item)
-                                                    RaiseEvent RowUpdated(Me, New RowObjectEventArgs(h, item))
-                                                End Sub))
+            ' The row is written before the grid moves on (the binding source would end its edit then, failing unhandled).
+            If EndRowEdit(e.RowIndex, GetRow(e.RowIndex)) Then _dirtyRow = -1 Else e.Cancel = True
         End Sub
 
         Public Event CustomDrawCell As EventHandler(Of RowCellCustomDrawEventArgs)

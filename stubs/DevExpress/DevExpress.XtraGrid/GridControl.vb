@@ -223,6 +223,18 @@ Namespace DevExpress.XtraGrid
             End If
             Return MyBase.ProcessKeyEventArgs(m)
         End Function
+
+        ' Mono's grid raises no RowValidating: as under .NET, the row left for another is validated (and written) first, and
+        ' stays current if refused, before the binding source would end its edit (an unhandled error for a row it refuses).
+        Protected Overrides Function SetCurrentCellAddressCore(columnIndex As Integer, rowIndex As Integer, setAnchorCellAddress As Boolean, validateCurrentCell As Boolean, throughMouseClick As Boolean) As Boolean
+            If CurrentCell IsNot Nothing AndAlso rowIndex >= 0 AndAlso rowIndex <> CurrentCellAddress.Y Then
+                If IsCurrentCellInEditMode AndAlso Not EndEdit() Then Return False
+                Dim e As New DataGridViewCellCancelEventArgs(CurrentCellAddress.X, CurrentCellAddress.Y)
+                OnRowValidating(e)
+                If e.Cancel Then Return False
+            End If
+            Return MyBase.SetCurrentCellAddressCore(columnIndex, rowIndex, setAnchorCellAddress, validateCurrentCell, throughMouseClick)
+        End Function
     End Class
 
     Public Class GridControlNavigator
