@@ -21,7 +21,7 @@ Public Class JobsEnlacesDatosTests
     End Function
 
     ' Planes de exclusión: la grilla de ítems muestra los del plan elegido; dos ítems agregados con "Add new" y escritos
-    ' en ella se graban.
+    ' en ella se graban, el último aún en su fila al grabar.
     <Fact>
     Public Sub PlanExclusion_GrabaDosItemsEscritosEnSuGrilla()
         Ejecutar("INSERT INTO dbo.T_PLANEXCLUSION_ITEMS (COD_EXCLUSION, VERSION, DESCRIPCION) VALUES (@p0, 'V', 'Plan')", n)
@@ -30,15 +30,20 @@ Public Class JobsEnlacesDatosTests
             Dim planes = f.GridViewControlPlanesExclusion
             planes.FocusedRowHandle = Valores(planes, "COD_EXCLUSION").IndexOf(n.ToString())
             Dim v = f.DataGridView_planescomerciales_tabla
-            For Each item In {"IA" & n, "IB" & n}
-                f.ToolStripButton50.PerformClick()
-                v.SetRowCellValue(v.FocusedRowHandle, "ITEM_COD", item)
-                v.SetRowCellValue(v.FocusedRowHandle, "MOTIVO", "Motivo " & n)
-                Dim valida As Boolean
-                Responder(Sub() valida = v.UpdateCurrentRow())
-                Assert.True(valida)
+            f.ToolStripButton50.PerformClick()
+            v.SetRowCellValue(v.FocusedRowHandle, "ITEM_COD", "IA" & n)
+            v.SetRowCellValue(v.FocusedRowHandle, "MOTIVO", "Motivo " & n)
+            Dim valida As Boolean
+            Responder(Sub() valida = v.UpdateCurrentRow())
+            Assert.True(valida)
+            ' El segundo se escribe en las celdas y se graba sin dejar su fila.
+            f.ToolStripButton50.PerformClick()
+            f.ActiveControl = v.GridControl
+            For Each celda In {({"ITEM_COD", "IB" & n}), ({"MOTIVO", "Motivo " & n})}
+                v.FocusedColumn = v.Columns(celda(0))
+                v.ShowEditor()
+                v.ActiveEditor.Text = celda(1)
             Next
-            Assert.Equal({"IA" & n, "IB" & n}, Valores(v, "ITEM_COD"))
             Responder(Sub() f.btngrabarDetallePlanExclusion.PerformClick())
         End Using
         Assert.Equal(2, CInt(Ejecutar("SELECT COUNT(*) FROM dbo.T_PLANEXCLUSION_ITEMS_DET WHERE COD_EXCLUSION = @p0 AND MOTIVO = @p1", n, "Motivo " & n)))

@@ -8,28 +8,30 @@ Public Class JobsGrillasFilaInvalidaTests
 
     Private ReadOnly P As Pharma360.frmPharma360
 
+    Private Shared conectado As Boolean
+
     Sub New(principal As JobsVentanaPrincipal2Tests.VentanaPrincipal)
-        Dim conexion As New JobsVentanaPrincipal2Tests(principal)
+        ConectarAdministrador(conectado)
         P = principal.Ventana
     End Sub
 
     ' Líneas de negocio (Settings): la línea nueva con sólo su nombre escrito (sin código) y dejada con un clic en otra fila.
     <Fact>
     Public Sub Lineas_LaLineaSinCodigoMuestraElErrorYNoSeEscribe()
-        Dim n = 100000 + Math.Abs(Guid.NewGuid().GetHashCode() Mod 800000)
+        Dim n = NumeroUnico()
         Dim v = P.GridView_Lineas, t = P.DS_lineas_ADM.T_LINEAS
         Dim grilla = P.GridControl_Lineas.Controls.OfType(Of DataGridView)().Single()
-        JobsVentanaPrincipal2Tests.MostrarPagina(P.GridControl_Lineas)
+        MostrarPagina(P.GridControl_Lineas)
         Try
             For Each fila In {({"COD_LINEA", "Z" & n Mod 10000}), ({"NOMBRE", "Sin codigo " & n})}
-                JobsVentanaPrincipal2Tests.Responder(Sub() P.BindingNavigato_lineas.AddNewItem.PerformClick())
+                Responder(Sub() P.BindingNavigato_lineas.AddNewItem.PerformClick())
                 v.FocusedColumn = v.Columns(fila(0))
                 v.ShowEditor()
                 v.ActiveEditor.Text = fila(1)
                 v.CloseEditor()
             Next
             Dim actual = grilla.CurrentCell.RowIndex
-            Dim vistos = JobsVentanaPrincipal2Tests.Responder(Sub() grilla.CurrentCell = grilla.Rows(actual - 1).Cells(0))
+            Dim vistos = Responder(Sub() grilla.CurrentCell = grilla.Rows(actual - 1).Cells(0))
             Assert.True(P.Visible AndAlso vistos.Count = 1 AndAlso vistos(0).Contains("COD_LINEA"), String.Join(" | ", vistos))
             Assert.Equal(actual, grilla.CurrentCell.RowIndex)
             Assert.Equal("Sin codigo " & n, CStr(v.GetFocusedRowCellValue("NOMBRE")))
@@ -37,6 +39,28 @@ Public Class JobsGrillasFilaInvalidaTests
         Finally
             P.TLINEASBindingSource3.CancelEdit()
             t.RejectChanges()
+        End Try
+    End Sub
+
+    ' Ausencias: en la fila creada con "Crear", un colaborador que no existe, escrito como el usuario, no cierra el programa
+    ' al pasar a la celda siguiente: la celda queda para corregirla.
+    <Fact>
+    Public Sub Ausencias_ElColaboradorQueNoExisteQuedaEnSuCelda()
+        Dim diaMaximo = Pharma360.vg_dia_maximo_cambio
+        Pharma360.vg_dia_maximo_cambio = 31
+        Try
+            Using f = Abrir(New Pharma360.frmGestionTiempoNoPromocional(), aceptarDialogos:=True)
+                Responder(Sub() f.SimpleButtonCrearInformacionTNP.PerformClick())
+                Dim v = f.GridViewGestionTiempoNoPromocional
+                v.FocusedColumn = v.Columns("cod_colab")
+                v.ShowEditor()
+                v.ActiveEditor.Text = "Nadie " & NumeroUnico()
+                v.FocusedColumn = v.Columns("fecha_inicio_vacacion_ausencia")
+                Dim grilla = f.GridControlGestionTiempoNoPromocional.Controls.OfType(Of DataGridView)().Single()
+                Assert.Equal("cod_colab", grilla.CurrentCell.OwningColumn.DataPropertyName)
+            End Using
+        Finally
+            Pharma360.vg_dia_maximo_cambio = diaMaximo
         End Try
     End Sub
 End Class

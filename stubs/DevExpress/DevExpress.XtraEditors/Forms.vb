@@ -160,7 +160,7 @@ Namespace DevExpress.XtraEditors
 
     ''' <summary>
     ''' Validate of the stand-in forms and user controls (Mono does not implement ContainerControl.Validate): the value of
-    ''' the active editor is written to the data it is bound to; a grid posts its open cell editor.
+    ''' the active editor is written to the data it is bound to; a grid posts its open cell editor and its modified row.
     ''' </summary>
     Friend Module ActiveEditor
         Public Function Commit(container As ContainerControl) As Boolean
@@ -173,7 +173,7 @@ Namespace DevExpress.XtraEditors
                     b.WriteValue()
                 Next
                 Dim v = If(TypeOf c Is DevExpress.XtraGrid.GridControl, TryCast(DirectCast(c, DevExpress.XtraGrid.GridControl).MainView, DevExpress.XtraGrid.Views.Base.ColumnView), Nothing)
-                If v IsNot Nothing Then v.CloseEditor()
+                If v IsNot Nothing Then v.PostFocusedRow()
                 c = c.Parent
             End While
             Return True

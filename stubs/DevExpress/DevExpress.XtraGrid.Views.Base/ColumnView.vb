@@ -563,6 +563,12 @@ Namespace DevExpress.XtraGrid.Views.Base
             Return True
         End Function
 
+        ''' <summary>The form's Validate: the open editor is closed and the focused row, if modified, is written (UpdateCurrentRow).</summary>
+        Friend Sub PostFocusedRow()
+            CloseEditor()
+            If _dgv IsNot Nothing AndAlso _dgv.CurrentCell IsNot Nothing AndAlso _dirtyRow = _dgv.CurrentCell.RowIndex Then UpdateCurrentRow()
+        End Sub
+
         Private Function ValidateRowCore(h As Integer) As Boolean
             Dim e As New ValidateRowEventArgs(h, GetRow(h))
             RaiseEvent ValidateRow(Me, e)

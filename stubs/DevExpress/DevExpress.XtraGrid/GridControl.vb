@@ -226,7 +226,17 @@ Namespace DevExpress.XtraGrid
 
         ' Mono's grid raises no RowValidating: as under .NET, the row left for another is validated (and written) first, and
         ' stays current if refused, before the binding source would end its edit (an unhandled error for a row it refuses).
+        ' A value typed that the cell can't take keeps the cell current with its error, as under .NET (Mono would end the
+        ' row's edit instead).
         Protected Overrides Function SetCurrentCellAddressCore(columnIndex As Integer, rowIndex As Integer, setAnchorCellAddress As Boolean, validateCurrentCell As Boolean, throughMouseClick As Boolean) As Boolean
+            If IsCurrentCellInEditMode Then
+                Try
+                    CurrentCell.ParseFormattedValue(CurrentCell.EditedFormattedValue, CurrentCell.InheritedStyle, Nothing, Nothing)
+                Catch ex As Exception
+                    OnDataError(False, New DataGridViewDataErrorEventArgs(ex, CurrentCell.ColumnIndex, CurrentCell.RowIndex, DataGridViewDataErrorContexts.Parsing Or DataGridViewDataErrorContexts.CurrentCellChange))
+                    Return False
+                End Try
+            End If
             If CurrentCell IsNot Nothing AndAlso rowIndex >= 0 AndAlso rowIndex <> CurrentCellAddress.Y Then
                 If IsCurrentCellInEditMode AndAlso Not EndEdit() Then Return False
                 Dim e As New DataGridViewCellCancelEventArgs(CurrentCellAddress.X, CurrentCellAddress.Y)
