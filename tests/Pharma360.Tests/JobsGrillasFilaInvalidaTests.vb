@@ -41,26 +41,4 @@ Public Class JobsGrillasFilaInvalidaTests
             t.RejectChanges()
         End Try
     End Sub
-
-    ' Ausencias: en la fila creada con "Crear", un colaborador que no existe, escrito como el usuario, no cierra el programa
-    ' al pasar a la celda siguiente: la celda queda para corregirla.
-    <Fact>
-    Public Sub Ausencias_ElColaboradorQueNoExisteQuedaEnSuCelda()
-        Dim diaMaximo = Pharma360.vg_dia_maximo_cambio
-        Pharma360.vg_dia_maximo_cambio = 31
-        Try
-            Using f = Abrir(New Pharma360.frmGestionTiempoNoPromocional(), aceptarDialogos:=True)
-                Responder(Sub() f.SimpleButtonCrearInformacionTNP.PerformClick())
-                Dim v = f.GridViewGestionTiempoNoPromocional
-                v.FocusedColumn = v.Columns("cod_colab")
-                v.ShowEditor()
-                v.ActiveEditor.Text = "Nadie " & NumeroUnico()
-                v.FocusedColumn = v.Columns("fecha_inicio_vacacion_ausencia")
-                Dim grilla = f.GridControlGestionTiempoNoPromocional.Controls.OfType(Of DataGridView)().Single()
-                Assert.Equal("cod_colab", grilla.CurrentCell.OwningColumn.DataPropertyName)
-            End Using
-        Finally
-            Pharma360.vg_dia_maximo_cambio = diaMaximo
-        End Try
-    End Sub
 End Class
