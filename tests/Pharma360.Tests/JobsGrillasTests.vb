@@ -90,7 +90,8 @@ Public Class JobsGrillasTests
     End Sub
 
     ' Ausencias: la fila creada con "Crear" se escribe en la grilla (colaborador, fechas, tipo, motivo) y se graba;
-    ' un colaborador que no existe queda en su celda para corregirlo (sin cerrar el programa al pasar a la siguiente);
+    ' el colaborador se escribe por su nombre, como lo muestra la columna; uno que no existe queda en su celda para
+    ' corregirlo (sin cerrar el programa al pasar a la siguiente);
     ' el motivo, escrito justo antes de grabar, queda en la fila.
     <Fact>
     Public Sub Ausencias_LaFilaCreadaSeEscribeYSeGraba()
@@ -104,7 +105,7 @@ Public Class JobsGrillasTests
                 Escribir(v, "cod_colab", "Nadie " & n)
                 v.FocusedColumn = v.Columns("fecha_inicio_vacacion_ausencia")
                 Assert.Equal("cod_colab", Celdas(f.GridControlGestionTiempoNoPromocional).CurrentCell.OwningColumn.DataPropertyName)
-                Escribir(v, "cod_colab", n.ToString())
+                Escribir(v, "cod_colab", "Visitador " & n)
                 Escribir(v, "fecha_inicio_vacacion_ausencia", #3/2/2031#.ToShortDateString())
                 Escribir(v, "fecha_fin_vacacion_ausencia", #3/6/2031#.ToShortDateString())
                 Escribir(v, "tipo_vacacion_ausencia", "VACACION")

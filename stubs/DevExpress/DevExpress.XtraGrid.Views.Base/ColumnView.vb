@@ -520,10 +520,12 @@ Namespace DevExpress.XtraGrid.Views.Base
         End Sub
 
         Private Sub EndEditing()
+            If TypeOf _dgv Is DevExpress.XtraGrid.InnerGrid Then DirectCast(_dgv, DevExpress.XtraGrid.InnerGrid).ParseEditedText()
             If _dgv IsNot Nothing AndAlso _dgv.IsCurrentCellInEditMode Then _dgv.EndEdit()
         End Sub
 
         Public Function PostEditor() As Boolean
+            If TypeOf _dgv Is DevExpress.XtraGrid.InnerGrid Then DirectCast(_dgv, DevExpress.XtraGrid.InnerGrid).ParseEditedText()
             If _dgv IsNot Nothing AndAlso _dgv.IsCurrentCellDirty Then _dgv.CommitEdit(DataGridViewDataErrorContexts.Commit)
             Return True
         End Function

@@ -230,6 +230,7 @@ Namespace DevExpress.XtraGrid
         ' row's edit instead).
         Protected Overrides Function SetCurrentCellAddressCore(columnIndex As Integer, rowIndex As Integer, setAnchorCellAddress As Boolean, validateCurrentCell As Boolean, throughMouseClick As Boolean) As Boolean
             If IsCurrentCellInEditMode Then
+                ParseEditedText()
                 Try
                     CurrentCell.ParseFormattedValue(CurrentCell.EditedFormattedValue, CurrentCell.InheritedStyle, Nothing, Nothing)
                 Catch ex As Exception
@@ -245,6 +246,15 @@ Namespace DevExpress.XtraGrid
             End If
             Return MyBase.SetCurrentCellAddressCore(columnIndex, rowIndex, setAnchorCellAddress, validateCurrentCell, throughMouseClick)
         End Function
+
+        ' Mono parses the text typed in a cell without raising CellParsing: the grid's own parsing (a name typed in a look-up
+        ' column becomes its value) is applied to the editor's text before the cell's value is written.
+        Friend Sub ParseEditedText()
+            If Not IsCurrentCellInEditMode OrElse EditingControl Is Nothing Then Return
+            Dim p As New DataGridViewCellParsingEventArgs(CurrentCell.RowIndex, CurrentCell.ColumnIndex, CurrentCell.EditedFormattedValue, CurrentCell.ValueType, CurrentCell.InheritedStyle)
+            OnCellParsing(p)
+            If p.ParsingApplied Then EditingControl.Text = Convert.ToString(p.Value)
+        End Sub
     End Class
 
     Public Class GridControlNavigator
