@@ -7,7 +7,7 @@ Public Class CargaInformacionTests
     Implements IDisposable
 
     Private ReadOnly n As Integer = NumeroUnico()
-    Private ReadOnly anio As Integer = 6000 + n Mod 3000
+    Private ReadOnly anio As Integer = 6000 + n Mod 2300
     Private ReadOnly item As String = "EI" & n, cli As String = "EC" & n, pob As String = "EP" & n
     Private ReadOnly carpeta As String = Path.Combine(Path.GetTempPath(), "carga-etl-" & n)
 

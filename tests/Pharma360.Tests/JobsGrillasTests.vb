@@ -104,7 +104,7 @@ Public Class JobsGrillasTests
                 Dim v = f.GridViewGestionTiempoNoPromocional
                 Escribir(v, "cod_colab", "Nadie " & n)
                 v.FocusedColumn = v.Columns("fecha_inicio_vacacion_ausencia")
-                Assert.Equal("cod_colab", Celdas(f.GridControlGestionTiempoNoPromocional).CurrentCell.OwningColumn.DataPropertyName)
+                Assert.Equal("cod_colab", v.FocusedColumn.FieldName)
                 Escribir(v, "cod_colab", "Visitador " & n)
                 Escribir(v, "fecha_inicio_vacacion_ausencia", #3/2/2031#.ToShortDateString())
                 Escribir(v, "fecha_fin_vacacion_ausencia", #3/6/2031#.ToShortDateString())

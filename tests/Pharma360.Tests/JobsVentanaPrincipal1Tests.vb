@@ -264,7 +264,7 @@ Public Class JobsVentanaPrincipal1Tests
     ' J14: preparar comisiones lista los meses con RX y ventas procesados, los modelos de pago y los tipos de proceso.
     <Fact>
     Public Sub Comisiones_CargaLosSelectoresDelProceso()
-        Dim anio = 2100 + n Mod 800
+        Dim anio = 2100 + n Mod 100
         For Each p In {"FACT_RX", "FACT_VENTAS"}
             Ejecutar("INSERT INTO dbo.T_EJECUCIONES_PROCESOS (PROCESO, ANIO, MES, fecha_ord) VALUES (@p0, @p1, '03', @p2)", p, anio, New Date(anio, 3, 1))
         Next

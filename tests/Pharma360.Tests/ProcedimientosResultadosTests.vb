@@ -36,7 +36,7 @@ Public Class ProcedimientosResultadosTests
 
     Private ReadOnly Property Anio As Integer
         Get
-            Return 3000 + n Mod 5000
+            Return 3000 + n Mod 3000
         End Get
     End Property
 

@@ -114,6 +114,8 @@ Namespace DevExpress.XtraGrid.Views.Base
                             _dgv.CurrentCell = _dgv.CurrentRow.Cells(c.Index)
                         Catch ex As InvalidOperationException
                         End Try
+                        ' A move the grid refused (a value its cell can't take) leaves the focus where it was.
+                        If _dgv.CurrentCell IsNot Nothing AndAlso _dgv.CurrentCell.ColumnIndex <> c.Index Then _focusedColumn = ColumnOf(_dgv.CurrentCell.ColumnIndex)
                     End If
                 Next
             End Set
