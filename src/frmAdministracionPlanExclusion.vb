@@ -74,11 +74,6 @@ Partial Public Class frmAdministracionPlanExclusion
         Finally : cerrarP360WaitForm()
         End Try
     End Sub
-    ' "Add new" of the items navigator: under Mono BindingSource.AddNew leaves the position on the item shown, so
-    ' the new item is made the current row, as on .NET, and what the user types goes into it.
-    Private Sub FKTPLANEXCCODE5555A4F4BindingSource_ListChanged(sender As Object, e As System.ComponentModel.ListChangedEventArgs) Handles FKTPLANEXCCODE5555A4F4BindingSource.ListChanged
-        If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded AndAlso CType(FKTPLANEXCCODE5555A4F4BindingSource(e.NewIndex), DataRowView).IsNew Then FKTPLANEXCCODE5555A4F4BindingSource.Position = e.NewIndex
-    End Sub
     Private Sub desHabilitamodoCopiaPlanExclusion()
         txb_copiaplanExclusionDestino.Text = String.Empty
     End Sub

@@ -3,7 +3,7 @@ Imports System.Runtime.InteropServices
 Imports System.Windows.Forms
 
 ' Trabajos de las pantallas que se apoyan en las grillas, formularios y barra de estado del sustituto de
-' DevExpress (filas nuevas del navegador y de la grilla, recarga de la lista, columnas editables, Ctrl+V,
+' DevExpress (filas nuevas del navegador y de la grilla, la fila que la tabla rechaza, recarga de la lista, columnas editables, Ctrl+V,
 ' columnas de búsqueda, Validate antes de grabar, ventana maximizada), hechos como el usuario con el
 ' administrador conectado, contra el sustituto de SQL Server, sobre filas propias de cada prueba.
 <Collection("VariablesGlobalesP360")>
@@ -115,6 +115,32 @@ Public Class JobsGrillasTests
             End Using
         Finally
             Pharma360.vg_dia_maximo_cambio = diaMaximo
+        End Try
+    End Sub
+
+    ' Líneas de negocio (Settings): la línea nueva con sólo su nombre escrito (sin código) y dejada con un clic en otra fila.
+    <Fact>
+    Public Sub Lineas_LaLineaSinCodigoMuestraElErrorYNoSeEscribe()
+        Dim v = P.GridView_Lineas, t = P.DS_lineas_ADM.T_LINEAS
+        Dim grilla = Celdas(P.GridControl_Lineas)
+        MostrarPagina(P.GridControl_Lineas)
+        Try
+            For Each fila In {({"COD_LINEA", "Z" & n Mod 10000}), ({"NOMBRE", "Sin codigo " & n})}
+                Responder(Sub() P.BindingNavigato_lineas.AddNewItem.PerformClick())
+                v.FocusedColumn = v.Columns(fila(0))
+                v.ShowEditor()
+                v.ActiveEditor.Text = fila(1)
+                v.CloseEditor()
+            Next
+            Dim actual = grilla.CurrentCell.RowIndex
+            Dim vistos = Responder(Sub() grilla.CurrentCell = grilla.Rows(actual - 1).Cells(0))
+            Assert.True(P.Visible AndAlso vistos.Count = 1 AndAlso vistos(0).Contains("COD_LINEA"), String.Join(" | ", vistos))
+            Assert.Equal(actual, grilla.CurrentCell.RowIndex)
+            Assert.Equal("Sin codigo " & n, CStr(v.GetFocusedRowCellValue("NOMBRE")))
+            Assert.Empty(t.Select("NOMBRE = 'Sin codigo " & n & "'"))
+        Finally
+            P.TLINEASBindingSource3.CancelEdit()
+            t.RejectChanges()
         End Try
     End Sub
 

@@ -35,9 +35,23 @@ Namespace DevExpress.Data
         Finalize = 2
     End Enum
 
-    ''' <summary>A list of the items a designer adds (columns, fields, rules ...), by position.</summary>
+    ''' <summary>A list of the items a designer adds (columns, fields, rules ...), by position; Changed tells of additions and removals.</summary>
     Public Class ItemCollection(Of T)
         Inherits Collection(Of T)
+        Friend Event Changed As EventHandler
+
+        Protected Overrides Sub InsertItem(index As Integer, item As T)
+            MyBase.InsertItem(index, item)
+            RaiseEvent Changed(Me, EventArgs.Empty)
+        End Sub
+        Protected Overrides Sub RemoveItem(index As Integer)
+            MyBase.RemoveItem(index)
+            RaiseEvent Changed(Me, EventArgs.Empty)
+        End Sub
+        Protected Overrides Sub ClearItems()
+            MyBase.ClearItems()
+            RaiseEvent Changed(Me, EventArgs.Empty)
+        End Sub
 
         Public Sub AddRange(items As IEnumerable(Of T))
             If items Is Nothing Then Return

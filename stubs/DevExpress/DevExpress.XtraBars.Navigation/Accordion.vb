@@ -86,25 +86,7 @@ Namespace DevExpress.XtraBars.Navigation
     End Class
 
     Public Class AccordionControlElementCollection
-        Inherits System.Collections.ObjectModel.Collection(Of AccordionControlElement)
-        Friend Event Changed As EventHandler
-        Public Sub AddRange(items As AccordionControlElement())
-            For Each i In items
-                Add(i)
-            Next
-        End Sub
-        Protected Overrides Sub InsertItem(index As Integer, item As AccordionControlElement)
-            MyBase.InsertItem(index, item)
-            RaiseEvent Changed(Me, EventArgs.Empty)
-        End Sub
-        Protected Overrides Sub RemoveItem(index As Integer)
-            MyBase.RemoveItem(index)
-            RaiseEvent Changed(Me, EventArgs.Empty)
-        End Sub
-        Protected Overrides Sub ClearItems()
-            MyBase.ClearItems()
-            RaiseEvent Changed(Me, EventArgs.Empty)
-        End Sub
+        Inherits DevExpress.Data.ItemCollection(Of AccordionControlElement)
     End Class
 
     ''' <summary>An entry of the accordion: a group of entries or an item whose Click runs a command.</summary>

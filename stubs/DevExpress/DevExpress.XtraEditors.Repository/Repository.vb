@@ -537,6 +537,15 @@ Namespace DevExpress.XtraEditors.Repository
             If p Is Nothing Then Return Nothing
             Return p.GetValue(row)
         End Function
+
+        ''' <summary>The index of the first row whose member equals the value (or reads as the same text); -1 if none.</summary>
+        Public Shared Function IndexOf(list As IList, member As String, value As Object) As Integer
+            For i = 0 To list.Count - 1
+                Dim k = GetMemberValue(list(i), member)
+                If Object.Equals(k, value) OrElse Convert.ToString(k) = Convert.ToString(value) Then Return i
+            Next
+            Return -1
+        End Function
     End Class
 
 End Namespace

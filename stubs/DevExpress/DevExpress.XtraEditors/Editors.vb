@@ -748,12 +748,7 @@ Namespace DevExpress.XtraEditors
         End Sub
 
         Private Function IndexOfValue(v As Object) As Integer
-            If v Is Nothing Then Return -1
-            For i = 0 To MyBase.Items.Count - 1
-                Dim k = ListHelper.GetMemberValue(MyBase.Items(i), LookupProperties.ValueMember)
-                If Object.Equals(k, v) OrElse Convert.ToString(k) = Convert.ToString(v) Then Return i
-            Next
-            Return -1
+            Return If(v Is Nothing, -1, ListHelper.IndexOf(MyBase.Items, LookupProperties.ValueMember, v))
         End Function
 
         Protected Overrides Sub OnCreateControl()

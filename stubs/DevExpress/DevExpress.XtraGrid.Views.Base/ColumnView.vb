@@ -522,12 +522,12 @@ Namespace DevExpress.XtraGrid.Views.Base
         End Sub
 
         Private Sub EndEditing()
-            If TypeOf _dgv Is DevExpress.XtraGrid.InnerGrid Then DirectCast(_dgv, DevExpress.XtraGrid.InnerGrid).ParseEditedText()
+            TryCast(_dgv, DevExpress.XtraGrid.InnerGrid)?.ParseEditedText()
             If _dgv IsNot Nothing AndAlso _dgv.IsCurrentCellInEditMode Then _dgv.EndEdit()
         End Sub
 
         Public Function PostEditor() As Boolean
-            If TypeOf _dgv Is DevExpress.XtraGrid.InnerGrid Then DirectCast(_dgv, DevExpress.XtraGrid.InnerGrid).ParseEditedText()
+            TryCast(_dgv, DevExpress.XtraGrid.InnerGrid)?.ParseEditedText()
             If _dgv IsNot Nothing AndAlso _dgv.IsCurrentCellDirty Then _dgv.CommitEdit(DataGridViewDataErrorContexts.Commit)
             Return True
         End Function
@@ -1028,14 +1028,9 @@ Namespace DevExpress.XtraGrid.Views.Base
             Dim ri = TryCast(gc.ColumnEdit, DevExpress.XtraEditors.Repository.RepositoryItemLookUpEditBase)
             If ri Is Nothing OrElse v Is Nothing OrElse v Is DBNull.Value Then Return Nothing
             Dim rows = DevExpress.XtraEditors.Repository.ListHelper.AsList(ri.DataSource)
-            If rows Is Nothing Then Return Nothing
-            For Each r In rows
-                Dim value = Convert.ToString(DevExpress.XtraEditors.Repository.ListHelper.GetMemberValue(r, ri.ValueMember))
-                Dim display = Convert.ToString(DevExpress.XtraEditors.Repository.ListHelper.GetMemberValue(r, ri.DisplayMember))
-                If toValue AndAlso display = Convert.ToString(v) Then Return value
-                If Not toValue AndAlso value = Convert.ToString(v) Then Return display
-            Next
-            Return Nothing
+            Dim i = If(rows Is Nothing, -1, DevExpress.XtraEditors.Repository.ListHelper.IndexOf(rows, If(toValue, ri.DisplayMember, ri.ValueMember), v))
+            If i < 0 Then Return Nothing
+            Return Convert.ToString(DevExpress.XtraEditors.Repository.ListHelper.GetMemberValue(rows(i), If(toValue, ri.ValueMember, ri.DisplayMember)))
         End Function
 
         ' A name typed in a look-up column is stored as its value.
