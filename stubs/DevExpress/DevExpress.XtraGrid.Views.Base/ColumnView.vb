@@ -803,6 +803,7 @@ Namespace DevExpress.XtraGrid.Views.Base
                         dc = New DataGridViewCheckBoxColumn()
                     Else
                         dc = New DataGridViewTextBoxColumn()
+                        If TryCast(gc.ColumnEdit, DevExpress.XtraEditors.Repository.RepositoryItemTextEdit)?.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.Numeric Then dc.CellTemplate = New DevExpress.XtraGrid.MaskedTextCell()
                     End If
                     dc.Name = If(String.IsNullOrEmpty(gc.Name), gc.FieldName, gc.Name)
                     dc.HeaderText = gc.GetCaption()

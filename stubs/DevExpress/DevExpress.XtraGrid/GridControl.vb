@@ -257,6 +257,17 @@ Namespace DevExpress.XtraGrid
         End Sub
     End Class
 
+    ''' <summary>A cell of a column whose text editor has a numeric mask: the text typed is read as the mask reads it.</summary>
+    Friend Class MaskedTextCell
+        Inherits DataGridViewTextBoxCell
+        Public Overrides Function ParseFormattedValue(formattedValue As Object, cellStyle As DataGridViewCellStyle, formattedValueTypeConverter As TypeConverter, valueTypeConverter As TypeConverter) As Object
+            Dim ri = TryCast(TryCast(OwningColumn?.Tag, DevExpress.XtraGrid.Columns.GridColumn)?.ColumnEdit, DevExpress.XtraEditors.Repository.RepositoryItemTextEdit)
+            Dim v = If(ri Is Nothing, Nothing, ri.Mask.ParsePercent(Convert.ToString(formattedValue)))
+            If v IsNot Nothing Then Return v
+            Return MyBase.ParseFormattedValue(formattedValue, cellStyle, formattedValueTypeConverter, valueTypeConverter)
+        End Function
+    End Class
+
     Public Class GridControlNavigator
         Public Property Margin As Padding
         Public Property Buttons As Object
