@@ -175,18 +175,18 @@ Public Class JobsFormulariosBTests
     Public Sub PlanesApoyo_GrabaElPesoDeUnSegmentoDeApoyo()
         Using f As New Pharma360.frmPlanesComercialesApoyo()
             f.Show()
-            NuevoPlan(f, n, n + 1, 40D)
+            NuevoPlan(f, n, n + 1, 0.4D)
         End Using
-        Assert.Equal(40D, CDec(Sql("SELECT PESO_APOYO FROM dbo.T_CONFIGURACION_SEGMENTOS_APOYO WHERE COD_SEG_QUEAPOYA = @p0 AND COD_SEG_APOYADO = @p1 AND USUARIO = 'admin'", n, n + 1)))
+        Assert.Equal(0.4D, CDec(Sql("SELECT PESO_APOYO FROM dbo.T_CONFIGURACION_SEGMENTOS_APOYO WHERE COD_SEG_QUEAPOYA = @p0 AND COD_SEG_APOYADO = @p1 AND USUARIO = 'admin'", n, n + 1)))
     End Sub
 
     <Fact>
     Public Sub PlanesApoyo_AvisaCuandoLosPesosSumanMasDeCien()
         Dim msj As List(Of String)
-        Sql("INSERT INTO dbo.T_CONFIGURACION_SEGMENTOS_APOYO (COD_SEG_QUEAPOYA, COD_SEG_APOYADO, PESO_APOYO) VALUES (@p0, @p1, 70)", n, n + 1)
+        Sql("INSERT INTO dbo.T_CONFIGURACION_SEGMENTOS_APOYO (COD_SEG_QUEAPOYA, COD_SEG_APOYADO, PESO_APOYO) VALUES (@p0, @p1, 0.7)", n, n + 1)
         Using f As New Pharma360.frmPlanesComercialesApoyo()
             f.Show()
-            msj = NuevoPlan(f, n, n + 2, 50D)
+            msj = NuevoPlan(f, n, n + 2, 0.5D)
         End Using
         Sql("DELETE FROM dbo.T_CONFIGURACION_SEGMENTOS_APOYO WHERE COD_SEG_QUEAPOYA = @p0", n)
         Assert.Contains(msj, Function(m) m.Contains("suman más de 100%"))
@@ -421,7 +421,7 @@ Public Class JobsFormulariosBTests
     <Fact>
     Public Sub PesosDistribucion_CargaLaVersionElegidaYGrabaElPorcentajeAjustado()
         Dim anio As Integer = 5000 + n Mod 2000
-        Sql("INSERT INTO dbo.T_PORCENTAJESDISTRIBUCION_REPSXPOBLACION (ANIO, MES, COD_LINEA, COD_SEG, COD_POBL, COD_COLAB, COD_SUP, TIPO, PORCENTAJE_AJUSTADO) VALUES (@p0, 'Enero', 'L', @p1, 'P', @p1, @p1, 'SEDE', 100)", anio, n)
+        Sql("INSERT INTO dbo.T_PORCENTAJESDISTRIBUCION_REPSXPOBLACION (ANIO, MES, COD_LINEA, COD_SEG, COD_POBL, COD_COLAB, COD_SUP, TIPO, PORCENTAJE_AJUSTADO) VALUES (@p0, 'Enero', 'L', @p1, 'P', @p1, @p1, 'SEDE', 1)", anio, n)
         Using f As New Pharma360.frmPesosPorcentualesDistribucionColaboradoresxPoblacion()
             Responde(Sub() f.Show())
             Dim cmb = f.cmbVersionPesosPorcentualesRedistribucion
@@ -429,10 +429,10 @@ Public Class JobsFormulariosBTests
             Responde(Sub() cmb.SelectedIndex = i)
             Dim v = f.DataGridView_Porcentajes_tabla
             Assert.Equal(1, v.RowCount)
-            v.SetRowCellValue(0, "PORCENTAJE_AJUSTADO", 60D)
+            v.SetRowCellValue(0, "PORCENTAJE_AJUSTADO", 0.6D)
             Responde(Sub() f.btnGrabapesosporcentualesLineasApoyo.PerformClick())
         End Using
-        Assert.Equal(60D, CDec(Sql("SELECT PORCENTAJE_AJUSTADO FROM dbo.T_PORCENTAJESDISTRIBUCION_REPSXPOBLACION WHERE ANIO = @p0 AND COD_COLAB = @p1", anio, n)))
+        Assert.Equal(0.6D, CDec(Sql("SELECT PORCENTAJE_AJUSTADO FROM dbo.T_PORCENTAJESDISTRIBUCION_REPSXPOBLACION WHERE ANIO = @p0 AND COD_COLAB = @p1", anio, n)))
     End Sub
 #End Region
 

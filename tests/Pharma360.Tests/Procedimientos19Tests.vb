@@ -184,7 +184,7 @@ Public Class Procedimientos19Tests
         Ejecutar("INSERT INTO dbo.T_VENTASREAL (fecha_ord, ANIO, MES, COD_ITEM, COD_CLIDISTRIB, POBL_COD, COD_COLAB, UNIDADES, VALOR_VENTA_NETO) VALUES (DATEFROMPARTS(@p0, 5, 1), @p0, 'Mayo', @p1, @p2, @p3, @p4, 9, 90)", anio, item, cli, pob1, rep1)
         Ejecutar("INSERT INTO distrib.T_PRESUPUESTO_DISTRIBUIDO ([PLAN], ANIO, MES, FECHA_ORD, COD_ITEM, COD_CLIDISTRIB, COD_POB, UNIDADES, VALORES) VALUES ('VENTA DIRECTA', @p0, 'Mayo', DATEFROMPARTS(@p0, 5, 1), @p1, @p2, @p3, 10, 120)", anio, item, cli, pob1)
         Pharma360.DB_EjecutaProcesoCentralComisionesEIncentivos(anio.ToString, "Mayo", "pruebas19", version, "NORMAL", 0)
-        Assert.Equal(75D, Numero("SELECT CUMPLIMIENTO FROM incentivos.T_RESULTADO_COMISIONES WHERE ANIO = @p0 AND COD_COLAB = @p1", anio, rep1))
+        Assert.Equal(0.75D, Numero("SELECT CUMPLIMIENTO FROM incentivos.T_RESULTADO_COMISIONES WHERE ANIO = @p0 AND COD_COLAB = @p1", anio, rep1))
         Assert.Equal(1, Ejecuciones("FACT_COMISIONES"))
         Assert.Throws(Of Pharma360.BusinessP360Exception)(Sub() Pharma360.DB_EjecutaProcesoCentralComisionesEIncentivos(anio.ToString, "Mayo", "pruebas19", -1, "NORMAL", 0))
     End Sub
@@ -253,24 +253,24 @@ Public Class Procedimientos19Tests
     Public Sub PesosPorcentuales_SeValidanYSincronizan()
         Maestros()
         For Each p In {seg, seg + 1}
-            Ejecutar("INSERT INTO incentivosModAcr.T_PESOS_RELATIVOS_INCENTIVOS_COLABORADORXSEGMENTO (ANIO, MES, COD_COLAB, COD_PRODUCTO, PESO_RELATIVO_VENTA_BASE) VALUES (@p0, 'Enero', @p1, @p2, 30)", anio, rep1, p)
+            Ejecutar("INSERT INTO incentivosModAcr.T_PESOS_RELATIVOS_INCENTIVOS_COLABORADORXSEGMENTO (ANIO, MES, COD_COLAB, COD_PRODUCTO, PESO_RELATIVO_VENTA_BASE) VALUES (@p0, 'Enero', @p1, @p2, 0.3)", anio, rep1, p)
         Next
         Assert.Throws(Of Pharma360.BusinessP360Exception)(Sub() Pharma360.DB_ValidaoSincronizaInformacionPesosPorcentualesIncentivos("solovalida", anio.ToString, "Enero"))
         Pharma360.DB_ValidaoSincronizaInformacionPesosPorcentualesIncentivos("validaysincroniza", anio.ToString, "Enero")
-        Assert.Equal(100D, Numero("SELECT SUM(PESO_RELATIVO_VENTA_BASE_NORMAL) FROM incentivosModAcr.T_PESOS_RELATIVOS_INCENTIVOS_COLABORADORXSEGMENTO WHERE ANIO = @p0 AND COD_COLAB = @p1", anio, rep1))
+        Assert.Equal(1D, Numero("SELECT SUM(PESO_RELATIVO_VENTA_BASE_NORMAL) FROM incentivosModAcr.T_PESOS_RELATIVOS_INCENTIVOS_COLABORADORXSEGMENTO WHERE ANIO = @p0 AND COD_COLAB = @p1", anio, rep1))
         Assert.Equal(2D, Numero("SELECT SUM(VALIDACION) FROM incentivosModAcr.T_PESOS_RELATIVOS_INCENTIVOS_COLABORADORXSEGMENTO WHERE ANIO = @p0 AND COD_COLAB = @p1", anio, rep1))
 
         ' Los dos representantes visitan pob1 con el segmento: la sincronización crea sus filas al 50 %.
         Ejecutar("INSERT INTO dbo.T_POBLACIONXREPRESXVISITA (ANIO, MES, COD_SUP, COD_COLAB, COD_POB, TIPO) VALUES (@p0, 'Enero', @p1, @p2, @p3, 'SEDE')", anio, sup, rep2, pob1)
         Pharma360.DB_ValidaoSincronizaInformacionPesosPorcentualesPlanVentaFFVV("validaysincroniza", "", anio.ToString, "Enero")
-        Assert.Equal(50D, Numero("SELECT PORCENTAJE_AJUSTADO FROM dbo.T_PORCENTAJESDISTRIBUCION_REPSXPOBLACION WHERE ANIO = @p0 AND COD_POBL = @p1 AND COD_COLAB = @p2 AND VALIDACION = 1", anio, pob1, rep2))
-        Ejecutar("UPDATE dbo.T_PORCENTAJESDISTRIBUCION_REPSXPOBLACION SET PORCENTAJE_AJUSTADO = 70 WHERE ANIO = @p0 AND COD_POBL = @p1", anio, pob1)
+        Assert.Equal(0.5D, Numero("SELECT PORCENTAJE_AJUSTADO FROM dbo.T_PORCENTAJESDISTRIBUCION_REPSXPOBLACION WHERE ANIO = @p0 AND COD_POBL = @p1 AND COD_COLAB = @p2 AND VALIDACION = 1", anio, pob1, rep2))
+        Ejecutar("UPDATE dbo.T_PORCENTAJESDISTRIBUCION_REPSXPOBLACION SET PORCENTAJE_AJUSTADO = 0.7 WHERE ANIO = @p0 AND COD_POBL = @p1", anio, pob1)
         Assert.Throws(Of Pharma360.BusinessP360Exception)(Sub() Pharma360.DB_ValidaoSincronizaInformacionPesosPorcentualesPlanVentaFFVV("solovalida", "", anio.ToString, "Enero"))
 
         Ejecutar("INSERT INTO ddd.T_SEGMENTOS (COD_SEG, CORE, APOYO, DES_SEGMENTO, COD_LINEA) VALUES (@p0, 0, 1, 'APOYADO', @p1)", seg + 1, lin)
-        Ejecutar("INSERT INTO dbo.T_CONFIGURACION_SEGMENTOS_APOYO (COD_SEG_QUEAPOYA, COD_SEG_APOYADO, PESO_APOYO) VALUES (@p0, @p1, 30)", seg, seg + 1)
+        Ejecutar("INSERT INTO dbo.T_CONFIGURACION_SEGMENTOS_APOYO (COD_SEG_QUEAPOYA, COD_SEG_APOYADO, PESO_APOYO) VALUES (@p0, @p1, 0.3)", seg, seg + 1)
         Pharma360.DB_ActualizaPorcentajesSegmentosApoyoDistribucionRepsXPoblacion(anio.ToString, "Enero", 0, "TODOS")
-        Assert.Equal(30D, Numero("SELECT PORCENTAJE_AJUSTADO FROM dbo.T_PORCENTAJESDISTRIBUCION_REPSXPOBLACION WHERE ANIO = @p0 AND COD_POBL = @p1 AND COD_COLAB = @p2 AND COD_SEG_QUEAPOYA = @p3", anio, pob1, rep1, seg + 1))
+        Assert.Equal(0.3D, Numero("SELECT PORCENTAJE_AJUSTADO FROM dbo.T_PORCENTAJESDISTRIBUCION_REPSXPOBLACION WHERE ANIO = @p0 AND COD_POBL = @p1 AND COD_COLAB = @p2 AND COD_SEG_QUEAPOYA = @p3", anio, pob1, rep1, seg + 1))
     End Sub
 
     <Fact>

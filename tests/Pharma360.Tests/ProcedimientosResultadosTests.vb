@@ -45,14 +45,14 @@ Public Class ProcedimientosResultadosTests
     <Fact>
     Public Sub Comisiones_CambianConRecetasYPesosYLaEjecucionSeListaEnElEstadoDeProcesos()
         Dim tabla = CInt(Ejecutar("INSERT INTO incentivos.T_TABLA_PAGOS (descripcionCorta) VALUES (@p0); SELECT SCOPE_IDENTITY()", "TP" & n))
-        Ejecutar("INSERT INTO dbo.T_RANGOS_PAGOS (tipo, rangoinferior, rangosuperior, rx) VALUES (@p0, 0, 100, 50); INSERT INTO dbo.T_RANGOS_PAGOS (tipo, rangoinferior, rangosuperior, rx) VALUES (@p0, 100, 100000, 100)", "TP" & n)
+        Ejecutar("INSERT INTO dbo.T_RANGOS_PAGOS (tipo, rangoinferior, rangosuperior, rx) VALUES (@p0, 0, 1, 0.5); INSERT INTO dbo.T_RANGOS_PAGOS (tipo, rangoinferior, rangosuperior, rx) VALUES (@p0, 1, 1000, 1)", "TP" & n)
         Dim version = CInt(Ejecutar("INSERT INTO incentivos.T_VERSION_PAGOS (vigente, version, descripcion) VALUES (0, @p0, 'comisiones'); SELECT SCOPE_IDENTITY()", "V" & n))
-        Ejecutar("INSERT INTO incentivosModAcr.T_PESO_PRODUCTOS_MODACR (cod_versionpagos, cod_tablapagos, baseFijaIncentivos, pesoPorcentual_Ventas, pesoPorcentual_RX, pesoPorcentual_MDO, SubPesoPorcentualSede_Ventas, SubPesoPorcentualGira_Ventas) VALUES (@p0, @p1, 1000, 0, 100, 0, 100, 0)", version, tabla)
+        Ejecutar("INSERT INTO incentivosModAcr.T_PESO_PRODUCTOS_MODACR (cod_versionpagos, cod_tablapagos, baseFijaIncentivos, pesoPorcentual_Ventas, pesoPorcentual_RX, pesoPorcentual_MDO, SubPesoPorcentualSede_Ventas, SubPesoPorcentualGira_Ventas) VALUES (@p0, @p1, 1000, 0, 1, 0, 1, 0)", version, tabla)
         Ejecutar("INSERT INTO dbo.T_COLABORADOR (COD_COLAB, T_C_COD_COLAB, NOMBRE, COD_TIPO, cod_tablapagos) VALUES (@p0, @p0, 'REP ' + CAST(@p0 AS varchar(10)), 1, @p1)", n, tabla)
         Dim seg = CInt(Ejecutar("INSERT INTO ddd.T_SEGMENTOS (CORE, APOYO, DES_SEGMENTO) VALUES (1, 0, @p0); SELECT CAST(SCOPE_IDENTITY() AS int)", "SEG " & n))
         Ejecutar("INSERT INTO dbo.T_ITEMS (ITEM_COD, ITEM_ID, ITEM, DES_COD, COD_PRODUCTO, COD_PRESENTACION_RX) VALUES (@p0, @p0, 'ITEM', 'D', @p1, @p1)", "CI" & n, seg)
         Ejecutar("INSERT INTO incentivosModAcr.T_PESOS_RELATIVOS_INCENTIVOS_COLABORADORXSEGMENTO (anio, mes, cod_colab, cod_producto, peso_relativo_auditoria_rx) " &
-                 "SELECT CAST(a.valor AS int), m.valor, @p0, @p1, 100 FROM dbo.T_PARAMETROS a, dbo.T_PARAMETROS m WHERE a.parametro = 'ANIO_PESOS_TABLA_COMISIONES_VIGENTE' AND m.parametro = 'MES_PESOS_TABLA_COMISIONES_VIGENTE'", n, seg)
+                 "SELECT CAST(a.valor AS int), m.valor, @p0, @p1, 1 FROM dbo.T_PARAMETROS a, dbo.T_PARAMETROS m WHERE a.parametro = 'ANIO_PESOS_TABLA_COMISIONES_VIGENTE' AND m.parametro = 'MES_PESOS_TABLA_COMISIONES_VIGENTE'", n, seg)
         ' recetas de marzo y de marzo del año anterior: la presentación propia (la del ítem) y la de la competencia
         For Each r In {({Anio, seg, 12}), ({Anio, -seg, 88}), ({Anio - 1, seg, 10}), ({Anio - 1, -seg, 90})}
             Ejecutar("INSERT INTO prescr.T_FACT_AUDITRX (ANIO, MES, fecha_ord, cod_medico_auditoria, cod_presentacion, COD_SEG, COD_COLAB, PRESCRIPCIONES) VALUES (@p0, 'Marzo', DATEFROMPARTS(@p0, 3, 1), 'M', @p1, @p2, @p3, @p4)", r(0), r(1), seg, n, r(2))
@@ -78,7 +78,7 @@ Public Class ProcedimientosResultadosTests
             Assert.Equal(1000D, procesar())
             Ejecutar("UPDATE prescr.T_FACT_AUDITRX SET PRESCRIPCIONES = 8 WHERE COD_COLAB = @p0 AND ANIO = @p1 AND cod_presentacion = @p2", n, Anio, seg)
             Assert.Equal(500D, procesar())
-            Ejecutar("UPDATE incentivosModAcr.T_PESOS_RELATIVOS_INCENTIVOS_COLABORADORXSEGMENTO SET peso_relativo_auditoria_rx = 200 WHERE cod_colab = @p0", n)
+            Ejecutar("UPDATE incentivosModAcr.T_PESOS_RELATIVOS_INCENTIVOS_COLABORADORXSEGMENTO SET peso_relativo_auditoria_rx = 2 WHERE cod_colab = @p0", n)
             Assert.Equal(1000D, procesar())
 
             MostrarPagina(p.GridControlInformacionProcesos)

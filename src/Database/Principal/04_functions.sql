@@ -13,7 +13,7 @@ BEGIN
 END
 GO
 
--- Cadena vacía cuando los pesos de apoyo de cada segmento que apoya suman como máximo 100;
+-- Cadena vacía cuando los pesos de apoyo de cada segmento que apoya suman como máximo 1 (100 %);
 -- si no, el mensaje que se muestra al usuario.
 CREATE FUNCTION [dbo].[validaIntegridadInformacionPesosLineasApoyo] ()
 RETURNS varchar(4000)
@@ -24,7 +24,7 @@ BEGIN
     SET @mensaje = ''
     SET @cod_seg = (SELECT MIN(COD_SEG_QUEAPOYA) FROM dbo.T_CONFIGURACION_SEGMENTOS_APOYO
                     WHERE COD_SEG_QUEAPOYA IN (SELECT COD_SEG_QUEAPOYA FROM dbo.T_CONFIGURACION_SEGMENTOS_APOYO
-                                               GROUP BY COD_SEG_QUEAPOYA HAVING SUM(PESO_APOYO) > 100))
+                                               GROUP BY COD_SEG_QUEAPOYA HAVING SUM(PESO_APOYO) > 1))
     IF @cod_seg IS NOT NULL
         SET @mensaje = 'Los pesos de apoyo del segmento ' + CAST(@cod_seg AS varchar(12)) + ' suman más de 100%. Corrija la configuración de planes comerciales de apoyo.'
     RETURN @mensaje

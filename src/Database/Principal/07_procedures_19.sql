@@ -662,7 +662,8 @@ GO
 -- Por colaborador: VTA, cumplimiento del sell in (sin los ítems del plan de exclusión) frente al plan de venta directa de sus
 -- poblaciones; VTA_BASE y VTA_GIRA (cumplimiento en sus poblaciones de sede y de gira), RX y MDO (índice de evolución de
 -- prescripciones y de mercado frente al mismo mes del año anterior) por segmento, ponderados con sus pesos por rubro de la versión
--- vigente de pesos de comisiones. Cada rubro paga el porcentaje del rango de la tabla de pagos del colaborador; MODELO2 pondera
+-- vigente de pesos de comisiones. Cumplimientos, índices, pesos, rangos y pagos son fracciones (1 = 100 %), como los muestran
+-- las pantallas. Cada rubro paga el porcentaje del rango de la tabla de pagos del colaborador (las ventas, su porc); MODELO2 pondera
 -- los pagos MDO y RX de cada segmento con los pesos de producto del modelo 2 y MODELO3 los rubros con los pesos del modelo 3,
 -- con el monto (VALOR_REAL) sobre su base fija (VALOR_PLAN). Registra FACT_COMISIONES.
 CREATE PROCEDURE [incentivos].[SP_CalcularModelosComisiones]
@@ -724,9 +725,9 @@ BEGIN
            SUM(CASE WHEN fuente = 'MDO' AND lab = 1 AND ant = 0 THEN valor ELSE 0 END), SUM(CASE WHEN fuente = 'MDO' AND lab = 1 AND ant = 1 THEN valor ELSE 0 END),
            SUM(CASE WHEN fuente = 'MDO' AND ant = 0 THEN valor ELSE 0 END), SUM(CASE WHEN fuente = 'MDO' AND ant = 1 THEN valor ELSE 0 END)
     FROM #u GROUP BY cod_colab, cod_seg
-    UPDATE #s SET cb = CASE WHEN vpb = 0 THEN 0 ELSE vrb * 100.0 / vpb END, cg = CASE WHEN vpg = 0 THEN 0 ELSE vrg * 100.0 / vpg END,
-                  ier = CASE WHEN rlb = 0 OR rmb = 0 OR rma = 0 THEN 0 ELSE rla * rmb * 100.0 / (rlb * rma) END,
-                  ied = CASE WHEN dlb = 0 OR dmb = 0 OR dma = 0 THEN 0 ELSE dla * dmb * 100.0 / (dlb * dma) END,
+    UPDATE #s SET cb = CASE WHEN vpb = 0 THEN 0 ELSE vrb * 1.0 / vpb END, cg = CASE WHEN vpg = 0 THEN 0 ELSE vrg * 1.0 / vpg END,
+                  ier = CASE WHEN rlb = 0 OR rmb = 0 OR rma = 0 THEN 0 ELSE rla * rmb * 1.0 / (rlb * rma) END,
+                  ied = CASE WHEN dlb = 0 OR dmb = 0 OR dma = 0 THEN 0 ELSE dla * dmb * 1.0 / (dlb * dma) END,
                   tipo = (SELECT t.descripcionCorta FROM dbo.T_COLABORADOR c INNER JOIN incentivos.T_TABLA_PAGOS t ON t.cod_tablapagos = c.cod_tablapagos WHERE c.COD_COLAB = #s.cod_colab)
     UPDATE #s SET prx = (SELECT MAX(g.rx) FROM dbo.T_RANGOS_PAGOS g WHERE g.tipo = #s.tipo AND #s.ier >= g.rangoinferior AND #s.ier < g.rangosuperior),
                   pdd = (SELECT MAX(g.ddd) FROM dbo.T_RANGOS_PAGOS g WHERE g.tipo = #s.tipo AND #s.ied >= g.rangoinferior AND #s.ied < g.rangosuperior)
@@ -734,7 +735,7 @@ BEGIN
     INSERT INTO incentivos.T_RESULTADO_COMISIONES (ANIO, MES, fecha_ord, COD_COLAB, RUBRO, cod_versionpagos, cod_exclusion, TIPO_PROCESO, VALOR_REAL, VALOR_PLAN,
                                                    CUMPLIMIENTO, PORCENTAJE_PAGO, fechaTransaccion, usuario)
     SELECT @anio, @nombreMes, DATEFROMPARTS(@anio, @mes, 1), cod_colab, 'VTA', @p_codigo_versionPagos, @p_codigo_planExclusion, @p_tipoProceso,
-           SUM(vrb + vrg), SUM(vpb + vpg), CASE WHEN SUM(vpb + vpg) = 0 THEN NULL ELSE SUM(vrb + vrg) * 100.0 / SUM(vpb + vpg) END, NULL, GETDATE(), @p_usuario
+           SUM(vrb + vrg), SUM(vpb + vpg), CASE WHEN SUM(vpb + vpg) = 0 THEN NULL ELSE SUM(vrb + vrg) * 1.0 / SUM(vpb + vpg) END, NULL, GETDATE(), @p_usuario
     FROM #s GROUP BY cod_colab HAVING SUM(vrb + vrg) <> 0 OR SUM(vpb + vpg) <> 0
     INSERT INTO incentivos.T_RESULTADO_COMISIONES (ANIO, MES, fecha_ord, COD_COLAB, RUBRO, cod_versionpagos, cod_exclusion, TIPO_PROCESO, VALOR_REAL, VALOR_PLAN,
                                                    CUMPLIMIENTO, PORCENTAJE_PAGO, fechaTransaccion, usuario)
@@ -742,14 +743,13 @@ BEGIN
            SUM(CASE r.rubro WHEN 'VTA_BASE' THEN s.vrb WHEN 'VTA_GIRA' THEN s.vrg WHEN 'RX' THEN s.rla ELSE s.dla END),
            SUM(CASE r.rubro WHEN 'VTA_BASE' THEN s.vpb WHEN 'VTA_GIRA' THEN s.vpg WHEN 'RX' THEN s.rlb ELSE s.dlb END),
            SUM(CASE r.rubro WHEN 'VTA_BASE' THEN w.PESO_RELATIVO_VENTA_BASE * s.cb WHEN 'VTA_GIRA' THEN w.PESO_RELATIVO_VENTA_GIRA * s.cg
-                            WHEN 'RX' THEN w.PESO_RELATIVO_AUDITORIA_RX * s.ier ELSE w.PESO_RELATIVO_AUDITORIA_MDO * s.ied END) / 100.0, NULL, GETDATE(), @p_usuario
+                            WHEN 'RX' THEN w.PESO_RELATIVO_AUDITORIA_RX * s.ier ELSE w.PESO_RELATIVO_AUDITORIA_MDO * s.ied END), NULL, GETDATE(), @p_usuario
     FROM #s s
     CROSS JOIN (SELECT 'VTA_BASE' AS rubro UNION ALL SELECT 'VTA_GIRA' UNION ALL SELECT 'RX' UNION ALL SELECT 'MDO') r
     LEFT JOIN incentivosModAcr.T_PESOS_RELATIVOS_INCENTIVOS_COLABORADORXSEGMENTO w ON w.COD_COLAB = s.cod_colab AND w.COD_PRODUCTO = s.cod_seg AND w.ANIO = @anioP AND w.MES = @mesP
     GROUP BY s.cod_colab, r.rubro
     UPDATE incentivos.T_RESULTADO_COMISIONES
-    SET PORCENTAJE_PAGO = (SELECT TOP 1 CASE incentivos.T_RESULTADO_COMISIONES.RUBRO WHEN 'VTA' THEN g.porc WHEN 'VTA_BASE' THEN g.porc_sede WHEN 'VTA_GIRA' THEN g.porc_gira
-                                                                                   WHEN 'RX' THEN g.rx ELSE g.ddd END
+    SET PORCENTAJE_PAGO = (SELECT TOP 1 CASE incentivos.T_RESULTADO_COMISIONES.RUBRO WHEN 'RX' THEN g.rx WHEN 'MDO' THEN g.ddd ELSE g.porc END
                            FROM dbo.T_RANGOS_PAGOS g INNER JOIN dbo.T_COLABORADOR c ON c.COD_COLAB = incentivos.T_RESULTADO_COMISIONES.COD_COLAB
                            INNER JOIN incentivos.T_TABLA_PAGOS t ON t.cod_tablapagos = c.cod_tablapagos
                            WHERE g.tipo = t.descripcionCorta AND incentivos.T_RESULTADO_COMISIONES.CUMPLIMIENTO >= g.rangoinferior
@@ -757,21 +757,21 @@ BEGIN
     WHERE ANIO = @anio AND MES = @nombreMes AND cod_versionpagos = @p_codigo_versionPagos AND TIPO_PROCESO = @p_tipoProceso
     INSERT INTO incentivos.T_RESULTADO_COMISIONES (ANIO, MES, fecha_ord, COD_COLAB, RUBRO, cod_versionpagos, cod_exclusion, TIPO_PROCESO, PORCENTAJE_PAGO, fechaTransaccion, usuario)
     SELECT @anio, @nombreMes, DATEFROMPARTS(@anio, @mes, 1), s.cod_colab, 'MODELO2', @p_codigo_versionPagos, @p_codigo_planExclusion, @p_tipoProceso,
-           SUM(p.pesosegmento * (p.pesorelativo_ie_ddd * ISNULL(s.pdd, 0) + ISNULL(p.pesorelativo_ie_rx, 0) * ISNULL(s.prx, 0))) / 10000.0, GETDATE(), @p_usuario
+           SUM(p.pesosegmento * (p.pesorelativo_ie_ddd * ISNULL(s.pdd, 0) + ISNULL(p.pesorelativo_ie_rx, 0) * ISNULL(s.prx, 0))), GETDATE(), @p_usuario
     FROM #s s INNER JOIN dbo.T_COLABORADOR c ON c.COD_COLAB = s.cod_colab
     INNER JOIN incentivos.T_PESO_PRODUCTOS p ON p.cod_versionpagos = @p_codigo_versionPagos AND p.cod_tablapagos = c.cod_tablapagos AND p.cod_seg = s.cod_seg
     GROUP BY s.cod_colab
     INSERT INTO incentivos.T_RESULTADO_COMISIONES (ANIO, MES, fecha_ord, COD_COLAB, RUBRO, cod_versionpagos, cod_exclusion, TIPO_PROCESO, VALOR_PLAN, PORCENTAJE_PAGO, fechaTransaccion, usuario)
     SELECT @anio, @nombreMes, DATEFROMPARTS(@anio, @mes, 1), r.COD_COLAB, 'MODELO3', @p_codigo_versionPagos, @p_codigo_planExclusion, @p_tipoProceso, m.baseFijaIncentivos,
            (ISNULL(m.pesoPorcentual_Ventas, 0) * (m.SubPesoPorcentualSede_Ventas * SUM(CASE WHEN r.RUBRO = 'VTA_BASE' THEN ISNULL(r.PORCENTAJE_PAGO, 0) ELSE 0 END)
-                                                  + m.SubPesoPorcentualGira_Ventas * SUM(CASE WHEN r.RUBRO = 'VTA_GIRA' THEN ISNULL(r.PORCENTAJE_PAGO, 0) ELSE 0 END)) / 100.0
+                                                  + m.SubPesoPorcentualGira_Ventas * SUM(CASE WHEN r.RUBRO = 'VTA_GIRA' THEN ISNULL(r.PORCENTAJE_PAGO, 0) ELSE 0 END))
             + ISNULL(m.pesoPorcentual_RX, 0) * SUM(CASE WHEN r.RUBRO = 'RX' THEN ISNULL(r.PORCENTAJE_PAGO, 0) ELSE 0 END)
-            + ISNULL(m.pesoPorcentual_MDO, 0) * SUM(CASE WHEN r.RUBRO = 'MDO' THEN ISNULL(r.PORCENTAJE_PAGO, 0) ELSE 0 END)) / 100.0, GETDATE(), @p_usuario
+            + ISNULL(m.pesoPorcentual_MDO, 0) * SUM(CASE WHEN r.RUBRO = 'MDO' THEN ISNULL(r.PORCENTAJE_PAGO, 0) ELSE 0 END)), GETDATE(), @p_usuario
     FROM incentivos.T_RESULTADO_COMISIONES r INNER JOIN dbo.T_COLABORADOR c ON c.COD_COLAB = r.COD_COLAB
     INNER JOIN incentivosModAcr.T_PESO_PRODUCTOS_MODACR m ON m.cod_versionpagos = @p_codigo_versionPagos AND m.cod_tablapagos = c.cod_tablapagos
     WHERE r.ANIO = @anio AND r.MES = @nombreMes AND r.cod_versionpagos = @p_codigo_versionPagos AND r.TIPO_PROCESO = @p_tipoProceso
     GROUP BY r.COD_COLAB, m.baseFijaIncentivos, m.pesoPorcentual_Ventas, m.SubPesoPorcentualSede_Ventas, m.SubPesoPorcentualGira_Ventas, m.pesoPorcentual_RX, m.pesoPorcentual_MDO
-    UPDATE incentivos.T_RESULTADO_COMISIONES SET VALOR_REAL = VALOR_PLAN * PORCENTAJE_PAGO / 100.0
+    UPDATE incentivos.T_RESULTADO_COMISIONES SET VALOR_REAL = VALOR_PLAN * PORCENTAJE_PAGO
     WHERE ANIO = @anio AND MES = @nombreMes AND cod_versionpagos = @p_codigo_versionPagos AND TIPO_PROCESO = @p_tipoProceso AND RUBRO = 'MODELO3'
     EXEC dbo.SP_RegistrarEjecucionProceso 'FACT_COMISIONES', @anio, @mes, @p_usuario
 END
@@ -855,8 +855,8 @@ BEGIN
 END
 GO
 
--- Valida que los pesos de comisión de cada colaborador en la versión sumen 100 por rubro (VALIDACION = 1 si cuadra, 0 si no);
--- con @p_tipoProceso = 1 antes los normaliza (columnas _NORMAL, que pasan a ser las validadas) para que sumen 100.
+-- Valida que los pesos de comisión de cada colaborador en la versión sumen 1 (100 %) por rubro (VALIDACION = 1 si cuadra, 0 si no);
+-- con @p_tipoProceso = 1 antes los normaliza (columnas _NORMAL, que pasan a ser las validadas) para que sumen 1.
 -- Si al solo validar alguno no cuadra lanza un error.
 CREATE PROCEDURE [dbo].[SP_ValidarySincronizarPesosPorcentualesComisiones]
     @p_tipoProceso bit,
@@ -881,9 +881,9 @@ BEGIN
     FROM incentivosModAcr.T_PESOS_RELATIVOS_INCENTIVOS_COLABORADORXSEGMENTO WHERE ANIO = @anio AND MES = @mes GROUP BY COD_COLAB
     IF @p_tipoProceso = 1
         UPDATE incentivosModAcr.T_PESOS_RELATIVOS_INCENTIVOS_COLABORADORXSEGMENTO
-        SET PESO_RELATIVO_VENTA_BASE_NORMAL = CASE WHEN s.base = 0 THEN 0 ELSE ISNULL(PESO_RELATIVO_VENTA_BASE, 0) * 100.0 / s.base END,
-            PESO_RELATIVO_VENTA_GIRA_NORMAL = CASE WHEN s.gira = 0 THEN 0 ELSE ISNULL(PESO_RELATIVO_VENTA_GIRA, 0) * 100.0 / s.gira END,
-            PESO_RELATIVO_RXoMDO_NORMAL = CASE WHEN s.rx = 0 THEN 0 ELSE (ISNULL(PESO_RELATIVO_AUDITORIA_RX, 0) + ISNULL(PESO_RELATIVO_AUDITORIA_MDO, 0)) * 100.0 / s.rx END,
+        SET PESO_RELATIVO_VENTA_BASE_NORMAL = CASE WHEN s.base = 0 THEN 0 ELSE ISNULL(PESO_RELATIVO_VENTA_BASE, 0) * 1.0 / s.base END,
+            PESO_RELATIVO_VENTA_GIRA_NORMAL = CASE WHEN s.gira = 0 THEN 0 ELSE ISNULL(PESO_RELATIVO_VENTA_GIRA, 0) * 1.0 / s.gira END,
+            PESO_RELATIVO_RXoMDO_NORMAL = CASE WHEN s.rx = 0 THEN 0 ELSE (ISNULL(PESO_RELATIVO_AUDITORIA_RX, 0) + ISNULL(PESO_RELATIVO_AUDITORIA_MDO, 0)) * 1.0 / s.rx END,
             FECHATRANSACCION = GETDATE(), USUARIO = @p_usuario
         FROM #s s
         WHERE s.cod_colab = incentivosModAcr.T_PESOS_RELATIVOS_INCENTIVOS_COLABORADORXSEGMENTO.COD_COLAB
@@ -898,7 +898,7 @@ BEGIN
     END
     UPDATE incentivosModAcr.T_PESOS_RELATIVOS_INCENTIVOS_COLABORADORXSEGMENTO
     SET VALIDACION = CASE WHEN (SELECT COUNT(*) FROM #s s WHERE s.cod_colab = incentivosModAcr.T_PESOS_RELATIVOS_INCENTIVOS_COLABORADORXSEGMENTO.COD_COLAB
-                                 AND (s.base = 0 OR s.base = 100) AND (s.gira = 0 OR s.gira = 100) AND (s.rx = 0 OR s.rx = 100)) > 0 THEN 1 ELSE 0 END
+                                 AND (s.base = 0 OR s.base = 1) AND (s.gira = 0 OR s.gira = 1) AND (s.rx = 0 OR s.rx = 1)) > 0 THEN 1 ELSE 0 END
     WHERE ANIO = @anio AND MES = @mes
     SELECT @errores = COUNT(DISTINCT COD_COLAB) FROM incentivosModAcr.T_PESOS_RELATIVOS_INCENTIVOS_COLABORADORXSEGMENTO WHERE ANIO = @anio AND MES = @mes AND VALIDACION = 0
     IF @errores > 0 AND @p_tipoProceso = 0
@@ -906,7 +906,7 @@ BEGIN
 END
 GO
 
--- Valida que los porcentajes de representación de cada segmento y población de la versión sumen 100 entre sus
+-- Valida que los porcentajes de representación de cada segmento y población de la versión sumen 1 (100 %) entre sus
 -- colaboradores (VALIDACION = 1 si cuadra, 0 si no, con su OBSERVACION); con @p_tipoProceso = 1 antes crea las filas que
 -- faltan (colaborador que visita la población con ese segmento) y reparte por igual los grupos que no cuadran.
 -- @p_TipoGira_PoblacionesSegmenstosApoyo limita a un tipo de visita (SEDE, GIRA; SEDE Y GIRA o vacío para todos).
@@ -935,16 +935,16 @@ BEGIN
           AND NOT EXISTS (SELECT 1 FROM dbo.T_PORCENTAJESDISTRIBUCION_REPSXPOBLACION x WHERE x.ANIO = p.ANIO AND x.MES = p.MES AND x.COD_LINEA = s.COD_LINEA
                           AND x.COD_SEG = sc.COD_SEG AND x.COD_POBL = p.COD_POB AND x.COD_COLAB = p.COD_COLAB)
         UPDATE dbo.T_PORCENTAJESDISTRIBUCION_REPSXPOBLACION
-        SET PORCENTAJE_AJUSTADO = 100.0 / (SELECT COUNT(*) FROM dbo.T_PORCENTAJESDISTRIBUCION_REPSXPOBLACION x WHERE x.ANIO = @anio AND x.MES = @mes
+        SET PORCENTAJE_AJUSTADO = 1.0 / (SELECT COUNT(*) FROM dbo.T_PORCENTAJESDISTRIBUCION_REPSXPOBLACION x WHERE x.ANIO = @anio AND x.MES = @mes
                                             AND x.COD_SEG = dbo.T_PORCENTAJESDISTRIBUCION_REPSXPOBLACION.COD_SEG AND x.COD_POBL = dbo.T_PORCENTAJESDISTRIBUCION_REPSXPOBLACION.COD_POBL),
             FECHATRANSACCION = GETDATE(), USUARIO = @p_usuario
         WHERE ANIO = @anio AND MES = @mes AND (@tipo = '' OR TIPO = @tipo)
           AND (SELECT SUM(ISNULL(x.PORCENTAJE_AJUSTADO, 0)) FROM dbo.T_PORCENTAJESDISTRIBUCION_REPSXPOBLACION x WHERE x.ANIO = @anio AND x.MES = @mes
-               AND x.COD_SEG = dbo.T_PORCENTAJESDISTRIBUCION_REPSXPOBLACION.COD_SEG AND x.COD_POBL = dbo.T_PORCENTAJESDISTRIBUCION_REPSXPOBLACION.COD_POBL) <> 100
+               AND x.COD_SEG = dbo.T_PORCENTAJESDISTRIBUCION_REPSXPOBLACION.COD_SEG AND x.COD_POBL = dbo.T_PORCENTAJESDISTRIBUCION_REPSXPOBLACION.COD_POBL) <> 1
     END
     UPDATE dbo.T_PORCENTAJESDISTRIBUCION_REPSXPOBLACION
     SET VALIDACION = CASE WHEN ABS((SELECT SUM(ISNULL(x.PORCENTAJE_AJUSTADO, 0)) FROM dbo.T_PORCENTAJESDISTRIBUCION_REPSXPOBLACION x WHERE x.ANIO = @anio AND x.MES = @mes
-                                    AND x.COD_SEG = dbo.T_PORCENTAJESDISTRIBUCION_REPSXPOBLACION.COD_SEG AND x.COD_POBL = dbo.T_PORCENTAJESDISTRIBUCION_REPSXPOBLACION.COD_POBL) - 100) < 0.0001
+                                    AND x.COD_SEG = dbo.T_PORCENTAJESDISTRIBUCION_REPSXPOBLACION.COD_SEG AND x.COD_POBL = dbo.T_PORCENTAJESDISTRIBUCION_REPSXPOBLACION.COD_POBL) - 1) < 0.0001
                           THEN 1 ELSE 0 END
     WHERE ANIO = @anio AND MES = @mes AND (@tipo = '' OR TIPO = @tipo)
     UPDATE dbo.T_PORCENTAJESDISTRIBUCION_REPSXPOBLACION
@@ -957,7 +957,7 @@ END
 GO
 
 -- Pone a las filas de los segmentos de apoyo de la versión el segmento y la línea que apoyan (configuración de segmentos
--- de apoyo) y su porcentaje: el peso de apoyo configurado, o 100 con @p_forzarApoyosAl100 = 1.
+-- de apoyo) y su porcentaje: el peso de apoyo configurado, o 1 (100 %) con @p_forzarApoyosAl100 = 1.
 -- @p_universoaplicacionapoyo: TODOS, o SOLO INCONSISTENCIAS (filas con VALIDACION = 0).
 CREATE PROCEDURE [dbo].[SP_ActualizarSegmentoApoyoPorcentajesDistribucionColaboradorxPoblacion]
     @p_anio varchar(4),
@@ -978,7 +978,7 @@ BEGIN
       AND (UPPER(ISNULL(@p_universoaplicacionapoyo, 'TODOS')) <> 'SOLO INCONSISTENCIAS' OR ISNULL(VALIDACION, 0) = 0)
     UPDATE dbo.T_PORCENTAJESDISTRIBUCION_REPSXPOBLACION
     SET COD_LINEA_QUEAPOYA = (SELECT s.COD_LINEA FROM ddd.T_SEGMENTOS s WHERE s.COD_SEG = dbo.T_PORCENTAJESDISTRIBUCION_REPSXPOBLACION.COD_SEG_QUEAPOYA),
-        PORCENTAJE_AJUSTADO = CASE WHEN @p_forzarApoyosAl100 = 1 THEN 100
+        PORCENTAJE_AJUSTADO = CASE WHEN @p_forzarApoyosAl100 = 1 THEN 1
                                    ELSE (SELECT a.PESO_APOYO FROM dbo.T_CONFIGURACION_SEGMENTOS_APOYO a WHERE a.COD_SEG_QUEAPOYA = dbo.T_PORCENTAJESDISTRIBUCION_REPSXPOBLACION.COD_SEG
                                          AND a.COD_SEG_APOYADO = dbo.T_PORCENTAJESDISTRIBUCION_REPSXPOBLACION.COD_SEG_QUEAPOYA) END
     WHERE ANIO = @anio AND MES = @mes AND COD_SEG_QUEAPOYA IS NOT NULL
