@@ -249,9 +249,6 @@ Namespace DS_t_porcentajesdistribucion_repsxpoblacionTableAdapters
                 "(@IsNull_PORCENTAJE_AJUSTADO = 1 AND PORCENTAJE_AJUSTADO IS NULL OR"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                         "& _ 
                 "PORCENTAJE_AJUSTADO = @Original_PORCENTAJE_AJUSTADO) AND (@IsNull_EXCLUSION_RX = 1 AND EXCLUSION_RX IS NULL OR"& _ 
                 Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                         EXCLUSION_RX = @Original_EXCLUSION_RX) AND "& _ 
-                "(@IsNull_VALIDACION = 1 AND VALIDACION IS NULL OR"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                         "& _ 
-                "VALIDACION = @Original_VALIDACION) AND (@IsNull_OBSERVACION = 1 AND OBSERVACION IS NULL OR"& _ 
-                Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                         OBSERVACION = @Original_OBSERVACION) AND "& _ 
                 "(@IsNull_FECHATRANSACCION = 1 AND FECHATRANSACCION IS NULL OR"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                         "& _ 
                 "FECHATRANSACCION = @Original_FECHATRANSACCION) AND (@IsNull_USUARIO = 1 AND USUARIO IS NULL OR"& _ 
                 Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                         USUARIO = @Original_USUARIO); "& _ 
