@@ -76,6 +76,7 @@ Partial Public Class frmAdministracionPlanExclusion
     End Sub
     Private Sub desHabilitamodoCopiaPlanExclusion()
         txb_copiaplanExclusionDestino.Text = String.Empty
+        DB_DesHabilitamodoCopiaBulk_PobRep()
     End Sub
     ''' <summary>
     ''' Reloads items, plan details and plans from the database. This runs on load, on Show and

@@ -41,6 +41,7 @@ Partial Public Class frmPesosPorcentualesDistribucionColaboradoresxPoblacion
 
                 ' Reloads the version list so the new destination version can be chosen at once.
                 refrescaDatosVersiones()
+                DB_DesHabilitamodoCopiaBulk_PobRep()
 
                 registraLogConeccionyAccion(vg_usuario, "Duplicó información de: pesos porcentuales poblaciones, representantes y segmentos competitivos. Desde la version: " & v_anioSegmentosxColaboradorxPoblacion & "-" & v_mesSegmentosxColaboradorxPoblacion & ", hacia la version: " & cmbAnioDes.Text & "-" & cmbMesDes.Text & ". Siendo vigente la version: " & vg_pesos_porcentuales_segmentos_version_vigente_por_poblacion_por_colaborador)
 
