@@ -1,0 +1,61 @@
+' Pesos de distribución y auditoría de zonas de visita (issue 37): la grabación de pesos corregida tras una rechazada y
+' la auditoría de zonas tras duplicar un plan de exclusión, por las pantallas del programa con el administrador
+' conectado, contra el sustituto de SQL Server (catálogo de My.Settings), sobre filas propias de cada prueba.
+<Collection("VariablesGlobalesP360")>
+Public Class JobsPesosAuditoriaTests
+
+    Private ReadOnly n As Integer = NumeroUnico()
+    Private Shared conectado As Boolean
+
+    Sub New()
+        ConectarAdministrador(conectado)
+    End Sub
+
+    ' Pesos de distribución: tras una grabación rechazada ("no suman 100", un solo peso de 50), el peso corregido se graba
+    ' con el mismo botón, sin error de concurrencia.
+    <Fact>
+    Public Sub PesosDistribucion_LaCorreccionTrasUnRechazoSeGraba()
+        Dim anio = 9000 + n Mod 900
+        Ejecutar("INSERT INTO dbo.T_PORCENTAJESDISTRIBUCION_REPSXPOBLACION (ANIO, MES, COD_LINEA, COD_SEG, COD_POBL, COD_COLAB, COD_SUP, TIPO, PORCENTAJE_AJUSTADO, VALIDACION) VALUES (@p0, 'Enero', 'L', @p1, 'P', @p1, @p1, 'SEDE', 100, 1)", anio, n)
+        Using f = Abrir(New Pharma360.frmPesosPorcentualesDistribucionColaboradoresxPoblacion())
+            Dim cmb = f.cmbVersionPesosPorcentualesRedistribucion
+            Responder(Sub() cmb.SelectedIndex = cmb.FindStringExact("Enero-" & anio))
+            Dim v = f.DataGridView_Porcentajes_tabla
+            v.SetRowCellValue(0, "PORCENTAJE_AJUSTADO", 50D)
+            Dim vistos = Responder(Sub() f.btnGrabapesosporcentualesLineasApoyo.PerformClick())
+            Assert.True(vistos.Any(Function(m) m.Contains("no suman 100")), String.Join(" | ", vistos))
+            v.SetRowCellValue(0, "PORCENTAJE_AJUSTADO", 100D)
+            vistos = Responder(Sub() f.btnGrabapesosporcentualesLineasApoyo.PerformClick())
+            Assert.False(vistos.Any(Function(m) m.Contains("Concurrency")), String.Join(" | ", vistos))
+        End Using
+        Assert.Equal(100D, CDec(Ejecutar("SELECT PORCENTAJE_AJUSTADO FROM dbo.T_PORCENTAJESDISTRIBUCION_REPSXPOBLACION WHERE ANIO = @p0 AND COD_COLAB = @p1", anio, n)))
+    End Sub
+
+    ' Tras duplicar un plan de exclusión, el cambio de zonas de visita del colaborador aparece en la ventana de auditoría.
+    <Fact>
+    Public Sub PlanExclusionDuplicado_ElCambioDeZonasQuedaEnLaAuditoria()
+        Dim anio = 9000 + n Mod 900
+        Ejecutar("INSERT INTO dbo.T_COLABORADOR (COD_COLAB, NOMBRE, COD_TIPO, ESTADO, T_C_COD_COLAB) VALUES (@p0, @p1, 1, 1, 1)", n, "Colaborador " & n)
+        Ejecutar("INSERT INTO dbo.T_POBLACIONXREPRESXVISITA (ANIO, MES, COD_SUP, COD_COLAB, COD_POB, TIPO) VALUES (@p0, 'Marzo', 1, @p1, 'P1', 'SEDE')", anio, n)
+        Ejecutar("INSERT INTO dbo.T_PLANEXCLUSION_ITEMS (COD_EXCLUSION, VERSION, DESCRIPCION) VALUES (@p0, 'V', 'Origen')", n)
+        Using f = Abrir(New Pharma360.frmAdministracionPlanExclusion())
+            f.txb_copiaplanExclusionOrigen.Text = n.ToString()
+            f.txb_copiaplanExclusionDestino.Text = "Copia " & n
+            Responder(Sub() f.btnCopiar.PerformClick())
+        End Using
+        Using f = Abrir(New Pharma360.frmColaboradoresxPoblacion())
+            Responder(Sub() f.cmbVersionRegionesVisita.SelectedIndex = f.cmbVersionRegionesVisita.FindStringExact("Marzo-" & anio))
+            Responder(Sub() f.paramColaborador.SelectedValue = n)
+            Dim v = f.GridViewAsignacionPoblacionesFuerzaVentas
+            v.FocusedRowHandle = 0
+            v.SetRowCellValue(0, "TIPO", "GIRA")
+            Responder(Sub() v.UpdateCurrentRow())
+            Responder(Sub() f.bnGrabarPoblacionesxColaborador.PerformClick())
+        End Using
+        Using f = Abrir(New Pharma360.frmColaboradoresxPoblacionAuditoria())
+            Dim fila = f.RepsxPoblacAuditDataSet.V_APP_POBLACIONXREPRESXVISITA_AUDIT.Select("COD_COLAB = " & n).Single()
+            Assert.Equal("GIRA", fila("TIPO"))
+        End Using
+    End Sub
+
+End Class
