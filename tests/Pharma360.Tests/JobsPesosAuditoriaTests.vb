@@ -16,7 +16,7 @@ Public Class JobsPesosAuditoriaTests
     <Fact>
     Public Sub PesosDistribucion_LaCorreccionTrasUnRechazoSeGraba()
         Dim anio = 9000 + n Mod 900
-        Ejecutar("INSERT INTO dbo.T_PORCENTAJESDISTRIBUCION_REPSXPOBLACION (ANIO, MES, COD_LINEA, COD_SEG, COD_POBL, COD_COLAB, COD_SUP, TIPO, PORCENTAJE_AJUSTADO, VALIDACION) VALUES (@p0, 'Enero', 'L', @p1, 'P', @p1, @p1, 'SEDE', 100, 1)", anio, n)
+        Ejecutar("INSERT INTO dbo.T_PORCENTAJESDISTRIBUCION_REPSXPOBLACION (ANIO, MES, COD_LINEA, COD_SEG, COD_POBL, COD_COLAB, COD_SUP, COD_LINEA_QUEAPOYA, COD_SEG_QUEAPOYA, TIPO, PORCENTAJE_AJUSTADO, VALIDACION, USUARIO) VALUES (@p0, 'Enero', 'L', @p1, 'P', @p1, @p1, 'L', @p1, 'SEDE', 100, 1, 'admin')", anio, n)
         Using f = Abrir(New Pharma360.frmPesosPorcentualesDistribucionColaboradoresxPoblacion())
             Dim cmb = f.cmbVersionPesosPorcentualesRedistribucion
             Responder(Sub() cmb.SelectedIndex = cmb.FindStringExact("Enero-" & anio))
