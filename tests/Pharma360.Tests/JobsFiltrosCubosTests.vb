@@ -127,7 +127,7 @@ Public Class JobsFiltrosCubosTests
         Assert.All(filas, Sub(r) Assert.Equal("SEGA" & n, CStr(r("producto"))))
         Dim vista = Cubo()
         Assert.Contains("Total %C($) MAT", vista.Headers)
-        Assert.Equal(0.9D, vista.Rows.Single(Function(r) Equals(r(0), "Total general"))(vista.Headers.IndexOf("Total %C($) MAT")))
+        Assert.Equal(0.9D, CType(vista.Rows.Single(Function(r) Equals(r(0), "Total general"))(vista.Headers.IndexOf("Total %C($) MAT")), DevExpress.XtraPrinting.PlainCell).Value)
         ' tipo de reporte: Línea, cliente, población, producto y presentación pasan a las columnas
         Dim tipo = CType(GetType(Pharma360.frmPharma360).GetProperty("rgReportFACTVentas", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f), DevExpress.XtraEditors.RadioGroup)
         tipo.SelectedIndex = 0

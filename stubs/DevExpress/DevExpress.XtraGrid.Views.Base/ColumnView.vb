@@ -957,13 +957,17 @@ Namespace DevExpress.XtraGrid.Views.Base
                 e.Value = GetUnboundValue(e.RowIndex, gc)
             End If
             If TypeOf _dgv.Columns(e.ColumnIndex) Is DataGridViewCheckBoxColumn Then Return
-            Dim text As String = If(IsPictureCell(gc, e.Value), "", If(LookUpMember(gc, e.Value, False), gc.DisplayFormat.GetDisplayText(e.Value)))
-            Dim ev As New CustomColumnDisplayTextEventArgs(gc, e.Value, text, e.RowIndex)
-            RaiseEvent CustomColumnDisplayText(Me, ev)
-            e.Value = ev.DisplayText
+            e.Value = DisplayText(e.RowIndex, gc, e.Value)
             e.FormattingApplied = True
             OnCellStyle(e.RowIndex, gc, e.CellStyle)
         End Sub
+
+        ' The text a cell shows: its look-up's display member or its column's format, as CustomColumnDisplayText leaves it.
+        Private Function DisplayText(rowHandle As Integer, gc As GridColumn, v As Object) As String
+            Dim ev As New CustomColumnDisplayTextEventArgs(gc, v, If(IsPictureCell(gc, v), "", If(LookUpMember(gc, v, False), gc.DisplayFormat.GetDisplayText(v))), rowHandle)
+            RaiseEvent CustomColumnDisplayText(Me, ev)
+            Return ev.DisplayText
+        End Function
 
         ''' <summary>Computes a column summary over all rows (Custom ones through CustomSummaryCalculate).</summary>
         Public Function CalcSummary(item As DevExpress.XtraGrid.GridSummaryItem, Optional column As GridColumn = Nothing) As Object
@@ -1127,7 +1131,7 @@ Namespace DevExpress.XtraGrid.Views.Base
             Dim t = doc.AddTable(cols.Select(Function(c) c.GetCaption()))
             For h = 0 To RowCount - 1
                 Dim r = h
-                t.Rows.Add(cols.Select(Function(c) GetRowCellValue(r, c)).ToArray())
+                t.Rows.Add(cols.Select(Function(c) CObj(New DevExpress.XtraPrinting.PlainCell With {.Value = GetRowCellValue(r, c), .Text = DisplayText(r, c, GetRowCellValue(r, c))})).ToArray())
             Next
         End Sub
 

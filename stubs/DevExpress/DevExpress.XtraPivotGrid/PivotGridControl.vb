@@ -19,7 +19,7 @@ Namespace DevExpress.XtraPivotGrid
         Private _dataMember As String = ""
         Private _updating As Integer
         Private _cols As New List(Of Tuple(Of Integer, PivotGridField))   ' grid column -> (column key index, data field)
-        Private ReadOnly _raw As New List(Of Object())   ' shown rows with the cells' values, for exports
+        Private ReadOnly _raw As New List(Of Object())   ' shown rows with the cells' values and texts, for exports
 
         Public Sub New()
             _fields = New PivotGridFieldCollection(Me)
@@ -212,7 +212,7 @@ Namespace DevExpress.XtraPivotGrid
                 Dim raw As New List(Of Object)(vals)
                 For Each t In _cols
                     vals.Add(CellText(ri, t.Item1, t.Item2))
-                    raw.Add(CellValueOf(ri, t.Item1, t.Item2))
+                    raw.Add(New DevExpress.XtraPrinting.PlainCell With {.Value = CellValueOf(ri, t.Item1, t.Item2), .Text = CStr(vals.Last())})
                 Next
                 _raw.Add(raw.ToArray())
                 Dim idx = _dgv.Rows.Add(vals.ToArray())

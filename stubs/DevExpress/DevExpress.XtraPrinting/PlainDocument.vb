@@ -22,6 +22,15 @@ Namespace DevExpress.XtraPrinting
         End Property
     End Class
 
+    ''' <summary>A table cell: its value (written to xlsx) and the text its control shows for it (printed).</summary>
+    Public Class PlainCell
+        Public Property Value As Object
+        Public Property Text As String
+        Public Overrides Function ToString() As String
+            Return Text
+        End Function
+    End Class
+
     ''' <summary>Implemented by controls that hand their shown data to a printout.</summary>
     Public Interface IPlainPrintable
         Sub AddToDocument(doc As PlainDocument)
@@ -277,6 +286,7 @@ Namespace DevExpress.XtraPrinting
         End Sub
 
         Public Shared Sub SetCell(c As ClosedXML.Excel.IXLCell, v As Object)
+            If TypeOf v Is PlainCell Then v = CType(v, PlainCell).Value
             If v Is Nothing OrElse v Is DBNull.Value Then
                 c.Value = ClosedXML.Excel.Blank.Value
             ElseIf TypeOf v Is Boolean Then
