@@ -1,3 +1,4 @@
+Imports System.Text.RegularExpressions
 Imports System.Windows.Forms
 Imports Pharma360.Tests.JobsVentanaPrincipal2Tests
 
@@ -52,6 +53,29 @@ Public Class JobsImpresionTests
             Threading.Thread.CurrentThread.CurrentCulture = cultura
         End Try
         Assert.Matches("(?m)^Total general .*\$900 .*90,00 %", texto)
+    End Sub
+
+    ' Productividad recetaria (unas 60 columnas) enviada en PDF: las columnas que no caben siguen en las páginas
+    ' siguientes, cada una con el médico otra vez, y cada celda lleva su número entero (12, 0,25).
+    <Fact>
+    Public Sub ProductividadRecetaria_ElPdfSigueEnOtrasPaginasConLasCeldasEnteras()
+        Dim seg = v.VentaDeLinea(n.ToString("X5"), "RI" & n, "RP" & n)
+        Ejecutar("UPDATE dbo.T_ITEMS SET COD_PRESENTACION_RX = @p1 WHERE ITEM_COD = @p0", "RI" & n, n)
+        For Each par In {({n, 3}), ({-n, 9})}
+            Ejecutar("INSERT INTO prescr.T_FACT_AUDITRX (ANIO, MES, fecha_ord, cod_medico_auditoria, cod_presentacion, COD_SEG, COD_COLAB, PRESCRIPCIONES) VALUES (2031, 'Marzo', @p0, @p1, @p2, @p3, @p4, @p5)", #3/1/2031#, "MD" & n, par(0), seg, n, par(1))
+        Next
+        v.EnviarReporteEnPdf(Pharma360.My.Resources.recurso_reporte_ProductividadRecetaria_nombre)
+        Dim mensaje = MailTests.CorreoRecibido("reporte" & n & "@localhost")
+        Dim parte = Regex.Match(mensaje, "(?i)content-type: application/pdf[\s\S]*?\r?\n\r?\n([A-Za-z0-9+/=\r\n]+)")
+        Dim paginas As New List(Of List(Of String))
+        Using s As New MemoryStream(Convert.FromBase64String(Regex.Replace(parte.Groups(1).Value, "\s", "")))
+            For Each pagina As PdfSharp.Pdf.PdfPage In PdfSharp.Pdf.IO.PdfReader.Open(s, PdfSharp.Pdf.IO.PdfDocumentOpenMode.Import).Pages
+                paginas.Add(PdfSharp.Pdf.Content.ContentReader.ReadContent(pagina).OfType(Of PdfSharp.Pdf.Content.Objects.COperator)().SelectMany(Function(o) o.Operands.OfType(Of PdfSharp.Pdf.Content.Objects.CString)()).Select(Function(c) c.Value).ToList())
+            Next
+        End Using
+        Assert.True(paginas.Where(Function(p) p.Contains("MD" & n)).Count() > 1, "el médico está en una sola página")
+        Assert.Contains("12", paginas.SelectMany(Function(p) p))
+        Assert.Contains(paginas.SelectMany(Function(p) p), Function(c) c = "0.25" OrElse c = "0,25")
     End Sub
 
 End Class

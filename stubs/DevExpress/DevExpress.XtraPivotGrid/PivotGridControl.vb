@@ -324,6 +324,7 @@ Namespace DevExpress.XtraPivotGrid
         Public Sub AddToDocument(doc As DevExpress.XtraPrinting.PlainDocument) Implements DevExpress.XtraPrinting.IPlainPrintable.AddToDocument
             If _engine.Cells.Count = 0 OrElse _pending Then RefreshData()
             Dim t = doc.AddTable(_dgv.Columns.Cast(Of DataGridViewColumn).Select(Function(c) c.HeaderText))
+            t.RowHeaders = Math.Max(1, _engine.RowFields.Count)
             t.Rows.AddRange(_raw)
         End Sub
 

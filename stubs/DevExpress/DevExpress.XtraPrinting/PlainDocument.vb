@@ -15,6 +15,8 @@ Namespace DevExpress.XtraPrinting
         Public Property Text As String
         Public Property Headers As New List(Of String)
         Public Property Rows As New List(Of Object())
+        ''' <summary>Leading columns that hold the row headers, printed again on each page a wide table continues on.</summary>
+        Public Property RowHeaders As Integer
         Public ReadOnly Property IsTable As Boolean
             Get
                 Return Text Is Nothing
@@ -216,17 +218,33 @@ Namespace DevExpress.XtraPrinting
                     Continue For
                 End If
                 Dim n As Integer = Math.Max(1, b.Headers.Count)
-                Dim colW As Double = width / n
-                Dim drawRow = Sub(cells As IList(Of String), f As XFont)
-                                  If y + lineH > bottom() Then newPage()
-                                  For i As Integer = 0 To Math.Min(n, cells.Count) - 1
-                                      g.DrawString(Fit(g, cells(i), f, colW - 3), f, XBrushes.Black, margin + i * colW, y + 8)
-                                  Next
-                                  y += lineH
-                              End Sub
-                drawRow(b.Headers, bold)
-                For Each r As Object() In b.Rows
-                    drawRow(r.Select(Function(x) Format(x)).ToList(), font)
+                Dim lines As New List(Of IList(Of String)) From {b.Headers}
+                lines.AddRange(b.Rows.Select(Function(r) CType(r.Select(Function(x) Format(x)).ToList(), IList(Of String))))
+                ' A table wider than the page: each column as wide as its texts, and the columns that don't fit continue
+                ' on the following pages, after the row headers again.
+                Dim need(n - 1) As Double
+                For Each l In lines
+                    For i As Integer = 0 To Math.Min(n, l.Count) - 1 : need(i) = Math.Min(width, Math.Max(need(i), g.MeasureString(If(l(i), ""), bold).Width + 3)) : Next
+                Next
+                Dim fits As Boolean = need.Sum() <= width
+                Dim k As Integer = Math.Min(b.RowHeaders, n)
+                Dim parts As New List(Of List(Of Integer)) From {Enumerable.Range(0, k).ToList()}
+                For i As Integer = k To n - 1
+                    If Not fits AndAlso parts.Last().Count > k AndAlso parts.Last().Sum(Function(j) need(j)) + need(i) > width Then parts.Add(Enumerable.Range(0, k).ToList())
+                    parts.Last().Add(i)
+                Next
+                For Each part In parts
+                    If part IsNot parts(0) Then newPage()
+                    For Each l In lines
+                        If y + lineH > bottom() Then newPage()
+                        Dim x As Double = margin, f As XFont = If(l Is b.Headers, bold, font)
+                        For Each i In part
+                            Dim colW As Double = If(fits, width / n, need(i))
+                            If i < l.Count Then g.DrawString(Fit(g, l(i), f, colW - 3), f, XBrushes.Black, x, y + 8)
+                            x += colW
+                        Next
+                        y += lineH
+                    Next
                 Next
                 y += lineH / 2
             Next

@@ -130,6 +130,7 @@ Namespace DevExpress.XtraReports.UI
             Next
             If cf.Length > 0 Then headers.AddRange(df.Select(Function(f) "Total " & caption(f)))
             Dim t As PlainBlock = doc.AddTable(headers)
+            t.RowHeaders = rf.Length
             Dim addRow = Sub(rk As Object(), label As Object(), rows As List(Of DataRowView))
                              Dim cells As New List(Of Object)(label)
                              For Each ck In colKeys
