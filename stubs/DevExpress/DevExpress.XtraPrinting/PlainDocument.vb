@@ -218,7 +218,10 @@ Namespace DevExpress.XtraPrinting
                     Continue For
                 End If
                 Dim n As Integer = Math.Max(1, b.Headers.Count)
-                Dim lines As New List(Of IList(Of String)) From {b.Headers}
+                ' Headers of pivot columns ("2031 | Marzo | Ventas") print one value a line, as the pivot's header rows.
+                Dim heads = b.Headers.Select(Function(h) If(h, "").Split({" | "}, StringSplitOptions.None)).ToList()
+                Dim depth As Integer = heads.Select(Function(h) h.Length).DefaultIfEmpty(1).Max()
+                Dim lines As New List(Of IList(Of String))(Enumerable.Range(0, depth).Select(Function(d) CType(heads.Select(Function(h) If(d < h.Length, h(d), "")).ToList(), IList(Of String))))
                 lines.AddRange(b.Rows.Select(Function(r) CType(r.Select(Function(x) Format(x)).ToList(), IList(Of String))))
                 ' A table wider than the page: each column as wide as its texts, and the columns that don't fit continue
                 ' on the following pages, after the row headers again.
@@ -237,7 +240,7 @@ Namespace DevExpress.XtraPrinting
                     If part IsNot parts(0) Then newPage()
                     For Each l In lines
                         If y + lineH > bottom() Then newPage()
-                        Dim x As Double = margin, f As XFont = If(l Is b.Headers, bold, font)
+                        Dim x As Double = margin, f As XFont = If(lines.IndexOf(l) < depth, bold, font)
                         For Each i In part
                             Dim colW As Double = If(fits, width / n, need(i))
                             If i < l.Count Then g.DrawString(Fit(g, l(i), f, colW - 3), f, XBrushes.Black, x, y + 8)
