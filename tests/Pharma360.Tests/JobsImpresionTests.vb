@@ -1,0 +1,81 @@
+Imports System.Text.RegularExpressions
+Imports System.Windows.Forms
+Imports Pharma360.Tests.JobsVentanaPrincipal2Tests
+
+' Impresión de cubos y reportes: la vista previa del cubo de ventas y el PDF del reporte de productividad recetaria
+' llevan lo que muestra la pantalla, por el código del programa, con el administrador conectado, sobre filas propias.
+<Collection("VariablesGlobalesP360")>
+Public Class JobsImpresionTests
+    Implements IClassFixture(Of VentanaPrincipal)
+
+    Private ReadOnly principal As VentanaPrincipal
+    Private ReadOnly v As JobsVentanaPrincipal2Tests
+    Private ReadOnly n As Integer
+
+    Sub New(principal As VentanaPrincipal)
+        Me.principal = principal
+        v = New JobsVentanaPrincipal2Tests(principal)
+        n = v.n
+    End Sub
+
+    ' Cubo de ventas filtrado al mes propio de la prueba; "Imprimir" de su barra de plantillas muestra la vista previa:
+    ' el % de cumplimiento y la venta se leen como en pantalla (90,00 %, $900), no como sus valores (0,9 y 900).
+    <Fact>
+    Public Sub CuboVentas_LaVistaPreviaMuestraPorcentajesYMonedaComoLaPantalla()
+        Dim f = principal.Ventana
+        Dim anio = 9000 + n Mod 900, lin = n.ToString("X5")
+        Ejecutar("INSERT INTO dbo.T_LINEAS (COD_LINEA, NOMBRE) VALUES (@p0, 'LINEA ' + @p0)", lin)
+        Dim seg = CInt(Ejecutar("INSERT INTO ddd.T_SEGMENTOS (CORE, APOYO, DES_SEGMENTO, COD_LINEA) VALUES (1, 0, @p0, @p1); SELECT CAST(SCOPE_IDENTITY() AS int)", "SEGI" & n, lin))
+        Ejecutar("INSERT INTO dbo.T_ITEMS (ITEM_COD, ITEM_ID, ITEM, DES_COD, COD_PRODUCTO) VALUES (@p0, @p0, @p0, 'U', @p1)", "I" & n, seg)
+        Ejecutar("INSERT INTO dbo.T_VENTASREAL (fecha_ord, ANIO, MES, COD_ITEM, COD_CLIDISTRIB, POBL_COD, UNIDADES, VALOR_VENTA_NETO) VALUES (@p0, @p1, 'M3', @p2, 'K', 'P', 1, 900)", New Date(anio, 3, 1), anio, "I" & n)
+        Ejecutar("INSERT INTO distrib.T_PRESUPUESTO_DISTRIBUIDO ([PLAN], ANIO, MES, FECHA_ORD, COD_ITEM, COD_CLIDISTRIB, COD_POB, UNIDADES, VALORES) VALUES ('VENTA DIRECTA', @p0, 'M3', @p1, @p2, 'K', 'P', 1, 1000)", anio, New Date(anio, 3, 1), "I" & n)
+        Ejecutar("INSERT INTO dbo.T_EJECUCIONES_PROCESOS (PROCESO, ANIO, MES, fecha_ord) VALUES ('FACT_VENTAS', @p0, '03', @p1)", anio, New Date(anio, 3, 1))
+        ' En la cultura con la que start.sh corre el programa (es-EC).
+        Dim cultura = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("es-EC")
+        Dim texto As String
+        Try
+            Dim uc = f.UserControlFiltrosGeneralesPrincipal
+            MostrarPagina(uc)
+            uc.CargaDatosArbolesComunes()
+            Responder(Sub() uc.btnFiltrosVentas.PerformClick())
+            Dim tv = TodosLosControles(uc.TreeList_FechasEjecucionesProcesos).OfType(Of TreeView)().Single()
+            tv.Nodes.Cast(Of TreeNode)().SelectMany(Function(t) {t}.Concat(t.Nodes.Cast(Of TreeNode)())).Single(Function(t) Equals(CType(t.Tag, DevExpress.XtraTreeList.Nodes.TreeListNode).GetValue("FECHAHIJA"), New Date(anio, 3, 1))).Checked = True
+            Responder(Sub() f.btnEjecutarfiltroCubos.PerformClick())
+            Dim plantillas = f.UserControlRecuperaryGrabarPlantillaCubosInformacion_VentasFAC
+            MostrarPagina(plantillas)
+            Dim antes = Application.OpenForms.Cast(Of Form)().ToList()
+            Responder(Sub() plantillas.SimpleButtonImprimirCubo.PerformClick())
+            Dim vista = Application.OpenForms.Cast(Of Form)().Except(antes).Single()
+            texto = vista.Controls(0).Text
+            vista.Close()
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = cultura
+        End Try
+        Assert.Matches("(?m)^Total general .*\$900 .*90,00 %", texto)
+    End Sub
+
+    ' Productividad recetaria (unas 60 columnas) enviada en PDF: las columnas que no caben siguen en las páginas
+    ' siguientes, cada una con el médico otra vez, y cada celda lleva su número entero (12, 0,25).
+    <Fact>
+    Public Sub ProductividadRecetaria_ElPdfSigueEnOtrasPaginasConLasCeldasEnteras()
+        Dim seg = v.VentaDeLinea(n.ToString("X5"), "RI" & n, "RP" & n)
+        Ejecutar("UPDATE dbo.T_ITEMS SET COD_PRESENTACION_RX = @p1 WHERE ITEM_COD = @p0", "RI" & n, n)
+        For Each par In {({n, 3}), ({-n, 9})}
+            Ejecutar("INSERT INTO prescr.T_FACT_AUDITRX (ANIO, MES, fecha_ord, cod_medico_auditoria, cod_presentacion, COD_SEG, COD_COLAB, PRESCRIPCIONES) VALUES (2031, 'Marzo', @p0, @p1, @p2, @p3, @p4, @p5)", #3/1/2031#, "MD" & n, par(0), seg, n, par(1))
+        Next
+        v.EnviarReporteEnPdf(Pharma360.My.Resources.recurso_reporte_ProductividadRecetaria_nombre)
+        Dim mensaje = MailTests.CorreoRecibido("reporte" & n & "@localhost")
+        Dim parte = Regex.Match(mensaje, "(?i)content-type: application/pdf[\s\S]*?\r?\n\r?\n([A-Za-z0-9+/=\r\n]+)")
+        Dim paginas As New List(Of List(Of String))
+        Using s As New MemoryStream(Convert.FromBase64String(Regex.Replace(parte.Groups(1).Value, "\s", "")))
+            For Each pagina As PdfSharp.Pdf.PdfPage In PdfSharp.Pdf.IO.PdfReader.Open(s, PdfSharp.Pdf.IO.PdfDocumentOpenMode.Import).Pages
+                paginas.Add(PdfSharp.Pdf.Content.ContentReader.ReadContent(pagina).OfType(Of PdfSharp.Pdf.Content.Objects.COperator)().SelectMany(Function(o) o.Operands.OfType(Of PdfSharp.Pdf.Content.Objects.CString)()).Select(Function(c) c.Value).ToList())
+            Next
+        End Using
+        Assert.True(paginas.Where(Function(p) p.Contains("MD" & n)).Count() > 1, "el médico está en una sola página")
+        Assert.Contains("12", paginas.SelectMany(Function(p) p))
+        Assert.Contains(paginas.SelectMany(Function(p) p), Function(c) c = "0.25" OrElse c = "0,25")
+    End Sub
+
+End Class
