@@ -49,12 +49,25 @@ GO
 
 -- Conjuntos de dimensiones que dejan pasar los filtros de reportes: meses (#f_meses, año*12+mes), segmentos (#f_seg),
 -- ítems (#f_items), poblaciones (#f_pobl) y colaboradores (#f_colab, con el equipo de un supervisor elegido).
--- Quien llama crea las tablas; una tabla vacía significa que esa dimensión no se filtra.
+-- Quien llama crea las tablas; una tabla vacía significa que esa dimensión no se filtra. Los meses son los del periodo
+-- de opcion_comparacion que termina en cada mes marcado (MAT los doce meses hasta él, YTD desde enero, QTD desde el
+-- inicio de su trimestre, TRI los tres meses hasta él, MTD y MLY el mes solo), y @p_desfase los meses que lo separan del
+-- periodo con que se compara (MTD 1, TRI 3, los demás 12).
 CREATE PROCEDURE [dbo].[SP_FiltrosReportesDimensiones]
-    @p_tablaFiltroReportes dbo.Type_TablaFiltroReportes READONLY
+    @p_tablaFiltroReportes dbo.Type_TablaFiltroReportes READONLY,
+    @p_desfase int = 12 OUTPUT
 AS
 BEGIN
-    INSERT INTO #f_meses (k) SELECT DISTINCT YEAR(fecha) * 12 + MONTH(fecha) FROM @p_tablaFiltroReportes WHERE fecha IS NOT NULL;
+    DECLARE @opcion varchar(20), @i int;
+    SELECT @opcion = MAX(opcion_comparacion) FROM @p_tablaFiltroReportes;
+    SET @p_desfase = CASE @opcion WHEN 'MTD' THEN 1 WHEN 'TRI' THEN 3 ELSE 12 END;
+    SET @i = 0;
+    WHILE @i < 12
+    BEGIN
+        INSERT INTO #f_meses (k) SELECT DISTINCT YEAR(fecha) * 12 + MONTH(fecha) - @i FROM @p_tablaFiltroReportes
+        WHERE fecha IS NOT NULL AND @i <= CASE @opcion WHEN 'MAT' THEN 11 WHEN 'YTD' THEN MONTH(fecha) - 1 WHEN 'QTD' THEN (MONTH(fecha) - 1) % 3 WHEN 'TRI' THEN 2 ELSE 0 END;
+        SET @i = @i + 1;
+    END
     IF EXISTS (SELECT 1 FROM @p_tablaFiltroReportes WHERE producto IS NOT NULL OR cod_linea IS NOT NULL OR linea IS NOT NULL)
     BEGIN
         INSERT INTO #f_seg (cod)
@@ -149,13 +162,13 @@ END
 GO
 
 -- Cubo de ventas (sell in): venta real (dbo.T_VENTASREAL) y plan de venta directa (distrib.T_PRESUPUESTO_DISTRIBUIDO)
--- de los meses, ítems, poblaciones y colaboradores del filtro, junto a la venta y el plan del mismo mes del año anterior.
+-- de los meses, ítems, poblaciones y colaboradores del filtro, junto a la venta y el plan del periodo con que se comparan.
 CREATE PROCEDURE [dbo].[SP_GetFactSELLIN]
     @p_tablaFiltroReportes dbo.Type_TablaFiltroReportes READONLY
 AS
 BEGIN
     SET NOCOUNT ON;
-    DECLARE @inicioFiscal int;
+    DECLARE @inicioFiscal int, @desfase int;
     SELECT @inicioFiscal = CAST(valor AS int) FROM dbo.T_PARAMETROS WHERE parametro = 'PERIODO_FISCAL_INICIO';
     SET @inicioFiscal = ISNULL(@inicioFiscal, 1);
     IF OBJECT_ID('tempdb..#f_meses') IS NOT NULL OR OBJECT_ID('#f_meses') IS NOT NULL DROP TABLE #f_meses;
@@ -169,7 +182,7 @@ BEGIN
     CREATE TABLE #f_items (id varchar(20));
     CREATE TABLE #f_pobl (cod varchar(12));
     CREATE TABLE #f_colab (cod int);
-    EXEC dbo.SP_FiltrosReportesDimensiones @p_tablaFiltroReportes;
+    EXEC dbo.SP_FiltrosReportesDimensiones @p_tablaFiltroReportes, @desfase OUTPUT;
     IF NOT EXISTS (SELECT 1 FROM #f_meses)
         INSERT INTO #f_meses (k) SELECT DISTINCT YEAR(fecha_ord) * 12 + MONTH(fecha_ord) FROM dbo.T_VENTASREAL;
     CREATE TABLE #u (fecha_ord datetime, item_id varchar(20), cod_clidistrib varchar(20), pobl_cod varchar(12), cod_colab int,
@@ -178,18 +191,18 @@ BEGIN
     SELECT DATEFROMPARTS(YEAR(v.fecha_ord), MONTH(v.fecha_ord), 1), v.COD_ITEM, v.COD_CLIDISTRIB, v.POBL_COD, v.COD_COLAB, v.UNIDADES, v.VALOR_VENTA_NETO
     FROM dbo.T_VENTASREAL v WHERE YEAR(v.fecha_ord) * 12 + MONTH(v.fecha_ord) IN (SELECT k FROM #f_meses);
     INSERT INTO #u (fecha_ord, item_id, cod_clidistrib, pobl_cod, cod_colab, vn_ant)
-    SELECT DATEFROMPARTS(YEAR(v.fecha_ord) + 1, MONTH(v.fecha_ord), 1), v.COD_ITEM, v.COD_CLIDISTRIB, v.POBL_COD, v.COD_COLAB, v.VALOR_VENTA_NETO
-    FROM dbo.T_VENTASREAL v WHERE YEAR(v.fecha_ord) * 12 + MONTH(v.fecha_ord) + 12 IN (SELECT k FROM #f_meses);
+    SELECT DATEADD(month, @desfase, DATEFROMPARTS(YEAR(v.fecha_ord), MONTH(v.fecha_ord), 1)), v.COD_ITEM, v.COD_CLIDISTRIB, v.POBL_COD, v.COD_COLAB, v.VALOR_VENTA_NETO
+    FROM dbo.T_VENTASREAL v WHERE YEAR(v.fecha_ord) * 12 + MONTH(v.fecha_ord) + @desfase IN (SELECT k FROM #f_meses);
     INSERT INTO #u (fecha_ord, item_id, cod_clidistrib, pobl_cod, cod_colab, up, vp, cpv)
     SELECT DATEFROMPARTS(YEAR(d.FECHA_ORD), MONTH(d.FECHA_ORD), 1), d.COD_ITEM, d.COD_CLIDISTRIB, d.COD_POB,
            (SELECT c.COD_COLAB FROM dbo.T_CLIDISTRIB c WHERE c.COD_CLIDISTRIB = d.COD_CLIDISTRIB), d.UNIDADES, d.VALORES, d.PRESUPUESTO_COSTO_VENTAS
     FROM distrib.T_PRESUPUESTO_DISTRIBUIDO d
     WHERE d.[PLAN] = 'VENTA DIRECTA' AND YEAR(d.FECHA_ORD) * 12 + MONTH(d.FECHA_ORD) IN (SELECT k FROM #f_meses);
     INSERT INTO #u (fecha_ord, item_id, cod_clidistrib, pobl_cod, cod_colab, vp_ant)
-    SELECT DATEFROMPARTS(YEAR(d.FECHA_ORD) + 1, MONTH(d.FECHA_ORD), 1), d.COD_ITEM, d.COD_CLIDISTRIB, d.COD_POB,
+    SELECT DATEADD(month, @desfase, DATEFROMPARTS(YEAR(d.FECHA_ORD), MONTH(d.FECHA_ORD), 1)), d.COD_ITEM, d.COD_CLIDISTRIB, d.COD_POB,
            (SELECT c.COD_COLAB FROM dbo.T_CLIDISTRIB c WHERE c.COD_CLIDISTRIB = d.COD_CLIDISTRIB), d.VALORES
     FROM distrib.T_PRESUPUESTO_DISTRIBUIDO d
-    WHERE d.[PLAN] = 'VENTA DIRECTA' AND YEAR(d.FECHA_ORD) * 12 + MONTH(d.FECHA_ORD) + 12 IN (SELECT k FROM #f_meses);
+    WHERE d.[PLAN] = 'VENTA DIRECTA' AND YEAR(d.FECHA_ORD) * 12 + MONTH(d.FECHA_ORD) + @desfase IN (SELECT k FROM #f_meses);
 
     SELECT g.fecha_ord, ISNULL(l.NOMBRE, '') AS linea, ISNULL(s.DES_SEGMENTO, '') AS producto, CAST(NULL AS varchar(30)) AS linea_queapoya,
            CAST(NULL AS varchar(20)) AS segmento_queapoya, ISNULL(i.ITEM, '') AS item, ISNULL(p.PAIS, '') AS pais, ISNULL(p.REGION, '') AS region,
@@ -231,14 +244,14 @@ END
 GO
 
 -- Cubo de rotación (sell out): rotación (dbo.T_ROTACION_FACT) y plan de rotación (distrib.T_PRESUPUESTO_DISTRIBUIDO) de los
--- meses, ítems y poblaciones del filtro, con los del mismo mes del año anterior; el colaborador es el que visita la
+-- meses, ítems y poblaciones del filtro, con los del periodo con que se comparan; el colaborador es el que visita la
 -- población en la versión vigente de poblaciones por colaborador (T_PARAMETROS).
 CREATE PROCEDURE [dbo].[SP_GetFactSELLOUT]
     @p_tablaFiltroReportes dbo.Type_TablaFiltroReportes READONLY
 AS
 BEGIN
     SET NOCOUNT ON;
-    DECLARE @anioV int, @mesV varchar(12), @inicioFiscal int;
+    DECLARE @anioV int, @mesV varchar(12), @inicioFiscal int, @desfase int;
     SELECT @anioV = CAST(valor AS int) FROM dbo.T_PARAMETROS WHERE parametro = 'ANIO_POBLACIONES_X_COLABORADOR_VIGENTE';
     SELECT @mesV = valor FROM dbo.T_PARAMETROS WHERE parametro = 'MES_POBLACIONES_X_COLABORADOR_VIGENTE';
     SELECT @inicioFiscal = CAST(valor AS int) FROM dbo.T_PARAMETROS WHERE parametro = 'PERIODO_FISCAL_INICIO';
@@ -254,7 +267,7 @@ BEGIN
     CREATE TABLE #f_items (id varchar(20));
     CREATE TABLE #f_pobl (cod varchar(12));
     CREATE TABLE #f_colab (cod int);
-    EXEC dbo.SP_FiltrosReportesDimensiones @p_tablaFiltroReportes;
+    EXEC dbo.SP_FiltrosReportesDimensiones @p_tablaFiltroReportes, @desfase OUTPUT;
     IF NOT EXISTS (SELECT 1 FROM #f_meses)
         INSERT INTO #f_meses (k) SELECT DISTINCT YEAR(fecha_ord) * 12 + MONTH(fecha_ord) FROM dbo.T_ROTACION_FACT;
     CREATE TABLE #u (fecha_ord datetime, item_id varchar(20), cod_clidistrib varchar(20), pobl_cod varchar(12),
@@ -263,16 +276,16 @@ BEGIN
     SELECT DATEFROMPARTS(YEAR(r.fecha_ord), MONTH(r.fecha_ord), 1), r.COD_ITEM, r.COD_CLIDISTRIB, r.POBL_COD, r.UNIDADES, r.VALORES
     FROM dbo.T_ROTACION_FACT r WHERE YEAR(r.fecha_ord) * 12 + MONTH(r.fecha_ord) IN (SELECT k FROM #f_meses);
     INSERT INTO #u (fecha_ord, item_id, cod_clidistrib, pobl_cod, vn_ant)
-    SELECT DATEFROMPARTS(YEAR(r.fecha_ord) + 1, MONTH(r.fecha_ord), 1), r.COD_ITEM, r.COD_CLIDISTRIB, r.POBL_COD, r.VALORES
-    FROM dbo.T_ROTACION_FACT r WHERE YEAR(r.fecha_ord) * 12 + MONTH(r.fecha_ord) + 12 IN (SELECT k FROM #f_meses);
+    SELECT DATEADD(month, @desfase, DATEFROMPARTS(YEAR(r.fecha_ord), MONTH(r.fecha_ord), 1)), r.COD_ITEM, r.COD_CLIDISTRIB, r.POBL_COD, r.VALORES
+    FROM dbo.T_ROTACION_FACT r WHERE YEAR(r.fecha_ord) * 12 + MONTH(r.fecha_ord) + @desfase IN (SELECT k FROM #f_meses);
     INSERT INTO #u (fecha_ord, item_id, cod_clidistrib, pobl_cod, up, vp)
     SELECT DATEFROMPARTS(YEAR(d.FECHA_ORD), MONTH(d.FECHA_ORD), 1), d.COD_ITEM, d.COD_CLIDISTRIB, d.COD_POB, d.UNIDADES, d.VALORES
     FROM distrib.T_PRESUPUESTO_DISTRIBUIDO d
     WHERE d.[PLAN] = 'ROTACION' AND YEAR(d.FECHA_ORD) * 12 + MONTH(d.FECHA_ORD) IN (SELECT k FROM #f_meses);
     INSERT INTO #u (fecha_ord, item_id, cod_clidistrib, pobl_cod, vp_ant)
-    SELECT DATEFROMPARTS(YEAR(d.FECHA_ORD) + 1, MONTH(d.FECHA_ORD), 1), d.COD_ITEM, d.COD_CLIDISTRIB, d.COD_POB, d.VALORES
+    SELECT DATEADD(month, @desfase, DATEFROMPARTS(YEAR(d.FECHA_ORD), MONTH(d.FECHA_ORD), 1)), d.COD_ITEM, d.COD_CLIDISTRIB, d.COD_POB, d.VALORES
     FROM distrib.T_PRESUPUESTO_DISTRIBUIDO d
-    WHERE d.[PLAN] = 'ROTACION' AND YEAR(d.FECHA_ORD) * 12 + MONTH(d.FECHA_ORD) + 12 IN (SELECT k FROM #f_meses);
+    WHERE d.[PLAN] = 'ROTACION' AND YEAR(d.FECHA_ORD) * 12 + MONTH(d.FECHA_ORD) + @desfase IN (SELECT k FROM #f_meses);
 
     SELECT g.fecha_ord, CAST(YEAR(DATEADD(month, 1 - @inicioFiscal, g.fecha_ord)) AS varchar(12)) AS anio_fiscal,
            ISNULL(l.NOMBRE, '') AS linea, ISNULL(s.DES_SEGMENTO, '') AS producto, CAST(NULL AS varchar(30)) AS linea_queapoya,
@@ -362,13 +375,14 @@ END
 GO
 
 -- Cubo de prescripciones (auditoría RX): prescripciones del laboratorio (presentaciones de los ítems propios,
--- T_ITEMS.COD_PRESENTACION_RX) y del mercado por médico y presentación, del mes y del mismo mes del año anterior,
+-- T_ITEMS.COD_PRESENTACION_RX) y del mercado por médico y presentación, del mes y del periodo con que se compara,
 -- en los meses, segmentos, colaboradores y poblaciones (del médico) del filtro.
 CREATE PROCEDURE [dbo].[SP_GetFactAuditRX]
     @p_tablaFiltroReportes dbo.Type_TablaFiltroReportes READONLY
 AS
 BEGIN
     SET NOCOUNT ON;
+    DECLARE @desfase int;
     IF OBJECT_ID('tempdb..#f_meses') IS NOT NULL OR OBJECT_ID('#f_meses') IS NOT NULL DROP TABLE #f_meses;
     IF OBJECT_ID('tempdb..#f_seg') IS NOT NULL OR OBJECT_ID('#f_seg') IS NOT NULL DROP TABLE #f_seg;
     IF OBJECT_ID('tempdb..#f_items') IS NOT NULL OR OBJECT_ID('#f_items') IS NOT NULL DROP TABLE #f_items;
@@ -380,7 +394,7 @@ BEGIN
     CREATE TABLE #f_items (id varchar(20));
     CREATE TABLE #f_pobl (cod varchar(12));
     CREATE TABLE #f_colab (cod int);
-    EXEC dbo.SP_FiltrosReportesDimensiones @p_tablaFiltroReportes;
+    EXEC dbo.SP_FiltrosReportesDimensiones @p_tablaFiltroReportes, @desfase OUTPUT;
     IF NOT EXISTS (SELECT 1 FROM #f_meses)
         INSERT INTO #f_meses (k) SELECT DISTINCT YEAR(fecha_ord) * 12 + MONTH(fecha_ord) FROM prescr.T_FACT_AUDITRX;
     CREATE TABLE #u (fecha_ord datetime, cod_medico varchar(20), cod_presentacion int, cod_seg int, cod_colab int,
@@ -391,10 +405,10 @@ BEGIN
            f.PRESCRIPCIONES
     FROM prescr.T_FACT_AUDITRX f WHERE YEAR(f.fecha_ord) * 12 + MONTH(f.fecha_ord) IN (SELECT k FROM #f_meses);
     INSERT INTO #u (fecha_ord, cod_medico, cod_presentacion, cod_seg, cod_colab, lab_ant, mdo_ant)
-    SELECT DATEFROMPARTS(YEAR(f.fecha_ord) + 1, MONTH(f.fecha_ord), 1), f.cod_medico_auditoria, f.cod_presentacion, f.COD_SEG, f.COD_COLAB,
+    SELECT DATEADD(month, @desfase, DATEFROMPARTS(YEAR(f.fecha_ord), MONTH(f.fecha_ord), 1)), f.cod_medico_auditoria, f.cod_presentacion, f.COD_SEG, f.COD_COLAB,
            CASE WHEN f.cod_presentacion IN (SELECT COD_PRESENTACION_RX FROM dbo.T_ITEMS WHERE COD_PRESENTACION_RX IS NOT NULL) THEN f.PRESCRIPCIONES ELSE 0 END,
            f.PRESCRIPCIONES
-    FROM prescr.T_FACT_AUDITRX f WHERE YEAR(f.fecha_ord) * 12 + MONTH(f.fecha_ord) + 12 IN (SELECT k FROM #f_meses);
+    FROM prescr.T_FACT_AUDITRX f WHERE YEAR(f.fecha_ord) * 12 + MONTH(f.fecha_ord) + @desfase IN (SELECT k FROM #f_meses);
 
     SELECT g.fecha_ord, DATENAME(month, g.fecha_ord) AS mes, lb.NOMBRE AS laboratorio, l.NOMBRE AS linea,
            CASE WHEN g.cod_presentacion IN (SELECT COD_PRESENTACION_RX FROM dbo.T_ITEMS WHERE COD_PRESENTACION_RX IS NOT NULL) THEN 'LABORATORIO' ELSE 'COMPETENCIA' END AS tipo_laboratorio,
@@ -426,13 +440,14 @@ END
 GO
 
 -- Cubo de mercado (auditoría de ventas DDD): ventas y unidades del laboratorio (presentaciones de los ítems propios,
--- T_ITEMS.COD_PRESENTACION_DDD) y del mercado por brick y presentación, del mes y del mismo mes del año anterior,
+-- T_ITEMS.COD_PRESENTACION_DDD) y del mercado por brick y presentación, del mes y del periodo con que se compara,
 -- en los meses, segmentos, colaboradores y poblaciones (del brick) del filtro.
 CREATE PROCEDURE [dbo].[SP_GetFactAuditVTA]
     @p_tablaFiltroReportes dbo.Type_TablaFiltroReportes READONLY
 AS
 BEGIN
     SET NOCOUNT ON;
+    DECLARE @desfase int;
     IF OBJECT_ID('tempdb..#f_meses') IS NOT NULL OR OBJECT_ID('#f_meses') IS NOT NULL DROP TABLE #f_meses;
     IF OBJECT_ID('tempdb..#f_seg') IS NOT NULL OR OBJECT_ID('#f_seg') IS NOT NULL DROP TABLE #f_seg;
     IF OBJECT_ID('tempdb..#f_items') IS NOT NULL OR OBJECT_ID('#f_items') IS NOT NULL DROP TABLE #f_items;
@@ -444,7 +459,7 @@ BEGIN
     CREATE TABLE #f_items (id varchar(20));
     CREATE TABLE #f_pobl (cod varchar(12));
     CREATE TABLE #f_colab (cod int);
-    EXEC dbo.SP_FiltrosReportesDimensiones @p_tablaFiltroReportes;
+    EXEC dbo.SP_FiltrosReportesDimensiones @p_tablaFiltroReportes, @desfase OUTPUT;
     IF NOT EXISTS (SELECT 1 FROM #f_meses)
         INSERT INTO #f_meses (k) SELECT DISTINCT YEAR(fecha_ord) * 12 + MONTH(fecha_ord) FROM ddd.T_FACT_AUDITVTA;
     CREATE TABLE #u (fecha_ord datetime, cod_brick varchar(20), cod_presentacion int, cod_seg int, cod_colab int, tipovisita varchar(4),
@@ -456,10 +471,10 @@ BEGIN
            CASE WHEN f.cod_presentacion IN (SELECT COD_PRESENTACION_DDD FROM dbo.T_ITEMS WHERE COD_PRESENTACION_DDD IS NOT NULL) THEN f.UNIDADES ELSE 0 END, f.UNIDADES
     FROM ddd.T_FACT_AUDITVTA f WHERE YEAR(f.fecha_ord) * 12 + MONTH(f.fecha_ord) IN (SELECT k FROM #f_meses);
     INSERT INTO #u (fecha_ord, cod_brick, cod_presentacion, cod_seg, cod_colab, tipovisita, vl_ant, vm_ant, ul_ant, um_ant)
-    SELECT DATEFROMPARTS(YEAR(f.fecha_ord) + 1, MONTH(f.fecha_ord), 1), f.cod_brick, f.cod_presentacion, f.COD_SEG, f.COD_COLAB, f.TIPOVISITA,
+    SELECT DATEADD(month, @desfase, DATEFROMPARTS(YEAR(f.fecha_ord), MONTH(f.fecha_ord), 1)), f.cod_brick, f.cod_presentacion, f.COD_SEG, f.COD_COLAB, f.TIPOVISITA,
            CASE WHEN f.cod_presentacion IN (SELECT COD_PRESENTACION_DDD FROM dbo.T_ITEMS WHERE COD_PRESENTACION_DDD IS NOT NULL) THEN f.VALORES ELSE 0 END, f.VALORES,
            CASE WHEN f.cod_presentacion IN (SELECT COD_PRESENTACION_DDD FROM dbo.T_ITEMS WHERE COD_PRESENTACION_DDD IS NOT NULL) THEN f.UNIDADES ELSE 0 END, f.UNIDADES
-    FROM ddd.T_FACT_AUDITVTA f WHERE YEAR(f.fecha_ord) * 12 + MONTH(f.fecha_ord) + 12 IN (SELECT k FROM #f_meses);
+    FROM ddd.T_FACT_AUDITVTA f WHERE YEAR(f.fecha_ord) * 12 + MONTH(f.fecha_ord) + @desfase IN (SELECT k FROM #f_meses);
 
     SELECT g.fecha_ord, YEAR(g.fecha_ord) AS anio, DATENAME(month, g.fecha_ord) AS mes, s.DES_SEGMENTO AS segmento, ISNULL(pr.producto, '') AS producto,
            s.CORE AS core, l.NOMBRE AS linea,
@@ -490,14 +505,14 @@ END
 GO
 
 -- Cubo mix: las cuatro fuentes (AUDIT VENTAS, AUDIT RX, SELLIN y SELLOUT con sus planes) por mes, segmento, colaborador y
--- región (textos al largo de las columnas del DataSet DS_SP_GetFactP360MIX), del mes y del mismo mes del año anterior,
+-- región (textos al largo de las columnas del DataSet DS_SP_GetFactP360MIX), del mes y del periodo con que se compara,
 -- en los meses, segmentos, colaboradores y poblaciones del filtro.
 CREATE PROCEDURE [dbo].[SP_GetFactP360MIX]
     @p_tablaFiltroReportes dbo.Type_TablaFiltroReportes READONLY
 AS
 BEGIN
     SET NOCOUNT ON;
-    DECLARE @anioV int, @mesV varchar(12), @laboratorio varchar(100);
+    DECLARE @anioV int, @mesV varchar(12), @laboratorio varchar(100), @desfase int;
     SELECT @anioV = CAST(valor AS int) FROM dbo.T_PARAMETROS WHERE parametro = 'ANIO_POBLACIONES_X_COLABORADOR_VIGENTE';
     SELECT @mesV = valor FROM dbo.T_PARAMETROS WHERE parametro = 'MES_POBLACIONES_X_COLABORADOR_VIGENTE';
     SELECT @laboratorio = valor FROM dbo.T_PARAMETROS WHERE parametro = 'LABORATORIO_IMPLEMENTACION';
@@ -512,7 +527,7 @@ BEGIN
     CREATE TABLE #f_items (id varchar(20));
     CREATE TABLE #f_pobl (cod varchar(12));
     CREATE TABLE #f_colab (cod int);
-    EXEC dbo.SP_FiltrosReportesDimensiones @p_tablaFiltroReportes;
+    EXEC dbo.SP_FiltrosReportesDimensiones @p_tablaFiltroReportes, @desfase OUTPUT;
     IF NOT EXISTS (SELECT 1 FROM #f_meses)
         INSERT INTO #f_meses (k) SELECT DISTINCT YEAR(fecha_ord) * 12 + MONTH(fecha_ord) FROM dbo.T_VENTASREAL;
     CREATE TABLE #u (fuente varchar(20), fecha_ord datetime, cod_seg int, cod_colab int, pobl_cod varchar(12), auditventas_lab_act_unidades decimal(18,4), auditventas_mdo_act_unidades decimal(18,4), auditventas_lab_ant_unidades decimal(18,4), auditventas_mdo_ant_unidades decimal(18,4), auditventas_lab_act_valores decimal(18,4), auditventas_mdo_act_valores decimal(18,4), auditventas_lab_ant_valores decimal(18,4), auditventas_mdo_ant_valores decimal(18,4), auditrx_lab_act_unidades decimal(18,4), auditrx_mdo_act_unidades decimal(18,4), auditrx_lab_ant_unidades decimal(18,4), auditrx_mdo_ant_unidades decimal(18,4), sellin_vta_act_unidades decimal(18,4), sellin_plan_act_unidades decimal(18,4), sellin_vta_ant_unidades decimal(18,4), sellin_plan_ant_unidades decimal(18,4), sellin_vta_act_valores decimal(18,4), sellin_plan_act_valores decimal(18,4), sellin_vta_ant_valores decimal(18,4), sellin_plan_ant_valores decimal(18,4), sellout_rot_act_unidades decimal(18,4), sellout_plan_act_unidades decimal(18,4), sellout_rot_ant_unidades decimal(18,4), sellout_plan_ant_unidades decimal(18,4), sellout_rot_act_valores decimal(18,4), sellout_plan_act_valores decimal(18,4), sellout_rot_ant_valores decimal(18,4), sellout_plan_ant_valores decimal(18,4));
@@ -520,20 +535,20 @@ BEGIN
     SELECT 'AUDIT VENTAS', DATEFROMPARTS(YEAR(f.fecha_ord), MONTH(f.fecha_ord), 1), f.COD_SEG, f.COD_COLAB, b.pobl_cod, CASE WHEN f.cod_presentacion IN (SELECT COD_PRESENTACION_DDD FROM dbo.T_ITEMS WHERE COD_PRESENTACION_DDD IS NOT NULL) THEN f.UNIDADES ELSE 0 END, f.UNIDADES, CASE WHEN f.cod_presentacion IN (SELECT COD_PRESENTACION_DDD FROM dbo.T_ITEMS WHERE COD_PRESENTACION_DDD IS NOT NULL) THEN f.VALORES ELSE 0 END, f.VALORES
     FROM ddd.T_FACT_AUDITVTA f LEFT JOIN ddd.T_BRICK_DDD b ON b.cod_brick = f.cod_brick WHERE YEAR(f.fecha_ord) * 12 + MONTH(f.fecha_ord) IN (SELECT k FROM #f_meses);
     INSERT INTO #u (fuente, fecha_ord, cod_seg, cod_colab, pobl_cod, auditventas_lab_ant_unidades, auditventas_mdo_ant_unidades, auditventas_lab_ant_valores, auditventas_mdo_ant_valores)
-    SELECT 'AUDIT VENTAS', DATEFROMPARTS(YEAR(f.fecha_ord) + 1, MONTH(f.fecha_ord), 1), f.COD_SEG, f.COD_COLAB, b.pobl_cod, CASE WHEN f.cod_presentacion IN (SELECT COD_PRESENTACION_DDD FROM dbo.T_ITEMS WHERE COD_PRESENTACION_DDD IS NOT NULL) THEN f.UNIDADES ELSE 0 END, f.UNIDADES, CASE WHEN f.cod_presentacion IN (SELECT COD_PRESENTACION_DDD FROM dbo.T_ITEMS WHERE COD_PRESENTACION_DDD IS NOT NULL) THEN f.VALORES ELSE 0 END, f.VALORES
-    FROM ddd.T_FACT_AUDITVTA f LEFT JOIN ddd.T_BRICK_DDD b ON b.cod_brick = f.cod_brick WHERE YEAR(f.fecha_ord) * 12 + MONTH(f.fecha_ord) + 12 IN (SELECT k FROM #f_meses);
+    SELECT 'AUDIT VENTAS', DATEADD(month, @desfase, DATEFROMPARTS(YEAR(f.fecha_ord), MONTH(f.fecha_ord), 1)), f.COD_SEG, f.COD_COLAB, b.pobl_cod, CASE WHEN f.cod_presentacion IN (SELECT COD_PRESENTACION_DDD FROM dbo.T_ITEMS WHERE COD_PRESENTACION_DDD IS NOT NULL) THEN f.UNIDADES ELSE 0 END, f.UNIDADES, CASE WHEN f.cod_presentacion IN (SELECT COD_PRESENTACION_DDD FROM dbo.T_ITEMS WHERE COD_PRESENTACION_DDD IS NOT NULL) THEN f.VALORES ELSE 0 END, f.VALORES
+    FROM ddd.T_FACT_AUDITVTA f LEFT JOIN ddd.T_BRICK_DDD b ON b.cod_brick = f.cod_brick WHERE YEAR(f.fecha_ord) * 12 + MONTH(f.fecha_ord) + @desfase IN (SELECT k FROM #f_meses);
     INSERT INTO #u (fuente, fecha_ord, cod_seg, cod_colab, pobl_cod, auditrx_lab_act_unidades, auditrx_mdo_act_unidades)
     SELECT 'AUDIT RX', DATEFROMPARTS(YEAR(f.fecha_ord), MONTH(f.fecha_ord), 1), f.COD_SEG, f.COD_COLAB, m.pobl_cod, CASE WHEN f.cod_presentacion IN (SELECT COD_PRESENTACION_RX FROM dbo.T_ITEMS WHERE COD_PRESENTACION_RX IS NOT NULL) THEN f.PRESCRIPCIONES ELSE 0 END, f.PRESCRIPCIONES
     FROM prescr.T_FACT_AUDITRX f LEFT JOIN dbo.T_PANEL_MEDICO m ON m.cod_medico_auditoria = f.cod_medico_auditoria WHERE YEAR(f.fecha_ord) * 12 + MONTH(f.fecha_ord) IN (SELECT k FROM #f_meses);
     INSERT INTO #u (fuente, fecha_ord, cod_seg, cod_colab, pobl_cod, auditrx_lab_ant_unidades, auditrx_mdo_ant_unidades)
-    SELECT 'AUDIT RX', DATEFROMPARTS(YEAR(f.fecha_ord) + 1, MONTH(f.fecha_ord), 1), f.COD_SEG, f.COD_COLAB, m.pobl_cod, CASE WHEN f.cod_presentacion IN (SELECT COD_PRESENTACION_RX FROM dbo.T_ITEMS WHERE COD_PRESENTACION_RX IS NOT NULL) THEN f.PRESCRIPCIONES ELSE 0 END, f.PRESCRIPCIONES
-    FROM prescr.T_FACT_AUDITRX f LEFT JOIN dbo.T_PANEL_MEDICO m ON m.cod_medico_auditoria = f.cod_medico_auditoria WHERE YEAR(f.fecha_ord) * 12 + MONTH(f.fecha_ord) + 12 IN (SELECT k FROM #f_meses);
+    SELECT 'AUDIT RX', DATEADD(month, @desfase, DATEFROMPARTS(YEAR(f.fecha_ord), MONTH(f.fecha_ord), 1)), f.COD_SEG, f.COD_COLAB, m.pobl_cod, CASE WHEN f.cod_presentacion IN (SELECT COD_PRESENTACION_RX FROM dbo.T_ITEMS WHERE COD_PRESENTACION_RX IS NOT NULL) THEN f.PRESCRIPCIONES ELSE 0 END, f.PRESCRIPCIONES
+    FROM prescr.T_FACT_AUDITRX f LEFT JOIN dbo.T_PANEL_MEDICO m ON m.cod_medico_auditoria = f.cod_medico_auditoria WHERE YEAR(f.fecha_ord) * 12 + MONTH(f.fecha_ord) + @desfase IN (SELECT k FROM #f_meses);
     INSERT INTO #u (fuente, fecha_ord, cod_seg, cod_colab, pobl_cod, sellin_vta_act_unidades, sellin_vta_act_valores)
     SELECT 'SELLIN', DATEFROMPARTS(YEAR(f.fecha_ord), MONTH(f.fecha_ord), 1), i.COD_PRODUCTO, f.COD_COLAB, f.POBL_COD, f.UNIDADES, f.VALOR_VENTA_NETO
     FROM dbo.T_VENTASREAL f LEFT JOIN dbo.T_ITEMS i ON i.ITEM_ID = f.COD_ITEM WHERE YEAR(f.fecha_ord) * 12 + MONTH(f.fecha_ord) IN (SELECT k FROM #f_meses);
     INSERT INTO #u (fuente, fecha_ord, cod_seg, cod_colab, pobl_cod, sellin_vta_ant_unidades, sellin_vta_ant_valores)
-    SELECT 'SELLIN', DATEFROMPARTS(YEAR(f.fecha_ord) + 1, MONTH(f.fecha_ord), 1), i.COD_PRODUCTO, f.COD_COLAB, f.POBL_COD, f.UNIDADES, f.VALOR_VENTA_NETO
-    FROM dbo.T_VENTASREAL f LEFT JOIN dbo.T_ITEMS i ON i.ITEM_ID = f.COD_ITEM WHERE YEAR(f.fecha_ord) * 12 + MONTH(f.fecha_ord) + 12 IN (SELECT k FROM #f_meses);
+    SELECT 'SELLIN', DATEADD(month, @desfase, DATEFROMPARTS(YEAR(f.fecha_ord), MONTH(f.fecha_ord), 1)), i.COD_PRODUCTO, f.COD_COLAB, f.POBL_COD, f.UNIDADES, f.VALOR_VENTA_NETO
+    FROM dbo.T_VENTASREAL f LEFT JOIN dbo.T_ITEMS i ON i.ITEM_ID = f.COD_ITEM WHERE YEAR(f.fecha_ord) * 12 + MONTH(f.fecha_ord) + @desfase IN (SELECT k FROM #f_meses);
     INSERT INTO #u (fuente, fecha_ord, cod_seg, cod_colab, pobl_cod, sellin_plan_act_unidades, sellin_plan_act_valores, sellout_plan_act_unidades, sellout_plan_act_valores)
     SELECT CASE WHEN f.[PLAN] = 'ROTACION' THEN 'SELLOUT' ELSE 'SELLIN' END, DATEFROMPARTS(YEAR(f.fecha_ord), MONTH(f.fecha_ord), 1), i.COD_PRODUCTO, c.COD_COLAB, f.COD_POB,
            CASE WHEN f.[PLAN] = 'VENTA DIRECTA' THEN f.UNIDADES END, CASE WHEN f.[PLAN] = 'VENTA DIRECTA' THEN f.VALORES END,
@@ -541,17 +556,17 @@ BEGIN
     FROM distrib.T_PRESUPUESTO_DISTRIBUIDO f LEFT JOIN dbo.T_ITEMS i ON i.ITEM_ID = f.COD_ITEM LEFT JOIN dbo.T_CLIDISTRIB c ON c.COD_CLIDISTRIB = f.COD_CLIDISTRIB
     WHERE f.[PLAN] IN ('VENTA DIRECTA', 'ROTACION') AND YEAR(f.fecha_ord) * 12 + MONTH(f.fecha_ord) IN (SELECT k FROM #f_meses);
     INSERT INTO #u (fuente, fecha_ord, cod_seg, cod_colab, pobl_cod, sellin_plan_ant_unidades, sellin_plan_ant_valores, sellout_plan_ant_unidades, sellout_plan_ant_valores)
-    SELECT CASE WHEN f.[PLAN] = 'ROTACION' THEN 'SELLOUT' ELSE 'SELLIN' END, DATEFROMPARTS(YEAR(f.fecha_ord) + 1, MONTH(f.fecha_ord), 1), i.COD_PRODUCTO, c.COD_COLAB, f.COD_POB,
+    SELECT CASE WHEN f.[PLAN] = 'ROTACION' THEN 'SELLOUT' ELSE 'SELLIN' END, DATEADD(month, @desfase, DATEFROMPARTS(YEAR(f.fecha_ord), MONTH(f.fecha_ord), 1)), i.COD_PRODUCTO, c.COD_COLAB, f.COD_POB,
            CASE WHEN f.[PLAN] = 'VENTA DIRECTA' THEN f.UNIDADES END, CASE WHEN f.[PLAN] = 'VENTA DIRECTA' THEN f.VALORES END,
            CASE WHEN f.[PLAN] = 'ROTACION' THEN f.UNIDADES END, CASE WHEN f.[PLAN] = 'ROTACION' THEN f.VALORES END
     FROM distrib.T_PRESUPUESTO_DISTRIBUIDO f LEFT JOIN dbo.T_ITEMS i ON i.ITEM_ID = f.COD_ITEM LEFT JOIN dbo.T_CLIDISTRIB c ON c.COD_CLIDISTRIB = f.COD_CLIDISTRIB
-    WHERE f.[PLAN] IN ('VENTA DIRECTA', 'ROTACION') AND YEAR(f.fecha_ord) * 12 + MONTH(f.fecha_ord) + 12 IN (SELECT k FROM #f_meses);
+    WHERE f.[PLAN] IN ('VENTA DIRECTA', 'ROTACION') AND YEAR(f.fecha_ord) * 12 + MONTH(f.fecha_ord) + @desfase IN (SELECT k FROM #f_meses);
     INSERT INTO #u (fuente, fecha_ord, cod_seg, cod_colab, pobl_cod, sellout_rot_act_unidades, sellout_rot_act_valores)
     SELECT 'SELLOUT', DATEFROMPARTS(YEAR(f.fecha_ord), MONTH(f.fecha_ord), 1), i.COD_PRODUCTO, (SELECT MIN(r.COD_COLAB) FROM dbo.T_POBLACIONXREPRESXVISITA r WHERE r.COD_POB = f.POBL_COD AND r.ANIO = @anioV AND r.MES = @mesV), f.POBL_COD, f.UNIDADES, f.VALORES
     FROM dbo.T_ROTACION_FACT f LEFT JOIN dbo.T_ITEMS i ON i.ITEM_ID = f.COD_ITEM WHERE YEAR(f.fecha_ord) * 12 + MONTH(f.fecha_ord) IN (SELECT k FROM #f_meses);
     INSERT INTO #u (fuente, fecha_ord, cod_seg, cod_colab, pobl_cod, sellout_rot_ant_unidades, sellout_rot_ant_valores)
-    SELECT 'SELLOUT', DATEFROMPARTS(YEAR(f.fecha_ord) + 1, MONTH(f.fecha_ord), 1), i.COD_PRODUCTO, (SELECT MIN(r.COD_COLAB) FROM dbo.T_POBLACIONXREPRESXVISITA r WHERE r.COD_POB = f.POBL_COD AND r.ANIO = @anioV AND r.MES = @mesV), f.POBL_COD, f.UNIDADES, f.VALORES
-    FROM dbo.T_ROTACION_FACT f LEFT JOIN dbo.T_ITEMS i ON i.ITEM_ID = f.COD_ITEM WHERE YEAR(f.fecha_ord) * 12 + MONTH(f.fecha_ord) + 12 IN (SELECT k FROM #f_meses);
+    SELECT 'SELLOUT', DATEADD(month, @desfase, DATEFROMPARTS(YEAR(f.fecha_ord), MONTH(f.fecha_ord), 1)), i.COD_PRODUCTO, (SELECT MIN(r.COD_COLAB) FROM dbo.T_POBLACIONXREPRESXVISITA r WHERE r.COD_POB = f.POBL_COD AND r.ANIO = @anioV AND r.MES = @mesV), f.POBL_COD, f.UNIDADES, f.VALORES
+    FROM dbo.T_ROTACION_FACT f LEFT JOIN dbo.T_ITEMS i ON i.ITEM_ID = f.COD_ITEM WHERE YEAR(f.fecha_ord) * 12 + MONTH(f.fecha_ord) + @desfase IN (SELECT k FROM #f_meses);
 
     SELECT g.fuente, g.fecha_ord, YEAR(g.fecha_ord) AS anio, LEFT(DATENAME(month, g.fecha_ord), 3) AS mes, LEFT(s.COD_LINEA, 2) AS cod_linea,
            LEFT(s.DES_SEGMENTO, 19) AS producto, LEFT(CAST(g.cod_colab AS varchar(20)), 3) AS cod_colab, LEFT(CAST(g.cod_seg AS varchar(20)), 3) AS cod_seg,
