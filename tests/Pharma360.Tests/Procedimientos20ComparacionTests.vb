@@ -1,4 +1,4 @@
-' Opción de comparación de periodos de los cubos
+' Opción de comparación de periodos de los cubos y medidas de los resúmenes por periodos de los reportes del centro
 ' (src/Database/Principal/07_procedures_20.sql), por los TableAdapters del programa contra el sustituto de SQL Server,
 ' sobre filas propias de cada prueba (años 9000 a 9491, códigos únicos).
 <Collection("VariablesGlobalesP360")>
@@ -65,6 +65,23 @@ Public Class Procedimientos20ComparacionTests
                           Suma(mix, "sellin_vta_act_valores"), Suma(mix, "sellin_vta_ant_valores"), Suma(mix, "sellout_rot_act_valores"), Suma(mix, "sellout_rot_ant_valores"),
                           Suma(mix, "auditrx_mdo_act_unidades"), Suma(mix, "auditrx_mdo_ant_unidades"), Suma(mix, "auditventas_mdo_act_valores"), Suma(mix, "auditventas_mdo_ant_valores")})
             Assert.Equal(Enumerable.Range(1 - c.Item4, c.Item4).Select(Function(i) mayo.AddMonths(i)), ventas.Select(Function(f) f.fecha_ord).Distinct().OrderBy(Function(f) f))
+        Next
+    End Sub
+
+    ' Resúmenes de venta y de rotación por periodos de los reportes gerencial y tácticos, con una venta de abril sin plan,
+    ' sin venta del año anterior ni del mes de corte (mayo): cada medida vuelve como número.
+    <Fact>
+    Public Sub ReportesPorPeriodosDevuelvenCadaMedidaComoNumero()
+        Hechos({(New Date(anio, 4, 1), 10D)})
+        Dim corte = New Date(anio, 5, 20), filtro = Pharma360.Module_FiltrosReportes.crearTablaFiltroReportes()
+        Pharma360.Module_FiltrosGeneralesCubos.registraCampoenTablaFiltroReportesDesdeCampo(1, filtro, "cod_rep", n.ToString)
+        Dim ventas As New Pharma360.DS_SP_GetFactReporteSELLINPeriodos.SP_GetFactReporteSELLINPeriodosDataTable()
+        Call New Pharma360.DS_SP_GetFactReporteSELLINPeriodosTableAdapters.SP_GetFactReporteSELLINPeriodosTableAdapter().Fill(ventas, corte, "MAT", String.Empty, "region,linea,fecha_ord", filtro)
+        Dim rotacion As New Pharma360.DS_SP_GetFactReporteSELLOUTPeriodos.SP_GetFactReporteSELLOUTPeriodosDataTable()
+        Call New Pharma360.DS_SP_GetFactReporteSELLOUTPeriodosTableAdapters.SP_GetFactReporteSELLOUTPeriodosTableAdapter().Fill(rotacion, corte, "MAT", "region,linea,producto,fecha_ord", filtro)
+        For Each t As DataTable In {ventas, rotacion}
+            Assert.Equal(10D, Suma(t, "valor_venta_neto"))
+            Assert.Empty(t.Columns.Cast(Of DataColumn)().Where(Function(col) t.Rows(0).IsNull(col)).Select(Function(col) col.ColumnName))
         Next
     End Sub
 

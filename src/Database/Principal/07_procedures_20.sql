@@ -856,14 +856,14 @@ BEGIN
 
     SELECT d.fecha_ord, d.anio, d.mes, d.lin_cod, d.linea, d.producto, d.item_id, d.item, d.pais, d.region, d.provincia, d.ciudad, d.pobl_cod,
            d.poblacion, d.cod_clidistrib, d.cliente, d.grupo_cliente, d.categoria_cliente,
-           SUM(d.vn) AS valor_venta, ISNULL(SUM(d.vn), 0) AS valor_venta_neto, ISNULL(SUM(d.vp), 0) AS valor_plan, 0 AS valor_descuento,
-           SUM(d.vn_ant) AS valor_venta_anterior, SUM(d.vn_ant) AS valor_venta_neto_anterior, SUM(d.vp_ant) AS valor_plan_anterior, 0 AS valor_descuento_anterior,
-           SUM(d.vn_mtd) AS valor_venta_mtd, SUM(d.vn_mtd) AS valor_venta_neto_mtd, SUM(d.un_mtd) AS unidades_mtd, SUM(d.vp_mtd) AS valor_plan_mtd,
-           0 AS valor_descuento_mtd, SUM(d.vn_mtd_ant) AS valor_venta_mtd_anterior, SUM(d.vn_mtd_ant) AS valor_venta_neto_mtd_anterior,
-           SUM(d.vp_mtd_ant) AS valor_plan_mtd_anterior, 0 AS valor_descuento_mtd_anterior, SUM(d.vn_anio) AS valor_venta_anio_actual,
-           SUM(d.vn_anio) AS valor_venta_neto_anio_actual, SUM(d.vp_anio) AS valor_plan_anio_actual, 0 AS valor_descuento_anio_actual,
-           @p_periodo AS periodo, SUM(d.up_mtd) AS unidades_plan_mtd, SUM(d.un_mtd_ant) AS unidades_mtd_anterior, SUM(d.un) AS unidades,
-           SUM(d.up) AS unidades_plan, SUM(d.un_ant) AS unidades_anterior, SUM(d.up_anio) AS unidades_plan_anio_actual
+           ISNULL(SUM(d.vn), 0) AS valor_venta, ISNULL(SUM(d.vn), 0) AS valor_venta_neto, ISNULL(SUM(d.vp), 0) AS valor_plan, 0 AS valor_descuento,
+           ISNULL(SUM(d.vn_ant), 0) AS valor_venta_anterior, ISNULL(SUM(d.vn_ant), 0) AS valor_venta_neto_anterior, ISNULL(SUM(d.vp_ant), 0) AS valor_plan_anterior, 0 AS valor_descuento_anterior,
+           ISNULL(SUM(d.vn_mtd), 0) AS valor_venta_mtd, ISNULL(SUM(d.vn_mtd), 0) AS valor_venta_neto_mtd, ISNULL(SUM(d.un_mtd), 0) AS unidades_mtd, ISNULL(SUM(d.vp_mtd), 0) AS valor_plan_mtd,
+           0 AS valor_descuento_mtd, ISNULL(SUM(d.vn_mtd_ant), 0) AS valor_venta_mtd_anterior, ISNULL(SUM(d.vn_mtd_ant), 0) AS valor_venta_neto_mtd_anterior,
+           ISNULL(SUM(d.vp_mtd_ant), 0) AS valor_plan_mtd_anterior, 0 AS valor_descuento_mtd_anterior, ISNULL(SUM(d.vn_anio), 0) AS valor_venta_anio_actual,
+           ISNULL(SUM(d.vn_anio), 0) AS valor_venta_neto_anio_actual, ISNULL(SUM(d.vp_anio), 0) AS valor_plan_anio_actual, 0 AS valor_descuento_anio_actual,
+           @p_periodo AS periodo, ISNULL(SUM(d.up_mtd), 0) AS unidades_plan_mtd, ISNULL(SUM(d.un_mtd_ant), 0) AS unidades_mtd_anterior, ISNULL(SUM(d.un), 0) AS unidades,
+           ISNULL(SUM(d.up), 0) AS unidades_plan, ISNULL(SUM(d.un_ant), 0) AS unidades_anterior, ISNULL(SUM(d.up_anio), 0) AS unidades_plan_anio_actual
     FROM (SELECT CASE WHEN CHARINDEX(',fecha_ord,', @c) > 0 THEN r.fecha_ord ELSE @f0 END AS fecha_ord,
                  CASE WHEN CHARINDEX(',fecha_ord,', @c) > 0 OR CHARINDEX(',anio,', @c) > 0 THEN YEAR(r.fecha_ord) ELSE YEAR(@p_fechaCorte) END AS anio,
                  CASE WHEN CHARINDEX(',fecha_ord,', @c) > 0 OR CHARINDEX(',mes,', @c) > 0 THEN DATENAME(month, r.fecha_ord) ELSE '' END AS mes,
@@ -942,8 +942,8 @@ BEGIN
         OR (EXISTS (SELECT 1 FROM #f_colab) AND (cod_colab IS NULL OR cod_colab NOT IN (SELECT cod FROM #f_colab)));
 
     SELECT d.fecha_ord, d.anio, d.mes, d.region, d.linea, d.producto, ISNULL(SUM(d.vn), 0) AS valor_venta_neto, ISNULL(SUM(d.vp), 0) AS valor_plan,
-           SUM(d.vn_ant) AS valor_venta_neto_anterior, SUM(d.vp_ant) AS valor_plan_anterior, SUM(d.vn_mtd) AS valor_venta_mtd,
-           SUM(d.vp_mtd) AS valor_plan_mtd, @p_periodo AS periodo, SUM(d.vn_mtd_ant) AS valor_venta_mtd_anterior
+           ISNULL(SUM(d.vn_ant), 0) AS valor_venta_neto_anterior, ISNULL(SUM(d.vp_ant), 0) AS valor_plan_anterior, ISNULL(SUM(d.vn_mtd), 0) AS valor_venta_mtd,
+           ISNULL(SUM(d.vp_mtd), 0) AS valor_plan_mtd, @p_periodo AS periodo, ISNULL(SUM(d.vn_mtd_ant), 0) AS valor_venta_mtd_anterior
     FROM (SELECT CASE WHEN CHARINDEX(',fecha_ord,', @c) > 0 THEN r.fecha_ord ELSE @f0 END AS fecha_ord,
                  CAST(CASE WHEN CHARINDEX(',fecha_ord,', @c) > 0 OR CHARINDEX(',anio,', @c) > 0 THEN YEAR(r.fecha_ord) ELSE YEAR(@p_fechaCorte) END AS varchar(4)) AS anio,
                  CASE WHEN CHARINDEX(',fecha_ord,', @c) > 0 OR CHARINDEX(',mes,', @c) > 0 THEN DATENAME(month, r.fecha_ord) ELSE '' END AS mes,
