@@ -165,11 +165,11 @@ Namespace DevExpress.XtraGrid.Views.Base
         Private Sub Bs_ListChanged(sender As Object, e As ListChangedEventArgs)
             RaiseEvent LayoutRebuilt(Me, EventArgs.Empty)
             If e.ListChangedType = ListChangedType.ItemAdded Then DropExtraRow()
-            ' A new row that others add to the data source (a navigator's "Add new", BindingSource.AddNew) is initialized
-            ' here and focused (under .NET AddNew makes it the current item; Mono's BindingSource leaves the position).
+            ' A new row that others add to the data source (a navigator's "Add new", BindingSource.AddNew) is focused (under
+            ' .NET AddNew makes it the current item; Mono's BindingSource leaves the position), then initialized, as AddNewRow does.
             If e.ListChangedType = ListChangedType.ItemAdded AndAlso Not _addingOwn AndAlso e.NewIndex >= 0 AndAlso e.NewIndex < _bs.Count AndAlso IsPendingNew(_bs(e.NewIndex)) AndAlso Not (_dgv IsNot Nothing AndAlso _dgv.AllowUserToAddRows) Then
-                RaiseEvent InitNewRow(Me, New DevExpress.XtraGrid.Views.Grid.InitNewRowEventArgs(e.NewIndex))
                 FocusedRowHandle = e.NewIndex
+                RaiseEvent InitNewRow(Me, New DevExpress.XtraGrid.Views.Grid.InitNewRowEventArgs(e.NewIndex))
             End If
             Select Case e.ListChangedType
                 Case ListChangedType.PropertyDescriptorAdded, ListChangedType.PropertyDescriptorChanged, ListChangedType.PropertyDescriptorDeleted, ListChangedType.Reset
