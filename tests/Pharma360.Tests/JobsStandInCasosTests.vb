@@ -50,4 +50,26 @@ Public Class JobsStandInCasosTests
         End Try
     End Sub
 
+    ' Ausencias: la solicitud aprobada, elegida con el botón derecho en el historial, se deniega; el historial recargado
+    ' la lista, denegada.
+    <Fact>
+    Public Sub Ausencias_ElHistorialListaLaSolicitudDenegada()
+        Ejecutar("INSERT INTO dbo.T_COLABORADOR (COD_COLAB, CODIGO, NOMBRE) VALUES (@p0, @p1, @p2)", n, "H" & n, "Ausente " & n)
+        Dim id = CInt(Ejecutar("INSERT INTO calendarsP360.T_DIAS_VACACIONES_AUSENCIAS (cod_colab, fecha_inicio_vacacion_ausencia, fecha_fin_vacacion_ausencia, tipo_vacacion_ausencia, motivo_vacacion_ausencia, estado_vacacion_ausencia, comentario_estado_vacacion_ausencia) VALUES (@p0, @p1, @p2, 'VACACION', @p3, 'aprobada', 'Visto'); SELECT SCOPE_IDENTITY()", n, #3/2/2031#, #3/6/2031#, "Viaje " & n))
+        Using f = Abrir(New Pharma360.frmGestionTiempoNoPromocional(), aceptarDialogos:=True)
+            Dim v = f.GridViewHistorialTiempoNoPromocional, grilla = Celdas(f.GridControlHistorialTiempoNoPromocional)
+            Dim fila = Function() Enumerable.Range(0, v.RowCount).Single(Function(h) CInt(v.GetRowCellValue(h, "id_vacacion_ausencia")) = id)
+            grilla.FirstDisplayedScrollingRowIndex = fila()
+            Dim celda = grilla.GetCellDisplayRectangle(1, fila(), False)
+            Dim vistos = Responder(Sub()
+                                       For Each clic In {"OnMouseDown", "OnMouseUp"}
+                                           Llamar(grilla, clic, New MouseEventArgs(MouseButtons.Right, 1, celda.X + 5, celda.Y + 5, 0))
+                                       Next
+                                       Llamar(f, "CambiarEstado_Click", Nothing, EventArgs.Empty)
+                                       Application.DoEvents()
+                                   End Sub, preparar:=Sub(dlg) TodosLosControles(dlg).OfType(Of DevExpress.XtraEditors.MemoEdit)().Single().Text = "Motivo " & n)
+            Assert.True(grilla.Rows.Count = v.RowCount AndAlso "denegada" = CStr(v.GetRowCellValue(fila(), "estado_vacacion_ausencia")), String.Join(" | ", vistos))
+        End Using
+    End Sub
+
 End Class

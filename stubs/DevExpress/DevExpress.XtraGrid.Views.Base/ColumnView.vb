@@ -146,9 +146,7 @@ Namespace DevExpress.XtraGrid.Views.Base
                 _bs = New BindingSource(dataSource, If(dataMember, ""))
             End If
             If _bs IsNot Nothing Then AddHandler _bs.ListChanged, AddressOf Bs_ListChanged
-            If _table IsNot Nothing Then RemoveHandler _table.TableClearing, AddressOf Table_Clearing
-            _table = If(_bs Is Nothing OrElse Not TypeOf _bs.List Is DataView, Nothing, DirectCast(_bs.List, DataView).Table)
-            If _table IsNot Nothing Then AddHandler _table.TableClearing, AddressOf Table_Clearing
+            FindTable()
             ApplyFilter()
             Rebuild()
         End Sub
@@ -162,6 +160,14 @@ Namespace DevExpress.XtraGrid.Views.Base
             If _dgv IsNot Nothing AndAlso _dgv.IsCurrentCellInEditMode Then _dgv.CancelEdit() : _dgv.EndEdit()
         End Sub
 
+        ' The table the guard watches is found again whenever the binding's list changes (a BindingSource the designer binds
+        ' before it gets its DataMember has no DataView yet).
+        Private Sub FindTable()
+            If _table IsNot Nothing Then RemoveHandler _table.TableClearing, AddressOf Table_Clearing
+            _table = If(_bs Is Nothing OrElse Not TypeOf _bs.List Is DataView, Nothing, DirectCast(_bs.List, DataView).Table)
+            If _table IsNot Nothing Then AddHandler _table.TableClearing, AddressOf Table_Clearing
+        End Sub
+
         Private Sub Bs_ListChanged(sender As Object, e As ListChangedEventArgs)
             RaiseEvent LayoutRebuilt(Me, EventArgs.Empty)
             If e.ListChangedType = ListChangedType.ItemAdded Then DropExtraRow()
@@ -173,6 +179,7 @@ Namespace DevExpress.XtraGrid.Views.Base
             End If
             Select Case e.ListChangedType
                 Case ListChangedType.PropertyDescriptorAdded, ListChangedType.PropertyDescriptorChanged, ListChangedType.PropertyDescriptorDeleted, ListChangedType.Reset
+                    FindTable()
                     If e.ListChangedType = ListChangedType.Reset AndAlso Not _missingProps AndAlso _columns.Count > 0 Then Return
                     Rebuild()
             End Select

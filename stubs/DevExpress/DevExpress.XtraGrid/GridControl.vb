@@ -244,8 +244,16 @@ Namespace DevExpress.XtraGrid
                 OnRowValidating(e)
                 If e.Cancel Then Return False
             End If
-            Return MyBase.SetCurrentCellAddressCore(columnIndex, rowIndex, setAnchorCellAddress, validateCurrentCell, throughMouseClick)
+            Return MyBase.SetCurrentCellAddressCore(columnIndex, rowIndex, setAnchorCellAddress, validateCurrentCell, throughMouseClick AndAlso Not _rightClick)
         End Function
+
+        ' A right click focuses its cell but starts no edit, as under DevExpress (Mono's grid edits a cell clicked again).
+        Private _rightClick As Boolean
+        Protected Overrides Sub OnMouseDown(e As MouseEventArgs)
+            _rightClick = e.Button = MouseButtons.Right
+            MyBase.OnMouseDown(e)
+            _rightClick = False
+        End Sub
 
         ' Mono parses the text typed in a cell without raising CellParsing: the grid's own parsing (a name typed in a look-up
         ' column becomes its value) is applied to the editor's text before the cell's value is written.
