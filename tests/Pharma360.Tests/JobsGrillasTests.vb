@@ -258,7 +258,7 @@ Public Class JobsGrillasTests
 
     ' Teclea Ctrl+letra en la ventana del control como llega del teclado (eventos de tecla de X: Ctrl abajo, letra,
     ' Ctrl arriba); el programa los recibe en el control que tiene el foco.
-    Private Shared Sub TeclearCtrl(c As Control, letra As Char)
+    Friend Shared Sub TeclearCtrl(c As Control, letra As Char)
         Dim d = XOpenDisplay(IntPtr.Zero)
         Try
             For Each paso In {(&HFFE3, 2, 0), (AscW(letra), 2, 4), (AscW(letra), 3, 4), (&HFFE3, 3, 4)}

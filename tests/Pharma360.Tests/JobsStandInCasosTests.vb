@@ -72,4 +72,21 @@ Public Class JobsStandInCasosTests
         End Using
     End Sub
 
+    ' Ítems (Settings): justo después de "Grabar", Ctrl+V tecleado sobre la grilla pega las filas copiadas (el aviso de
+    ' información grabada no se lleva el foco).
+    <Fact>
+    Public Sub Items_CtrlVTrasGrabarPegaLasFilas()
+        MostrarPagina(P.GridControl_Items)
+        Dim grilla = Celdas(P.GridControl_Items), t = P.DS_t_items_ADMIN.T_ITEMS
+        grilla.Focus()
+        Responder(Sub() P.btnGrabarPresentacionesItems.PerformClick())
+        Clipboard.SetText(String.Join(vbCrLf, {"G1" & n, "G2" & n}.Select(Function(c) c & vbTab & c & vbTab & "Item " & c)))
+        Dim vistos = Responder(Sub() JobsGrillasTests.TeclearCtrl(grilla, "v"c))
+        Try
+            Assert.True(t.Select("ITEM_ID IN ('G1" & n & "', 'G2" & n & "')").Length = 2, String.Join(" | ", vistos))
+        Finally
+            t.RejectChanges()
+        End Try
+    End Sub
+
 End Class

@@ -112,7 +112,7 @@ Namespace DevExpress.XtraBars.Alerter
         End Sub
         Public Sub Show(owner As Form, caption As String, text As String, image As Image)
             Dim f As New Form With {.FormBorderStyle = FormBorderStyle.FixedToolWindow, .ShowInTaskbar = False, .TopMost = True,
-                .StartPosition = FormStartPosition.Manual, .Size = New Size(340, 130), .Text = caption}
+                .StartPosition = FormStartPosition.Manual, .Size = New Size(340, 130), .Text = caption, .Enabled = False}
             Dim pic As New PictureBox With {.Image = image, .Dock = DockStyle.Left, .Width = If(image Is Nothing, 0, 48), .SizeMode = PictureBoxSizeMode.Zoom}
             Dim lbl As New Label With {.Text = text, .Dock = DockStyle.Fill, .Padding = New Padding(6)}
             f.Controls.Add(lbl)
@@ -131,7 +131,10 @@ Namespace DevExpress.XtraBars.Alerter
                                          f.Dispose()
                                      End Sub
             AddHandler lbl.Click, Sub(s, e) RaiseEvent AlertClick(Me, New AlertClickEventArgs(New AlertInfo(caption, text, image)))
+            ' The alert doesn't take the focus, as DevExpress alerts: Mono focuses every form it shows (it doesn't read
+            ' ShowWithoutActivation) unless it can't take the focus, so the alert is enabled once shown.
             f.Show()
+            f.Enabled = True
             t.Start()
         End Sub
 
