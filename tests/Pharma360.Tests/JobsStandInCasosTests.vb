@@ -89,4 +89,21 @@ Public Class JobsStandInCasosTests
         End Try
     End Sub
 
+    ' Colaboradores (Settings): el colaborador al que se le desmarca el único tipo se graba sin tipo (no con un error de
+    ' conversión de "Tipo").
+    <Fact>
+    Public Sub Colaboradores_SinTipoMarcadoSeGraba()
+        Ejecutar("INSERT INTO dbo.T_COLABORADOR (COD_COLAB, CODIGO, NOMBRE, COD_TIPO) VALUES (@p0, @p1, @p2, 1)", n, "T" & n, "Tipo " & n)
+        MostrarPagina(P.COD_TIPOSpinEdit)
+        Responder(Sub() P.btnRefreshColaboradores.PerformClick())
+        P.BindingSource_DS_Colaborador_admin.Position = P.BindingSource_DS_Colaborador_admin.Find("COD_COLAB", n)
+        Dim tipo = P.COD_TIPOSpinEdit
+        tipo.Focus()
+        tipo.ShowPopup()
+        Application.OpenForms.Cast(Of Form)().SelectMany(Function(f) TodosLosControles(f)).OfType(Of CheckedListBox)().Last().SetItemChecked(0, False)
+        tipo.ClosePopup()
+        Dim vistos = Responder(Sub() P.btnGrabarColaboradores.PerformClick())
+        Assert.True(Ejecutar("SELECT COD_TIPO FROM dbo.T_COLABORADOR WHERE COD_COLAB = @p0", n) Is DBNull.Value, String.Join(" | ", vistos))
+    End Sub
+
 End Class

@@ -561,11 +561,11 @@ Namespace DevExpress.XtraEditors
             _props.RaiseEditValueChanged(Me)
         End Sub
 
-        ''' <summary>The checked values, joined with the separator (as the program reads it).</summary>
+        ''' <summary>The checked values, joined with the separator (as the program reads it); Nothing when none is checked.</summary>
         Public Property EditValue As Object
             Get
                 EnsureItems()
-                Return ValueText()
+                Return If(ValueText() = "", Nothing, ValueText())
             End Get
             Set(v As Object)
                 EnsureItems()
