@@ -1,0 +1,109 @@
+Imports System.Windows.Forms
+
+' Trabajos de las pantallas que se apoyan en casos del sustituto de DevExpress (issue 34): la fila nueva del navegador
+' es la enfocada en InitNewRow, el historial de ausencias se recarga tras un clic derecho, el aviso de grabado no se
+' lleva el foco, el combo de casillas sin ninguna marcada; hechos como el usuario con el administrador conectado,
+' contra el sustituto de SQL Server, sobre filas propias de cada prueba.
+<Collection("VariablesGlobalesP360")>
+Public Class JobsStandInCasosTests
+    Implements IClassFixture(Of JobsVentanaPrincipal2Tests.VentanaPrincipal)
+
+    Private ReadOnly principal As JobsVentanaPrincipal2Tests.VentanaPrincipal
+    Private ReadOnly n As Integer = NumeroUnico()
+    Private Shared conectado As Boolean
+
+    Sub New(principal As JobsVentanaPrincipal2Tests.VentanaPrincipal)
+        Me.principal = principal
+        ConectarAdministrador(conectado)
+    End Sub
+
+    Private ReadOnly Property P As Pharma360.frmPharma360
+        Get
+            Return principal.Ventana
+        End Get
+    End Property
+
+    ' La grilla que el usuario ve dentro del control de DevExpress.
+    Private Shared Function Celdas(g As DevExpress.XtraGrid.GridControl) As DataGridView
+        Return g.Controls.OfType(Of DataGridView)().Single()
+    End Function
+
+    ' Usuarios (Settings › Seguridad), con las licencias agotadas: el aviso del límite queda en la fila que agrega
+    ' "Add new" del navegador, no en la que estaba enfocada.
+    <Fact>
+    Public Sub Usuarios_ElLimiteDeLicenciasQuedaEnLaFilaNueva()
+        Dim seguridad = CStr(Pharma360.My.MySettings.Default("Pharma360SeguridadConnectionString"))
+        For i = CInt(EjecutarEn(seguridad, "SELECT COUNT(*) FROM dbo.Users")) To 29
+            EjecutarEn(seguridad, "INSERT INTO dbo.Users (UserName, Password, FirstName, LastName, CodigoEmpresa) VALUES (@p0, 'x', 'L', 'L', 'LOCAL')", "l" & n & "_" & i)
+        Next
+        MostrarPagina(P.GridControl_Seguridad_Usuarios)
+        Try
+            Responder(Sub() P.btnrefrescar_Seguridad_Usuarios.PerformClick())
+            Responder(Sub() P.ToolStripButton147.PerformClick())
+            Dim celda = Celdas(P.GridControl_Seguridad_Usuarios).CurrentRow.Cells.Cast(Of DataGridViewCell)().Single(Function(c) c.OwningColumn.DataPropertyName = "UserName")
+            Assert.Equal("No es posible crear nuevo usuario", CStr(celda.Value))
+            Assert.Contains("licencias", celda.ErrorText)
+        Finally
+            P.UsersBindingSource.CancelEdit()
+            P.DS_Users.Users.RejectChanges()
+            EjecutarEn(seguridad, "DELETE FROM dbo.Users WHERE UserName LIKE @p0", "l" & n & "_%")
+        End Try
+    End Sub
+
+    ' Ausencias: la solicitud aprobada, elegida con el botón derecho en el historial, se deniega; el historial recargado
+    ' la lista, denegada.
+    <Fact>
+    Public Sub Ausencias_ElHistorialListaLaSolicitudDenegada()
+        Ejecutar("INSERT INTO dbo.T_COLABORADOR (COD_COLAB, CODIGO, NOMBRE) VALUES (@p0, @p1, @p2)", n, "H" & n, "Ausente " & n)
+        Dim id = CInt(Ejecutar("INSERT INTO calendarsP360.T_DIAS_VACACIONES_AUSENCIAS (cod_colab, fecha_inicio_vacacion_ausencia, fecha_fin_vacacion_ausencia, tipo_vacacion_ausencia, motivo_vacacion_ausencia, estado_vacacion_ausencia, comentario_estado_vacacion_ausencia) VALUES (@p0, @p1, @p2, 'VACACION', @p3, 'aprobada', 'Visto'); SELECT SCOPE_IDENTITY()", n, #3/2/2031#, #3/6/2031#, "Viaje " & n))
+        Using f = Abrir(New Pharma360.frmGestionTiempoNoPromocional(), aceptarDialogos:=True)
+            Dim v = f.GridViewHistorialTiempoNoPromocional, grilla = Celdas(f.GridControlHistorialTiempoNoPromocional)
+            Dim fila = Function() Enumerable.Range(0, v.RowCount).Single(Function(h) CInt(v.GetRowCellValue(h, "id_vacacion_ausencia")) = id)
+            grilla.FirstDisplayedScrollingRowIndex = fila()
+            Dim celda = grilla.GetCellDisplayRectangle(1, fila(), False)
+            Dim vistos = Responder(Sub()
+                                       For Each clic In {"OnMouseDown", "OnMouseUp"}
+                                           Llamar(grilla, clic, New MouseEventArgs(MouseButtons.Right, 1, celda.X + 5, celda.Y + 5, 0))
+                                       Next
+                                       Llamar(f, "CambiarEstado_Click", Nothing, EventArgs.Empty)
+                                       Application.DoEvents()
+                                   End Sub, preparar:=Sub(dlg) TodosLosControles(dlg).OfType(Of DevExpress.XtraEditors.MemoEdit)().Single().Text = "Motivo " & n)
+            Assert.True(grilla.Rows.Count = v.RowCount AndAlso "denegada" = CStr(v.GetRowCellValue(fila(), "estado_vacacion_ausencia")), String.Join(" | ", vistos))
+        End Using
+    End Sub
+
+    ' Ítems (Settings): justo después de "Grabar", Ctrl+V tecleado sobre la grilla pega las filas copiadas (el aviso de
+    ' información grabada no se lleva el foco).
+    <Fact>
+    Public Sub Items_CtrlVTrasGrabarPegaLasFilas()
+        MostrarPagina(P.GridControl_Items)
+        Dim grilla = Celdas(P.GridControl_Items), t = P.DS_t_items_ADMIN.T_ITEMS
+        grilla.Focus()
+        Responder(Sub() P.btnGrabarPresentacionesItems.PerformClick())
+        Clipboard.SetText(String.Join(vbCrLf, {"G1" & n, "G2" & n}.Select(Function(c) c & vbTab & c & vbTab & "Item " & c)))
+        Dim vistos = Responder(Sub() JobsGrillasTests.TeclearCtrl(grilla, "v"c))
+        Try
+            Assert.True(t.Select("ITEM_ID IN ('G1" & n & "', 'G2" & n & "')").Length = 2, String.Join(" | ", vistos))
+        Finally
+            t.RejectChanges()
+        End Try
+    End Sub
+
+    ' Colaboradores (Settings): el colaborador al que se le desmarca el único tipo se graba sin tipo (no con un error de
+    ' conversión de "Tipo").
+    <Fact>
+    Public Sub Colaboradores_SinTipoMarcadoSeGraba()
+        Ejecutar("INSERT INTO dbo.T_COLABORADOR (COD_COLAB, CODIGO, NOMBRE, COD_TIPO) VALUES (@p0, @p1, @p2, 1)", n, "T" & n, "Tipo " & n)
+        MostrarPagina(P.COD_TIPOSpinEdit)
+        Responder(Sub() P.btnRefreshColaboradores.PerformClick())
+        P.BindingSource_DS_Colaborador_admin.Position = P.BindingSource_DS_Colaborador_admin.Find("COD_COLAB", n)
+        Dim tipo = P.COD_TIPOSpinEdit
+        tipo.Focus()
+        tipo.ShowPopup()
+        Application.OpenForms.Cast(Of Form)().SelectMany(Function(f) TodosLosControles(f)).OfType(Of CheckedListBox)().Last().SetItemChecked(0, False)
+        tipo.ClosePopup()
+        Dim vistos = Responder(Sub() P.btnGrabarColaboradores.PerformClick())
+        Assert.True(Ejecutar("SELECT COD_TIPO FROM dbo.T_COLABORADOR WHERE COD_COLAB = @p0", n) Is DBNull.Value, String.Join(" | ", vistos))
+    End Sub
+
+End Class
