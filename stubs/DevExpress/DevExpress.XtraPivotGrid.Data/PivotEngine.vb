@@ -21,7 +21,7 @@ Namespace DevExpress.XtraPivotGrid.Data
 
         Public Delegate Function CustomSummaryHandler(field As PivotGridField, rows As List(Of DataRowView), rowIndex As Integer, columnIndex As Integer) As Object
 
-        Private Shared ReadOnly _exprCache As New Dictionary(Of String, String)
+        Private Shared ReadOnly _exprCache As New Dictionary(Of String, DataTable)
 
         Public Shared Function FieldValue(row As DataRowView, f As PivotGridField) As Object
             Dim t = row.DataView.Table
@@ -47,30 +47,41 @@ Namespace DevExpress.XtraPivotGrid.Data
             Return v
         End Function
 
-        ''' <summary>Evaluates a field expression ([Field] names, + - * /) with the data table's own expression engine.</summary>
+        ''' <summary>
+        ''' Evaluates a field expression ([Field] names, + - * /) with the data table's own expression engine, in a table of its
+        ''' own that holds the row's values of the columns named: the bound table gets no column (a grid showing it would rebuild
+        ''' its columns mid-paint, and end a new row still pending there).
+        ''' </summary>
         Public Shared Function EvalExpression(row As DataRowView, expr As String, Optional type As Type = Nothing) As Object
             Dim t = row.DataView.Table
             type = If(type, GetType(Double))
             Dim key = t.GetHashCode() & "|" & type.Name & "|" & expr
-            Dim colName As String = Nothing
+            Dim calc As DataTable = Nothing
             SyncLock _exprCache
-                If Not _exprCache.TryGetValue(key, colName) Then
-                    colName = "__expr" & _exprCache.Count
+                If Not _exprCache.TryGetValue(key, calc) Then
+                    calc = New DataTable()
+                    For Each m As Text.RegularExpressions.Match In Text.RegularExpressions.Regex.Matches(expr, "\[([^\]]+)\]")
+                        Dim name = m.Groups(1).Value
+                        If t.Columns.Contains(name) AndAlso Not calc.Columns.Contains(name) Then calc.Columns.Add(name, t.Columns(name).DataType)
+                    Next
                     Try
-                        Dim c As New DataColumn(colName, type, expr.Replace("Iif(", "IIF(").Replace("iif(", "IIF("))
-                        t.Columns.Add(c)
+                        calc.Columns.Add("__expr", type, expr.Replace("Iif(", "IIF(").Replace("iif(", "IIF("))
+                        calc.Rows.Add()
                     Catch ex As Exception
-                        colName = ""
+                        calc = Nothing
                     End Try
-                    _exprCache(key) = colName
+                    _exprCache(key) = calc
                 End If
+                If calc Is Nothing Then Return Nothing
+                Try
+                    For i = 0 To calc.Columns.Count - 2
+                        calc.Rows(0)(i) = row.Row(calc.Columns(i).ColumnName)
+                    Next
+                    Return calc.Rows(0)("__expr")
+                Catch ex As Exception
+                    Return Nothing
+                End Try
             End SyncLock
-            If colName = "" OrElse Not t.Columns.Contains(colName) Then Return Nothing
-            Try
-                Return row.Row(colName)
-            Catch ex As Exception
-                Return Nothing
-            End Try
         End Function
 
         Private Shared Function KeyOf(row As DataRowView, fields As List(Of PivotGridField)) As Object()
