@@ -1,3 +1,4 @@
+Imports System.Reflection
 Imports System.Windows.Forms
 
 ' Trabajos de las pantallas que se apoyan en las columnas de las grillas del sustituto de DevExpress (columnas ocultas
@@ -20,6 +21,46 @@ Public Class JobsStandInColumnasTests
     Private Shared Function Celdas(g As DevExpress.XtraGrid.GridControl) As DataGridView
         Return g.Controls.OfType(Of DataGridView)().Single()
     End Function
+
+    ' El usuario se pone en la celda de la fila enfocada, abre su editor y escribe el texto.
+    Private Shared Sub Escribir(v As DevExpress.XtraGrid.Views.Grid.GridView, campo As String, texto As String)
+        v.FocusedColumn = v.Columns(campo)
+        v.ShowEditor()
+        Assert.True(v.ActiveEditor IsNot Nothing, "la celda " & campo & " no se deja editar")
+        v.ActiveEditor.Text = texto
+    End Sub
+
+    ' Funciones de la fuerza de ventas (Settings): "Tabla Pagos" y "Empresa", que el diseño oculta, se muestran con el
+    ' selector de columnas del menú de la cabecera; la función se escribe completa y se graba.
+    <Fact>
+    Public Sub FuncionesFFVV_LasColumnasOcultasSeMuestranYLaFuncionSeGraba()
+        Using f = Abrir(New Pharma360.frmAdministracionFuncionesFFVV(), aceptarDialogos:=True)
+            Dim v = f.GridViewFuncionesFuerzaVentas, grilla = Celdas(f.GridControlFuncionesFuerzaVentas)
+            Dim menu As DevExpress.Utils.Menu.DXPopupMenu = Nothing
+            AddHandler v.PopupMenuShowing, Sub(s, e) menu = e.Menu
+            Dim cabecera = grilla.GetCellDisplayRectangle(0, -1, False)
+            For Each clic In {"MouseDown", "MouseUp"}
+                Dim e As New MouseEventArgs(MouseButtons.Right, 1, cabecera.X + 5, cabecera.Y + 5, 0)
+                grilla.GetType().GetMethod("On" & clic, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grilla, {e})
+            Next
+            menu.Items.Single(Function(i) i.Caption = "Column Chooser").PerformClick()
+            Using selector = Application.OpenForms.OfType(Of Form)().Single(Function(x) x.Text = "Customization")
+                Dim lista = selector.Controls.OfType(Of CheckedListBox)().Single()
+                For i = 0 To lista.Items.Count - 1
+                    lista.SetItemChecked(i, True)
+                Next
+            End Using
+            Responder(Sub() f.btnCrearFuncionesFFVV.PerformClick())
+            Escribir(v, "COD_FUNCION", CStr(n))
+            Escribir(v, "FUNC_ABREV", "F" & n Mod 100)
+            Escribir(v, "FUNCION", "Funcion " & n)
+            Escribir(v, "DESCRIPCION", "Descripcion " & n)
+            Escribir(v, "TABLAPAGOS", "TP" & n)
+            Escribir(v, "COD_EMPRESA", "E" & n)
+            Dim vistos = Responder(Sub() f.btnGrabarFuncionesFFVV.PerformClick())
+            Assert.True(1 = CInt(Ejecutar("SELECT COUNT(*) FROM dbo.T_FUNCION WHERE COD_FUNCION = @p0 AND TABLAPAGOS = @p1 AND COD_EMPRESA = @p2", n, "TP" & n, "E" & n)), String.Join(" | ", vistos))
+        End Using
+    End Sub
 
     ' Pesos del modelo 3 (Incentivos): con la lista vacía, la tarjeta nueva de "Add new" se pinta con sus columnas
     ' calculadas sin pedir nada antes de escribirse, y escrita se graba.

@@ -97,10 +97,23 @@ Namespace DevExpress.XtraGrid.Views.Grid
             Next
         End Sub
 
+        ''' <summary>The column chooser: a list of the hidden columns; a column ticked there shows in the grid.</summary>
+        Public Sub ShowCustomization()
+            Dim lista As New CheckedListBox() With {.Dock = DockStyle.Fill, .CheckOnClick = True}
+            lista.Items.AddRange(Columns.Where(Function(c) Not c.Visible).ToArray())
+            AddHandler lista.ItemCheck, Sub(s, e) DirectCast(lista.Items(e.Index), GridColumn).Visible = e.NewValue = CheckState.Checked
+            Dim f As New Form() With {.Text = "Customization", .FormBorderStyle = FormBorderStyle.SizableToolWindow, .ShowInTaskbar = False, .StartPosition = FormStartPosition.Manual, .Location = Control.MousePosition, .Size = New Size(220, 260)}
+            f.Controls.Add(lista)
+            ' Closed, it gives the keyboard back to the grid (Mono leaves no control focused, and a click on the grid gives none).
+            AddHandler f.FormClosed, Sub(s, e) Grid.Focus()
+            f.Show(Grid.FindForm())
+        End Sub
+
         Protected Overrides Sub OnRightClick(pt As Point)
             Dim hi = CalcHitInfo(pt)
             Dim mt = If(hi.InColumnPanel, GridMenuType.Column, If(hi.InRow, GridMenuType.Row, GridMenuType.User))
             Dim e As New PopupMenuShowingEventArgs(mt, hi, New DevExpress.XtraGrid.Menu.GridViewMenu(Me))
+            If mt = GridMenuType.Column Then e.Menu.Items.Add(New DevExpress.Utils.Menu.DXMenuItem("Column Chooser", Sub(s, a) ShowCustomization()))
             RaiseEvent PopupMenuShowing(Me, e)
             If e.Allow AndAlso e.Menu IsNot Nothing AndAlso e.Menu.Items.Count > 0 Then e.Menu.ShowPopup(Grid, pt)
         End Sub

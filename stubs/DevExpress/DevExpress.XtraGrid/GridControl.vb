@@ -255,6 +255,11 @@ Namespace DevExpress.XtraGrid
             OnCellParsing(p)
             If p.ParsingApplied Then EditingControl.Text = Convert.ToString(p.Value)
         End Sub
+
+        ' A right click on a column header opens the header's menu only (Mono's grid sorts on any button).
+        Protected Overrides Sub OnColumnHeaderMouseClick(e As DataGridViewCellMouseEventArgs)
+            If e.Button <> MouseButtons.Right Then MyBase.OnColumnHeaderMouseClick(e)
+        End Sub
     End Class
 
     Public Class GridControlNavigator
