@@ -11,9 +11,11 @@ Partial Public Class frmAdministracionPlanExclusion
             ' The access is logged before any data loads, so it is recorded even when loading
             ' fails.
             registraLogConeccionyAccion(vg_usuario, "Configuración Planes de exclusión")
-            ' Mono empties this relation DataMember in InitializeComponent, where its parent BindingSource
-            ' is not bound yet; set again here, the items grid shows the items of the chosen plan.
+            ' Mono empties these DataMembers in InitializeComponent, where their parent BindingSources
+            ' are not bound yet; set again here, the items grid shows the items of the chosen plan and
+            ' the look-up of its item column lists the items.
             FKTPLANEXCCODE5555A4F4BindingSource.DataMember = "FK__T_PLANEXC__COD_E__5555A4F4"
+            TITEMSBindingSource1.DataMember = "T_ITEMS"
             PopulateFiltrosSimulacion()
         Catch ex As Exception
             despliegaAlertaP360yMessageBox(Me, My.Resources.mensaje_errorEjecucionProceso, LeeExcepcion(ex), String.Empty, "Error")

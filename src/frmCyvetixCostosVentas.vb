@@ -18,6 +18,9 @@ Public Class frmCyvetixCostosVentas
     Private Sub frmCyvetixCostosVentas_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
             Me.oRedimensionarP360.FindAllControls(Me)
+            ' Mono empties this DataMember in InitializeComponent, where its parent BindingSource is not
+            ' bound yet; set again here, the look-up of the item column lists the items.
+            VITEMSBindingSource.DataMember = "V_ITEMS"
             ' Logs entry into the screen before loading. If the load fails, the log line still
             ' exists and the error is shown.
             Module_CapaAccesoDatos.registraLogConeccionyAccion(vg_usuario, "Ingresó a interface de: configuración Costo de ventas y NUR")

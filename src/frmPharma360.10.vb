@@ -100,6 +100,11 @@ Partial Public Class frmPharma360
             'redimensionar formularios Control box -
             oRedimensionarP360.FindAllControls(Me)
 
+            ' Mono vacía en InitializeComponent el DataMember de estas fuentes, encadenadas a una fuente aún sin
+            ' enlazar allí; puesto de nuevo, las búsquedas ATC de las presentaciones RX y DDD listan las clases ATC.
+            VCLASIFICACIONATCBindingSource1.DataMember = "V_CLASIFICACION_ATC"
+            VCLASIFICACIONATCBindingSource2.DataMember = "V_CLASIFICACION_ATC"
+
             ' The wait form is opened again for the version and licence checks. The Finally block
             ' closes it on every exit path, including Exit Sub.
             abrirP360WaitForm(My.Resources.mensaje_conectandoP360)
