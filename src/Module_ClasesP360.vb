@@ -20,24 +20,26 @@ Module Module_ClasesP360
         End Structure
 
         ''' <summary>
-        ''' Keyed by control Name. Holds the fractions and the original size and font size that
-        ''' each control is scaled from.
+        ''' Keyed by the control itself (a name repeats in a window, e.g. in each copy of a user
+        ''' control). Holds the fractions and the original size and font size that each control is
+        ''' scaled from.
         ''' </summary>
-        Private ctrlDict As Dictionary(Of String, ControlInfo)
+        Private ctrlDict As Dictionary(Of Control, ControlInfo)
 
         '********************************************************************
         ' Constructor.  Initialize the dictionary
         '********************************************************************
         Public Sub New()
-            ctrlDict = New Dictionary(Of String, ControlInfo)()
+            ctrlDict = New Dictionary(Of Control, ControlInfo)()
         End Sub
 
-        ' Guarda, una vez en el Load, la posición y tamaño de cada control como fracción de su padre.
+        ' Guarda, una vez en el Load, la posición y tamaño de cada control como fracción de su padre; los acoplados y
+        ' los internos sin nombre no se guardan: los ubica su padre.
         Public Sub FindAllControls(thisCtrl As Control)
             For Each ctrl As Control In thisCtrl.Controls
-                If ctrl.Parent IsNot Nothing AndAlso ctrl.Parent.Width > 0 AndAlso ctrl.Parent.Height > 0 AndAlso Not ctrlDict.ContainsKey(ctrl.Name) Then
+                If ctrl.Name <> "" AndAlso ctrl.Dock = DockStyle.None AndAlso ctrl.Parent IsNot Nothing AndAlso ctrl.Parent.Width > 0 AndAlso ctrl.Parent.Height > 0 AndAlso Not ctrlDict.ContainsKey(ctrl) Then
                     Dim info As New ControlInfo With {.name = ctrl.Name, .parentName = ctrl.Parent.Name, .leftOffsetPercent = ctrl.Left / ctrl.Parent.Width, .topOffsetPercent = ctrl.Top / ctrl.Parent.Height, .widthPercent = ctrl.Width / ctrl.Parent.Width, .heightPercent = ctrl.Height / ctrl.Parent.Height, .originalWidth = ctrl.Width, .originalHeight = ctrl.Height, .originalFontSize = ctrl.Font.SizeInPoints}
-                    ctrlDict.Add(ctrl.Name, info)
+                    ctrlDict.Add(ctrl, info)
                 End If
                 If ctrl.HasChildren Then FindAllControls(ctrl)
             Next
@@ -52,6 +54,10 @@ Module Module_ClasesP360
             Dim ctrl As Control
             Dim ctrlInfo As ControlInfo
 
+            ' Mono never docks the children of an AutoSize form (its PerformLayout does nothing), so the form's
+            ' docked controls are laid out here, before each parent's size is read.
+            If TypeOf thisCtrl Is Form Then thisCtrl.LayoutEngine.Layout(thisCtrl, New LayoutEventArgs(thisCtrl, "Bounds"))
+
             ' Defers layout until all direct children are moved. Each nested container is
             ' suspended and resumed by its own recursive call.
             thisCtrl.SuspendLayout()
@@ -63,7 +69,7 @@ Module Module_ClasesP360
                     '
                     ' Get info for the specified control from the dictionary.  If nothing is found, quit
                     '
-                    If ctrlDict.TryGetValue(ctrl.Name, ctrlInfo) = False Then
+                    If ctrlDict.TryGetValue(ctrl, ctrlInfo) = False Then
                         ' A control with no stored entry keeps its size and font. The jump
                         ' lands before the child check, so its children are still resized.
                         GoTo nextCtrl
@@ -86,8 +92,9 @@ Module Module_ClasesP360
                     ctrl.Top = AlturaOriginal * ctrlInfo.topOffsetPercent
                     ctrl.Left = elTamañoOriginal * ctrlInfo.leftOffsetPercent
 
-                    ' Calculate font size as average of width and height dimensions
-                    Dim aVal As Single = ((ctrl.Width / ctrlInfo.originalWidth) + (ctrl.Height / ctrlInfo.originalHeight)) / 2
+                    ' Calculate font size as average of width and height dimensions (the ones given: an AutoSize
+                    ' control takes its size from its font, and its font would grow at every Resize)
+                    Dim aVal As Single = ((AnchoActual / ctrlInfo.originalWidth) + (AlturaActual / ctrlInfo.originalHeight)) / 2
                     Dim sglFontSize As Single = ctrlInfo.originalFontSize * aVal
 
                     ' This skips sizes that the Font constructor rejects at zero or below. A
