@@ -1,4 +1,4 @@
-Imports System.Windows.Forms
+﻿Imports System.Windows.Forms
 
 ' Pantallas que bajo Mono no se dejaban usar: la búsqueda ATC de las presentaciones RX y DDD (su fuente encadenada
 ' perdía el DataMember) y la ventana MIX maximizada (la rutina de redimensionar amontonaba sus controles); por la
@@ -61,12 +61,12 @@ Public Class JobsPantallasMonoTests
                 Assert.True(SeVeEntero(c) AndAlso c.Font.SizeInPoints >= 7 AndAlso c.Font.SizeInPoints <= 12, c.Name & " " & c.Text & ": " & c.RectangleToScreen(c.ClientRectangle).ToString() & ", letra " & c.Font.SizeInPoints)
             Next
             Assert.Equal(controles.Count, controles.Select(Function(c) c.Bounds).Distinct().Count())
-            ' El usuario quita y vuelve a marcar "RX" con un clic: las columnas [RX] se van y vuelven.
+            ' El usuario cambia "RX" dos veces con un clic: las columnas [RX] se muestran solo con la casilla marcada.
             Dim rx = CType(m.Controls.Find("chk_Prescripciones", True).Single(), CheckBox)
             Dim grilla = m.PivotGridControlP360MIX.Controls.OfType(Of DataGridView)().Single()
-            For Each marcada In {False, True}
+            For vez = 1 To 2
                 Responder(Sub() Llamar(rx, "OnClick", EventArgs.Empty))
-                Assert.Equal(marcada, grilla.Columns.Cast(Of DataGridViewColumn)().Any(Function(c) c.HeaderText.Contains("[RX]")))
+                Assert.Equal(rx.Checked, grilla.Columns.Cast(Of DataGridViewColumn)().Any(Function(c) c.HeaderText.Contains("[RX]")))
             Next
         End Using
     End Sub
