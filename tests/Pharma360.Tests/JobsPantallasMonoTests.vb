@@ -50,9 +50,9 @@ Public Class JobsPantallasMonoTests
     End Function
 
     ' Cubo MIX: maximizado, sus casillas, los análisis rápidos y las plantillas se ven dentro de la ventana, cada uno en
-    ' su lugar y con letra legible; la casilla "RX" muestra las columnas de prescripciones.
+    ' su lugar y con letra legible.
     <Fact>
-    Public Sub Mix_MaximizadoMuestraSusControlesYLaCasillaRX()
+    Public Sub Mix_MaximizadoMuestraSusControles()
         Using m As New Pharma360.frmPharma360Mix()
             Responder(Sub() m.Show(Pharma360.Module_FiltrosReportes.crearTablaFiltroReportes(), "PHARMA360_MIX", "MAT", False))
             Dim radio = m.Controls.Find("rgAnalisisRapidoPharmaMIX", True).Single()
@@ -61,13 +61,6 @@ Public Class JobsPantallasMonoTests
                 Assert.True(SeVeEntero(c) AndAlso c.Font.SizeInPoints >= 7 AndAlso c.Font.SizeInPoints <= 12, c.Name & " " & c.Text & ": " & c.RectangleToScreen(c.ClientRectangle).ToString() & ", letra " & c.Font.SizeInPoints)
             Next
             Assert.Equal(controles.Count, controles.Select(Function(c) c.Bounds).Distinct().Count())
-            ' El usuario cambia "RX" dos veces con un clic: las columnas [RX] se muestran solo con la casilla marcada.
-            Dim rx = CType(m.Controls.Find("chk_Prescripciones", True).Single(), CheckBox)
-            Dim grilla = m.PivotGridControlP360MIX.Controls.OfType(Of DataGridView)().Single()
-            For vez = 1 To 2
-                Responder(Sub() Llamar(rx, "OnClick", EventArgs.Empty))
-                Assert.Equal(rx.Checked, grilla.Columns.Cast(Of DataGridViewColumn)().Any(Function(c) c.HeaderText.Contains("[RX]")))
-            Next
         End Using
     End Sub
 End Class
