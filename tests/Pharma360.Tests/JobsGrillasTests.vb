@@ -144,6 +144,27 @@ Public Class JobsGrillasTests
         End Try
     End Sub
 
+    ' Rangos de pagos (Comisiones): con la fila escrita sin tipo, "Add new" del navegador muestra el error preguntando si se
+    ' corrige (Sí la conserva y no agrega otra), sin cerrar el programa.
+    <Fact>
+    Public Sub RangosPagos_LaFilaSinTipoPreguntaAlAgregarOtra()
+        Dim v = P.GridView15, grilla = Celdas(P.GridContro_RangosPagos)
+        MostrarPagina(P.GridContro_RangosPagos)
+        Try
+            Responder(Sub() P.BindingNavigator10.AddNewItem.PerformClick())
+            Dim filas = grilla.Rows.Count
+            Escribir(v, "rangoinferior", "10")
+            Escribir(v, "rangosuperior", "20")
+            v.CloseEditor()
+            Dim vistos = Responder(Sub() P.BindingNavigator10.AddNewItem.PerformClick())
+            Assert.True(vistos.Count = 1 AndAlso vistos(0).Contains("'tipo'") AndAlso vistos(0).Contains("Do you want to correct the value?"), String.Join(" | ", vistos))
+            Assert.Equal(filas, grilla.Rows.Count)
+        Finally
+            P.TRANGOSPAGOSBindingSource.CancelEdit()
+            P.DS_t_rangos_pagos_ADMIN.T_RANGOS_PAGOS.RejectChanges()
+        End Try
+    End Sub
+
     ' Ítems (Settings): las filas copiadas de Excel se pegan en la grilla con Ctrl+V tecleado sobre ella.
     <Fact>
     Public Sub Items_CtrlVPegaLasFilasCopiadas()

@@ -574,10 +574,30 @@ Namespace DevExpress.XtraGrid.Views.Base
             Return True
         End Function
 
-        ''' <summary>The form's Validate: the open editor is closed and the focused row, if modified, is written (UpdateCurrentRow).</summary>
-        Friend Sub PostFocusedRow()
+        ''' <summary>The form's Validate: the open editor is closed and the focused row, if modified, is written (UpdateCurrentRow);
+        ''' False when the row is kept to be corrected.</summary>
+        Friend Function PostFocusedRow() As Boolean
             CloseEditor()
-            If _dgv IsNot Nothing AndAlso _dgv.CurrentCell IsNot Nothing AndAlso _dirtyRow = _dgv.CurrentCell.RowIndex Then UpdateCurrentRow()
+            Return _dgv Is Nothing OrElse _dgv.CurrentCell Is Nothing OrElse _dirtyRow <> _dgv.CurrentCell.RowIndex OrElse UpdateCurrentRow()
+        End Function
+
+        ' Mono's BindingNavigator adds its row without validating first (.NET's calls Validate, where the grid writes its row),
+        ' so its "Add new" ended the edit of a row the data source refuses, unhandled: the grid's edited row is written first,
+        ' as when it is left; a row kept to be corrected adds none (the navigator is without its source during that click).
+        Private ReadOnly _navigators As New List(Of BindingNavigator)
+
+        Friend Sub WatchNavigators(parent As Control)
+            For Each c As Control In parent.Controls
+                Dim nav = TryCast(c, BindingNavigator), bs = _bs
+                If nav IsNot Nothing AndAlso bs IsNot Nothing AndAlso nav.BindingSource Is bs AndAlso nav.AddNewItem IsNot Nothing AndAlso Not _navigators.Contains(nav) Then
+                    _navigators.Add(nav)
+                    Dim item = nav.AddNewItem
+                    AddHandler item.Click, Sub() If Not PostFocusedRow() Then nav.BindingSource = Nothing
+                    nav.AddNewItem = item ' the navigator's own handler now comes after this one
+                    AddHandler item.Click, Sub() If nav.BindingSource Is Nothing Then nav.BindingSource = bs
+                End If
+                WatchNavigators(c)
+            Next
         End Sub
 
         Private Function ValidateRowCore(h As Integer) As Boolean

@@ -141,6 +141,7 @@ Namespace DevExpress.XtraGrid
             MyBase.OnHandleCreated(e)
             Dim v = TryCast(_mainView, ColumnView)
             If v IsNot Nothing Then v.Rebuild()
+            If v IsNot Nothing AndAlso FindForm() IsNot Nothing Then v.WatchNavigators(FindForm())
             UpdateFooter(Me, EventArgs.Empty)
         End Sub
 
