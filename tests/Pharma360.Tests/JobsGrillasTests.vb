@@ -165,6 +165,38 @@ Public Class JobsGrillasTests
         End Try
     End Sub
 
+    ' El usuario hace clic con el ratón en la celda de la grilla.
+    Private Shared Sub ClicIzquierdo(grilla As DataGridView, fila As Integer, columna As Integer)
+        Dim celda = grilla.GetCellDisplayRectangle(columna, fila, False)
+        For Each evento In {"OnMouseDown", "OnMouseUp"}
+            grilla.GetType().GetMethod(evento, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grilla, {New MouseEventArgs(MouseButtons.Left, 1, celda.X + 5, celda.Y + 5, 0)})
+        Next
+    End Sub
+
+    ' Pesos de distribución: tras "Grabar" con un peso que su celda no admite (la grilla se recarga) y elegir otra versión,
+    ' el clic en una celda la enfoca, sin cerrar el programa.
+    <Fact>
+    Public Sub PesosDistribucion_TrasCambiarDeVersionLaGrillaTomaElClic()
+        Dim anio = 9000 + n Mod 900
+        For Each mes In {"Enero", "Febrero"}
+            For i = 0 To 1
+                Ejecutar("INSERT INTO dbo.T_PORCENTAJESDISTRIBUCION_REPSXPOBLACION (ANIO, MES, COD_LINEA, COD_SEG, COD_POBL, COD_COLAB, COD_SUP, COD_LINEA_QUEAPOYA, COD_SEG_QUEAPOYA, TIPO, PORCENTAJE_AJUSTADO, VALIDACION, USUARIO) VALUES (@p0, @p1, 'L', @p2, 'P', @p2, @p2, 'L', @p2, 'SEDE', 0.5, 1, 'admin')", anio, mes, n + i)
+            Next
+        Next
+        Using f = Abrir(New Pharma360.frmPesosPorcentualesDistribucionColaboradoresxPoblacion())
+            Dim cmb = f.cmbVersionPesosPorcentualesRedistribucion, v = f.DataGridView_Porcentajes_tabla
+            Dim grilla = Celdas(f.GridControlConfiguracionPorcentajesPesosRepsPoblSegmentos)
+            Responder(Sub() cmb.SelectedIndex = cmb.FindStringExact("Enero-" & anio))
+            Escribir(v, "PORCENTAJE_AJUSTADO", "40")
+            Responder(Sub() ClicIzquierdo(grilla, 1, 2))
+            Escribir(v, "PORCENTAJE_AJUSTADO", "abc")
+            Responder(Sub() f.btnGrabapesosporcentualesLineasApoyo.PerformClick())
+            Responder(Sub() cmb.SelectedIndex = cmb.FindStringExact("Febrero-" & anio))
+            Responder(Sub() ClicIzquierdo(grilla, 1, 3))
+            Assert.Equal(New System.Drawing.Point(3, 1), grilla.CurrentCellAddress)
+        End Using
+    End Sub
+
     ' Ítems (Settings): las filas copiadas de Excel se pegan en la grilla con Ctrl+V tecleado sobre ella.
     <Fact>
     Public Sub Items_CtrlVPegaLasFilasCopiadas()

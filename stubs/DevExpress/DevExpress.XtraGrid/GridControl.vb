@@ -229,7 +229,10 @@ Namespace DevExpress.XtraGrid
         ' stays current if refused, before the binding source would end its edit (an unhandled error for a row it refuses).
         ' A value typed that the cell can't take keeps the cell current with its error, as under .NET (Mono would end the
         ' row's edit instead).
+        ' The current cell dropped because its rows go (a reload) closes its editor first, as under DevExpress: a value it can't
+        ' take kept it current without its row, and the next click failed (ArgumentOutOfRangeException in OnCellLeave).
         Protected Overrides Function SetCurrentCellAddressCore(columnIndex As Integer, rowIndex As Integer, setAnchorCellAddress As Boolean, validateCurrentCell As Boolean, throughMouseClick As Boolean) As Boolean
+            If rowIndex < 0 AndAlso IsCurrentCellInEditMode Then CancelEdit()
             If IsCurrentCellInEditMode Then
                 ParseEditedText()
                 Try
