@@ -27,6 +27,19 @@ End Class
 ' respuestas a los cuadros modales que abre el programa mientras el usuario actúa.
 Friend Module AyudasComunes
 
+    ' La grilla que el usuario ve dentro del control de DevExpress.
+    Friend Function Celdas(g As DevExpress.XtraGrid.GridControl) As DataGridView
+        Return g.Controls.OfType(Of DataGridView)().Single()
+    End Function
+
+    ' El usuario se pone en la celda de la fila enfocada, abre su editor y escribe el texto.
+    Friend Sub Escribir(v As DevExpress.XtraGrid.Views.Grid.GridView, campo As String, texto As String)
+        v.FocusedColumn = v.Columns(campo)
+        v.ShowEditor()
+        Assert.True(v.ActiveEditor IsNot Nothing, "la celda " & campo & " no se deja editar")
+        v.ActiveEditor.Text = texto
+    End Sub
+
     ' Un número propio de cada prueba, para sus códigos y nombres únicos.
     Friend Function NumeroUnico() As Integer
         Return 100000 + Math.Abs(Guid.NewGuid().GetHashCode() Mod 800000)

@@ -31,19 +31,6 @@ Public Class JobsGrillasTests
         Return AyudasComunes.Responder(accion, preparar:=preparar, aceptarDialogos:=True)
     End Function
 
-    ' La grilla que el usuario ve dentro del control de DevExpress.
-    Private Shared Function Celdas(g As DevExpress.XtraGrid.GridControl) As DataGridView
-        Return g.Controls.OfType(Of DataGridView)().Single()
-    End Function
-
-    ' El usuario se pone en la celda de la fila enfocada, abre su editor y escribe el texto.
-    Private Shared Sub Escribir(v As DevExpress.XtraGrid.Views.Grid.GridView, campo As String, texto As String)
-        v.FocusedColumn = v.Columns(campo)
-        v.ShowEditor()
-        Assert.True(v.ActiveEditor IsNot Nothing, "la celda " & campo & " no se deja editar")
-        v.ActiveEditor.Text = texto
-    End Sub
-
     ' Usuarios (Settings › Seguridad): el usuario agregado con "Add new" del navegador se graba con la clave por defecto.
     <Fact>
     Public Sub Usuarios_ElUsuarioDelNavegadorSeGrabaConLaClavePorDefecto()

@@ -23,11 +23,6 @@ Public Class JobsStandInCasosTests
         End Get
     End Property
 
-    ' La grilla que el usuario ve dentro del control de DevExpress.
-    Private Shared Function Celdas(g As DevExpress.XtraGrid.GridControl) As DataGridView
-        Return g.Controls.OfType(Of DataGridView)().Single()
-    End Function
-
     ' Usuarios (Settings › Seguridad), con las licencias agotadas: el aviso del límite queda en la fila que agrega
     ' "Add new" del navegador, no en la que estaba enfocada.
     <Fact>

@@ -17,19 +17,6 @@ Public Class JobsStandInColumnasTests
         ConectarAdministrador(conectado)
     End Sub
 
-    ' La grilla que el usuario ve dentro del control de DevExpress.
-    Private Shared Function Celdas(g As DevExpress.XtraGrid.GridControl) As DataGridView
-        Return g.Controls.OfType(Of DataGridView)().Single()
-    End Function
-
-    ' El usuario se pone en la celda de la fila enfocada, abre su editor y escribe el texto.
-    Private Shared Sub Escribir(v As DevExpress.XtraGrid.Views.Grid.GridView, campo As String, texto As String)
-        v.FocusedColumn = v.Columns(campo)
-        v.ShowEditor()
-        Assert.True(v.ActiveEditor IsNot Nothing, "la celda " & campo & " no se deja editar")
-        v.ActiveEditor.Text = texto
-    End Sub
-
     ' Funciones de la fuerza de ventas (Settings): "Tabla Pagos" y "Empresa", que el diseño oculta, se muestran con el
     ' selector de columnas del menú de la cabecera; la función se escribe completa y se graba.
     <Fact>
