@@ -121,6 +121,8 @@ End Enum
 Public Class Motor
     Public Cat As Catalogo
     Public Cn As SqliteConnection
+    ' GETDATE de la sentencia en curso: SQL Server la evalúa una vez por sentencia, no por fila.
+    Friend Ahora As Object
     Private ReadOnly ses As Sesion
     Private silencio As Integer
     Private ReadOnly Property Salida As Sesion
@@ -595,6 +597,7 @@ CREATE VIEW ""sys.types"" AS SELECT substr(nombre, instr(nombre, '.') + 1) AS na
 
     Private Function Comando(sql As String, usadas As HashSet(Of String), m As Marco) As SqliteCommand
         RegistrarFunciones()
+        Ahora = Nothing
         Dim cmd = Cn.CreateCommand()
         cmd.CommandText = sql
         For Each u In usadas

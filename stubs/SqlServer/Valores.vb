@@ -236,10 +236,11 @@ Public Module Valores
         cn.CreateFunction(Of Object, Object, Object)("tsql_add", Function(a, b) Sumar(a, b))
         cn.CreateFunction(Of Object, String, Object)("tsql_cast", Function(v, t) Convertir(v, t))
         cn.CreateFunction(Of Object, String, Object, Object)("tsql_convert", Function(v, t, s) ConvertirEstilo(v, t, s))
-        ' GETDATE es datetime: redondeado a 1/300 s, como lo lee y lo devuelve el protocolo.
+        ' GETDATE es datetime: redondeado a 1/300 s, como lo lee y lo devuelve el protocolo; el mismo en toda la sentencia.
         cn.CreateFunction(Of Object)("tsql_getdate", Function()
                                                          Dim a = DateTime.Now
-                                                         Return TextoFecha(a.Date.AddMilliseconds(Math.Round(Math.Round(a.TimeOfDay.TotalMilliseconds * 0.3) / 0.3)))
+                                                         If m.Ahora Is Nothing Then m.Ahora = TextoFecha(a.Date.AddMilliseconds(Math.Round(Math.Round(a.TimeOfDay.TotalMilliseconds * 0.3) / 0.3)))
+                                                         Return m.Ahora
                                                      End Function)
         cn.CreateFunction(Of Object)("tsql_newid", Function() Guid.NewGuid().ToString())
         cn.CreateFunction(Of Object, Object, Object, Object)("tsql_dateadd", Function(p, n, f) DateAdd(p, n, f))
