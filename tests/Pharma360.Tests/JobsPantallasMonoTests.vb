@@ -49,10 +49,11 @@ Public Class JobsPantallasMonoTests
         Return c.Visible
     End Function
 
-    ' Cubo MIX: maximizado, sus casillas, los análisis rápidos y las plantillas se ven dentro de la ventana, cada uno en
-    ' su lugar y con letra legible; la casilla "RX" muestra las columnas de prescripciones.
+    ' Cubo MIX, con una venta propia: maximizado, sus casillas, los análisis rápidos y las plantillas se ven dentro de la
+    ' ventana, cada uno en su lugar y con letra legible; la casilla "RX" muestra las columnas de prescripciones.
     <Fact>
     Public Sub Mix_MaximizadoMuestraSusControlesYLaCasillaRX()
+        Ejecutar("INSERT INTO dbo.T_VENTASREAL (fecha_ord, ANIO, MES, COD_ITEM, COD_CLIDISTRIB, POBL_COD, UNIDADES, VALOR_VENTA_NETO) VALUES (@p0, @p1, 'Marzo', @p2, @p2, 'P', 1, 1)", New Date(9000 + n Mod 900, 3, 1), 9000 + n Mod 900, "MX" & n)
         Using m As New Pharma360.frmPharma360Mix()
             Responder(Sub() m.Show(Pharma360.Module_FiltrosReportes.crearTablaFiltroReportes(), "PHARMA360_MIX", "MAT", False))
             Dim radio = m.Controls.Find("rgAnalisisRapidoPharmaMIX", True).Single()

@@ -51,7 +51,17 @@ Namespace DevExpress.XtraPivotGrid
                 If PivotGrid IsNot Nothing Then PivotGrid.ScheduleRefresh()
             End Set
         End Property
-        Public Property Visible As Boolean = True
+        Private _visible As Boolean = True
+        ''' <summary>Whether the field shows in its area; hiding or showing it is redrawn.</summary>
+        Public Property Visible As Boolean
+            Get
+                Return _visible
+            End Get
+            Set(value As Boolean)
+                _visible = value
+                If PivotGrid IsNot Nothing Then PivotGrid.ScheduleRefresh()
+            End Set
+        End Property
         Private _areaIndex As Integer = -1
         ''' <summary>The field's place in its area; placing a hidden field shows it.</summary>
         Public Property AreaIndex As Integer
