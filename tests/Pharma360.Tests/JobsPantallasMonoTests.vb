@@ -1,4 +1,4 @@
-Imports System.Windows.Forms
+﻿Imports System.Windows.Forms
 
 ' Pantallas que bajo Mono no se dejaban usar: la búsqueda ATC de las presentaciones RX y DDD (su fuente encadenada
 ' perdía el DataMember) y la ventana MIX maximizada (la rutina de redimensionar amontonaba sus controles); por la
