@@ -49,10 +49,11 @@ Public Class JobsPantallasMonoTests
         Return c.Visible
     End Function
 
-    ' Cubo MIX: maximizado, sus casillas, los análisis rápidos y las plantillas se ven dentro de la ventana, cada uno en
-    ' su lugar y con letra legible.
+    ' Cubo MIX, con una venta propia: maximizado, sus casillas, los análisis rápidos y las plantillas se ven dentro de la
+    ' ventana, cada uno en su lugar y con letra legible; la casilla "RX" muestra las columnas de prescripciones.
     <Fact>
-    Public Sub Mix_MaximizadoMuestraSusControles()
+    Public Sub Mix_MaximizadoMuestraSusControlesYLaCasillaRX()
+        Ejecutar("INSERT INTO dbo.T_VENTASREAL (fecha_ord, ANIO, MES, COD_ITEM, COD_CLIDISTRIB, POBL_COD, UNIDADES, VALOR_VENTA_NETO) VALUES (@p0, @p1, 'Marzo', @p2, @p2, 'P', 1, 1)", New Date(9000 + n Mod 900, 3, 1), 9000 + n Mod 900, "MX" & n)
         Using m As New Pharma360.frmPharma360Mix()
             Responder(Sub() m.Show(Pharma360.Module_FiltrosReportes.crearTablaFiltroReportes(), "PHARMA360_MIX", "MAT", False))
             Dim radio = m.Controls.Find("rgAnalisisRapidoPharmaMIX", True).Single()
@@ -61,6 +62,13 @@ Public Class JobsPantallasMonoTests
                 Assert.True(SeVeEntero(c) AndAlso c.Font.SizeInPoints >= 7 AndAlso c.Font.SizeInPoints <= 12, c.Name & " " & c.Text & ": " & c.RectangleToScreen(c.ClientRectangle).ToString() & ", letra " & c.Font.SizeInPoints)
             Next
             Assert.Equal(controles.Count, controles.Select(Function(c) c.Bounds).Distinct().Count())
+            ' El usuario quita y vuelve a marcar "RX" con un clic: las columnas [RX] se van y vuelven.
+            Dim rx = CType(m.Controls.Find("chk_Prescripciones", True).Single(), CheckBox)
+            Dim grilla = m.PivotGridControlP360MIX.Controls.OfType(Of DataGridView)().Single()
+            For Each marcada In {False, True}
+                Responder(Sub() Llamar(rx, "OnClick", EventArgs.Empty))
+                Assert.Equal(marcada, grilla.Columns.Cast(Of DataGridViewColumn)().Any(Function(c) c.HeaderText.Contains("[RX]")))
+            Next
         End Using
     End Sub
 End Class
