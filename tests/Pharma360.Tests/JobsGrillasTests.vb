@@ -131,6 +131,30 @@ Public Class JobsGrillasTests
         End Try
     End Sub
 
+    ' Líneas de negocio: la fila de "Add new" dejada sin escribir con un clic en otra línea muestra el error preguntando si se
+    ' corrige, sin cerrar el programa; No la descarta y el clic llega a la otra línea.
+    <Fact>
+    Public Sub Lineas_LaFilaNuevaSinEscribirSeDescartaAlDejarla()
+        Dim t = P.DS_lineas_ADM.T_LINEAS, grilla = Celdas(P.GridControl_Lineas)
+        MostrarPagina(P.GridControl_Lineas)
+        Dim otra = t.NewT_LINEASRow()
+        otra.COD_LINEA = "Y" & n Mod 10000 : otra.NOMBRE = "Otra " & n
+        t.AddT_LINEASRow(otra) : otra.AcceptChanges()
+        Try
+            Responder(Sub() P.BindingNavigato_lineas.AddNewItem.PerformClick())
+            Dim filas = grilla.Rows.Count, fila = t.Rows.IndexOf(otra)
+            Dim vistos = AyudasComunes.Responder(Sub() ClicIzquierdo(grilla, fila, 1), DialogResult.No)
+            Assert.True(P.Visible AndAlso vistos.Count = 1 AndAlso vistos(0).Contains("'COD_LINEA'") AndAlso vistos(0).Contains("Do you want to correct the value?"), String.Join(" | ", vistos))
+            Assert.Equal(New System.Drawing.Point(1, fila), grilla.CurrentCellAddress)
+            Assert.Equal(filas - 1, grilla.Rows.Count)
+        Finally
+            P.TLINEASBindingSource3.CancelEdit()
+            t.RejectChanges()
+            otra.Delete()
+            otra.AcceptChanges()
+        End Try
+    End Sub
+
     ' Rangos de pagos (Comisiones): con la fila escrita sin tipo, "Add new" del navegador muestra el error preguntando si se
     ' corrige (Sí la conserva y no agrega otra), sin cerrar el programa.
     <Fact>

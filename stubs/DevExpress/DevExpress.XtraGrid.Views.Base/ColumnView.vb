@@ -172,10 +172,12 @@ Namespace DevExpress.XtraGrid.Views.Base
             RaiseEvent LayoutRebuilt(Me, EventArgs.Empty)
             If e.ListChangedType = ListChangedType.ItemAdded Then DropExtraRow()
             ' A new row that others add to the data source (a navigator's "Add new", BindingSource.AddNew) is focused (under
-            ' .NET AddNew makes it the current item; Mono's BindingSource leaves the position), then initialized, as AddNewRow does.
+            ' .NET AddNew makes it the current item; Mono's BindingSource leaves the position), then initialized and, when left,
+            ' validated and written (or refused), as AddNewRow does.
             If e.ListChangedType = ListChangedType.ItemAdded AndAlso Not _addingOwn AndAlso e.NewIndex >= 0 AndAlso e.NewIndex < _bs.Count AndAlso IsPendingNew(_bs(e.NewIndex)) AndAlso Not (_dgv IsNot Nothing AndAlso _dgv.AllowUserToAddRows) Then
                 FocusedRowHandle = e.NewIndex
                 RaiseEvent InitNewRow(Me, New DevExpress.XtraGrid.Views.Grid.InitNewRowEventArgs(e.NewIndex))
+                _dirtyRow = e.NewIndex
             End If
             Select Case e.ListChangedType
                 Case ListChangedType.PropertyDescriptorAdded, ListChangedType.PropertyDescriptorChanged, ListChangedType.PropertyDescriptorDeleted, ListChangedType.Reset
