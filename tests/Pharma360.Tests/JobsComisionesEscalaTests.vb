@@ -75,8 +75,8 @@ Public Class JobsComisionesEscalaTests
         Ejecutar("INSERT INTO dbo.T_ITEMS (ITEM_COD, ITEM_ID, ITEM, DES_COD, COD_PRODUCTO, COD_PRESENTACION_RX, COD_PRESENTACION_DDD) VALUES (@p0, @p0, 'ITEM', 'D', @p1, @p1, @p1)", item, seg)
         Ejecutar("INSERT INTO incentivosModAcr.T_PESOS_RELATIVOS_INCENTIVOS_COLABORADORXSEGMENTO (anio, mes, cod_colab, cod_producto, peso_relativo_venta_base, peso_relativo_venta_gira, peso_relativo_auditoria_rx, peso_relativo_auditoria_mdo) " &
                  "SELECT CAST(a.valor AS int), m.valor, @p0, @p1, 1, 1, 1, 1 FROM dbo.T_PARAMETROS a, dbo.T_PARAMETROS m WHERE a.parametro = 'ANIO_PESOS_TABLA_COMISIONES_VIGENTE' AND m.parametro = 'MES_PESOS_TABLA_COMISIONES_VIGENTE'", n, seg)
-        ' ventas de marzo frente al plan: sede 900 de 1000 (90 %), gira 600 de 500 (120 %); en total 1500 de 1500 (100 %)
-        For Each v In {({sede, "SEDE", 900, 1000}), ({gira, "GIRA", 600, 500})}
+        ' ventas de marzo frente al plan: sede 999,96 de 1000 (99,996 %, apenas bajo el 100 %), gira 600 de 500 (120 %); en total 1599,96 de 1500
+        For Each v In {({sede, "SEDE", 999.96D, 1000}), ({gira, "GIRA", 600, 500})}
             Ejecutar("INSERT INTO dbo.T_POBLACIONXREPRESXVISITA (ANIO, MES, COD_SUP, COD_COLAB, COD_POB, TIPO) SELECT CAST(a.valor AS int), m.valor, @p0, @p0, @p1, @p2 FROM dbo.T_PARAMETROS a, dbo.T_PARAMETROS m " &
                      "WHERE a.parametro = 'ANIO_POBLACIONES_X_COLABORADOR_VIGENTE' AND m.parametro = 'MES_POBLACIONES_X_COLABORADOR_VIGENTE'", n, v(0), v(1))
             Ejecutar("INSERT INTO dbo.T_VENTASREAL (fecha_ord, ANIO, MES, COD_ITEM, COD_CLIDISTRIB, POBL_COD, COD_COLAB, VALOR_VENTA_NETO) VALUES (DATEFROMPARTS(@p0, 3, 10), @p0, 'Marzo', @p1, @p2, @p3, @p4, @p5)", anio, item, cli, v(0), n, v(2))
@@ -100,7 +100,7 @@ Public Class JobsComisionesEscalaTests
         p.cmbTipoProcesoModelo_Comisiones.SelectedIndex = 0
         Dim vistos = Responder(Sub() p.btnProcesaIncentivos.PerformClick())
 
-        ' VTA 100 % → 1; sede 90 % → 0,5; gira 120 % → 1,2; RX 120 % → 1,1; mercado 90 % → 0,3;
+        ' VTA 106,66 % → 1; sede 99,996 % → 0,5; gira 120 % → 1,2; RX 120 % → 1,1; mercado 90 % → 0,3;
         ' modelo 2: 1 × (0,3 × 0,3 + 0,7 × 1,1) = 0,86; modelo 3: 0,5 × (0,6 × 0,5 + 0,4 × 1,2) + 0,3 × 1,1 + 0,2 × 0,3 = 0,78
         Const pago = "SELECT PORCENTAJE_PAGO FROM incentivos.T_RESULTADO_COMISIONES WHERE ANIO = @p0 AND COD_COLAB = @p1 AND RUBRO = @p2 AND TIPO_PROCESO = 'P'"
         Dim pagos = {"VTA", "VTA_BASE", "VTA_GIRA", "RX", "MDO", "MODELO2", "MODELO3"}.Select(Function(r) Ejecutar(pago, anio, n, r)).ToArray()

@@ -136,7 +136,7 @@ CREATE TABLE [incentivos].[T_RESULTADO_COMISIONES] (
     [TIPO_PROCESO] varchar(30),
     [VALOR_REAL] decimal(18,4),
     [VALOR_PLAN] decimal(18,4),
-    [CUMPLIMIENTO] decimal(18,4),
+    [CUMPLIMIENTO] decimal(20,10),
     [PORCENTAJE_PAGO] decimal(20,10),
     [fechaTransaccion] datetime DEFAULT GETDATE(),
     [usuario] varchar(12)
