@@ -541,7 +541,9 @@ Public Module Module_rutinasGlobalesPharma360
             Throw New BusinessP360Exception("P360Dash_0001", "No está configurado el dashboard Excel (" & p_tipo & ")")
         End If
         registraLogConeccionyAccion(vg_usuario, "Abrió el dashboard Excel (" & p_tipo & "): " & p_ruta)
-        Process.Start(p_ruta)
+        Dim v_excel As Object = CreateObject("Excel.Application")
+        v_excel.Workbooks.Open(Path.GetFullPath(p_ruta))
+        v_excel.Visible = True
     End Sub
 
     Public Function obtieneFechaActualP360() As String

@@ -122,4 +122,24 @@ Public Class JobsReportesHubTests
         Assert.True(IsDBNull(Ejecutar("SELECT COD_PRODUCTO FROM dbo.T_ITEMS WHERE ITEM_COD = @p0", "PX" & n)))
     End Sub
 
+    ' Dashboard Excel desde la plataforma de reportes: el botón de ejecución abre sin mensajes, en Excel, el libro que nombra
+    ' el parámetro DashboardVentas1, el que se entrega junto al programa; el registro de Excel nombra su ruta y su hoja.
+    <Fact>
+    Public Sub Hub_DashboardExcelAbreElLibroEnExcel()
+        Dim uc = P.UserControlAnaliticsBIP3601, junto = AppDomain.CurrentDomain.BaseDirectory
+        Ejecutar("INSERT INTO prescr.T_FICHERO (nombre, descripcion, valido_desde, valido_hasta, vigente) VALUES (@p0, 'F', @p1, @p1, 1)", "Fichero X" & n, #3/1/2031#)
+        File.Delete(Path.Combine(junto, "Excel.log"))
+        MostrarPagina(uc)
+        Responder(Sub() uc.ButtonRefresh.PerformClick())
+        Responder(Sub() Call New DevExpress.XtraNavBar.NavBarItemLink(uc.NavBar_Item_ReporteEstrategico_DashBoardExcel1).PerformClick())
+        Dim directorio = Environment.CurrentDirectory
+        Environment.CurrentDirectory = junto
+        Try
+            Assert.Empty(Responder(Sub() uc.btnCentralEjecucionReportes.PerformClick()))
+        Finally
+            Environment.CurrentDirectory = directorio
+        End Try
+        Assert.Contains("Open " & Path.Combine(junto, "Dashboards", "DashboardVentas1.xlsx") & ": Dashboard de ventas", File.ReadAllText(Path.Combine(junto, "Excel.log")))
+    End Sub
+
 End Class
