@@ -862,7 +862,7 @@ Partial Public Class XtraReportFuerzaVentas
         '
         'fieldsegmento_DDD
         '
-        Me.fieldsegmento_DDD.Area = DevExpress.XtraPivotGrid.PivotArea.DataArea
+        Me.fieldsegmento_DDD.Area = DevExpress.XtraPivotGrid.PivotArea.RowArea
         Me.fieldsegmento_DDD.AreaIndex = 0
         Me.fieldsegmento_DDD.Caption = "segmento_DDD"
         Me.fieldsegmento_DDD.FieldName = "segmento"
@@ -913,7 +913,7 @@ Partial Public Class XtraReportFuerzaVentas
         Me.dddParticq1.Area = DevExpress.XtraPivotGrid.PivotArea.DataArea
         Me.dddParticq1.AreaIndex = 5
         Me.dddParticq1.Caption = "dddParticq1"
-        Me.dddParticq1.FieldName = "dddparticq1"
+        Me.dddParticq1.FieldName = "lq_1"
         Me.dddParticq1.Name = "dddParticq1"
         '
         'dddParticq0
@@ -921,7 +921,7 @@ Partial Public Class XtraReportFuerzaVentas
         Me.dddParticq0.Area = DevExpress.XtraPivotGrid.PivotArea.DataArea
         Me.dddParticq0.AreaIndex = 6
         Me.dddParticq0.Caption = "dddParticq0"
-        Me.dddParticq0.FieldName = "dddparticq0"
+        Me.dddParticq0.FieldName = "lq_0"
         Me.dddParticq0.Name = "dddParticq0"
         '
         'dddIE
@@ -929,7 +929,7 @@ Partial Public Class XtraReportFuerzaVentas
         Me.dddIE.Area = DevExpress.XtraPivotGrid.PivotArea.DataArea
         Me.dddIE.AreaIndex = 7
         Me.dddIE.Caption = "dddIE"
-        Me.dddIE.FieldName = "dddie"
+        Me.dddIE.FieldName = "lq_0"
         Me.dddIE.Name = "dddIE"
         '
         'dddCumpLab
@@ -937,7 +937,7 @@ Partial Public Class XtraReportFuerzaVentas
         Me.dddCumpLab.Area = DevExpress.XtraPivotGrid.PivotArea.DataArea
         Me.dddCumpLab.AreaIndex = 8
         Me.dddCumpLab.Caption = "dddCumpLab"
-        Me.dddCumpLab.FieldName = "valor_venta_neto"
+        Me.dddCumpLab.FieldName = "lq_0"
         Me.dddCumpLab.Name = "dddCumpLab"
         '
         'dddCumpMdo
@@ -945,7 +945,7 @@ Partial Public Class XtraReportFuerzaVentas
         Me.dddCumpMdo.Area = DevExpress.XtraPivotGrid.PivotArea.DataArea
         Me.dddCumpMdo.AreaIndex = 9
         Me.dddCumpMdo.Caption = "dddCumpMdo"
-        Me.dddCumpMdo.FieldName = "valor_venta_neto"
+        Me.dddCumpMdo.FieldName = "mq_0"
         Me.dddCumpMdo.Name = "dddCumpMdo"
         '
         'GroupHeader1
@@ -982,7 +982,7 @@ Partial Public Class XtraReportFuerzaVentas
         '
         'fieldsegmento_RX
         '
-        Me.fieldsegmento_RX.Area = DevExpress.XtraPivotGrid.PivotArea.DataArea
+        Me.fieldsegmento_RX.Area = DevExpress.XtraPivotGrid.PivotArea.RowArea
         Me.fieldsegmento_RX.AreaIndex = 0
         Me.fieldsegmento_RX.Caption = "segmento_RX"
         Me.fieldsegmento_RX.FieldName = "segmento"
@@ -1025,7 +1025,7 @@ Partial Public Class XtraReportFuerzaVentas
         Me.rxParticq1.Area = DevExpress.XtraPivotGrid.PivotArea.DataArea
         Me.rxParticq1.AreaIndex = 5
         Me.rxParticq1.Caption = "rxParticq1"
-        Me.rxParticq1.FieldName = "valor_venta_neto"
+        Me.rxParticq1.FieldName = "lq_1"
         Me.rxParticq1.Name = "rxParticq1"
         '
         'rxParticq0
@@ -1033,7 +1033,7 @@ Partial Public Class XtraReportFuerzaVentas
         Me.rxParticq0.Area = DevExpress.XtraPivotGrid.PivotArea.DataArea
         Me.rxParticq0.AreaIndex = 6
         Me.rxParticq0.Caption = "rxParticq0"
-        Me.rxParticq0.FieldName = "valor_venta_neto"
+        Me.rxParticq0.FieldName = "lq_0"
         Me.rxParticq0.Name = "rxParticq0"
         '
         'rxCumpLab
@@ -1041,7 +1041,7 @@ Partial Public Class XtraReportFuerzaVentas
         Me.rxCumpLab.Area = DevExpress.XtraPivotGrid.PivotArea.DataArea
         Me.rxCumpLab.AreaIndex = 7
         Me.rxCumpLab.Caption = "rxCumpLab"
-        Me.rxCumpLab.FieldName = "valor_venta_neto"
+        Me.rxCumpLab.FieldName = "lq_0"
         Me.rxCumpLab.Name = "rxCumpLab"
         '
         'rxCumpMdo
@@ -1049,7 +1049,7 @@ Partial Public Class XtraReportFuerzaVentas
         Me.rxCumpMdo.Area = DevExpress.XtraPivotGrid.PivotArea.DataArea
         Me.rxCumpMdo.AreaIndex = 8
         Me.rxCumpMdo.Caption = "rxCumpMdo"
-        Me.rxCumpMdo.FieldName = "valor_venta_neto"
+        Me.rxCumpMdo.FieldName = "mq_0"
         Me.rxCumpMdo.Name = "rxCumpMdo"
         '
         'rxIE
@@ -1057,7 +1057,7 @@ Partial Public Class XtraReportFuerzaVentas
         Me.rxIE.Area = DevExpress.XtraPivotGrid.PivotArea.DataArea
         Me.rxIE.AreaIndex = 9
         Me.rxIE.Caption = "rxIE"
-        Me.rxIE.FieldName = "valor_venta_neto"
+        Me.rxIE.FieldName = "lq_0"
         Me.rxIE.Name = "rxIE"
         '
         'GroupHeaderMercadodePrescripciones
@@ -1110,11 +1110,11 @@ Partial Public Class XtraReportFuerzaVentas
         '
         Dim XrChart_MERCADO_RXMdoMTD As New DevExpress.XtraCharts.Series("RX Mdo MTD", DevExpress.XtraCharts.ViewType.Line)
         XrChart_MERCADO_RXMdoMTD.ArgumentDataMember = "fecha_ord"
-        XrChart_MERCADO_RXMdoMTD.ValueDataMembersSerializable = "valor_venta_neto"
+        XrChart_MERCADO_RXMdoMTD.ValueDataMembersSerializable = "mq_0"
         Me.XrChart_MERCADO.Series.Add(XrChart_MERCADO_RXMdoMTD)
         Dim XrChart_MERCADO_RXLabMTD As New DevExpress.XtraCharts.Series("RX Lab MTD", DevExpress.XtraCharts.ViewType.Line)
         XrChart_MERCADO_RXLabMTD.ArgumentDataMember = "fecha_ord"
-        XrChart_MERCADO_RXLabMTD.ValueDataMembersSerializable = "valor_venta_neto"
+        XrChart_MERCADO_RXLabMTD.ValueDataMembersSerializable = "lq_0"
         Me.XrChart_MERCADO.Series.Add(XrChart_MERCADO_RXLabMTD)
         Me.XrChart_MERCADO.LocationFloat = New System.Drawing.PointF(0!, 0!)
         Me.XrChart_MERCADO.Name = "XrChart_MERCADO"
@@ -1133,11 +1133,11 @@ Partial Public Class XtraReportFuerzaVentas
         '
         Dim XrChart_RX_RXMdoMTD As New DevExpress.XtraCharts.Series("RX Mdo MTD", DevExpress.XtraCharts.ViewType.Line)
         XrChart_RX_RXMdoMTD.ArgumentDataMember = "fecha_ord"
-        XrChart_RX_RXMdoMTD.ValueDataMembersSerializable = "valor_venta_neto"
+        XrChart_RX_RXMdoMTD.ValueDataMembersSerializable = "mq_0"
         Me.XrChart_RX.Series.Add(XrChart_RX_RXMdoMTD)
         Dim XrChart_RX_RXLabMTD As New DevExpress.XtraCharts.Series("RX Lab MTD", DevExpress.XtraCharts.ViewType.Line)
         XrChart_RX_RXLabMTD.ArgumentDataMember = "fecha_ord"
-        XrChart_RX_RXLabMTD.ValueDataMembersSerializable = "valor_venta_neto"
+        XrChart_RX_RXLabMTD.ValueDataMembersSerializable = "lq_0"
         Me.XrChart_RX.Series.Add(XrChart_RX_RXLabMTD)
         Me.XrChart_RX.LocationFloat = New System.Drawing.PointF(0!, 0!)
         Me.XrChart_RX.Name = "XrChart_RX"
@@ -1161,18 +1161,18 @@ Partial Public Class XtraReportFuerzaVentas
         '
         'fieldfechaord_PROVentas
         '
-        Me.fieldfechaord_PROVentas.Area = DevExpress.XtraPivotGrid.PivotArea.DataArea
+        Me.fieldfechaord_PROVentas.Area = DevExpress.XtraPivotGrid.PivotArea.ColumnArea
         Me.fieldfechaord_PROVentas.AreaIndex = 0
         Me.fieldfechaord_PROVentas.Caption = "fechaord_PROVentas"
-        Me.fieldfechaord_PROVentas.FieldName = "valor_venta_neto"
+        Me.fieldfechaord_PROVentas.FieldName = "fecha_ord"
         Me.fieldfechaord_PROVentas.Name = "fieldfechaord_PROVentas"
         '
         'fieldproducto_PROVentas
         '
-        Me.fieldproducto_PROVentas.Area = DevExpress.XtraPivotGrid.PivotArea.DataArea
+        Me.fieldproducto_PROVentas.Area = DevExpress.XtraPivotGrid.PivotArea.RowArea
         Me.fieldproducto_PROVentas.AreaIndex = 1
         Me.fieldproducto_PROVentas.Caption = "producto_PROVentas"
-        Me.fieldproducto_PROVentas.FieldName = "valor_venta_neto"
+        Me.fieldproducto_PROVentas.FieldName = "producto"
         Me.fieldproducto_PROVentas.Name = "fieldproducto_PROVentas"
         '
         'fieldplanvalores_PROVentas

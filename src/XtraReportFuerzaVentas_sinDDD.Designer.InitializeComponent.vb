@@ -839,7 +839,7 @@ Partial Public Class XtraReportFuerzaVentas_sinDDD
         '
         'fieldsegmento_RX
         '
-        Me.fieldsegmento_RX.Area = DevExpress.XtraPivotGrid.PivotArea.DataArea
+        Me.fieldsegmento_RX.Area = DevExpress.XtraPivotGrid.PivotArea.RowArea
         Me.fieldsegmento_RX.AreaIndex = 0
         Me.fieldsegmento_RX.Caption = "segmento_RX"
         Me.fieldsegmento_RX.FieldName = "segmento"
@@ -882,7 +882,7 @@ Partial Public Class XtraReportFuerzaVentas_sinDDD
         Me.rxParticq1.Area = DevExpress.XtraPivotGrid.PivotArea.DataArea
         Me.rxParticq1.AreaIndex = 5
         Me.rxParticq1.Caption = "rxParticq1"
-        Me.rxParticq1.FieldName = "valor_venta_neto"
+        Me.rxParticq1.FieldName = "lq_1"
         Me.rxParticq1.Name = "rxParticq1"
         '
         'rxParticq0
@@ -890,7 +890,7 @@ Partial Public Class XtraReportFuerzaVentas_sinDDD
         Me.rxParticq0.Area = DevExpress.XtraPivotGrid.PivotArea.DataArea
         Me.rxParticq0.AreaIndex = 6
         Me.rxParticq0.Caption = "rxParticq0"
-        Me.rxParticq0.FieldName = "valor_venta_neto"
+        Me.rxParticq0.FieldName = "lq_0"
         Me.rxParticq0.Name = "rxParticq0"
         '
         'rxCumpLab
@@ -898,7 +898,7 @@ Partial Public Class XtraReportFuerzaVentas_sinDDD
         Me.rxCumpLab.Area = DevExpress.XtraPivotGrid.PivotArea.DataArea
         Me.rxCumpLab.AreaIndex = 7
         Me.rxCumpLab.Caption = "rxCumpLab"
-        Me.rxCumpLab.FieldName = "valor_venta_neto"
+        Me.rxCumpLab.FieldName = "lq_0"
         Me.rxCumpLab.Name = "rxCumpLab"
         '
         'rxCumpMdo
@@ -906,7 +906,7 @@ Partial Public Class XtraReportFuerzaVentas_sinDDD
         Me.rxCumpMdo.Area = DevExpress.XtraPivotGrid.PivotArea.DataArea
         Me.rxCumpMdo.AreaIndex = 8
         Me.rxCumpMdo.Caption = "rxCumpMdo"
-        Me.rxCumpMdo.FieldName = "valor_venta_neto"
+        Me.rxCumpMdo.FieldName = "mq_0"
         Me.rxCumpMdo.Name = "rxCumpMdo"
         '
         'rxIE
@@ -914,7 +914,7 @@ Partial Public Class XtraReportFuerzaVentas_sinDDD
         Me.rxIE.Area = DevExpress.XtraPivotGrid.PivotArea.DataArea
         Me.rxIE.AreaIndex = 9
         Me.rxIE.Caption = "rxIE"
-        Me.rxIE.FieldName = "valor_venta_neto"
+        Me.rxIE.FieldName = "lq_0"
         Me.rxIE.Name = "rxIE"
         '
         'GroupHeaderSellIN
@@ -935,18 +935,18 @@ Partial Public Class XtraReportFuerzaVentas_sinDDD
         '
         'fieldfechaord_PROVentas
         '
-        Me.fieldfechaord_PROVentas.Area = DevExpress.XtraPivotGrid.PivotArea.DataArea
+        Me.fieldfechaord_PROVentas.Area = DevExpress.XtraPivotGrid.PivotArea.ColumnArea
         Me.fieldfechaord_PROVentas.AreaIndex = 0
         Me.fieldfechaord_PROVentas.Caption = "fechaord_PROVentas"
-        Me.fieldfechaord_PROVentas.FieldName = "valor_venta_neto"
+        Me.fieldfechaord_PROVentas.FieldName = "fecha_ord"
         Me.fieldfechaord_PROVentas.Name = "fieldfechaord_PROVentas"
         '
         'fieldproducto_PROVentas
         '
-        Me.fieldproducto_PROVentas.Area = DevExpress.XtraPivotGrid.PivotArea.DataArea
+        Me.fieldproducto_PROVentas.Area = DevExpress.XtraPivotGrid.PivotArea.RowArea
         Me.fieldproducto_PROVentas.AreaIndex = 1
         Me.fieldproducto_PROVentas.Caption = "producto_PROVentas"
-        Me.fieldproducto_PROVentas.FieldName = "valor_venta_neto"
+        Me.fieldproducto_PROVentas.FieldName = "producto"
         Me.fieldproducto_PROVentas.Name = "fieldproducto_PROVentas"
         '
         'fieldplanvalores_PROVentas

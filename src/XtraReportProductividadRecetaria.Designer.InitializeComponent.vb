@@ -777,7 +777,7 @@ Partial Public Class XtraReportProductividadRecetaria
         Me.calcRXMercadoMesInicial.Area = DevExpress.XtraPivotGrid.PivotArea.DataArea
         Me.calcRXMercadoMesInicial.AreaIndex = 1
         Me.calcRXMercadoMesInicial.Caption = "RXMercadoMesInicial"
-        Me.calcRXMercadoMesInicial.FieldName = "valor_venta_neto_mtd"
+        Me.calcRXMercadoMesInicial.FieldName = "prescripciones_m0"
         Me.calcRXMercadoMesInicial.Name = "calcRXMercadoMesInicial"
         Me.calcRXMercadoMesInicial.SummaryType = DevExpress.Data.PivotGrid.PivotSummaryType.Custom
         '
@@ -810,7 +810,7 @@ Partial Public Class XtraReportProductividadRecetaria
         Me.calcRXLaboratorioMesInicial.Area = DevExpress.XtraPivotGrid.PivotArea.DataArea
         Me.calcRXLaboratorioMesInicial.AreaIndex = 5
         Me.calcRXLaboratorioMesInicial.Caption = "RXLaboratorioMesInicial"
-        Me.calcRXLaboratorioMesInicial.FieldName = "valor_venta_neto_mtd"
+        Me.calcRXLaboratorioMesInicial.FieldName = "prescripciones_q0"
         Me.calcRXLaboratorioMesInicial.Name = "calcRXLaboratorioMesInicial"
         Me.calcRXLaboratorioMesInicial.SummaryType = DevExpress.Data.PivotGrid.PivotSummaryType.Custom
         '
@@ -819,7 +819,7 @@ Partial Public Class XtraReportProductividadRecetaria
         Me.calcRXCumpMesInicial.Area = DevExpress.XtraPivotGrid.PivotArea.DataArea
         Me.calcRXCumpMesInicial.AreaIndex = 6
         Me.calcRXCumpMesInicial.Caption = "RXCumpMesInicial"
-        Me.calcRXCumpMesInicial.FieldName = "valor_venta_neto_mtd"
+        Me.calcRXCumpMesInicial.FieldName = "participacion_q0"
         Me.calcRXCumpMesInicial.Name = "calcRXCumpMesInicial"
         Me.calcRXCumpMesInicial.SummaryType = DevExpress.Data.PivotGrid.PivotSummaryType.Custom
         '
@@ -836,7 +836,7 @@ Partial Public Class XtraReportProductividadRecetaria
         Me.calcPartRXMes2.Area = DevExpress.XtraPivotGrid.PivotArea.DataArea
         Me.calcPartRXMes2.AreaIndex = 8
         Me.calcPartRXMes2.Caption = "PartRXMes2"
-        Me.calcPartRXMes2.FieldName = "valor_venta_neto_mtd"
+        Me.calcPartRXMes2.FieldName = "participacion_q0"
         Me.calcPartRXMes2.Name = "calcPartRXMes2"
         Me.calcPartRXMes2.SummaryType = DevExpress.Data.PivotGrid.PivotSummaryType.Custom
         '
@@ -845,7 +845,7 @@ Partial Public Class XtraReportProductividadRecetaria
         Me.calcPartRXMes3.Area = DevExpress.XtraPivotGrid.PivotArea.DataArea
         Me.calcPartRXMes3.AreaIndex = 9
         Me.calcPartRXMes3.Caption = "PartRXMes3"
-        Me.calcPartRXMes3.FieldName = "valor_venta_neto_mtd"
+        Me.calcPartRXMes3.FieldName = "participacion_q0"
         Me.calcPartRXMes3.Name = "calcPartRXMes3"
         Me.calcPartRXMes3.SummaryType = DevExpress.Data.PivotGrid.PivotSummaryType.Custom
         '
@@ -854,7 +854,7 @@ Partial Public Class XtraReportProductividadRecetaria
         Me.calcPartRXMes4.Area = DevExpress.XtraPivotGrid.PivotArea.DataArea
         Me.calcPartRXMes4.AreaIndex = 10
         Me.calcPartRXMes4.Caption = "PartRXMes4"
-        Me.calcPartRXMes4.FieldName = "valor_venta_neto_mtd"
+        Me.calcPartRXMes4.FieldName = "participacion_q0"
         Me.calcPartRXMes4.Name = "calcPartRXMes4"
         Me.calcPartRXMes4.SummaryType = DevExpress.Data.PivotGrid.PivotSummaryType.Custom
         '
@@ -863,7 +863,7 @@ Partial Public Class XtraReportProductividadRecetaria
         Me.calcPartRXMes5.Area = DevExpress.XtraPivotGrid.PivotArea.DataArea
         Me.calcPartRXMes5.AreaIndex = 11
         Me.calcPartRXMes5.Caption = "PartRXMes5"
-        Me.calcPartRXMes5.FieldName = "valor_venta_neto_mtd"
+        Me.calcPartRXMes5.FieldName = "participacion_q0"
         Me.calcPartRXMes5.Name = "calcPartRXMes5"
         Me.calcPartRXMes5.SummaryType = DevExpress.Data.PivotGrid.PivotSummaryType.Custom
         '
@@ -872,7 +872,7 @@ Partial Public Class XtraReportProductividadRecetaria
         Me.calcPartRXMes6.Area = DevExpress.XtraPivotGrid.PivotArea.DataArea
         Me.calcPartRXMes6.AreaIndex = 12
         Me.calcPartRXMes6.Caption = "PartRXMes6"
-        Me.calcPartRXMes6.FieldName = "valor_venta_neto_mtd"
+        Me.calcPartRXMes6.FieldName = "participacion_q0"
         Me.calcPartRXMes6.Name = "calcPartRXMes6"
         Me.calcPartRXMes6.SummaryType = DevExpress.Data.PivotGrid.PivotSummaryType.Custom
         '
@@ -881,7 +881,7 @@ Partial Public Class XtraReportProductividadRecetaria
         Me.calcPartRXMes7.Area = DevExpress.XtraPivotGrid.PivotArea.DataArea
         Me.calcPartRXMes7.AreaIndex = 13
         Me.calcPartRXMes7.Caption = "PartRXMes7"
-        Me.calcPartRXMes7.FieldName = "valor_venta_neto_mtd"
+        Me.calcPartRXMes7.FieldName = "participacion_q0"
         Me.calcPartRXMes7.Name = "calcPartRXMes7"
         Me.calcPartRXMes7.SummaryType = DevExpress.Data.PivotGrid.PivotSummaryType.Custom
         '
@@ -890,7 +890,7 @@ Partial Public Class XtraReportProductividadRecetaria
         Me.calcPartRXMes8.Area = DevExpress.XtraPivotGrid.PivotArea.DataArea
         Me.calcPartRXMes8.AreaIndex = 14
         Me.calcPartRXMes8.Caption = "PartRXMes8"
-        Me.calcPartRXMes8.FieldName = "valor_venta_neto_mtd"
+        Me.calcPartRXMes8.FieldName = "participacion_q0"
         Me.calcPartRXMes8.Name = "calcPartRXMes8"
         Me.calcPartRXMes8.SummaryType = DevExpress.Data.PivotGrid.PivotSummaryType.Custom
         '
@@ -899,7 +899,7 @@ Partial Public Class XtraReportProductividadRecetaria
         Me.calcPartRXMes9.Area = DevExpress.XtraPivotGrid.PivotArea.DataArea
         Me.calcPartRXMes9.AreaIndex = 15
         Me.calcPartRXMes9.Caption = "PartRXMes9"
-        Me.calcPartRXMes9.FieldName = "valor_venta_neto_mtd"
+        Me.calcPartRXMes9.FieldName = "participacion_q0"
         Me.calcPartRXMes9.Name = "calcPartRXMes9"
         Me.calcPartRXMes9.SummaryType = DevExpress.Data.PivotGrid.PivotSummaryType.Custom
         '
@@ -908,7 +908,7 @@ Partial Public Class XtraReportProductividadRecetaria
         Me.calcPartRXMes10.Area = DevExpress.XtraPivotGrid.PivotArea.DataArea
         Me.calcPartRXMes10.AreaIndex = 16
         Me.calcPartRXMes10.Caption = "PartRXMes10"
-        Me.calcPartRXMes10.FieldName = "valor_venta_neto_mtd"
+        Me.calcPartRXMes10.FieldName = "participacion_q0"
         Me.calcPartRXMes10.Name = "calcPartRXMes10"
         Me.calcPartRXMes10.SummaryType = DevExpress.Data.PivotGrid.PivotSummaryType.Custom
         '
@@ -917,7 +917,7 @@ Partial Public Class XtraReportProductividadRecetaria
         Me.calcPartRXMes11.Area = DevExpress.XtraPivotGrid.PivotArea.DataArea
         Me.calcPartRXMes11.AreaIndex = 17
         Me.calcPartRXMes11.Caption = "PartRXMes11"
-        Me.calcPartRXMes11.FieldName = "valor_venta_neto_mtd"
+        Me.calcPartRXMes11.FieldName = "participacion_q0"
         Me.calcPartRXMes11.Name = "calcPartRXMes11"
         Me.calcPartRXMes11.SummaryType = DevExpress.Data.PivotGrid.PivotSummaryType.Custom
         '
@@ -926,7 +926,7 @@ Partial Public Class XtraReportProductividadRecetaria
         Me.calcPartRXMes12.Area = DevExpress.XtraPivotGrid.PivotArea.DataArea
         Me.calcPartRXMes12.AreaIndex = 18
         Me.calcPartRXMes12.Caption = "PartRXMes12"
-        Me.calcPartRXMes12.FieldName = "valor_venta_neto_mtd"
+        Me.calcPartRXMes12.FieldName = "participacion_q0"
         Me.calcPartRXMes12.Name = "calcPartRXMes12"
         Me.calcPartRXMes12.SummaryType = DevExpress.Data.PivotGrid.PivotSummaryType.Custom
         '
@@ -935,7 +935,7 @@ Partial Public Class XtraReportProductividadRecetaria
         Me.calcRXMes2.Area = DevExpress.XtraPivotGrid.PivotArea.DataArea
         Me.calcRXMes2.AreaIndex = 19
         Me.calcRXMes2.Caption = "RXMes2"
-        Me.calcRXMes2.FieldName = "valor_venta_neto_mtd"
+        Me.calcRXMes2.FieldName = "prescripciones_q0"
         Me.calcRXMes2.Name = "calcRXMes2"
         Me.calcRXMes2.SummaryType = DevExpress.Data.PivotGrid.PivotSummaryType.Custom
         '
@@ -944,7 +944,7 @@ Partial Public Class XtraReportProductividadRecetaria
         Me.calcRXMes3.Area = DevExpress.XtraPivotGrid.PivotArea.DataArea
         Me.calcRXMes3.AreaIndex = 20
         Me.calcRXMes3.Caption = "RXMes3"
-        Me.calcRXMes3.FieldName = "valor_venta_neto_mtd"
+        Me.calcRXMes3.FieldName = "prescripciones_q0"
         Me.calcRXMes3.Name = "calcRXMes3"
         Me.calcRXMes3.SummaryType = DevExpress.Data.PivotGrid.PivotSummaryType.Custom
         '
@@ -953,7 +953,7 @@ Partial Public Class XtraReportProductividadRecetaria
         Me.calcRXMes4.Area = DevExpress.XtraPivotGrid.PivotArea.DataArea
         Me.calcRXMes4.AreaIndex = 21
         Me.calcRXMes4.Caption = "RXMes4"
-        Me.calcRXMes4.FieldName = "valor_venta_neto_mtd"
+        Me.calcRXMes4.FieldName = "prescripciones_q0"
         Me.calcRXMes4.Name = "calcRXMes4"
         Me.calcRXMes4.SummaryType = DevExpress.Data.PivotGrid.PivotSummaryType.Custom
         '
@@ -962,7 +962,7 @@ Partial Public Class XtraReportProductividadRecetaria
         Me.calcRXMes5.Area = DevExpress.XtraPivotGrid.PivotArea.DataArea
         Me.calcRXMes5.AreaIndex = 22
         Me.calcRXMes5.Caption = "RXMes5"
-        Me.calcRXMes5.FieldName = "valor_venta_neto_mtd"
+        Me.calcRXMes5.FieldName = "prescripciones_q0"
         Me.calcRXMes5.Name = "calcRXMes5"
         Me.calcRXMes5.SummaryType = DevExpress.Data.PivotGrid.PivotSummaryType.Custom
         '
@@ -971,7 +971,7 @@ Partial Public Class XtraReportProductividadRecetaria
         Me.calcRXMes6.Area = DevExpress.XtraPivotGrid.PivotArea.DataArea
         Me.calcRXMes6.AreaIndex = 23
         Me.calcRXMes6.Caption = "RXMes6"
-        Me.calcRXMes6.FieldName = "valor_venta_neto_mtd"
+        Me.calcRXMes6.FieldName = "prescripciones_q0"
         Me.calcRXMes6.Name = "calcRXMes6"
         Me.calcRXMes6.SummaryType = DevExpress.Data.PivotGrid.PivotSummaryType.Custom
         '
@@ -980,7 +980,7 @@ Partial Public Class XtraReportProductividadRecetaria
         Me.calcRXMes7.Area = DevExpress.XtraPivotGrid.PivotArea.DataArea
         Me.calcRXMes7.AreaIndex = 24
         Me.calcRXMes7.Caption = "RXMes7"
-        Me.calcRXMes7.FieldName = "valor_venta_neto_mtd"
+        Me.calcRXMes7.FieldName = "prescripciones_q0"
         Me.calcRXMes7.Name = "calcRXMes7"
         Me.calcRXMes7.SummaryType = DevExpress.Data.PivotGrid.PivotSummaryType.Custom
         '
@@ -989,7 +989,7 @@ Partial Public Class XtraReportProductividadRecetaria
         Me.calcRXMes8.Area = DevExpress.XtraPivotGrid.PivotArea.DataArea
         Me.calcRXMes8.AreaIndex = 25
         Me.calcRXMes8.Caption = "RXMes8"
-        Me.calcRXMes8.FieldName = "valor_venta_neto_mtd"
+        Me.calcRXMes8.FieldName = "prescripciones_q0"
         Me.calcRXMes8.Name = "calcRXMes8"
         Me.calcRXMes8.SummaryType = DevExpress.Data.PivotGrid.PivotSummaryType.Custom
         '
@@ -998,7 +998,7 @@ Partial Public Class XtraReportProductividadRecetaria
         Me.calcRXMes9.Area = DevExpress.XtraPivotGrid.PivotArea.DataArea
         Me.calcRXMes9.AreaIndex = 26
         Me.calcRXMes9.Caption = "RXMes9"
-        Me.calcRXMes9.FieldName = "valor_venta_neto_mtd"
+        Me.calcRXMes9.FieldName = "prescripciones_q0"
         Me.calcRXMes9.Name = "calcRXMes9"
         Me.calcRXMes9.SummaryType = DevExpress.Data.PivotGrid.PivotSummaryType.Custom
         '
@@ -1007,7 +1007,7 @@ Partial Public Class XtraReportProductividadRecetaria
         Me.calcRXMes10.Area = DevExpress.XtraPivotGrid.PivotArea.DataArea
         Me.calcRXMes10.AreaIndex = 27
         Me.calcRXMes10.Caption = "RXMes10"
-        Me.calcRXMes10.FieldName = "valor_venta_neto_mtd"
+        Me.calcRXMes10.FieldName = "prescripciones_q0"
         Me.calcRXMes10.Name = "calcRXMes10"
         Me.calcRXMes10.SummaryType = DevExpress.Data.PivotGrid.PivotSummaryType.Custom
         '
@@ -1016,7 +1016,7 @@ Partial Public Class XtraReportProductividadRecetaria
         Me.calcRXMes11.Area = DevExpress.XtraPivotGrid.PivotArea.DataArea
         Me.calcRXMes11.AreaIndex = 28
         Me.calcRXMes11.Caption = "RXMes11"
-        Me.calcRXMes11.FieldName = "valor_venta_neto_mtd"
+        Me.calcRXMes11.FieldName = "prescripciones_q0"
         Me.calcRXMes11.Name = "calcRXMes11"
         Me.calcRXMes11.SummaryType = DevExpress.Data.PivotGrid.PivotSummaryType.Custom
         '
@@ -1025,7 +1025,7 @@ Partial Public Class XtraReportProductividadRecetaria
         Me.calcRXMes12.Area = DevExpress.XtraPivotGrid.PivotArea.DataArea
         Me.calcRXMes12.AreaIndex = 29
         Me.calcRXMes12.Caption = "RXMes12"
-        Me.calcRXMes12.FieldName = "valor_venta_neto_mtd"
+        Me.calcRXMes12.FieldName = "prescripciones_q0"
         Me.calcRXMes12.Name = "calcRXMes12"
         Me.calcRXMes12.SummaryType = DevExpress.Data.PivotGrid.PivotSummaryType.Custom
         '
@@ -1352,7 +1352,7 @@ Partial Public Class XtraReportProductividadRecetaria
         Me.calcRXMercadoMesInicial_ci.Area = DevExpress.XtraPivotGrid.PivotArea.DataArea
         Me.calcRXMercadoMesInicial_ci.AreaIndex = 4
         Me.calcRXMercadoMesInicial_ci.Caption = "RXMercadoMesInicial_ci"
-        Me.calcRXMercadoMesInicial_ci.FieldName = "valor_venta_neto_mtd"
+        Me.calcRXMercadoMesInicial_ci.FieldName = "prescripciones_m0"
         Me.calcRXMercadoMesInicial_ci.Name = "calcRXMercadoMesInicial_ci"
         Me.calcRXMercadoMesInicial_ci.SummaryType = DevExpress.Data.PivotGrid.PivotSummaryType.Custom
         '
@@ -1361,7 +1361,7 @@ Partial Public Class XtraReportProductividadRecetaria
         Me.calcRXLaboratorioMesInicial_ci.Area = DevExpress.XtraPivotGrid.PivotArea.DataArea
         Me.calcRXLaboratorioMesInicial_ci.AreaIndex = 5
         Me.calcRXLaboratorioMesInicial_ci.Caption = "RXLaboratorioMesInicial_ci"
-        Me.calcRXLaboratorioMesInicial_ci.FieldName = "valor_venta_neto_mtd"
+        Me.calcRXLaboratorioMesInicial_ci.FieldName = "prescripciones_q0"
         Me.calcRXLaboratorioMesInicial_ci.Name = "calcRXLaboratorioMesInicial_ci"
         Me.calcRXLaboratorioMesInicial_ci.SummaryType = DevExpress.Data.PivotGrid.PivotSummaryType.Custom
         '
@@ -1370,7 +1370,7 @@ Partial Public Class XtraReportProductividadRecetaria
         Me.calcRXCumpMesInicial_ci.Area = DevExpress.XtraPivotGrid.PivotArea.DataArea
         Me.calcRXCumpMesInicial_ci.AreaIndex = 6
         Me.calcRXCumpMesInicial_ci.Caption = "RXCumpMesInicial_ci"
-        Me.calcRXCumpMesInicial_ci.FieldName = "valor_venta_neto_mtd"
+        Me.calcRXCumpMesInicial_ci.FieldName = "participacion_q0"
         Me.calcRXCumpMesInicial_ci.Name = "calcRXCumpMesInicial_ci"
         Me.calcRXCumpMesInicial_ci.SummaryType = DevExpress.Data.PivotGrid.PivotSummaryType.Custom
         '
@@ -1387,7 +1387,7 @@ Partial Public Class XtraReportProductividadRecetaria
         Me.calcPartRXMes_ci2.Area = DevExpress.XtraPivotGrid.PivotArea.DataArea
         Me.calcPartRXMes_ci2.AreaIndex = 8
         Me.calcPartRXMes_ci2.Caption = "PartRXMes_ci2"
-        Me.calcPartRXMes_ci2.FieldName = "valor_venta_neto_mtd"
+        Me.calcPartRXMes_ci2.FieldName = "participacion_q0"
         Me.calcPartRXMes_ci2.Name = "calcPartRXMes_ci2"
         Me.calcPartRXMes_ci2.SummaryType = DevExpress.Data.PivotGrid.PivotSummaryType.Custom
         '
@@ -1396,7 +1396,7 @@ Partial Public Class XtraReportProductividadRecetaria
         Me.calcPartRXMes_ci3.Area = DevExpress.XtraPivotGrid.PivotArea.DataArea
         Me.calcPartRXMes_ci3.AreaIndex = 9
         Me.calcPartRXMes_ci3.Caption = "PartRXMes_ci3"
-        Me.calcPartRXMes_ci3.FieldName = "valor_venta_neto_mtd"
+        Me.calcPartRXMes_ci3.FieldName = "participacion_q0"
         Me.calcPartRXMes_ci3.Name = "calcPartRXMes_ci3"
         Me.calcPartRXMes_ci3.SummaryType = DevExpress.Data.PivotGrid.PivotSummaryType.Custom
         '
@@ -1405,7 +1405,7 @@ Partial Public Class XtraReportProductividadRecetaria
         Me.calcPartRXMes_ci4.Area = DevExpress.XtraPivotGrid.PivotArea.DataArea
         Me.calcPartRXMes_ci4.AreaIndex = 10
         Me.calcPartRXMes_ci4.Caption = "PartRXMes_ci4"
-        Me.calcPartRXMes_ci4.FieldName = "valor_venta_neto_mtd"
+        Me.calcPartRXMes_ci4.FieldName = "participacion_q0"
         Me.calcPartRXMes_ci4.Name = "calcPartRXMes_ci4"
         Me.calcPartRXMes_ci4.SummaryType = DevExpress.Data.PivotGrid.PivotSummaryType.Custom
         '
@@ -1414,7 +1414,7 @@ Partial Public Class XtraReportProductividadRecetaria
         Me.calcPartRXMes_ci5.Area = DevExpress.XtraPivotGrid.PivotArea.DataArea
         Me.calcPartRXMes_ci5.AreaIndex = 11
         Me.calcPartRXMes_ci5.Caption = "PartRXMes_ci5"
-        Me.calcPartRXMes_ci5.FieldName = "valor_venta_neto_mtd"
+        Me.calcPartRXMes_ci5.FieldName = "participacion_q0"
         Me.calcPartRXMes_ci5.Name = "calcPartRXMes_ci5"
         Me.calcPartRXMes_ci5.SummaryType = DevExpress.Data.PivotGrid.PivotSummaryType.Custom
         '
@@ -1423,7 +1423,7 @@ Partial Public Class XtraReportProductividadRecetaria
         Me.calcPartRXMes_ci6.Area = DevExpress.XtraPivotGrid.PivotArea.DataArea
         Me.calcPartRXMes_ci6.AreaIndex = 12
         Me.calcPartRXMes_ci6.Caption = "PartRXMes_ci6"
-        Me.calcPartRXMes_ci6.FieldName = "valor_venta_neto_mtd"
+        Me.calcPartRXMes_ci6.FieldName = "participacion_q0"
         Me.calcPartRXMes_ci6.Name = "calcPartRXMes_ci6"
         Me.calcPartRXMes_ci6.SummaryType = DevExpress.Data.PivotGrid.PivotSummaryType.Custom
         '
@@ -1432,7 +1432,7 @@ Partial Public Class XtraReportProductividadRecetaria
         Me.calcPartRXMes_ci7.Area = DevExpress.XtraPivotGrid.PivotArea.DataArea
         Me.calcPartRXMes_ci7.AreaIndex = 13
         Me.calcPartRXMes_ci7.Caption = "PartRXMes_ci7"
-        Me.calcPartRXMes_ci7.FieldName = "valor_venta_neto_mtd"
+        Me.calcPartRXMes_ci7.FieldName = "participacion_q0"
         Me.calcPartRXMes_ci7.Name = "calcPartRXMes_ci7"
         Me.calcPartRXMes_ci7.SummaryType = DevExpress.Data.PivotGrid.PivotSummaryType.Custom
         '
@@ -1441,7 +1441,7 @@ Partial Public Class XtraReportProductividadRecetaria
         Me.calcPartRXMes_ci8.Area = DevExpress.XtraPivotGrid.PivotArea.DataArea
         Me.calcPartRXMes_ci8.AreaIndex = 14
         Me.calcPartRXMes_ci8.Caption = "PartRXMes_ci8"
-        Me.calcPartRXMes_ci8.FieldName = "valor_venta_neto_mtd"
+        Me.calcPartRXMes_ci8.FieldName = "participacion_q0"
         Me.calcPartRXMes_ci8.Name = "calcPartRXMes_ci8"
         Me.calcPartRXMes_ci8.SummaryType = DevExpress.Data.PivotGrid.PivotSummaryType.Custom
         '
@@ -1450,7 +1450,7 @@ Partial Public Class XtraReportProductividadRecetaria
         Me.calcPartRXMes_ci9.Area = DevExpress.XtraPivotGrid.PivotArea.DataArea
         Me.calcPartRXMes_ci9.AreaIndex = 15
         Me.calcPartRXMes_ci9.Caption = "PartRXMes_ci9"
-        Me.calcPartRXMes_ci9.FieldName = "valor_venta_neto_mtd"
+        Me.calcPartRXMes_ci9.FieldName = "participacion_q0"
         Me.calcPartRXMes_ci9.Name = "calcPartRXMes_ci9"
         Me.calcPartRXMes_ci9.SummaryType = DevExpress.Data.PivotGrid.PivotSummaryType.Custom
         '
@@ -1459,7 +1459,7 @@ Partial Public Class XtraReportProductividadRecetaria
         Me.calcPartRXMes_ci10.Area = DevExpress.XtraPivotGrid.PivotArea.DataArea
         Me.calcPartRXMes_ci10.AreaIndex = 16
         Me.calcPartRXMes_ci10.Caption = "PartRXMes_ci10"
-        Me.calcPartRXMes_ci10.FieldName = "valor_venta_neto_mtd"
+        Me.calcPartRXMes_ci10.FieldName = "participacion_q0"
         Me.calcPartRXMes_ci10.Name = "calcPartRXMes_ci10"
         Me.calcPartRXMes_ci10.SummaryType = DevExpress.Data.PivotGrid.PivotSummaryType.Custom
         '
@@ -1468,7 +1468,7 @@ Partial Public Class XtraReportProductividadRecetaria
         Me.calcPartRXMes_ci11.Area = DevExpress.XtraPivotGrid.PivotArea.DataArea
         Me.calcPartRXMes_ci11.AreaIndex = 17
         Me.calcPartRXMes_ci11.Caption = "PartRXMes_ci11"
-        Me.calcPartRXMes_ci11.FieldName = "valor_venta_neto_mtd"
+        Me.calcPartRXMes_ci11.FieldName = "participacion_q0"
         Me.calcPartRXMes_ci11.Name = "calcPartRXMes_ci11"
         Me.calcPartRXMes_ci11.SummaryType = DevExpress.Data.PivotGrid.PivotSummaryType.Custom
         '
@@ -1477,7 +1477,7 @@ Partial Public Class XtraReportProductividadRecetaria
         Me.calcPartRXMes_ci12.Area = DevExpress.XtraPivotGrid.PivotArea.DataArea
         Me.calcPartRXMes_ci12.AreaIndex = 18
         Me.calcPartRXMes_ci12.Caption = "PartRXMes_ci12"
-        Me.calcPartRXMes_ci12.FieldName = "valor_venta_neto_mtd"
+        Me.calcPartRXMes_ci12.FieldName = "participacion_q0"
         Me.calcPartRXMes_ci12.Name = "calcPartRXMes_ci12"
         Me.calcPartRXMes_ci12.SummaryType = DevExpress.Data.PivotGrid.PivotSummaryType.Custom
         '
@@ -1486,7 +1486,7 @@ Partial Public Class XtraReportProductividadRecetaria
         Me.calcRXMes_ci2.Area = DevExpress.XtraPivotGrid.PivotArea.DataArea
         Me.calcRXMes_ci2.AreaIndex = 19
         Me.calcRXMes_ci2.Caption = "RXMes_ci2"
-        Me.calcRXMes_ci2.FieldName = "valor_venta_neto_mtd"
+        Me.calcRXMes_ci2.FieldName = "prescripciones_q0"
         Me.calcRXMes_ci2.Name = "calcRXMes_ci2"
         Me.calcRXMes_ci2.SummaryType = DevExpress.Data.PivotGrid.PivotSummaryType.Custom
         '
@@ -1495,7 +1495,7 @@ Partial Public Class XtraReportProductividadRecetaria
         Me.calcRXMes_ci3.Area = DevExpress.XtraPivotGrid.PivotArea.DataArea
         Me.calcRXMes_ci3.AreaIndex = 20
         Me.calcRXMes_ci3.Caption = "RXMes_ci3"
-        Me.calcRXMes_ci3.FieldName = "valor_venta_neto_mtd"
+        Me.calcRXMes_ci3.FieldName = "prescripciones_q0"
         Me.calcRXMes_ci3.Name = "calcRXMes_ci3"
         Me.calcRXMes_ci3.SummaryType = DevExpress.Data.PivotGrid.PivotSummaryType.Custom
         '
@@ -1504,7 +1504,7 @@ Partial Public Class XtraReportProductividadRecetaria
         Me.calcRXMes_ci4.Area = DevExpress.XtraPivotGrid.PivotArea.DataArea
         Me.calcRXMes_ci4.AreaIndex = 21
         Me.calcRXMes_ci4.Caption = "RXMes_ci4"
-        Me.calcRXMes_ci4.FieldName = "valor_venta_neto_mtd"
+        Me.calcRXMes_ci4.FieldName = "prescripciones_q0"
         Me.calcRXMes_ci4.Name = "calcRXMes_ci4"
         Me.calcRXMes_ci4.SummaryType = DevExpress.Data.PivotGrid.PivotSummaryType.Custom
         '
@@ -1513,7 +1513,7 @@ Partial Public Class XtraReportProductividadRecetaria
         Me.calcRXMes_ci5.Area = DevExpress.XtraPivotGrid.PivotArea.DataArea
         Me.calcRXMes_ci5.AreaIndex = 22
         Me.calcRXMes_ci5.Caption = "RXMes_ci5"
-        Me.calcRXMes_ci5.FieldName = "valor_venta_neto_mtd"
+        Me.calcRXMes_ci5.FieldName = "prescripciones_q0"
         Me.calcRXMes_ci5.Name = "calcRXMes_ci5"
         Me.calcRXMes_ci5.SummaryType = DevExpress.Data.PivotGrid.PivotSummaryType.Custom
         '
@@ -1522,7 +1522,7 @@ Partial Public Class XtraReportProductividadRecetaria
         Me.calcRXMes_ci6.Area = DevExpress.XtraPivotGrid.PivotArea.DataArea
         Me.calcRXMes_ci6.AreaIndex = 23
         Me.calcRXMes_ci6.Caption = "RXMes_ci6"
-        Me.calcRXMes_ci6.FieldName = "valor_venta_neto_mtd"
+        Me.calcRXMes_ci6.FieldName = "prescripciones_q0"
         Me.calcRXMes_ci6.Name = "calcRXMes_ci6"
         Me.calcRXMes_ci6.SummaryType = DevExpress.Data.PivotGrid.PivotSummaryType.Custom
         '
@@ -1531,7 +1531,7 @@ Partial Public Class XtraReportProductividadRecetaria
         Me.calcRXMes_ci7.Area = DevExpress.XtraPivotGrid.PivotArea.DataArea
         Me.calcRXMes_ci7.AreaIndex = 24
         Me.calcRXMes_ci7.Caption = "RXMes_ci7"
-        Me.calcRXMes_ci7.FieldName = "valor_venta_neto_mtd"
+        Me.calcRXMes_ci7.FieldName = "prescripciones_q0"
         Me.calcRXMes_ci7.Name = "calcRXMes_ci7"
         Me.calcRXMes_ci7.SummaryType = DevExpress.Data.PivotGrid.PivotSummaryType.Custom
         '
@@ -1540,7 +1540,7 @@ Partial Public Class XtraReportProductividadRecetaria
         Me.calcRXMes_ci8.Area = DevExpress.XtraPivotGrid.PivotArea.DataArea
         Me.calcRXMes_ci8.AreaIndex = 25
         Me.calcRXMes_ci8.Caption = "RXMes_ci8"
-        Me.calcRXMes_ci8.FieldName = "valor_venta_neto_mtd"
+        Me.calcRXMes_ci8.FieldName = "prescripciones_q0"
         Me.calcRXMes_ci8.Name = "calcRXMes_ci8"
         Me.calcRXMes_ci8.SummaryType = DevExpress.Data.PivotGrid.PivotSummaryType.Custom
         '
@@ -1549,7 +1549,7 @@ Partial Public Class XtraReportProductividadRecetaria
         Me.calcRXMes_ci9.Area = DevExpress.XtraPivotGrid.PivotArea.DataArea
         Me.calcRXMes_ci9.AreaIndex = 26
         Me.calcRXMes_ci9.Caption = "RXMes_ci9"
-        Me.calcRXMes_ci9.FieldName = "valor_venta_neto_mtd"
+        Me.calcRXMes_ci9.FieldName = "prescripciones_q0"
         Me.calcRXMes_ci9.Name = "calcRXMes_ci9"
         Me.calcRXMes_ci9.SummaryType = DevExpress.Data.PivotGrid.PivotSummaryType.Custom
         '
@@ -1558,7 +1558,7 @@ Partial Public Class XtraReportProductividadRecetaria
         Me.calcRXMes_ci10.Area = DevExpress.XtraPivotGrid.PivotArea.DataArea
         Me.calcRXMes_ci10.AreaIndex = 27
         Me.calcRXMes_ci10.Caption = "RXMes_ci10"
-        Me.calcRXMes_ci10.FieldName = "valor_venta_neto_mtd"
+        Me.calcRXMes_ci10.FieldName = "prescripciones_q0"
         Me.calcRXMes_ci10.Name = "calcRXMes_ci10"
         Me.calcRXMes_ci10.SummaryType = DevExpress.Data.PivotGrid.PivotSummaryType.Custom
         '
@@ -1567,7 +1567,7 @@ Partial Public Class XtraReportProductividadRecetaria
         Me.calcRXMes_ci11.Area = DevExpress.XtraPivotGrid.PivotArea.DataArea
         Me.calcRXMes_ci11.AreaIndex = 28
         Me.calcRXMes_ci11.Caption = "RXMes_ci11"
-        Me.calcRXMes_ci11.FieldName = "valor_venta_neto_mtd"
+        Me.calcRXMes_ci11.FieldName = "prescripciones_q0"
         Me.calcRXMes_ci11.Name = "calcRXMes_ci11"
         Me.calcRXMes_ci11.SummaryType = DevExpress.Data.PivotGrid.PivotSummaryType.Custom
         '
@@ -1576,7 +1576,7 @@ Partial Public Class XtraReportProductividadRecetaria
         Me.calcRXMes_ci12.Area = DevExpress.XtraPivotGrid.PivotArea.DataArea
         Me.calcRXMes_ci12.AreaIndex = 29
         Me.calcRXMes_ci12.Caption = "RXMes_ci12"
-        Me.calcRXMes_ci12.FieldName = "valor_venta_neto_mtd"
+        Me.calcRXMes_ci12.FieldName = "prescripciones_q0"
         Me.calcRXMes_ci12.Name = "calcRXMes_ci12"
         Me.calcRXMes_ci12.SummaryType = DevExpress.Data.PivotGrid.PivotSummaryType.Custom
         '

@@ -1301,7 +1301,7 @@ Partial Public Class XtraReport_Cyritia2
         Me.calcMAT_P08.Area = DevExpress.XtraPivotGrid.PivotArea.DataArea
         Me.calcMAT_P08.AreaIndex = 0
         Me.calcMAT_P08.Caption = "MAT_P08"
-        Me.calcMAT_P08.FieldName = "mat"
+        Me.calcMAT_P08.FieldName = "valor_venta_neto"
         Me.calcMAT_P08.Name = "calcMAT_P08"
         Me.calcMAT_P08.SummaryType = DevExpress.Data.PivotGrid.PivotSummaryType.Custom
         '
@@ -1310,25 +1310,25 @@ Partial Public Class XtraReport_Cyritia2
         Me.calcYTD_P08.Area = DevExpress.XtraPivotGrid.PivotArea.DataArea
         Me.calcYTD_P08.AreaIndex = 1
         Me.calcYTD_P08.Caption = "YTD_P08"
-        Me.calcYTD_P08.FieldName = "ytd"
+        Me.calcYTD_P08.FieldName = "valor_venta_neto"
         Me.calcYTD_P08.Name = "calcYTD_P08"
         Me.calcYTD_P08.SummaryType = DevExpress.Data.PivotGrid.PivotSummaryType.Custom
         '
         'calcMESANT_P08
         '
-        Me.calcMESANT_P08.Area = DevExpress.XtraPivotGrid.PivotArea.ColumnArea
-        Me.calcMESANT_P08.AreaIndex = 0
+        Me.calcMESANT_P08.Area = DevExpress.XtraPivotGrid.PivotArea.DataArea
+        Me.calcMESANT_P08.AreaIndex = 2
         Me.calcMESANT_P08.Caption = "MESANT_P08"
-        Me.calcMESANT_P08.FieldName = "mes"
+        Me.calcMESANT_P08.FieldName = "valor_venta_neto"
         Me.calcMESANT_P08.Name = "calcMESANT_P08"
         Me.calcMESANT_P08.SummaryType = DevExpress.Data.PivotGrid.PivotSummaryType.Custom
         '
         'calcMESACT_P08
         '
-        Me.calcMESACT_P08.Area = DevExpress.XtraPivotGrid.PivotArea.ColumnArea
-        Me.calcMESACT_P08.AreaIndex = 1
+        Me.calcMESACT_P08.Area = DevExpress.XtraPivotGrid.PivotArea.DataArea
+        Me.calcMESACT_P08.AreaIndex = 3
         Me.calcMESACT_P08.Caption = "MESACT_P08"
-        Me.calcMESACT_P08.FieldName = "mes"
+        Me.calcMESACT_P08.FieldName = "valor_venta_neto_mtd"
         Me.calcMESACT_P08.Name = "calcMESACT_P08"
         Me.calcMESACT_P08.SummaryType = DevExpress.Data.PivotGrid.PivotSummaryType.Custom
         '
@@ -1400,7 +1400,7 @@ Partial Public Class XtraReport_Cyritia2
         Me.calcMAT_P10.Area = DevExpress.XtraPivotGrid.PivotArea.DataArea
         Me.calcMAT_P10.AreaIndex = 0
         Me.calcMAT_P10.Caption = "MAT_P10"
-        Me.calcMAT_P10.FieldName = "mat"
+        Me.calcMAT_P10.FieldName = "valor_venta_neto"
         Me.calcMAT_P10.Name = "calcMAT_P10"
         Me.calcMAT_P10.SummaryType = DevExpress.Data.PivotGrid.PivotSummaryType.Custom
         '
@@ -1409,25 +1409,25 @@ Partial Public Class XtraReport_Cyritia2
         Me.calcYTD_P10.Area = DevExpress.XtraPivotGrid.PivotArea.DataArea
         Me.calcYTD_P10.AreaIndex = 1
         Me.calcYTD_P10.Caption = "YTD_P10"
-        Me.calcYTD_P10.FieldName = "ytd"
+        Me.calcYTD_P10.FieldName = "valor_venta_neto"
         Me.calcYTD_P10.Name = "calcYTD_P10"
         Me.calcYTD_P10.SummaryType = DevExpress.Data.PivotGrid.PivotSummaryType.Custom
         '
         'calcMESANT_P10
         '
-        Me.calcMESANT_P10.Area = DevExpress.XtraPivotGrid.PivotArea.ColumnArea
-        Me.calcMESANT_P10.AreaIndex = 0
+        Me.calcMESANT_P10.Area = DevExpress.XtraPivotGrid.PivotArea.DataArea
+        Me.calcMESANT_P10.AreaIndex = 2
         Me.calcMESANT_P10.Caption = "MESANT_P10"
-        Me.calcMESANT_P10.FieldName = "mes"
+        Me.calcMESANT_P10.FieldName = "valor_venta_neto"
         Me.calcMESANT_P10.Name = "calcMESANT_P10"
         Me.calcMESANT_P10.SummaryType = DevExpress.Data.PivotGrid.PivotSummaryType.Custom
         '
         'calcMESACT_P10
         '
-        Me.calcMESACT_P10.Area = DevExpress.XtraPivotGrid.PivotArea.ColumnArea
-        Me.calcMESACT_P10.AreaIndex = 1
+        Me.calcMESACT_P10.Area = DevExpress.XtraPivotGrid.PivotArea.DataArea
+        Me.calcMESACT_P10.AreaIndex = 3
         Me.calcMESACT_P10.Caption = "MESACT_P10"
-        Me.calcMESACT_P10.FieldName = "mes"
+        Me.calcMESACT_P10.FieldName = "valor_venta_neto_mtd"
         Me.calcMESACT_P10.Name = "calcMESACT_P10"
         Me.calcMESACT_P10.SummaryType = DevExpress.Data.PivotGrid.PivotSummaryType.Custom
         '
@@ -1482,7 +1482,7 @@ Partial Public Class XtraReport_Cyritia2
         Me.calcMAT_P09.Area = DevExpress.XtraPivotGrid.PivotArea.DataArea
         Me.calcMAT_P09.AreaIndex = 0
         Me.calcMAT_P09.Caption = "MAT_P09"
-        Me.calcMAT_P09.FieldName = "mat"
+        Me.calcMAT_P09.FieldName = "valor_venta_neto"
         Me.calcMAT_P09.Name = "calcMAT_P09"
         Me.calcMAT_P09.SummaryType = DevExpress.Data.PivotGrid.PivotSummaryType.Custom
         '
@@ -1491,25 +1491,25 @@ Partial Public Class XtraReport_Cyritia2
         Me.calcYTD_P09.Area = DevExpress.XtraPivotGrid.PivotArea.DataArea
         Me.calcYTD_P09.AreaIndex = 1
         Me.calcYTD_P09.Caption = "YTD_P09"
-        Me.calcYTD_P09.FieldName = "ytd"
+        Me.calcYTD_P09.FieldName = "valor_venta_neto"
         Me.calcYTD_P09.Name = "calcYTD_P09"
         Me.calcYTD_P09.SummaryType = DevExpress.Data.PivotGrid.PivotSummaryType.Custom
         '
         'calcMESANT_P09
         '
-        Me.calcMESANT_P09.Area = DevExpress.XtraPivotGrid.PivotArea.ColumnArea
-        Me.calcMESANT_P09.AreaIndex = 0
+        Me.calcMESANT_P09.Area = DevExpress.XtraPivotGrid.PivotArea.DataArea
+        Me.calcMESANT_P09.AreaIndex = 2
         Me.calcMESANT_P09.Caption = "MESANT_P09"
-        Me.calcMESANT_P09.FieldName = "mes"
+        Me.calcMESANT_P09.FieldName = "valor_venta_neto"
         Me.calcMESANT_P09.Name = "calcMESANT_P09"
         Me.calcMESANT_P09.SummaryType = DevExpress.Data.PivotGrid.PivotSummaryType.Custom
         '
         'calcMESACT_P09
         '
-        Me.calcMESACT_P09.Area = DevExpress.XtraPivotGrid.PivotArea.ColumnArea
-        Me.calcMESACT_P09.AreaIndex = 1
+        Me.calcMESACT_P09.Area = DevExpress.XtraPivotGrid.PivotArea.DataArea
+        Me.calcMESACT_P09.AreaIndex = 3
         Me.calcMESACT_P09.Caption = "MESACT_P09"
-        Me.calcMESACT_P09.FieldName = "mes"
+        Me.calcMESACT_P09.FieldName = "valor_venta_neto_mtd"
         Me.calcMESACT_P09.Name = "calcMESACT_P09"
         Me.calcMESACT_P09.SummaryType = DevExpress.Data.PivotGrid.PivotSummaryType.Custom
         '

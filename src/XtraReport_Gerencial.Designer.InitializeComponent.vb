@@ -896,7 +896,7 @@ Partial Public Class XtraReport_Gerencial
         Me.fieldVALORVENTANETO_MES_regROT.Area = DevExpress.XtraPivotGrid.PivotArea.DataArea
         Me.fieldVALORVENTANETO_MES_regROT.AreaIndex = 3
         Me.fieldVALORVENTANETO_MES_regROT.Caption = "VALORVENTANETO_MES_regROT"
-        Me.fieldVALORVENTANETO_MES_regROT.FieldName = "valor_venta_neto_mtd"
+        Me.fieldVALORVENTANETO_MES_regROT.FieldName = "valor_venta_mtd"
         Me.fieldVALORVENTANETO_MES_regROT.Name = "fieldVALORVENTANETO_MES_regROT"
         '
         'calcCump_regROT
@@ -913,7 +913,7 @@ Partial Public Class XtraReport_Gerencial
         Me.calcCump_regROT_mes.Area = DevExpress.XtraPivotGrid.PivotArea.DataArea
         Me.calcCump_regROT_mes.AreaIndex = 5
         Me.calcCump_regROT_mes.Caption = "Cump_regROT_mes"
-        Me.calcCump_regROT_mes.FieldName = "valor_venta_neto_mtd"
+        Me.calcCump_regROT_mes.FieldName = "valor_venta_mtd"
         Me.calcCump_regROT_mes.Name = "calcCump_regROT_mes"
         Me.calcCump_regROT_mes.SummaryType = DevExpress.Data.PivotGrid.PivotSummaryType.Custom
         '
@@ -1033,7 +1033,7 @@ Partial Public Class XtraReport_Gerencial
         Me.fieldventaytd_mesROT.Area = DevExpress.XtraPivotGrid.PivotArea.DataArea
         Me.fieldventaytd_mesROT.AreaIndex = 2
         Me.fieldventaytd_mesROT.Caption = "ventaytd_mesROT"
-        Me.fieldventaytd_mesROT.FieldName = "valor_venta_neto_mtd"
+        Me.fieldventaytd_mesROT.FieldName = "valor_venta_mtd"
         Me.fieldventaytd_mesROT.Name = "fieldventaytd_mesROT"
         '
         'fieldventames_mesROT
@@ -1041,7 +1041,7 @@ Partial Public Class XtraReport_Gerencial
         Me.fieldventames_mesROT.Area = DevExpress.XtraPivotGrid.PivotArea.DataArea
         Me.fieldventames_mesROT.AreaIndex = 3
         Me.fieldventames_mesROT.Caption = "ventames_mesROT"
-        Me.fieldventames_mesROT.FieldName = "valor_venta_neto_mtd"
+        Me.fieldventames_mesROT.FieldName = "valor_venta_mtd"
         Me.fieldventames_mesROT.Name = "fieldventames_mesROT"
         '
         'calcCump_mesROT
@@ -1049,7 +1049,7 @@ Partial Public Class XtraReport_Gerencial
         Me.calcCump_mesROT.Area = DevExpress.XtraPivotGrid.PivotArea.DataArea
         Me.calcCump_mesROT.AreaIndex = 4
         Me.calcCump_mesROT.Caption = "Cump_mesROT"
-        Me.calcCump_mesROT.FieldName = "valor_venta_neto_mtd"
+        Me.calcCump_mesROT.FieldName = "valor_venta_mtd"
         Me.calcCump_mesROT.Name = "calcCump_mesROT"
         Me.calcCump_mesROT.SummaryType = DevExpress.Data.PivotGrid.PivotSummaryType.Custom
         '
@@ -1058,7 +1058,7 @@ Partial Public Class XtraReport_Gerencial
         Me.calcCumpMes_mesROT.Area = DevExpress.XtraPivotGrid.PivotArea.DataArea
         Me.calcCumpMes_mesROT.AreaIndex = 5
         Me.calcCumpMes_mesROT.Caption = "CumpMes_mesROT"
-        Me.calcCumpMes_mesROT.FieldName = "valor_venta_neto_mtd"
+        Me.calcCumpMes_mesROT.FieldName = "valor_venta_mtd"
         Me.calcCumpMes_mesROT.Name = "calcCumpMes_mesROT"
         Me.calcCumpMes_mesROT.SummaryType = DevExpress.Data.PivotGrid.PivotSummaryType.Custom
         '
@@ -1440,7 +1440,7 @@ Partial Public Class XtraReport_Gerencial
         Me.fieldVentaMES_prodROT.Area = DevExpress.XtraPivotGrid.PivotArea.DataArea
         Me.fieldVentaMES_prodROT.AreaIndex = 3
         Me.fieldVentaMES_prodROT.Caption = "VentaMES_prodROT"
-        Me.fieldVentaMES_prodROT.FieldName = "valor_venta_neto_mtd"
+        Me.fieldVentaMES_prodROT.FieldName = "valor_venta_mtd"
         Me.fieldVentaMES_prodROT.Name = "fieldVentaMES_prodROT"
         '
         'calcCUMP_prodROT
@@ -1457,7 +1457,7 @@ Partial Public Class XtraReport_Gerencial
         Me.calcCUMPMES_prodROT.Area = DevExpress.XtraPivotGrid.PivotArea.DataArea
         Me.calcCUMPMES_prodROT.AreaIndex = 5
         Me.calcCUMPMES_prodROT.Caption = "CUMPMES_prodROT"
-        Me.calcCUMPMES_prodROT.FieldName = "valor_venta_neto_mtd"
+        Me.calcCUMPMES_prodROT.FieldName = "valor_venta_mtd"
         Me.calcCUMPMES_prodROT.Name = "calcCUMPMES_prodROT"
         Me.calcCUMPMES_prodROT.SummaryType = DevExpress.Data.PivotGrid.PivotSummaryType.Custom
         '
@@ -1611,7 +1611,7 @@ Partial Public Class XtraReport_Gerencial
         Me.fieldVENTAMES_linROT.Area = DevExpress.XtraPivotGrid.PivotArea.DataArea
         Me.fieldVENTAMES_linROT.AreaIndex = 3
         Me.fieldVENTAMES_linROT.Caption = "VENTAMES_linROT"
-        Me.fieldVENTAMES_linROT.FieldName = "valor_venta_neto_mtd"
+        Me.fieldVENTAMES_linROT.FieldName = "valor_venta_mtd"
         Me.fieldVENTAMES_linROT.Name = "fieldVENTAMES_linROT"
         '
         'calcCUMP_linROT
@@ -1628,7 +1628,7 @@ Partial Public Class XtraReport_Gerencial
         Me.calcCUMPMES_linROT.Area = DevExpress.XtraPivotGrid.PivotArea.DataArea
         Me.calcCUMPMES_linROT.AreaIndex = 5
         Me.calcCUMPMES_linROT.Caption = "CUMPMES_linROT"
-        Me.calcCUMPMES_linROT.FieldName = "valor_venta_neto_mtd"
+        Me.calcCUMPMES_linROT.FieldName = "valor_venta_mtd"
         Me.calcCUMPMES_linROT.Name = "calcCUMPMES_linROT"
         Me.calcCUMPMES_linROT.SummaryType = DevExpress.Data.PivotGrid.PivotSummaryType.Custom
         '

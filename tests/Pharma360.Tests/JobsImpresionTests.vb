@@ -78,4 +78,37 @@ Public Class JobsImpresionTests
         Assert.Contains(paginas.SelectMany(Function(p) p), Function(c) c = "0.25" OrElse c = "0,25")
     End Sub
 
+    ' Reporte gerencial desde el botón de ejecución de la plataforma de reportes, con la línea y la región propias y su
+    ' rotación (sell out) de febrero (222) y marzo de 2031 (555), corte a marzo: en la rotación por región el mes de corte
+    ' lleva plan 0, plan del mes 0, rotación 555 y rotación del mes 555 (esta leía la columna de la venta y quedaba vacía).
+    <Fact>
+    Public Sub HubGerencial_LaRotacionDelMesSeImprimeEnSuCelda()
+        Dim lin = n.ToString("X5"), pob = "GP" & n, item = "GI" & n
+        v.VentaDeLinea(lin, item, pob)
+        For Each par In {({#2/1/2031#, 222}), ({#3/1/2031#, 555})}
+            Ejecutar("INSERT INTO dbo.T_ROTACION_FACT (ANIO, MES, fecha_ord, COD_ITEM, COD_CLIDISTRIB, POBL_COD, UNIDADES, VALORES) VALUES (2031, 'M', @p0, @p1, 'C', @p2, 5, @p3)", par(0), item, pob, par(1))
+        Next
+        Ejecutar("INSERT INTO prescr.T_FICHERO (nombre, descripcion, valido_desde, valido_hasta, vigente) VALUES (@p0, 'F', @p1, @p1, 1)", "Fichero " & n, #3/1/2031#)
+        Dim uc = principal.Ventana.UserControlAnaliticsBIP3601
+        MostrarPagina(uc)
+        Responder(Sub() uc.ButtonRefresh.PerformClick())
+        Responder(Sub() Call New DevExpress.XtraNavBar.NavBarItemLink(uc.NavBar_Item_ReporteGerencialVentasRotacion).PerformClick())
+        uc.ComboBox_fechaCorteInicio_Reportes.Text = #3/20/2031#.ToShortDateString()
+        For Each par In {({uc.ListBox_LineasNegocio_Reportes, "COD_LINEA", lin}), ({uc.ListBox_Regiones_Reportes, "REGION", "REGION " & pob})}
+            Dim lista As DevExpress.XtraEditors.CheckedListBoxControl = par(0)
+            lista.SetItemChecked(lista.Items.Cast(Of DataRowView)().ToList().FindIndex(Function(r) Convert.ToString(r(par(1))) = par(2)), True)
+        Next
+        Dim antes = Application.OpenForms.Cast(Of Form)().ToList()
+        Dim directorio = Environment.CurrentDirectory
+        Environment.CurrentDirectory = AppDomain.CurrentDomain.BaseDirectory
+        Try
+            Responder(Sub() uc.btnCentralEjecucionReportes.PerformClick())
+        Finally
+            Environment.CurrentDirectory = directorio
+        End Try
+        Dim texto = String.Join(vbLf, Application.OpenForms.Cast(Of Form)().Except(antes).Select(Function(f) f.Controls(0).Text))
+        For Each vista In Application.OpenForms.Cast(Of Form)().Except(antes).ToList() : vista.Close() : Next
+        Assert.Matches("(?m)^LINEA " & lin & " +REGION " & pob & " +LINEA " & lin & " +SEG " & lin & " .*? 0 +0 +555 +555 ", texto)
+    End Sub
+
 End Class
