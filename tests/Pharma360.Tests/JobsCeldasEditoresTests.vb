@@ -1,15 +1,18 @@
 Imports System.Windows.Forms
 
 ' Editores y celdas de las pantallas tal como los usa la mano: el motivo de anulación de un pedido se elige con un clic
-' en su lista y el primer ítem grabado de un plan de exclusión queda como una sola fila de su grilla; con el
-' administrador conectado, sobre filas propias de cada prueba.
+' en su lista, el primer ítem grabado de un plan de exclusión queda como una sola fila de su grilla y un porcentaje se
+' teclea en por ciento; con el administrador conectado, sobre filas propias de cada prueba.
 <Collection("VariablesGlobalesP360")>
 Public Class JobsCeldasEditoresTests
+    Implements IClassFixture(Of JobsVentanaPrincipal2Tests.VentanaPrincipal)
 
+    Private ReadOnly principal As JobsVentanaPrincipal2Tests.VentanaPrincipal
     Private ReadOnly n As Integer = NumeroUnico()
     Private Shared conectado As Boolean
 
-    Sub New()
+    Sub New(principal As JobsVentanaPrincipal2Tests.VentanaPrincipal)
+        Me.principal = principal
         ConectarAdministrador(conectado)
     End Sub
 
@@ -46,6 +49,36 @@ Public Class JobsCeldasEditoresTests
             Assert.Equal(1, f.GridControlControlPlanesExclusionItemsaExcluir.Controls.OfType(Of DataGridView)().Single().Rows.Count)
         End Using
         Assert.Equal(1, CInt(Ejecutar("SELECT COUNT(*) FROM dbo.T_PLANEXCLUSION_ITEMS_DET WHERE COD_EXCLUSION = @p0", n)))
+    End Sub
+
+    ' Presupuesto › distribución por ciudad: el usuario teclea 60 en el porcentaje de unidades de la ciudad (editor de cálculo
+    ' con la máscara "p" dada en MaskSettings) y graba; se guarda 0,6 y la grilla muestra "60,00 %".
+    <Fact>
+    Public Sub DistribucionCiudad_SesentaTecleadoSeGuardaComoFraccion()
+        Dim f = principal.Ventana, cultura = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("es-EC")
+        Ejecutar("INSERT INTO distrib.T_porcentajes_distribucion_region_ciudad (anio, [PLAN], cod_item, ciudad, tipo, dis_cod, porcentaje_unidades) VALUES (2027, 'ROTACION', @p0, 'QUITO', 'CIUDAD', 'D1', 1)", "IC" & n)
+        Try
+            MostrarPagina(f.PivotGridControl_SP_DistribuirPresupuesto_Ajuste)
+            Responder(Sub()
+                          f.cmb_versionPLANBaseSP_DistribuirPresupuesto.SelectedIndex = -1
+                          f.cmb_versionPLANBaseSP_DistribuirPresupuesto.SelectedItem = "ROTACION"
+                          f.ChkcmbBoxEdit_AniosDestinoSP_DistribuirPresupuesto.EditValue = "2026"
+                          f.ChkcmbBoxEdit_AniosDestinoSP_DistribuirPresupuesto.EditValue = "2027"
+                          f.btnRefrescaPlantillaDistribucion.PerformClick()
+                      End Sub)
+            Dim v = f.GRView_GeneraDistribucion
+            Dim fila = Function() Enumerable.Range(0, v.RowCount).Single(Function(h) CStr(v.GetRowCellValue(h, "cod_item")) = "IC" & n)
+            v.FocusedRowHandle = fila()
+            Escribir(v, "porcentaje_unidades", "60")
+            v.UpdateCurrentRow()
+            Responder(Sub() f.btnGrabarSP_DistribuirPresupuesto.PerformClick())
+            Dim grilla = Celdas(f.PivotGridControl_SP_DistribuirPresupuesto_Ajuste)
+            Assert.Equal("60,00 %", grilla.Rows(fila()).Cells(f.colporcentaje_unidades.Name).FormattedValue)
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = cultura
+        End Try
+        Assert.Equal(0.6D, CDec(Ejecutar("SELECT porcentaje_unidades FROM distrib.T_porcentajes_distribucion_region_ciudad WHERE anio = 2027 AND cod_item = @p0", "IC" & n)))
     End Sub
 
 End Class

@@ -9,8 +9,11 @@ Namespace DevExpress.XtraEditors.Repository
 
     Public Class MaskSettings
         Private ReadOnly _values As New Dictionary(Of String, Object)(StringComparer.OrdinalIgnoreCase)
+        Friend Mask As MaskProperties
+        ''' <summary>A value kept by name; the "mask" given here is the editor's mask (Mask.EditMask).</summary>
         Public Sub [Set](name As String, value As Object)
             _values(name) = value
+            If name = "mask" Then Mask.EditMask = CStr(value)
         End Sub
         Public Function [Get](name As String) As Object
             Dim v As Object = Nothing
@@ -76,7 +79,7 @@ Namespace DevExpress.XtraEditors.Repository
     Public Class RepositoryItemTextEdit
         Inherits RepositoryItem
         Public Property Mask As New MaskProperties()
-        Public Property MaskSettings As New MaskSettings()
+        Public Property MaskSettings As New MaskSettings() With {.Mask = Mask}
         Public Property MaxLength As Integer
         Public Property PasswordChar As Char
         Public Property NullValuePrompt As String
@@ -115,8 +118,12 @@ Namespace DevExpress.XtraEditors.Repository
         Public Property Caption As String
     End Class
 
+    ''' <summary>A spin editor, with the numeric mask by default.</summary>
     Public Class RepositoryItemSpinEdit
         Inherits RepositoryItemButtonEdit
+        Public Sub New()
+            Mask.MaskType = MaskType.Numeric
+        End Sub
         Public Property IsFloatValue As Boolean = True
         Public Property MinValue As Decimal
         Public Property MaxValue As Decimal = 100
@@ -205,8 +212,12 @@ Namespace DevExpress.XtraEditors.Repository
         Inherits RepositoryItemButtonEdit
     End Class
 
+    ''' <summary>A calculator editor, with the numeric mask by default.</summary>
     Public Class RepositoryItemCalcEdit
         Inherits RepositoryItemPopupBase
+        Public Sub New()
+            Mask.MaskType = MaskType.Numeric
+        End Sub
         Public Property Precision As Integer = 6
     End Class
 
