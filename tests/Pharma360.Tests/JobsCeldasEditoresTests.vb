@@ -1,8 +1,9 @@
 Imports System.Windows.Forms
 
 ' Editores y celdas de las pantallas tal como los usa la mano: el motivo de anulación de un pedido se elige con un clic
-' en su lista, el primer ítem grabado de un plan de exclusión queda como una sola fila de su grilla y un porcentaje se
-' teclea en por ciento; con el administrador conectado, sobre filas propias de cada prueba.
+' en su lista, el primer ítem grabado de un plan de exclusión queda como una sola fila de su grilla, un porcentaje se
+' teclea en por ciento y los botones se ven enteros en la letra de DevExpress; con el administrador conectado, sobre
+' filas propias de cada prueba.
 <Collection("VariablesGlobalesP360")>
 Public Class JobsCeldasEditoresTests
     Implements IClassFixture(Of JobsVentanaPrincipal2Tests.VentanaPrincipal)
@@ -79,6 +80,26 @@ Public Class JobsCeldasEditoresTests
             Threading.Thread.CurrentThread.CurrentCulture = cultura
         End Try
         Assert.Equal(0.6D, CDec(Ejecutar("SELECT porcentaje_unidades FROM distrib.T_porcentajes_distribucion_region_ciudad WHERE anio = 2027 AND cod_item = @p0", "IC" & n)))
+    End Sub
+
+    ' Plantillas de los cubos en la letra por defecto de DevExpress (Tahoma 8,25): el botón "Imprimir cubo" se ve entero en el
+    ' cubo de rotación (sell out) y en la ventana MIX de 1920 px, donde el análisis rápido "Mcdo.  Competencia" se lee entero.
+    <Fact>
+    Public Sub PlantillasCubos_ElBotonImprimirSeVeEntero()
+        Dim uc = principal.Ventana.UserControlRecuperaryGrabarPlantillaCubosINFORMACION_ROTACIONFAC
+        MostrarPagina(uc)
+        Assert.True(uc.ClientRectangle.Contains(uc.SimpleButtonImprimirCubo.Bounds), uc.SimpleButtonImprimirCubo.Bounds.ToString() & " fuera de " & uc.ClientRectangle.ToString())
+        Using m As New Pharma360.frmPharma360Mix()
+            Responder(Sub() m.Show(Pharma360.Module_FiltrosReportes.crearTablaFiltroReportes(), "PHARMA360_MIX", "MAT", False))
+            Dim b = m.UserControlRecuperaryGrabarPlantillaCubosInformacion_P360MIX.SimpleButtonImprimirCubo
+            ' la ventana como maximizada en una pantalla de 1920 x 1080 (la de las pruebas es más chica)
+            m.WindowState = FormWindowState.Normal
+            m.AutoSize = False
+            m.Size = New Drawing.Size(1920, 1080)
+            Assert.True(b.Parent.ClientRectangle.Contains(b.Bounds) AndAlso m.RectangleToScreen(m.ClientRectangle).Contains(b.RectangleToScreen(b.ClientRectangle)), b.RectangleToScreen(b.ClientRectangle).ToString())
+            Dim mcdo = m.Controls.Find("rgAnalisisRapidoPharmaMIX", True).Single().Controls.OfType(Of RadioButton)().Single(Function(r) r.Text = "Mcdo.  Competencia")
+            Assert.True(TextRenderer.MeasureText(mcdo.Text, mcdo.Font).Width + 16 <= mcdo.Width, mcdo.Width & " px")
+        End Using
     End Sub
 
 End Class

@@ -126,9 +126,12 @@ Namespace DevExpress.Utils
         Public Property Image As Image
         Public Property FontStyleDelta As FontStyle
 
+        ''' <summary>The font of an appearance that sets none, as DevExpress's: Tahoma 8.25 pt.</summary>
+        Public Shared Property DefaultFont As New Font("Tahoma", 8.25!)
+
         Public Property Font As Font
             Get
-                Return If(_font, System.Windows.Forms.Control.DefaultFont)
+                Return If(_font, DefaultFont)
             End Get
             Set(value As Font)
                 _font = value

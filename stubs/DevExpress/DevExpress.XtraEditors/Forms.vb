@@ -105,8 +105,9 @@ Namespace DevExpress.XtraEditors
     End Class
 
     Friend Module AppearanceLink
-        ''' <summary>Keeps a control's colours and font in step with an appearance set on it.</summary>
+        ''' <summary>Keeps a control's colours and font in step with an appearance set on it; the control takes its font.</summary>
         Public Sub Link(a As AppearanceObject, c As Control)
+            c.Font = a.Font
             AddHandler a.Changed, Sub(s, e) a.ApplyTo(c)
         End Sub
     End Module
@@ -152,6 +153,13 @@ Namespace DevExpress.XtraEditors
 
         Public ReadOnly Property Appearance As New AppearanceObject()
         Public ReadOnly Property LookAndFeel As New UserLookAndFeel()
+
+        ' A font set on the placed control scales its children, not its own bounds, as under .NET (Mono scales both).
+        Protected Overrides Sub OnFontChanged(e As EventArgs)
+            Dim b = Bounds
+            MyBase.OnFontChanged(e)
+            Bounds = b
+        End Sub
 
         Public Shadows Function Validate() As Boolean
             Return ActiveEditor.Commit(Me)
