@@ -2,8 +2,8 @@ Imports System.Windows.Forms
 
 ' Editores y celdas de las pantallas tal como los usa la mano: el motivo de anulación de un pedido se elige con un clic
 ' en su lista, el primer ítem grabado de un plan de exclusión queda como una sola fila de su grilla, un porcentaje se
-' teclea en por ciento y los botones se ven enteros en la letra de DevExpress; con el administrador conectado, sobre
-' filas propias de cada prueba.
+' teclea en por ciento, los botones se ven enteros en la letra de DevExpress y el PDF lleva los títulos enteros; con el
+' administrador conectado, sobre filas propias de cada prueba.
 <Collection("VariablesGlobalesP360")>
 Public Class JobsCeldasEditoresTests
     Implements IClassFixture(Of JobsVentanaPrincipal2Tests.VentanaPrincipal)
@@ -100,6 +100,22 @@ Public Class JobsCeldasEditoresTests
             Dim mcdo = m.Controls.Find("rgAnalisisRapidoPharmaMIX", True).Single().Controls.OfType(Of RadioButton)().Single(Function(r) r.Text = "Mcdo.  Competencia")
             Assert.True(TextRenderer.MeasureText(mcdo.Text, mcdo.Font).Width + 16 <= mcdo.Width, mcdo.Width & " px")
         End Using
+    End Sub
+
+    ' Reporte táctico 2 enviado en PDF: sus tablas, más angostas que la página, llevan enteros los títulos de sus columnas.
+    <Fact>
+    Public Sub ReporteTactico2_ElPdfLlevaLosTitulosEnteros()
+        Dim v As New JobsVentanaPrincipal2Tests(principal)
+        Pharma360.tablaFiltrosSeleccionadosenUserControlAnaliticsBIP360 = Pharma360.Module_FiltrosReportes.crearTablaFiltroReportes()
+        v.EnviarReporteEnPdf(Pharma360.My.Resources.recurso_reporte_Cyritia2_nombre)
+        Dim parte = Text.RegularExpressions.Regex.Match(MailTests.CorreoRecibido("reporte" & v.n & "@localhost"), "(?i)content-type: application/pdf[\s\S]*?\r?\n\r?\n([A-Za-z0-9+/=\r\n]+)")
+        Dim textos As New List(Of String)
+        Using s As New MemoryStream(Convert.FromBase64String(Text.RegularExpressions.Regex.Replace(parte.Groups(1).Value, "\s", "")))
+            For Each pagina As PdfSharp.Pdf.PdfPage In PdfSharp.Pdf.IO.PdfReader.Open(s, PdfSharp.Pdf.IO.PdfDocumentOpenMode.Import).Pages
+                textos.AddRange(PdfSharp.Pdf.Content.ContentReader.ReadContent(pagina).OfType(Of PdfSharp.Pdf.Content.Objects.COperator)().SelectMany(Function(o) o.Operands.OfType(Of PdfSharp.Pdf.Content.Objects.CString)()).Select(Function(c) c.Value))
+            Next
+        End Using
+        Assert.Contains("valorventanetoanterior_P01", textos)
     End Sub
 
 End Class

@@ -223,7 +223,7 @@ Namespace DevExpress.XtraPrinting
                 Dim depth As Integer = heads.Select(Function(h) h.Length).DefaultIfEmpty(1).Max()
                 Dim lines As New List(Of IList(Of String))(Enumerable.Range(0, depth).Select(Function(d) CType(heads.Select(Function(h) If(d < h.Length, h(d), "")).ToList(), IList(Of String))))
                 lines.AddRange(b.Rows.Select(Function(r) CType(r.Select(Function(x) Format(x)).ToList(), IList(Of String))))
-                ' A table wider than the page: each column as wide as its texts, and the columns that don't fit continue
+                ' Each column as wide as its texts; in a table wider than the page the columns that don't fit continue
                 ' on the following pages, after the row headers again.
                 Dim need(n - 1) As Double
                 For Each l In lines
@@ -242,9 +242,8 @@ Namespace DevExpress.XtraPrinting
                         If y + lineH > bottom() Then newPage()
                         Dim x As Double = margin, f As XFont = If(lines.IndexOf(l) < depth, bold, font)
                         For Each i In part
-                            Dim colW As Double = If(fits, width / n, need(i))
-                            If i < l.Count Then g.DrawString(Fit(g, l(i), f, colW - 3), f, XBrushes.Black, x, y + 8)
-                            x += colW
+                            If i < l.Count Then g.DrawString(Fit(g, l(i), f, need(i) - 3), f, XBrushes.Black, x, y + 8)
+                            x += need(i)
                         Next
                         y += lineH
                     Next
