@@ -321,7 +321,7 @@ Namespace DS_t_porcentajesdistribucion_repsxpoblacionTableAdapters
             Me._commandCollection(0) = New Global.System.Data.SqlClient.SqlCommand()
             Me._commandCollection(0).Connection = Me.Connection
             Me._commandCollection(0).CommandText = "SELECT ANIO, MES, COD_LINEA, COD_SEG, COD_POBL, COD_COLAB, COD_SUP, COD_LINEA_QUE"& _ 
-                "APOYA, COD_SEG_QUEAPOYA, TIPO, PORCENTAJE_ORIGINAL, PORCENTAJE_AJUSTADO, EXCLUSI"& _ 
+                "APOYA, COD_SEG_QUEAPOYA, TIPO, FACTOR_ORIGINAL, PORCENTAJE_ORIGINAL, PORCENTAJE_AJUSTADO, EXCLUSI"& _ 
                 "ON_RX, VALIDACION, OBSERVACION, FECHATRANSACCION, USUARIO FROM T_PORCENTAJESDIST"& _ 
                 "RIBUCION_REPSXPOBLACION WHERE (ANIO = @P_ANIO) AND (MES = @P_MES)"
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
@@ -330,7 +330,7 @@ Namespace DS_t_porcentajesdistribucion_repsxpoblacionTableAdapters
             Me._commandCollection(1) = New Global.System.Data.SqlClient.SqlCommand()
             Me._commandCollection(1).Connection = Me.Connection
             Me._commandCollection(1).CommandText = "SELECT ANIO, COD_COLAB, COD_LINEA, COD_LINEA_QUEAPOYA, COD_POBL, COD_SEG, COD_SE"& _ 
-                "G_QUEAPOYA, COD_SUP, EXCLUSION_RX, FECHATRANSACCION, MES, OBSERVACION, PORCENTAJ"& _ 
+                "G_QUEAPOYA, COD_SUP, EXCLUSION_RX, FACTOR_ORIGINAL, FECHATRANSACCION, MES, OBSERVACION, PORCENTAJ"& _ 
                 "E_AJUSTADO, PORCENTAJE_ORIGINAL, TIPO, USUARIO, VALIDACION FROM T_PORCENTAJESDIS"& _ 
                 "TRIBUCION_REPSXPOBLACION WHERE (VALIDACION = @p_validacion) AND (ANIO = @P_ANIO)"& _ 
                 " AND (MES = @P_MES)"

@@ -31,6 +31,39 @@ Public Class JobsPesosAuditoriaTests
         Assert.Equal(100D, CDec(Ejecutar("SELECT PORCENTAJE_AJUSTADO FROM dbo.T_PORCENTAJESDISTRIBUCION_REPSXPOBLACION WHERE ANIO = @p0 AND COD_COLAB = @p1", anio, n)))
     End Sub
 
+    ' Pesos de distribución (issue 44): la sincronización da a las filas de dos representantes que visitan la población con un
+    ' segmento y de uno con otro su línea y segmento de apoyo (los propios), su número de representantes y su parte (50 %, 50 %,
+    ' 100 %); 70 + 50 se graba y la validación lo rechaza con su mensaje, sin otro cuadro; 50 + 50 se graba sin más cuadro que la pregunta.
+    <Fact>
+    Public Sub PesosDistribucion_LasFilasSincronizadasSeGrabanYValidan()
+        Dim anio = 9000 + n Mod 900, lin = n.ToString("X5"), pob = "P" & n
+        For Each s In {n, n + 1}
+            Ejecutar("INSERT INTO ddd.T_SEGMENTOS (COD_SEG, DES_SEGMENTO, COD_LINEA) VALUES (@p0, 'SEG', @p1)", s, lin)
+        Next
+        For Each r In {({n, n}), ({n + 1, n}), ({n + 2, n + 1})}
+            Ejecutar("INSERT INTO dbo.T_POBLACIONXREPRESXVISITA (ANIO, MES, COD_SUP, COD_COLAB, COD_POB, TIPO) VALUES (@p0, 'Enero', 1, @p1, @p2, 'SEDE')", anio, r(0), pob)
+            Ejecutar("INSERT INTO ddd.T_SEGMENTOSXCOLABORADOR (COD_SEG, COD_COLAB, ANIO, MES) VALUES (@p0, @p1, @p2, 'Enero')", r(1), r(0), anio)
+        Next
+        Ejecutar("INSERT INTO dbo.T_PORCENTAJESDISTRIBUCION_REPSXPOBLACION (ANIO, MES, COD_LINEA, COD_SEG, COD_POBL, COD_COLAB, COD_SUP, COD_LINEA_QUEAPOYA, COD_SEG_QUEAPOYA, TIPO, USUARIO) VALUES (@p0, 'Enero', @p1, @p2, @p3, @p2, 1, @p1, @p2, 'SEDE', 'admin')", anio, lin, n, pob)
+        Using f = Abrir(New Pharma360.frmPesosPorcentualesDistribucionColaboradoresxPoblacion())
+            Dim cmb = f.cmbVersionPesosPorcentualesRedistribucion, v = f.DataGridView_Porcentajes_tabla
+            Responder(Sub() cmb.SelectedIndex = cmb.FindStringExact("Enero-" & anio))
+            Responder(Sub() f.btnValidacionDistribucionPorcentual.PerformClick())
+            Dim fila = Function(r As Integer) Enumerable.Range(0, v.RowCount).Single(Function(h) CInt(v.GetRowCellValue(h, "COD_COLAB")) = r)
+            Dim reps = {n, n + 1, n + 2}
+            Assert.Equal({lin & n, lin & n, lin & (n + 1)}, reps.Select(Function(r) String.Concat(v.GetRowCellValue(fila(r), "COD_LINEA_QUEAPOYA"), v.GetRowCellValue(fila(r), "COD_SEG_QUEAPOYA"))))
+            Assert.Equal({0.5D, 0.5D, 1D}, reps.Select(Function(r) CDec(v.GetRowCellValue(fila(r), "PORCENTAJE_ORIGINAL"))))
+            Assert.Equal({2, 2, 1}, reps.Select(Function(r) CInt(v.GetRowCellValue(fila(r), "FACTOR_ORIGINAL"))))
+            For Each peso In {"70", "50"}
+                v.FocusedRowHandle = fila(n)
+                Escribir(v, "PORCENTAJE_AJUSTADO", peso)
+                Dim vistos = Responder(Sub() f.btnGrabapesosporcentualesLineasApoyo.PerformClick())
+                Assert.True(vistos.Count = If(peso = "70", 2, 1) AndAlso vistos.Last().Contains(If(peso = "70", "no suman 100", "Desea Grabar")), String.Join(" | ", vistos))
+                Assert.Equal(CDec(peso) / 100, CDec(Ejecutar("SELECT PORCENTAJE_AJUSTADO FROM dbo.T_PORCENTAJESDISTRIBUCION_REPSXPOBLACION WHERE ANIO = @p0 AND COD_COLAB = @p1", anio, n)))
+            Next
+        End Using
+    End Sub
+
     ' Tras duplicar un plan de exclusión, el cambio de zonas de visita del colaborador aparece en la ventana de auditoría.
     <Fact>
     Public Sub PlanExclusionDuplicado_ElCambioDeZonasQuedaEnLaAuditoria()

@@ -908,7 +908,9 @@ GO
 
 -- Valida que los porcentajes de representación de cada segmento y población de la versión sumen 1 (100 %) entre sus
 -- colaboradores (VALIDACION = 1 si cuadra, 0 si no, con su OBSERVACION); con @p_tipoProceso = 1 antes crea las filas que
--- faltan (colaborador que visita la población con ese segmento) y reparte por igual los grupos que no cuadran.
+-- faltan (colaborador que visita la población con ese segmento; apoya a su propia línea y segmento), da a cada fila el número
+-- de colaboradores que visitan el segmento en la población (FACTOR_ORIGINAL) y su parte (PORCENTAJE_ORIGINAL), y reparte por
+-- igual los grupos que no cuadran.
 -- @p_TipoGira_PoblacionesSegmenstosApoyo limita a un tipo de visita (SEDE, GIRA; SEDE Y GIRA o vacío para todos).
 CREATE PROCEDURE [dbo].[SP_ValidarySincronizarPesosPorcentualesRepresentacionVisita]
     @p_tipoProceso bit,
@@ -925,15 +927,21 @@ BEGIN
     IF @tipo IN ('SEDE Y GIRA', 'TODOS') SET @tipo = ''
     IF @p_tipoProceso = 1
     BEGIN
-        INSERT INTO dbo.T_PORCENTAJESDISTRIBUCION_REPSXPOBLACION (ANIO, MES, COD_LINEA, COD_SEG, COD_POBL, COD_COLAB, COD_SUP, TIPO, PORCENTAJE_ORIGINAL,
-                                                                 PORCENTAJE_AJUSTADO, VALIDACION, FECHATRANSACCION, USUARIO)
-        SELECT p.ANIO, p.MES, s.COD_LINEA, sc.COD_SEG, p.COD_POB, p.COD_COLAB, p.COD_SUP, p.TIPO, 0, 0, 0, GETDATE(), @p_usuario
+        INSERT INTO dbo.T_PORCENTAJESDISTRIBUCION_REPSXPOBLACION (ANIO, MES, COD_LINEA, COD_SEG, COD_POBL, COD_COLAB, COD_SUP, COD_LINEA_QUEAPOYA,
+                                                                 COD_SEG_QUEAPOYA, TIPO, PORCENTAJE_ORIGINAL, PORCENTAJE_AJUSTADO, VALIDACION, FECHATRANSACCION, USUARIO)
+        SELECT p.ANIO, p.MES, s.COD_LINEA, sc.COD_SEG, p.COD_POB, p.COD_COLAB, p.COD_SUP, s.COD_LINEA, sc.COD_SEG, p.TIPO, 0, 0, 0, GETDATE(), @p_usuario
         FROM dbo.T_POBLACIONXREPRESXVISITA p
         INNER JOIN ddd.T_SEGMENTOSXCOLABORADOR sc ON sc.COD_COLAB = p.COD_COLAB AND sc.ANIO = p.ANIO AND sc.MES = p.MES
         INNER JOIN ddd.T_SEGMENTOS s ON s.COD_SEG = sc.COD_SEG
         WHERE p.ANIO = @anio AND p.MES = @mes AND (@tipo = '' OR p.TIPO = @tipo)
           AND NOT EXISTS (SELECT 1 FROM dbo.T_PORCENTAJESDISTRIBUCION_REPSXPOBLACION x WHERE x.ANIO = p.ANIO AND x.MES = p.MES AND x.COD_LINEA = s.COD_LINEA
                           AND x.COD_SEG = sc.COD_SEG AND x.COD_POBL = p.COD_POB AND x.COD_COLAB = p.COD_COLAB)
+        UPDATE dbo.T_PORCENTAJESDISTRIBUCION_REPSXPOBLACION
+        SET FACTOR_ORIGINAL = (SELECT COUNT(*) FROM dbo.T_PORCENTAJESDISTRIBUCION_REPSXPOBLACION x WHERE x.ANIO = @anio AND x.MES = @mes
+                               AND x.COD_SEG = dbo.T_PORCENTAJESDISTRIBUCION_REPSXPOBLACION.COD_SEG AND x.COD_POBL = dbo.T_PORCENTAJESDISTRIBUCION_REPSXPOBLACION.COD_POBL)
+        WHERE ANIO = @anio AND MES = @mes AND (@tipo = '' OR TIPO = @tipo)
+        UPDATE dbo.T_PORCENTAJESDISTRIBUCION_REPSXPOBLACION SET PORCENTAJE_ORIGINAL = 1.0 / FACTOR_ORIGINAL
+        WHERE ANIO = @anio AND MES = @mes AND (@tipo = '' OR TIPO = @tipo)
         UPDATE dbo.T_PORCENTAJESDISTRIBUCION_REPSXPOBLACION
         SET PORCENTAJE_AJUSTADO = 1.0 / (SELECT COUNT(*) FROM dbo.T_PORCENTAJESDISTRIBUCION_REPSXPOBLACION x WHERE x.ANIO = @anio AND x.MES = @mes
                                             AND x.COD_SEG = dbo.T_PORCENTAJESDISTRIBUCION_REPSXPOBLACION.COD_SEG AND x.COD_POBL = dbo.T_PORCENTAJESDISTRIBUCION_REPSXPOBLACION.COD_POBL),

@@ -700,7 +700,11 @@ Namespace DevExpress.XtraGrid.Views.Base
             If _updating = 0 AndAlso Not _building Then Rebuild()
         End Sub
 
+        ' The rows are read again, so the focused row's edit is over, as under DevExpress: a row its ValidateRow refused stayed
+        ' the one being edited, and Mono's grid, dropping its cell on the reset, validated it again, was refused and then left the
+        ' cell of a row already gone (ArgumentOutOfRangeException in OnCellLeave; the grid unusable after).
         Public Overrides Sub RefreshData()
+            _dirtyRow = -1
             If _bs IsNot Nothing Then _bs.ResetBindings(False)
             If _dgv IsNot Nothing Then _dgv.Refresh()
         End Sub
