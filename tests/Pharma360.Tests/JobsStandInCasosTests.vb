@@ -101,4 +101,69 @@ Public Class JobsStandInCasosTests
         Assert.True(Ejecutar("SELECT COD_TIPO FROM dbo.T_COLABORADOR WHERE COD_COLAB = @p0", n) Is DBNull.Value, String.Join(" | ", vistos))
     End Sub
 
+    ' Usuarios por grupo (Settings › Seguridad): las columnas de usuario y grupo, combos de casillas ligados a sus listas,
+    ' muestran el usuario y el nombre del grupo, no sus códigos.
+    <Fact>
+    Public Sub UsuariosxGrupo_LaGrillaMuestraUsuarioYGrupo()
+        Dim seguridad = CStr(Pharma360.My.MySettings.Default("Pharma360SeguridadConnectionString"))
+        Dim usuario = CInt(EjecutarEn(seguridad, "INSERT INTO dbo.Users (UserName, Password, FirstName, LastName, CodigoEmpresa) VALUES (@p0, 'x', 'Ana', 'Grupo', 'LOCAL'); SELECT SCOPE_IDENTITY()", "g" & n))
+        Dim grupo = CInt(EjecutarEn(seguridad, "INSERT INTO dbo.SecurityGroups (Name, DisplayName) VALUES (@p0, @p0); SELECT SCOPE_IDENTITY()", "Grupo " & n))
+        EjecutarEn(seguridad, "INSERT INTO dbo.SecurityGroupAssigns (UserId, SecurityGroupId) VALUES (@p0, @p1)", usuario, grupo)
+        Try
+            MostrarPagina(P.GridControl_Seguridad_UsuariosxGrupo)
+            Responder(Sub() P.btnrefrescar_Seguridad_Usuarios.PerformClick())
+            Dim v = P.GridView_Seguridad_UsuariosxGrupo
+            Dim h = Enumerable.Range(0, v.RowCount).Single(Function(i) CInt(v.GetRowCellValue(i, "UserId")) = usuario)
+            Dim textos = Celdas(P.GridControl_Seguridad_UsuariosxGrupo).Rows(h).Cells.Cast(Of DataGridViewCell)().Select(Function(c) Convert.ToString(c.FormattedValue))
+            Assert.Equal({"g" & n & " - Ana Grupo", "Grupo " & n}, textos)
+        Finally
+            EjecutarEn(seguridad, "DELETE FROM dbo.SecurityGroupAssigns WHERE UserId = @p0", usuario)
+            EjecutarEn(seguridad, "DELETE FROM dbo.SecurityGroups WHERE SecurityGroupID = @p0", grupo)
+            EjecutarEn(seguridad, "DELETE FROM dbo.Users WHERE UserId = @p0", usuario)
+        End Try
+    End Sub
+
+    ' Panel médico (RX): tras abrir el editor de una celda y cerrarlo con Esc, Ctrl+V tecleado pega los médicos copiados
+    ' (la grilla conserva el teclado).
+    <Fact>
+    Public Sub PanelMedico_CtrlVTrasEscPegaLosMedicos()
+        Ejecutar("INSERT INTO dbo.T_PANEL_MEDICO (cod_medico_auditoria, cod_medico_fichero, nombre_medico) VALUES (@p0, @p0, @p1)", "E" & n, "Dra. " & n)
+        MostrarPagina(P.GridControl_PanelMedico)
+        Responder(Sub() P.btnRefreshPanelMedico.PerformClick())
+        Dim v = P.GridView_PanelMedico, grilla = Celdas(P.GridControl_PanelMedico), t = P.DS_panel_medico.T_PANEL_MEDICO
+        grilla.Focus()
+        v.FocusedColumn = v.Columns("nombre_medico")
+        v.ShowEditor()
+        v.ActiveEditor.Focus()
+        Dim esc = Message.Create(v.ActiveEditor.Handle, &H100, New IntPtr(Keys.Escape), IntPtr.Zero)
+        v.ActiveEditor.PreProcessMessage(esc)
+        Clipboard.SetText("V" & n & vbTab & "V" & n & vbTab & "Dr. " & n)
+        Dim vistos = Responder(Sub() JobsGrillasTests.TeclearCtrl(grilla, "v"c))
+        Try
+            Assert.True(t.Select("cod_medico_auditoria = 'V" & n & "'").Length = 1, String.Join(" | ", vistos))
+        Finally
+            t.RejectChanges()
+        End Try
+    End Sub
+
+    ' Presupuesto › ajuste por ciudad: la grilla, agrupada por año, ítem, perspectiva y distrito, deja esas columnas a la
+    ' vista como las primeras, en ese orden, con las filas ordenadas por ellas.
+    <Fact>
+    Public Sub AjustePorCiudad_MuestraLasColumnasAgrupadas()
+        For Each d In {("D2", "Ambato"), ("D1", "Babahoyo")}
+            Ejecutar("INSERT INTO distrib.T_porcentajes_distribucion_region_ciudad (anio, cod_item, ciudad, porcentaje_unidades, tipo, dis_cod, [PLAN]) VALUES (2027, @p0, @p1, 0.5, 'CIUDAD', @p2, 'ROTACION')", "I" & n, d.Item2, d.Item1)
+        Next
+        MostrarPagina(P.PivotGridControl_SP_DistribuirPresupuesto_Ajuste)
+        Responder(Sub()
+                      P.cmb_versionPLANBaseSP_DistribuirPresupuesto.SelectedIndex = -1
+                      P.cmb_versionPLANBaseSP_DistribuirPresupuesto.SelectedItem = "ROTACION"
+                      P.ChkcmbBoxEdit_AniosDestinoSP_DistribuirPresupuesto.EditValue = "2026"
+                      P.ChkcmbBoxEdit_AniosDestinoSP_DistribuirPresupuesto.EditValue = "2027"
+                  End Sub)
+        Dim grilla = Celdas(P.PivotGridControl_SP_DistribuirPresupuesto_Ajuste)
+        Assert.Equal({"Año", "Item", "Perspectiva", "Distrito", "Ciudad"}, grilla.Columns.Cast(Of DataGridViewColumn)().Take(5).Select(Function(c) c.HeaderText))
+        Dim mias = grilla.Rows.Cast(Of DataGridViewRow)().Where(Function(r) Convert.ToString(r.Cells(1).FormattedValue) = "I" & n)
+        Assert.Equal({"D1", "D2"}, mias.Select(Function(r) Convert.ToString(r.Cells(3).FormattedValue)))
+    End Sub
+
 End Class

@@ -96,6 +96,8 @@ Namespace DevExpress.XtraGrid.Views.Base
         End Property
 
         Public ReadOnly Property SortInfo As New ItemCollection(Of GridColumnSortInfo)
+        ''' <summary>How many of the first SortInfo columns group the rows.</summary>
+        Public Property GroupCount As Integer
         Public ReadOnly Property FormatConditions As New ItemCollection(Of DevExpress.XtraGrid.StyleFormatCondition)
         Public ReadOnly Property FormatRules As New ItemCollection(Of DevExpress.XtraGrid.GridFormatRule)
         Private _focusedColumn As GridColumn
@@ -166,6 +168,19 @@ Namespace DevExpress.XtraGrid.Views.Base
             If _table IsNot Nothing Then RemoveHandler _table.TableClearing, AddressOf Table_Clearing
             _table = If(_bs Is Nothing OrElse Not TypeOf _bs.List Is DataView, Nothing, DirectCast(_bs.List, DataView).Table)
             If _table IsNot Nothing Then AddHandler _table.TableClearing, AddressOf Table_Clearing
+            SortByGroups()
+        End Sub
+
+        ' The grouped columns (the first GroupCount of SortInfo) sort the rows, in group order, as DevExpress sorts them
+        ' before grouping (the stand-in draws no group rows); once the list has their fields.
+        Private Function GroupColumns() As List(Of GridColumn)
+            Return SortInfo.Take(GroupCount).Select(Function(s) s.Column).ToList()
+        End Function
+
+        Private Sub SortByGroups()
+            If _bs Is Nothing OrElse Not _bs.SupportsSorting OrElse GroupCount = 0 OrElse GroupColumns().Any(Function(c) Props().Find(c.FieldName, True) Is Nothing) Then Return
+            Dim orden = String.Join(", ", SortInfo.Take(GroupCount).Select(Function(s) s.Column.FieldName & If(s.SortOrder = ColumnSortOrder.Descending, " DESC", "")))
+            If _bs.Sort <> orden Then _bs.Sort = orden
         End Sub
 
         Private Sub Bs_ListChanged(sender As Object, e As ListChangedEventArgs)
@@ -717,10 +732,12 @@ Namespace DevExpress.XtraGrid.Views.Base
             BestFitColumns()
         End Sub
 
-        ''' <summary>The shown columns by VisibleIndex; a view whose columns carry no visibility (card layouts) shows them all.</summary>
+        ''' <summary>The shown columns: the grouped ones first, in group order (they stay on screen, the stand-in draws no group
+        ''' rows), then the visible ones by VisibleIndex; a view whose columns carry no visibility (card layouts) shows them all.</summary>
         Public Function VisibleColumnsInOrder() As List(Of GridColumn)
             If Not _columns.Any(Function(c) c.Visible) Then Return _columns.ToList()
-            Return _columns.Where(Function(c) c.Visible).Select(Function(c, i) New With {c, i}).OrderBy(Function(x) x.c.VisibleIndex).ThenBy(Function(x) x.i).Select(Function(x) x.c).ToList()
+            Dim grupos = GroupColumns()
+            Return grupos.Concat(_columns.Where(Function(c) c.Visible AndAlso Not grupos.Contains(c)).Select(Function(c, i) New With {c, i}).OrderBy(Function(x) x.c.VisibleIndex).ThenBy(Function(x) x.i).Select(Function(x) x.c)).ToList()
         End Function
 
         Public ReadOnly Property VisibleColumns As List(Of GridColumn)
@@ -1057,14 +1074,25 @@ Namespace DevExpress.XtraGrid.Views.Base
         ''' <summary>
         ''' In a look-up column (a look-up editor in ColumnEdit), the display member of the editor's row whose value member is
         ''' the given value (toValue False), or the value member of the row whose display member is the given text (toValue True).
+        ''' In a checked-combo column bound to a list, the same for each of its ticked values (split by its SeparatorChar).
         ''' </summary>
         Private Shared Function LookUpMember(gc As GridColumn, v As Object, toValue As Boolean) As String
             Dim ri = TryCast(gc.ColumnEdit, DevExpress.XtraEditors.Repository.RepositoryItemLookUpEditBase)
-            If ri Is Nothing OrElse v Is Nothing OrElse v Is DBNull.Value Then Return Nothing
-            Dim rows = DevExpress.XtraEditors.Repository.ListHelper.AsList(ri.DataSource)
-            Dim i = If(rows Is Nothing, -1, DevExpress.XtraEditors.Repository.ListHelper.IndexOf(rows, If(toValue, ri.DisplayMember, ri.ValueMember), v))
+            Dim cc = TryCast(gc.ColumnEdit, DevExpress.XtraEditors.Repository.RepositoryItemCheckedComboBoxEdit)
+            If v Is Nothing OrElse v Is DBNull.Value Then Return Nothing
+            If cc IsNot Nothing Then
+                Dim m = Convert.ToString(v).Split(cc.SeparatorChar).Select(Function(x) ListMember(cc.DataSource, If(toValue, cc.DisplayMember, cc.ValueMember), x.Trim(), If(toValue, cc.ValueMember, cc.DisplayMember))).ToList()
+                Return If(m.Contains(Nothing), Nothing, String.Join(cc.SeparatorChar & " ", m))
+            End If
+            Return If(ri Is Nothing, Nothing, ListMember(ri.DataSource, If(toValue, ri.DisplayMember, ri.ValueMember), v, If(toValue, ri.ValueMember, ri.DisplayMember)))
+        End Function
+
+        ' The member "hacia" of the list's first row whose member "desde" is the value; Nothing if none.
+        Private Shared Function ListMember(dataSource As Object, desde As String, v As Object, hacia As String) As String
+            Dim rows = DevExpress.XtraEditors.Repository.ListHelper.AsList(dataSource)
+            Dim i = If(rows Is Nothing, -1, DevExpress.XtraEditors.Repository.ListHelper.IndexOf(rows, desde, v))
             If i < 0 Then Return Nothing
-            Return Convert.ToString(DevExpress.XtraEditors.Repository.ListHelper.GetMemberValue(rows(i), If(toValue, ri.ValueMember, ri.DisplayMember)))
+            Return Convert.ToString(DevExpress.XtraEditors.Repository.ListHelper.GetMemberValue(rows(i), hacia))
         End Function
 
         ' A name typed in a look-up column is stored as its value.

@@ -21,7 +21,6 @@ Namespace DevExpress.XtraGrid.Views.Grid
         Public Property OptionsView As New GridViewOptionsView()
         Public Property OptionsSelection As New GridViewOptionsSelection()
         Public ReadOnly Property GroupSummary As New DevExpress.Data.ItemCollection(Of GridSummaryItem)
-        Public Property GroupCount As Integer
 
         Public Event PopupMenuShowing As EventHandler(Of PopupMenuShowingEventArgs)
         Public Event RowCellStyle As EventHandler(Of RowCellStyleEventArgs)

@@ -225,6 +225,17 @@ Namespace DevExpress.XtraGrid
             Return MyBase.ProcessKeyEventArgs(m)
         End Function
 
+        ' Esc closes the cell's editor and the grid keeps the keyboard, as under DevExpress (Mono's CancelEdit hides the editor
+        ' that had the focus and focuses nothing, so Ctrl+V after Esc reached no control). Enter ends the edit as a move does:
+        ' the editor's text is parsed first (see ParseEditedText).
+        Protected Overrides Function ProcessDataGridViewKey(e As KeyEventArgs) As Boolean
+            Dim editando = IsCurrentCellInEditMode
+            If e.KeyCode = Keys.Enter Then ParseEditedText()
+            Dim r = MyBase.ProcessDataGridViewKey(e)
+            If editando AndAlso e.KeyCode = Keys.Escape Then Focus()
+            Return r
+        End Function
+
         ' Mono's grid raises no RowValidating: as under .NET, the row left for another is validated (and written) first, and
         ' stays current if refused, before the binding source would end its edit (an unhandled error for a row it refuses).
         ' A value typed that the cell can't take keeps the cell current with its error, as under .NET (Mono would end the
@@ -255,6 +266,7 @@ Namespace DevExpress.XtraGrid
         Private _rightClick As Boolean
         Protected Overrides Sub OnMouseDown(e As MouseEventArgs)
             _rightClick = e.Button = MouseButtons.Right
+            ParseEditedText() ' Mono's click ends the edit before it moves
             MyBase.OnMouseDown(e)
             _rightClick = False
         End Sub
