@@ -40,6 +40,16 @@ Friend Module AyudasComunes
         v.ActiveEditor.Text = texto
     End Sub
 
+    ' Presupuesto: el plan de trabajo ROTACION 2027, elegido en sus selectores.
+    Friend Sub ElegirPlan(f As Pharma360.frmPharma360)
+        Responder(Sub()
+                      f.cmb_versionPLANBaseSP_DistribuirPresupuesto.SelectedIndex = -1
+                      f.cmb_versionPLANBaseSP_DistribuirPresupuesto.SelectedItem = "ROTACION"
+                      f.ChkcmbBoxEdit_AniosDestinoSP_DistribuirPresupuesto.EditValue = "2026"
+                      f.ChkcmbBoxEdit_AniosDestinoSP_DistribuirPresupuesto.EditValue = "2027"
+                  End Sub)
+    End Sub
+
     ' Un número propio de cada prueba, para sus códigos y nombres únicos.
     Friend Function NumeroUnico() As Integer
         Return 100000 + Math.Abs(Guid.NewGuid().GetHashCode() Mod 800000)

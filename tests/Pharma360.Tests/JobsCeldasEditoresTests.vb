@@ -61,13 +61,8 @@ Public Class JobsCeldasEditoresTests
         Ejecutar("INSERT INTO distrib.T_porcentajes_distribucion_region_ciudad (anio, [PLAN], cod_item, ciudad, tipo, dis_cod, porcentaje_unidades) VALUES (2027, 'ROTACION', @p0, 'QUITO', 'CIUDAD', 'D1', 1)", "IC" & n)
         Try
             MostrarPagina(f.PivotGridControl_SP_DistribuirPresupuesto_Ajuste)
-            Responder(Sub()
-                          f.cmb_versionPLANBaseSP_DistribuirPresupuesto.SelectedIndex = -1
-                          f.cmb_versionPLANBaseSP_DistribuirPresupuesto.SelectedItem = "ROTACION"
-                          f.ChkcmbBoxEdit_AniosDestinoSP_DistribuirPresupuesto.EditValue = "2026"
-                          f.ChkcmbBoxEdit_AniosDestinoSP_DistribuirPresupuesto.EditValue = "2027"
-                          f.btnRefrescaPlantillaDistribucion.PerformClick()
-                      End Sub)
+            ElegirPlan(f)
+            Responder(Sub() f.btnRefrescaPlantillaDistribucion.PerformClick())
             Dim v = f.GRView_GeneraDistribucion
             Dim fila = Function() Enumerable.Range(0, v.RowCount).Single(Function(h) CStr(v.GetRowCellValue(h, "cod_item")) = "IC" & n)
             v.FocusedRowHandle = fila()

@@ -154,12 +154,7 @@ Public Class JobsStandInCasosTests
             Ejecutar("INSERT INTO distrib.T_porcentajes_distribucion_region_ciudad (anio, cod_item, ciudad, porcentaje_unidades, tipo, dis_cod, [PLAN]) VALUES (2027, @p0, @p1, 0.5, 'CIUDAD', @p2, 'ROTACION')", "I" & n, d.Item2, d.Item1)
         Next
         MostrarPagina(P.PivotGridControl_SP_DistribuirPresupuesto_Ajuste)
-        Responder(Sub()
-                      P.cmb_versionPLANBaseSP_DistribuirPresupuesto.SelectedIndex = -1
-                      P.cmb_versionPLANBaseSP_DistribuirPresupuesto.SelectedItem = "ROTACION"
-                      P.ChkcmbBoxEdit_AniosDestinoSP_DistribuirPresupuesto.EditValue = "2026"
-                      P.ChkcmbBoxEdit_AniosDestinoSP_DistribuirPresupuesto.EditValue = "2027"
-                  End Sub)
+        ElegirPlan(P)
         Dim grilla = Celdas(P.PivotGridControl_SP_DistribuirPresupuesto_Ajuste)
         Assert.Equal({"Año", "Item", "Perspectiva", "Distrito", "Ciudad"}, grilla.Columns.Cast(Of DataGridViewColumn)().Take(5).Select(Function(c) c.HeaderText))
         Dim mias = grilla.Rows.Cast(Of DataGridViewRow)().Where(Function(r) Convert.ToString(r.Cells(1).FormattedValue) = "I" & n)

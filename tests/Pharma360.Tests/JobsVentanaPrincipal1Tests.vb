@@ -160,16 +160,6 @@ Public Class JobsVentanaPrincipal1Tests
         Assert.Equal("I" & n, Ejecutar("SELECT ITEM_COD FROM dbo.T_CORRESPONDENCIA_ITEM_X_DISTRIBUIDOR WHERE ITEM_COD_DISTRIBUIDOR = @p0", "D" & n))
     End Sub
 
-    ' El plan de trabajo ROTACION 2027, elegido en sus selectores.
-    Private Sub ElegirPlan()
-        Responder(Sub()
-                      f.cmb_versionPLANBaseSP_DistribuirPresupuesto.SelectedIndex = -1
-                      f.cmb_versionPLANBaseSP_DistribuirPresupuesto.SelectedItem = "ROTACION"
-                      f.ChkcmbBoxEdit_AniosDestinoSP_DistribuirPresupuesto.EditValue = "2026"
-                      f.ChkcmbBoxEdit_AniosDestinoSP_DistribuirPresupuesto.EditValue = "2027"
-                  End Sub)
-    End Sub
-
     ' Presupuesto ROTACION 2027 generado desde un año base propio: el ítem vendió 30 unidades en la población 1 y 10 en la 2.
     Private Function PrepararPresupuesto() As String
         Dim item = "I" & n
@@ -179,7 +169,7 @@ Public Class JobsVentanaPrincipal1Tests
             Ejecutar("INSERT INTO dbo.T_ROTACION_FACT (ANIO, MES, fecha_ord, COD_ITEM, POBL_COD, UNIDADES, VALORES) VALUES (@p0, 'JANUARY', @p1, @p2, @p3, @p4, @p4)",
                      anioBase, New Date(anioBase, 1, 15), item, p.Pob, p.Uni)
         Next
-        ElegirPlan()
+        ElegirPlan(f)
         f.ChkcmbBoxEdit_AnioBaseSP_DistribuirPresupuesto.EditValue = anioBase.ToString()
         f.chk_RemplazarItemsEspejo.Checked = False
         Dim vistos = Responder(Sub() Pulsar(f.btnCopiar))
@@ -199,7 +189,7 @@ Public Class JobsVentanaPrincipal1Tests
     ' Sin año base el proceso se niega y no llama al procedimiento.
     <Fact>
     Public Sub Presupuesto_SinAnioBaseSeNiega()
-        ElegirPlan()
+        ElegirPlan(f)
         f.ChkcmbBoxEdit_AnioBaseSP_DistribuirPresupuesto.EditValue = ""
         Ejecutar("INSERT INTO distrib.T_porcentajes_distribucion (anio, [PLAN], cod_item, cod_clidistri, cod_pob, porcentaje_unidades) VALUES (2027, 'ROTACION', @p0, '', 'X', 1)", "S" & n)
         Dim vistos = Responder(Sub() Pulsar(f.btnCopiar))
@@ -353,7 +343,7 @@ Public Class JobsVentanaPrincipal1Tests
     ' J41: la vista del presupuesto por aplicar muestra lo distribuido del plan y año.
     <Fact>
     Public Sub Presupuesto_MuestraElPresupuestoPorAplicar()
-        ElegirPlan()
+        ElegirPlan(f)
         Ejecutar("INSERT INTO distrib.T_PRESUPUESTO_DISTRIBUIDO ([PLAN], ANIO, MES, FECHA_ORD, COD_ITEM, COD_CLIDISTRIB, COD_POB, UNIDADES, VALORES) VALUES ('ROTACION', 2027, 'x', '2027-02-01', @p0, 'C', 'P', 33, 66)", "A" & n)
         Pulsar(f.btnRefrescarAplicacionSP_DistribuirPresupuesto)
         Assert.Equal(33D, CDec(f.DS_v_APP_aplicacion_porcentajes_distribucion.v_APP_aplicacion_porcentajes_distribucion.Select("cod_item = 'A" & n & "'").Single()("unidades")))
@@ -406,7 +396,7 @@ Public Class JobsVentanaPrincipal1Tests
     ' J40: el plan no distribuido se proyecta con el crecimiento del mercado del segmento (mes vs mismo mes del año anterior).
     <Fact>
     Public Sub Presupuesto_ProyectaElForecastConCrecimientoDelMercado()
-        ElegirPlan()
+        ElegirPlan(f)
         Dim seg = CInt(Ejecutar("INSERT INTO ddd.T_SEGMENTOS (DES_SEGMENTO) VALUES (@p0); SELECT CAST(SCOPE_IDENTITY() AS int)", "Seg " & n))
         Ejecutar("INSERT INTO dbo.T_ITEMS (ITEM_COD, ITEM_ID, ITEM, DES_COD, COD_PRODUCTO, COD_PRESENTACION_DDD) VALUES (@p0, @p0, 'Item', 'Unidad', @p1, @p2)", "F" & n, seg, n)
         Dim corte As New Date(2950 + n Mod 40, 5, 1)
