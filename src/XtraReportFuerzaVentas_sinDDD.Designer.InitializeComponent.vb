@@ -1104,6 +1104,14 @@ Partial Public Class XtraReportFuerzaVentas_sinDDD
         '
         'XrChart_RX
         '
+        Dim XrChart_RX_RXMdoMTD As New DevExpress.XtraCharts.Series("RX Mdo MTD", DevExpress.XtraCharts.ViewType.Line)
+        XrChart_RX_RXMdoMTD.ArgumentDataMember = "fecha_ord"
+        XrChart_RX_RXMdoMTD.ValueDataMembersSerializable = "mq_0"
+        Me.XrChart_RX.Series.Add(XrChart_RX_RXMdoMTD)
+        Dim XrChart_RX_RXLabMTD As New DevExpress.XtraCharts.Series("RX Lab MTD", DevExpress.XtraCharts.ViewType.Line)
+        XrChart_RX_RXLabMTD.ArgumentDataMember = "fecha_ord"
+        XrChart_RX_RXLabMTD.ValueDataMembersSerializable = "lq_0"
+        Me.XrChart_RX.Series.Add(XrChart_RX_RXLabMTD)
         Me.XrChart_RX.LocationFloat = New System.Drawing.PointF(0!, 0!)
         Me.XrChart_RX.Name = "XrChart_RX"
         Me.XrChart_RX.SizeF = New System.Drawing.SizeF(1050!, 260!)

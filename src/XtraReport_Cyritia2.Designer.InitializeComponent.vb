@@ -230,7 +230,7 @@ Partial Public Class XtraReport_Cyritia2
         Me.fieldvalorplan_P07.Area = DevExpress.XtraPivotGrid.PivotArea.DataArea
         Me.fieldvalorplan_P07.AreaIndex = 1
         Me.fieldvalorplan_P07.Caption = "valorplan_P07"
-        Me.fieldvalorplan_P07.FieldName = "valor_plan"
+        Me.fieldvalorplan_P07.FieldName = "valor_plan_mtd"
         Me.fieldvalorplan_P07.Name = "fieldvalorplan_P07"
         '
         'fieldvalorventaneto_P07
@@ -238,7 +238,7 @@ Partial Public Class XtraReport_Cyritia2
         Me.fieldvalorventaneto_P07.Area = DevExpress.XtraPivotGrid.PivotArea.DataArea
         Me.fieldvalorventaneto_P07.AreaIndex = 2
         Me.fieldvalorventaneto_P07.Caption = "valorventaneto_P07"
-        Me.fieldvalorventaneto_P07.FieldName = "valor_venta_neto"
+        Me.fieldvalorventaneto_P07.FieldName = "valor_venta_neto_mtd"
         Me.fieldvalorventaneto_P07.Name = "fieldvalorventaneto_P07"
         '
         'calcCUMPVTA_P07
@@ -969,7 +969,7 @@ Partial Public Class XtraReport_Cyritia2
         Me.fieldvalorplan_P03.Area = DevExpress.XtraPivotGrid.PivotArea.DataArea
         Me.fieldvalorplan_P03.AreaIndex = 7
         Me.fieldvalorplan_P03.Caption = "valorplan_P03"
-        Me.fieldvalorplan_P03.FieldName = "valor_plan"
+        Me.fieldvalorplan_P03.FieldName = "valor_plan_mtd"
         Me.fieldvalorplan_P03.Name = "fieldvalorplan_P03"
         '
         'fieldvalorventaneto_P03
@@ -977,7 +977,7 @@ Partial Public Class XtraReport_Cyritia2
         Me.fieldvalorventaneto_P03.Area = DevExpress.XtraPivotGrid.PivotArea.DataArea
         Me.fieldvalorventaneto_P03.AreaIndex = 8
         Me.fieldvalorventaneto_P03.Caption = "valorventaneto_P03"
-        Me.fieldvalorventaneto_P03.FieldName = "valor_venta_neto"
+        Me.fieldvalorventaneto_P03.FieldName = "valor_venta_neto_mtd"
         Me.fieldvalorventaneto_P03.Name = "fieldvalorventaneto_P03"
         '
         'calcCUMPVTA_P03

@@ -111,4 +111,69 @@ Public Class JobsImpresionTests
         Assert.Matches("(?m)^LINEA " & lin & " +REGION " & pob & " +LINEA " & lin & " +SEG " & lin & " .*? 0 +0 +555 +555 ", texto)
     End Sub
 
+    ' Ejecuta el reporte desde el botón de ejecución de la plataforma de reportes con la línea y la región de la población
+    ' pob, corte a marzo de 2031, enviado al colaborador n, y devuelve los textos del PDF que le llega, unidos por "|".
+    Private Function PdfDelHub(reporte As DevExpress.XtraNavBar.NavBarItem, lin As String, pob As String) As String
+        Ejecutar("INSERT INTO prescr.T_FICHERO (nombre, descripcion, valido_desde, valido_hasta, vigente) VALUES (@p0, 'F', @p1, @p1, 1)", "Fichero " & n, #3/1/2031#)
+        Dim uc = principal.Ventana.UserControlAnaliticsBIP3601
+        MostrarPagina(uc)
+        Responder(Sub() uc.ButtonRefresh.PerformClick())
+        Responder(Sub() Call New DevExpress.XtraNavBar.NavBarItemLink(reporte).PerformClick())
+        uc.ComboBox_fechaCorteInicio_Reportes.Text = #3/20/2031#.ToShortDateString()
+        For Each par In {({uc.ListBox_LineasNegocio_Reportes, "COD_LINEA", lin}), ({uc.ListBox_Regiones_Reportes, "REGION", "REGION " & pob}), ({uc.ListBox_ColaboradoresContactosNotificaciones, "CODIGO", n.ToString()})}
+            Dim lista As DevExpress.XtraEditors.CheckedListBoxControl = par(0)
+            lista.SetItemChecked(lista.Items.Cast(Of DataRowView)().ToList().FindIndex(Function(r) Convert.ToString(r(par(1))) = par(2)), True)
+        Next
+        uc.CheckBox_enviaMail_Reportes.Checked = True
+        Dim antes = Application.OpenForms.Cast(Of Form)().ToList()
+        Dim directorio = Environment.CurrentDirectory
+        Environment.CurrentDirectory = AppDomain.CurrentDomain.BaseDirectory
+        Try
+            Responder(Sub() uc.btnCentralEjecucionReportes.PerformClick())
+        Finally
+            Environment.CurrentDirectory = directorio
+        End Try
+        For Each vista In Application.OpenForms.Cast(Of Form)().Except(antes).ToList() : vista.Close() : Next
+        Dim parte = Regex.Match(MailTests.CorreoRecibido("reporte" & n & "@localhost"), "(?i)content-type: application/pdf[\s\S]*?\r?\n\r?\n([A-Za-z0-9+/=\r\n]+)")
+        Dim textos As New List(Of String)
+        Using s As New MemoryStream(Convert.FromBase64String(Regex.Replace(parte.Groups(1).Value, "\s", "")))
+            For Each pagina As PdfSharp.Pdf.PdfPage In PdfSharp.Pdf.IO.PdfReader.Open(s, PdfSharp.Pdf.IO.PdfDocumentOpenMode.Import).Pages
+                textos.AddRange(PdfSharp.Pdf.Content.ContentReader.ReadContent(pagina).OfType(Of PdfSharp.Pdf.Content.Objects.COperator)().SelectMany(Function(o) o.Operands.OfType(Of PdfSharp.Pdf.Content.Objects.CString)()).Select(Function(c) c.Value))
+            Next
+        End Using
+        Return String.Join("|", textos)
+    End Function
+
+    ' Fuerza de ventas sin DDD desde la plataforma de reportes, con 3 prescripciones del laboratorio y 9 de otro en marzo de
+    ' 2031 para el colaborador: el gráfico de auditoría RX imprime el mercado (12) y el laboratorio (3) del mes (no tenía series).
+    <Fact>
+    Public Sub HubFuerzaVentasSinDDD_ElGraficoRXImprimeLaboratorioYMercado()
+        Dim lin = n.ToString("X5"), pob = "XP" & n
+        Dim seg = v.VentaDeLinea(lin, "XI" & n, pob)
+        Ejecutar("UPDATE dbo.T_ITEMS SET COD_PRESENTACION_RX = @p1 WHERE ITEM_COD = @p0", "XI" & n, n)
+        For Each par In {({n, 3}), ({-n, 9})}
+            Ejecutar("INSERT INTO prescr.T_FACT_AUDITRX (ANIO, MES, fecha_ord, cod_medico_auditoria, cod_presentacion, COD_SEG, COD_COLAB, PRESCRIPCIONES) VALUES (2031, 'Marzo', @p0, @p1, @p2, @p3, @p4, @p5)", #3/1/2031#, "MX" & n, par(0), seg, n, par(1))
+        Next
+        Dim textos = PdfDelHub(principal.Ventana.UserControlAnaliticsBIP3601.NavBar_Item_ReporteFFVV_Integral_sinDDD, lin, pob)
+        Assert.Matches("\|RX Mdo MTD\|RX Lab MTD\|[^|]*\|12\|3\|", textos)
+    End Sub
+
+    ' Táctico 2 desde la plataforma de reportes, con venta de 1000 en enero y de 100 en marzo de 2031 (50 en marzo de 2030)
+    ' y plan de 2000 y 200: las tablas del mes (por región y por marca) imprimen la venta (100) y el plan (200) de marzo
+    ' junto a su cumplimiento (50 %) y su crecimiento (100 %), no la venta y el plan del año (1100 y 2200).
+    <Fact>
+    Public Sub HubTactico2_LasTablasDelMesImprimenLaVentaYElPlanDelMes()
+        Dim lin = n.ToString("X5"), pob = "TP" & n, item = "TI" & n
+        v.VentaDeLinea(lin, item, pob)
+        For Each par In {({#1/1/2031#, 1000}), ({#3/1/2030#, 50})}
+            Ejecutar("INSERT INTO dbo.T_VENTASREAL (fecha_ord, ANIO, MES, COD_ITEM, COD_CLIDISTRIB, POBL_COD, UNIDADES, VALOR_VENTA_NETO) VALUES (@p0, 2031, 'M', @p1, @p2, @p3, 10, @p4)", par(0), item, "C" & pob, pob, par(1))
+        Next
+        For Each par In {({#1/1/2031#, 2000}), ({#3/1/2031#, 200})}
+            Ejecutar("INSERT INTO distrib.T_PRESUPUESTO_DISTRIBUIDO ([PLAN], ANIO, MES, FECHA_ORD, COD_ITEM, COD_CLIDISTRIB, COD_POB, UNIDADES, VALORES) VALUES ('VENTA DIRECTA', 2031, @p5, @p0, @p1, @p2, @p3, 1, @p4)", par(0), item, "C" & pob, pob, par(1), CDate(par(0)).Month)
+        Next
+        Dim textos = PdfDelHub(principal.Ventana.UserControlAnaliticsBIP3601.NavBar_Item_ReporteCyritia_Cyritia2, lin, pob)
+        Assert.Matches("\|REGION " & pob & "\|REGION " & pob & "\|SEG " & lin & "\|200\|100\|50[.,]00 ?%\|100[.,]00 ?%\|", textos)
+        Assert.Matches("\|SEG " & lin & "\|50\|200\|100\|50[.,]00 ?%\|100[.,]00 ?%\|", textos)
+    End Sub
+
 End Class
