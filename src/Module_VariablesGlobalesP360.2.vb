@@ -56,7 +56,7 @@ Partial Module Module_VariablesGlobalesP360
         vg_aplica_modulo_rx = CBool(valorParametroP360(p, "APLICA_MODULO_RX", vg_aplica_modulo_rx.ToString()))
         vg_laboratorio_carga_externa_venta_mensual_diaria = CBool(valorParametroP360(p, "LABORATORIO_CARGA_EXTERNA_VENTA_MENSUAL_DIARIA", vg_laboratorio_carga_externa_venta_mensual_diaria.ToString()))
         vg_dia_maximo_cambio = CInt(valorParametroP360(p, "DIA_MAXIMO_CAMBIO", vg_dia_maximo_cambio.ToString()))
-        vg_periodo_fiscal_inicio = valorParametroP360(p, "PERIODO_FISCAL_INICIO", vg_periodo_fiscal_inicio)
+        vg_periodo_fiscal_inicio = MonthName(CInt(valorParametroP360(p, "PERIODO_FISCAL_INICIO", "1"))).ToUpper()
         vg_mail_administrador_laboratorio = valorParametroP360(p, "MAIL_ADMINISTRADOR_LABORATORIO", vg_mail_administrador_laboratorio)
         vg_url_ws_coneccion_p360desktop_p360mobile_backend = valorParametroP360(p, "URL_WS_P360MOBILE_BACKEND", vg_url_ws_coneccion_p360desktop_p360mobile_backend)
         vg_url_ws_coneccion_p360desktop_p360mobile_security = valorParametroP360(p, "URL_WS_P360MOBILE_SECURITY", vg_url_ws_coneccion_p360desktop_p360mobile_security)

@@ -109,6 +109,21 @@ Public Class JobsReportesHubTests
         Assert.DoesNotContain("codcolab", vistas.Single())
     End Sub
 
+    ' Productividad recetaria desde la plataforma de reportes: un médico que receta 30 de las 40 prescripciones de enero,
+    ' primer mes del año fiscal (PERIODO_FISCAL_INICIO 1), imprime en las columnas del mes inicial 40, 30 y 75,0 %.
+    <Fact>
+    Public Sub Hub_ProductividadRecetariaImprimeElMesInicialDelAnioFiscal()
+        Dim seg = v.VentaDeLinea(n.ToString("X5"), "RE" & n, "RF" & n)
+        Ejecutar("UPDATE dbo.T_ITEMS SET COD_PRESENTACION_RX = @p1 WHERE ITEM_COD = @p0", "RE" & n, n)
+        For Each par In {({n, 30}), ({-n, 10})}
+            Ejecutar("INSERT INTO prescr.T_FACT_AUDITRX (ANIO, MES, fecha_ord, cod_medico_auditoria, cod_presentacion, COD_SEG, COD_COLAB, PRESCRIPCIONES) VALUES (2031, 'Enero', @p0, @p1, @p2, @p3, @p4, @p5)", #1/1/2031#, "ME" & n, par(0), seg, n, par(1))
+        Next
+        Ejecutar("INSERT INTO prescr.T_CAMPANAS_PANELMEDICO (CODIGO_CAMPANA, NOMBRE_CAMPANA, FECHAINICIO, FECHAFINAL) VALUES (@p0, @p1, @p2, @p3)", n, "Campana " & n, #1/1/2031#, #12/31/2031#)
+        Dim uc = P.UserControlAnaliticsBIP3601
+        Dim vistas = EjecutarEnHub(uc.NavBar_Item_ReporteProductividadFFVV, Sub() Marcar(uc.ListBox_CampanasMedicas_Reportes, "CODIGO_CAMPANA", n))
+        Assert.Matches("ME" & n & " +40 +30 +40 +0[.,]75 +30 +75[.,]0 ?% ", vistas.Single(Function(t) t.Contains("ME" & n)))
+    End Sub
+
     ' Pegar desde Excel (Ctrl+V en la grilla de ítems): la fila copiada con la celda numérica COD_PRODUCTO vacía se pega
     ' entera y "Grabar" la guarda.
     <Fact>
