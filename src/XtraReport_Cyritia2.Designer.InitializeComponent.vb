@@ -222,7 +222,7 @@ Partial Public Class XtraReport_Cyritia2
         Me.fieldvalorventanetoanterior_P07.Area = DevExpress.XtraPivotGrid.PivotArea.DataArea
         Me.fieldvalorventanetoanterior_P07.AreaIndex = 0
         Me.fieldvalorventanetoanterior_P07.Caption = "valorventanetoanterior_P07"
-        Me.fieldvalorventanetoanterior_P07.FieldName = "valor_venta_neto_anterior"
+        Me.fieldvalorventanetoanterior_P07.FieldName = "valor_venta_neto_mtd_anterior"
         Me.fieldvalorventanetoanterior_P07.Name = "fieldvalorventanetoanterior_P07"
         '
         'fieldvalorplan_P07
@@ -961,7 +961,7 @@ Partial Public Class XtraReport_Cyritia2
         Me.fieldvalorventanetoanterior_P03.Area = DevExpress.XtraPivotGrid.PivotArea.DataArea
         Me.fieldvalorventanetoanterior_P03.AreaIndex = 6
         Me.fieldvalorventanetoanterior_P03.Caption = "valorventanetoanterior_P03"
-        Me.fieldvalorventanetoanterior_P03.FieldName = "valor_venta_neto_anterior"
+        Me.fieldvalorventanetoanterior_P03.FieldName = "valor_venta_neto_mtd_anterior"
         Me.fieldvalorventanetoanterior_P03.Name = "fieldvalorventanetoanterior_P03"
         '
         'fieldvalorplan_P03

@@ -158,14 +158,14 @@ Public Class JobsImpresionTests
         Assert.Matches("\|RX Mdo MTD\|RX Lab MTD\|[^|]*\|12\|3\|", textos)
     End Sub
 
-    ' Táctico 2 desde la plataforma de reportes, con venta de 1000 en enero y de 100 en marzo de 2031 (50 en marzo de 2030)
-    ' y plan de 2000 y 200: las tablas del mes (por región y por marca) imprimen la venta (100) y el plan (200) de marzo
-    ' junto a su cumplimiento (50 %) y su crecimiento (100 %), no la venta y el plan del año (1100 y 2200).
+    ' Táctico 2 desde la plataforma de reportes, con venta de 1000 en enero y de 100 en marzo de 2031 (30 en enero y 50 en
+    ' marzo de 2030) y plan de 2000 y 200: las tablas del mes (por región y por marca) imprimen la venta (100), el plan (200)
+    ' y la venta anterior (50) de marzo junto a su cumplimiento (50 %) y su crecimiento (100 %), no los del año (1100, 2200, 80).
     <Fact>
     Public Sub HubTactico2_LasTablasDelMesImprimenLaVentaYElPlanDelMes()
         Dim lin = n.ToString("X5"), pob = "TP" & n, item = "TI" & n
         v.VentaDeLinea(lin, item, pob)
-        For Each par In {({#1/1/2031#, 1000}), ({#3/1/2030#, 50})}
+        For Each par In {({#1/1/2031#, 1000}), ({#1/1/2030#, 30}), ({#3/1/2030#, 50})}
             Ejecutar("INSERT INTO dbo.T_VENTASREAL (fecha_ord, ANIO, MES, COD_ITEM, COD_CLIDISTRIB, POBL_COD, UNIDADES, VALOR_VENTA_NETO) VALUES (@p0, 2031, 'M', @p1, @p2, @p3, 10, @p4)", par(0), item, "C" & pob, pob, par(1))
         Next
         For Each par In {({#1/1/2031#, 2000}), ({#3/1/2031#, 200})}
