@@ -64,6 +64,24 @@ Public Class JobsPesosAuditoriaTests
         End Using
     End Sub
 
+    ' Pesos de distribución (issue 49): el navegador, el botón de refrescar y "Mostrar solo los registros con inconsistencias"
+    ' quedan en el panel de agrupación de la grilla, sobre sus encabezados: la primera fila de datos empieza debajo de ellos.
+    <Fact>
+    Public Sub PesosDistribucion_LaPrimeraFilaQuedaDebajoDelPanelDeAgrupacion()
+        Dim anio = 9000 + n Mod 900
+        Ejecutar("INSERT INTO dbo.T_PORCENTAJESDISTRIBUCION_REPSXPOBLACION (ANIO, MES, COD_LINEA, COD_SEG, COD_POBL, COD_COLAB, COD_SUP, COD_LINEA_QUEAPOYA, COD_SEG_QUEAPOYA, TIPO, PORCENTAJE_AJUSTADO, VALIDACION, USUARIO) VALUES (@p0, 'Enero', 'L', @p1, 'P', @p1, @p1, 'L', @p1, 'SEDE', 100, 1, 'admin')", anio, n)
+        Using f = Abrir(New Pharma360.frmPesosPorcentualesDistribucionColaboradoresxPoblacion())
+            Dim cmb = f.cmbVersionPesosPorcentualesRedistribucion
+            Responder(Sub() cmb.SelectedIndex = cmb.FindStringExact("Enero-" & anio))
+            Dim g = Celdas(f.GridControlConfiguracionPorcentajesPesosRepsPoblSegmentos)
+            Dim fila = g.RectangleToScreen(g.GetRowDisplayRectangle(0, False))
+            Assert.True(fila.Height > 0, "la primera fila no se ve")
+            For Each c As System.Windows.Forms.Control In {f.chk_RegistrosProblemasValidacion, f.btnRefreshPesosPorcentuales, f.BindingPesosPorcentuales}
+                Assert.True(c.RectangleToScreen(c.ClientRectangle).Bottom <= fila.Top, c.Name & " cubre la primera fila")
+            Next
+        End Using
+    End Sub
+
     ' Tras duplicar un plan de exclusión, el cambio de zonas de visita del colaborador aparece en la ventana de auditoría.
     <Fact>
     Public Sub PlanExclusionDuplicado_ElCambioDeZonasQuedaEnLaAuditoria()

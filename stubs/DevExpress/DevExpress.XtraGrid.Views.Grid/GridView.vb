@@ -84,6 +84,16 @@ Namespace DevExpress.XtraGrid.Views.Grid
             Return hi
         End Function
 
+        ''' <summary>
+        ''' The height of the group panel DevExpress draws above the column headers while ShowGroupPanel is on: its column headers
+        ''' (a line of its font and the header's padding), each grouped column after the first half a header lower, with half a
+        ''' header's margin above and below (two headers tall when nothing is grouped).
+        ''' </summary>
+        Friend Function GroupPanelHeight() As Integer
+            If Not OptionsView.ShowGroupPanel Then Return 0
+            Return (Math.Max(1, GroupCount) + 3) * (Appearance.GroupPanel.Font.Height + 11) \ 2
+        End Function
+
         Protected Overrides Sub OnCellStyle(rowHandle As Integer, column As GridColumn, style As DataGridViewCellStyle)
             Dim rs As New RowStyleEventArgs(rowHandle)
             RaiseEvent RowStyle(Me, rs)

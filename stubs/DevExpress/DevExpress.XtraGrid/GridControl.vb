@@ -110,7 +110,7 @@ Namespace DevExpress.XtraGrid
             v.Attach(_dgv)
         End Sub
 
-        ''' <summary>Shows the main view's column summaries under the rows when its footer is on.</summary>
+        ''' <summary>Shows the main view's column summaries under the rows when its footer is on, and its group panel (an empty band) above the column headers when that is on.</summary>
         Private _footerPending As Boolean
 
         Private Sub UpdateFooter(sender As Object, e As EventArgs)
@@ -122,6 +122,7 @@ Namespace DevExpress.XtraGrid
         Private Sub ShowFooter()
             _footerPending = False
             Dim gv = TryCast(_mainView, DevExpress.XtraGrid.Views.Grid.GridView)
+            Padding = New Padding(0, If(gv Is Nothing, 0, gv.GroupPanelHeight()), 0, 0)
             Dim show = gv IsNot Nothing AndAlso gv.OptionsView.ShowFooter AndAlso gv.Columns.Any(Function(c) c.Summary.Count > 0)
             _footer.Visible = show
             If show Then _footer.Text = gv.FooterText()
