@@ -213,12 +213,16 @@ Namespace DevExpress.XtraGrid
 
     ''' <summary>
     ''' The grid inside: a key pressed with Ctrl opens no cell editor (under Mono a Ctrl+letter did, and the editor kept
-    ''' the key), so the grid's key handlers see Ctrl+V with no editor open, as under DevExpress.
+    ''' the key), nor do its char and key-ups, also those that come after Ctrl was let go (Mono's grid opened the editor on
+    ''' the V's key-up of a Ctrl+V, and the next Ctrl+V went into it), so the grid's key handlers see every Ctrl+V with no
+    ''' editor open, as under DevExpress.
     ''' </summary>
     Friend Class InnerGrid
         Inherits DataGridView
+        Private _conCtrl As Boolean
         Protected Overrides Function ProcessKeyEventArgs(ByRef m As Message) As Boolean
-            If EditingControl Is Nothing AndAlso (ModifierKeys And Keys.Control) = Keys.Control Then
+            If m.Msg = &H100 Then _conCtrl = (ModifierKeys And Keys.Control) = Keys.Control
+            If EditingControl Is Nothing AndAlso (_conCtrl OrElse (ModifierKeys And Keys.Control) = Keys.Control) Then
                 If m.Msg = &H100 Then OnKeyDown(New KeyEventArgs(CType(m.WParam.ToInt32(), Keys) Or ModifierKeys))
                 Return True
             End If
