@@ -320,12 +320,12 @@ Public Class JobsGrillasTests
     <DllImport("libX11.so.6")> Private Shared Function XSendEvent(d As IntPtr, w As IntPtr, propagar As Boolean, mascara As IntPtr, ByRef e As EventoTecla) As Integer
     End Function
 
-    ' Teclea Ctrl+letra en la ventana del control como llega del teclado (eventos de tecla de X: Ctrl abajo, letra,
-    ' Ctrl arriba); el programa los recibe en el control que tiene el foco.
+    ' Teclea Ctrl+letra en la ventana del control como llega del teclado (eventos de tecla de X: Ctrl abajo, letra abajo,
+    ' Ctrl arriba, letra arriba ya sin Ctrl, como suele teclearse); el programa los recibe en el control que tiene el foco.
     Friend Shared Sub TeclearCtrl(c As Control, letra As Char)
         Dim d = XOpenDisplay(IntPtr.Zero)
         Try
-            For Each paso In {(&HFFE3, 2, 0), (AscW(letra), 2, 4), (AscW(letra), 3, 4), (&HFFE3, 3, 4)}
+            For Each paso In {(&HFFE3, 2, 0), (AscW(letra), 2, 4), (&HFFE3, 3, 4), (AscW(letra), 3, 0)}
                 Dim e As New EventoTecla With {.Tipo = New IntPtr(paso.Item2), .Enviado = New IntPtr(1), .Pantalla = d, .Ventana = c.FindForm().Handle, .Raiz = XDefaultRootWindow(d), .X = 1, .Y = 1, .XRaiz = 1, .YRaiz = 1,
                                                .Estado = paso.Item3, .Codigo = XKeysymToKeycode(d, New IntPtr(paso.Item1)), .MismaPantalla = 1, .Relleno = New IntPtr(11) {}}
                 XSendEvent(d, e.Ventana, True, New IntPtr(3), e)

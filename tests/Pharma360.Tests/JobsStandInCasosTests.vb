@@ -159,44 +159,13 @@ Public Class JobsStandInCasosTests
         Try
             For Each c In {"W", "X"}
                 Clipboard.SetText(c & n & vbTab & c & n & vbTab & "Dr. " & c & n)
-                vistos.AddRange(Responder(Sub() TeclearCtrlVSoltandoCtrlAntes(grilla)))
+                vistos.AddRange(Responder(Sub() JobsGrillasTests.TeclearCtrl(grilla, "v"c)))
             Next
             Assert.True(t.Select("cod_medico_auditoria IN ('W" & n & "', 'X" & n & "')").Length = 2, String.Join(" | ", vistos))
             Assert.DoesNotContain(grilla.Rows.Cast(Of DataGridViewRow)(), Function(r) CStr(r.Cells(v.Columns("nombre_medico").AbsoluteIndex).EditedFormattedValue).Contains(vbTab))
         Finally
             t.RejectChanges()
         End Try
-    End Sub
-
-    ' Un evento de tecla de X (XKeyEvent, dentro de los 24 long de un XEvent).
-    <Runtime.InteropServices.StructLayout(Runtime.InteropServices.LayoutKind.Sequential)>
-    Private Structure EventoTecla
-        Public Tipo, Serie, Enviado, Pantalla, Ventana, Raiz, Subventana, Tiempo As IntPtr
-        Public X, Y, XRaiz, YRaiz, Estado, Codigo, MismaPantalla As Integer
-        <Runtime.InteropServices.MarshalAs(Runtime.InteropServices.UnmanagedType.ByValArray, SizeConst:=12)> Public Relleno As IntPtr()
-    End Structure
-    Private Declare Function XOpenDisplay Lib "libX11.so.6" (nombre As IntPtr) As IntPtr
-    Private Declare Function XCloseDisplay Lib "libX11.so.6" (d As IntPtr) As Integer
-    Private Declare Function XKeysymToKeycode Lib "libX11.so.6" (d As IntPtr, keysym As IntPtr) As Byte
-    Private Declare Function XSendEvent Lib "libX11.so.6" (d As IntPtr, w As IntPtr, propagar As Boolean, mascara As IntPtr, ByRef e As EventoTecla) As Integer
-    Private Declare Function XFlush Lib "libX11.so.6" (d As IntPtr) As Integer
-    Private Declare Function XDefaultRootWindow Lib "libX11.so.6" (d As IntPtr) As IntPtr
-
-    ' Teclea Ctrl+V en la ventana del control como llega del teclado cuando Ctrl se suelta primero: Ctrl abajo, V abajo,
-    ' Ctrl arriba, V arriba (ya sin Ctrl); el programa atiende cada evento antes del siguiente.
-    Private Shared Sub TeclearCtrlVSoltandoCtrlAntes(c As Control)
-        Dim d = XOpenDisplay(IntPtr.Zero)
-        For Each paso In {(&HFFE3, 2, 0), (AscW("v"c), 2, 4), (&HFFE3, 3, 4), (AscW("v"c), 3, 0)}
-            Dim e As New EventoTecla With {.Tipo = New IntPtr(paso.Item2), .Enviado = New IntPtr(1), .Pantalla = d, .Ventana = c.FindForm().Handle, .Raiz = XDefaultRootWindow(d), .X = 1, .Y = 1, .XRaiz = 1, .YRaiz = 1, .Estado = paso.Item3,
-                                           .Codigo = XKeysymToKeycode(d, New IntPtr(paso.Item1)), .MismaPantalla = 1, .Relleno = New IntPtr(11) {}}
-            XSendEvent(d, e.Ventana, True, New IntPtr(3), e)
-            XFlush(d)
-            For i = 1 To 30
-                Application.DoEvents()
-                Threading.Thread.Sleep(10)
-            Next
-        Next
-        XCloseDisplay(d)
     End Sub
 
     ' Presupuesto › ajuste por ciudad: la grilla, agrupada por año, ítem, perspectiva y distrito, deja esas columnas a la
