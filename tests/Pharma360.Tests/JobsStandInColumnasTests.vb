@@ -66,4 +66,19 @@ Public Class JobsStandInColumnasTests
         Assert.True(1 = CInt(Ejecutar("SELECT COUNT(*) FROM incentivosModAcr.T_PESO_PRODUCTOS_MODACR WHERE cod_versionpagos = @p0 AND cod_tablapagos = @p0", n)), String.Join(" | ", vistos))
     End Sub
 
+    ' Packs y combos (Settings): la columna calculada "Validación peso" (ToDecimal([CANTIDAD]) * ToDecimal([PESO])) de un
+    ' componente con cantidad 2 y peso 60 % muestra 120,00 % (en la cultura de la prueba).
+    <Fact>
+    Public Sub PacksyCombos_LaValidacionDePesoMultiplicaCantidadPorPeso()
+        Ejecutar("INSERT INTO dbo.T_DETALLE_COMBOSYPACKS (ITEM_ID_COMBO, ITEM_ID, CANTIDAD, PESO) VALUES (@p0, @p1, 2, 0.6)", "PK" & n, "CP" & n)
+        MostrarPagina(principal.Ventana.btnConfiguracionCombos)
+        Dim vistos = Responder(Sub() principal.Ventana.btnConfiguracionCombos.PerformClick())
+        Using f = Application.OpenForms.OfType(Of Pharma360.frmPacksyCombos)().Single()
+            Dim grilla = Celdas(f.T_POBLACIONXREPRESXVISITAGridControl)
+            Dim fila = grilla.Rows.Cast(Of DataGridViewRow)().Single(Function(r) Equals(r.Cells("colITEM_ID_COMBO").Value, "PK" & n))
+            Dim texto = CStr(fila.Cells("colPESOValidacion").FormattedValue)
+            Assert.True(1.2D.ToString("p2") = texto, texto & " | " & String.Join(" | ", vistos))
+        End Using
+    End Sub
+
 End Class

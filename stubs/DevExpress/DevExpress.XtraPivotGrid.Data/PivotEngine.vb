@@ -48,7 +48,7 @@ Namespace DevExpress.XtraPivotGrid.Data
         End Function
 
         ''' <summary>
-        ''' Evaluates a field expression ([Field] names, + - * /) with the data table's own expression engine, in a table of its
+        ''' Evaluates a field expression ([Field] names, + - * /, Iif, ToDecimal) with the data table's own expression engine, in a table of its
         ''' own that holds the row's values of the columns named: the bound table gets no column (a grid showing it would rebuild
         ''' its columns mid-paint, and end a new row still pending there).
         ''' </summary>
@@ -65,7 +65,7 @@ Namespace DevExpress.XtraPivotGrid.Data
                         If t.Columns.Contains(name) AndAlso Not calc.Columns.Contains(name) Then calc.Columns.Add(name, t.Columns(name).DataType)
                     Next
                     Try
-                        calc.Columns.Add("__expr", type, expr.Replace("Iif(", "IIF(").Replace("iif(", "IIF("))
+                        calc.Columns.Add("__expr", type, Text.RegularExpressions.Regex.Replace(expr, "\bToDecimal\(", "(", Text.RegularExpressions.RegexOptions.IgnoreCase).Replace("Iif(", "IIF(").Replace("iif(", "IIF("))
                         calc.Rows.Add()
                     Catch ex As Exception
                         calc = Nothing
