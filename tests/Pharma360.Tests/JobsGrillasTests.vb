@@ -176,6 +176,19 @@ Public Class JobsGrillasTests
         End Try
     End Sub
 
+    ' Rangos de pagos (Comisiones): los rangos de un tipo grabados 60 %, 100 % y 0 % se ven, tras refrescar, ordenados por el
+    ' rango inferior dentro de su tipo (la vista agrupa por tipo y ordena por el rango inferior).
+    <Fact>
+    Public Sub RangosPagos_LosRangosSeVenOrdenadosPorElRangoInferior()
+        For Each inferior In {0.6D, 1D, 0D}
+            Ejecutar("INSERT INTO dbo.T_RANGOS_PAGOS (tipo, rangoinferior, rangosuperior, porc) VALUES (@p0, @p1, @p2, 1)", "O" & n, inferior, inferior + 0.4D)
+        Next
+        MostrarPagina(P.GridContro_RangosPagos)
+        Responder(Sub() P.btnRefrescaRangosPagos.PerformClick())
+        Dim v = P.GridView15
+        Assert.Equal({0D, 0.6D, 1D}, Enumerable.Range(0, v.RowCount).Where(Function(i) CStr(v.GetRowCellValue(i, "tipo")) = "O" & n).Select(Function(i) CDec(v.GetRowCellValue(i, "rangoinferior"))))
+    End Sub
+
     ' El usuario hace clic con el ratón en la celda de la grilla.
     Private Shared Sub ClicIzquierdo(grilla As DataGridView, fila As Integer, columna As Integer)
         Dim celda = grilla.GetCellDisplayRectangle(columna, fila, False)

@@ -168,19 +168,20 @@ Namespace DevExpress.XtraGrid.Views.Base
             If _table IsNot Nothing Then RemoveHandler _table.TableClearing, AddressOf Table_Clearing
             _table = If(_bs Is Nothing OrElse Not TypeOf _bs.List Is DataView, Nothing, DirectCast(_bs.List, DataView).Table)
             If _table IsNot Nothing Then AddHandler _table.TableClearing, AddressOf Table_Clearing
-            SortByGroups()
+            SortRows()
         End Sub
 
-        ' The grouped columns (the first GroupCount of SortInfo) sort the rows, in group order, as DevExpress sorts them
-        ' before grouping (the stand-in draws no group rows); once the list has their fields.
+        ' The grouped columns (the first GroupCount of SortInfo) group the rows (the stand-in draws no group rows).
         Private Function GroupColumns() As List(Of GridColumn)
             Return SortInfo.Take(GroupCount).Select(Function(s) s.Column).ToList()
         End Function
 
-        Private Sub SortByGroups()
-            If _bs Is Nothing OrElse Not _bs.SupportsSorting OrElse GroupCount = 0 OrElse GroupColumns().Any(Function(c) Props().Find(c.FieldName, True) Is Nothing) Then Return
-            Dim orden = String.Join(", ", SortInfo.Take(GroupCount).Select(Function(s) s.Column.FieldName & If(s.SortOrder = ColumnSortOrder.Descending, " DESC", "")))
-            If _bs.Sort <> orden Then _bs.Sort = orden
+        ' The rows are sorted by every SortInfo column, the grouped ones first, each in its SortOrder, as DevExpress sorts
+        ' them; by those whose fields the list already has.
+        Private Sub SortRows()
+            If _bs Is Nothing OrElse Not _bs.SupportsSorting Then Return
+            Dim orden = String.Join(", ", SortInfo.TakeWhile(Function(s) Props().Find(s.Column.FieldName, True) IsNot Nothing).Select(Function(s) s.Column.FieldName & If(s.SortOrder = ColumnSortOrder.Descending, " DESC", "")))
+            If orden <> "" AndAlso _bs.Sort <> orden Then _bs.Sort = orden
         End Sub
 
         Private Sub Bs_ListChanged(sender As Object, e As ListChangedEventArgs)
@@ -1123,6 +1124,9 @@ Namespace DevExpress.XtraGrid.Views.Base
             Dim c As New CancelEventArgs()
             RaiseEvent ShowingEditor(Me, c)
             e.Cancel = c.Cancel
+            ' The row is edited until it is left, as under DevExpress: a sorted list moves it only then (Mono's grid moved it
+            ' under its open cell, and failed).
+            If Not e.Cancel Then TryCast(GetRow(e.RowIndex), IEditableObject)?.BeginEdit()
         End Sub
 
         Private Sub Dgv_CellValidating(sender As Object, e As DataGridViewCellValidatingEventArgs)
