@@ -59,11 +59,7 @@ Public Class JobsImpresionTests
     ' siguientes, cada una con el médico otra vez, y cada celda lleva su número entero (12, 0,25).
     <Fact>
     Public Sub ProductividadRecetaria_ElPdfSigueEnOtrasPaginasConLasCeldasEnteras()
-        Dim seg = v.VentaDeLinea(n.ToString("X5"), "RI" & n, "RP" & n)
-        Ejecutar("UPDATE dbo.T_ITEMS SET COD_PRESENTACION_RX = @p1 WHERE ITEM_COD = @p0", "RI" & n, n)
-        For Each par In {({n, 3}), ({-n, 9})}
-            Ejecutar("INSERT INTO prescr.T_FACT_AUDITRX (ANIO, MES, fecha_ord, cod_medico_auditoria, cod_presentacion, COD_SEG, COD_COLAB, PRESCRIPCIONES) VALUES (2031, 'Marzo', @p0, @p1, @p2, @p3, @p4, @p5)", #3/1/2031#, "MD" & n, par(0), seg, n, par(1))
-        Next
+        v.RecetasDeLinea(n.ToString("X5"), "RI" & n, "RP" & n, "MD" & n, #3/1/2031#, "Marzo", 3, 9)
         v.EnviarReporteEnPdf(Pharma360.My.Resources.recurso_reporte_ProductividadRecetaria_nombre)
         Dim mensaje = MailTests.CorreoRecibido("reporte" & n & "@localhost")
         Dim parte = Regex.Match(mensaje, "(?i)content-type: application/pdf[\s\S]*?\r?\n\r?\n([A-Za-z0-9+/=\r\n]+)")
@@ -88,16 +84,24 @@ Public Class JobsImpresionTests
         For Each par In {({#2/1/2031#, 222}), ({#3/1/2031#, 555})}
             Ejecutar("INSERT INTO dbo.T_ROTACION_FACT (ANIO, MES, fecha_ord, COD_ITEM, COD_CLIDISTRIB, POBL_COD, UNIDADES, VALORES) VALUES (2031, 'M', @p0, @p1, 'C', @p2, 5, @p3)", par(0), item, pob, par(1))
         Next
+        Dim texto = EjecutarEnHub(principal.Ventana.UserControlAnaliticsBIP3601.NavBar_Item_ReporteGerencialVentasRotacion, lin, pob)
+        Assert.Matches("(?m)^LINEA " & lin & " +REGION " & pob & " +LINEA " & lin & " +SEG " & lin & " .*? 0 +0 +555 +555 ", texto)
+    End Sub
+
+    ' Ejecuta el reporte desde el botón de ejecución de la plataforma de reportes con la línea y la región de la población
+    ' pob, corte a marzo de 2031 (enviado al colaborador n si enviar), y devuelve los textos de las vistas que abre.
+    Private Function EjecutarEnHub(reporte As DevExpress.XtraNavBar.NavBarItem, lin As String, pob As String, Optional enviar As Boolean = False) As String
         Ejecutar("INSERT INTO prescr.T_FICHERO (nombre, descripcion, valido_desde, valido_hasta, vigente) VALUES (@p0, 'F', @p1, @p1, 1)", "Fichero " & n, #3/1/2031#)
         Dim uc = principal.Ventana.UserControlAnaliticsBIP3601
         MostrarPagina(uc)
         Responder(Sub() uc.ButtonRefresh.PerformClick())
-        Responder(Sub() Call New DevExpress.XtraNavBar.NavBarItemLink(uc.NavBar_Item_ReporteGerencialVentasRotacion).PerformClick())
+        Responder(Sub() Call New DevExpress.XtraNavBar.NavBarItemLink(reporte).PerformClick())
         uc.ComboBox_fechaCorteInicio_Reportes.Text = #3/20/2031#.ToShortDateString()
-        For Each par In {({uc.ListBox_LineasNegocio_Reportes, "COD_LINEA", lin}), ({uc.ListBox_Regiones_Reportes, "REGION", "REGION " & pob})}
+        For Each par In {({uc.ListBox_LineasNegocio_Reportes, "COD_LINEA", lin}), ({uc.ListBox_Regiones_Reportes, "REGION", "REGION " & pob}), ({uc.ListBox_ColaboradoresContactosNotificaciones, "CODIGO", n.ToString()})}.Take(If(enviar, 3, 2))
             Dim lista As DevExpress.XtraEditors.CheckedListBoxControl = par(0)
             lista.SetItemChecked(lista.Items.Cast(Of DataRowView)().ToList().FindIndex(Function(r) Convert.ToString(r(par(1))) = par(2)), True)
         Next
+        uc.CheckBox_enviaMail_Reportes.Checked = enviar
         Dim antes = Application.OpenForms.Cast(Of Form)().ToList()
         Dim directorio = Environment.CurrentDirectory
         Environment.CurrentDirectory = AppDomain.CurrentDomain.BaseDirectory
@@ -108,32 +112,12 @@ Public Class JobsImpresionTests
         End Try
         Dim texto = String.Join(vbLf, Application.OpenForms.Cast(Of Form)().Except(antes).Select(Function(f) f.Controls(0).Text))
         For Each vista In Application.OpenForms.Cast(Of Form)().Except(antes).ToList() : vista.Close() : Next
-        Assert.Matches("(?m)^LINEA " & lin & " +REGION " & pob & " +LINEA " & lin & " +SEG " & lin & " .*? 0 +0 +555 +555 ", texto)
-    End Sub
+        Return texto
+    End Function
 
-    ' Ejecuta el reporte desde el botón de ejecución de la plataforma de reportes con la línea y la región de la población
-    ' pob, corte a marzo de 2031, enviado al colaborador n, y devuelve los textos del PDF que le llega, unidos por "|".
+    ' El mismo reporte enviado al colaborador n: los textos del PDF que le llega, unidos por "|".
     Private Function PdfDelHub(reporte As DevExpress.XtraNavBar.NavBarItem, lin As String, pob As String) As String
-        Ejecutar("INSERT INTO prescr.T_FICHERO (nombre, descripcion, valido_desde, valido_hasta, vigente) VALUES (@p0, 'F', @p1, @p1, 1)", "Fichero " & n, #3/1/2031#)
-        Dim uc = principal.Ventana.UserControlAnaliticsBIP3601
-        MostrarPagina(uc)
-        Responder(Sub() uc.ButtonRefresh.PerformClick())
-        Responder(Sub() Call New DevExpress.XtraNavBar.NavBarItemLink(reporte).PerformClick())
-        uc.ComboBox_fechaCorteInicio_Reportes.Text = #3/20/2031#.ToShortDateString()
-        For Each par In {({uc.ListBox_LineasNegocio_Reportes, "COD_LINEA", lin}), ({uc.ListBox_Regiones_Reportes, "REGION", "REGION " & pob}), ({uc.ListBox_ColaboradoresContactosNotificaciones, "CODIGO", n.ToString()})}
-            Dim lista As DevExpress.XtraEditors.CheckedListBoxControl = par(0)
-            lista.SetItemChecked(lista.Items.Cast(Of DataRowView)().ToList().FindIndex(Function(r) Convert.ToString(r(par(1))) = par(2)), True)
-        Next
-        uc.CheckBox_enviaMail_Reportes.Checked = True
-        Dim antes = Application.OpenForms.Cast(Of Form)().ToList()
-        Dim directorio = Environment.CurrentDirectory
-        Environment.CurrentDirectory = AppDomain.CurrentDomain.BaseDirectory
-        Try
-            Responder(Sub() uc.btnCentralEjecucionReportes.PerformClick())
-        Finally
-            Environment.CurrentDirectory = directorio
-        End Try
-        For Each vista In Application.OpenForms.Cast(Of Form)().Except(antes).ToList() : vista.Close() : Next
+        EjecutarEnHub(reporte, lin, pob, True)
         Dim parte = Regex.Match(MailTests.CorreoRecibido("reporte" & n & "@localhost"), "(?i)content-type: application/pdf[\s\S]*?\r?\n\r?\n([A-Za-z0-9+/=\r\n]+)")
         Dim textos As New List(Of String)
         Using s As New MemoryStream(Convert.FromBase64String(Regex.Replace(parte.Groups(1).Value, "\s", "")))
@@ -149,11 +133,7 @@ Public Class JobsImpresionTests
     <Fact>
     Public Sub HubFuerzaVentasSinDDD_ElGraficoRXImprimeLaboratorioYMercado()
         Dim lin = n.ToString("X5"), pob = "XP" & n
-        Dim seg = v.VentaDeLinea(lin, "XI" & n, pob)
-        Ejecutar("UPDATE dbo.T_ITEMS SET COD_PRESENTACION_RX = @p1 WHERE ITEM_COD = @p0", "XI" & n, n)
-        For Each par In {({n, 3}), ({-n, 9})}
-            Ejecutar("INSERT INTO prescr.T_FACT_AUDITRX (ANIO, MES, fecha_ord, cod_medico_auditoria, cod_presentacion, COD_SEG, COD_COLAB, PRESCRIPCIONES) VALUES (2031, 'Marzo', @p0, @p1, @p2, @p3, @p4, @p5)", #3/1/2031#, "MX" & n, par(0), seg, n, par(1))
-        Next
+        v.RecetasDeLinea(lin, "XI" & n, pob, "MX" & n, #3/1/2031#, "Marzo", 3, 9)
         Dim textos = PdfDelHub(principal.Ventana.UserControlAnaliticsBIP3601.NavBar_Item_ReporteFFVV_Integral_sinDDD, lin, pob)
         Assert.Matches("\|RX Mdo MTD\|RX Lab MTD\|[^|]*\|12\|3\|", textos)
     End Sub

@@ -11,15 +11,20 @@ Public Class JobsPesosAuditoriaTests
         ConectarAdministrador(conectado)
     End Sub
 
+    ' Un peso (100 %, válido) del colaborador n en enero de un año propio, y la ventana de pesos abierta en esa versión.
+    Private Function PesosDeEnero() As Pharma360.frmPesosPorcentualesDistribucionColaboradoresxPoblacion
+        Dim anio = 9000 + n Mod 900
+        Ejecutar("INSERT INTO dbo.T_PORCENTAJESDISTRIBUCION_REPSXPOBLACION (ANIO, MES, COD_LINEA, COD_SEG, COD_POBL, COD_COLAB, COD_SUP, COD_LINEA_QUEAPOYA, COD_SEG_QUEAPOYA, TIPO, PORCENTAJE_AJUSTADO, VALIDACION, USUARIO) VALUES (@p0, 'Enero', 'L', @p1, 'P', @p1, @p1, 'L', @p1, 'SEDE', 100, 1, 'admin')", anio, n)
+        Dim f = Abrir(New Pharma360.frmPesosPorcentualesDistribucionColaboradoresxPoblacion())
+        Responder(Sub() f.cmbVersionPesosPorcentualesRedistribucion.SelectedIndex = f.cmbVersionPesosPorcentualesRedistribucion.FindStringExact("Enero-" & anio))
+        Return f
+    End Function
+
     ' Pesos de distribución: tras una grabación rechazada ("no suman 100", un solo peso de 50), el peso corregido se graba
     ' con el mismo botón, sin error de concurrencia.
     <Fact>
     Public Sub PesosDistribucion_LaCorreccionTrasUnRechazoSeGraba()
-        Dim anio = 9000 + n Mod 900
-        Ejecutar("INSERT INTO dbo.T_PORCENTAJESDISTRIBUCION_REPSXPOBLACION (ANIO, MES, COD_LINEA, COD_SEG, COD_POBL, COD_COLAB, COD_SUP, COD_LINEA_QUEAPOYA, COD_SEG_QUEAPOYA, TIPO, PORCENTAJE_AJUSTADO, VALIDACION, USUARIO) VALUES (@p0, 'Enero', 'L', @p1, 'P', @p1, @p1, 'L', @p1, 'SEDE', 100, 1, 'admin')", anio, n)
-        Using f = Abrir(New Pharma360.frmPesosPorcentualesDistribucionColaboradoresxPoblacion())
-            Dim cmb = f.cmbVersionPesosPorcentualesRedistribucion
-            Responder(Sub() cmb.SelectedIndex = cmb.FindStringExact("Enero-" & anio))
+        Using f = PesosDeEnero()
             Dim v = f.DataGridView_Porcentajes_tabla
             v.SetRowCellValue(0, "PORCENTAJE_AJUSTADO", 50D)
             Dim vistos = Responder(Sub() f.btnGrabapesosporcentualesLineasApoyo.PerformClick())
@@ -28,7 +33,7 @@ Public Class JobsPesosAuditoriaTests
             vistos = Responder(Sub() f.btnGrabapesosporcentualesLineasApoyo.PerformClick())
             Assert.False(vistos.Any(Function(m) m.Contains("Concurrency")), String.Join(" | ", vistos))
         End Using
-        Assert.Equal(100D, CDec(Ejecutar("SELECT PORCENTAJE_AJUSTADO FROM dbo.T_PORCENTAJESDISTRIBUCION_REPSXPOBLACION WHERE ANIO = @p0 AND COD_COLAB = @p1", anio, n)))
+        Assert.Equal(100D, CDec(Ejecutar("SELECT PORCENTAJE_AJUSTADO FROM dbo.T_PORCENTAJESDISTRIBUCION_REPSXPOBLACION WHERE COD_COLAB = @p0", n)))
     End Sub
 
     ' Pesos de distribución (issue 44): la sincronización da a las filas de dos representantes que visitan la población con un
@@ -68,11 +73,7 @@ Public Class JobsPesosAuditoriaTests
     ' quedan en el panel de agrupación de la grilla, sobre sus encabezados: la primera fila de datos empieza debajo de ellos.
     <Fact>
     Public Sub PesosDistribucion_LaPrimeraFilaQuedaDebajoDelPanelDeAgrupacion()
-        Dim anio = 9000 + n Mod 900
-        Ejecutar("INSERT INTO dbo.T_PORCENTAJESDISTRIBUCION_REPSXPOBLACION (ANIO, MES, COD_LINEA, COD_SEG, COD_POBL, COD_COLAB, COD_SUP, COD_LINEA_QUEAPOYA, COD_SEG_QUEAPOYA, TIPO, PORCENTAJE_AJUSTADO, VALIDACION, USUARIO) VALUES (@p0, 'Enero', 'L', @p1, 'P', @p1, @p1, 'L', @p1, 'SEDE', 100, 1, 'admin')", anio, n)
-        Using f = Abrir(New Pharma360.frmPesosPorcentualesDistribucionColaboradoresxPoblacion())
-            Dim cmb = f.cmbVersionPesosPorcentualesRedistribucion
-            Responder(Sub() cmb.SelectedIndex = cmb.FindStringExact("Enero-" & anio))
+        Using f = PesosDeEnero()
             Dim g = Celdas(f.GridControlConfiguracionPorcentajesPesosRepsPoblSegmentos)
             Dim fila = g.RectangleToScreen(g.GetRowDisplayRectangle(0, False))
             Assert.True(fila.Height > 0, "la primera fila no se ve")

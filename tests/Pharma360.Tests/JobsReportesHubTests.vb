@@ -98,11 +98,7 @@ Public Class JobsReportesHubTests
     ' mercado (3 + 9); el código del colaborador no se suma como una medida.
     <Fact>
     Public Sub ProductividadRecetaria_ImprimeLasPrescripcionesDelColaborador()
-        Dim seg = v.VentaDeLinea(n.ToString("X5"), "RI" & n, "RP" & n)
-        Ejecutar("UPDATE dbo.T_ITEMS SET COD_PRESENTACION_RX = @p1 WHERE ITEM_COD = @p0", "RI" & n, n)
-        For Each par In {({n, 3}), ({-n, 9})}
-            Ejecutar("INSERT INTO prescr.T_FACT_AUDITRX (ANIO, MES, fecha_ord, cod_medico_auditoria, cod_presentacion, COD_SEG, COD_COLAB, PRESCRIPCIONES) VALUES (2031, 'Marzo', @p0, @p1, @p2, @p3, @p4, @p5)", #3/1/2031#, "MD" & n, par(0), seg, n, par(1))
-        Next
+        v.RecetasDeLinea(n.ToString("X5"), "RI" & n, "RP" & n, "MD" & n, #3/1/2031#, "Marzo", 3, 9)
         Dim vistas As New List(Of String)
         v.EnviarReporteEnPdf(Pharma360.My.Resources.recurso_reporte_ProductividadRecetaria_nombre, vistas)
         Assert.Matches("MD" & n & " +0 +3 +12 +0[.,]25 ", vistas.Single())
@@ -113,11 +109,7 @@ Public Class JobsReportesHubTests
     ' primer mes del año fiscal (PERIODO_FISCAL_INICIO 1), imprime en las columnas del mes inicial 40, 30 y 75,0 %.
     <Fact>
     Public Sub Hub_ProductividadRecetariaImprimeElMesInicialDelAnioFiscal()
-        Dim seg = v.VentaDeLinea(n.ToString("X5"), "RE" & n, "RF" & n)
-        Ejecutar("UPDATE dbo.T_ITEMS SET COD_PRESENTACION_RX = @p1 WHERE ITEM_COD = @p0", "RE" & n, n)
-        For Each par In {({n, 30}), ({-n, 10})}
-            Ejecutar("INSERT INTO prescr.T_FACT_AUDITRX (ANIO, MES, fecha_ord, cod_medico_auditoria, cod_presentacion, COD_SEG, COD_COLAB, PRESCRIPCIONES) VALUES (2031, 'Enero', @p0, @p1, @p2, @p3, @p4, @p5)", #1/1/2031#, "ME" & n, par(0), seg, n, par(1))
-        Next
+        v.RecetasDeLinea(n.ToString("X5"), "RE" & n, "RF" & n, "ME" & n, #1/1/2031#, "Enero", 30, 10)
         Ejecutar("INSERT INTO prescr.T_CAMPANAS_PANELMEDICO (CODIGO_CAMPANA, NOMBRE_CAMPANA, FECHAINICIO, FECHAFINAL) VALUES (@p0, @p1, @p2, @p3)", n, "Campana " & n, #1/1/2031#, #12/31/2031#)
         Dim uc = P.UserControlAnaliticsBIP3601
         Dim vistas = EjecutarEnHub(uc.NavBar_Item_ReporteProductividadFFVV, Sub() Marcar(uc.ListBox_CampanasMedicas_Reportes, "CODIGO_CAMPANA", n))

@@ -279,6 +279,16 @@ Public Class JobsVentanaPrincipal2Tests
         Return seg
     End Function
 
+    ' La venta de VentaDeLinea con su ítem en la presentación RX n, y las prescripciones del médico en el mes (de 2031)
+    ' para el colaborador n: propias (presentación n, del laboratorio) y de otro laboratorio (presentación -n).
+    Friend Sub RecetasDeLinea(lin As String, item As String, pob As String, medico As String, fecha As Date, mes As String, propias As Integer, otras As Integer)
+        Dim seg = VentaDeLinea(lin, item, pob)
+        Ejecutar("UPDATE dbo.T_ITEMS SET COD_PRESENTACION_RX = @p1 WHERE ITEM_COD = @p0", item, n)
+        For Each par In {({n, propias}), ({-n, otras})}
+            Ejecutar("INSERT INTO prescr.T_FACT_AUDITRX (ANIO, MES, fecha_ord, cod_medico_auditoria, cod_presentacion, COD_SEG, COD_COLAB, PRESCRIPCIONES) VALUES (2031, @p6, @p0, @p1, @p2, @p3, @p4, @p5)", fecha, medico, par(0), seg, n, par(1), mes)
+        Next
+    End Sub
+
     ' Reporte estratégico de venta directa: con la venta propia de una población filtrada, la vista previa muestra su región
     ' y el PDF del reporte llega por correo al contacto elegido; sin destinatarios elegidos no se genera nada.
     <Fact>
