@@ -88,36 +88,19 @@ Public Class JobsImpresionTests
         Assert.Matches("(?m)^LINEA " & lin & " +REGION " & pob & " +LINEA " & lin & " +SEG " & lin & " .*? 0 +0 +555 +555 ", texto)
     End Sub
 
-    ' Ejecuta el reporte desde el botón de ejecución de la plataforma de reportes con la línea y la región de la población
-    ' pob, corte a marzo de 2031 (enviado al colaborador n si enviar), y devuelve los textos de las vistas que abre.
-    Private Function EjecutarEnHub(reporte As DevExpress.XtraNavBar.NavBarItem, lin As String, pob As String, Optional enviar As Boolean = False) As String
-        Ejecutar("INSERT INTO prescr.T_FICHERO (nombre, descripcion, valido_desde, valido_hasta, vigente) VALUES (@p0, 'F', @p1, @p1, 1)", "Fichero " & n, #3/1/2031#)
+    ' Ejecuta el reporte desde la plataforma de reportes (JobsVentanaPrincipal2Tests.EjecutarEnHub: corte a marzo de 2031,
+    ' enviado al colaborador n) con la línea y la región de la población pob, y devuelve los textos de sus vistas previas.
+    Private Function EjecutarEnHub(reporte As DevExpress.XtraNavBar.NavBarItem, lin As String, pob As String) As String
         Dim uc = principal.Ventana.UserControlAnaliticsBIP3601
-        MostrarPagina(uc)
-        Responder(Sub() uc.ButtonRefresh.PerformClick())
-        Responder(Sub() Call New DevExpress.XtraNavBar.NavBarItemLink(reporte).PerformClick())
-        uc.ComboBox_fechaCorteInicio_Reportes.Text = #3/20/2031#.ToShortDateString()
-        For Each par In {({uc.ListBox_LineasNegocio_Reportes, "COD_LINEA", lin}), ({uc.ListBox_Regiones_Reportes, "REGION", "REGION " & pob}), ({uc.ListBox_ColaboradoresContactosNotificaciones, "CODIGO", n.ToString()})}.Take(If(enviar, 3, 2))
-            Dim lista As DevExpress.XtraEditors.CheckedListBoxControl = par(0)
-            lista.SetItemChecked(lista.Items.Cast(Of DataRowView)().ToList().FindIndex(Function(r) Convert.ToString(r(par(1))) = par(2)), True)
-        Next
-        uc.CheckBox_enviaMail_Reportes.Checked = enviar
-        Dim antes = Application.OpenForms.Cast(Of Form)().ToList()
-        Dim directorio = Environment.CurrentDirectory
-        Environment.CurrentDirectory = AppDomain.CurrentDomain.BaseDirectory
-        Try
-            Responder(Sub() uc.btnCentralEjecucionReportes.PerformClick())
-        Finally
-            Environment.CurrentDirectory = directorio
-        End Try
-        Dim texto = String.Join(vbLf, Application.OpenForms.Cast(Of Form)().Except(antes).Select(Function(f) f.Controls(0).Text))
-        For Each vista In Application.OpenForms.Cast(Of Form)().Except(antes).ToList() : vista.Close() : Next
-        Return texto
+        Return String.Join(vbLf, v.EjecutarEnHub(reporte, Sub()
+                                                              Marcar(uc.ListBox_LineasNegocio_Reportes, "COD_LINEA", lin)
+                                                              Marcar(uc.ListBox_Regiones_Reportes, "REGION", "REGION " & pob)
+                                                          End Sub))
     End Function
 
-    ' El mismo reporte enviado al colaborador n: los textos del PDF que le llega, unidos por "|".
+    ' Los textos del PDF del reporte que le llega al colaborador n, unidos por "|".
     Private Function PdfDelHub(reporte As DevExpress.XtraNavBar.NavBarItem, lin As String, pob As String) As String
-        EjecutarEnHub(reporte, lin, pob, True)
+        EjecutarEnHub(reporte, lin, pob)
         Dim parte = Regex.Match(MailTests.CorreoRecibido("reporte" & n & "@localhost"), "(?i)content-type: application/pdf[\s\S]*?\r?\n\r?\n([A-Za-z0-9+/=\r\n]+)")
         Dim textos As New List(Of String)
         Using s As New MemoryStream(Convert.FromBase64String(Regex.Replace(parte.Groups(1).Value, "\s", "")))

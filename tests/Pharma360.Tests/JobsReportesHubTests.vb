@@ -24,50 +24,6 @@ Public Class JobsReportesHubTests
         End Get
     End Property
 
-    ' El texto que muestra un control, con el de sus controles hijos.
-    Private Shared Function Texto(c As Control) As String
-        Return c.Text & vbLf & String.Join(vbLf, c.Controls.Cast(Of Control)().Select(AddressOf Texto))
-    End Function
-
-    Private Shared Sub Marcar(lista As DevExpress.XtraEditors.CheckedListBoxControl, columna As String, valor As Object)
-        Dim i = lista.Items.Cast(Of DataRowView)().ToList().FindIndex(Function(r) Convert.ToString(r(columna)) = Convert.ToString(valor))
-        Assert.True(i >= 0, valor & " no está en la lista")
-        lista.SetItemChecked(i, True)
-    End Sub
-
-    ' En la plataforma de reportes el usuario elige el reporte, ve su botón de ejecución, marca al colaborador n, el
-    ' corte de marzo de 2031 y el envío por correo (y lo que "elegir" marque) y lo ejecuta; cierra las vistas previas y
-    ' devuelve su texto, y comprueba que el PDF le llegó al colaborador.
-    Private Function EjecutarEnHub(reporte As DevExpress.XtraNavBar.NavBarItem, Optional elegir As Action = Nothing) As List(Of String)
-        Dim uc = P.UserControlAnaliticsBIP3601
-        Ejecutar("INSERT INTO prescr.T_FICHERO (nombre, descripcion, valido_desde, valido_hasta, vigente) VALUES (@p0, 'F', @p1, @p1, 1)", "Fichero " & n, #3/1/2031#)
-        MostrarPagina(uc)
-        Responder(Sub() uc.ButtonRefresh.PerformClick())
-        Responder(Sub() Call New DevExpress.XtraNavBar.NavBarItemLink(reporte).PerformClick())
-        Assert.True(uc.btnCentralEjecucionReportes.Visible, "el botón de ejecución no se muestra")
-        uc.ComboBox_fechaCorteInicio_Reportes.Text = #3/20/2031#.ToShortDateString()
-        Marcar(uc.ListBox_ColaboradoresContactosNotificaciones, "CODIGO", n)
-        uc.CheckBox_enviaMail_Reportes.Checked = True
-        elegir?.Invoke()
-        Dim antes = Application.OpenForms.Cast(Of Form)().ToList()
-        Dim directorio = Environment.CurrentDirectory
-        Environment.CurrentDirectory = AppDomain.CurrentDomain.BaseDirectory
-        Try
-            Assert.Contains(Responder(Sub() uc.btnCentralEjecucionReportes.PerformClick()), Function(t) t.Contains(Pharma360.My.Resources.mensaje_mensaje_informacionEnviadaexitosamenteDetalle))
-        Finally
-            Environment.CurrentDirectory = directorio
-        End Try
-        Dim vistas As New List(Of String)
-        For Each vista In Application.OpenForms.Cast(Of Form)().Except(antes).ToList()
-            vistas.Add(Texto(vista))
-            vista.Close()
-        Next
-        Dim mensaje = MailTests.CorreoRecibido("reporte" & n & "@localhost")
-        Assert.NotNull(mensaje)
-        Assert.Matches("(?im)^content-type: application/pdf", mensaje)
-        Return vistas
-    End Function
-
     ' Reporte gerencial desde la plataforma de reportes: se muestra su botón de ejecución y, con la línea y la región de
     ' la venta propia marcadas, se genera y llega en PDF al colaborador.
     <Fact>
@@ -75,7 +31,7 @@ Public Class JobsReportesHubTests
         Dim lin = n.ToString("X5"), pob = "HP" & n
         v.VentaDeLinea(lin, "HI" & n, pob)
         Dim uc = P.UserControlAnaliticsBIP3601
-        Dim vistas = EjecutarEnHub(uc.NavBar_Item_ReporteGerencialVentasRotacion, Sub()
+        Dim vistas = v.EjecutarEnHub(uc.NavBar_Item_ReporteGerencialVentasRotacion, Sub()
                                                                                      Marcar(uc.ListBox_LineasNegocio_Reportes, "COD_LINEA", lin)
                                                                                      Marcar(uc.ListBox_Regiones_Reportes, "REGION", "REGION " & pob)
                                                                                  End Sub)
@@ -87,7 +43,7 @@ Public Class JobsReportesHubTests
     <Fact>
     Public Sub Hub_ReporteCrystalDeComisionesSeMuestraConSusParametrosYSeEnvia()
         v.VentaDeLinea(n.ToString("X5"), "CI" & n, "CP" & n)
-        Dim vistas = EjecutarEnHub(P.UserControlAnaliticsBIP3601.NavBar_Item_ReporteFFVVComisionesColaboradores_Modelo3)
+        Dim vistas = v.EjecutarEnHub(P.UserControlAnaliticsBIP3601.NavBar_Item_ReporteFFVVComisionesColaboradores_Modelo3)
         Dim ventas = vistas.Single(Function(t) t.Contains("rpt_IncentivoPreviewResumenModeloNORREFEN_VentasxColaborador"))
         Assert.Contains("p_codColaborador: " & n, ventas)
         Assert.Contains("p_anio: 2031", ventas)
@@ -112,7 +68,7 @@ Public Class JobsReportesHubTests
         v.RecetasDeLinea(n.ToString("X5"), "RE" & n, "RF" & n, "ME" & n, #1/1/2031#, "Enero", 30, 10)
         Ejecutar("INSERT INTO prescr.T_CAMPANAS_PANELMEDICO (CODIGO_CAMPANA, NOMBRE_CAMPANA, FECHAINICIO, FECHAFINAL) VALUES (@p0, @p1, @p2, @p3)", n, "Campana " & n, #1/1/2031#, #12/31/2031#)
         Dim uc = P.UserControlAnaliticsBIP3601
-        Dim vistas = EjecutarEnHub(uc.NavBar_Item_ReporteProductividadFFVV, Sub() Marcar(uc.ListBox_CampanasMedicas_Reportes, "CODIGO_CAMPANA", n))
+        Dim vistas = v.EjecutarEnHub(uc.NavBar_Item_ReporteProductividadFFVV, Sub() Marcar(uc.ListBox_CampanasMedicas_Reportes, "CODIGO_CAMPANA", n))
         Assert.Matches("ME" & n & " +40 +30 +40 +0[.,]75 +30 +75[.,]0 ?% ", vistas.Single(Function(t) t.Contains("ME" & n)))
     End Sub
 

@@ -279,6 +279,50 @@ Public Class JobsVentanaPrincipal2Tests
         Return seg
     End Function
 
+    ' El texto que muestra un control, con el de sus controles hijos.
+    Private Shared Function Texto(c As Control) As String
+        Return c.Text & vbLf & String.Join(vbLf, c.Controls.Cast(Of Control)().Select(AddressOf Texto))
+    End Function
+
+    Friend Shared Sub Marcar(lista As DevExpress.XtraEditors.CheckedListBoxControl, columna As String, valor As Object)
+        Dim i = lista.Items.Cast(Of DataRowView)().ToList().FindIndex(Function(r) Convert.ToString(r(columna)) = Convert.ToString(valor))
+        Assert.True(i >= 0, valor & " no está en la lista")
+        lista.SetItemChecked(i, True)
+    End Sub
+
+    ' En la plataforma de reportes el usuario elige el reporte, ve su botón de ejecución, marca al colaborador n, el
+    ' corte de marzo de 2031 y el envío por correo (y lo que "elegir" marque) y lo ejecuta; cierra las vistas previas y
+    ' devuelve su texto, y comprueba que el PDF le llegó al colaborador.
+    Friend Function EjecutarEnHub(reporte As DevExpress.XtraNavBar.NavBarItem, Optional elegir As Action = Nothing) As List(Of String)
+        Dim uc = P.UserControlAnaliticsBIP3601
+        Ejecutar("INSERT INTO prescr.T_FICHERO (nombre, descripcion, valido_desde, valido_hasta, vigente) VALUES (@p0, 'F', @p1, @p1, 1)", "Fichero " & n, #3/1/2031#)
+        MostrarPagina(uc)
+        Responder(Sub() uc.ButtonRefresh.PerformClick())
+        Responder(Sub() Call New DevExpress.XtraNavBar.NavBarItemLink(reporte).PerformClick())
+        Assert.True(uc.btnCentralEjecucionReportes.Visible, "el botón de ejecución no se muestra")
+        uc.ComboBox_fechaCorteInicio_Reportes.Text = #3/20/2031#.ToShortDateString()
+        Marcar(uc.ListBox_ColaboradoresContactosNotificaciones, "CODIGO", n)
+        uc.CheckBox_enviaMail_Reportes.Checked = True
+        elegir?.Invoke()
+        Dim antes = Application.OpenForms.Cast(Of Form)().ToList()
+        Dim directorio = Environment.CurrentDirectory
+        Environment.CurrentDirectory = AppDomain.CurrentDomain.BaseDirectory
+        Try
+            Assert.Contains(Responder(Sub() uc.btnCentralEjecucionReportes.PerformClick()), Function(t) t.Contains(Pharma360.My.Resources.mensaje_mensaje_informacionEnviadaexitosamenteDetalle))
+        Finally
+            Environment.CurrentDirectory = directorio
+        End Try
+        Dim vistas As New List(Of String)
+        For Each vista In Application.OpenForms.Cast(Of Form)().Except(antes).ToList()
+            vistas.Add(Texto(vista))
+            vista.Close()
+        Next
+        Dim mensaje = MailTests.CorreoRecibido("reporte" & n & "@localhost")
+        Assert.NotNull(mensaje)
+        Assert.Matches("(?im)^content-type: application/pdf", mensaje)
+        Return vistas
+    End Function
+
     ' La venta de VentaDeLinea con su ítem en la presentación RX n, y las prescripciones del médico en el mes (de 2031)
     ' para el colaborador n: propias (presentación n, del laboratorio) y de otro laboratorio (presentación -n).
     Friend Sub RecetasDeLinea(lin As String, item As String, pob As String, medico As String, fecha As Date, mes As String, propias As Integer, otras As Integer)

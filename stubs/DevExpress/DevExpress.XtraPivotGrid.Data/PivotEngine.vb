@@ -47,6 +47,12 @@ Namespace DevExpress.XtraPivotGrid.Data
             Return v
         End Function
 
+        ' The criteria functions the program's expressions use, in the data table's expression language: Iif as IIF, and
+        ' ToDecimal(x) as (x).
+        Private Shared Function AsDataColumnExpression(expr As String) As String
+            Return Text.RegularExpressions.Regex.Replace(expr, "\bToDecimal\(", "(", Text.RegularExpressions.RegexOptions.IgnoreCase).Replace("Iif(", "IIF(").Replace("iif(", "IIF(")
+        End Function
+
         ''' <summary>
         ''' Evaluates a field expression ([Field] names, + - * /, Iif, ToDecimal) with the data table's own expression engine, in a table of its
         ''' own that holds the row's values of the columns named: the bound table gets no column (a grid showing it would rebuild
@@ -65,7 +71,7 @@ Namespace DevExpress.XtraPivotGrid.Data
                         If t.Columns.Contains(name) AndAlso Not calc.Columns.Contains(name) Then calc.Columns.Add(name, t.Columns(name).DataType)
                     Next
                     Try
-                        calc.Columns.Add("__expr", type, Text.RegularExpressions.Regex.Replace(expr, "\bToDecimal\(", "(", Text.RegularExpressions.RegexOptions.IgnoreCase).Replace("Iif(", "IIF(").Replace("iif(", "IIF("))
+                        calc.Columns.Add("__expr", type, AsDataColumnExpression(expr))
                         calc.Rows.Add()
                     Catch ex As Exception
                         calc = Nothing
@@ -212,7 +218,7 @@ Namespace DevExpress.XtraPivotGrid.Data
         Private Shared Function EvalSummaryExpression(expr As String, rows As List(Of DataRowView), fields As IEnumerable(Of PivotGridField)) As Object
             Dim formula = SummaryCall.Replace(expr, Function(m) SummaryOf(m, rows, fields))
             Try
-                Dim v = New DataTable().Compute(Text.RegularExpressions.Regex.Replace(formula, "\bToDecimal\(", "(", Text.RegularExpressions.RegexOptions.IgnoreCase).Replace("Iif(", "IIF("), "")
+                Dim v = New DataTable().Compute(AsDataColumnExpression(formula), "")
                 Return If(v Is DBNull.Value, Nothing, CObj(Convert.ToDecimal(v)))
             Catch ex As Exception
                 Return Nothing
