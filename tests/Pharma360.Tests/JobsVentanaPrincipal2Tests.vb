@@ -312,6 +312,11 @@ Public Class JobsVentanaPrincipal2Tests
         Finally
             Environment.CurrentDirectory = directorio
         End Try
+        Return CerrarVistasConCorreo(antes)
+    End Function
+
+    ' Cierra las vistas previas abiertas después de antes, devuelve su texto y comprueba que el PDF le llegó al colaborador n.
+    Private Function CerrarVistasConCorreo(antes As List(Of Form)) As List(Of String)
         Dim vistas As New List(Of String)
         For Each vista In Application.OpenForms.Cast(Of Form)().Except(antes).ToList()
             vistas.Add(Texto(vista))
@@ -398,13 +403,7 @@ Public Class JobsVentanaPrincipal2Tests
             Environment.CurrentDirectory = directorio
             Pharma360.vg_array_colaboradoresaenviarmail = Nothing
         End Try
-        For Each vista In Application.OpenForms.Cast(Of Form)().Except(antes).ToList()
-            If vistas IsNot Nothing Then vistas.Add(vista.Controls(0).Text)
-            vista.Close()
-        Next
-        Dim mensaje = MailTests.CorreoRecibido("reporte" & n & "@localhost")
-        Assert.NotNull(mensaje)
-        Assert.Matches("(?im)^content-type: application/pdf", mensaje)
+        vistas?.AddRange(CerrarVistasConCorreo(antes))
         Return vistos
     End Function
 #End Region
