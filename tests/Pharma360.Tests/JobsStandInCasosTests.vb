@@ -123,6 +123,32 @@ Public Class JobsStandInCasosTests
         End Try
     End Sub
 
+    ' Usuarios por grupo: el nombre del grupo escrito en la fila nueva, dejada con un clic en otra grilla (sin Enter), se
+    ' graba con el código del grupo.
+    <Fact>
+    Public Sub UsuariosxGrupo_GrupoEscritoYDejadoSeGraba()
+        Dim seguridad = CStr(Pharma360.My.MySettings.Default("Pharma360SeguridadConnectionString"))
+        Dim usuario = CInt(EjecutarEn(seguridad, "INSERT INTO dbo.Users (UserName, Password, FirstName, LastName, CodigoEmpresa) VALUES (@p0, 'x', 'Ana', 'Grupo', 'LOCAL'); SELECT SCOPE_IDENTITY()", "g" & n))
+        Dim grupo = CInt(EjecutarEn(seguridad, "INSERT INTO dbo.SecurityGroups (Name, DisplayName) VALUES (@p0, @p0); SELECT SCOPE_IDENTITY()", "Grupo " & n))
+        Try
+            MostrarPagina(P.GridControl_Seguridad_UsuariosxGrupo)
+            Responder(Sub() P.btnrefrescar_Seguridad_Usuarios.PerformClick())
+            Dim v = P.GridView_Seguridad_UsuariosxGrupo
+            Celdas(P.GridControl_Seguridad_UsuariosxGrupo).Focus()
+            Responder(Sub() P.ToolStripButton149.PerformClick())
+            Escribir(v, "UserId", "g" & n & " - Ana Grupo")
+            Escribir(v, "SecurityGroupId", "Grupo " & n)
+            Celdas(P.GridControl_Seguridad_Grupos).Focus()
+            Dim vistos = Responder(Sub() P.btnGrabarSeguridad_UsuariosxGrupo.PerformClick())
+            Assert.True(1 = CInt(EjecutarEn(seguridad, "SELECT COUNT(*) FROM dbo.SecurityGroupAssigns WHERE UserId = @p0 AND SecurityGroupId = @p1", usuario, grupo)), String.Join(" | ", vistos))
+        Finally
+            P.DS_SecurityGroupAssigns.RejectChanges()
+            EjecutarEn(seguridad, "DELETE FROM dbo.SecurityGroupAssigns WHERE UserId = @p0", usuario)
+            EjecutarEn(seguridad, "DELETE FROM dbo.SecurityGroups WHERE SecurityGroupID = @p0", grupo)
+            EjecutarEn(seguridad, "DELETE FROM dbo.Users WHERE UserId = @p0", usuario)
+        End Try
+    End Sub
+
     ' Panel médico (RX): tras abrir el editor de una celda y cerrarlo con Esc, Ctrl+V tecleado pega los médicos copiados
     ' (la grilla conserva el teclado).
     <Fact>

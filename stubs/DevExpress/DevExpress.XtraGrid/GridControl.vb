@@ -276,6 +276,12 @@ Namespace DevExpress.XtraGrid
             _rightClick = False
         End Sub
 
+        ' The focus leaving the grid posts the editor's value, as under DevExpress (Mono's OnLeave ends the edit unparsed).
+        Protected Overrides Sub OnLeave(e As EventArgs)
+            ParseEditedText()
+            MyBase.OnLeave(e)
+        End Sub
+
         ' Mono parses the text typed in a cell without raising CellParsing: the grid's own parsing (a name typed in a look-up
         ' column becomes its value) is applied to the editor's text before the cell's value is written.
         Friend Sub ParseEditedText()
