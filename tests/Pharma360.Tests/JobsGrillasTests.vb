@@ -335,7 +335,8 @@ Public Class JobsGrillasTests
 
     ' Teclea Ctrl+letra en la ventana del control como llega del teclado (eventos de tecla de X: Ctrl abajo, letra abajo,
     ' Ctrl arriba, letra arriba ya sin Ctrl, como suele teclearse); el programa los recibe en el control que tiene el foco.
-    Friend Shared Sub TeclearCtrl(c As Control, letra As Char)
+    ' Rápido, la letra sigue al Ctrl sin espera, como la envían un mecanógrafo veloz o una macro de teclado.
+    Friend Shared Sub TeclearCtrl(c As Control, letra As Char, Optional rapido As Boolean = False)
         Dim d = XOpenDisplay(IntPtr.Zero)
         Try
             For Each paso In {(&HFFE3, 2, 0), (AscW(letra), 2, 4), (&HFFE3, 3, 4), (AscW(letra), 3, 0)}
@@ -343,7 +344,7 @@ Public Class JobsGrillasTests
                                                .Estado = paso.Item3, .Codigo = XKeysymToKeycode(d, New IntPtr(paso.Item1)), .MismaPantalla = 1, .Relleno = New IntPtr(11) {}}
                 XSendEvent(d, e.Ventana, True, New IntPtr(3), e)
                 XFlush(d)
-                For i = 1 To 10
+                For i = 1 To If(rapido AndAlso paso.Item1 = &HFFE3 AndAlso paso.Item2 = 2, 0, 10)
                     Application.DoEvents()
                     Threading.Thread.Sleep(10)
                 Next

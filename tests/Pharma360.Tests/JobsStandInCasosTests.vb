@@ -194,6 +194,23 @@ Public Class JobsStandInCasosTests
         End Try
     End Sub
 
+    ' RX › panel médico: un Ctrl+V tecleado rápido (la V pocos ms después del Ctrl) pega su médico; el formulario de espera
+    ' que abre la tecla Ctrl no se queda con la V.
+    <Fact>
+    Public Sub PanelMedico_CtrlVRapidoPega()
+        MostrarPagina(P.GridControl_PanelMedico)
+        Responder(Sub() P.btnRefreshPanelMedico.PerformClick())
+        Dim grilla = Celdas(P.GridControl_PanelMedico), t = P.DS_panel_medico.T_PANEL_MEDICO
+        grilla.Focus()
+        Try
+            Clipboard.SetText("R" & n & vbTab & "R" & n & vbTab & "Dr. R" & n)
+            Dim vistos = Responder(Sub() JobsGrillasTests.TeclearCtrl(grilla, "v"c, True))
+            Assert.True(t.Select("cod_medico_auditoria = 'R" & n & "'").Length = 1, String.Join(" | ", vistos))
+        Finally
+            t.RejectChanges()
+        End Try
+    End Sub
+
     ' Presupuesto › ajuste por ciudad: la grilla, agrupada por año, ítem, perspectiva y distrito, deja esas columnas a la
     ' vista como las primeras, en ese orden, con las filas ordenadas por ellas.
     <Fact>

@@ -18,7 +18,6 @@ Namespace DevExpress.XtraSplashScreen
 
         Private ReadOnly _formType As Type
         Private _form As Form
-        Private _focused As Control
 
         Public Sub New()
         End Sub
@@ -48,31 +47,15 @@ Namespace DevExpress.XtraSplashScreen
             _form.StartPosition = FormStartPosition.CenterScreen
             _form.ShowInTaskbar = False
             _form.TopMost = True
-            _focused = FocusedControl()
             _form.Show()
             Paint()
         End Sub
 
-        ''' <summary>
-        ''' The control with the keyboard focus, given it back when the wait form closes: under DevExpress the wait form
-        ''' does not take the focus (a key typed on a grid reaches the grid), under Mono showing a window does.
-        ''' </summary>
-        Private Shared Function FocusedControl() As Control
-            For Each f As Form In Application.OpenForms
-                Dim c As Control = f
-                While c IsNot Nothing AndAlso Not c.Focused
-                    c = c.Controls.Cast(Of Control)().FirstOrDefault(Function(x) x.ContainsFocus)
-                End While
-                If c IsNot Nothing Then Return c
-            Next
-            Return Nothing
-        End Function
-
-        ''' <summary>Lets the window appear and repaint while the caller keeps the thread busy.</summary>
+        ''' <summary>Lets the window appear and repaint while the caller keeps the thread busy (a key it lets through may close it).</summary>
         Private Sub Paint()
             If _form Is Nothing OrElse _form.IsDisposed Then Return
             Application.DoEvents()
-            _form.Refresh()
+            _form?.Refresh()
         End Sub
 
         Public Sub CloseWaitForm()
@@ -83,8 +66,6 @@ Namespace DevExpress.XtraSplashScreen
                 f.Close()
                 f.Dispose()
             End If
-            If _focused IsNot Nothing AndAlso Not _focused.IsDisposed AndAlso _focused.CanFocus Then _focused.Focus()
-            _focused = Nothing
         End Sub
 
         Public Sub SetWaitFormCaption(caption As String)

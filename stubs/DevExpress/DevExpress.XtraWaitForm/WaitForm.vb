@@ -54,6 +54,15 @@ Namespace DevExpress.XtraWaitForm
             StartPosition = FormStartPosition.CenterScreen
         End Sub
 
+        ''' <summary>
+        ''' Shown without the keyboard focus, as under DevExpress (keys typed while it shows reach the focused control): under
+        ''' Mono, Form.SetVisibleCore focuses every form it shows (ShowWithoutActivation is not read on X11), unless it is disabled.
+        ''' </summary>
+        Protected Overrides Sub SetVisibleCore(value As Boolean)
+            Enabled = Not value
+            MyBase.SetVisibleCore(value)
+            Enabled = True
+        End Sub
 
         Public Overridable Sub SetCaption(caption As String)
             Text = caption
