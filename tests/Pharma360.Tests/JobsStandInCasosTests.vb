@@ -105,42 +105,41 @@ Public Class JobsStandInCasosTests
     ' muestran el usuario y el nombre del grupo, no sus códigos.
     <Fact>
     Public Sub UsuariosxGrupo_LaGrillaMuestraUsuarioYGrupo()
-        Dim seguridad = CStr(Pharma360.My.MySettings.Default("Pharma360SeguridadConnectionString"))
-        Dim usuario = CInt(EjecutarEn(seguridad, "INSERT INTO dbo.Users (UserName, Password, FirstName, LastName, CodigoEmpresa) VALUES (@p0, 'x', 'Ana', 'Grupo', 'LOCAL'); SELECT SCOPE_IDENTITY()", "g" & n))
-        Dim grupo = CInt(EjecutarEn(seguridad, "INSERT INTO dbo.SecurityGroups (Name, DisplayName) VALUES (@p0, @p0); SELECT SCOPE_IDENTITY()", "Grupo " & n))
-        EjecutarEn(seguridad, "INSERT INTO dbo.SecurityGroupAssigns (UserId, SecurityGroupId) VALUES (@p0, @p1)", usuario, grupo)
-        Try
-            MostrarPagina(P.GridControl_Seguridad_UsuariosxGrupo)
-            Responder(Sub() P.btnrefrescar_Seguridad_Usuarios.PerformClick())
-            Dim v = P.GridView_Seguridad_UsuariosxGrupo
-            Dim h = Enumerable.Range(0, v.RowCount).Single(Function(i) CInt(v.GetRowCellValue(i, "UserId")) = usuario)
-            Dim textos = Celdas(P.GridControl_Seguridad_UsuariosxGrupo).Rows(h).Cells.Cast(Of DataGridViewCell)().Select(Function(c) Convert.ToString(c.FormattedValue))
-            Assert.Equal({"g" & n & " - Ana Grupo", "Grupo " & n}, textos)
-        Finally
-            EjecutarEn(seguridad, "DELETE FROM dbo.SecurityGroupAssigns WHERE UserId = @p0", usuario)
-            EjecutarEn(seguridad, "DELETE FROM dbo.SecurityGroups WHERE SecurityGroupID = @p0", grupo)
-            EjecutarEn(seguridad, "DELETE FROM dbo.Users WHERE UserId = @p0", usuario)
-        End Try
+        ConUsuarioYGrupo(True, Sub(seguridad, usuario, grupo)
+                                   Dim v = P.GridView_Seguridad_UsuariosxGrupo
+                                   Dim h = Enumerable.Range(0, v.RowCount).Single(Function(i) CInt(v.GetRowCellValue(i, "UserId")) = usuario)
+                                   Dim textos = Celdas(P.GridControl_Seguridad_UsuariosxGrupo).Rows(h).Cells.Cast(Of DataGridViewCell)().Select(Function(c) Convert.ToString(c.FormattedValue))
+                                   Assert.Equal({"g" & n & " - Ana Grupo", "Grupo " & n}, textos)
+                               End Sub)
     End Sub
 
     ' Usuarios por grupo: el nombre del grupo escrito en la fila nueva, dejada con un clic en otra grilla (sin Enter), se
     ' graba con el código del grupo.
     <Fact>
     Public Sub UsuariosxGrupo_GrupoEscritoYDejadoSeGraba()
+        ConUsuarioYGrupo(False, Sub(seguridad, usuario, grupo)
+                                    Dim v = P.GridView_Seguridad_UsuariosxGrupo
+                                    Celdas(P.GridControl_Seguridad_UsuariosxGrupo).Focus()
+                                    Responder(Sub() P.ToolStripButton149.PerformClick())
+                                    Escribir(v, "UserId", "g" & n & " - Ana Grupo")
+                                    Escribir(v, "SecurityGroupId", "Grupo " & n)
+                                    Celdas(P.GridControl_Seguridad_Grupos).Focus()
+                                    Dim vistos = Responder(Sub() P.btnGrabarSeguridad_UsuariosxGrupo.PerformClick())
+                                    Assert.True(1 = CInt(EjecutarEn(seguridad, "SELECT COUNT(*) FROM dbo.SecurityGroupAssigns WHERE UserId = @p0 AND SecurityGroupId = @p1", usuario, grupo)), String.Join(" | ", vistos))
+                                End Sub)
+    End Sub
+
+    ' Un usuario y un grupo propios en la base de seguridad (el usuario en el grupo si se pide), con la pantalla de usuarios
+    ' por grupo refrescada; la prueba recibe la conexión de seguridad y sus códigos, y después se borran.
+    Private Sub ConUsuarioYGrupo(asignar As Boolean, prueba As Action(Of String, Integer, Integer))
         Dim seguridad = CStr(Pharma360.My.MySettings.Default("Pharma360SeguridadConnectionString"))
         Dim usuario = CInt(EjecutarEn(seguridad, "INSERT INTO dbo.Users (UserName, Password, FirstName, LastName, CodigoEmpresa) VALUES (@p0, 'x', 'Ana', 'Grupo', 'LOCAL'); SELECT SCOPE_IDENTITY()", "g" & n))
         Dim grupo = CInt(EjecutarEn(seguridad, "INSERT INTO dbo.SecurityGroups (Name, DisplayName) VALUES (@p0, @p0); SELECT SCOPE_IDENTITY()", "Grupo " & n))
+        If asignar Then EjecutarEn(seguridad, "INSERT INTO dbo.SecurityGroupAssigns (UserId, SecurityGroupId) VALUES (@p0, @p1)", usuario, grupo)
         Try
             MostrarPagina(P.GridControl_Seguridad_UsuariosxGrupo)
             Responder(Sub() P.btnrefrescar_Seguridad_Usuarios.PerformClick())
-            Dim v = P.GridView_Seguridad_UsuariosxGrupo
-            Celdas(P.GridControl_Seguridad_UsuariosxGrupo).Focus()
-            Responder(Sub() P.ToolStripButton149.PerformClick())
-            Escribir(v, "UserId", "g" & n & " - Ana Grupo")
-            Escribir(v, "SecurityGroupId", "Grupo " & n)
-            Celdas(P.GridControl_Seguridad_Grupos).Focus()
-            Dim vistos = Responder(Sub() P.btnGrabarSeguridad_UsuariosxGrupo.PerformClick())
-            Assert.True(1 = CInt(EjecutarEn(seguridad, "SELECT COUNT(*) FROM dbo.SecurityGroupAssigns WHERE UserId = @p0 AND SecurityGroupId = @p1", usuario, grupo)), String.Join(" | ", vistos))
+            prueba(seguridad, usuario, grupo)
         Finally
             P.DS_SecurityGroupAssigns.RejectChanges()
             EjecutarEn(seguridad, "DELETE FROM dbo.SecurityGroupAssigns WHERE UserId = @p0", usuario)
@@ -154,10 +153,7 @@ Public Class JobsStandInCasosTests
     <Fact>
     Public Sub PanelMedico_CtrlVTrasEscPegaLosMedicos()
         Ejecutar("INSERT INTO dbo.T_PANEL_MEDICO (cod_medico_auditoria, cod_medico_fichero, nombre_medico) VALUES (@p0, @p0, @p1)", "E" & n, "Dra. " & n)
-        MostrarPagina(P.GridControl_PanelMedico)
-        Responder(Sub() P.btnRefreshPanelMedico.PerformClick())
-        Dim v = P.GridView_PanelMedico, grilla = Celdas(P.GridControl_PanelMedico), t = P.DS_panel_medico.T_PANEL_MEDICO
-        grilla.Focus()
+        Dim v = P.GridView_PanelMedico, grilla = PanelMedicoRefrescado(), t = P.DS_panel_medico.T_PANEL_MEDICO
         v.FocusedColumn = v.Columns("nombre_medico")
         v.ShowEditor()
         v.ActiveEditor.Focus()
@@ -176,10 +172,7 @@ Public Class JobsStandInCasosTests
     ' como suele teclearse) también pega sus médicos, y ninguna celda de nombre se queda con la línea del portapapeles.
     <Fact>
     Public Sub PanelMedico_DosCtrlVSeguidosPeganAmbos()
-        MostrarPagina(P.GridControl_PanelMedico)
-        Responder(Sub() P.btnRefreshPanelMedico.PerformClick())
-        Dim v = P.GridView_PanelMedico, grilla = Celdas(P.GridControl_PanelMedico), t = P.DS_panel_medico.T_PANEL_MEDICO
-        grilla.Focus()
+        Dim v = P.GridView_PanelMedico, grilla = PanelMedicoRefrescado(), t = P.DS_panel_medico.T_PANEL_MEDICO
         v.FocusedColumn = v.Columns("nombre_medico")
         Dim vistos As New List(Of String)
         Try
@@ -198,10 +191,7 @@ Public Class JobsStandInCasosTests
     ' que abre la tecla Ctrl no se queda con la V.
     <Fact>
     Public Sub PanelMedico_CtrlVRapidoPega()
-        MostrarPagina(P.GridControl_PanelMedico)
-        Responder(Sub() P.btnRefreshPanelMedico.PerformClick())
-        Dim grilla = Celdas(P.GridControl_PanelMedico), t = P.DS_panel_medico.T_PANEL_MEDICO
-        grilla.Focus()
+        Dim grilla = PanelMedicoRefrescado(), t = P.DS_panel_medico.T_PANEL_MEDICO
         Try
             Clipboard.SetText("R" & n & vbTab & "R" & n & vbTab & "Dr. R" & n)
             Dim vistos = Responder(Sub() JobsGrillasTests.TeclearCtrl(grilla, "v"c, True))
@@ -210,6 +200,15 @@ Public Class JobsStandInCasosTests
             t.RejectChanges()
         End Try
     End Sub
+
+    ' RX › panel médico abierto y refrescado, con el teclado en su grilla.
+    Private Function PanelMedicoRefrescado() As DataGridView
+        MostrarPagina(P.GridControl_PanelMedico)
+        Responder(Sub() P.btnRefreshPanelMedico.PerformClick())
+        Dim grilla = Celdas(P.GridControl_PanelMedico)
+        grilla.Focus()
+        Return grilla
+    End Function
 
     ' Presupuesto › ajuste por ciudad: la grilla, agrupada por año, ítem, perspectiva y distrito, deja esas columnas a la
     ' vista como las primeras, en ese orden, con las filas ordenadas por ellas.
