@@ -509,7 +509,7 @@ Namespace DS_T_FORECAST_ACCURACY_METRICSTableAdapters
                 "N ('forecast_InputandHistory', 'forecast_OnlyInput')))) AND (fecha_ord >= DATEADD"& _ 
                 "(MONTH, - 7, GETDATE()))"
             Me._commandCollection(2).CommandType = Global.System.Data.CommandType.Text
-            Me._commandCollection(2).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@p_item_ids_csv", Global.System.Data.SqlDbType.VarChar, 1024, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._commandCollection(2).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@p_item_ids_csv", Global.System.Data.SqlDbType.VarChar, -1, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
