@@ -309,7 +309,7 @@ Namespace DS_V_REPORTE_HISTORICO_DESPACHOPEDIDOSTableAdapters
                 Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"       ""mobile.V_DESPACHOSPEDIDO_PED0004"""& _ 
                 Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"       on (""mobile.V_DESPACHOSPEDIDO_PED0004"".""cod_pedid"& _ 
                 "o"" = ""mobile.V_REPORTE_HISTORICO_PEDIDOS_RESUMIDO"".""cod_pedido""))"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"       WHERE """& _ 
-                "mobile.V_DESPACHOSPEDIDO_PED0004"".""cod_pedido""=@p_cod_pedido"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"order by "& _ 
+                "mobile.V_REPORTE_HISTORICO_PEDIDOS_RESUMIDO"".""cod_pedido""=@p_cod_pedido"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"order by "& _ 
                 Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&Global.Microsoft.VisualBasic.ChrW(9)&"""mobile.V_DESPACHOS"& _ 
                 "PEDIDO_PED0004"".""cod_despacho"" DESC"
             Me._commandCollection(1).CommandType = Global.System.Data.CommandType.Text
