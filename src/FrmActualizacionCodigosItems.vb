@@ -20,8 +20,8 @@ Public Class frmActualizacionCodigosItems
 
     Private Sub btnReemplazarCodigosHistóricosItems_Click(sender As Object, e As EventArgs) Handles btnReemplazarCodigosHistóricosItems.Click
         Try
-            ' Only empty text is rejected. A code made of spaces passes this check.
-            If String.IsNullOrEmpty(Me.cmb_codigoItemActual.Text) Or String.IsNullOrEmpty(Me.TextBox_codigoItemNuevo.Text) Then
+            ' Empty text is rejected for the current item. A new code that is empty or made only of spaces is rejected.
+            If String.IsNullOrEmpty(Me.cmb_codigoItemActual.Text) Or String.IsNullOrWhiteSpace(Me.TextBox_codigoItemNuevo.Text) Then
                 Call despliegaAlertaP360yMessageBox(Me, My.Resources.mensaje_seleccionarDatosEjecucionProceso, "seleccione los datos del Item histórico (Item actual), e ingrese el 'Código del Item nuevo' para proceder con la actualización", String.Empty, "Alerta")
                 Exit Sub
             End If
