@@ -64,14 +64,14 @@ Public Module GestorConfigETL
         CargarConfiguracionSiEsNecesario()
         ' Case-insensitive, and the first match wins. Every source needs a NombreFuente, since
         ' Equals on a null one raises NullReferenceException.
-        Return Fuentes.FirstOrDefault(Function(f) f.NombreFuente.Equals(nombreFuente, StringComparison.OrdinalIgnoreCase))
+        Return Fuentes?.FirstOrDefault(Function(f) f.NombreFuente.Equals(nombreFuente, StringComparison.OrdinalIgnoreCase))
     End Function
 
     Public Function ObtenerPorCodigo(codigo As String) As ConfiguracionFuente
         If String.IsNullOrWhiteSpace(codigo) Then Return Nothing
         CargarConfiguracionSiEsNecesario()
         ' Case-insensitive; every source needs a Codigo for the same reason.
-        Return Fuentes.FirstOrDefault(Function(f) f.Codigo.Equals(codigo, StringComparison.OrdinalIgnoreCase))
+        Return Fuentes?.FirstOrDefault(Function(f) f.Codigo.Equals(codigo, StringComparison.OrdinalIgnoreCase))
     End Function
 
     ''' <summary>
