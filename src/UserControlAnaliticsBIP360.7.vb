@@ -130,7 +130,7 @@ Partial Public Class UserControlAnaliticsBIP360
 
                 If vg_ventas_carga_procesando = True Then
                     despliegaAlertaP360yMessageBox(oFormularioContenedor, "Operación restringida este instante", My.Resources.mensaje_procesamientoCargasVentas, String.Empty, "Alerta")
-                    ' This Exit Sub, like the two early returns below, still passes through
+                    ' This Exit Sub, like the early returns below, still passes through
                     ' Finally, which closes the wait form opened above.
                     Exit Sub
                 End If
@@ -223,6 +223,7 @@ Partial Public Class UserControlAnaliticsBIP360
 
             Else
                 Call despliegaAlertaP360yMessageBox(Me.oFormularioContenedor, RetrieveSecurity.DataLayer.GetString("Mensaje Informativo"), RetrieveSecurity.DataLayer.GetString("No tiene Permiso para esta opción, Solicite acceso al Administrador"), String.Empty, "Alerta")
+                Exit Sub
             End If
 
 
