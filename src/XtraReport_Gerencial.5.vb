@@ -198,7 +198,7 @@ Partial Public Class XtraReport_Gerencial
     ''' exist in the chart.
     ''' </summary>
     Private Sub funcionCreayFiltraSeriesGraficas_Dinamicamente_PlanVentayAnt_Segmentos(grafica As XRChart)
-        ' Any exception is swallowed with no alert, and the chart keeps whatever series and panes
+        ' Any exception shows the alert, and the chart keeps whatever series and panes
         ' were added before it. If the product table is Nothing, nothing is added and the
         ' templates stay visible.
         Try
@@ -285,6 +285,7 @@ Partial Public Class XtraReport_Gerencial
             view2.Pane.Visible = False
 
         Catch ex As Exception
+            despliegaAlertaP360(Me.Container, My.Resources.mensaje_errorEjecucionProceso, ex.Message, String.Empty, My.Resources.error_icon32)
         End Try
 
     End Sub
@@ -300,7 +301,7 @@ Partial Public Class XtraReport_Gerencial
         Dim diagram As XYDiagram = DirectCast(grafica.Diagram, XYDiagram)
         Dim pane As XYDiagramPane = Nothing
         Dim index As Integer = 0
-        ' As in the other builder, an exception is swallowed and leaves the chart partly built. A
+        ' As in the other builder, an exception shows the alert and leaves the chart partly built. A
         ' Nothing product table stops it before any series is added or any template is hidden.
         Try
             For Each row As DataRow In Me.oDataTableTop5Productos.Rows
@@ -363,6 +364,7 @@ Partial Public Class XtraReport_Gerencial
             view2.Pane.Visible = False
 
         Catch ex As Exception
+            despliegaAlertaP360(Me.Container, My.Resources.mensaje_errorEjecucionProceso, ex.Message, String.Empty, My.Resources.error_icon32)
         End Try
 
     End Sub
