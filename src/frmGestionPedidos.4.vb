@@ -324,7 +324,7 @@ Partial Public Class frmGestionPedidos
             ' ========== VERIFICA SI HAY QUE PROCESAR EL CUSTOM DRAWCELL DE ITEMS CONTROLADOS ======================
             If e.Column.Name = "GridColumn1" Then
 
-                Dim imageToDraw As Image = My.Resources.RX_pastillas_32
+                Using imageToDraw As Image = My.Resources.RX_pastillas_32
 
                 ' Asegúrate de que la imagen está completamente dentro del área de la celda
                 If imageToDraw.Size.Width <= e.Bounds.Width AndAlso imageToDraw.Size.Height <= e.Bounds.Height Then
@@ -340,6 +340,7 @@ Partial Public Class frmGestionPedidos
                     ' Si la imagen es más grande que el área de la celda, escala la imagen para ajustarla
                     e.Graphics.DrawImage(imageToDraw, e.Bounds)
                 End If
+                End Using
 
                 ' Handled suppresses the default painting, so no cell text is drawn under the
                 ' image.
