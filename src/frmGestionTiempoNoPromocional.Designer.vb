@@ -366,7 +366,7 @@ Partial Class frmGestionTiempoNoPromocional
         Me.GridColumn1.FieldName = "GridColumn1"
         Me.GridColumn1.Name = "GridColumn1"
         Me.GridColumn1.UnboundDataType = GetType(String)
-        Me.GridColumn1.UnboundExpression = "DateDiffDay([fecha_fin_vacacion_ausencia], [fecha_inicio_vacacion_ausencia]) + ' " &
+        Me.GridColumn1.UnboundExpression = "DateDiffMinute([fecha_inicio_vacacion_ausencia], [fecha_fin_vacacion_ausencia]) + ' " &
     "min'"
         '
         'RepositoryItemCheckedComboBoxEdit1
