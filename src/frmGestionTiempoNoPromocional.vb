@@ -66,9 +66,10 @@ Public Class frmGestionTiempoNoPromocional
             ' CENTRAR EL FORMULARIO EN PANTALLA
             formulario.StartPosition = FormStartPosition.Manual
             ' This centres the form within the working area using integer division. For a
-            ' 1920×1040 area at 0.9×0.85, the form is 1728×884, placed at left 96 and top 78.
-            formulario.Left = (areaTrabajo.Width - formulario.Width) \ 2
-            formulario.Top = (areaTrabajo.Height - formulario.Height) \ 2
+            ' 1920×1040 area at 0.9×0.85, the form is 1728×884, placed 96 from the area's left
+            ' edge and 78 from its top edge.
+            formulario.Left = areaTrabajo.Left + (areaTrabajo.Width - formulario.Width) \ 2
+            formulario.Top = areaTrabajo.Top + (areaTrabajo.Height - formulario.Height) \ 2
 
         Catch ex As Exception
             ' NO PASA NADA, EL FORMULARIO SE ABRE CON SU TAMAÑO ORIGINAL
@@ -454,12 +455,12 @@ Public Class frmGestionTiempoNoPromocional
                             ' Once a rewrite happens, lines whose start or end date does not parse
                             ' are left out of the new clipboard text, so they are not pasted at
                             ' all.
-                            If Not DateTime.TryParse(columns(inicioIdx).Trim(), fInicio) Then
+                            If inicioIdx >= columns.Length OrElse Not DateTime.TryParse(columns(inicioIdx).Trim(), fInicio) Then
                                 ' Si no se parsea la fecha de inicio se omite la fila
                                 Continue For
                             End If
 
-                            If Not DateTime.TryParse(columns(finIdx).Trim(), fFin) Then
+                            If finIdx >= columns.Length OrElse Not DateTime.TryParse(columns(finIdx).Trim(), fFin) Then
                                 ' Si no se parsea la fecha de fin también se omite
                                 Continue For
                             End If
@@ -590,6 +591,10 @@ Public Class frmGestionTiempoNoPromocional
                         End If
 
                         ' SOBRESCRIBE CLIPBOARD CON NUEVAS FILAS (para que el pegado estándar las vea)
+                        If nuevasFilas.Count = 0 Then
+                            e.Handled = True
+                            Exit Sub
+                        End If
                         Clipboard.SetText(String.Join(Environment.NewLine, nuevasFilas))
 
 
@@ -701,7 +706,7 @@ Public Class frmGestionTiempoNoPromocional
                                                 exsql.Procedure)
         Catch ex As Exception
 
-            If ex.GetHashCode().ToString().Equals("18961937") Then
+            If TypeOf ex Is System.Data.ConstraintException Then
                 despliegaAlertaP360yMessageBox(Me, My.Resources.mensaje_alertaEjecucionProceso, "Registro duplicado, el representante seleccionado está ya asociado con la información", String.Empty, "Alerta")
             Else
                 despliegaAlertaP360yMessageBox(Me, My.Resources.mensaje_errorEjecucionProceso, LeeExcepcion(ex), String.Empty, "Error")
@@ -782,7 +787,7 @@ Public Class frmGestionTiempoNoPromocional
                     If fin < inicio Then
                         e.Appearance.BackColor = Color.Orange
                         e.Appearance.ForeColor = Color.Black
-                        e.Appearance.Font = New Font(e.Appearance.Font, FontStyle.Bold)
+                        e.Appearance.FontStyleDelta = FontStyle.Bold
                         e.HighPriority = True
                     End If
                 Catch ex As Exception
@@ -939,7 +944,7 @@ Public Class frmGestionTiempoNoPromocional
                             ' Resaltar la celda si la fecha fin es menor que la fecha inicio
                             e.Appearance.BackColor = Color.Orange
                             e.Appearance.ForeColor = Color.Black
-                            e.Appearance.Font = New Font(e.Appearance.Font, FontStyle.Bold)
+                            e.Appearance.FontStyleDelta = FontStyle.Bold
                         End If
                     Catch ex As Exception
                         ' Se ignoran errores al convertir fechas
@@ -970,7 +975,7 @@ Public Class frmGestionTiempoNoPromocional
                     selectedRowIndex = hitInfo.RowHandle
 
                     ' Leer estado actual para configurar el menú
-                    Dim estadoActual = GridViewHistorialTiempoNoPromocional.GetRowCellValue(hitInfo.RowHandle, nombre_campo_estado_vacacion_ausencia).ToString()
+                    Dim estadoActual = Convert.ToString(GridViewHistorialTiempoNoPromocional.GetRowCellValue(hitInfo.RowHandle, nombre_campo_estado_vacacion_ausencia))
 
                     PrepararMenuesContextualeParaGridView(estadoActual)
 

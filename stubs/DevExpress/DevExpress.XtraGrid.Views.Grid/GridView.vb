@@ -103,6 +103,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
                 If Not a.BackColor.IsEmpty AndAlso a.BackColor.A = 255 Then style.BackColor = a.BackColor
                 If Not a.ForeColor.IsEmpty Then style.ForeColor = a.ForeColor
                 If a.HasFont Then style.Font = a.Font
+                If a.FontStyleDelta <> FontStyle.Regular AndAlso style.Font IsNot Nothing Then style.Font = New Font(style.Font, style.Font.Style Or a.FontStyleDelta)
             Next
         End Sub
 
