@@ -292,7 +292,9 @@ Module Module_AlertasMensajesSistema
             registraLogConeccionyAccion(vg_usuario, v_mensajeerror)
             Throw New Exception(v_mensajeerror, ex)
         Finally
-            Smtp_Server.Dispose()
+            If Smtp_Server IsNot Nothing Then
+                Smtp_Server.Dispose()
+            End If
         End Try
     End Sub
 
