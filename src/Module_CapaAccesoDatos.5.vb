@@ -523,7 +523,7 @@ Partial Module Module_CapaAccesoDatos
     Public Sub LLenaSelector_WinComboBox_Distribuidor(oCbDistribuidor As System.Windows.Forms.ComboBox)
         Try
             'Inicializacion de la variable strSQL
-            strSQL = "SELECT DISTINCT distribuidor,fantasiacomercial FROM dbo.t_distribuidores"
+            strSQL = "SELECT DISTINCT distribuidor FROM dbo.t_distribuidores"
 
             Using connection As New SqlClient.SqlConnection(vg_connectionStringP360)
                 Using cmd As New SqlClient.SqlCommand(strSQL, connection)
@@ -540,10 +540,8 @@ Partial Module Module_CapaAccesoDatos
                         oCbDistribuidor.Items.Clear()
                         ' Agregar los distribuidores al ComboBox
                         For Each row As DataRow In oDataTable.Rows
-                            ' DISTINCT runs over both distribuidor and fantasiacomercial, but only
-                            ' distribuidor is shown. A distributor with two fantasiacomercial
-                            ' values therefore appears twice, and with no ORDER BY the row order
-                            ' is not fixed.
+                            ' DISTINCT runs over distribuidor only, so each distributor appears
+                            ' once. With no ORDER BY the row order is not fixed.
                             oCbDistribuidor.Items.Add(row("distribuidor").ToString)
                         Next
                     End Using
