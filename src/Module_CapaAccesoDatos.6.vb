@@ -21,10 +21,12 @@ Partial Module Module_CapaAccesoDatos
                     cmdSQL.Parameters.Add("@codColab", SqlDbType.Int).Value = p_codColab
                     Using drSQL As SqlDataReader = cmdSQL.ExecuteReader
                         While drSQL.Read
-                            ' When several rows match, the last one read wins. A NULL
-                            ' T_C_COD_COLAB makes GetInt32 throw, which reaches the generic catch,
-                            ' so 9999 is returned only when no row matches.
-                            getdb_CodSupervisordeRepresentante = drSQL.GetInt32(0)
+                            ' When several rows match, the last non-NULL one read wins. A NULL
+                            ' T_C_COD_COLAB is skipped, so 9999 is returned when no row matches
+                            ' or every matching row is NULL.
+                            If Not drSQL.IsDBNull(0) Then
+                                getdb_CodSupervisordeRepresentante = drSQL.GetInt32(0)
+                            End If
                         End While
                     End Using
                 End Using
