@@ -287,7 +287,8 @@ Partial Module Module_CapaAccesoDatos
                     ' Crear mapeos de columnas con nombres DIRECTOS (sin normalizar)
                     For Each vl_colName As String In vl_columnasOrigenValidas
                         Dim vl_columnName As String = vl_colName
-                        vl_bulkCopy.ColumnMappings.Add(vl_columnName, vl_columnName)
+                        Dim vl_columnNameDestino As String = vl_columnasTablaDestino.First(Function(x) x.Equals(vl_columnName, StringComparison.OrdinalIgnoreCase))
+                        vl_bulkCopy.ColumnMappings.Add(vl_columnName, vl_columnNameDestino)
                     Next
 
                     ' Evento de progreso (opcional)
