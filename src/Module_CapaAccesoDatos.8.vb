@@ -224,9 +224,10 @@ Partial Module Module_CapaAccesoDatos
             ' ---------- CONSTRUIR DICCIONARIO HEADER->INDICE NORMALIZADO ----------
             Dim colIndex As New Dictionary(Of String, Integer)(StringComparer.OrdinalIgnoreCase)
             ' With duplicate headers, the first occurrence keeps the index.
-            For i As Integer = 0 To listaHeaders.Count - 1
-                If Not colIndex.ContainsKey(listaHeaders(i)) Then
-                    colIndex.Add(listaHeaders(i), i)
+            For i As Integer = 0 To headerFields.Length - 1
+                Dim headerNormIdx = NormalizarHeader(headerFields(i))
+                If Not String.IsNullOrWhiteSpace(headerNormIdx) AndAlso Not colIndex.ContainsKey(headerNormIdx) Then
+                    colIndex.Add(headerNormIdx, i)
                 End If
             Next
 
