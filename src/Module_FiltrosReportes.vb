@@ -172,11 +172,11 @@ Module Module_FiltrosReportes
             Const glyphs As String = "123456789"
             Const charsLen As Integer = 9
 
-            Dim random As New Random
+            Static random As New Random
             Dim output As New Text.StringBuilder
 
             For i = 1 To 8
-                Dim glyphpos As Integer = random.Next(0, charsLen - 1)
+                Dim glyphpos As Integer = random.Next(0, charsLen)
                 output.Append(glyphs.Substring(glyphpos, 1))
             Next
             Return CInt(output.ToString)
