@@ -54,14 +54,15 @@ Module Module_GestionDashboards
             Dim title = dashboard.Title
             If title IsNot Nothing Then
                 ' Actualiza la imagen en el DashboardTitle.
-                Dim client = New Net.WebClient()
-                ' DownloadData blocks until the logo arrives. A network or URL failure goes to the
-                ' catch below, and the dashboard opens without the new logo.
-                Dim imageData = client.DownloadData(v_URL_logo_empresarial)
+                Using client = New Net.WebClient()
+                    ' DownloadData blocks until the logo arrives. A network or URL failure goes to the
+                    ' catch below, and the dashboard opens without the new logo.
+                    Dim imageData = client.DownloadData(v_URL_logo_empresarial)
 
-                ' The downloaded bytes are stored as they are, so the URL must point at image data
-                ' the title can show.
-                title.ImageData = imageData
+                    ' The downloaded bytes are stored as they are, so the URL must point at image data
+                    ' the title can show.
+                    title.ImageData = imageData
+                End Using
                 registraLogConeccionyAccion(vg_usuario, "Logo de la empresa actualizado en el título del dashboard.")
 
             Else
@@ -229,6 +230,8 @@ Module Module_GestionDashboards
 
             Return dashboard
         Catch ex As Exception
+            registraLogConeccionyAccion(vg_usuario, "estableceConfiguracionColoresDashboard: Error en el establecimiento de colores del dashboard. Error: " & ex.Message)
+            Return dashboard
         End Try
 
     End Function
