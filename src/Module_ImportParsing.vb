@@ -152,15 +152,13 @@ Module Module_ImportParsing
                     dentroDeComillas = Not dentroDeComillas
                     indice += 1
                 ElseIf Not dentroDeComillas Then
-                    ' Buscar el delimitador desde esta posición
-                    Dim indiceDelimitador As Integer = linea.IndexOf(delimitador, indice, StringComparison.Ordinal)
-
-                    If indiceDelimitador = -1 Then
-                        Exit While
-                    Else
+                    ' Comprobar si el delimitador empieza en esta posición
+                    If String.CompareOrdinal(linea, indice, delimitador, 0, delimitador.Length) = 0 Then
                         contador += 1
                         ' Searching resumes after the match, so matches never overlap.
-                        indice = indiceDelimitador + delimitador.Length
+                        indice += delimitador.Length
+                    Else
+                        indice += 1
                     End If
                 Else
                     indice += 1
