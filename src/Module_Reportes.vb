@@ -192,9 +192,13 @@ Module Module_Reportes
             '*******************************************************
             If reporte.ToString() = My.Resources.recurso_reporte_FuerzaVentasPanelProductos_nombre Then
                 ' These staff-member reports loop over vg_array_colaboradoresaenviarmail even
-                ' when enviaMail is False, so the array must be filled before calling. The
+                ' when enviaMail is False, so a Nothing array is checked here as well. The
                 ' Nothing check above only runs when mail is sent. With n rows,
                 ' GetUpperBound(0) is n-1, so one report is built per row.
+                If vg_array_colaboradoresaenviarmail Is Nothing Then
+                    MsgBox("Seleccione los colaboradores", MsgBoxStyle.Information)
+                    Return
+                End If
                 For i = 0 To vg_array_colaboradoresaenviarmail.GetUpperBound(0)
                     Dim msg As String = "Enviando email de: " & reporte & "  para: " & vg_array_colaboradoresaenviarmail(i).Item("NOMBRE").ToString & "..."
                     establecertituloP360WaitForm(msg)
@@ -234,6 +238,10 @@ Module Module_Reportes
             '*****Reporte Devexpress Fuerza de Ventas sin DDD *****
             '*******************************************************
             If reporte.ToString() = My.Resources.recurso_reporte_FuerzaVentasPanelProductos_sinDDD_nombre Then
+                If vg_array_colaboradoresaenviarmail Is Nothing Then
+                    MsgBox("Seleccione los colaboradores", MsgBoxStyle.Information)
+                    Return
+                End If
                 For i = 0 To vg_array_colaboradoresaenviarmail.GetUpperBound(0)
                     Dim msg As String = "Enviando email de: " & reporte & " para: " & vg_array_colaboradoresaenviarmail(i).Item("NOMBRE").ToString & "..."
                     establecertituloP360WaitForm(msg)
@@ -270,6 +278,10 @@ Module Module_Reportes
             If reporte.ToString() = My.Resources.recurso_reporte_ProductividadRecetaria_nombre Then
                 ' Unlike the other staff reports, this one sets no p_periodo, so only the
                 ' cut-off date and the staff code reach it.
+                If vg_array_colaboradoresaenviarmail Is Nothing Then
+                    MsgBox("Seleccione los colaboradores", MsgBoxStyle.Information)
+                    Return
+                End If
                 For i = 0 To vg_array_colaboradoresaenviarmail.GetUpperBound(0)
                     Dim msg As String = "Enviando email de: " & reporte & " para: " & vg_array_colaboradoresaenviarmail(i).Item("NOMBRE").ToString & "..."
                     establecertituloP360WaitForm(msg)
@@ -433,7 +445,7 @@ Module Module_Reportes
             dateOffsetValue = New DateTimeOffset(thisDate, TimeZoneInfo.Local.GetUtcOffset(thisDate))
             anioactual = CStr(thisDate.Year)
             mesactualNum = (dateOffsetValue.Month)
-            mesactualDesc = thisDate.ToString("yymmdd", New CultureInfo("es-ES")).ToUpper
+            mesactualDesc = thisDate.ToString("MMMM", New CultureInfo("es-ES")).ToUpper
             diaactualNum = thisDate.DayOfWeek
         Catch ex As Exception
             Throw New Exception(ex.Message & System.Reflection.MethodBase.GetCurrentMethod.ToString)
