@@ -62,7 +62,7 @@ Namespace My
 
         Private Async Sub MyApplication_Startup(ByVal sender As Object, ByVal e As Microsoft.VisualBasic.ApplicationServices.StartupEventArgs) Handles Me.Startup
             Me.InyectarConexionesDesdeVariablesDeEntorno()
-            Me.ConfigurarDevExpressYDirectX()
+            Await Me.ConfigurarDevExpressYDirectX()
             Me.ConfigurarRegistroEventLog()
         End Sub
 
@@ -87,7 +87,7 @@ Namespace My
                 strLog = MSG_STARTUP_NORMAL
                 registraLogConeccionyAccion(vg_usuario, strLog)
                 'inicializacion objetos y variables globales
-                If vg_variablesGlobalesConfiguradasP360 = False Then Await configuraVariablesGlobalesP360Async().ConfigureAwait(False)
+                If vg_variablesGlobalesConfiguradasP360 = False Then Await configuraVariablesGlobalesP360Async()
             Catch busEx As BusinessP360Exception
                 objBusinessP360Exception = busEx
                 despliegaAlertaP360yMessageBox(Me.MainForm, My.Resources.mensaje_errorEjecucionProceso, objBusinessP360Exception.errorP360Mensaje, String.Empty, "sinred")
