@@ -14,8 +14,8 @@ Partial Public Class UserControlAnaliticsBIP360
     End Sub
 
     Private Sub UserControlAnaliticsBIP360_Load(sender As Object, e As EventArgs) Handles Me.Load
-        ' Any exception from the steps below is caught and dropped, so a failure in one step
-        ' silently skips the steps after it.
+        ' Any exception from the steps below is caught and shown to the user; a failure in one
+        ' step skips the steps after it.
         Try
 
             ' Start and end cut-off dates both begin on the current date, so the initial range
@@ -35,6 +35,7 @@ Partial Public Class UserControlAnaliticsBIP360
 
             habilitaAccesosaReportes()
         Catch ex As Exception
+            despliegaAlertaP360yMessageBox(oFormularioContenedor, My.Resources.mensaje_errorEjecucionProceso, LeeExcepcion(ex), String.Empty, "Error")
         End Try
     End Sub
 
