@@ -100,7 +100,7 @@ Partial Public Class UserControlAnaliticsBIP360
         Try
                 ' The permission key is each item's own Name, so renaming a nav item in the
                 ' designer changes which permission controls it. A failing check ends the Try
-                ' early and the empty Catch swallows it, so items after that point keep whatever
+                ' early and the Catch reports it, so items after that point keep whatever
                 ' Enabled state they already had.
                 NavBar_Item_ReporteGerencialVentasRotacion.Enabled = oRetrieveSecurity.CheckSecurityPermission2(NavBar_Item_ReporteGerencialVentasRotacion.Name)
                 NavBar_Item_ReporteEstrategico_Estrategico1.Enabled = oRetrieveSecurity.CheckSecurityPermission2(NavBar_Item_ReporteEstrategico_Estrategico1.Name)
@@ -121,15 +121,15 @@ Partial Public Class UserControlAnaliticsBIP360
             NavBar_Item_ReporteFFVVComisionesVentas_Modelo3.Enabled = oRetrieveSecurity.CheckSecurityPermission2(NavBar_Item_ReporteFFVVComisionesVentas_Modelo3.Name)
             NavBar_Item_ReporteFFVVComisionesPrescripciones_Modelo3.Enabled = oRetrieveSecurity.CheckSecurityPermission2(NavBar_Item_ReporteFFVVComisionesPrescripciones_Modelo3.Name)
 
+
+        Catch ex As Exception
+            despliegaAlertaP360yMessageBox(oFormularioContenedor, My.Resources.mensaje_errorEjecucionProceso, LeeExcepcion(ex), String.Empty, "Error")
+        Finally
             ' The B2B entries follow the global vg_aplica_funcionalidad_msu, not a permission
             ' check. The group is hidden as well, not only its item.
             NavBar_Item_GeneracionInformacionB2B.Enabled = vg_aplica_funcionalidad_msu
             NavBar_Item_GeneracionInformacionB2B.Visible = vg_aplica_funcionalidad_msu
             NavBar_Item_InfoB2B.Visible = vg_aplica_funcionalidad_msu
-
-
-        Catch ex As Exception
-
         End Try
     End Sub
 #End Region
