@@ -18,8 +18,8 @@ Public Class UserControlConfiguracionLookandFeelPharma360
 
 
     ''' <summary>
-    ''' Set only by the combo's SelectedIndexChanged handler. It stays empty until a theme is picked
-    ''' in this instance of the control.
+    ''' Set by the combo's SelectedIndexChanged handler. If it is still empty when the theme button
+    ''' is used, it takes the name of the skin in use.
     ''' </summary>
     Dim v_plantillaLookAndFeelVigenteP360_Provisional As String = ""
     ''' <summary>
@@ -56,7 +56,10 @@ Public Class UserControlConfiguracionLookandFeelPharma360
 
             Next
 
-            ComboBoxEditTemasSkinsP360.SelectedText = vg_plantillaLookAndFeelVigenteP360
+            ' The current theme is shown without the handler, which applies, logs and announces a new choice.
+            RemoveHandler ComboBoxEditTemasSkinsP360.SelectedIndexChanged, AddressOf ComboBoxEditTemasSkinsP360_SelectedIndexChanged
+            ComboBoxEditTemasSkinsP360.SelectedItem = vg_plantillaLookAndFeelVigenteP360
+            AddHandler ComboBoxEditTemasSkinsP360.SelectedIndexChanged, AddressOf ComboBoxEditTemasSkinsP360_SelectedIndexChanged
 
             ' Assigning Color changes the picker's EditValue, so each assignment below also runs
             ' that picker's EditValueChanged handler. The handler opens and closes a wait form and
@@ -357,6 +360,10 @@ Public Class UserControlConfiguracionLookandFeelPharma360
 
         Try
             With Me
+
+                If v_plantillaLookAndFeelVigenteP360_Provisional = "" Then
+                    v_plantillaLookAndFeelVigenteP360_Provisional = UserLookAndFeel.Default.SkinName
+                End If
 
                 v_operadorDialogResult = MsgBox($"¿Desea establecer a la plantilla {v_plantillaLookAndFeelVigenteP360_Provisional} como el Look and Feel de la plataforma P360° para futuras sesiones?", MsgBoxStyle.YesNo, $"{My.Resources.mensaje_grabarInformacion}")
                 ' MsgBox returns MsgBoxResult, where 6 is Yes and 7 is No. With MsgBoxStyle.YesNo
