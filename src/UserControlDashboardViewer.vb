@@ -33,6 +33,8 @@ Public Class UserControlDashboardViewer
     Private Shared ReadOnly COLOR_TEXTO_EJE As Color = Color.White
     Private Shared ReadOnly COLOR_TEXTO_TOOLTIP As Color = Color.Black
     Private Shared ReadOnly COLOR_LINEA_GUIA As Color = Color.FromArgb(180, 64, 64, 64)
+    Private Shared ReadOnly FUENTE_CROSSHAIR As New Font("Segoe UI", 9, FontStyle.Bold)
+    Private Shared ReadOnly FUENTE_EJE_CROSSHAIR As New Font("Segoe UI", 8, FontStyle.Regular)
     Private Const LOG_PREFIX As String = "ucDashboardViewer"
     Private Shared ReadOnly _httpClient As New HttpClient()
     Private ReadOnly _chartControlsSuscritos As New HashSet(Of ChartControl)()
@@ -277,8 +279,8 @@ Public Class UserControlDashboardViewer
     End Sub
 
     Private Sub AlPersonalizarCrosshairCompleto(ByVal sender As Object, ByVal e As DevExpress.XtraCharts.CustomDrawCrosshairEventArgs)
-        Dim font As New Font("Segoe UI", 9, FontStyle.Bold)
-        Dim axisFont As New Font("Segoe UI", 8, FontStyle.Regular)
+        Dim font As Font = FUENTE_CROSSHAIR
+        Dim axisFont As Font = FUENTE_EJE_CROSSHAIR
         For Each group As CrosshairElementGroup In e.CrosshairElementGroups
             group.HeaderElement.Font = font
             group.HeaderElement.Visible = True
