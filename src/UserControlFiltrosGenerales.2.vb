@@ -82,9 +82,8 @@ Partial Public Class UserControlFiltrosGenerales
 
     ''' <summary>
     ''' Appends, and never clears, the parent and then every descendant depth-first into the
-    ''' caller's list. A descendant with children is added twice: once by the loop and again as the
-    ''' parent of the recursive call. Callers therefore receive duplicates. Recursion depth equals
-    ''' the depth of the subtree.
+    ''' caller's list. A descendant with children is added once, as the parent of the recursive
+    ''' call. Recursion depth equals the depth of the subtree.
     ''' </summary>
     Public Sub SelectChildren(ByVal parent As Nodes.TreeListNode, listadoNodosSeleccionados As ArrayList)
         'rutina de apoyo que sirve para identificar 
@@ -92,8 +91,11 @@ Partial Public Class UserControlFiltrosGenerales
         Try
             listadoNodosSeleccionados.Add(parent)
             For Each node As Nodes.TreeListNode In parent.Nodes
-                listadoNodosSeleccionados.Add(node)
-                If node.HasChildren Then SelectChildren(node, listadoNodosSeleccionados)
+                If node.HasChildren Then
+                    SelectChildren(node, listadoNodosSeleccionados)
+                Else
+                    listadoNodosSeleccionados.Add(node)
+                End If
             Next node
         Catch ex As Exception
             Throw New Exception(My.Resources.Resources.mensaje_errorEjecucionProceso, ex)
@@ -529,12 +531,12 @@ Partial Public Class UserControlFiltrosGenerales
             End If
 
             If listaAlertas.Count > 0 Then
-                Call despliegaListadoAlertasenFormulario(CType(MyBase.Container, Form), listaAlertas)
+                Call despliegaListadoAlertasenFormulario(Me.FindForm(), listaAlertas)
             End If
 
             If tipoEjecucion.Equals("impedimento") Then
                 Dim mensaje_2 As String = String.Format("Ejecutar el cubo táctico de información con {0} numeroMesesEjecucionProceso no es posible, seleccione máximo {1} periodos. Por favor redefina los filtros adecuadamente. Para periodos extendidos de muchos numeroMesesEjecucionProceso te recomendamos analizar los dashboards estratégicos!", numRegistrosMuestra, numeroMesesImpedimentoConsulta)
-                Call despliegaAlertaP360yMessageBox(CType(MyBase.Container, Form), My.Resources.mensaje_alertaEjecucionProceso, mensaje_2, String.Empty, "Alerta")
+                Call despliegaAlertaP360yMessageBox(Me.FindForm(), My.Resources.mensaje_alertaEjecucionProceso, mensaje_2, String.Empty, "Alerta")
                 ' A blocked query returns Nothing rather than a partial table.
                 v_tablaFiltros = Nothing
             ElseIf tipoEjecucion.Equals("Alerta") Then
