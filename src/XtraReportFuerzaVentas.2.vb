@@ -55,7 +55,7 @@ Partial Public Class XtraReportFuerzaVentas
 
             ' Growth of current (q0) over prior (q1), e.g. 120 against 100 gives 20. A prior of
             ' zero with a non-zero current reports 100. A current of zero against a non-zero prior
-            ' reaches Else and reports 0, not -100.
+            ' reaches Else and reports -100.
             If (v_sumaLAB = 0 And v_sumaLABq1 = 0) Then
                 v_percentLAB = 0
             ElseIf (v_sumaLAB <> 0 And v_sumaLABq1 = 0) Then
@@ -63,7 +63,7 @@ Partial Public Class XtraReportFuerzaVentas
             ElseIf (v_sumaLAB <> 0 And v_sumaLABq1 <> 0) Then
                 v_percentLAB = ((v_sumaLAB / v_sumaLABq1) - 1) * 100
             Else
-                v_percentLAB = 0
+                v_percentLAB = -100
             End If
 
             If (v_sumaMDO = 0 And v_sumaMDOq1 = 0) Then
@@ -73,15 +73,15 @@ Partial Public Class XtraReportFuerzaVentas
             ElseIf (v_sumaMDO <> 0 And v_sumaMDOq1 <> 0) Then
                 v_percentMDO = ((v_sumaMDO / v_sumaMDOq1) - 1) * 100
             Else
-                v_percentMDO = 0
+                v_percentMDO = -100
             End If
 
             ' Share is kept as a fraction of the market, e.g. 30 / 120 = 0.25. A zero market with
-            ' non-zero lab sales assigns 100 instead.
+            ' non-zero lab sales assigns 1 (100%) instead.
             If (v_sumaMDO = 0 And v_sumaLAB = 0) Then
                 v_participacionq0 = 0
             ElseIf (v_sumaLAB <> 0 And v_sumaMDO = 0) Then
-                v_participacionq0 = 100
+                v_participacionq0 = 1
             ElseIf (v_sumaMDO <> 0 And v_sumaLAB <> 0) Then
                 v_participacionq0 = (v_sumaLAB / v_sumaMDO)
             Else
@@ -92,7 +92,7 @@ Partial Public Class XtraReportFuerzaVentas
             If (v_sumaMDOq1 = 0 And v_sumaLABq1 = 0) Then
                 v_participacionq1 = 0
             ElseIf (v_sumaLABq1 <> 0 And v_sumaMDOq1 = 0) Then
-                v_participacionq1 = 100
+                v_participacionq1 = 1
             ElseIf (v_sumaMDOq1 <> 0 And v_sumaLABq1 <> 0) Then
                 v_participacionq1 = (v_sumaLABq1 / v_sumaMDOq1)
             Else
@@ -100,9 +100,9 @@ Partial Public Class XtraReportFuerzaVentas
             End If
 
             ' The evolution index compares growth against the market, e.g. lab +20 and market +10
-            ' give 120 / 110 * 100 = 109.09, shown as 109.1 with "n1". If either growth is exactly
-            ' 0, the index is 0 and is not computed.
-            If (v_percentMDO <> 0 And v_percentLAB <> 0) Then
+            ' give 120 / 110 * 100 = 109.09, shown as 109.1 with "n1". If lab growth is exactly
+            ' 0 or the market fell by 100, the index is 0 and is not computed.
+            If (v_percentMDO <> -100 And v_percentLAB <> 0) Then
                 v_participacionIE = ((100 + v_percentLAB) / (100 + v_percentMDO)) * 100
             Else
                 v_participacionIE = 0
@@ -182,7 +182,7 @@ Partial Public Class XtraReportFuerzaVentas
             ElseIf (v_sumaLAB <> 0 And v_sumaLABq1 <> 0) Then
                 v_percentLAB = ((v_sumaLAB / v_sumaLABq1) - 1) * 100
             Else
-                v_percentLAB = 0
+                v_percentLAB = -100
             End If
 
             If (v_sumaMDO = 0 And v_sumaMDOq1 = 0) Then
@@ -192,13 +192,13 @@ Partial Public Class XtraReportFuerzaVentas
             ElseIf (v_sumaMDO <> 0 And v_sumaMDOq1 <> 0) Then
                 v_percentMDO = ((v_sumaMDO / v_sumaMDOq1) - 1) * 100
             Else
-                v_percentMDO = 0
+                v_percentMDO = -100
             End If
 
             If (v_sumaMDO = 0 And v_sumaLAB = 0) Then
                 v_participacionq0 = 0
             ElseIf (v_sumaLAB <> 0 And v_sumaMDO = 0) Then
-                v_participacionq0 = 100
+                v_participacionq0 = 1
             ElseIf (v_sumaMDO <> 0 And v_sumaLAB <> 0) Then
                 v_participacionq0 = (v_sumaLAB / v_sumaMDO)
             Else
@@ -209,14 +209,14 @@ Partial Public Class XtraReportFuerzaVentas
             If (v_sumaMDOq1 = 0 And v_sumaLABq1 = 0) Then
                 v_participacionq1 = 0
             ElseIf (v_sumaLABq1 <> 0 And v_sumaMDOq1 = 0) Then
-                v_participacionq1 = 100
+                v_participacionq1 = 1
             ElseIf (v_sumaMDOq1 <> 0 And v_sumaLABq1 <> 0) Then
                 v_participacionq1 = (v_sumaLABq1 / v_sumaMDOq1)
             Else
                 v_participacionq1 = 0
             End If
 
-            If (v_percentMDO <> 0 And v_percentLAB <> 0) Then
+            If (v_percentMDO <> -100 And v_percentLAB <> 0) Then
                 v_participacionIE = ((100 + v_percentLAB) / (100 + v_percentMDO)) * 100
             Else
                 v_participacionIE = 0
