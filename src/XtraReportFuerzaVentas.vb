@@ -46,17 +46,17 @@ Partial Public Class XtraReportFuerzaVentas
         Catch bpEx As Module_rutinasGlobalesPharma360.BusinessP360Exception
             Module_rutinasGlobalesPharma360.despliegaAlertaP360yMessageBox(Me.Container, My.Resources.mensaje_errorEjecucionProceso, bpEx.errorP360Mensaje, String.Empty, "error")
             RegistrarExcepcion(bpEx)
-            ' Each handler alerts the user, records the exception and disposes the report, so
+            ' Each handler alerts the user, records the exception and cancels printing, so
             ' printing does not carry on with a half-filled report.
-            Me.Dispose()
+            e.Cancel = True
         Catch ex As InvalidOperationException When ex.Message.Contains("No hay ninguna fila en la posición 0")
             Module_rutinasGlobalesPharma360.despliegaAlertaP360yMessageBox(Me.Container, My.Resources.mensaje_errorEjecucionProceso, "No se encontraron datos para generar el reporte.", String.Empty, "error")
             RegistrarExcepcion(ex)
-            Me.Dispose()
+            e.Cancel = True
         Catch ex As Exception
             Module_rutinasGlobalesPharma360.despliegaAlertaP360yMessageBox(Me.Container, My.Resources.mensaje_errorEjecucionProceso, "Ocurrió un error inesperado al generar el reporte.", String.Empty, "error")
             RegistrarExcepcion(ex)
-            Me.Dispose()
+            e.Cancel = True
         End Try
     End Sub
     Private Sub RegistrarExcepcion(ex As Exception)
