@@ -160,12 +160,11 @@ Partial Public Class XtraReportFuerzaVentas_sinDDD
                 'recorre todas las filas del datacube por parte de los datos que entrega el datada source anterior
                 For v_rowIndex = 0 To v_datasource.RowCount - 1
                     Dim row1 As PivotDrillDownDataRow = v_datasource(v_rowIndex)
-                    ' There is no DBNull check on these four fields. One null value ends the
-                    ' summary for this cell through the catch.
-                    v_totalLABq0 += CDec(row1(rx_fieldventaslabq0))
-                    v_totalLabq1 += CDec(row1(rx_fieldventaslabq1))
-                    v_totalMdOq0 += CDec(row1(rx_fieldventasmdoq0))
-                    v_totalMdoq1 += CDec(row1(rx_fieldventasmdoq1))
+                    ' Null cells count as 0 here.
+                    v_totalLABq0 += If(IsDBNull(row1(rx_fieldventaslabq0)), 0D, CDec(row1(rx_fieldventaslabq0)))
+                    v_totalLabq1 += If(IsDBNull(row1(rx_fieldventaslabq1)), 0D, CDec(row1(rx_fieldventaslabq1)))
+                    v_totalMdOq0 += If(IsDBNull(row1(rx_fieldventasmdoq0)), 0D, CDec(row1(rx_fieldventasmdoq0)))
+                    v_totalMdoq1 += If(IsDBNull(row1(rx_fieldventasmdoq1)), 0D, CDec(row1(rx_fieldventasmdoq1)))
 
                 Next v_rowIndex
 
@@ -230,10 +229,10 @@ Partial Public Class XtraReportFuerzaVentas_sinDDD
 
                 End If
 
-                If v_resrxIEq1 <> 0 And v_resrxIEq0 <> 0 Then
+                If v_resrxIEq1 <> 0 Or v_resrxIEq0 <> 0 Then
                     ' Evolution index: lab growth against market growth, both as percentages. Lab
-                    ' +20 and market +10 give 120 / 110 * 100 = 109.1. If either growth is exactly
-                    ' 0, the index is forced to 0, even when the other growth is not 0.
+                    ' +20 and market +10 give 120 / 110 * 100 = 109.1. The index is 0 only when
+                    ' both growths are exactly 0.
                     v_totalIE = ((100 + v_resrxIEq0) / (100 + v_resrxIEq1)) * 100
                 Else
                     v_totalIE = 0
@@ -300,11 +299,9 @@ Partial Public Class XtraReportFuerzaVentas_sinDDD
                 If e.DataField Is calc_cumpliVentas Then
                     For v_rowIndex = 0 To v_datasource.RowCount - 1
                         Dim row As PivotDrillDownDataRow = v_datasource(v_rowIndex)
-                        ' Unlike the rotation grid, there is no DBNull check here. A null value
-                        ' makes CDec raise, and the catch then shows an alert in place of the
-                        ' value.
-                        v_total_objetivo += CDec(row(fieldventavalores_PROVentas))
-                        v_total_alcanzado += CDec(row(fieldplanvalores_PROVentas))
+                        ' As in the rotation grid, null cells count as 0 here.
+                        v_total_objetivo += If(IsDBNull(row(fieldventavalores_PROVentas)), 0D, CDec(row(fieldventavalores_PROVentas)))
+                        v_total_alcanzado += If(IsDBNull(row(fieldplanvalores_PROVentas)), 0D, CDec(row(fieldplanvalores_PROVentas)))
                     Next v_rowIndex
 
                     'calcula el porcentaje de cumplimiento
