@@ -102,7 +102,9 @@ Partial Public Class XtraReportFuerzaVentas_sinDDD
             Me.XrPivotGrid_Ventas.DataSource = Me.oDS_SP_GetFactReporteSELLINPeriodos_MAT_xRegionxLineaxFecha
 
             'CARGAMOS INFORMACION SOBRE EL COLABORADOR
-            XrRichTextColaborador.Text = "Colaborador: " & oDS_SP_GetFactAuditRXReporteStandard.SP_GetFactAuditRXReporteStandard.Rows(0).Item("colaborador").ToString
+            If oDS_SP_GetFactAuditRXReporteStandard.SP_GetFactAuditRXReporteStandard.Rows.Count > 0 Then
+                XrRichTextColaborador.Text = "Colaborador: " & oDS_SP_GetFactAuditRXReporteStandard.SP_GetFactAuditRXReporteStandard.Rows(0).Item("colaborador").ToString
+            End If
         Catch sqlex As SqlException
             ' A SqlException is rethrown as BusinessP360Exception. Exceptions thrown inside one
             ' Catch are not seen by a sibling Catch of the same Try, so this one goes straight to
@@ -114,8 +116,7 @@ Partial Public Class XtraReportFuerzaVentas_sinDDD
             despliegaAlertaP360yMessageBox(Me.Container, My.Resources.mensaje_errorEjecucionProceso, p360ex.errorP360Mensaje, String.Empty, "error")
             Me.Dispose()
         Catch ex As Exception
-            ' Also reached when the prescription-audit standard table comes back empty, because
-            ' the representative's name is read from its first row. The message gains the current
+            ' Reached on any other failure in the body. The message gains the current
             ' method's signature.
             Throw New Exception(ex.Message & System.Reflection.MethodBase.GetCurrentMethod.ToString)
         End Try
@@ -402,53 +403,53 @@ Partial Public Class XtraReportFuerzaVentas_sinDDD
 
 
             'Cargamos las variables a los Label de cabecera
-            Me.XrLabel_venta_mes.Text = Format(valor_venta_neto_mes, "$###,###,###")
-            ' The money format shows whole units with no decimals. A zero total prints "$" alone,
-            ' because # placeholders drop zero digits.
-            Me.XrLabel_plan_mes.Text = Format(valor_plan_mes, "$###,###,###")
+            Me.XrLabel_venta_mes.Text = Format(valor_venta_neto_mes, "$###,###,##0")
+            ' The money format shows whole units with no decimals. A zero total prints "$0",
+            ' because the last placeholder is a 0 digit.
+            Me.XrLabel_plan_mes.Text = Format(valor_plan_mes, "$###,###,##0")
             ' The percent format multiplies by 100, so 1.2 shows as 120.0% and -0.2 as -20.0%.
             Me.XrLabel_cump_mes.Text = Format(cumplimiento_mes, "0.0%")
             Me.XrLabel_crec_mes.Text = Format(crecimiento_mes, "0.0%")
 
-            Me.XrLabel_venta_mat.Text = Format(valor_venta_neto_mat, "$###,###,###")
-            Me.XrLabel_plan_mat.Text = Format(valor_plan_acumulado_mat, "$###,###,###")
+            Me.XrLabel_venta_mat.Text = Format(valor_venta_neto_mat, "$###,###,##0")
+            Me.XrLabel_plan_mat.Text = Format(valor_plan_acumulado_mat, "$###,###,##0")
             Me.XrLabel_cump_mat.Text = Format(cumplimiento_acum_mat, "0.0%")
             Me.XrLabel_crec_mat.Text = Format(crecimiento_acum_mat, "0.0%")
 
 
-            Me.XrLabel_venta_mes_SellOut.Text = Format(valor_venta_neto_mes_SellOut, "$###,###,###")
-            Me.XrLabel_plan_mes_SellOut.Text = Format(valor_plan_mes_SellOut, "$###,###,###")
+            Me.XrLabel_venta_mes_SellOut.Text = Format(valor_venta_neto_mes_SellOut, "$###,###,##0")
+            Me.XrLabel_plan_mes_SellOut.Text = Format(valor_plan_mes_SellOut, "$###,###,##0")
             Me.XrLabel_cump_mes_SellOut.Text = Format(cumplimiento_mes_SellOut, "0.0%")
             Me.XrLabel_crec_mes_SellOut.Text = Format(crecimiento_mes_SellOut, "0.0%")
 
-            Me.XrLabel_venta_mat_SellOut.Text = Format(valor_venta_neto_mat_SellOut, "$###,###,###")
-            Me.XrLabel_plan_mat_SellOut.Text = Format(valor_plan_acumulado_mat_SellOut, "$###,###,###")
+            Me.XrLabel_venta_mat_SellOut.Text = Format(valor_venta_neto_mat_SellOut, "$###,###,##0")
+            Me.XrLabel_plan_mat_SellOut.Text = Format(valor_plan_acumulado_mat_SellOut, "$###,###,##0")
             Me.XrLabel_cump_mat_SellOut.Text = Format(cumplimiento_acum_mat_SellOut, "0.0%")
             Me.XrLabel_crec_mat_SellOut.Text = Format(crecimiento_acum_mat_SellOut, "0.0%")
 
         Catch ex As Exception
             'Cargamos las variables a los Label de cabecera
-            Me.XrLabel_venta_mes.Text = Format(0, "$###,###,###")
+            Me.XrLabel_venta_mes.Text = Format(0, "$###,###,##0")
             ' On failure the sell-in labels are forced to zero. The sell-out labels instead get
             ' whatever was computed before the error, and zero for anything not yet reached.
-            Me.XrLabel_plan_mes.Text = Format(0, "$###,###,###")
+            Me.XrLabel_plan_mes.Text = Format(0, "$###,###,##0")
             Me.XrLabel_cump_mes.Text = Format(0, "0.0%")
             Me.XrLabel_crec_mes.Text = Format(0, "0.0%")
 
-            Me.XrLabel_venta_mat.Text = Format(0, "$###,###,###")
-            Me.XrLabel_plan_mat.Text = Format(0, "$###,###,###")
+            Me.XrLabel_venta_mat.Text = Format(0, "$###,###,##0")
+            Me.XrLabel_plan_mat.Text = Format(0, "$###,###,##0")
             Me.XrLabel_cump_mat.Text = Format(0, "0.0%")
             Me.XrLabel_crec_mat.Text = Format(0, "0.0%")
 
             ' These sell-out values can be partial when the failure happened partway through the
             ' sell-out block.
-            Me.XrLabel_venta_mes_SellOut.Text = Format(valor_venta_neto_mes_SellOut, "$###,###,###")
-            Me.XrLabel_plan_mes_SellOut.Text = Format(valor_plan_mes_SellOut, "$###,###,###")
+            Me.XrLabel_venta_mes_SellOut.Text = Format(valor_venta_neto_mes_SellOut, "$###,###,##0")
+            Me.XrLabel_plan_mes_SellOut.Text = Format(valor_plan_mes_SellOut, "$###,###,##0")
             Me.XrLabel_cump_mes_SellOut.Text = Format(cumplimiento_mes_SellOut, "0.0%")
             Me.XrLabel_crec_mes_SellOut.Text = Format(crecimiento_mes_SellOut, "0.0%")
 
-            Me.XrLabel_venta_mat_SellOut.Text = Format(valor_venta_neto_mat_SellOut, "$###,###,###")
-            Me.XrLabel_plan_mat_SellOut.Text = Format(valor_plan_acumulado_mat_SellOut, "$###,###,###")
+            Me.XrLabel_venta_mat_SellOut.Text = Format(valor_venta_neto_mat_SellOut, "$###,###,##0")
+            Me.XrLabel_plan_mat_SellOut.Text = Format(valor_plan_acumulado_mat_SellOut, "$###,###,##0")
             Me.XrLabel_cump_mat_SellOut.Text = Format(cumplimiento_acum_mat_SellOut, "0.0%")
             Me.XrLabel_crec_mat_SellOut.Text = Format(crecimiento_acum_mat_SellOut, "0.0%")
 
