@@ -44,9 +44,9 @@ Partial Public Class XtraReportProductividadRecetaria
 
             despliegaAlertaP360yMessageBox(Me.Container, My.Resources.mensaje_errorEjecucionProceso, ex.errorP360Mensaje, String.Empty, "error")
 
-            ' After a business error the report is disposed so it is not printed with partial
-            ' data.
-            Me.Dispose()
+            ' After a business error printing is cancelled so the report is not printed with
+            ' partial data.
+            e.Cancel = True
 
         Catch ex As Exception
 
