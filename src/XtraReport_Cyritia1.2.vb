@@ -41,10 +41,10 @@ Partial Public Class XtraReport_Cyritia1
             funcionLlenaInformacionCabeceraResultadosDashboard()
 
         Catch ex As BusinessP360Exception
-            ' Business errors are shown to the user and the report is disposed instead of printing
+            ' Business errors are shown to the user and printing is cancelled instead of printing
             ' with partial data.
             despliegaAlertaP360yMessageBox(Me.Container, My.Resources.mensaje_errorEjecucionProceso, ex.errorP360Mensaje, String.Empty, "error")
-            Me.Dispose()
+            e.Cancel = True
         Catch ex As Exception
             ' Only the message is kept, with the method signature appended. The original exception
             ' is not passed on as an inner exception.
