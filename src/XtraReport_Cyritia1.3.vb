@@ -47,24 +47,25 @@ Partial Public Class XtraReport_Cyritia1
                 End If
 
 #Region "Valores Dinamicos Series"
+                Dim v_filtroRegion As String = If(v_region = "%", "1=1", "region in (" & v_region & ")")
                 If v_periodo = "MAT" Then
                     v_query = "SELECT TOP 5 CIUDAD FROM dashboards.V_DASHBOARD_GERENCIAL_SELLIN " &
-              "WHERE region in (" & v_region & ") AND LINEA='" & Replace(p_linea, "'", "''") & "' AND fecha_ord between dateadd(yy, -1, '" & v_fechaCorteReporte & "') " &
+              "WHERE " & v_filtroRegion & " AND LINEA='" & Replace(p_linea, "'", "''") & "' AND fecha_ord between dateadd(yy, -1, '" & v_fechaCorteReporte & "') " &
               " and  '" & v_fechaCorteReporte & "' GROUP BY CIUDAD ORDER BY case when SUM(valor_venta_neto)=0 then " &
               "SUM(valor_plan) else SUM(valor_venta_neto) end DESC"
                 ElseIf v_periodo = "YTD" Then
                     v_query = "SELECT TOP 5 CIUDAD FROM dashboards.V_DASHBOARD_GERENCIAL_SELLIN " &
-                              "WHERE region in (" & v_region & ") AND LINEA='" & Replace(p_linea, "'", "''") & "' AND fecha_ord between dateadd(yy, datediff(yy, 0, '" & v_fechaCorteReporte & "'), 0) " &
+                              "WHERE " & v_filtroRegion & " AND LINEA='" & Replace(p_linea, "'", "''") & "' AND fecha_ord between dateadd(yy, datediff(yy, 0, '" & v_fechaCorteReporte & "'), 0) " &
                               " and '" & v_fechaCorteReporte & "' GROUP BY CIUDAD ORDER BY case when SUM(valor_venta_neto)=0 then " &
                               "SUM(valor_plan) else SUM(valor_venta_neto) end DESC"
                 ElseIf v_periodo = "QTD" Then
                     v_query = "SELECT TOP 5 CIUDAD FROM dashboards.V_DASHBOARD_GERENCIAL_SELLIN " &
-                              "WHERE region in (" & v_region & ") AND LINEA='" & Replace(p_linea, "'", "''") & "' AND fecha_ord between dateadd(mm, 3 * (datediff(mm, 0, '" & v_fechaCorteReporte & "')/3), 0) " &
+                              "WHERE " & v_filtroRegion & " AND LINEA='" & Replace(p_linea, "'", "''") & "' AND fecha_ord between dateadd(mm, 3 * (datediff(mm, 0, '" & v_fechaCorteReporte & "')/3), 0) " &
                               "and '" & v_fechaCorteReporte & "' GROUP BY CIUDAD ORDER BY case when SUM(valor_venta_neto)=0 then " &
                               "SUM(valor_plan) else SUM(valor_venta_neto) end DESC"
                 Else
                     v_query = "SELECT TOP 5 CIUDAD FROM dashboards.V_DASHBOARD_GERENCIAL_SELLIN " &
-                            "WHERE region in (" & v_region & ") AND LINEA='" & Replace(p_linea, "'", "''") & "' AND fecha_ord between dateadd(yy, datediff(yy, 0, '" & v_fechaCorteReporte & "'), 0) " &
+                            "WHERE " & v_filtroRegion & " AND LINEA='" & Replace(p_linea, "'", "''") & "' AND fecha_ord between dateadd(yy, datediff(yy, 0, '" & v_fechaCorteReporte & "'), 0) " &
                             " and '" & v_fechaCorteReporte & "' GROUP BY CIUDAD ORDER BY case when SUM(valor_venta_neto)=0 then " &
                             "SUM(valor_plan) else SUM(valor_venta_neto) end DESC"
                 End If
