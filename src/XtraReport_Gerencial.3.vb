@@ -121,7 +121,7 @@ Partial Public Class XtraReport_Gerencial
         Catch exp360 As BusinessP360Exception
             Throw New BusinessP360Exception(exp360.errorP360Code, exp360.errorP360Mensaje)
         Catch ex As Exception
-            Throw New Exception(ex.Message & System.Reflection.MethodInfo.GetCurrentMethod.ToString)
+            Throw New Exception(ex.Message & " " & System.Reflection.MethodInfo.GetCurrentMethod.ToString, ex)
         End Try
     End Sub
 
@@ -192,7 +192,7 @@ Partial Public Class XtraReport_Gerencial
                 Me.XrRichText_DescripcionReporte.Text = My.Resources.recurso_reporte_Gerencial_email_body
                 Me.XrRichTextEtiquetasRegiones.Text = vg_etiquetaRegiones_ReportesP360
                 Me.XrRichTextEtiquetasLineas.Text = vg_etiquetaLineas_ReportesP360
-                Me.XrLabelFechaCorteReporte.Text = MonthName(v_fechaCorteReporte.Month) & " del " & v_fechaCorteReporte.Year.ToString
+                Me.XrLabelFechaCorteReporte.Text = MonthName(p_fechaCorteReporte.Month) & " del " & p_fechaCorteReporte.Year.ToString
                 XrRichTextTrademarkGalteria.Text = "Powered by: Pharma360° ™ Galteria ® Derechos Intelectuales"
             Else
                 despliegaAlertaP360yMessageBox(Me.Container, Seguridad.RetrieveSecurity.DataLayer.GetString("Mensaje Informativo"), Seguridad.RetrieveSecurity.DataLayer.GetString("No tiene Permiso para esta opción, Solicite acceso al Administrador"), String.Empty, "Alerta")
