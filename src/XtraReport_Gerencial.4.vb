@@ -161,26 +161,26 @@ Partial Public Class XtraReport_Gerencial
 
             'LLENANDO LOS CAMPOS REPORT
 
-            XrLabel_venta_mes.Text = Format(Valor_venta_actual_mes, "$###,###,###")
+            XrLabel_venta_mes.Text = Format(Valor_venta_actual_mes, "$###,###,##0")
             ' Amounts print rounded to whole units with thousands separators, e.g. 1234567.6 as
             ' $1,234,568.
-            XrLabel_plan_mes.Text = Format(Valor_plan_actual_mes, "$###,###,###")
+            XrLabel_plan_mes.Text = Format(Valor_plan_actual_mes, "$###,###,##0")
             ' The percent format multiplies by 100, so 0.1234 prints as 12.3%.
             XrLabel_cump_mes.Text = Format(Valor_cumplimiento_actual_mes, "0.0%")
             XrLabel_crec_mes.Text = Format(Valor_crecimiento_actual_mes, "0.0%")
 
-            XrLabel_venta_mat.Text = Format(Valor_venta_actual_mat, "$###,###,###")
-            XrLabel_plan_mat.Text = Format(Valor_plan_actual_mat, "$###,###,###")
+            XrLabel_venta_mat.Text = Format(Valor_venta_actual_mat, "$###,###,##0")
+            XrLabel_plan_mat.Text = Format(Valor_plan_actual_mat, "$###,###,##0")
             XrLabel_cump_mat.Text = Format(Valor_cumplimiento_actual_mat, "0.0%")
             XrLabel_crec_mat.Text = Format(Valor_crecimiento_actual_mat, "0.0%")
 
-            XrLabel_venta_mes_SellOut.Text = Format(Valor_venta_actual_mes_SellOut, "$###,###,###")
-            XrLabel_plan_mes_SellOut.Text = Format(Valor_plan_actual_mes_SellOut, "$###,###,###")
+            XrLabel_venta_mes_SellOut.Text = Format(Valor_venta_actual_mes_SellOut, "$###,###,##0")
+            XrLabel_plan_mes_SellOut.Text = Format(Valor_plan_actual_mes_SellOut, "$###,###,##0")
             XrLabel_cump_mes_SellOut.Text = Format(Valor_cumplimiento_actual_mes_SellOut, "0.0%")
             XrLabel_crec_mes_SellOut.Text = Format(Valor_crecimiento_actual_mes_SellOut, "0.0%")
 
-            XrLabel_venta_mat_SellOut.Text = Format(Valor_venta_actual_mat_SellOut, "$###,###,###")
-            XrLabel_plan_mat_SellOut.Text = Format(Valor_plan_actual_mat_SellOut, "$###,###,###")
+            XrLabel_venta_mat_SellOut.Text = Format(Valor_venta_actual_mat_SellOut, "$###,###,##0")
+            XrLabel_plan_mat_SellOut.Text = Format(Valor_plan_actual_mat_SellOut, "$###,###,##0")
             XrLabel_cump_mat_SellOut.Text = Format(Valor_cumplimiento_actual_mat_SellOut, "0.0%")
             XrLabel_crec_mat_SellOut.Text = Format(Valor_crecimiento_actual_mat_SellOut, "0.0%")
 
@@ -188,25 +188,25 @@ Partial Public Class XtraReport_Gerencial
 
             ' Sell-in labels are reset to zero here even if their values were already computed,
             ' for example when the failure happened later, during the sell-out totals.
-            XrLabel_venta_mes.Text = Format(0, "$###,###,###")
-            XrLabel_plan_mes.Text = Format(0, "$###,###,###")
+            XrLabel_venta_mes.Text = Format(0, "$###,###,##0")
+            XrLabel_plan_mes.Text = Format(0, "$###,###,##0")
             XrLabel_cump_mes.Text = Format(0, "0.0%")
             XrLabel_crec_mes.Text = Format(0, "0.0%")
 
-            XrLabel_venta_mat.Text = Format(0, "$###,###,###")
-            XrLabel_plan_mat.Text = Format(0, "$###,###,###")
+            XrLabel_venta_mat.Text = Format(0, "$###,###,##0")
+            XrLabel_plan_mat.Text = Format(0, "$###,###,##0")
             XrLabel_cump_mat.Text = Format(0, "0.0%")
             XrLabel_crec_mat.Text = Format(0, "0.0%")
 
             ' Sell-out labels show whatever totals were reached before the exception; those not
             ' yet assigned print as zero.
-            XrLabel_venta_mes_SellOut.Text = Format(Valor_venta_actual_mes_SellOut, "$###,###,###")
-            XrLabel_plan_mes_SellOut.Text = Format(Valor_plan_actual_mes_SellOut, "$###,###,###")
+            XrLabel_venta_mes_SellOut.Text = Format(Valor_venta_actual_mes_SellOut, "$###,###,##0")
+            XrLabel_plan_mes_SellOut.Text = Format(Valor_plan_actual_mes_SellOut, "$###,###,##0")
             XrLabel_cump_mes_SellOut.Text = Format(Valor_cumplimiento_actual_mes_SellOut, "0.0%")
             XrLabel_crec_mes_SellOut.Text = Format(Valor_crecimiento_actual_mes_SellOut, "0.0%")
 
-            XrLabel_venta_mat_SellOut.Text = Format(Valor_venta_actual_mat_SellOut, "$###,###,###")
-            XrLabel_plan_mat_SellOut.Text = Format(Valor_plan_actual_mat_SellOut, "$###,###,###")
+            XrLabel_venta_mat_SellOut.Text = Format(Valor_venta_actual_mat_SellOut, "$###,###,##0")
+            XrLabel_plan_mat_SellOut.Text = Format(Valor_plan_actual_mat_SellOut, "$###,###,##0")
             XrLabel_cump_mat_SellOut.Text = Format(Valor_cumplimiento_actual_mat_SellOut, "0.0%")
             XrLabel_crec_mat_SellOut.Text = Format(Valor_crecimiento_actual_mat_SellOut, "0.0%")
         End Try
