@@ -41,7 +41,7 @@ Partial Public Class XtraReport_Gerencial
             despliegaAlertaP360yMessageBox(Me.Container,
                                    My.Resources.mensaje_errorEjecucionProceso, ex.errorP360Mensaje,
                                    String.Empty, "error")
-            Me.Dispose()
+            e.Cancel = True
         Catch ex As Exception
             Throw New Exception(ex.Message & System.Reflection.MethodInfo.GetCurrentMethod.ToString())
         End Try
