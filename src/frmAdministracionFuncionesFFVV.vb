@@ -113,7 +113,8 @@ Public Class frmAdministracionFuncionesFFVV
             Resp = MsgBox("Esta información será usada para asignar a los distintos colaboradores de la fuerza de ventas", MsgBoxStyle.YesNo, My.Resources.mensaje_grabarInformacion)
 
             'Validando si data es correcta antes de grabar
-            Me.Validate()
+            Dim datosValidos As Boolean = Me.Validate()
+            If Resp = vbYes AndAlso Not (datosValidos AndAlso GridViewFuncionesFuerzaVentas.UpdateCurrentRow()) Then Exit Sub
             abrirP360WaitForm(My.Resources.Resources.mensaje_procesandoInformacion)
 
             ' The row being edited is committed to the dataset here; without it, Update would not

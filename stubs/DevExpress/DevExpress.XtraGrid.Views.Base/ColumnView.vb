@@ -583,10 +583,11 @@ Namespace DevExpress.XtraGrid.Views.Base
             End Get
         End Property
 
-        ''' <summary>Ends the edit of the focused row: validates it (ValidateRow) and writes it to the data source.</summary>
+        ''' <summary>Ends the edit of the focused row: validates it (ValidateRow) and writes it to the data source; True when no row is focused.</summary>
         Public Function UpdateCurrentRow() As Boolean
             CloseEditor()
             Dim h = FocusedRowHandle
+            If h = InvalidRowHandle Then Return True
             If Not ValidateRowCore(h) OrElse Not EndRowEdit(h, GetRow(h)) Then Return False
             _dirtyRow = -1
             Return True
