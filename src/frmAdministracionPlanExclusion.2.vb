@@ -133,11 +133,10 @@ Partial Public Class frmAdministracionPlanExclusion
             If ex.GetHashCode().ToString.Equals("64535838") Then
                 despliegaAlertaP360yMessageBox(Me.Container, "Control Integridad", "Existen Items asociados a este Plan de Exclusión, primero elimine los detalles del plan de Exclusión", String.Empty, "Informacion")
             Else
-                despliegaAlertaP360yMessageBox(Me.Container, "Control Integridad", "Existen Items asociados a este Plan de Exclusión, primero elimine los detalles del plan de Exclusión", String.Empty, "Informacion")
+                despliegaAlertaP360yMessageBox(Me.Container, "Control Integridad", ex.Message, String.Empty, "Informacion")
             End If
-            ' Any other failure reverts all rows to their last accepted values, which drops every
-            ' unsaved plan and item edit.
-            Me.MasterDetailExclusionesDataSet.RejectChanges()
+            ' Any other failure keeps the pending plan and item edits, so the user can correct
+            ' them and save again.
         Finally
             cerrarP360WaitForm()
         End Try
