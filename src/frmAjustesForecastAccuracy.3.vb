@@ -317,7 +317,7 @@ Partial Public Class frmAjustesForecastAccuracy
         worksheet.Columns(0).AutoFit()
         worksheet.Columns(1).Width = 700 ' Establecer ancho de la columna de nombres
         ' The column count passed here comes from the number of distinct dates.
-        worksheet.Columns.AutoFit(2, uniqueDateCount + 1)
+        worksheet.Columns.AutoFit(2, uniqueDateCount + 2)
     End Sub
 
     Private Sub SetCellBackgroundColor(cell As Cell, color As Color)
