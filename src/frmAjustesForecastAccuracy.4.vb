@@ -192,12 +192,13 @@ Partial Public Class frmAjustesForecastAccuracy
         ' Verificar si estamos sobre una celda de la columna FAV_acumulado
         If hitInfo.InRowCell AndAlso hitInfo.Column.FieldName = "FAV_acumulado" Then
             Dim storedValue As Object = view.GetRowCellValue(hitInfo.RowHandle, hitInfo.Column)
-            Dim fechaOrd As Date = CDate(view.GetRowCellValue(hitInfo.RowHandle, view.Columns("fecha_ord")))
+            Dim fechaOrdValue As Object = view.GetRowCellValue(hitInfo.RowHandle, view.Columns("fecha_ord"))
 
-            If storedValue IsNot Nothing Then
+            If storedValue IsNot Nothing AndAlso Not IsDBNull(storedValue) AndAlso fechaOrdValue IsNot Nothing AndAlso Not IsDBNull(fechaOrdValue) Then
+                Dim fechaOrd As Date = CDate(fechaOrdValue)
                 ' Rango de seis meses que termina en el mes anterior a la fecha del registro
                 Dim mesActual As Date = New Date(fechaOrd.Year, fechaOrd.Month, 1).AddDays(-1) ' Último día del mes anterior
-                Dim mes1 As Date = mesActual.AddMonths(-5).AddDays(1 - mesActual.Day) ' Primer día del mes inicial
+                Dim mes1 As Date = mesActual.AddDays(1 - mesActual.Day).AddMonths(-5) ' Primer día del mes inicial
                 Dim mes2 As Date = mesActual ' Mes final
 
                 ' Crear texto del tooltip
