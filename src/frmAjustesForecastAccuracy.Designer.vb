@@ -1146,7 +1146,7 @@ Partial Class frmAjustesForecastAccuracy
         Me.colforecast_accuracy_valoracion.DisplayFormat.FormatString = "n2"
         Me.colforecast_accuracy_valoracion.DisplayFormat.FormatType = DevExpress.Utils.FormatType.Numeric
         Me.colforecast_accuracy_valoracion.FieldName = "forecast_accuracy_valoracion_del_ajustado"
-        Me.colforecast_accuracy_valoracion.GroupFormat.FormatString = "2"
+        Me.colforecast_accuracy_valoracion.GroupFormat.FormatString = "n2"
         Me.colforecast_accuracy_valoracion.GroupFormat.FormatType = DevExpress.Utils.FormatType.Numeric
         Me.colforecast_accuracy_valoracion.Name = "colforecast_accuracy_valoracion"
         Me.colforecast_accuracy_valoracion.OptionsColumn.ReadOnly = True
