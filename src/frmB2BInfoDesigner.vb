@@ -120,8 +120,8 @@ Public Class frmB2BInfoDesigner
 
                 abrirP360WaitForm(My.Resources.mensaje_recopilandoInformacion)
 
-                ' preparaInformacion handles its own exceptions and returns normally, so the
-                ' message below and the disabling of the button follow even when a fill fails.
+                ' preparaInformacion passes any fill error on to the Catch below, so the
+                ' message below and the disabling of the button follow only when every fill succeeds.
                 preparaInformacion(v_fechaInicioReporte_Conversion, v_fechafinReporte_Conversion)
 
                 cerrarP360WaitForm()
@@ -132,7 +132,7 @@ Public Class frmB2BInfoDesigner
             End If
 
 
-            ' This runs whether or not permission was granted. Only a change to the start date
+            ' This runs whether or not permission was granted. A change to the start or end date
             ' enables the button again.
             SimpleButtonGenerarInformacion.Enabled = False
             ' The dates are concatenated using the default culture format for Date.
@@ -179,16 +179,15 @@ Public Class frmB2BInfoDesigner
             GridControlFuerzaVentas.DataSource = oDS_SP_GetB2B_FuerzaVentas.SP_GetB2B
             '#########################################################################################################################################################
         Catch ex As Exception
-            despliegaAlertaP360yMessageBox(Me, My.Resources.mensaje_errorEjecucionProceso, LeeExcepcion(ex), String.Empty, "Error")
+            Throw
         End Try
     End Sub
 
 
     ''' <summary>
-    ''' Only the start date is handled here, so changing the end date alone leaves the button as it
-    ''' is.
+    ''' Both the start and end dates are handled here, so changing either enables the button again.
     ''' </summary>
-    Private Sub DateEditFechaCorteB2B_EditValueChanged(sender As Object, e As EventArgs) Handles DateEditFechaInicioDatosB2B.EditValueChanged
+    Private Sub DateEditFechaCorteB2B_EditValueChanged(sender As Object, e As EventArgs) Handles DateEditFechaInicioDatosB2B.EditValueChanged, DateEditFechaFinDatosB2B.EditValueChanged
         Try
 
             SimpleButtonGenerarInformacion.Enabled = True
