@@ -23,7 +23,7 @@ Public Class frmCambiarPassword
             Me.cambiarClave(TextBoxClaveAnterior.Text, TextBoxClaveNueva.Text, TextBoxClaveNuevaConfirmacion.Text)
 
         Catch ex As Exception
-            If ex.InnerException.Message.Contains("DataAccessException") Or ex.InnerException.Message.Contains("A network-related") Then
+            If ex.InnerException IsNot Nothing AndAlso (ex.InnerException.Message.Contains("DataAccessException") Or ex.InnerException.Message.Contains("A network-related")) Then
 
                 despliegaAlertaP360yMessageBox(Me.Container, My.Resources.mensaje_errorEjecucionProceso,
                                                LeeExcepcion(ex), String.Empty, "Error")
