@@ -698,9 +698,12 @@ Public Class frmCargaInformacionProcesos
 
                     'borro el contenido del combo de año mes de la tabla respectiva y lo refresco
                     Me.cbAnioMesDataBorrar.Text = String.Empty
-                    ' This refills with the year-month listing for every source, whereas the
-                    ' refresh button uses the full-date listing for sources outside its list.
-                    LLenaSelector_WinComboBox_FechaAnioMes_DesdeProcesoNegocio(cbAnioMesDataBorrar, tablaDatosaBorrarP360)
+                    ' This refills with the same listing the refresh button uses for each source.
+                    If {"SELLOUT_STOCK", "SELLIN_MENSUAL", "SELLIN_DIARIO", "PRESUPUESTO_DIST", "PRESUPUESTO_NODIST"}.Contains(Me.codigoFuenteSeleccionada.ToUpper) Then
+                        LLenaSelector_WinComboBox_FechaAnioMes_DesdeProcesoNegocio(cbAnioMesDataBorrar, tablaDatosaBorrarP360)
+                    Else
+                        LLenaSelector_WinComboBox_FechaCompleta_DesdeObjetoDB(cbAnioMesDataBorrar, tablaDatosaBorrarP360)
+                    End If
 
                     registraLogConeccionyAccion(vg_usuario, String.Concat("Se procedió con el borrado de información fuentes externas: ", instruccionSQLP360))
 
@@ -1035,7 +1038,9 @@ Public Class frmCargaInformacionProcesos
             ' for several digits.
             e.Info.DisplayText = e.RowHandle.ToString()
             e.Appearance.FillRectangle(e.Cache, e.Bounds)
-            e.Graphics.DrawString(e.Info.DisplayText, New Font(e.Appearance.Font.FontFamily, 7), e.Appearance.GetForeBrush(e.Cache), e.Bounds)
+            Using fuenteIndicador As New Font(e.Appearance.Font.FontFamily, 7)
+                e.Graphics.DrawString(e.Info.DisplayText, fuenteIndicador, e.Appearance.GetForeBrush(e.Cache), e.Bounds)
+            End Using
             ' Handled stops the grid from drawing its own indicator over the number.
             e.Handled = True
         End If
@@ -1644,9 +1649,10 @@ Public Class frmCargaInformacionProcesos
             ' Construir diccionario de índice por nombre de campo original
             Dim indexPorHeader As New Dictionary(Of String, Integer)(StringComparer.OrdinalIgnoreCase)
             ' With duplicate headers, the first position is kept. Lookups ignore case.
-            For i = 0 To rawHeaders.Count - 1
-                If Not indexPorHeader.ContainsKey(rawHeaders(i)) Then
-                    indexPorHeader.Add(rawHeaders(i), i)
+            For i = 0 To encabezado.Length - 1
+                Dim headerNormalizado = GestorConfigETL.NormalizarHeader(encabezado(i))
+                If Not String.IsNullOrWhiteSpace(headerNormalizado) AndAlso Not indexPorHeader.ContainsKey(headerNormalizado) Then
+                    indexPorHeader.Add(headerNormalizado, i)
                 End If
             Next
 
@@ -1850,7 +1856,7 @@ Public Class frmCargaInformacionProcesos
             If beArchivo.Text = String.Empty Then
                 despliegaAlertaP360yMessageBox(Me, My.Resources.mensaje_errorEjecucionProceso, "El archivo no ha sido seleccionado.", String.Empty, "Alerta")
                 Exit Sub
-            ElseIf txtDelimiter.Text = "\""" OrElse String.IsNullOrEmpty(txtDelimiter.Text) Then
+            ElseIf txtDelimiter.Text = "\""" OrElse (String.IsNullOrEmpty(txtDelimiter.Text) AndAlso strFormat <> FORMATO_TAB) Then
                 despliegaAlertaP360yMessageBox(Me, My.Resources.mensaje_errorEjecucionProceso, "Delimitador no válido! No puede dejar en blanco ni tampoco usar (\"") como delimitador.", String.Empty, "Alerta")
                 Exit Sub
             End If
