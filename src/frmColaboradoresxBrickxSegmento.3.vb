@@ -85,11 +85,10 @@ Partial Public Class frmColaboradoresxBrickxSegmento
     Private Sub btnCopiar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCopiarBricksDesdeRepoMes.Click
         abrirP360WaitForm("Duplicando versión...")
         Try
-            ' SelectedValue.ToString throws when no representative is selected, and that happens
-            ' before the mode is checked. Both representative selectors therefore need a value in
-            ' either mode, or the generic error alert is shown.
-            v_colaboradorOrigenoPivot = cmbColaboradorOrigenoPivot.SelectedValue.ToString
-            v_colaboradorDestino = cmbColaboradorDestino.SelectedValue.ToString
+            ' Convert.ToString gives an empty string when no representative is selected, so only
+            ' the mode that copies one representative's blocks requires both selectors.
+            v_colaboradorOrigenoPivot = Convert.ToString(cmbColaboradorOrigenoPivot.SelectedValue)
+            v_colaboradorDestino = Convert.ToString(cmbColaboradorDestino.SelectedValue)
             v_anioDestinoBricksxColaborador = cmbAnioDestino.Text
             v_mesDestinoBricksxColaborador = cmbMesDestino.Text
             ' Index 0 duplicates the whole period and index 1 copies one representative's blocks.
@@ -130,7 +129,7 @@ Partial Public Class frmColaboradoresxBrickxSegmento
                     muestraBloquesTeritorialesxPeriodo(v_anioOrigenBricksxColaborador, v_mesOrigenBricksxColaborador)
                     cmbversionAnioMesBricksOrigen.BackColor = estableceFocoComponenteCallToActionP360()
                 Case 1
-                    If String.IsNullOrEmpty(v_anioOrigenBricksxColaborador) Or String.IsNullOrEmpty(v_mesOrigenBricksxColaborador) Or String.IsNullOrEmpty(v_colaboradorOrigenoPivot) Or String.IsNullOrEmpty(v_anioDestinoBricksxColaborador) Or String.IsNullOrEmpty(v_mesDestinoBricksxColaborador) Then
+                    If String.IsNullOrEmpty(v_anioOrigenBricksxColaborador) Or String.IsNullOrEmpty(v_mesOrigenBricksxColaborador) Or String.IsNullOrEmpty(v_colaboradorOrigenoPivot) Or String.IsNullOrEmpty(v_colaboradorDestino) Or String.IsNullOrEmpty(v_anioDestinoBricksxColaborador) Or String.IsNullOrEmpty(v_mesDestinoBricksxColaborador) Then
                         despliegaAlertaP360yMessageBox(Me, My.Resources.mensaje_alertaEjecucionProceso, "Debe seleccionar una version válida de la estructura de los bloques territoriales, un representante de origen de la copia, un representante destino para la copia, y el año/mes destino de la copia", String.Empty, "Alerta")
                         Exit Sub
                     End If
@@ -229,7 +228,7 @@ Partial Public Class frmColaboradoresxBrickxSegmento
             v_colaboradorOrigenoPivot = cmbColaboradorOrigenoPivot.SelectedValue.ToString
             ' A single Or is not short-circuit, so every condition is evaluated even after one is
             ' already true.
-            If String.IsNullOrEmpty(cmbversionAnioMesBricksOrigen.Text) Or ComboBox_CopiaSectoresLogicos_SegmentosCompetitivos.SelectedItem Is Nothing Or ComboBox_CopiaSectoresLogicos_TipoVisita.SelectedItem Is Nothing Or cmbColaboradorOrigenoPivot.SelectedItem Is Nothing Or String.IsNullOrEmpty(cmbversionAnioMesBricksOrigen.Text) Then
+            If String.IsNullOrEmpty(cmbversionAnioMesBricksOrigen.Text) Or ComboBox_CopiaSectoresLogicos_SegmentosCompetitivos.SelectedItem Is Nothing Or ComboBox_CopiaSectoresLogicos_TipoVisita.SelectedItem Is Nothing Or cmbColaboradorOrigenoPivot.SelectedItem Is Nothing Or Me.ListBox_SectoresBricks.CheckedItems.Count = 0 Then
                 despliegaAlertaP360yMessageBox(Me, My.Resources.mensaje_alertaEjecucionProceso, "Debe seleccionar todos los datos para proceder con la copia [Representante, Sectores lógicos, Segmento, visita]", String.Empty, "Alerta")
                 Exit Sub
             End If
@@ -243,15 +242,14 @@ Partial Public Class frmColaboradoresxBrickxSegmento
             For Each row As DataRowView In Me.ListBox_SectoresBricks.CheckedItems
                 v_listacodigoSectoresLogicos = v_listacodigoSectoresLogicos + "," + row("cod_sector").ToString()
             Next
-            ' A comma is present only if at least one sector was checked. With none checked, an
-            ' empty string is passed to the database call.
+            ' A comma is present only if at least one sector was checked. With none checked, the
+            ' validation above has already stopped the process.
             If v_listacodigoSectoresLogicos.Contains(",") Then
                 v_listacodigoSectoresLogicos = v_listacodigoSectoresLogicos.ToString.Substring(1)
             End If
             ' The log entry is written before the database call, so it is recorded even if the
-            ' generation fails. cmbColaboradorDestino must have a selection here or ToString
-            ' throws.
-            registraLogConeccionyAccion(vg_usuario, "Duplicó versión los bloques territoriales desde los sectores lógicos. Desde la versión: " + v_anioOrigenBricksxColaborador + "-" + v_mesOrigenBricksxColaborador + " para el colaborador: " + cmbColaboradorDestino.SelectedValue.ToString() + ". Siendo vigente la versión: " + vg_bricks_version_vigente_por_colaborador)
+            ' generation fails.
+            registraLogConeccionyAccion(vg_usuario, "Duplicó versión los bloques territoriales desde los sectores lógicos. Desde la versión: " + v_anioOrigenBricksxColaborador + "-" + v_mesOrigenBricksxColaborador + " para el colaborador: " + v_colaboradorOrigenoPivot + ". Siendo vigente la versión: " + vg_bricks_version_vigente_por_colaborador)
             DB_DuplicaPlanBricksDesdeSectoresLogicos(v_listacodigoSectoresLogicos, v_cod_segmento, v_tipovisita, v_anioOrigenBricksxColaborador, v_mesOrigenBricksxColaborador, v_colaboradorOrigenoPivot, vg_usuario)
             ' Refilled because generating blocks can create a version that was not listed before.
             LLenaSelector_WinComboBox_FechaCompleta_DesdeObjetoDB(Me.cmbversionAnioMesBricksOrigen, "ddd.T_BRICK_REP_SEG")
