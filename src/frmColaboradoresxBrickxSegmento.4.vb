@@ -126,51 +126,51 @@ Partial Public Class frmColaboradoresxBrickxSegmento
         Dim col As GridColumn = Nothing
         Try
             col = view.Columns("COD_SEG")
-            ' A DBNull cell makes CType to String throw. The Catch then flags only the column held
-            ' in col at that moment, and the columns after it are not checked.
-            Dim s1 As String = CType(view.GetRowCellValue(e.RowHandle, col), String)
+            ' A DBNull cell is read as an empty string, so it is flagged like any other empty
+            ' value and the columns after it are still checked.
+            Dim s1 As String = Convert.ToString(view.GetRowCellValue(e.RowHandle, col))
             If String.IsNullOrEmpty(s1) Then
                 despliegaAlertaP360yMessageBox(Me, My.Resources.mensaje_errorValidacionDataCabecera, My.Resources.mensaje_errorValidacionDataDetalle, String.Empty, "ValidacionData")
                 e.Valid = False
                 view.SetColumnError(col, My.Resources.mensaje_informacionIncompleta + col.Caption)
             End If
             col = view.Columns("COD_COLAB")
-            Dim s2 As String = CType(view.GetRowCellValue(e.RowHandle, col), String)
+            Dim s2 As String = Convert.ToString(view.GetRowCellValue(e.RowHandle, col))
             If String.IsNullOrEmpty(s2) Then
                 despliegaAlertaP360yMessageBox(Me, My.Resources.mensaje_errorValidacionDataCabecera, My.Resources.mensaje_errorValidacionDataDetalle, String.Empty, "ValidacionData")
                 e.Valid = False
                 view.SetColumnError(col, My.Resources.mensaje_informacionIncompleta + col.Caption)
             End If
             col = view.Columns("COD_BRICK")
-            Dim s3 As String = CType(view.GetRowCellValue(e.RowHandle, col), String)
+            Dim s3 As String = Convert.ToString(view.GetRowCellValue(e.RowHandle, col))
             If String.IsNullOrEmpty(s3) Then
                 despliegaAlertaP360yMessageBox(Me, My.Resources.mensaje_errorValidacionDataCabecera, My.Resources.mensaje_errorValidacionDataDetalle, String.Empty, "ValidacionData")
                 e.Valid = False
                 view.SetColumnError(col, My.Resources.mensaje_informacionIncompleta + col.Caption)
             End If
             col = view.Columns("ANIO")
-            Dim s4 As String = CType(view.GetRowCellValue(e.RowHandle, col), String)
+            Dim s4 As String = Convert.ToString(view.GetRowCellValue(e.RowHandle, col))
             If String.IsNullOrEmpty(s4) Then
                 despliegaAlertaP360yMessageBox(Me, My.Resources.mensaje_errorValidacionDataCabecera, My.Resources.mensaje_errorValidacionDataDetalle, String.Empty, "ValidacionData")
                 e.Valid = False
                 view.SetColumnError(col, My.Resources.mensaje_informacionIncompleta + col.Caption)
             End If
             col = view.Columns("MES")
-            Dim s5 As String = CType(view.GetRowCellValue(e.RowHandle, col), String)
+            Dim s5 As String = Convert.ToString(view.GetRowCellValue(e.RowHandle, col))
             If String.IsNullOrEmpty(s5) Then
                 despliegaAlertaP360yMessageBox(Me, My.Resources.mensaje_errorValidacionDataCabecera, My.Resources.mensaje_errorValidacionDataDetalle, String.Empty, "ValidacionData")
                 e.Valid = False
                 view.SetColumnError(col, My.Resources.mensaje_informacionIncompleta + col.Caption)
             End If
             col = view.Columns("USUARIO")
-            Dim s6 As String = CType(view.GetRowCellValue(e.RowHandle, col), String)
+            Dim s6 As String = Convert.ToString(view.GetRowCellValue(e.RowHandle, col))
             If String.IsNullOrEmpty(s6) Then
                 despliegaAlertaP360yMessageBox(Me, My.Resources.mensaje_errorValidacionDataCabecera, My.Resources.mensaje_errorValidacionDataDetalle, String.Empty, "ValidacionData")
                 e.Valid = False
                 view.SetColumnError(col, My.Resources.mensaje_informacionIncompleta + col.Caption)
             End If
             col = view.Columns("TIPOVISITA")
-            Dim stipo_visita As String = CType(view.GetRowCellValue(e.RowHandle, col), String)
+            Dim stipo_visita As String = Convert.ToString(view.GetRowCellValue(e.RowHandle, col))
             If String.IsNullOrEmpty(stipo_visita) Then
                 despliegaAlertaP360yMessageBox(Me, My.Resources.mensaje_errorValidacionDataCabecera, My.Resources.mensaje_errorValidacionDataDetalle, String.Empty, "ValidacionData")
                 e.Valid = False
@@ -374,9 +374,10 @@ Partial Public Class frmColaboradoresxBrickxSegmento
                 lblTerritoriosNoAsociadosaReps_Representante.Text = cmbColaboradorOrigenoPivot.Text
 
                 'Localizando dato de supervisor
+                v_supervisor = String.Empty
                 Dim dtResultadoSupervisor As DataTable = ObtieneDatosComoDataSource("select T_C_COD_COLAB from t_colaborador where COD_COLAB='" + p_colaborador.Replace("'", "''") + "'")
                 ' If the collaborator has no row, Rows(0) throws before the assignment. The error
-                ' is shown and v_supervisor keeps its previous value. A DBNull supervisor becomes
+                ' is shown and v_supervisor stays empty. A DBNull supervisor becomes
                 ' an empty string, and new rows then get no COD_SUP.
                 v_supervisor = dtResultadoSupervisor.Rows(0)("T_C_COD_COLAB").ToString
 
