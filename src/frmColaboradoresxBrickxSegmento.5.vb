@@ -33,7 +33,7 @@ Partial Public Class frmColaboradoresxBrickxSegmento
             cerrarP360WaitForm()
             gestionaAlertasP360ExcepcionSQLSinPropagarExcepcion(Me, CStr(ex.Number), ex.Message, ex.Procedure)
         Catch ex As Exception
-            If ex.GetHashCode.ToString.Equals("18961937") Then
+            If TypeOf ex Is System.Data.ConstraintException Then
                 despliegaAlertaP360yMessageBox(Me, My.Resources.mensaje_alertaEjecucionProceso, "Registro duplicado, el representante seleccionado está ya asociado con la información", String.Empty, "Alerta")
             Else
                 despliegaAlertaP360yMessageBox(Me, My.Resources.mensaje_errorEjecucionProceso, LeeExcepcion(ex), String.Empty, "Error")
