@@ -66,7 +66,7 @@ Public Class frmColaboradoresxBrickxSegmentoNoAsociados
                 strTitle = e.Graph.DrawString(ReportTitle, e.Graph.ForeColor, rec, DevExpress.XtraPrinting.BorderSide.None)
             End If
         Catch oError As Exception
-
+            MsgBox(oError.Message)
         End Try
     End Sub
 
