@@ -38,6 +38,8 @@ Public Class frmColaboradoresxPoblacion
             cargainicialformulario()
 
             T_POBLACIONXREPRESXVISITATableAdapter.FillBy_versionPlan(DS_PoblacionxRepresentantes.T_POBLACIONXREPRESXVISITA, p_anioVersion, p_mesVersion)
+            v_anioPoblacionesxColaborador = CStr(p_anioVersion)
+            v_mesPoblacionesxColaborador = p_mesVersion
 
             MyBase.Show()
             ' Lets the form paint before the wait form is closed in Finally.
@@ -264,9 +266,8 @@ Public Class frmColaboradoresxPoblacion
             despliegaAlertaP360yMessageBox(Me, My.Resources.mensaje_errorEjecucionProceso, ex.errorP360Mensaje, String.Empty, "error")
         Catch ex As Exception
             cerrarP360WaitForm()
-            ' Non-business errors are rethrown wrapped, so they leave this click handler instead
-            ' of being shown here.
-            Throw New Exception(My.Resources.mensaje_alertaEjecucionProceso, ex)
+            ' Non-business errors are shown here as a generic error.
+            despliegaAlertaP360yMessageBox(Me, My.Resources.mensaje_errorEjecucionProceso, LeeExcepcion(ex), String.Empty, "Error")
         Finally
             cerrarP360WaitForm()
         End Try
@@ -513,12 +514,11 @@ Public Class frmColaboradoresxPoblacion
             cerrarP360WaitForm()
             gestionaAlertasP360ExcepcionSQLSinPropagarExcepcion(Me, CStr(ex.Number), ex.Message, ex.Procedure)
         Catch ex As System.Exception
-            Dim v_error As String = ex.GetHashCode().ToString
             cerrarP360WaitForm()
 
-            ' The duplicate-association message is shown only when the hash-code text equals this
-            ' literal. Every other exception gets the generic error.
-            If v_error.Equals("18961937") Then
+            ' The duplicate-association message is shown only when a data constraint is violated.
+            ' Every other exception gets the generic error.
+            If TypeOf ex Is System.Data.ConstraintException Then
                 despliegaAlertaP360yMessageBox(Me, My.Resources.mensaje_alertaEjecucionProceso, "El Representante seleccionado esta ya asociado a la población", String.Empty, "Alerta")
             Else
                 despliegaAlertaP360yMessageBox(Me, My.Resources.mensaje_errorEjecucionProceso, LeeExcepcion(ex), String.Empty, "Error")
@@ -562,8 +562,7 @@ Public Class frmColaboradoresxPoblacion
             cerrarP360WaitForm()
             gestionaAlertasP360ExcepcionSQLSinPropagarExcepcion(Me, CStr(ex.Number), ex.Message, ex.Procedure)
         Catch ex As System.Exception
-            Dim v_error As String = ex.GetHashCode().ToString
-            If v_error.Equals("18961937") Then
+            If TypeOf ex Is System.Data.ConstraintException Then
                 despliegaAlertaP360yMessageBox(Me, My.Resources.mensaje_alertaEjecucionProceso, "Registro duplicado, el representante seleccionado está ya asociado con la información", String.Empty, "Alerta")
             Else
                 despliegaAlertaP360yMessageBox(Me, My.Resources.mensaje_errorEjecucionProceso, LeeExcepcion(ex), String.Empty, "Error")
