@@ -555,7 +555,8 @@ Partial Class frmColaboradoresxSegmento
         GridFormatRule3.Column = colCOD_SEG
         GridFormatRule3.ColumnApplyTo = colCOD_SEG
         GridFormatRule3.Name = "FormatSegmentoNoValido"
-        FormatConditionRuleExpression3.Appearance.BackColor2 = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer))
+        FormatConditionRuleExpression3.Appearance.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer))
+        FormatConditionRuleExpression3.Appearance.Options.UseBackColor = True
         FormatConditionRuleExpression3.Expression = "Contains([COD_SEG], 'catalogado') Or Contains([COD_SEG], 'inactivo') Or Contains([" &
     "COD_SEG], 'borrar') Or Contains([COD_SEG], 'Análisis') Or Contains([COD_SEG], '99" &
     "99')"
