@@ -250,7 +250,7 @@ Public Class frmColaboradoresxSegmento
             despliegaAlertaP360yMessageBox(Me, My.Resources.mensaje_errorEjecucionProceso, bE.errorP360Mensaje, String.Empty, "error")
         Catch ex As Exception
             cerrarP360WaitForm()
-            Throw New Exception(My.Resources.mensaje_alertaEjecucionProceso, ex)
+            despliegaAlertaP360yMessageBox(Me, My.Resources.mensaje_errorEjecucionProceso, LeeExcepcion(ex), String.Empty, "Error")
         Finally
             cerrarP360WaitForm()
         End Try
