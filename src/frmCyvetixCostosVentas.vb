@@ -138,7 +138,7 @@ Public Class frmCyvetixCostosVentas
             Call gestionaAlertasP360ExcepcionSQLSinPropagarExcepcion(Me, ex.Number, ex.Message, ex.Procedure)
         Catch ex As Exception
             Call cerrarP360WaitForm()
-            If ex.GetHashCode().ToString.Equals("18961937") Then
+            If TypeOf ex Is System.Data.ConstraintException Then
                 Call despliegaAlertaP360yMessageBox(Me, My.Resources.mensaje_alertaEjecucionProceso, "Información duplicada en el Ítem para el periodo determinado", String.Empty, "Alerta")
             Else
                 Call despliegaAlertaP360yMessageBox(Me, My.Resources.mensaje_errorEjecucionProceso, LeeExcepcion(ex), String.Empty, "Error")
