@@ -233,28 +233,36 @@ Public Class frmGestionCiclosFichero
                     ' Validate commits the open cell editor, which runs ValidatingEditor before
                     ' the values are read.
                     Me.Validate()
+                    ' A new cycle without both dates cannot be committed (EndEdit would throw and the
+                    ' handler below reject every pending change), so the save stops here and the
+                    ' pending changes are kept.
+                    Dim drvActual As DataRowView = TryCast(Me.T_FICHEROBindingSource.Current, DataRowView)
+                    If drvActual IsNot Nothing AndAlso (IsDBNull(drvActual("valido_desde")) OrElse IsDBNull(drvActual("valido_hasta"))) Then
+                        despliegaAlertaP360yMessageBox(Me, "Fechas incompletas", "Ingrese la fecha de inicio y de cierre de cada ciclo antes de grabar.", String.Empty, "Alerta")
+                        Exit Sub
+                    End If
                     abrirP360WaitForm(My.Resources.mensaje_procesandoInformacion)
                     Me.T_FICHEROBindingSource.EndEdit()
 
                     ' Recalcular vigencia antes de guardar según las fechas del ciclo
                     Dim dtHoy As Date = Date.Today
-                    ' Every row that is not deleted is rewritten here, not only edited ones.
-                    ' Because fechaTransaccion always gets a new value, Update writes back every
-                    ' loaded row with the current user and timestamp.
+                    ' Only rows that were edited, or whose vigente changes, get the current user
+                    ' and timestamp and are written back by Update.
                     For Each drFich As DataRow In Me.DS_T_FICHERO.T_FICHERO.Rows
                         ' Reading fields of a deleted DataRow throws, so deleted rows are skipped
                         ' and sent to Update as they are.
                         If drFich.RowState <> DataRowState.Deleted Then
-                            ' A row with an empty date makes Convert.ToDateTime throw. The general
-                            ' handler then rejects every pending change in the table.
                             Dim dStart As Date = Convert.ToDateTime(drFich("valido_desde"))
                             Dim dEnd As Date = Convert.ToDateTime(drFich("valido_hasta"))
                             ' Both bounds are inclusive, and Date.Today has no time part. With
                             ' start at day 1 and end at 00:00 of day 30, the cycle is active on
                             ' day 30 and inactive from day 31.
-                            drFich("vigente") = (dtHoy >= dStart AndAlso dtHoy <= dEnd)
-                            drFich("fechaTransaccion") = Date.Now
-                            drFich("usuario") = vg_usuario
+                            Dim bVigente As Boolean = (dtHoy >= dStart AndAlso dtHoy <= dEnd)
+                            If drFich.RowState <> DataRowState.Unchanged OrElse Not bVigente.Equals(drFich("vigente")) Then
+                                drFich("vigente") = bVigente
+                                drFich("fechaTransaccion") = Date.Now
+                                drFich("usuario") = vg_usuario
+                            End If
                         End If
                     Next
 
@@ -348,6 +356,16 @@ Public Class frmGestionCiclosFichero
                 Dim objDesde As Object = Me.GridViewGestionarCiclosFichero.GetRowCellValue(nRowIndex, Me.GridViewGestionarCiclosFichero.Columns("valido_desde"))
                 If objDesde Is Nothing OrElse Not IsDate(objDesde) Then Exit Sub
                 dStartDate = Convert.ToDateTime(objDesde)
+                Dim objHastaActual As Object = Me.GridViewGestionarCiclosFichero.GetRowCellValue(nRowIndex, Me.GridViewGestionarCiclosFichero.Columns("valido_hasta"))
+                If nRowIndex >= 0 AndAlso IsDate(objHastaActual) Then
+                    Dim dHastaActual As Date = Convert.ToDateTime(objHastaActual)
+                    If Date.Today >= dStartDate AndAlso Date.Today <= dHastaActual AndAlso dEndDate < dHastaActual Then
+                        e.Valid = False
+                        e.ErrorText = "Solo es posible ampliar la fecha de cierre de un ciclo en curso."
+                        despliegaAlertaP360yMessageBox(Me, "Ciclo en curso", "Este ciclo está activo. Solo es posible ampliar la fecha de cierre del ciclo.", String.Empty, "Alerta")
+                        Exit Sub
+                    End If
+                End If
             End If
 
             If dStartDate >= dEndDate Then
