@@ -14,6 +14,7 @@ Public Class frmGestionFicherosPanelyCiclos
     Dim v_MensajeReporte As String
     Dim v_TituloReporte As String
     Dim v_fichero_medico_version_seleccionado As Integer
+    Dim v_fichero_medico_version_mostrada As Integer
 
     Private Sub btnRefreshFicheroMedico_Click(sender As Object, e As EventArgs)
         Try
@@ -42,13 +43,12 @@ Public Class frmGestionFicherosPanelyCiclos
     End Sub
 
     Private Sub PrintableComponentLinkGridControl_FicheroPanelMedico_CreateMarginalHeaderArea(sender As Object, e As DevExpress.XtraPrinting.CreateAreaEventArgs) Handles PrintableComponentLinkGridControl_FicheroPanelMedico.CreateMarginalHeaderArea
-        ' The header shows the current version, not necessarily the one loaded in the grid.
-        v_TituloReporte = My.Resources.recurso_titulo_Pivot_FicheroAsignado & " Versión: " & v_fichero_medico_version_vigente & " - " & vg_laboratorio_implementacion
+        ' The header shows the version loaded in the grid.
+        v_TituloReporte = My.Resources.recurso_titulo_Pivot_FicheroAsignado & " Versión: " & v_fichero_medico_version_mostrada & " - " & vg_laboratorio_implementacion
         Call CreaCabeceraReportePivots(v_TituloReporte, e)
     End Sub
 
     Private Sub frmGestionFicherosPanelyCiclos_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        Me.V_FICHEROTableAdapter.Fill(Me.DS_V_FICHEROS.V_FICHERO)
         Try
             Call centrarPosicionFormulario()
             Call cargainicialDatosformulario()
@@ -235,6 +235,7 @@ Public Class frmGestionFicherosPanelyCiclos
             ' ClearBeforeFill is set on this adapter, so the grid shows only the rows of the
             ' requested version.
             Me.V_APP_FICHERO_MEDICOTableAdapter.FillByPeriodo(Me.DS_V_APP_FICHERO_MEDICO.V_APP_FICHERO_MEDICO, p_fichero_medico_version_vigente)
+            v_fichero_medico_version_mostrada = p_fichero_medico_version_vigente
 
             Dim registroCount As Integer = Me.DS_V_APP_FICHERO_MEDICO.V_APP_FICHERO_MEDICO.Rows.Count
             Console.WriteLine("Número de registros: " & registroCount)
@@ -258,6 +259,7 @@ Public Class frmGestionFicherosPanelyCiclos
 
             Me.V_FICHEROTableAdapter.Fill(Me.DS_V_FICHEROS.V_FICHERO)
             Me.V_APP_FICHERO_MEDICOTableAdapter.FillByPeriodo(Me.DS_V_APP_FICHERO_MEDICO.V_APP_FICHERO_MEDICO, v_fichero_medico_version_vigente)
+            v_fichero_medico_version_mostrada = v_fichero_medico_version_vigente
 
             Dim registroCount As Integer = Me.DS_V_APP_FICHERO_MEDICO.V_APP_FICHERO_MEDICO.Rows.Count
             Console.WriteLine("Número de registros: " & registroCount)
@@ -301,8 +303,8 @@ Public Class frmGestionFicherosPanelyCiclos
 
         Try
 
-            ' The check is on the current version, not on the selected one.
-            If v_fichero_medico_version_vigente > 0 Then
+            ' The check is on both the current version and the selected one.
+            If v_fichero_medico_version_vigente > 0 AndAlso v_fichero_medico_version_seleccionado > 0 Then
 
                 Dim myresult = MsgBox("La versión vigente del fichero médico para la fuerza de ventas es " & v_fichero_medico_version_vigente & ". ¿Desea establecer como vigente a la versión " & v_fichero_medico_version_seleccionado & "?", MsgBoxStyle.YesNo, My.Resources.mensaje_grabarInformacion)
 
@@ -310,8 +312,8 @@ Public Class frmGestionFicherosPanelyCiclos
                     Call abrirP360WaitForm(My.Resources.mensaje_procesandoInformacion)
                     Call registraLogConeccionyAccion(vg_usuario, "Actualizó la versión del fichero médico de " & v_fichero_medico_version_vigente & " a " & v_fichero_medico_version_seleccionado)
 
-                    ' Order matters: the new current version is saved, then remembered so the
-                    ' print header shows it, then the grid is reloaded, then V_FICHERO is fetched
+                    ' Order matters: the new current version is saved, then remembered, then
+                    ' the grid is reloaded (the print header follows it), then V_FICHERO is fetched
                     ' again so the vigente flags change and the list is rebuilt with the new
                     ' Tomato item.
                     Call DB_ActualizarFicheroVigente(v_fichero_medico_version_seleccionado)
