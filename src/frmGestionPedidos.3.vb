@@ -290,10 +290,10 @@ Partial Public Class frmGestionPedidos
                         ' Usamos un Using para asegurar que el MemoryStream se elimine después de usarlo
                         Using ms As New MemoryStream(bytes)
                             ' Cargar la imagen en memoria
-                            Dim imagen As Image = Image.FromStream(ms)
+                            Using imagen As Image = Image.FromStream(ms)
 
                             ' Crear el formulario para mostrar la imagen
-                            Dim frmVisorImagen As New DevExpress.XtraEditors.XtraForm() With {
+                            Using frmVisorImagen As New DevExpress.XtraEditors.XtraForm() With {
                         .Text = $"Imagen del Pedido: {cod_pedido}",
                         .StartPosition = FormStartPosition.CenterScreen,
                         .FormBorderStyle = FormBorderStyle.FixedDialog,
@@ -327,6 +327,8 @@ Partial Public Class frmGestionPedidos
 
                             ' Mostrar el formulario
                             frmVisorImagen.ShowDialog()
+                            End Using
+                            End Using
                         End Using
                     Else
                         ' Si el array de bytes está vacío
