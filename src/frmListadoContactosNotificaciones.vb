@@ -164,9 +164,13 @@ Public Class frmListadoContactosNotificaciones
 
         Try
 
-            ' On denial, v_tipoAdjunto keeps its previous value, whatever position the switch now
-            ' shows.
+            ' On denial, v_tipoAdjunto keeps its previous value and the switch is set back to
+            ' match it.
             If Not oRetrieveSecurity.CheckSecurityPermission2("OperadorGeneralSistemaFunc") Then
+
+                RemoveHandler ToggleSwitchTipoAdjunto.Toggled, AddressOf ToggleSwitchTipoAdjunto_Toggled
+                ToggleSwitchTipoAdjunto.IsOn = (v_tipoAdjunto = "EXCEL")
+                AddHandler ToggleSwitchTipoAdjunto.Toggled, AddressOf ToggleSwitchTipoAdjunto_Toggled
 
                 despliegaAlertaP360yMessageBox(Me, Seguridad.RetrieveSecurity.DataLayer.GetString("Mensaje Informativo"), Seguridad.RetrieveSecurity.DataLayer.GetString("No tiene Permiso para esta opción, Solicite acceso al Administrador"), String.Empty, "Alerta")
                 Return
