@@ -57,7 +57,7 @@ Public Class frmPacksyCombos
             c = view.Columns("ITEM_ID_COMBO")
             ' The cell value is turned into a String, so Nothing or an empty value counts as
             ' missing, while a CANTIDAD or PESO of zero passes.
-            Dim str As String = view.GetRowCellValue(e.RowHandle, c)
+            Dim str As String = Convert.ToString(view.GetRowCellValue(e.RowHandle, c))
             If String.IsNullOrEmpty(str) Then
                 despliegaAlertaP360yMessageBox(Me, My.Resources.mensaje_errorValidacionDataCabecera,
                                     My.Resources.mensaje_errorValidacionDataDetalle, String.Empty, "ValidacionData")
@@ -66,7 +66,7 @@ Public Class frmPacksyCombos
             End If
 
             c = view.Columns("ITEM_ID")
-            str = view.GetRowCellValue(e.RowHandle, c)
+            str = Convert.ToString(view.GetRowCellValue(e.RowHandle, c))
             If String.IsNullOrEmpty(str) Then
                 despliegaAlertaP360yMessageBox(Me, My.Resources.mensaje_errorValidacionDataCabecera,
                                     My.Resources.mensaje_errorValidacionDataDetalle, String.Empty, "ValidacionData")
@@ -74,7 +74,7 @@ Public Class frmPacksyCombos
                 view.SetColumnError(c, My.Resources.mensaje_informacionIncompleta + c.Caption)
             End If
             c = view.Columns("CANTIDAD")
-            str = view.GetRowCellValue(e.RowHandle, c)
+            str = Convert.ToString(view.GetRowCellValue(e.RowHandle, c))
             If String.IsNullOrEmpty(str) Then
                 despliegaAlertaP360yMessageBox(Me, My.Resources.mensaje_errorValidacionDataCabecera,
                                     My.Resources.mensaje_errorValidacionDataDetalle, String.Empty, "ValidacionData")
@@ -82,7 +82,7 @@ Public Class frmPacksyCombos
                 view.SetColumnError(c, My.Resources.mensaje_informacionIncompleta + c.Caption)
             End If
             c = view.Columns("PESO")
-            str = view.GetRowCellValue(e.RowHandle, c)
+            str = Convert.ToString(view.GetRowCellValue(e.RowHandle, c))
             If String.IsNullOrEmpty(str) Then
                 despliegaAlertaP360yMessageBox(Me, My.Resources.mensaje_errorValidacionDataCabecera,
                                     My.Resources.mensaje_errorValidacionDataDetalle, String.Empty, "ValidacionData")
