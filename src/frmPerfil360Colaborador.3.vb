@@ -116,7 +116,7 @@ Partial Public Class frmPerfil360Colaborador
     ''' <summary>
     ''' Reads the origin from the row, then the current month-year versions from the system
     ''' parameters. It then sets both the combos and the year and month fields that the loads use.
-    ''' The empty Catch swallows any error, so fields assigned after the failing step keep their
+    ''' Any error is passed on to the caller, so fields assigned after the failing step keep their
     ''' previous values.
     ''' </summary>
     Public Sub preparaInformacionGeneralFuncionalidad(ByVal registroColaboradorOrigen As DataRow)
@@ -225,6 +225,7 @@ Partial Public Class frmPerfil360Colaborador
             v_anioBricks = vg_bricks_version_vigente_por_colaborador.Substring(index + 1)
             'finalizacion de la asignacion de variables globales de años y meses separados de los combos correspondientes para llamada de procedimientos
         Catch ex As Exception
+            Throw
         End Try
     End Sub
 
@@ -252,6 +253,7 @@ Partial Public Class frmPerfil360Colaborador
                 Me.V_APP_COLABORADOR360_SEGMENTOSTableAdapter.FillBySup(Me.DS_V_APP_COLABORADOR360_SEGMENTOS.V_APP_COLABORADOR360_SEGMENTOS, v_CodColaboradoroSupervisorOrigen, v_anioSegmentosCompetitivos, v_mesSegmentosCompetitivos)
             End If
         Catch ex As Exception
+            despliegaAlertaP360yMessageBox(Me, My.Resources.mensaje_errorEjecucionProceso, LeeExcepcion(ex), "", "Error")
         End Try
     End Sub
 
