@@ -73,16 +73,18 @@ Partial Public Class frmPerfil360Colaborador
             ' No current item means the origin list has no rows, so nothing is loaded.
             If Not VAPPCOLABORADOR360PERFIL_OrigenBindingSource.Current Is Nothing Then
                 Dim selectedColaboradorOrigen = GridLookUpEditColaboradorOrigen.GetSelectedDataRow()
-                ' If no row is selected, .Row on Nothing throws, and the empty Catch ends the
-                ' handler without updating fields or photo.
+                ' If no row is selected, .Row on Nothing throws, and the Catch reports it and
+                ' disables the copy and delete buttons without updating fields or photo.
                 Dim DatosFila = DirectCast(selectedColaboradorOrigen, System.Data.DataRowView).Row
                 'seteamos información de usuario en apertura de formulario en función de selector de primera página de wizard
                 preparaInformacionGeneralFuncionalidad(DatosFila)
 
-                ' Type 2 switches the screen to delete-only mode. This handler never switches back
-                ' to copy mode for other types.
+                ' Type 2 switches the screen to delete-only mode. Type 1 switches it back to copy
+                ' mode.
                 If v_CodTipoColaboradoroSupervisorOrigen = 2 Then
                     habilitaOpcionesModoHeredarPerfilColaborador360(False)
+                ElseIf v_CodTipoColaboradoroSupervisorOrigen = 1 Then
+                    habilitaOpcionesModoHeredarPerfilColaborador360(True)
                 End If
 
                 'consutlamos versiones de configuraciones a nivel colaborador
@@ -107,6 +109,10 @@ Partial Public Class frmPerfil360Colaborador
                 End If
             End If
         Catch ex As Exception
+            btnCopiarConfiguracionyMantenerConfRepFuente.Enabled = False
+            btnCopiarConfiguracionyBorrarConfRepFuente.Enabled = False
+            btnEliminarConfiguracionFuente.Enabled = False
+            despliegaAlertaP360yMessageBox(Me, My.Resources.mensaje_errorEjecucionProceso, LeeExcepcion(ex), String.Empty, "Error")
         End Try
     End Sub
 
