@@ -157,7 +157,6 @@ Partial Public Class frmPerfil360Colaborador
                         registraLogConeccionyAccion(vg_usuario, "Seleccionó la opción de ver el colaborador que acaba de heredar. Para el colaborador heredado: " + v_CodColaboradoroSupervisorOrigen.ToString + " " + System.Reflection.MethodBase.GetCurrentMethod().Name)
                         v_modalidad = "VISUALIZAR PERFIL"
 
-                        SeteaNuevoColaboradorBaseParaAnalisisYOperaciones()
                         consultaConfiguracionesdeAsignacionesparaColaboradorBase(v_CodColaboradoroSupervisorOrigen)
 
                         habilitaOpcionesModoHeredarPerfilColaborador360(False)
