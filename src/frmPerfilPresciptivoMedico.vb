@@ -273,23 +273,15 @@ Public Class frmPerfilPresciptivoMedico
     ''' Evento que se desencadena cuando inicia la carga del formulario
     ''' </summary>
     Private Async Sub frmPerfilPresciptivoMedico_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        ' ---- 1. Cargar colaboradores desde BD
-        V_PanelFuerzaVentasTableAdapter.Fill(Me.DS_V_PanelFuerzaVentas.V_PanelFuerzaVentas)
-
-        ' The Fill above sits outside this Try, so a failure while loading the staff list is not
+        ' The Fill below sits inside this Try, so a failure while loading the staff list is
         ' handled by this handler. The list must be filled before step 4, because marking walks
         ' its items.
         Try
+            ' ---- 1. Cargar colaboradores desde BD
+            V_PanelFuerzaVentasTableAdapter.Fill(Me.DS_V_PanelFuerzaVentas.V_PanelFuerzaVentas)
+
             ' ---- 2. Registrar todos los controles del formulario para su redimensionado
             oRedimensionarP360.FindAllControls(Me)
-
-            ' ---- 3. Cargar el Dashboard principal del perfil prescriptivo
-            ' Filtro: p_cod_colab = 9999 (acepta visibilidad a todos los Comerciales, incluyendo 9999 admin)
-            Dim filtros_dashboard As New Generic.Dictionary(Of String, Object)
-            filtros_dashboard.Add("p_cod_colab", "9999")        ' Acceso total de coordinadores, administradores, etc.
-            ' Marking only starts once the dashboard has finished loading. If loading throws, the
-            ' checklist keeps no ticks.
-            Await MyDashboardViewer.CargarDashboardAsync(DASHBOARD_URL, filtros_dashboard)
 
             ' ---- 4. MARCACIÓN inicial: Carga los Comerciales asignados a ESTE médico
             If v_cod_fichero_vigente > 0 AndAlso Not String.IsNullOrEmpty(v_cod_medico_auditoria) Then
@@ -298,11 +290,19 @@ Public Class frmPerfilPresciptivoMedico
                 CargarYMarcarColaboradoresAsignados()
             End If
 
+            ' ---- 3. Cargar el Dashboard principal del perfil prescriptivo
+            ' Filtro: p_cod_colab = 9999 (acepta visibilidad a todos los Comerciales, incluyendo 9999 admin)
+            Dim filtros_dashboard As New Generic.Dictionary(Of String, Object)
+            filtros_dashboard.Add("p_cod_colab", "9999")        ' Acceso total de coordinadores, administradores, etc.
+            ' Marking runs before the dashboard loads, so a failed dashboard load does not leave
+            ' the checklist without ticks.
+            Await MyDashboardViewer.CargarDashboardAsync(DASHBOARD_URL, filtros_dashboard)
+
         Catch ex As Exception
             cerrarP360WaitForm()
             registraLogConeccionyAccion(vg_usuario,
                                        $"frmPerfilPresciptivoMedico: ERROR CRÍTICO: {ex.Message}")
-            despliegaAlertaP360(CType(Me.Container, Form),
+            despliegaAlertaP360(Me,
                                 My.Resources.mensaje_errorEjecucionProceso,
                                 $"Error de carga: {ex.Message}",
                                 String.Empty,
