@@ -262,10 +262,10 @@ Public Class frmPerfilPrescriptivoMedico
     End Function
 
     Private Async Sub frmPerfilPresciptivoMedico_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        ' Must fill the list before CargarYMarcarColaboradoresAsignados, which walks the items
-        ' this fill produces. ClearBeforeFill empties the table first.
-        Me.V_PanelFuerzaVentasTableAdapter.Fill(Me.DS_V_PanelFuerzaVentas.V_PanelFuerzaVentas)
         Try
+            ' Must fill the list before CargarYMarcarColaboradoresAsignados, which walks the items
+            ' this fill produces. ClearBeforeFill empties the table first.
+            Me.V_PanelFuerzaVentasTableAdapter.Fill(Me.DS_V_PanelFuerzaVentas.V_PanelFuerzaVentas)
             ' Records the controls that ResizeAllControls later rescales on Resize.
             Me.oRedimensionarP360.FindAllControls(Me)
 
@@ -288,7 +288,7 @@ Public Class frmPerfilPrescriptivoMedico
             Module_rutinasGlobalesPharma360.cerrarP360WaitForm()
             Module_CapaAccesoDatos.registraLogConeccionyAccion(Module_VariablesGlobalesP360.vg_usuario, _
                 "frmPerfilPresciptivoMedico: ERROR CRÍTICO: " & ex.Message)
-            Module_AlertasMensajesSistema.despliegaAlertaP360(CType(Me.Container, Form), My.Resources.mensaje_errorEjecucionProceso, _
+            Module_AlertasMensajesSistema.despliegaAlertaP360(Me, My.Resources.mensaje_errorEjecucionProceso, _
                 "Error de carga: " & ex.Message, String.Empty, My.Resources.error_icon32)
         Finally
             Module_rutinasGlobalesPharma360.cerrarP360WaitForm()
