@@ -298,7 +298,7 @@ Partial Public Class frmPesosPorcentualesDistribucionColaboradoresxPoblacion
             despliegaAlertaP360yMessageBox(Me, My.Resources.mensaje_errorEjecucionProceso, ex1.errorP360Mensaje, String.Empty, "error")
         Catch ex As Exception
             cerrarP360WaitForm()
-            Throw New Exception(My.Resources.mensaje_alertaEjecucionProceso, ex)
+            despliegaAlertaP360yMessageBox(Me, My.Resources.mensaje_errorEjecucionProceso, LeeExcepcion(ex), String.Empty, "Error")
         Finally
             cerrarP360WaitForm()
         End Try
