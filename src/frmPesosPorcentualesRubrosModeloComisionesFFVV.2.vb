@@ -91,9 +91,8 @@ Partial Public Class frmPesosPorcentualesRubrosModeloComisionesFFVV
             despliegaAlertaP360yMessageBox(Me, My.Resources.mensaje_errorEjecucionProceso, ex.errorP360Mensaje, String.Empty, "error")
         Catch ex As Exception
             cerrarP360WaitForm()
-            ' Exceptions other than the business type are wrapped and rethrown out of the click
-            ' handler instead of being shown here.
-            Throw New Exception(My.Resources.mensaje_alertaEjecucionProceso, ex)
+            ' Exceptions other than the business type are shown here with their full message.
+            despliegaAlertaP360yMessageBox(Me, My.Resources.mensaje_errorEjecucionProceso, LeeExcepcion(ex), String.Empty, "Error")
         Finally
             cerrarP360WaitForm()
         End Try
@@ -154,12 +153,13 @@ Partial Public Class frmPesosPorcentualesRubrosModeloComisionesFFVV
                 ' Bulk copy mode is switched on before the duplication and off after it and the
                 ' selector refresh.
                 DB_HabilitamodoCopiaBulk_PobRep()
-
-                DB_DuplicaVersionPesosModeloComisionesFV(v_anioPesosComisionesSegmentosxColaborador, v_mesPesosComisionesSegmentosxColaborador, cmbAnioDes.Text, cmbMesDes.Text)
-                ' The selector is reloaded so the new month appears in it right away.
-                refrescaDatosVersiones()
-
-                DB_DesHabilitamodoCopiaBulk_PobRep()
+                Try
+                    DB_DuplicaVersionPesosModeloComisionesFV(v_anioPesosComisionesSegmentosxColaborador, v_mesPesosComisionesSegmentosxColaborador, cmbAnioDes.Text, cmbMesDes.Text)
+                    ' The selector is reloaded so the new month appears in it right away.
+                    refrescaDatosVersiones()
+                Finally
+                    DB_DesHabilitamodoCopiaBulk_PobRep()
+                End Try
 
                 ' This log entry writes versions as year-month, while the other entries on this
                 ' form use month-year.
