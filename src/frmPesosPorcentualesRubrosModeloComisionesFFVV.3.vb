@@ -132,10 +132,14 @@ Partial Public Class frmPesosPorcentualesRubrosModeloComisionesFFVV
         Catch oExceptionSql As SqlException
             cerrarP360WaitForm()
             ' SQL errors are reported here and not rethrown, so the form stays open.
-            gestionaAlertasP360ExcepcionSQLSinPropagarExcepcion(Me, oExceptionSql.Number, oExceptionSql.Message, oExceptionSql.Procedure)
+            If oExceptionSql.Number = 2627 OrElse oExceptionSql.Number = 2601 Then
+                despliegaAlertaP360yMessageBox(Me, My.Resources.mensaje_alertaEjecucionProceso, "Registro Duplicado. El Representante y segmento seleccionado esta ya asociado ", String.Empty, "Alerta")
+            Else
+                gestionaAlertasP360ExcepcionSQLSinPropagarExcepcion(Me, oExceptionSql.Number, oExceptionSql.Message, oExceptionSql.Procedure)
+            End If
         Catch ex As Exception
             cerrarP360WaitForm()
-            If (ex.GetHashCode().ToString().Equals("18961937")) Then
+            If (TypeOf ex Is System.Data.ConstraintException) Then
                 despliegaAlertaP360yMessageBox(Me, My.Resources.mensaje_alertaEjecucionProceso, "Registro Duplicado. El Representante y segmento seleccionado esta ya asociado ", String.Empty, "Alerta")
             Else
                 despliegaAlertaP360yMessageBox(Me, My.Resources.mensaje_errorEjecucionProceso, LeeExcepcion(ex), String.Empty, "Error")
