@@ -113,6 +113,7 @@ Partial Public Class frmPharma360
             If Not validaVersionActualizadaPharma360() Then
                 despliegaAlertaP360(Me, My.Resources.mensaje_errorEjecucionProceso, My.Resources.mensaje_versionPharma360Desactualizada, String.Empty, My.Resources.warning_icon32)
                 Me.Close()
+                Exit Sub
             End If
 
 
@@ -419,12 +420,12 @@ Partial Public Class frmPharma360
                     'detiene la barra de herramientas
                     cerrarP360WaitForm()
 
+                    despliegaAlertaP360yMessageBox(Me, "Distribucion Porcentual Incentivos.", "Se ejecutó Correctamente la Distribucion Porcentual Participacion Incentivos, para ver los resultados ejecutar el reporte 'Resultados de la Distribución'.", String.Empty, "Informacion")
+
                 Else
                     despliegaAlertaP360yMessageBox(Me, RetrieveSecurity.DataLayer.GetString("Mensaje Informativo"), RetrieveSecurity.DataLayer.GetString("No tiene Permiso para esta opción, Solicite acceso al Administrador"), String.Empty, "Alerta")
 
                 End If
-
-                despliegaAlertaP360yMessageBox(Me, "Distribucion Porcentual Incentivos.", "Se ejecutó Correctamente la Distribucion Porcentual Participacion Incentivos, para ver los resultados ejecutar el reporte 'Resultados de la Distribución'.", String.Empty, "Informacion")
 
             End If
 
