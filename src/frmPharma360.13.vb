@@ -355,13 +355,13 @@ Partial Public Class frmPharma360
     End Sub
 
     Private Sub PrintableComponentLink_PivotGridControl_AuditoriaMercadoFACT_CreateMarginalHeaderArea(sender As Object, e As CreateAreaEventArgs) Handles PrintableComponentLink_PivotGridControl_AuditoriaMercadoFACT.CreateMarginalHeaderArea
-        ' This header uses recurso_mensaje_Pivot_DDD and its footer uses recurso_titulo_Pivot_DDD.
-        v_TituloReporte = recurso_mensaje_Pivot_DDD & " - " & vg_laboratorio_implementacion
+        ' This header uses recurso_titulo_Pivot_DDD and its footer uses recurso_mensaje_Pivot_DDD.
+        v_TituloReporte = recurso_titulo_Pivot_DDD & " - " & vg_laboratorio_implementacion
         CreaCabeceraReportePivots(v_TituloReporte, e)
     End Sub
 
     Private Sub PrintableComponentLink_PivotGridControl_AuditoriaMercadoFACT_CreateMarginalFooterArea(sender As Object, e As CreateAreaEventArgs) Handles PrintableComponentLink_PivotGridControl_AuditoriaMercadoFACT.CreateMarginalFooterArea
-        v_MensajeReporte = recurso_titulo_Pivot_DDD & " - " & vg_laboratorio_implementacion & " - " & recurso_Galteria_paginaWebGalteria
+        v_MensajeReporte = recurso_mensaje_Pivot_DDD & " - " & vg_laboratorio_implementacion & " - " & recurso_Galteria_paginaWebGalteria
         CreaPiepaginaReportePivots(v_MensajeReporte, e)
     End Sub
 
