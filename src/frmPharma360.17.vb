@@ -17,7 +17,7 @@ Partial Public Class frmPharma360
         Dim p_estadoRegistro As Short
         vistaGrid = sender
 
-        p_estadoRegistro = vistaGrid.GetRowCellValue(e.ListSourceRowIndex, vistaGrid.Columns("validacion"))
+        p_estadoRegistro = vistaGrid.GetListSourceRowCellValue(e.ListSourceRowIndex, vistaGrid.Columns("validacion"))
 
         'Damos a la columna Imagen el valor de ColumnEdit ya que sino muestra el formato de string
         e.Column.ColumnEdit = New DevExpress.XtraEditors.Repository.RepositoryItemPictureEdit

@@ -366,6 +366,10 @@ Namespace DevExpress.XtraGrid.Views.Base
             Return dataSourceIndex
         End Function
 
+        Public Function GetListSourceRowCellValue(listSourceRowIndex As Integer, column As Object) As Object
+            Return GetRowCellValue(GetRowHandle(listSourceRowIndex), column)
+        End Function
+
         Private Function FieldOf(column As Object) As String
             If TypeOf column Is GridColumn Then Return DirectCast(column, GridColumn).FieldName
             Return Convert.ToString(column)
