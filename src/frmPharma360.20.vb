@@ -114,9 +114,9 @@ Partial Public Class frmPharma360
             Me.V_SEGMENTOSXLINEATableAdapter.Fill(Me.DS_V_SEGMENTOSXLINEA.V_SEGMENTOSXLINEA)
             Me.T_SEGMENTOSTableAdapter.Fill(Me.DS_Segmentos_ADMIN.T_SEGMENTOS)
 
-            ' This loads only the T_ITEMS rows of t_catalogos. Each binding source below then
-            ' exposes one field's values to its combo.
-            Me.T_catalogosTableAdapter.FillbyTablaCampo(Me.DS_catalogos.t_catalogos, "T_ITEMS")
+            ' This reloads the T_ITEMS rows of t_catalogos and keeps the rows of other tables.
+            ' Each binding source below then exposes one field's values to its combo.
+            recargaCatalogosDeTabla("T_ITEMS")
 
             'se filtra las tablas de catalogos para cargar datos para los combos
             Me.TcatalogosBindingSource_ITEM_DES_COD.Filter = "nombretabla='T_ITEMS' and nombrecampo='DES_COD'"
@@ -158,7 +158,7 @@ Partial Public Class frmPharma360
             ' The client and population refreshes fill this same t_catalogos table with a
             ' different table name. Each set of filters finds rows only while rows of its own
             ' table name are present.
-            Me.T_catalogosTableAdapter.FillbyTablaCampo(Me.DS_catalogos.t_catalogos, "T_CLIDISTRIB")
+            recargaCatalogosDeTabla("T_CLIDISTRIB")
 
             'se filtra las tablas de catalogos para cargar datos para los combos
             Me.TcatalogosBindingSource_CLI_GRUPO.Filter = "nombretabla='T_CLIDISTRIB' and nombrecampo='GRUPO'"
@@ -192,7 +192,7 @@ Partial Public Class frmPharma360
 
             ' Same shared t_catalogos table as the item and client refreshes. The filters below
             ' match only T_POBLACION rows.
-            Me.T_catalogosTableAdapter.FillbyTablaCampo(Me.DS_catalogos.t_catalogos, "T_POBLACION")
+            recargaCatalogosDeTabla("T_POBLACION")
 
             Me.TcatalogosBindingSource_POBL_CODPAIS.Filter = "nombretabla='T_POBLACION' and nombrecampo='CODPAIS'"
             Me.TcatalogosBindingSource_POBL_PAIS.Filter = "nombretabla='T_POBLACION' and nombrecampo='PAIS'"
@@ -212,6 +212,20 @@ Partial Public Class frmPharma360
         Finally
             cerrarP360WaitForm()
 
+        End Try
+    End Sub
+
+
+    Private Sub recargaCatalogosDeTabla(nombreTabla As String)
+        For Each fila As System.Data.DataRow In Me.DS_catalogos.t_catalogos.Select("nombretabla='" & nombreTabla & "'")
+            Me.DS_catalogos.t_catalogos.Rows.Remove(fila)
+        Next
+        Dim limpiaba As Boolean = Me.T_catalogosTableAdapter.ClearBeforeFill
+        Me.T_catalogosTableAdapter.ClearBeforeFill = False
+        Try
+            Me.T_catalogosTableAdapter.FillbyTablaCampo(Me.DS_catalogos.t_catalogos, nombreTabla)
+        Finally
+            Me.T_catalogosTableAdapter.ClearBeforeFill = limpiaba
         End Try
     End Sub
 
