@@ -20,12 +20,6 @@ Partial Public Class frmPharma360
                 Dim v_mesDataRotacion As String
                 Dim v_anioDataRotacion As Integer
 
-                ' The period text is "month-year": with "03-2024", the part after the dash is the
-                ' year "2024" and the part before it is the month "03". The text must contain a
-                ' dash, because IndexOf returns -1 and Substring(0, -1) throws.
-                Dim v_anioDataSellOut As String = cmbVersionData_SellOut.Text.Substring(cmbVersionData_SellOut.Text.IndexOf("-") + 1)
-                Dim v_mesDataSellOut As String = cmbVersionData_SellOut.Text.Substring(0, cmbVersionData_SellOut.Text.IndexOf("-"))
-
                 Dim v_mesSegmentosCompetitivosFuerzaVentas As String
                 Dim v_anioSegmentosCompetitivosFuerzaVentas As String
 
@@ -47,6 +41,12 @@ Partial Public Class frmPharma360
                     Exit Sub
 
                 End If
+
+                ' The period text is "month-year": with "03-2024", the part after the dash is the
+                ' year "2024" and the part before it is the month "03". The text must contain a
+                ' dash, because IndexOf returns -1 and Substring(0, -1) throws.
+                Dim v_anioDataSellOut As String = cmbVersionData_SellOut.Text.Substring(cmbVersionData_SellOut.Text.IndexOf("-") + 1)
+                Dim v_mesDataSellOut As String = cmbVersionData_SellOut.Text.Substring(0, cmbVersionData_SellOut.Text.IndexOf("-"))
 
                 ' Rotation runs only if this validation for the chosen period returns True. If it
                 ' returns False, the handler ends without showing a message from this method.
@@ -230,11 +230,10 @@ Partial Public Class frmPharma360
                 Dim v_version_ficheromedico_Implementacion As Integer
                 Dim v_fichero_medico As ListadeItems
 
-                ' An empty "presentations by segment" version stops the RX run after the alert is
-                ' shown.
+                ' An empty "presentations by segment" version shows the alert and the RX run then
+                ' uses the data date instead.
                 If String.IsNullOrEmpty(cmbVersionSegmentos_RX.Text) Then
                     despliegaAlertaP360yMessageBox(Me, My.Resources.mensaje_alertaEjecucionProceso, "Datos Incompletos. Se tomará la fecha: " & cmbVersionData_RX.Text & " como fecha de 'Versión presentaciones x segmento'", String.Empty, "Alerta")
-                    Exit Sub
                 End If
 
                 If String.IsNullOrEmpty(cmbVersionData_RX.Text) Or
