@@ -388,7 +388,7 @@ Partial Class frmPharma360
         '
         'rgReportFACTRotacion
         '
-        Me.rgReportFACTRotacion.EditValue = 4
+        Me.rgReportFACTRotacion.EditValue = CType(4, Short)
         Me.rgReportFACTRotacion.Location = New System.Drawing.Point(77, 10)
         Me.rgReportFACTRotacion.Name = "rgReportFACTRotacion"
         Me.rgReportFACTRotacion.Properties.Appearance.BackColor = System.Drawing.Color.Transparent
