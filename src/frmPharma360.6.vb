@@ -650,7 +650,7 @@ Partial Public Class frmPharma360
         Me.colItem_DisplaysxPaquete.OptionsEditForm.Visible = DevExpress.Utils.DefaultBoolean.True
         Me.colItem_DisplaysxPaquete.OptionsEditForm.VisibleIndex = 304
         Me.colItem_DisplaysxPaquete.OptionsFilter.FilterPopupMode = DevExpress.XtraGrid.Columns.FilterPopupMode.Excel
-        Me.colItem_DisplaysxPaquete.UnboundDataType = GetType(Short)
+        Me.colItem_DisplaysxPaquete.UnboundDataType = GetType(Object)
         '
         'colItem_UnidadesxDisplay
         '
