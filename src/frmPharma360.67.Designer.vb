@@ -69,6 +69,7 @@ Partial Public Class frmPharma360
         '
         'auditVtas_calc_Peso_Valores_lab
         '
+        Me.auditVtas_calc_Peso_Valores_lab.CellFormat.FormatString = "p2"
         Me.auditVtas_calc_Peso_Valores_lab.CellFormat.FormatType = DevExpress.Utils.FormatType.Custom
         percentOfTotalBinding1.PartitioningCriteria = DevExpress.XtraPivotGrid.CalculationPartitioningCriteria.TopLevel
         dataSourceColumnBinding1.ColumnName = "ventas_lab_act"
