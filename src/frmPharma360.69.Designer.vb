@@ -596,6 +596,7 @@ Partial Class frmPharma360
         Me.rx_fieldcolaborador.Appearance.CellTotal.Options.UseForeColor = True
         Me.rx_fieldcolaborador.Appearance.Header.ForeColor = System.Drawing.Color.DarkSlateGray
         Me.rx_fieldcolaborador.Appearance.Header.Options.UseForeColor = True
+        Me.rx_fieldcolaborador.Appearance.Value.ForeColor = System.Drawing.Color.DarkSlateGray
         Me.rx_fieldcolaborador.Appearance.Value.Options.UseForeColor = True
         Me.rx_fieldcolaborador.Appearance.ValueGrandTotal.ForeColor = System.Drawing.Color.DarkSlateGray
         Me.rx_fieldcolaborador.Appearance.ValueGrandTotal.Options.UseForeColor = True
