@@ -317,7 +317,7 @@ Partial Class frmPharma360
         StyleFormatCondition10.Name = "Format_MedicoInactivo"
         FormatConditionRuleValue8.Appearance.ForeColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer))
         FormatConditionRuleValue8.Appearance.Options.UseForeColor = True
-        FormatConditionRuleValue8.Condition = DevExpress.XtraEditors.FormatCondition.Equal
+        FormatConditionRuleValue8.Condition = DevExpress.XtraEditors.FormatCondition.Expression
         FormatConditionRuleValue8.Expression = "[status] = 'I'"
         StyleFormatCondition10.Rule = FormatConditionRuleValue8
         Me.GridView_PanelMedico.FormatRules.Add(StyleFormatCondition8)
