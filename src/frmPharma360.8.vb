@@ -242,7 +242,7 @@ Partial Public Class frmPharma360
             HabilitaModoCuboInformacionBI(PivotGridControl_RotacionFACT)
 
         Catch ex As Exception
-            PivotGridControl_RotacionFACT.EndUpdate()
+            despliegaAlertaP360yMessageBox(Me, My.Resources.mensaje_errorEjecucionProceso, LeeExcepcion(ex), String.Empty, "Error")
         Finally
             PivotGridControl_RotacionFACT.EndUpdate()
         End Try
@@ -270,6 +270,8 @@ Partial Public Class frmPharma360
                                     Or fieldHistoricoVentas.Name.ToString.Equals("fieldFactVentas_CUMPLIMIENTOVALORES") _
                                         Or fieldHistoricoVentas.Name.ToString.Equals("fieldFactVentas_KPIVALORES")) Then
                     fieldHistoricoVentas.Visible = False
+                Else
+                    fieldHistoricoVentas.Visible = True
                 End If
             Next
 
@@ -353,7 +355,7 @@ Partial Public Class frmPharma360
             HabilitaModoCuboInformacionBI(PivotGridControl_VentasFACT)
 
         Catch ex As Exception
-            PivotGridControl_VentasFACT.EndUpdate()
+            despliegaAlertaP360yMessageBox(Me, My.Resources.mensaje_errorEjecucionProceso, LeeExcepcion(ex), String.Empty, "Error")
         Finally
             PivotGridControl_VentasFACT.EndUpdate()
         End Try
@@ -366,7 +368,7 @@ Partial Public Class frmPharma360
 
     ''' <summary>
     ''' Prints the given pivot, or shows an alert and returns when the printing library is
-    ''' unavailable. Any exception thrown by Print is caught and discarded without a message.
+    ''' unavailable. Any exception thrown by Print is caught and shown in an error alert.
     ''' </summary>
     Public Sub PrintPivotGrid(ByVal pivotGrid As PivotGridControl)
 
@@ -387,6 +389,8 @@ Partial Public Class frmPharma360
             pivotGrid.Print()
 
         Catch exp As Exception
+
+            despliegaAlertaP360yMessageBox(Me, My.Resources.mensaje_errorEjecucionProceso, LeeExcepcion(exp), String.Empty, "Error")
 
         End Try
 
@@ -551,10 +555,11 @@ Partial Public Class frmPharma360
     ''' </summary>
     Private Sub ejecutaExportacion()
 
-        Dim myProcessXLS As New System.Diagnostics.Process
-        myProcessXLS.StartInfo.FileName = "AcroRd32.exe"
-        myProcessXLS.StartInfo.Arguments = "DataReservadaEmpresa.pdf"
-        myProcessXLS.Start()
+        Using myProcessXLS As New System.Diagnostics.Process
+            myProcessXLS.StartInfo.FileName = "AcroRd32.exe"
+            myProcessXLS.StartInfo.Arguments = "DataReservadaEmpresa.pdf"
+            myProcessXLS.Start()
+        End Using
 
     End Sub
 
