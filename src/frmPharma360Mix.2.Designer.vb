@@ -345,6 +345,7 @@ Partial Class frmPharma360Mix
         Me.fieldAnio.Appearance.ValueTotal.ForeColor = System.Drawing.Color.Blue
         Me.fieldAnio.Appearance.ValueTotal.Options.UseForeColor = True
         Me.fieldAnio.AreaIndex = 2
+        Me.fieldAnio.GroupInterval = DevExpress.XtraPivotGrid.PivotGroupInterval.DateYear
         Me.fieldAnio.Caption = "Año"
         Me.fieldAnio.CellFormat.FormatString = "yyyy"
         Me.fieldAnio.CellFormat.FormatType = DevExpress.Utils.FormatType.DateTime
@@ -364,10 +365,10 @@ Partial Class frmPharma360Mix
         Me.fieldAnio.SortOrder = DevExpress.XtraPivotGrid.PivotSortOrder.Descending
         Me.fieldAnio.TotalCellFormat.FormatString = "yyyy"
         Me.fieldAnio.TotalCellFormat.FormatType = DevExpress.Utils.FormatType.DateTime
-        Me.fieldAnio.TotalValueFormat.FormatString = "yyyy"
-        Me.fieldAnio.TotalValueFormat.FormatType = DevExpress.Utils.FormatType.DateTime
-        Me.fieldAnio.ValueFormat.FormatString = "yyyy"
-        Me.fieldAnio.ValueFormat.FormatType = DevExpress.Utils.FormatType.DateTime
+        Me.fieldAnio.TotalValueFormat.FormatString = "0"
+        Me.fieldAnio.TotalValueFormat.FormatType = DevExpress.Utils.FormatType.Numeric
+        Me.fieldAnio.ValueFormat.FormatString = "0"
+        Me.fieldAnio.ValueFormat.FormatType = DevExpress.Utils.FormatType.Numeric
         Me.fieldAnio.Width = 80
         '
         'fieldP360MIX_FechaOrdMes
