@@ -126,7 +126,7 @@ Partial Public Class frmPharma360Mix
                 If sum_ms_mdo_ant = 0 And sum_ms_lab_ant = 0 Then
                     ms_ant = 0
                 ElseIf sum_ms_lab_ant <> 0 And sum_ms_mdo_ant = 0 Then
-                    ms_ant = 100
+                    ms_ant = 1
                 ElseIf sum_ms_mdo_ant <> 0 And sum_ms_lab_ant <> 0 Then
                     ms_ant = sum_ms_lab_ant / sum_ms_mdo_ant
                 Else : ms_ant = 0
@@ -146,7 +146,7 @@ Partial Public Class frmPharma360Mix
                 If sum_ms_mdo_act = 0 And sum_ms_lab_act = 0 Then
                     ms_act = 0
                 ElseIf sum_ms_lab_act <> 0 And sum_ms_mdo_act = 0 Then
-                    ms_act = 100
+                    ms_act = 1
                 ElseIf sum_ms_mdo_act <> 0 And sum_ms_lab_act <> 0 Then
                     ms_act = sum_ms_lab_act / sum_ms_mdo_act
                 Else : ms_act = 0
@@ -244,7 +244,7 @@ Partial Public Class frmPharma360Mix
                 If sum_vta_ms_mdo_ant = 0 And sum_vta_ms_lab_ant = 0 Then
                     vta_ms_ant = 0
                 ElseIf sum_vta_ms_lab_ant <> 0 And sum_vta_ms_mdo_ant = 0 Then
-                    vta_ms_ant = 100
+                    vta_ms_ant = 1
                 ElseIf sum_vta_ms_mdo_ant <> 0 And sum_vta_ms_lab_ant <> 0 Then
                     vta_ms_ant = sum_vta_ms_lab_ant / sum_vta_ms_mdo_ant
                 Else : vta_ms_ant = 0
@@ -261,7 +261,7 @@ Partial Public Class frmPharma360Mix
                 If sum_vta_ms_mdo_act = 0 And sum_vta_ms_lab_act = 0 Then
                     vta_ms_act = 0
                 ElseIf sum_vta_ms_lab_act <> 0 And sum_vta_ms_mdo_act = 0 Then
-                    vta_ms_act = 100
+                    vta_ms_act = 1
                 ElseIf sum_vta_ms_mdo_act <> 0 And sum_vta_ms_lab_act <> 0 Then
                     vta_ms_act = sum_vta_ms_lab_act / sum_vta_ms_mdo_act
                 Else : vta_ms_act = 0
@@ -352,7 +352,7 @@ Partial Public Class frmPharma360Mix
                 If sum_vta_ms_mdo_ant = 0 And sum_vta_ms_lab_ant = 0 Then
                     vta_ms_ant = 0
                 ElseIf sum_vta_ms_lab_ant <> 0 And sum_vta_ms_mdo_ant = 0 Then
-                    vta_ms_ant = 100
+                    vta_ms_ant = 1
                 ElseIf sum_vta_ms_mdo_ant <> 0 And sum_vta_ms_lab_ant <> 0 Then
                     vta_ms_ant = sum_vta_ms_lab_ant / sum_vta_ms_mdo_ant
                 Else : vta_ms_ant = 0
@@ -369,7 +369,7 @@ Partial Public Class frmPharma360Mix
                 If sum_vta_ms_mdo_act = 0 And sum_vta_ms_lab_act = 0 Then
                     vta_ms_act = 0
                 ElseIf sum_vta_ms_lab_act <> 0 And sum_vta_ms_mdo_act = 0 Then
-                    vta_ms_act = 100
+                    vta_ms_act = 1
                 ElseIf sum_vta_ms_mdo_act <> 0 And sum_vta_ms_lab_act <> 0 Then
                     vta_ms_act = sum_vta_ms_lab_act / sum_vta_ms_mdo_act
                 Else : vta_ms_act = 0
@@ -606,7 +606,7 @@ Partial Public Class frmPharma360Mix
             ' value hitting CDec, or a Decimal overflow in a division. The alert is raised once
             ' per failing cell, and that cell's CustomValue is not assigned, because every
             ' assignment comes after its loop.
-            despliegaAlertaP360(Me, My.Resources.Resources.mensaje_informacionGrabadaexitosamente, My.Resources.Resources.mensaje_informacionGrabadaexitosamenteDetalle, String.Empty, My.Resources.Resources.warning_icon32)
+            despliegaAlertaP360(Me, My.Resources.mensaje_errorEjecucionProceso, LeeExcepcion(ex), String.Empty, My.Resources.Resources.warning_icon32)
         End Try
 
     End Sub
