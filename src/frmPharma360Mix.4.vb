@@ -143,6 +143,13 @@ Partial Public Class frmPharma360Mix
                 Calc_fieldP360MIX_RX_CrecLab_unidades.SetAreaPosition(PivotArea.DataArea, 103)
                 Calc_fieldP360MIX_RX_CrecMdo_unidades.SetAreaPosition(PivotArea.DataArea, 104)
                 Calc_fieldP360MIX_RX_IE_unidades.SetAreaPosition(PivotArea.DataArea, 105)
+
+                fieldP360MIX_RX_lab_act_unidades.Visible = True
+                fieldP360MIX_RX_mdo_act_unidades.Visible = True
+                Calc_fieldP360MIX_RX_MS_act_unidades.Visible = True
+                Calc_fieldP360MIX_RX_CrecLab_unidades.Visible = True
+                Calc_fieldP360MIX_RX_CrecMdo_unidades.Visible = True
+                Calc_fieldP360MIX_RX_IE_unidades.Visible = True
             Else
                 fieldP360MIX_RX_lab_act_unidades.Visible = False
                 fieldP360MIX_RX_mdo_act_unidades.Visible = False
