@@ -42,8 +42,8 @@ Partial Public Class frmPharma360Mix
                     fieldP360MIX_Segmento.SetAreaPosition(PivotArea.RowArea, 1)
                     fieldP360MIX_Producto.SetAreaPosition(PivotArea.RowArea, 2)
                 Case 4 'Pantalla por Línea
-                    fieldP360MIX_Linea.SetAreaPosition(PivotArea.FilterArea, 0)
-                    fieldP360MIX_Segmento.SetAreaPosition(PivotArea.FilterArea, 1)
+                    fieldP360MIX_Linea.SetAreaPosition(PivotArea.RowArea, 0)
+                    fieldP360MIX_Segmento.SetAreaPosition(PivotArea.RowArea, 1)
                     fieldP360MIX_Producto.SetAreaPosition(PivotArea.RowArea, 2)
                 Case 5 'Pantalla por Segmentos
                     fieldP360MIX_Segmento.SetAreaPosition(PivotArea.RowArea, 0)
