@@ -115,7 +115,7 @@ Partial Class frmPharma360Mix
         rgAnalisisRapidoPharmaMIX.Properties.Appearance.Options.UseForeColor = True
         rgAnalisisRapidoPharmaMIX.Properties.BorderStyle = DevExpress.XtraEditors.Controls.BorderStyles.Style3D
         rgAnalisisRapidoPharmaMIX.Properties.Columns = 6
-        rgAnalisisRapidoPharmaMIX.Properties.Items.AddRange(New DevExpress.XtraEditors.Controls.RadioGroupItem() {New DevExpress.XtraEditors.Controls.RadioGroupItem(5, "General"), New DevExpress.XtraEditors.Controls.RadioGroupItem(0, "Regional"), New DevExpress.XtraEditors.Controls.RadioGroupItem(1, "Supervisor FFVV"), New DevExpress.XtraEditors.Controls.RadioGroupItem(2, "Colaborador FFVV"), New DevExpress.XtraEditors.Controls.RadioGroupItem(3, "Linea Negocio"), New DevExpress.XtraEditors.Controls.RadioGroupItem(CType(4, Short), "Mcdo.  Competencia")})
+        rgAnalisisRapidoPharmaMIX.Properties.Items.AddRange(New DevExpress.XtraEditors.Controls.RadioGroupItem() {New DevExpress.XtraEditors.Controls.RadioGroupItem(5, "General"), New DevExpress.XtraEditors.Controls.RadioGroupItem(0, "Regional"), New DevExpress.XtraEditors.Controls.RadioGroupItem(1, "Supervisor FFVV"), New DevExpress.XtraEditors.Controls.RadioGroupItem(2, "Colaborador FFVV"), New DevExpress.XtraEditors.Controls.RadioGroupItem(3, "Linea Negocio"), New DevExpress.XtraEditors.Controls.RadioGroupItem(4, "Mcdo.  Competencia")})
         rgAnalisisRapidoPharmaMIX.Size = New Size(724, 28)
         rgAnalisisRapidoPharmaMIX.TabIndex = 1
         PivotGridField1.AllowedAreas = CType((DevExpress.XtraPivotGrid.PivotGridAllowedAreas.FilterArea Or DevExpress.XtraPivotGrid.PivotGridAllowedAreas.DataArea), DevExpress.XtraPivotGrid.PivotGridAllowedAreas)
