@@ -26,14 +26,16 @@ Public Class frmPlanesComercialesApoyo
 
     Public Overloads Sub Show(p_anioVersion As Integer, p_mesVersion As String)
         Try
-            oRedimensionarP360.FindAllControls(Me)
+            If Me.Created Then
+                oRedimensionarP360.FindAllControls(Me)
 
-            'Log del sistema... 20240310
-            registraLogConeccionyAccion(vg_usuario, "Configuración Planes Comerciales de Apoyo")
+                'Log del sistema... 20240310
+                registraLogConeccionyAccion(vg_usuario, "Configuración Planes Comerciales de Apoyo")
 
-            Call preparaInformacion()
+                Call preparaInformacion()
+            End If
 
-            ' The first Show also raises Load, so the setup and the log entry run again.
+            ' The first Show also raises Load, which runs the setup and writes the log entry.
             MyBase.Show()
             Application.DoEvents()
 
