@@ -36,7 +36,7 @@ Public Class frmValidaConsistenciaIntegralInformacion
 
             validarInformacionInterfase()
         Catch ex As Exception
-
+            despliegaAlertaP360yMessageBox(Me, My.Resources.mensaje_errorValidacionProceso, LeeExcepcion(ex), String.Empty, "Error")
         End Try
     End Sub
     'permite redimensionar el formulario en un valor diferente al que se genera así se cargue con información
