@@ -7,6 +7,7 @@ Public Class frmVisualizadorReportesCrystalReports
     Dim v_anio As Integer
     Dim v_mes As String
     Dim v_cod_Colaborador As Integer
+    Dim v_reporte_documento As ReportDocument
 
     Dim Smtp_Server As Net.Mail.SmtpClient
 
@@ -19,10 +20,10 @@ Public Class frmVisualizadorReportesCrystalReports
             v_reporte = p_reporte
             MyBase.Show()
             Application.DoEvents()
-            ' The fields are assigned before InitializeComponent, which creates the viewer whose
+            ' The fields are assigned before MyBase.Show, which loads the viewer whose
             ' Load handler reads them. v_anio stays 0 and v_mes stays Nothing in this overload, so
             ' only reports that take neither get sensible parameters.
-            Me.InitializeComponent()
+            If CrystalReportViewer1 Is Nothing Then Me.InitializeComponent()
 
         Catch ex As Exception
             Throw New Exception("No se ha podido inicializar componente de reportes Crystal!" & vbNewLine, ex)
@@ -40,7 +41,7 @@ Public Class frmVisualizadorReportesCrystalReports
             v_cod_Colaborador = p_cod_Colaborador
             MyBase.Show()
             Application.DoEvents()
-            Me.InitializeComponent()
+            If CrystalReportViewer1 Is Nothing Then Me.InitializeComponent()
 
         Catch ex As Exception
             Throw New Exception("No se ha podido inicializar componente de reportes Crystal!" & vbNewLine, ex)
@@ -62,7 +63,7 @@ Public Class frmVisualizadorReportesCrystalReports
 
             MyBase.Show()
             Application.DoEvents()
-            Me.InitializeComponent()
+            If CrystalReportViewer1 Is Nothing Then Me.InitializeComponent()
 
         Catch ex As Exception
             Dim strError As String = "Método Show " & ex.Message
@@ -100,6 +101,7 @@ Public Class frmVisualizadorReportesCrystalReports
             End With
 
             vg_crystal_reports_reporte_ejecutado = New ReportDocument()
+            v_reporte_documento = vg_crystal_reports_reporte_ejecutado
             ' The path is relative to the current working directory, not the executable folder.
             vg_crystal_reports_reporte_ejecutado.Load("Reportes\" & v_reporte)
 
@@ -242,10 +244,13 @@ Public Class frmVisualizadorReportesCrystalReports
     Private Sub CrystalReportViewer1_Disposed(sender As Object, e As EventArgs) Handles CrystalReportViewer1.Disposed
         Try
             ' Liberar el reporte y su viewer al cerrar el formulario
-            If vg_crystal_reports_reporte_ejecutado IsNot Nothing Then
-                vg_crystal_reports_reporte_ejecutado.Close()
-                vg_crystal_reports_reporte_ejecutado.Dispose()
-                vg_crystal_reports_reporte_ejecutado = Nothing
+            If v_reporte_documento IsNot Nothing Then
+                If vg_crystal_reports_reporte_ejecutado Is v_reporte_documento Then
+                    vg_crystal_reports_reporte_ejecutado = Nothing
+                End If
+                v_reporte_documento.Close()
+                v_reporte_documento.Dispose()
+                v_reporte_documento = Nothing
             End If
 
             ' Assigning Nothing to the WithEvents field also unhooks its Load and Disposed
