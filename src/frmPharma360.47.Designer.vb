@@ -48,6 +48,7 @@ Partial Class frmPharma360
         Me.field_Plan_ANIO.CellFormat.FormatString = "yyyy"
         Me.field_Plan_ANIO.CellFormat.FormatType = DevExpress.Utils.FormatType.DateTime
         Me.field_Plan_ANIO.DisplayFolder = "Fecha"
+        Me.field_Plan_ANIO.GroupInterval = DevExpress.XtraPivotGrid.PivotGroupInterval.DateYear
         Me.field_Plan_ANIO.FieldName = "fecha_ord"
         Me.field_Plan_ANIO.GrandTotalCellFormat.FormatString = "yyyy"
         Me.field_Plan_ANIO.GrandTotalCellFormat.FormatType = DevExpress.Utils.FormatType.DateTime
@@ -57,11 +58,11 @@ Partial Class frmPharma360
         Me.field_Plan_ANIO.Options.FieldFilterPopupMode = DevExpress.XtraPivotGrid.FieldFilterPopupMode.List
         Me.field_Plan_ANIO.TotalCellFormat.FormatString = "yyyy"
         Me.field_Plan_ANIO.TotalCellFormat.FormatType = DevExpress.Utils.FormatType.DateTime
-        Me.field_Plan_ANIO.TotalValueFormat.FormatString = "yyyy"
-        Me.field_Plan_ANIO.TotalValueFormat.FormatType = DevExpress.Utils.FormatType.DateTime
+        Me.field_Plan_ANIO.TotalValueFormat.FormatString = "0"
+        Me.field_Plan_ANIO.TotalValueFormat.FormatType = DevExpress.Utils.FormatType.Numeric
         Me.field_Plan_ANIO.UnboundFieldName = "field_Plan_ANIO"
-        Me.field_Plan_ANIO.ValueFormat.FormatString = "yyyy"
-        Me.field_Plan_ANIO.ValueFormat.FormatType = DevExpress.Utils.FormatType.DateTime
+        Me.field_Plan_ANIO.ValueFormat.FormatString = "0"
+        Me.field_Plan_ANIO.ValueFormat.FormatType = DevExpress.Utils.FormatType.Numeric
         Me.field_Plan_ANIO.Width = 80
         Me.field_Plan_MES.AllowedAreas = CType(((DevExpress.XtraPivotGrid.PivotGridAllowedAreas.RowArea Or DevExpress.XtraPivotGrid.PivotGridAllowedAreas.ColumnArea) _
         Or DevExpress.XtraPivotGrid.PivotGridAllowedAreas.FilterArea), DevExpress.XtraPivotGrid.PivotGridAllowedAreas)
