@@ -239,6 +239,7 @@ Partial Class frmPharma360
         Me.auditVtas_anio.CellFormat.FormatString = "yyyy"
         Me.auditVtas_anio.CellFormat.FormatType = DevExpress.Utils.FormatType.DateTime
         DataSourceColumnBinding1.ColumnName = "fecha_ord"
+        DataSourceColumnBinding1.GroupInterval = DevExpress.XtraPivotGrid.PivotGroupInterval.DateYear
         Me.auditVtas_anio.DataBinding = DataSourceColumnBinding1
         Me.auditVtas_anio.DisplayFolder = "Fecha"
         Me.auditVtas_anio.GrandTotalCellFormat.FormatString = "yyyy"
@@ -257,10 +258,10 @@ Partial Class frmPharma360
         Me.auditVtas_anio.ToolTips.ValueText = "Año del periodo de análisis."
         Me.auditVtas_anio.TotalCellFormat.FormatString = "yyyy"
         Me.auditVtas_anio.TotalCellFormat.FormatType = DevExpress.Utils.FormatType.DateTime
-        Me.auditVtas_anio.TotalValueFormat.FormatString = "yyyy"
-        Me.auditVtas_anio.TotalValueFormat.FormatType = DevExpress.Utils.FormatType.DateTime
-        Me.auditVtas_anio.ValueFormat.FormatString = "yyyy"
-        Me.auditVtas_anio.ValueFormat.FormatType = DevExpress.Utils.FormatType.DateTime
+        Me.auditVtas_anio.TotalValueFormat.FormatString = "0"
+        Me.auditVtas_anio.TotalValueFormat.FormatType = DevExpress.Utils.FormatType.Numeric
+        Me.auditVtas_anio.ValueFormat.FormatString = "0"
+        Me.auditVtas_anio.ValueFormat.FormatType = DevExpress.Utils.FormatType.Numeric
         Me.auditVtas_anio.Width = 70
         '
         'auditVtas_Valores_mdo_act
