@@ -24,14 +24,16 @@ Partial Public Class frmAdministracionPlanExclusion
         End Try
     End Sub
     ''' <summary>
-    ''' Loads the same way as the Load handler, then shows the form. DoEvents lets it paint before
-    ''' the Finally closes any open wait form.
+    ''' Shows the form; its first Show raises Load, which loads it, and a later Show loads it the same way.
+    ''' DoEvents lets it paint before the Finally closes any open wait form.
     ''' </summary>
     Public Overloads Sub Show(p_planExclusion As String)
         Try
-            oRedimensionarP360.FindAllControls(Me)
-            registraLogConeccionyAccion(vg_usuario, "Configuración Planes de exclusión")
-            PopulateFiltrosSimulacion()
+            If Me.Created Then
+                oRedimensionarP360.FindAllControls(Me)
+                registraLogConeccionyAccion(vg_usuario, "Configuración Planes de exclusión")
+                PopulateFiltrosSimulacion()
+            End If
             MyBase.Show()
             System.Windows.Forms.Application.DoEvents()
         Catch ex As Exception
