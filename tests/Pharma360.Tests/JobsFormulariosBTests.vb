@@ -441,10 +441,28 @@ Public Class JobsFormulariosBTests
     Public Sub VisorCrystal_AvisaCuandoFaltaElArchivoDelReporte()
         Using f As New Pharma360.frmVisualizadorReportesCrystalReports()
             Dim msj = Responde(Sub() f.Show("rpt_noexiste" & n & ".rpt", 2026, "Enero"))
-            ' Show vuelve a llamar a InitializeComponent, así que el visor nuevo también avisa.
-            Assert.NotEmpty(msj)
-            Assert.All(msj, Sub(m) Assert.Equal("Error en Reporte: Error: El archivo del reporte no fue encontrado.", m))
+            ' Un solo visor carga el reporte, así que avisa una sola vez.
+            Assert.Equal({"Error en Reporte: Error: El archivo del reporte no fue encontrado."}, msj)
         End Using
+    End Sub
+
+    ' Dos visores abiertos: cerrar el primero no cierra el reporte del segundo, que sigue con sus parámetros.
+    <Fact>
+    Public Sub VisorCrystal_CerrarUnVisorNoCierraElReporteDelOtro()
+        Dim directorio = Environment.CurrentDirectory
+        Environment.CurrentDirectory = AppDomain.CurrentDomain.BaseDirectory
+        Try
+            Using segundo As New Pharma360.frmVisualizadorReportesCrystalReports()
+                Using primero As New Pharma360.frmVisualizadorReportesCrystalReports()
+                    Responde(Sub() primero.Show(Pharma360.My.Resources.recurso_reporte_ParametrosRankingMensual_nombre, 2026, "Enero"))
+                    Responde(Sub() segundo.Show(Pharma360.My.Resources.recurso_reporte_ParametrosRankingMensual_nombre, 2026, "Febrero"))
+                End Using
+                segundo.CrystalReportViewer1.RefreshReport()
+                Assert.Contains("p_mes: Febrero", segundo.CrystalReportViewer1.Controls.OfType(Of TextBox)().Single().Text)
+            End Using
+        Finally
+            Environment.CurrentDirectory = directorio
+        End Try
     End Sub
 #End Region
 

@@ -71,4 +71,35 @@ Public Class JobsPantallasMonoTests
             Next
         End Using
     End Sub
+    ' Cubo MIX, análisis rápido "Linea Negocio": la línea, el segmento y el producto van a las filas.
+    <Fact>
+    Public Sub Mix_AnalisisRapidoPorLineaPoneLaLineaEnLasFilas()
+        Using m As New Pharma360.frmPharma360Mix()
+            Responder(Sub() m.Show(Pharma360.Module_FiltrosReportes.crearTablaFiltroReportes(), "PHARMA360_MIX", "MAT", False))
+            Dim linea = m.Controls.Find("rgAnalisisRapidoPharmaMIX", True).Single().Controls.OfType(Of RadioButton)().Single(Function(r) r.Text = "Linea Negocio")
+            Responder(Sub() linea.Checked = True)
+            Dim filas = m.PivotGridControlP360MIX.Fields.Cast(Of DevExpress.XtraPivotGrid.PivotGridField)().Where(Function(f) f.Area = DevExpress.XtraPivotGrid.PivotArea.RowArea)
+            Assert.Equal({m.fieldP360MIX_Linea, m.fieldP360MIX_Segmento, m.fieldP360MIX_Producto}, filas.OrderBy(Function(f) f.AreaIndex).ToArray())
+        End Using
+    End Sub
+
+    ' Cubo MIX con ventas de marzo y abril de un año: el campo "Año" en las filas muestra ese año una sola vez.
+    <Fact>
+    Public Sub Mix_ElAnioEnLasFilasJuntaLosMesesDelAnio()
+        Dim anio = 9000 + n Mod 900
+        For Each mes In {3, 4}
+            Ejecutar("INSERT INTO dbo.T_VENTASREAL (fecha_ord, ANIO, MES, COD_ITEM, COD_CLIDISTRIB, POBL_COD, UNIDADES, VALOR_VENTA_NETO) VALUES (@p0, @p1, 'Marzo', @p2, @p2, 'P', 1, 1)", New Date(anio, mes, 1), anio, "MA" & n)
+        Next
+        Using m As New Pharma360.frmPharma360Mix()
+            Responder(Sub() m.Show(Pharma360.Module_FiltrosReportes.crearTablaFiltroReportes(), "PHARMA360_MIX", "MAT", False))
+            Dim cubo = m.PivotGridControlP360MIX
+            For Each f In cubo.Fields.Cast(Of DevExpress.XtraPivotGrid.PivotGridField)().Where(Function(x) x.Area = DevExpress.XtraPivotGrid.PivotArea.RowArea).ToList()
+                f.Area = DevExpress.XtraPivotGrid.PivotArea.FilterArea
+            Next
+            m.fieldAnio.Area = DevExpress.XtraPivotGrid.PivotArea.RowArea
+            Responder(Sub() cubo.RefreshData())
+            Dim filas = cubo.Controls.OfType(Of DataGridView)().Single().Rows.Cast(Of DataGridViewRow)()
+            Assert.Single(filas.Where(Function(r) CStr(r.Cells(0).Value) = anio.ToString()))
+        End Using
+    End Sub
 End Class
