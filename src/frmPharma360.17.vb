@@ -248,9 +248,9 @@ Partial Public Class frmPharma360
 
         Catch ex As Exception
             cerrarP360WaitForm()
-            ' The hash code of the caught exception picks between the duplicate-brick message and
-            ' the general error message; every other exception gets the general one.
-            If ex.GetHashCode.ToString.Equals("18961937") Then
+            ' A constraint error (a duplicate row) gets the duplicate-brick message; every other
+            ' exception gets the general one.
+            If TypeOf ex Is System.Data.ConstraintException Then
                 despliegaAlertaP360yMessageBox(Me, My.Resources.mensaje_alertaEjecucionProceso, "Registro Duplicado. El Representante Seleccionado esta ya asociado al Brick", String.Empty, "Alerta")
 
             Else
