@@ -578,7 +578,7 @@ Partial Class frmPharma360
         '
         Me.rgReportFACTVentas.AutoSize = True
         Me.rgReportFACTVentas.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.rgReportFACTVentas.EditValue = 4
+        Me.rgReportFACTVentas.EditValue = CType(4, Short)
         Me.rgReportFACTVentas.Location = New System.Drawing.Point(0, 0)
         Me.rgReportFACTVentas.Name = "rgReportFACTVentas"
         Me.rgReportFACTVentas.Properties.Appearance.BackColor = System.Drawing.Color.Transparent
