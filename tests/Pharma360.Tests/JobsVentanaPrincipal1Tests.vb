@@ -287,6 +287,22 @@ Public Class JobsVentanaPrincipal1Tests
         Assert.Contains("Junio-" & anio, Textos(f.cmbVersionData_RX))
     End Sub
 
+    ' J21: sin versión de presentaciones por segmento, RX avisa y se procesa con la fecha de los datos.
+    <Fact>
+    Public Sub RX_SinVersionDeSegmentosProcesaConLaFechaDeLosDatos()
+        Dim anio = 2100 + n Mod 800
+        Ejecutar("INSERT INTO dbo.T_EJECUCIONES_PROCESOS (PROCESO, ANIO, MES, fecha_ord) VALUES ('DATA_RX', @p0, '02', @p1)", anio, New Date(anio, 2, 1))
+        Ejecutar("INSERT INTO prescr.T_DATA_AUDITRX (ANIO, MES, fecha_ord, cod_medico_auditoria, cod_presentacion_auditoria, PRESCRIPCIONES) VALUES (@p0, 'Febrero', @p1, 'MA', 'R', 7)", anio, New Date(anio, 2, 1))
+        Dim fichero = CInt(Ejecutar("INSERT INTO prescr.T_FICHERO (nombre, descripcion, valido_desde, valido_hasta, vigente) VALUES (@p0, 'F', '2026-01-01', '2026-12-31', 0); SELECT SCOPE_IDENTITY()", "F" & n))
+        Pulsar(f.btnRefrescarInformacionRX)
+        f.cmbVersionData_RX.SelectedIndex = f.cmbVersionData_RX.FindStringExact("Febrero-" & anio)
+        f.cmbVersionSegmentos_RX.SelectedIndex = -1
+        f.cmbVersionSegmentos_RX.Text = ""
+        f.cmbVersionFicheroMedico_RX.SelectedItem = f.cmbVersionFicheroMedico_RX.Items.Cast(Of Pharma360.ListadeItems)().Single(Function(i) i.ID = fichero)
+        Responder(Sub() f.btnProcesaInformacionRX.PerformClick())
+        Assert.Equal(1, CInt(Ejecutar("SELECT COUNT(*) FROM dbo.T_EJECUCIONES_PROCESOS WHERE PROCESO = 'FACT_RX' AND ANIO = @p0 AND MES = '02'", anio)))
+    End Sub
+
     ' J11: el cubo del presupuesto muestra lo distribuido para el mes siguiente.
     <Fact>
     Public Sub CuboPlan_MuestraElPresupuestoDelMesSiguiente()
@@ -321,6 +337,15 @@ Public Class JobsVentanaPrincipal1Tests
         Assert.Single(vistos)
         Assert.Equal("Item " & n, Ejecutar("SELECT ITEM FROM dbo.T_ITEMS WHERE ITEM_ID = @p0", "K" & n))
         Assert.Equal(1, CInt(Ejecutar("SELECT COUNT(*) FROM dbo.t_catalogos WHERE nombretabla = 'T_ITEMS' AND nombrecampo = 'MARCA' AND itemcombo = @p0", "Marca" & n)))
+    End Sub
+
+    ' J27: refrescar los clientes tras los ítems deja los valores de los combos de ítems.
+    <Fact>
+    Public Sub Items_RefrescoDeClientesConservaLosCatalogosDeItems()
+        Ejecutar("INSERT INTO dbo.t_catalogos (nombretabla, nombrecampo, itemcombo) VALUES ('T_ITEMS', 'MARCA', @p0)", "Marca" & n)
+        Pulsar(f.btnrefreshItems)
+        Pulsar(f.ButtonRefresh_ClientesDistribuidores)
+        Assert.Single(f.DS_catalogos.t_catalogos.Select("nombretabla = 'T_ITEMS' AND nombrecampo = 'MARCA' AND itemcombo = 'Marca" & n & "'"))
     End Sub
 
     ' J30: el colaborador nuevo se graba en T_COLABORADOR.
@@ -377,6 +402,17 @@ Public Class JobsVentanaPrincipal1Tests
         Assert.Equal(DevExpress.XtraPivotGrid.PivotArea.ColumnArea, f.fieldFactVentas_REPRESENTANTE.Area)
         Assert.Equal(0, f.fieldFactVentas_REPRESENTANTE.AreaIndex)
         Assert.Equal(1, f.fieldFactVentas_POBLACION.AreaIndex)
+    End Sub
+
+    ' J7: tras "Análisis General", que oculta todos los campos, otro tipo de reporte vuelve a mostrar las medidas.
+    <Fact>
+    Public Sub CuboVentas_OtroTipoTrasAnalisisGeneralMuestraLasMedidas()
+        f.XtraTab_MenuPrincipal.SelectedTabPage = f.tp_VentaRotacion_Historica
+        Privado("rgReportFACTVentas").SelectedIndex = 5
+        Application.DoEvents()
+        Privado("rgReportFACTVentas").SelectedIndex = 0
+        Application.DoEvents()
+        Assert.True(f.fieldFactVentas_VENTA.Visible)
     End Sub
 
     ' J22-J25: los botones de administración de la central abren sus pantallas.
