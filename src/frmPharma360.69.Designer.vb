@@ -409,6 +409,7 @@ Partial Class frmPharma360
         Me.rx_fieldanio.CellFormat.FormatString = "yyyy"
         Me.rx_fieldanio.CellFormat.FormatType = DevExpress.Utils.FormatType.DateTime
         DataSourceColumnBinding11.ColumnName = "fecha_ord"
+        DataSourceColumnBinding11.GroupInterval = DevExpress.XtraPivotGrid.PivotGroupInterval.DateYear
         Me.rx_fieldanio.DataBinding = DataSourceColumnBinding11
         Me.rx_fieldanio.DisplayFolder = "Fecha"
         Me.rx_fieldanio.GrandTotalCellFormat.FormatString = "yyyy"
@@ -427,10 +428,10 @@ Partial Class frmPharma360
         Me.rx_fieldanio.ToolTips.ValueText = "Año del periodo de análisis."
         Me.rx_fieldanio.TotalCellFormat.FormatString = "yyyy"
         Me.rx_fieldanio.TotalCellFormat.FormatType = DevExpress.Utils.FormatType.DateTime
-        Me.rx_fieldanio.TotalValueFormat.FormatString = "yyyy"
-        Me.rx_fieldanio.TotalValueFormat.FormatType = DevExpress.Utils.FormatType.DateTime
-        Me.rx_fieldanio.ValueFormat.FormatString = "yyyy"
-        Me.rx_fieldanio.ValueFormat.FormatType = DevExpress.Utils.FormatType.DateTime
+        Me.rx_fieldanio.TotalValueFormat.FormatString = "0"
+        Me.rx_fieldanio.TotalValueFormat.FormatType = DevExpress.Utils.FormatType.Numeric
+        Me.rx_fieldanio.ValueFormat.FormatString = "0"
+        Me.rx_fieldanio.ValueFormat.FormatType = DevExpress.Utils.FormatType.Numeric
         '
         'rx_fieldmes
         '
