@@ -350,9 +350,7 @@ Public Class frmGestionFicherosPanelyCiclos
             Call despliegaAlertaP360yMessageBox(Me, My.Resources.mensaje_errorEjecucionProceso, exBusinessP360.errorP360Mensaje, String.Empty, "error")
         Catch ex As Exception
             Call cerrarP360WaitForm()
-            ' Any error other than BusinessP360Exception is wrapped and raised out of the click
-            ' handler instead of being shown here.
-            Throw New Exception(My.Resources.mensaje_alertaEjecucionProceso, ex)
+            Call despliegaAlertaP360yMessageBox(Me, My.Resources.mensaje_errorEjecucionProceso, LeeExcepcion(ex), String.Empty, "Error")
         Finally
             Call cerrarP360WaitForm()
         End Try
