@@ -203,7 +203,7 @@ Public Class frmGestionTiempoNoPromocional
 
         Catch ex As Exception
 
-            If ex.GetHashCode().ToString().Equals("18961937") Then
+            If TypeOf ex Is System.Data.ConstraintException Then
                 despliegaAlertaP360yMessageBox(Me, My.Resources.mensaje_alertaEjecucionProceso, "El registro ingresado ya existe en la base de datos.", String.Empty, "Alerta")
             Else
                 despliegaAlertaP360yMessageBox(Me, My.Resources.mensaje_errorEjecucionProceso, LeeExcepcion(ex), String.Empty, "Error")
