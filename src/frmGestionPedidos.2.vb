@@ -50,9 +50,9 @@ Partial Public Class frmGestionPedidos
             Dim screenWorkingArea As Rectangle = Screen.PrimaryScreen.WorkingArea
 
             ' Integer division centres the form in the primary screen's working area. For example,
-            ' a 1920x1040 area and a 1000x600 form give (460, 220). This is the position the
-            ' window returns to when restored from maximized.
-            Me.Location = New Point((screenWorkingArea.Width - Me.Width) \ 2, (screenWorkingArea.Height - Me.Height) \ 2)
+            ' a 1920x1040 area at (0, 0) and a 1000x600 form give (460, 220). This is the position
+            ' the window returns to when restored from maximized.
+            Me.Location = New Point(screenWorkingArea.Left + (screenWorkingArea.Width - Me.Width) \ 2, screenWorkingArea.Top + (screenWorkingArea.Height - Me.Height) \ 2)
 
             Me.WindowState = FormWindowState.Maximized
 
