@@ -259,7 +259,7 @@ Partial Public Class frmPerfil360Colaborador
 
     ''' <summary>
     ''' Follows the same pattern for the representation weights. A text without a hyphen throws in
-    ''' Substring, and the empty Catch leaves the grid as it was.
+    ''' Substring, and the Catch reports it and leaves the grid as it was.
     ''' </summary>
     Private Sub cmbversionPesosRepresentacion_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbversionPesosRepresentacion.SelectedIndexChanged
         Try
@@ -280,6 +280,7 @@ Partial Public Class frmPerfil360Colaborador
                                                        v_CodColaboradoroSupervisorOrigen, v_anioPesosRepresentacion, v_mesPesosRepresentacion)
             End If
         Catch ex As Exception
+            despliegaAlertaP360yMessageBox(Me, My.Resources.mensaje_errorEjecucionProceso, LeeExcepcion(ex), "", "Error")
         End Try
     End Sub
 
@@ -306,6 +307,7 @@ Partial Public Class frmPerfil360Colaborador
                                                        v_CodColaboradoroSupervisorOrigen, v_anioPesosComisiones, v_mesPesosComisiones)
             End If
         Catch ex As Exception
+            despliegaAlertaP360yMessageBox(Me, My.Resources.mensaje_errorEjecucionProceso, LeeExcepcion(ex), "", "Error")
         End Try
     End Sub
 
@@ -332,6 +334,7 @@ Partial Public Class frmPerfil360Colaborador
                                                        v_CodColaboradoroSupervisorOrigen, v_anioBricks, v_mesBricks)
             End If
         Catch ex As Exception
+            despliegaAlertaP360yMessageBox(Me, My.Resources.mensaje_errorEjecucionProceso, LeeExcepcion(ex), "", "Error")
         End Try
     End Sub
 
