@@ -211,7 +211,7 @@ Partial Public Class frmPerfil360Colaborador
         Try
             ' The combo text is expected as "month-year": the part before the first hyphen becomes
             ' the month string and the rest is converted to the Integer year. Without a hyphen, or
-            ' with a non-numeric year, an exception is thrown and swallowed, so the grid is not
+            ' with a non-numeric year, an exception is thrown and reported, so the grid is not
             ' refilled and the previous month and year remain.
             Dim v_indexoEnString As Integer = cmbversionZonasVisita.Text.IndexOf("-")
             ' Origin and destination receive the same version text, so zones are copied into the
@@ -232,6 +232,7 @@ Partial Public Class frmPerfil360Colaborador
             End If
 
         Catch ex As Exception
+            despliegaAlertaP360yMessageBox(Me, My.Resources.mensaje_errorEjecucionProceso, LeeExcepcion(ex), "", "Error")
         End Try
     End Sub
 
@@ -264,7 +265,7 @@ Partial Public Class frmPerfil360Colaborador
                 V_APP_COLABORADOR360_FICHEROMEDICOTableAdapter.FillBySup(DS_V_APP_COLABORADOR360_FICHEROMEDICO.V_APP_COLABORADOR360_FICHEROMEDICO, v_CodColaboradoroSupervisorOrigen, v_idConfigFicheroMedico)
             End If
         Catch ex As Exception
-
+            despliegaAlertaP360yMessageBox(Me, My.Resources.mensaje_errorEjecucionProceso, LeeExcepcion(ex), "", "Error")
         End Try
     End Sub
 
