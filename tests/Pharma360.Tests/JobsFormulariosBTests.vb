@@ -99,6 +99,35 @@ Public Class JobsFormulariosBTests
         End Using
         Assert.Equal(1, CInt(Sql("SELECT COUNT(*) FROM prescr.T_FICHERO WHERE cod_fichero = @p0", cod)))
     End Sub
+    <Fact>
+    Public Sub CiclosFichero_GrabarNoReescribeLosCiclosSinCambios()
+        Dim cod = CInt(Sql("INSERT INTO prescr.T_FICHERO (nombre, descripcion, valido_desde, valido_hasta, vigente, usuario) VALUES (@p0, 'd', '2019-01-01', '2019-06-30', 0, 'otro'); SELECT SCOPE_IDENTITY()", "CERRADO" & n))
+        Using f As New Pharma360.frmGestionCiclosFichero()
+            f.Show()
+            f.BarButtonItemCrearNuevoCiclo.PerformClick()
+            Dim v = f.GridViewGestionarCiclosFichero, h = v.FocusedRowHandle
+            v.SetRowCellValue(h, "nombre", "NUEVO" & n)
+            v.SetRowCellValue(h, "descripcion", "Ciclo de prueba")
+            v.SetRowCellValue(h, "valido_desde", Date.Today.AddYears(7))
+            v.SetRowCellValue(h, "valido_hasta", Date.Today.AddYears(8))
+            Responde(Sub() f.BarButtonItemGrabarInformacion.PerformClick())
+        End Using
+        Assert.Equal("otro", Sql("SELECT usuario FROM prescr.T_FICHERO WHERE cod_fichero = @p0", cod))
+    End Sub
+    <Fact>
+    Public Sub CiclosFichero_UnCicloSinFechasNoDescartaLosCambios()
+        Dim cod = CInt(Sql("INSERT INTO prescr.T_FICHERO (nombre, descripcion, valido_desde, valido_hasta, vigente) VALUES (@p0, 'd', @p1, @p2, 0); SELECT SCOPE_IDENTITY()", "EDITADO" & n, Date.Today.AddYears(5), Date.Today.AddYears(6)))
+        Using f As New Pharma360.frmGestionCiclosFichero()
+            f.Show()
+            Dim v = f.GridViewGestionarCiclosFichero
+            v.SetRowCellValue(Enumerable.Range(0, v.RowCount).First(Function(h) CInt(v.GetRowCellValue(h, "cod_fichero")) = cod), "descripcion", "Editado")
+            f.BarButtonItemCrearNuevoCiclo.PerformClick()
+            v.SetRowCellValue(v.FocusedRowHandle, "nombre", "SINFECHAS" & n)
+            Dim msj = Responde(Sub() f.BarButtonItemGrabarInformacion.PerformClick())
+            Assert.True("Editado" = CStr(f.DS_T_FICHERO.T_FICHERO.Select("cod_fichero = " & cod)(0)("descripcion")), String.Join(" | ", msj))
+            f.DS_T_FICHERO.RejectChanges()
+        End Using
+    End Sub
 #End Region
 
 #Region "frmGestionFicherosPanelyCiclos"
@@ -141,6 +170,18 @@ Public Class JobsFormulariosBTests
         End Using
         Assert.True(CBool(Sql("SELECT vigente FROM prescr.T_FICHERO WHERE cod_fichero = @p0", cod)))
         Sql("UPDATE prescr.T_FICHERO SET vigente = 0 WHERE cod_fichero IN (@p0, @p1)", cod, anterior)
+    End Sub
+    <Fact>
+    Public Sub FicherosPanel_SinVersionElegidaNoEstableceNinguna()
+        Dim anterior = CInt(Sql("INSERT INTO prescr.T_FICHERO (nombre, descripcion, valido_desde, valido_hasta, vigente) VALUES ('ANT', 'd', '2019-01-01', '2019-06-30', 1); SELECT SCOPE_IDENTITY()"))
+        Reconecta()
+        Using f As New Pharma360.frmGestionFicherosPanelyCiclos()
+            f.Show()
+            Dim msj = Responde(Sub() f.BarButtonItemSetearPeriodoVigente.PerformClick())
+            Assert.True(msj.Count = 1 AndAlso msj(0).Contains("seleccione una fecha válida"), String.Join(" | ", msj))
+        End Using
+        Assert.True(CBool(Sql("SELECT vigente FROM prescr.T_FICHERO WHERE cod_fichero = @p0", anterior)))
+        Sql("UPDATE prescr.T_FICHERO SET vigente = 0 WHERE cod_fichero = @p0", anterior)
     End Sub
 #End Region
 
