@@ -105,6 +105,21 @@ Public Class JobsGrillasTests
         End Try
     End Sub
 
+    ' Ausencias: un bloque pegado con Ctrl+V con un rango de varios días y una línea corta (sólo el código) pega una fila
+    ' por día del rango y omite la línea corta.
+    <Fact>
+    Public Sub Ausencias_ElPegadoConUnaLineaCortaPegaElRango()
+        Using f = Abrir(New Pharma360.frmGestionTiempoNoPromocional(), aceptarDialogos:=True)
+            Clipboard.SetText(String.Join(vbCrLf, {String.Join(vbTab, {CStr(n), #3/2/2031#.ToShortDateString(), #3/4/2031#.ToShortDateString(), "VACACION", "Pegado " & n}), CStr(n)}))
+            Dim grilla = Celdas(f.GridControlGestionTiempoNoPromocional)
+            grilla.Focus()
+            Dim vistos = Responder(Sub() TeclearCtrl(grilla, "v"c))
+            Dim t = f.DS_T_DIAS_VACACIONES_AUSENCIAS.T_DIAS_VACACIONES_AUSENCIAS
+            Assert.True(t.Select("motivo_vacacion_ausencia = 'Pegado " & n & "'").Length = 3, String.Join(" | ", vistos))
+            t.RejectChanges()
+        End Using
+    End Sub
+
     ' Líneas de negocio (Settings): la línea nueva con sólo su nombre escrito (sin código) y dejada con un clic en otra fila.
     <Fact>
     Public Sub Lineas_LaLineaSinCodigoMuestraElErrorYNoSeEscribe()
