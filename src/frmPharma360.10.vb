@@ -43,13 +43,13 @@ Partial Public Class frmPharma360
         Dim screenHeight As Integer = Screen.PrimaryScreen.WorkingArea.Height
 
         ' The form's sides are Integers, so the Double results are rounded on assignment. With a
-        ' 1920x1040 working area the form is 1824x936. It is then placed at Left (1920-1824)\2 =
-        ' 48 and Top (1040-936)\2 = 52.
+        ' 1920x1040 working area the form is 1824x936. It is then placed (1920-1824)\2 = 48 from
+        ' the working area's left edge and (1040-936)\2 = 52 from its top edge.
         Me.Width = screenWidth * 0.95 ' 95% del ancho de la pantalla
         Me.Height = screenHeight * 0.9 ' 90% de la altura de la pantalla
 
-        Me.Left = (screenWidth - Me.Width) \ 2
-        Me.Top = (screenHeight - Me.Height) \ 2
+        Me.Left = Screen.PrimaryScreen.WorkingArea.Left + (screenWidth - Me.Width) \ 2
+        Me.Top = Screen.PrimaryScreen.WorkingArea.Top + (screenHeight - Me.Height) \ 2
 
 
     End Sub
