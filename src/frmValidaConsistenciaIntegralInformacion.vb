@@ -65,7 +65,7 @@ Public Class frmValidaConsistenciaIntegralInformacion
             ' Permitir cambiar la posición del formulario
             Me.StartPosition = FormStartPosition.Manual
             ' Establecer la ubicación del formulario en el centro
-            Me.Location = New Point(posX, posY)
+            Me.Location = New Point(My.Computer.Screen.WorkingArea.Left + posX, My.Computer.Screen.WorkingArea.Top + posY)
 
             ' Ajustar el tamaño y la posición de los controles dentro del formulario
             oRedimensionarP360.ResizeAllControls(Me)
