@@ -100,9 +100,9 @@ Partial Public Class XtraReportFuerzaVentas
             End If
 
             ' The evolution index compares growth against the market, e.g. lab +20 and market +10
-            ' give 120 / 110 * 100 = 109.09, shown as 109.1 with "n1". If lab growth is exactly
-            ' 0 or the market fell by 100, the index is 0 and is not computed.
-            If (v_percentMDO <> -100 And v_percentLAB <> 0) Then
+            ' give 120 / 110 * 100 = 109.09, shown as 109.1 with "n1". If both growths are
+            ' exactly 0 or the market fell by 100, the index is 0 and is not computed.
+            If (v_percentMDO <> -100 And (v_percentLAB <> 0 Or v_percentMDO <> 0)) Then
                 v_participacionIE = ((100 + v_percentLAB) / (100 + v_percentMDO)) * 100
             Else
                 v_participacionIE = 0
@@ -216,7 +216,7 @@ Partial Public Class XtraReportFuerzaVentas
                 v_participacionq1 = 0
             End If
 
-            If (v_percentMDO <> -100 And v_percentLAB <> 0) Then
+            If (v_percentMDO <> -100 And (v_percentLAB <> 0 Or v_percentMDO <> 0)) Then
                 v_participacionIE = ((100 + v_percentLAB) / (100 + v_percentMDO)) * 100
             Else
                 v_participacionIE = 0
