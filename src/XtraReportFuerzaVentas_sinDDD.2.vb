@@ -177,11 +177,11 @@ Partial Public Class XtraReportFuerzaVentas_sinDDD
                 ElseIf v_totalLABq0 <> 0 And v_totalLabq1 <> 0 Then
                     ' Growth of q0 over q1 in percent. q0 = 120 and q1 = 100 give (1.2 - 1) * 100
                     ' = 20. A nonzero q0 with a zero q1 is given 100. A zero q0 with a nonzero q1
-                    ' falls into the Else branch and gives 0.
+                    ' falls into the Else branch and gives -100.
                     v_resrxIEq0 = ((v_totalLABq0 / v_totalLabq1) - 1) * 100
 
                 Else
-                    v_resrxIEq0 = 0
+                    v_resrxIEq0 = -100
                 End If
 
                 If v_totalMdOq0 = 0 And v_totalMdoq1 = 0 Then
@@ -194,7 +194,7 @@ Partial Public Class XtraReportFuerzaVentas_sinDDD
                     v_resrxIEq1 = ((v_totalMdOq0 / v_totalMdoq1) - 1) * 100
 
                 Else
-                    v_resrxIEq1 = 0
+                    v_resrxIEq1 = -100
                 End If
 
                 'OE
@@ -203,7 +203,7 @@ Partial Public Class XtraReportFuerzaVentas_sinDDD
                     v_particq0 = 0
                 ElseIf v_totalLABq0 <> 0 And v_totalMdOq0 = 0 Then
 
-                    v_particq0 = 100
+                    v_particq0 = 1
                 ElseIf v_totalMdOq0 <> 0 And v_totalLABq0 <> 0 Then
 
                     ' Share is kept as a fraction (lab / market), with no * 100, so that "p1"
@@ -220,7 +220,7 @@ Partial Public Class XtraReportFuerzaVentas_sinDDD
                     v_particq1 = 0
                 ElseIf v_totalLabq1 <> 0 And v_totalMdoq1 = 0 Then
 
-                    v_particq1 = 100
+                    v_particq1 = 1
                 ElseIf v_totalMdoq1 <> 0 And v_totalLabq1 <> 0 Then
 
                     v_particq1 = v_totalLabq1 / v_totalMdoq1
@@ -229,10 +229,10 @@ Partial Public Class XtraReportFuerzaVentas_sinDDD
 
                 End If
 
-                If v_resrxIEq1 <> 0 Or v_resrxIEq0 <> 0 Then
+                If v_resrxIEq1 <> -100 And (v_resrxIEq1 <> 0 Or v_resrxIEq0 <> 0) Then
                     ' Evolution index: lab growth against market growth, both as percentages. Lab
                     ' +20 and market +10 give 120 / 110 * 100 = 109.1. The index is 0 only when
-                    ' both growths are exactly 0.
+                    ' both growths are exactly 0 or the market fell by 100.
                     v_totalIE = ((100 + v_resrxIEq0) / (100 + v_resrxIEq1)) * 100
                 Else
                     v_totalIE = 0
