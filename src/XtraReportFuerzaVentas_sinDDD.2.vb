@@ -61,10 +61,10 @@ Partial Public Class XtraReportFuerzaVentas_sinDDD
             funcionLlenaInformacionCabeceraResultadosDashboard()
 
         Catch ex As BusinessP360Exception
-            ' Business errors show a readable alert, and the report is disposed so it is not
-            ' printed with partial data.
+            ' Business errors show a readable alert, and printing is cancelled so the report is
+            ' not printed with partial data.
             despliegaAlertaP360yMessageBox(CType(Me.Container, Form), My.Resources.mensaje_errorEjecucionProceso, ex.errorP360Mensaje, String.Empty, "error")
-            Me.Dispose()
+            e.Cancel = True
         Catch ex As Exception
             ' Any other error is rethrown with the method signature appended to its message. Only
             ' the message is carried over, not the original exception.
