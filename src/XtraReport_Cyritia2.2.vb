@@ -45,10 +45,10 @@ Partial Public Class XtraReport_Cyritia2
             funcionLlenaInformacionCabeceraResultadosDashboard()
 
         Catch be As BusinessP360Exception
-            ' Business errors are shown to the user and the report is disposed instead of printed.
+            ' Business errors are shown to the user and printing is cancelled.
             ' Any other exception is rethrown with this method's name appended.
             Module_rutinasGlobalesPharma360.despliegaAlertaP360yMessageBox(Me.Container, My.Resources.mensaje_errorEjecucionProceso, be.errorP360Mensaje, String.Empty, "error")
-            Me.Dispose()
+            e.Cancel = True
         Catch ex As Exception
             Throw New Exception(ex.Message & System.Reflection.MethodBase.GetCurrentMethod.ToString())
         End Try
