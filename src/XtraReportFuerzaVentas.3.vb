@@ -364,22 +364,22 @@ Partial Public Class XtraReportFuerzaVentas
 
             'Enviar la información al cuadro resumen del Reporte
             'SELLIN
-            Me.XrLabel_venta_mes.Text = Format(Sellin_venta_mes, "$###,###,###")
-            Me.XrLabel_plan_mes.Text = Format(Sellin_plan_mes, "$###,###,###")
+            Me.XrLabel_venta_mes.Text = Format(Sellin_venta_mes, "$###,###,##0")
+            Me.XrLabel_plan_mes.Text = Format(Sellin_plan_mes, "$###,###,##0")
             Me.XrLabel_cump_mes.Text = Format(Sellin_cumpli_mes, "0.0%")
             Me.XrLabel_crec_mes.Text = Format(Sellin_crece_mes, "0.0%")
-            Me.XrLabel_venta_mat.Text = Format(Sellin_venta_mat, "$###,###,###")
-            Me.XrLabel_plan_mat.Text = Format(Sellin_plan_mat, "$###,###,###")
+            Me.XrLabel_venta_mat.Text = Format(Sellin_venta_mat, "$###,###,##0")
+            Me.XrLabel_plan_mat.Text = Format(Sellin_plan_mat, "$###,###,##0")
             Me.XrLabel_cump_mat.Text = Format(Sellin_cumpli_mat, "0.0%")
             Me.XrLabel_crec_mat.Text = Format(Sellin_crece_mat, "0.0%")
 
             'SELLOUT
-            Me.XrLabel_venta_mes_SellOut.Text = Format(Sellout_venta_mes, "$###,###,###")
-            Me.XrLabel_plan_mes_SellOut.Text = Format(Sellout_plan_mes, "$###,###,###")
+            Me.XrLabel_venta_mes_SellOut.Text = Format(Sellout_venta_mes, "$###,###,##0")
+            Me.XrLabel_plan_mes_SellOut.Text = Format(Sellout_plan_mes, "$###,###,##0")
             Me.XrLabel_cump_mes_SellOut.Text = Format(Sellout_cumpli_mes, "0.0%")
             Me.XrLabel_crec_mes_SellOut.Text = Format(Sellout_crece_mes, "0.0%")
-            Me.XrLabel_venta_mat_SellOut.Text = Format(Sellout_venta_mat, "$###,###,###")
-            Me.XrLabel_plan_mat_SellOut.Text = Format(Sellout_plan_mat, "$###,###,###")
+            Me.XrLabel_venta_mat_SellOut.Text = Format(Sellout_venta_mat, "$###,###,##0")
+            Me.XrLabel_plan_mat_SellOut.Text = Format(Sellout_plan_mat, "$###,###,##0")
             Me.XrLabel_cump_mat_SellOut.Text = Format(Sellout_cumpli_mat, "0.0%")
             Me.XrLabel_crec_mat_SellOut.Text = Format(Sellout_crece_mat, "0.0%")
 
@@ -387,22 +387,22 @@ Partial Public Class XtraReportFuerzaVentas
 
             'Enviar la información al cuadro resumen del Reporte
             'SELLIN
-            Me.XrLabel_venta_mes.Text = Format(0, "$###,###,###")
-            Me.XrLabel_plan_mes.Text = Format(0, "$###,###,###")
+            Me.XrLabel_venta_mes.Text = Format(0, "$###,###,##0")
+            Me.XrLabel_plan_mes.Text = Format(0, "$###,###,##0")
             Me.XrLabel_cump_mes.Text = Format(0, "0.0%")
             Me.XrLabel_crec_mes.Text = Format(0, "0.0%")
-            Me.XrLabel_venta_mat.Text = Format(0, "$###,###,###")
-            Me.XrLabel_plan_mat.Text = Format(0, "$###,###,###")
+            Me.XrLabel_venta_mat.Text = Format(0, "$###,###,##0")
+            Me.XrLabel_plan_mat.Text = Format(0, "$###,###,##0")
             Me.XrLabel_cump_mat.Text = Format(0, "0.0%")
             Me.XrLabel_crec_mat.Text = Format(0, "0.0%")
 
             'SELLOUT
-            Me.XrLabel_venta_mes_SellOut.Text = Format(Sellout_venta_mes, "$###,###,###")
-            Me.XrLabel_plan_mes_SellOut.Text = Format(Sellout_plan_mes, "$###,###,###")
+            Me.XrLabel_venta_mes_SellOut.Text = Format(Sellout_venta_mes, "$###,###,##0")
+            Me.XrLabel_plan_mes_SellOut.Text = Format(Sellout_plan_mes, "$###,###,##0")
             Me.XrLabel_cump_mes_SellOut.Text = Format(Sellout_cumpli_mes, "0.0%")
             Me.XrLabel_crec_mes_SellOut.Text = Format(Sellout_crece_mes, "0.0%")
-            Me.XrLabel_venta_mat_SellOut.Text = Format(Sellout_venta_mat, "$###,###,###")
-            Me.XrLabel_plan_mat_SellOut.Text = Format(Sellout_plan_mat, "$###,###,###")
+            Me.XrLabel_venta_mat_SellOut.Text = Format(Sellout_venta_mat, "$###,###,##0")
+            Me.XrLabel_plan_mat_SellOut.Text = Format(Sellout_plan_mat, "$###,###,##0")
             Me.XrLabel_cump_mat_SellOut.Text = Format(Sellout_cumpli_mat, "0.0%")
             Me.XrLabel_crec_mat_SellOut.Text = Format(Sellout_crece_mat, "0.0%")
 
