@@ -74,16 +74,15 @@ Partial Public Class XtraReport_Cyritia1
             End If
 
             '-----------------------------------
-            XrLabel_venta_mes.Text = Format(vTotalVentaNeto, "$###,###,###")
-            ' The currency pattern rounds to whole units, so 1234.6 gives $1,235. A zero total
-            ' prints as a bare $ because # shows no digit for zero.
-            XrLabel_plan_mes.Text = Format(vTotalPlan, "$###,###,###")
+            XrLabel_venta_mes.Text = Format(vTotalVentaNeto, "$###,###,##0")
+            ' The currency pattern rounds to whole units, so 1234.6 gives $1,235 and zero gives $0.
+            XrLabel_plan_mes.Text = Format(vTotalPlan, "$###,###,##0")
             ' The percent pattern multiplies by 100, so an attainment of 0.953 shows as 95.3%.
             XrLabel_cump_mes.Text = Format(vPorcCumplimiento, "0.0%")
             XrLabel_crec_mes.Text = Format(vPorcCrecimiento, "0.0%")
             '--------
-            XrLabel_venta_mat.Text = Format(vTotalVentaNetoMAT, "$###,###,###")
-            XrLabel_plan_mat.Text = Format(vTotalPlanMAT, "$###,###,###")
+            XrLabel_venta_mat.Text = Format(vTotalVentaNetoMAT, "$###,###,##0")
+            XrLabel_plan_mat.Text = Format(vTotalPlanMAT, "$###,###,##0")
             XrLabel_cump_mat.Text = Format(vPorcCumplimientoMAT, "0.0%")
             XrLabel_crec_mat.Text = Format(vPorcCrecimientoMAT, "0.0%")
         Catch ex As Exception
