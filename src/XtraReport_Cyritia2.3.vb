@@ -297,26 +297,26 @@ Partial Public Class XtraReport_Cyritia2
 
 
             'Cabeceras- Llenado de Información 
-            XrLabel_venta_mes.Text = Format((v_vtamesactual), "$###,###,###")
-            XrLabel_plan_mes.Text = Format((v_plnmesactual), "$###,###,###")
+            XrLabel_venta_mes.Text = Format((v_vtamesactual), "$###,###,##0")
+            XrLabel_plan_mes.Text = Format((v_plnmesactual), "$###,###,##0")
             XrLabel_cump_mes.Text = Format((v_cumpmesactual), "0.0%")
             XrLabel_crec_mes.Text = Format((v_crecmesactual), "0.0%")
 
-            XrLabel_venta_mat.Text = Format((v_vtaymat), "$###,###,###")
-            XrLabel_plan_mat.Text = Format((v_plnymat), "$###,###,###")
+            XrLabel_venta_mat.Text = Format((v_vtaymat), "$###,###,##0")
+            XrLabel_plan_mat.Text = Format((v_plnymat), "$###,###,##0")
             XrLabel_cump_mat.Text = Format((v_cumpymat), "0.0%")
             XrLabel_crec_mat.Text = Format((v_crecymat), "0.0%")
 
         Catch ex As Exception
             ' On any failure all eight header labels are reset together, so no label keeps a value
-            ' from an earlier run. The money labels then read "$" and the percentages "0.0%".
-            XrLabel_venta_mes.Text = Format((0), "$###,###,###")
-            XrLabel_plan_mes.Text = Format((0), "$###,###,###")
+            ' from an earlier run. The money labels then read "$0" and the percentages "0.0%".
+            XrLabel_venta_mes.Text = Format((0), "$###,###,##0")
+            XrLabel_plan_mes.Text = Format((0), "$###,###,##0")
             XrLabel_cump_mes.Text = Format((0), "0.0%")
             XrLabel_crec_mes.Text = Format((0), "0.0%")
 
-            XrLabel_venta_mat.Text = Format((0), "$###,###,###")
-            XrLabel_plan_mat.Text = Format((0), "$###,###,###")
+            XrLabel_venta_mat.Text = Format((0), "$###,###,##0")
+            XrLabel_plan_mat.Text = Format((0), "$###,###,##0")
             XrLabel_cump_mat.Text = Format((0), "0.0%")
             XrLabel_crec_mat.Text = Format((0), "0.0%")
         End Try
