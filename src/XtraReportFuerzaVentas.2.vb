@@ -347,9 +347,9 @@ Partial Public Class XtraReportFuerzaVentas
             despliegaAlertaP360yMessageBox(CType(Me.Container, Form), My.Resources.mensaje_errorEjecucionProceso, tmpexc.errorP360Mensaje, String.Empty, "error")
             Me.Dispose()
         Catch ex As Exception
-            ' Any other exception is rethrown as a plain Exception that keeps only the message,
-            ' with the current method's signature appended.
-            Throw New Exception(ex.Message + Reflection.MethodBase.GetCurrentMethod().ToString)
+            ' Any other exception is rethrown as a plain Exception with the current method's
+            ' signature appended to its message and the original as its inner exception.
+            Throw New Exception(ex.Message & " " & Reflection.MethodBase.GetCurrentMethod().ToString, ex)
         End Try
     End Sub
 End Class
