@@ -117,8 +117,8 @@ Partial Public Class XtraReportFuerzaVentas_sinDDD
             Me.Dispose()
         Catch ex As Exception
             ' Reached on any other failure in the body. The message gains the current
-            ' method's signature.
-            Throw New Exception(ex.Message & System.Reflection.MethodBase.GetCurrentMethod.ToString)
+            ' method's signature and the original is kept as the inner exception.
+            Throw New Exception(ex.Message & " " & System.Reflection.MethodBase.GetCurrentMethod.ToString, ex)
         End Try
     End Sub
 
