@@ -255,7 +255,7 @@ Partial Public Class XtraReport_Cyritia1
             despliegaAlertaP360yMessageBox(Me.Container, My.Resources.mensaje_errorEjecucionProceso, busEx.errorP360Mensaje, String.Empty, "error")
             Me.Dispose()
         Catch ex As Exception
-            Throw New Exception(ex.Message & System.Reflection.MethodBase.GetCurrentMethod().ToString)
+            Throw New Exception(ex.Message & " " & System.Reflection.MethodBase.GetCurrentMethod().ToString, ex)
         End Try
     End Sub
 
