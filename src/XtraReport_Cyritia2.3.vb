@@ -139,9 +139,9 @@ Partial Public Class XtraReport_Cyritia2
             ' instance.
             Me.Dispose()
         Catch ex As Exception
-            ' Only the message plus the method signature carry over. The original exception is not
-            ' attached as the inner exception.
-            Throw New Exception(ex.Message & System.Reflection.MethodInfo.GetCurrentMethod.ToString())
+            ' The message gains the method signature and the original is kept as the inner
+            ' exception.
+            Throw New Exception(ex.Message & " " & System.Reflection.MethodInfo.GetCurrentMethod.ToString(), ex)
         End Try
     End Sub
 
