@@ -121,6 +121,28 @@ Public Class JobsImpresionTests
         Assert.Matches("\|RX Mdo MTD\|RX Lab MTD\|[^|]*\|12\|3\|", textos)
     End Sub
 
+    ' Fuerza de ventas sin DDD desde la plataforma de reportes para un colaborador con venta y sin prescripciones: el
+    ' reporte se genera y llega en PDF (la auditoría RX vacía no lo detiene).
+    <Fact>
+    Public Sub HubFuerzaVentasSinDDD_SinPrescripcionesSeGeneraYSeEnvia()
+        Dim lin = n.ToString("X5"), pob = "XS" & n
+        v.VentaDeLinea(lin, "XS" & n, pob)
+        Dim textos = PdfDelHub(principal.Ventana.UserControlAnaliticsBIP3601.NavBar_Item_ReporteFFVV_Integral_sinDDD, lin, pob)
+        Assert.Contains("|Reporte fuerza de ventas panel de productos sin DDD|", textos)
+    End Sub
+
+    ' Fuerza de ventas desde la plataforma de reportes, con 3 prescripciones del laboratorio y 9 de otro en marzo de 2030 y
+    ' ninguna en marzo de 2031: la auditoría RX imprime el crecimiento del laboratorio y del mercado en -100 %, no en 0 %.
+    <Fact>
+    Public Sub HubFuerzaVentas_SinPrescripcionesEsteAnioElCrecimientoRXEsMenos100()
+        Dim lin = n.ToString("X5"), pob = "FP" & n
+        v.RecetasDeLinea(lin, "FI" & n, pob, "MF" & n, #3/1/2030#, "Marzo", 3, 9)
+        Ejecutar("INSERT INTO dbo.T_POBLACIONXREPRESXVISITA (ANIO, MES, COD_SUP, COD_COLAB, COD_POB, TIPO) SELECT CAST(a.valor AS int), m.valor, @p0, @p0, @p1, 'V' FROM dbo.T_PARAMETROS a, dbo.T_PARAMETROS m WHERE a.parametro = 'ANIO_POBLACIONES_X_COLABORADOR_VIGENTE' AND m.parametro = 'MES_POBLACIONES_X_COLABORADOR_VIGENTE'", n, pob)
+        Ejecutar("INSERT INTO dbo.T_ROTACION_FACT (ANIO, MES, fecha_ord, COD_ITEM, COD_CLIDISTRIB, POBL_COD, UNIDADES, VALORES) VALUES (2031, 'Marzo', @p0, @p1, 'C', @p2, 5, 50)", #3/1/2031#, "FI" & n, pob)
+        Dim textos = PdfDelHub(principal.Ventana.UserControlAnaliticsBIP3601.NavBar_Item_ReporteFFVV_Integral, lin, pob)
+        Assert.Matches("\|SEG " & lin & "\|-100[.,]0 ?%\|-100[.,]0 ?%\|", textos)
+    End Sub
+
     ' Táctico 2 desde la plataforma de reportes, con venta de 1000 en enero y de 100 en marzo de 2031 (30 en enero y 50 en
     ' marzo de 2030) y plan de 2000 y 200: las tablas del mes (por región y por marca) imprimen la venta (100), el plan (200)
     ' y la venta anterior (50) de marzo junto a su cumplimiento (50 %) y su crecimiento (100 %), no los del año (1100, 2200, 80).
