@@ -88,6 +88,17 @@ Public Class JobsImpresionTests
         Assert.Matches("(?m)^LINEA " & lin & " +REGION " & pob & " +LINEA " & lin & " +SEG " & lin & " .*? 0 +0 +555 +555 ", texto)
     End Sub
 
+    ' Reporte gerencial desde la plataforma de reportes con una línea sin ventas: tras la alerta de que no hay resultados
+    ' la vista previa no imprime el reporte a medio llenar.
+    <Fact>
+    Public Sub HubGerencial_SinVentasDeLaLineaNoSeImprimeElReporte()
+        Dim lin = n.ToString("X5"), pob = "GS" & n
+        v.VentaDeLinea(lin, "GS" & n, pob)
+        Ejecutar("DELETE FROM dbo.T_VENTASREAL WHERE COD_ITEM = @p0", "GS" & n)
+        Dim texto = EjecutarEnHub(principal.Ventana.UserControlAnaliticsBIP3601.NavBar_Item_ReporteGerencialVentasRotacion, lin, pob)
+        Assert.DoesNotContain("Reporte generado con corte a:", texto)
+    End Sub
+
     ' Ejecuta el reporte desde la plataforma de reportes (JobsVentanaPrincipal2Tests.EjecutarEnHub: corte a marzo de 2031,
     ' enviado al colaborador n) con la línea y la región de la población pob, y devuelve los textos de sus vistas previas.
     Private Function EjecutarEnHub(reporte As DevExpress.XtraNavBar.NavBarItem, lin As String, pob As String) As String
