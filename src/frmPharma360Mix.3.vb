@@ -89,7 +89,7 @@ Partial Public Class frmPharma360Mix
                     crec_lab = 100
                 ElseIf sum_crec_lab_act <> 0 And sum_crec_lab_ant <> 0 Then
                     crec_lab = ((sum_crec_lab_act / sum_crec_lab_ant) - 1) * 100
-                Else : crec_lab = 0
+                Else : crec_lab = -100
                 End If
                 ' Divided by 100 to get the fraction that "p2" expects: 20 becomes 0.2, shown as
                 ' 20.00 %. Rounding to 4 places keeps two decimals of the percentage: 0.123456
@@ -109,7 +109,7 @@ Partial Public Class frmPharma360Mix
                     crec_mdo = 100
                 ElseIf sum_crec_mdo_act <> 0 And sum_crec_mdo_ant <> 0 Then
                     crec_mdo = ((sum_crec_mdo_act / sum_crec_mdo_ant) - 1) * 100
-                Else : crec_mdo = 0
+                Else : crec_mdo = -100
                 End If
                 If crec_mdo <> 0 Then e.CustomValue = Decimal.Round(crec_mdo / 100, 4)
             ElseIf e.DataField Is Calc_fieldP360MIX_RX_MS_ant_unidades Then
@@ -172,7 +172,7 @@ Partial Public Class frmPharma360Mix
                     ie_crec_mdo = 100
                 ElseIf sum_ie_crec_mdo_act <> 0 And sum_ie_crec_mdo_ant <> 0 Then
                     ie_crec_mdo = ((sum_ie_crec_mdo_act / sum_ie_crec_mdo_ant) - 1) * 100
-                Else : ie_crec_mdo = 0
+                Else : ie_crec_mdo = -100
                 End If
 
                 ' Lab growth is computed again here rather than read from the lab growth field,
@@ -183,13 +183,13 @@ Partial Public Class frmPharma360Mix
                     crec_lab = 100
                 ElseIf sum_crec_lab_act <> 0 And sum_crec_lab_ant <> 0 Then
                     crec_lab = ((sum_crec_lab_act / sum_crec_lab_ant) - 1) * 100
-                Else : crec_lab = 0
+                Else : crec_lab = -100
                 End If
 
                 ' The index is 100 times the lab growth factor over the market growth factor. For
-                ' example, lab +10 % and market +5 % give (110 / 105) * 100 = 104.76. If either
-                ' growth came out as exactly 0, the index is 0 and no value is assigned.
-                If ie_crec_mdo <> 0 And crec_lab <> 0 Then
+                ' example, lab +10 % and market +5 % give (110 / 105) * 100 = 104.76. If both
+                ' growths are exactly 0 or the market fell by 100, the index is 0 and no value is assigned.
+                If ie_crec_mdo <> -100 And (crec_lab <> 0 Or ie_crec_mdo <> 0) Then
                     ie_crec_lab = (((100 + crec_lab) / (100 + ie_crec_mdo)) * 100)
                 Else : ie_crec_lab = 0
                 End If
@@ -212,7 +212,7 @@ Partial Public Class frmPharma360Mix
                     vta_crec_lab = 100
                 ElseIf sum_vta_crec_lab_act <> 0 And sum_vta_crec_lab_ant <> 0 Then
                     vta_crec_lab = ((sum_vta_crec_lab_act / sum_vta_crec_lab_ant) - 1) * 100
-                Else : vta_crec_lab = 0
+                Else : vta_crec_lab = -100
                 End If
                 If vta_crec_lab <> 0 Then e.CustomValue = Decimal.Round(vta_crec_lab / 100, 4)
             ElseIf e.DataField Is Calc_fieldP360MIX_VTA_CrecMdo_valores Then
@@ -229,7 +229,7 @@ Partial Public Class frmPharma360Mix
                     vta_crec_mdo = 100
                 ElseIf sum_vta_crec_mdo_act <> 0 And sum_vta_crec_mdo_ant <> 0 Then
                     vta_crec_mdo = ((sum_vta_crec_mdo_act / sum_vta_crec_mdo_ant) - 1) * 100
-                Else : vta_crec_mdo = 0
+                Else : vta_crec_mdo = -100
                 End If
                 If vta_crec_mdo <> 0 Then e.CustomValue = Decimal.Round(vta_crec_mdo / 100, 4)
             ElseIf e.DataField Is Calc_fieldP360MIX_VTA_MS_ant_valores Then
@@ -284,7 +284,7 @@ Partial Public Class frmPharma360Mix
                     vta_ie_crec_mdo = 100
                 ElseIf sum_vta_ie_crec_mdo_act <> 0 And sum_vta_ie_crec_mdo_ant <> 0 Then
                     vta_ie_crec_mdo = ((sum_vta_ie_crec_mdo_act / sum_vta_ie_crec_mdo_ant) - 1) * 100
-                Else : vta_ie_crec_mdo = 0
+                Else : vta_ie_crec_mdo = -100
                 End If
 
                 If sum_vta_ie_crec_lab_act = 0 And sum_vta_ie_crec_lab_ant = 0 Then
@@ -295,10 +295,10 @@ Partial Public Class frmPharma360Mix
                     vta_crec_lab = 100
                 ElseIf sum_vta_ie_crec_lab_act <> 0 And sum_vta_ie_crec_lab_ant <> 0 Then
                     vta_crec_lab = ((sum_vta_ie_crec_lab_act / sum_vta_ie_crec_lab_ant) - 1) * 100
-                Else : vta_crec_lab = 0
+                Else : vta_crec_lab = -100
                 End If
 
-                If vta_ie_crec_mdo <> 0 And vta_crec_lab <> 0 Then
+                If vta_ie_crec_mdo <> -100 And (vta_crec_lab <> 0 Or vta_ie_crec_mdo <> 0) Then
                     vta_ie_crec_lab = (((100 + vta_crec_lab) / (100 + vta_ie_crec_mdo)) * 100)
                 Else : vta_ie_crec_lab = 0
                 End If
@@ -321,7 +321,7 @@ Partial Public Class frmPharma360Mix
                     vta_crec_lab = 100
                 ElseIf sum_vta_crec_lab_act <> 0 And sum_vta_crec_lab_ant <> 0 Then
                     vta_crec_lab = ((sum_vta_crec_lab_act / sum_vta_crec_lab_ant) - 1) * 100
-                Else : vta_crec_lab = 0
+                Else : vta_crec_lab = -100
                 End If
                 If vta_crec_lab <> 0 Then e.CustomValue = Decimal.Round(vta_crec_lab / 100, 4)
             ElseIf e.DataField Is Calc_fieldP360MIX_VTA_CrecMdo_unidades Then
@@ -338,7 +338,7 @@ Partial Public Class frmPharma360Mix
                     vta_crec_mdo = 100
                 ElseIf sum_vta_crec_mdo_act <> 0 And sum_vta_crec_mdo_ant <> 0 Then
                     vta_crec_mdo = ((sum_vta_crec_mdo_act / sum_vta_crec_mdo_ant) - 1) * 100
-                Else : vta_crec_mdo = 0
+                Else : vta_crec_mdo = -100
                 End If
                 If vta_crec_mdo <> 0 Then e.CustomValue = Decimal.Round(vta_crec_mdo / 100, 4)
             ElseIf e.DataField Is Calc_fieldP360MIX_VTA_MS_ant_unidades Then
@@ -392,7 +392,7 @@ Partial Public Class frmPharma360Mix
                     vta_ie_crec_mdo = 100
                 ElseIf sum_vta_ie_crec_mdo_act <> 0 And sum_vta_ie_crec_mdo_ant <> 0 Then
                     vta_ie_crec_mdo = ((sum_vta_ie_crec_mdo_act / sum_vta_ie_crec_mdo_ant) - 1) * 100
-                Else : vta_ie_crec_mdo = 0
+                Else : vta_ie_crec_mdo = -100
                 End If
 
                 If sum_vta_ie_crec_lab_act = 0 And sum_vta_ie_crec_lab_ant = 0 Then
@@ -401,10 +401,10 @@ Partial Public Class frmPharma360Mix
                     vta_crec_lab = 100
                 ElseIf sum_vta_ie_crec_lab_act <> 0 And sum_vta_ie_crec_lab_ant <> 0 Then
                     vta_crec_lab = ((sum_vta_ie_crec_lab_act / sum_vta_ie_crec_lab_ant) - 1) * 100
-                Else : vta_crec_lab = 0
+                Else : vta_crec_lab = -100
                 End If
 
-                If vta_ie_crec_mdo <> 0 And vta_crec_lab <> 0 Then
+                If vta_ie_crec_mdo <> -100 And (vta_crec_lab <> 0 Or vta_ie_crec_mdo <> 0) Then
                     vta_ie_crec_lab = (((100 + vta_crec_lab) / (100 + vta_ie_crec_mdo)) * 100)
                 Else : vta_ie_crec_lab = 0
                 End If
