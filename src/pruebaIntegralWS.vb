@@ -604,10 +604,10 @@ Public Class pruebaIntegralWS
         Dim config As ConfiguracionFuente
 
         Try
-            ' Reload runs first, so Fuentes and ObtenerPorCodigo read the freshly loaded settings.
+            ' Reload runs first, so the source list and ObtenerPorCodigo read the freshly loaded settings.
             GestorConfigETL.Recargar()
 
-            For Each fuente As ConfiguracionFuente In GestorConfigETL.Fuentes
+            For Each fuente As ConfiguracionFuente In GestorConfigETL.ObtenerTodasLasFuentes()
             Next
 
             config = GestorConfigETL.ObtenerPorCodigo("RX")
