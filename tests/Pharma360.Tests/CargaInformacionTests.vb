@@ -22,11 +22,16 @@ Public Class CargaInformacionTests
         Directory.Delete(carpeta, True)
     End Sub
 
-    ' Lo que hace la pantalla: previsualizar el archivo con el contrato y grabar (preparar, copia masiva, procesar).
-    Private Sub Cargar(codigo As String, archivo As String, contenido As String)
+    ' Lo que hace la pantalla al previsualizar: leer el archivo con el contrato de la fuente.
+    Private Function Leer(codigo As String, archivo As String, contenido As String) As DataTable
         File.WriteAllText(Path.Combine(carpeta, archivo), contenido)
         Dim fuente = Pharma360.GestorConfigETL.ObtenerPorCodigo(codigo)
-        Dim tabla = Pharma360.leeInformacionycreatablaDesdeArchivo(fuente.NombreFuente, "", "", "", archivo, carpeta, True, "CSVDelimited")
+        Return Pharma360.leeInformacionycreatablaDesdeArchivo(fuente.NombreFuente, "", "", "", archivo, carpeta, True, "CSVDelimited")
+    End Function
+
+    ' Lo que hace la pantalla: previsualizar el archivo con el contrato y grabar (preparar, copia masiva, procesar).
+    Private Sub Cargar(codigo As String, archivo As String, contenido As String)
+        Dim tabla = Leer(codigo, archivo, contenido)
         Pharma360.DB_SP_PrepararCargaInformacion(codigo, "")
         Pharma360.DB_Copybulk(codigo, "", tabla)
         Pharma360.DB_SP_ProcesarCargaInformacion(codigo, "", 0, "")
@@ -44,6 +49,29 @@ Public Class CargaInformacionTests
         Assert.Equal(2, CInt(Ejecutar("SELECT COUNT(*) FROM dbo.T_VENTASREAL WHERE COD_ITEM = @p0 AND POBL_COD = @p1", item, pob)))
         Assert.Equal(100.5D, Convert.ToDecimal(Ejecutar("SELECT SUM(VALOR_VENTA_NETO) FROM dbo.T_VENTASREAL WHERE COD_ITEM = @p0", item)))
         Assert.Equal(0, CInt(Ejecutar("SELECT COUNT(*) FROM dbo.T_CARGA_SELLIN WHERE cod_item = @p0", item)))
+    End Sub
+
+    ' Un archivo con una primera columna sin encabezado (número de fila): cada campo se lee de su propia columna.
+    <Fact>
+    Public Sub CargaContrato_ColumnaSinEncabezadoNoCorreLosCampos()
+        Dim tabla = Leer("SELLIN_MENSUAL", "sellin.csv", ",FECHA,CODIGO_ITEM,CODIGO_CLIENTE,UNIDADES,VALOR_VENTA_NETO" & vbLf &
+                         $"1,{anio}-03-04,{item},{cli},4,40.5" & vbLf)
+        Assert.Equal(item, CStr(tabla.Rows(0)("cod_item")))
+        Assert.Equal(cli, CStr(tabla.Rows(0)("cod_clidistrib")))
+        Assert.Equal("40.5", CStr(tabla.Rows(0)("valor_venta_neto")))
+    End Sub
+
+    ' Copia masiva de una tabla cuyas columnas difieren de las de la tabla destino solo en mayúsculas: las filas llegan.
+    <Fact>
+    Public Sub CopiaMasiva_ColumnasEnMayusculasLleganALaTablaDestino()
+        Pharma360.DB_SP_PrepararCargaInformacion("SELLIN_MENSUAL", "")
+        Dim t As New DataTable()
+        t.Columns.Add("FECHA_ORD", GetType(Date)) : t.Columns.Add("COD_ITEM") : t.Columns.Add("COD_CLIDISTRIB")
+        t.Rows.Add(New Date(anio, 3, 4), item, cli)
+        Pharma360.vg_NombreTablaDestino = "dbo.T_CARGA_SELLIN"
+        Pharma360.DB_Copybulk("SELLIN_MENSUAL", "", t)
+        Assert.Equal(1, CInt(Ejecutar("SELECT COUNT(*) FROM dbo.T_CARGA_SELLIN WHERE cod_item = @p0 AND cod_clidistrib = @p1", item, cli)))
+        Pharma360.DB_SP_PrepararCargaInformacion("SELLIN_MENSUAL", "")
     End Sub
 
     <Fact>

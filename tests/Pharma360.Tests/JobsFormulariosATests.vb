@@ -161,6 +161,18 @@ Public Class JobsFormulariosATests
         Assert.Equal("GIRA", Ejecutar("SELECT TIPO FROM dbo.T_POBLACIONXREPRESXVISITA WHERE ANIO = @p0 AND COD_COLAB = @p1", Anio, n))
     End Sub
 
+    ' Zonas de visita: un colaborador sin supervisor se elige sin error y toma el supervisor por defecto 9999.
+    <Fact>
+    Public Sub ColaboradoresxPoblacion_ColaboradorSinSupervisorTomaElSupervisorPorDefecto()
+        Ejecutar("INSERT INTO dbo.T_COLABORADOR (COD_COLAB, NOMBRE, COD_TIPO, ESTADO) VALUES (@p0, @p1, 1, 1)", n, "Colaborador " & n)
+        Ejecutar("INSERT INTO dbo.T_POBLACIONXREPRESXVISITA (ANIO, MES, COD_SUP, COD_COLAB, COD_POB, TIPO) VALUES (@p0, 'Marzo', 1, @p1, 'P1', 'SEDE')", Anio, n)
+        Using f = Abrir(New Pharma360.frmColaboradoresxPoblacion())
+            ElegirVersion(f.cmbVersionRegionesVisita, "Marzo-" & Anio)
+            Assert.Empty(Responder(Sub() f.paramColaborador.SelectedValue = n))
+            Assert.EndsWith("(9999)", f.lblSupervisor.Text)
+        End Using
+    End Sub
+
     ' Bloques territoriales: la fila nueva de la versión y el colaborador elegidos se graba en ddd.T_BRICK_REP_SEG.
     <Fact>
     Public Sub ColaboradoresxBrickxSegmento_GrabaElBloqueEnLaVersionElegida()

@@ -455,6 +455,19 @@ Public Class JobsVentanaPrincipal2Tests
         End Using
     End Sub
 
+    ' Histórico de despachos de un pedido aún sin despachos: el reporte trae el pedido con todo su saldo.
+    <Fact>
+    Public Sub GestionPedidos_HistoricoDeDespachosMuestraElPedidoSinDespachos()
+        Dim cod = Pedido()
+        Using f = Abrir(New Pharma360.frmGestionPedidos())
+            ElegirPedido(f, cod)
+            Responder(Sub() Llamar(f, "HistoricoDespachos_Click", f, EventArgs.Empty))
+            Dim reporte = Assert.IsType(Of Pharma360.XtraReportDespachosPedidosP360)(f.DocumentViewerVisualizacionDespachos.DocumentSource)
+            Dim fila = Assert.Single(reporte.DS_V_REPORTE_HISTORICO_DESPACHOPEDIDOS1.V_REPORTE_HISTORICO_DESPACHOPEDIDOS)
+            Assert.Equal(14, CInt(fila.saldo_unidades))
+        End Using
+    End Sub
+
     ' Despacho total: los saldos pasan a las columnas de despacho; con factura y lote vigente el pedido queda despachado.
     <Fact>
     Public Sub GestionPedidos_DespachoTotalDejaElPedidoDespachado()
