@@ -285,6 +285,34 @@ Public Class JobsFormulariosATests
         End Try
     End Sub
 
+    ' Cargas masivas: un archivo separado por tabuladores (formato detectado al elegirlo) se previsualiza en la grilla.
+    <Fact>
+    Public Sub CargaInformacionProcesos_PrevisualizaElArchivoSeparadoPorTabuladores()
+        Dim ruta = Path.Combine(Path.GetTempPath(), "nur-" & n & ".txt")
+        File.WriteAllText(ruta, "ANIO" & vbTab & "CODIGO_ITEM" & vbTab & "NUR_VENTA" & vbLf & Anio & vbTab & "NU" & n & vbTab & "1.5" & vbLf)
+        Pharma360.GestorConfigETL.Inicializar(Path.GetFullPath(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", "..", "..", "src", "EstructuraContratoServiciosETL.json")))
+        Try
+            Using f As New Pharma360.frmCargaInformacionProcesos()
+                Responder(Sub()
+                              f.Show()
+                              Application.DoEvents()
+                          End Sub)
+                Dim fuentes = f.cbFuenteInformacion.Properties.Items.Cast(Of Object)().ToList()
+                Responder(Sub() f.cbFuenteInformacion.SelectedIndex = fuentes.FindIndex(Function(x) TryCast(x, Pharma360.frmCargaInformacionProcesos.FuenteComboItem)?.Codigo = "NUR_COSTO"))
+                ' Lo que deja elegir el archivo en el cuadro de apertura.
+                Dim campo = Sub(nombre As String, valor As String) f.GetType().GetField(nombre, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).SetValue(f, valor)
+                campo("strFullFileName", ruta) : campo("strCarpeta", Path.GetDirectoryName(ruta) & "\") : campo("strFileName", Path.GetFileName(ruta))
+                f.beArchivo.Text = ruta
+                Responder(Sub() Llamar(f, "ConfigurarDelimitadorAutomatico", ruta))
+                Responder(Sub() f.btnImportarDatos.PerformClick())
+                Assert.Equal(1, Assert.IsType(Of DataTable)(f.GridControlPrevisualizaCargas.DataSource).Rows.Count)
+            End Using
+        Finally
+            Pharma360.GestorConfigETL.Inicializar(Nothing)
+            File.Delete(ruta)
+        End Try
+    End Sub
+
     ' Segmentos por colaborador: duplicar la versión elegida a otro mes y año copia sus asignaciones.
     <Fact>
     Public Sub ColaboradoresxSegmento_DuplicaLaVersion()
