@@ -252,6 +252,19 @@ Public Class JobsVentanaPrincipal2Tests
         Assert.Equal(0.3D, CDec(Ejecutar(String.Format(metrica, "forecast_diferencial_del_ajustado"), id, item, #3/1/2027#)))
     End Sub
 
+    ' Ajustes por ítems elegidos: con una lista de más de 1024 caracteres el último ítem también se carga en ambas vistas.
+    <Fact>
+    Public Sub AjustesForecast_ListaLargaDeItemsCargaElUltimo()
+        Dim item = ForecastVigente()
+        Dim lista = String.Join(",", Enumerable.Range(1, 150).Select(Function(i) "X" & n & "_" & i)) & "," & item
+        Dim v As New Pharma360.DS_V_FORECAST_ACCURACY_METRICS.V_FORECAST_ACCURACY_METRICSDataTable()
+        Call New Pharma360.DS_V_FORECAST_ACCURACY_METRICSTableAdapters.V_FORECAST_ACCURACY_METRICSTableAdapter().FillBy_ItemIDs(v, lista)
+        Dim t As New Pharma360.DS_T_FORECAST_ACCURACY_METRICS.T_FORECAST_ACCURACY_METRICSDataTable()
+        Call New Pharma360.DS_T_FORECAST_ACCURACY_METRICSTableAdapters.T_FORECAST_ACCURACY_METRICSTableAdapter().FillBy_ItemIDs(t, lista)
+        Assert.NotEmpty(v.Select("item_id = '" & item & "'"))
+        Assert.NotEmpty(t.Select("item_id = '" & item & "'"))
+    End Sub
+
     ' Cierre de branches: solo los administradores del forecast (ADMINFC / SUPERADMIN) pueden cerrarlo; al resto se le niega.
     <Fact>
     Public Sub AjustesForecast_CierreDeBranchesSeNiegaAOtroUsuario()
