@@ -60,6 +60,14 @@ Public Class DashboardsTests
         End Try
     End Sub
 
+    ' Colores de series de un dashboard de líneas cuyo gráfico aún no tiene argumentos: se devuelve el mismo dashboard.
+    <Fact>
+    Public Sub ColoresDeSeries_GraficoSinArgumentosDevuelveElDashboard()
+        Dim dashboard As New DevExpress.DashboardCommon.Dashboard()
+        dashboard.Items.Add(New DevExpress.DashboardCommon.ChartDashboardItem() With {.ComponentName = "chartDashboardGraficaSerialTiempo_Valores"})
+        Assert.Same(dashboard, Pharma360.estableceConfiguracionColoresDashboard(dashboard, "Dashboards/dashboardLineas.xml"))
+    End Sub
+
     ''' <summary>Alertas P360° (no modales) abiertas.</summary>
     Private Shared Function Alertas() As List(Of Form)
         Return Application.OpenForms.Cast(Of Form)().Where(Function(f) f.FormBorderStyle = FormBorderStyle.FixedToolWindow).ToList()
