@@ -426,15 +426,14 @@ Public Class frmColaboradoresxSegmento
             cerrarP360WaitForm()
             gestionaAlertasP360ExcepcionSQLSinPropagarExcepcion(Me, CStr(ex.Number), ex.Message, ex.Procedure)
         Catch ex As Exception
-            If (ex.GetHashCode.ToString.Equals("18961937")) Then
+            If (TypeOf ex Is System.Data.ConstraintException) Then
                 'Alerta de actualización de parámetros.
                 despliegaAlertaP360yMessageBox(Me, My.Resources.mensaje_alertaEjecucionProceso, "Registro Duplicado. El Representante Seleccionado esta ya asociado al bloque territorial", String.Empty, "Alerta")
             Else
                 despliegaAlertaP360yMessageBox(Me, My.Resources.mensaje_errorEjecucionProceso, LeeExcepcion(ex), String.Empty, "Error")
             End If
-            ' Any failure other than a SqlException drops all pending changes, which then have to
-            ' be entered again.
-            Me.SegmentosxColaboradorDS.RejectChanges()
+            ' Any failure other than a SqlException keeps the pending changes too, so the user can
+            ' correct them and save again.
         Finally
             cerrarP360WaitForm()
         End Try
@@ -466,7 +465,7 @@ Public Class frmColaboradoresxSegmento
             cerrarP360WaitForm()
             gestionaAlertasP360ExcepcionSQLSinPropagarExcepcion(Me, CStr(exS.Number), exS.Message, exS.Procedure)
         Catch ex As Exception
-            If (ex.GetHashCode.ToString.Equals("18961937")) Then
+            If (TypeOf ex Is System.Data.ConstraintException) Then
                 'Alerta de actualización de parámetros.
                 despliegaAlertaP360yMessageBox(Me, My.Resources.mensaje_alertaEjecucionProceso, "Registro duplicado, el representante seleccionado está ya asociado con la información", String.Empty, "Alerta")
             Else
