@@ -70,11 +70,10 @@ Partial Public Class frmColaboradoresxBrickxSegmento
             despliegaAlertaP360yMessageBox(Me, My.Resources.mensaje_errorEjecucionProceso, boex.errorP360Mensaje, String.Empty, "error")
         Catch ex As Exception
             cerrarP360WaitForm()
-            ' Non-business errors are rethrown wrapped, with the original exception kept as
-            ' InnerException.
-            Throw New Exception(My.Resources.mensaje_alertaEjecucionProceso, ex)
+            ' Non-business errors are shown here as a generic error.
+            despliegaAlertaP360yMessageBox(Me, My.Resources.mensaje_errorEjecucionProceso, LeeExcepcion(ex), String.Empty, "Error")
         Finally
-            ' Finally runs on every exit path, including Exit Sub and the rethrow above.
+            ' Finally runs on every exit path, including Exit Sub.
             cerrarP360WaitForm()
         End Try
     End Sub
@@ -229,15 +228,15 @@ Partial Public Class frmColaboradoresxBrickxSegmento
             cerrarP360WaitForm()
             gestionaAlertasP360ExcepcionSQLSinPropagarExcepcion(Me, ex.Number, ex.Message, ex.Procedure)
         Catch ex As Exception
-            Select Case ex.GetHashCode().ToString()
-                Case "18961937"
+            Select Case True
+                Case TypeOf ex Is System.Data.ConstraintException
                     despliegaAlertaP360yMessageBox(Me, My.Resources.mensaje_alertaEjecucionProceso, "El Representante seleccionado esta ya asociado al bloque territorial", String.Empty, "Alerta")
                 Case Else
                     cerrarP360WaitForm()
                     despliegaAlertaP360yMessageBox(Me, My.Resources.mensaje_errorEjecucionProceso, LeeExcepcion(ex), String.Empty, "Error")
             End Select
-            ' Any other failure throws away all unsaved changes in the dataset.
-            Me.DS_T_BRICK_REP_SEG.RejectChanges()
+            ' Any other failure keeps the unsaved changes in the dataset, so the user can correct
+            ' them and save again.
         Finally
             cerrarP360WaitForm()
         End Try
