@@ -58,14 +58,14 @@ Partial Public Class frmAjustesForecastAccuracy
             gestionaAlertasP360ExcepcionSQLSinPropagarExcepcion(Me, ex.Number, ex.Message, ex.Procedure)
 
         Catch ex As Exception
-            If ex.GetHashCode.ToString.Equals("18961937") Then
+            If TypeOf ex Is System.Data.ConstraintException Then
                 despliegaAlertaP360yMessageBox(Me, My.Resources.mensaje_alertaEjecucionProceso, "Error al grabar informacion del forecast", String.Empty, "Alerta")
             Else
                 cerrarP360WaitForm()
                 despliegaAlertaP360yMessageBox(Me, My.Resources.mensaje_errorEjecucionProceso, LeeExcepcion(ex), String.Empty, "Error")
             End If
-            ' Any non-SQL failure discards the pending edits in the table dataset.
-            Me.DS_T_FORECAST_ACCURACY_METRICS.RejectChanges()
+            ' Any non-SQL failure keeps the pending edits in the table dataset, so the user can
+            ' correct them and save again.
         Finally
             ' Finally closes the wait form on every path, including after it was already closed
             ' above.
