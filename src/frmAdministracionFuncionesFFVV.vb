@@ -144,9 +144,8 @@ Public Class frmAdministracionFuncionesFFVV
             gestionaAlertasP360ExcepcionSQLSinPropagarExcepcion(Me, ex.Number, ex.Message, ex.Procedure)
 
         Catch ex As Exception
-            ' Only non-SQL failures drop pending edits. A SqlException leaves them in the dataset,
-            ' so the user can correct them and save again.
-            Me.DS_t_funcion_ADMIN.RejectChanges()
+            ' Failures leave the pending edits in the dataset, so the user can correct them and
+            ' save again.
             cerrarP360WaitForm()
             despliegaAlertaP360yMessageBox(Me, My.Resources.mensaje_errorEjecucionProceso, LeeExcepcion(ex), String.Empty, "Error")
 
