@@ -524,9 +524,8 @@ Public Class frmColaboradoresxPoblacion
                 despliegaAlertaP360yMessageBox(Me, My.Resources.mensaje_errorEjecucionProceso, LeeExcepcion(ex), String.Empty, "Error")
             End If
 
-            ' Any non-SQL failure discards every pending change in the DataSet, not only the rows
-            ' that failed. The SqlException branch keeps the pending changes.
-            DS_PoblacionxRepresentantes.RejectChanges()
+            ' Any non-SQL failure keeps the pending changes in the DataSet, as the SqlException
+            ' branch does, so the user can correct them and save again.
         Finally
             cerrarP360WaitForm()
         End Try
