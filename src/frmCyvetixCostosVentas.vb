@@ -143,8 +143,8 @@ Public Class frmCyvetixCostosVentas
             Else
                 Call despliegaAlertaP360yMessageBox(Me, My.Resources.mensaje_errorEjecucionProceso, LeeExcepcion(ex), String.Empty, "Error")
             End If
-            ' Other errors discard every unsaved change in the DataSet.
-            Me.DS_CyvetixCostodeVentas.RejectChanges()
+            ' Other errors keep every unsaved change in the DataSet too, so the user can correct
+            ' them and save again.
         Finally
             Call cerrarP360WaitForm()
         End Try
@@ -308,9 +308,7 @@ Public Class frmCyvetixCostosVentas
             Call despliegaAlertaP360yMessageBox(Me, My.Resources.mensaje_errorEjecucionProceso, ex.errorP360Mensaje, String.Empty, "error")
         Catch ex As Exception
             Call cerrarP360WaitForm()
-            ' Unlike the other handlers, a non-business error is rethrown out of the event handler
-            ' instead of being shown. Finally still closes the wait form first.
-            Throw New Exception(My.Resources.mensaje_alertaEjecucionProceso, ex)
+            Call despliegaAlertaP360yMessageBox(Me, My.Resources.mensaje_errorEjecucionProceso, LeeExcepcion(ex), String.Empty, "Error")
         Finally
             Call cerrarP360WaitForm()
         End Try
@@ -345,7 +343,7 @@ Public Class frmCyvetixCostosVentas
             Call despliegaAlertaP360yMessageBox(Me, My.Resources.mensaje_errorEjecucionProceso, ex.errorP360Mensaje, String.Empty, "error")
         Catch ex As Exception
             Call cerrarP360WaitForm()
-            Throw New Exception(My.Resources.mensaje_alertaEjecucionProceso, ex)
+            Call despliegaAlertaP360yMessageBox(Me, My.Resources.mensaje_errorEjecucionProceso, LeeExcepcion(ex), String.Empty, "Error")
         Finally
             Call cerrarP360WaitForm()
         End Try
@@ -380,7 +378,7 @@ Public Class frmCyvetixCostosVentas
             Call despliegaAlertaP360yMessageBox(Me, My.Resources.mensaje_errorEjecucionProceso, ex.errorP360Mensaje, String.Empty, "error")
         Catch ex As Exception
             Call cerrarP360WaitForm()
-            Throw New Exception(My.Resources.mensaje_alertaEjecucionProceso, ex)
+            Call despliegaAlertaP360yMessageBox(Me, My.Resources.mensaje_errorEjecucionProceso, LeeExcepcion(ex), String.Empty, "Error")
         Finally
             Call cerrarP360WaitForm()
         End Try
