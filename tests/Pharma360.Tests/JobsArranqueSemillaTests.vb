@@ -186,6 +186,20 @@ Public Class JobsArranqueSemillaTests
         End Try
     End Sub
 
+    ' B2B: tras generar, cambiar solo la fecha de fin vuelve a habilitar Generar para el nuevo rango.
+    <Fact>
+    Public Sub B2B_CambiarLaFechaFinHabilitaGenerar()
+        Using f As New Pharma360.frmB2BInfoDesigner()
+            f.Show()
+            f.DateEditFechaInicioDatosB2B.EditValue = New Date(2090, 1, 1)
+            f.DateEditFechaFinDatosB2B.EditValue = New Date(2090, 1, 31)
+            Responder(Sub() Clic(f, "SimpleButtonGenerarInformacion_Click"))
+            Assert.False(f.SimpleButtonGenerarInformacion.Enabled)
+            f.DateEditFechaFinDatosB2B.EditValue = New Date(2090, 2, 28)
+            Assert.True(f.SimpleButtonGenerarInformacion.Enabled)
+        End Using
+    End Sub
+
     ' Perfil prescriptivo: el dashboard del médico (archivo de Dashboards) muestra las prescripciones de ese médico del último
     ' año hasta el corte de la última ejecución RX, y no las de otro médico.
     <Fact>

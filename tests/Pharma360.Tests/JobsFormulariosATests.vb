@@ -45,6 +45,18 @@ Public Class JobsFormulariosATests
         Assert.Equal("Visitador " & n, Ejecutar("SELECT FUNCION FROM dbo.T_FUNCION WHERE COD_FUNCION = @p0", n))
     End Sub
 
+    ' Funciones FFVV: grabar (Sí) con la fila nueva sin sus campos obligatorios no la escribe en T_FUNCION.
+    <Fact>
+    Public Sub FuncionesFFVV_GrabarNoEscribeLaFilaIncompleta()
+        Using f = Abrir(New Pharma360.frmAdministracionFuncionesFFVV())
+            Dim v = f.GridViewFuncionesFuerzaVentas
+            v.AddNewRow()
+            v.SetRowCellValue(v.FocusedRowHandle, "COD_FUNCION", n)
+            Responder(Sub() f.btnGrabarFuncionesFFVV.PerformClick())
+        End Using
+        Assert.Equal(0, CInt(Ejecutar("SELECT COUNT(*) FROM dbo.T_FUNCION WHERE COD_FUNCION = @p0", n)))
+    End Sub
+
     Private Sub Item(id As String, Optional tipo As String = "Unidad")
         Ejecutar("INSERT INTO dbo.T_ITEMS (ITEM_COD, ITEM_ID, ITEM, DES_COD) VALUES (@p0, @p0, @p1, @p2)", id, "Item " & id, tipo)
     End Sub
@@ -170,6 +182,20 @@ Public Class JobsFormulariosATests
             ElegirVersion(f.cmbVersionRegionesVisita, "Marzo-" & Anio)
             Assert.Empty(Responder(Sub() f.paramColaborador.SelectedValue = n))
             Assert.EndsWith("(9999)", f.lblSupervisor.Text)
+        End Using
+    End Sub
+
+    ' Zonas de visita abiertas en una versión (Show con año y mes): la fila nueva toma el año y el mes de esa versión.
+    <Fact>
+    Public Sub ColaboradoresxPoblacion_AbiertaEnUnaVersionLaFilaNuevaTomaSuVersion()
+        Colaborador()
+        Using f As New Pharma360.frmColaboradoresxPoblacion()
+            Responder(Sub() f.Show(Anio, "Marzo"))
+            Responder(Sub() f.paramColaborador.SelectedValue = n)
+            Dim v = f.GridViewAsignacionPoblacionesFuerzaVentas
+            Responder(Sub() v.AddNewRow())
+            Assert.Equal(Anio.ToString(), Convert.ToString(v.GetRowCellValue(v.FocusedRowHandle, "ANIO")))
+            Assert.Equal("Marzo", Convert.ToString(v.GetRowCellValue(v.FocusedRowHandle, "MES")))
         End Using
     End Sub
 
