@@ -126,8 +126,8 @@ Public Class frmColaboradoresxPoblacionNoAsociados
     End Sub
 
     ''' <summary>
-    ''' The logo is drawn at the top-left corner and the title 50 units down. The empty catch drops
-    ''' any failure silently, leaving a partial or empty header.
+    ''' The logo is drawn at the top-left corner and the title 50 units down. A failure is shown in a
+    ''' message box, and the header stays partial or empty.
     ''' </summary>
     Private Sub PrintableComponentLink_GridControl_PoblacionesNoasociadas_CreateMarginalHeaderArea(sender As Object, e As DevExpress.XtraPrinting.CreateAreaEventArgs) Handles PrintableComponentLink_GridControl_PoblacionesNoasociadas.CreateMarginalHeaderArea
         Dim brickGraph As DevExpress.XtraPrinting.TextBrick = Nothing
@@ -160,7 +160,7 @@ Public Class frmColaboradoresxPoblacionNoAsociados
             End If
 
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
 
     End Sub
