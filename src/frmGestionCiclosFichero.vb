@@ -300,7 +300,6 @@ Public Class frmGestionCiclosFichero
             End Select
         Catch ex As Exception
             cerrarP360WaitForm()
-            DS_T_FICHERO.RejectChanges()
             despliegaAlertaP360yMessageBox(Me, My.Resources.mensaje_errorEjecucionProceso, LeeExcepcion(ex), String.Empty, "Error")
         Finally
             cerrarP360WaitForm()
