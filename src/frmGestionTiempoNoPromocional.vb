@@ -155,7 +155,7 @@ Public Class frmGestionTiempoNoPromocional
 
                     ' With the default ADO.NET behaviour, rows sent before a failing row have
                     ' already been accepted by Update and stay saved. The RejectChanges in the
-                    ' catch blocks only reverts the rows not yet written.
+                    ' SQL catch block only reverts the rows not yet written.
                     Me.T_DIAS_VACACIONES_AUSENCIASTableAdapter.Update(Me.DS_T_DIAS_VACACIONES_AUSENCIAS.T_DIAS_VACACIONES_AUSENCIAS)
 
                     'Registra en el log de acciones el ingreso.
@@ -208,8 +208,6 @@ Public Class frmGestionTiempoNoPromocional
             Else
                 despliegaAlertaP360yMessageBox(Me, My.Resources.mensaje_errorEjecucionProceso, LeeExcepcion(ex), String.Empty, "Error")
             End If
-
-            Me.DS_T_DIAS_VACACIONES_AUSENCIAS.RejectChanges()
 
         Finally
             cerrarP360WaitForm()
