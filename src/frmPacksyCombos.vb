@@ -135,9 +135,7 @@ Public Class frmPacksyCombos
         Catch ex As Exception
             cerrarP360WaitForm()
             despliegaAlertaP360yMessageBox(Me, My.Resources.mensaje_errorEjecucionProceso, LeeExcepcion(ex), String.Empty, "Error")
-            ' Only non-SQL errors discard pending edits. After a SqlException they stay for
-            ' another try.
-            Me.DS_T_DETALLE_COMBOSYPACKS.RejectChanges()
+            ' A failed save keeps the pending edits for another try, as after a SqlException.
         Finally
             cerrarP360WaitForm()
         End Try
