@@ -259,7 +259,7 @@ Partial Public Class frmPesosPorcentualesDistribucionColaboradoresxPoblacion
                     MessageBox.Show("No se actualizaron filas. Verifique que los datos no hayan cambiado desde la última carga.", "Error de Concurrencia", MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Else
                     ' Marks the saved rows as unchanged. If the check or reload below throws, the
-                    ' RejectChanges in the Catch blocks then keeps the saved values instead of
+                    ' RejectChanges in the SqlException catch then keeps the saved values instead of
                     ' reverting them.
                     Me.DS_t_porcentajesdistribucion_repsxpoblacion.T_PORCENTAJESDISTRIBUCION_REPSXPOBLACION.AcceptChanges()
 
@@ -291,11 +291,9 @@ Partial Public Class frmPesosPorcentualesDistribucionColaboradoresxPoblacion
         Catch ex As BusinessP360Exception
 
             despliegaAlertaP360yMessageBox(Me, My.Resources.mensaje_errorEjecucionProceso, ex.errorP360Mensaje, "", "error")
-            Me.DS_t_porcentajesdistribucion_repsxpoblacion.RejectChanges()
 
         Catch ex As Exception
             despliegaAlertaP360yMessageBox(Me, My.Resources.mensaje_errorEjecucionProceso, LeeExcepcion(ex), "", "Error")
-            Me.DS_t_porcentajesdistribucion_repsxpoblacion.RejectChanges()
         Finally
             cerrarP360WaitForm()
         End Try
