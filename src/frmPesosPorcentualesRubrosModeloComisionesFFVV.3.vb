@@ -144,9 +144,7 @@ Partial Public Class frmPesosPorcentualesRubrosModeloComisionesFFVV
             Else
                 despliegaAlertaP360yMessageBox(Me, My.Resources.mensaje_errorEjecucionProceso, LeeExcepcion(ex), String.Empty, "Error")
             End If
-            ' Any non-SQL failure also rolls back all unsaved edits. After a SqlException, the
-            ' edits stay in the dataset.
-            Me.DS_pesos_relativos_incentivos_colaboradorxsegmento.RejectChanges()
+            ' Any failure, SQL or not, keeps the unsaved edits in the dataset.
         Finally
             cerrarP360WaitForm()
         End Try
