@@ -377,9 +377,6 @@ Partial Public Class frmPharma360
 
             despliegaAlertaP360yMessageBox(Me, My.Resources.mensaje_errorEjecucionProceso, LeeExcepcion(ex), String.Empty, "Error")
 
-            ' Only non-SQL errors discard the pending valuation edits. A SqlException leaves them
-            ' in the dataset.
-            Me.DS_valoracionesmedicasxColaborador.RejectChanges()
 
 
         Finally
@@ -438,9 +435,6 @@ Partial Public Class frmPharma360
             'detiene la barra de herramientas
             cerrarP360WaitForm()
             despliegaAlertaP360yMessageBox(Me, My.Resources.mensaje_errorEjecucionProceso, LeeExcepcion(ex), String.Empty, "Error")
-            ' Only non-SQL errors discard the pending percentage edits. After a SqlException the
-            ' edits stay in the dataset and can be saved again.
-            Me.DS_T_porcentajes_distribucion_region_ciudad.RejectChanges()
 
         Finally
             'detiene la barra de herramientas
