@@ -371,20 +371,17 @@ Partial Public Class frmPharma360
 
         Catch exsql As SqlException
             ' On SqlException the DataSet is left with its pending changes, so the user can
-            ' correct and save again. The business and general catches below discard them instead.
+            ' correct and save again, as after any other exception.
             cerrarP360WaitForm()
             gestionaAlertasP360ExcepcionSQLSinPropagarExcepcion(Me, exsql.Number, exsql.Message, exsql.Procedure)
 
         Catch exValida As BusinessP360Exception
             cerrarP360WaitForm()
             despliegaAlertaP360yMessageBox(Me, My.Resources.mensaje_errorEjecucionProceso, exValida.errorP360Mensaje, String.Empty, "error")
-            ' A BusinessP360Exception discards all unsaved item edits after the message is shown.
-            Me.DS_t_items_ADMIN.RejectChanges()
 
         Catch ex As Exception
             cerrarP360WaitForm()
             despliegaAlertaP360yMessageBox(Me, My.Resources.mensaje_errorEjecucionProceso, LeeExcepcion(ex), String.Empty, "Error")
-            Me.DS_t_items_ADMIN.RejectChanges()
 
         Finally
             ' The wait form is closed on the success path, in Catch and again here, and also when
@@ -424,17 +421,13 @@ Partial Public Class frmPharma360
             End If
 
         Catch exsql As SqlException
-            ' Pending distributor changes are kept on SqlException. Any other exception reverts
-            ' them below.
+            ' Pending distributor changes are kept on SqlException, as on any other exception.
             cerrarP360WaitForm()
             gestionaAlertasP360ExcepcionSQLSinPropagarExcepcion(Me, exsql.Number, exsql.Message, exsql.Procedure)
 
         Catch ex As Exception
             cerrarP360WaitForm()
             despliegaAlertaP360yMessageBox(Me, My.Resources.mensaje_errorEjecucionProceso, LeeExcepcion(ex), String.Empty, "Error")
-            ' This handler has no BusinessP360Exception branch, so such an exception lands here
-            ' and also discards all pending changes.
-            Me.DS_t_correspondencia_item_x_distribuidor.RejectChanges()
 
         Finally
             cerrarP360WaitForm()
