@@ -61,14 +61,12 @@ Partial Public Class frmPharma360
 
         Catch exsql As SqlClient.SqlException
             Module_rutinasGlobalesPharma360.cerrarP360WaitForm()
-            ' This path does not call RejectChanges, so after a database error the pending edits
-            ' stay in the grid and the save can be retried. The general catch below discards them
-            ' instead.
+            ' After a database error, as after any other, the pending edits stay in the grid
+            ' and the save can be retried.
             Module_rutinasGlobalesPharma360.gestionaAlertasP360ExcepcionSQLSinPropagarExcepcion(Me, exsql.Number, exsql.Message, exsql.Procedure)
         Catch ex As Exception
             Module_rutinasGlobalesPharma360.cerrarP360WaitForm()
             despliegaAlertaP360yMessageBox(Me, My.Resources.mensaje_errorEjecucionProceso, Module_rutinasGlobalesPharma360.LeeExcepcion(ex), String.Empty, "Error")
-            Me.DS_t_version_pagos_ADMIN.RejectChanges()
         Finally
             ' On every path the wait form is closed more than once: in the Try or a Catch, and
             ' again here. The close routine is therefore also called when no wait form is open.
@@ -127,7 +125,6 @@ Partial Public Class frmPharma360
         Catch ex As Exception
             Module_rutinasGlobalesPharma360.cerrarP360WaitForm()
             despliegaAlertaP360yMessageBox(Me, My.Resources.mensaje_errorEjecucionProceso, Module_rutinasGlobalesPharma360.LeeExcepcion(ex), String.Empty, "Error")
-            Me.DS_t_rangos_pagos_ADMIN.RejectChanges()
         Finally
             Module_rutinasGlobalesPharma360.cerrarP360WaitForm()
         End Try
@@ -242,7 +239,6 @@ Partial Public Class frmPharma360
         Catch ex As Exception
             Module_rutinasGlobalesPharma360.cerrarP360WaitForm()
             despliegaAlertaP360yMessageBox(Me, My.Resources.mensaje_errorEjecucionProceso, Module_rutinasGlobalesPharma360.LeeExcepcion(ex), String.Empty, "Error")
-            Me.DS_t_parametros_ADMIN.RejectChanges()
         Finally
             Module_rutinasGlobalesPharma360.cerrarP360WaitForm()
         End Try
@@ -329,7 +325,6 @@ Partial Public Class frmPharma360
         Catch ex As Exception
             Module_rutinasGlobalesPharma360.cerrarP360WaitForm()
             despliegaAlertaP360yMessageBox(Me, My.Resources.mensaje_errorEjecucionProceso, Module_rutinasGlobalesPharma360.LeeExcepcion(ex), String.Empty, "Error")
-            Me.DS_Colaborador_ADMIN.RejectChanges()
         Finally
             Module_rutinasGlobalesPharma360.cerrarP360WaitForm()
         End Try
