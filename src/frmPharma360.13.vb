@@ -94,9 +94,6 @@ Partial Public Class frmPharma360
         Catch ex As Exception
             cerrarP360WaitForm()
             despliegaAlertaP360yMessageBox(Me, My.Resources.mensaje_errorEjecucionProceso, LeeExcepcion(ex), , "Error")
-            ' Only a general error discards pending mirror edits; a BusinessP360Exception leaves
-            ' them in the dataset.
-            DS_CopiaEspejo_Items.RejectChanges()
         Finally
             ' Finally also runs after every Exit Sub inside Try, so cerrarP360WaitForm is called
             ' more than once on several paths and must accept repeated calls.
