@@ -73,17 +73,14 @@ Partial Public Class frmPharma360
             End If
         Catch ex As SqlClient.SqlException
             cerrarP360WaitForm()
-            ' This branch keeps the pending edits, while the generic branch below discards them
-            ' with RejectChanges.
+            ' This branch keeps the pending edits, as the branches below do.
             gestionaAlertasP360ExcepcionSQLSinPropagarExcepcion(Me, ex.Number, ex.Message, ex.Procedure)
         Catch employeeExistsException As BusinessP360Exception
             cerrarP360WaitForm()
             despliegaAlertaP360yMessageBox(Me, My.Resources.mensaje_errorEjecucionProceso, employeeExistsException.errorP360Mensaje, String.Empty, "error")
-            DS_t_clidistrib_ADMIN.RejectChanges()
         Catch ex As Exception
             cerrarP360WaitForm()
             despliegaAlertaP360yMessageBox(Me, My.Resources.mensaje_errorEjecucionProceso, LeeExcepcion(ex), String.Empty, "Error")
-            DS_t_clidistrib_ADMIN.RejectChanges()
         Finally
             cerrarP360WaitForm()
         End Try
