@@ -86,16 +86,13 @@ Partial Public Class frmPharma360
                                                         Seguridad.RetrieveSecurity.DataLayer.GetString("No tiene Permiso para esta opción, Solicite acceso al Administrador"), String.Empty, "Alerta")
             End If
         Catch ex As SqlClient.SqlException
-            ' On a database error the pending changes stay in the dataset, unlike in the general
+            ' On a database error the pending changes stay in the dataset, as in the general
             ' catch below, so the user can correct the rows and save again.
             cerrarP360WaitForm()
             gestionaAlertasP360ExcepcionSQLSinPropagarExcepcion(Me, CStr(ex.Number), ex.Message, ex.Procedure)
         Catch ex As Exception
             cerrarP360WaitForm()
             despliegaAlertaP360yMessageBox(Me, My.Resources.mensaje_errorEjecucionProceso, LeeExcepcion(ex), String.Empty, "Error")
-            ' Any other failure discards all pending changes, returning the grid to the rows last
-            ' loaded or saved.
-            Me.DS_T_MEDICOXCAMPANAS.RejectChanges()
         Finally
             ' The Finally closes the wait form on every path, including denied permission where
             ' none was opened. After the closes in the Try or Catch, this is a second call.
@@ -133,7 +130,6 @@ Partial Public Class frmPharma360
         Catch ex As Exception
             cerrarP360WaitForm()
             despliegaAlertaP360yMessageBox(Me, My.Resources.mensaje_errorEjecucionProceso, LeeExcepcion(ex), String.Empty, "Error")
-            Me.DS_T_PRESENTACIONESXSEGMENTO_RX.RejectChanges()
         Finally
             cerrarP360WaitForm()
         End Try
@@ -194,7 +190,6 @@ Partial Public Class frmPharma360
         Catch ex As Exception
             cerrarP360WaitForm()
             despliegaAlertaP360yMessageBox(Me, My.Resources.mensaje_errorEjecucionProceso, LeeExcepcion(ex), String.Empty, "Error")
-            Me.DS_T_PRESENTACIONESXSEGMENTO.RejectChanges()
         Finally
             cerrarP360WaitForm()
         End Try
@@ -265,8 +260,6 @@ Partial Public Class frmPharma360
         Catch ex As Exception
             cerrarP360WaitForm()
             despliegaAlertaP360yMessageBox(Me, My.Resources.mensaje_errorEjecucionProceso, LeeExcepcion(ex), String.Empty, "Error")
-            ' After an error other than a database one, all unsaved user changes are discarded.
-            Me.DS_Users.RejectChanges()
         Finally
             cerrarP360WaitForm()
         End Try
@@ -327,7 +320,6 @@ Partial Public Class frmPharma360
         Catch ex As Exception
             cerrarP360WaitForm()
             despliegaAlertaP360yMessageBox(Me, My.Resources.mensaje_errorEjecucionProceso, LeeExcepcion(ex), String.Empty, "Error")
-            Me.DS_SecurityRightAssign.RejectChanges()
         Finally
             cerrarP360WaitForm()
         End Try
@@ -362,7 +354,6 @@ Partial Public Class frmPharma360
         Catch ex As Exception
             cerrarP360WaitForm()
             despliegaAlertaP360yMessageBox(Me, My.Resources.mensaje_errorEjecucionProceso, LeeExcepcion(ex), String.Empty, "Error")
-            Me.DS_SecurityGroups.RejectChanges()
         Finally
             cerrarP360WaitForm()
         End Try
