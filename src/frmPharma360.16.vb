@@ -53,12 +53,11 @@ Partial Public Class frmPharma360
         Catch ex As SqlException
             cerrarP360WaitForm()
             ' On a SQL error the pending changes are kept, so the user can correct them and save
-            ' again. Only the general catch below discards them.
+            ' again, as on any other error.
             gestionaAlertasP360ExcepcionSQLSinPropagarExcepcion(Me, ex.Number, ex.Message, ex.Procedure)
         Catch ex As Exception
             cerrarP360WaitForm()
             despliegaAlertaP360yMessageBox(Me, My.Resources.mensaje_errorEjecucionProceso, LeeExcepcion(ex), String.Empty, "Error")
-            DS_SecurityGroupAssigns.RejectChanges()
         Finally
             cerrarP360WaitForm()
         End Try
@@ -126,7 +125,6 @@ Partial Public Class frmPharma360
             Catch ex As Exception
                 cerrarP360WaitForm()
                 despliegaAlertaP360yMessageBox(Me, My.Resources.mensaje_errorEjecucionProceso, LeeExcepcion(ex), String.Empty, "Error")
-                DS_t_parametros_ADMIN.RejectChanges()
             End Try
         Finally
             cerrarP360WaitForm()
@@ -165,7 +163,6 @@ Partial Public Class frmPharma360
             Catch ex As Exception
                 cerrarP360WaitForm()
                 despliegaAlertaP360yMessageBox(Me, My.Resources.mensaje_errorEjecucionProceso, LeeExcepcion(ex), String.Empty, "Error")
-                DS_T_PRESENTACION_RX.RejectChanges()
             End Try
         Finally
             cerrarP360WaitForm()
@@ -227,7 +224,6 @@ Partial Public Class frmPharma360
             Catch ex As Exception
                 cerrarP360WaitForm()
                 despliegaAlertaP360yMessageBox(Me, My.Resources.mensaje_errorEjecucionProceso, LeeExcepcion(ex), String.Empty, "Error")
-                DS_T_PRESENTACION.RejectChanges()
             End Try
         Finally
             cerrarP360WaitForm()
