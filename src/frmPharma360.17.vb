@@ -257,10 +257,6 @@ Partial Public Class frmPharma360
                 despliegaAlertaP360yMessageBox(Me, My.Resources.mensaje_errorEjecucionProceso, LeeExcepcion(ex), String.Empty, "Error")
             End If
 
-            ' Any non-SQL failure drops all pending panel edits so the grid shows stored data
-            ' again.
-            Me.DS_panel_medico.RejectChanges()
-
         Finally
             cerrarP360WaitForm()
 
@@ -343,8 +339,6 @@ Partial Public Class frmPharma360
 
             despliegaAlertaP360yMessageBox(Me, My.Resources.mensaje_errorEjecucionProceso, LeeExcepcion(ex), String.Empty, "Error")
 
-            ' Only non-SQL failures discard the pending weight edits; SQL errors keep them.
-            Me.DS_t_pesoproductos_modacr.RejectChanges()
 
         Finally
             cerrarP360WaitForm()
