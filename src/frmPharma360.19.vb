@@ -447,9 +447,6 @@ Partial Public Class frmPharma360
         Catch ex As Exception
             cerrarP360WaitForm()
             despliegaAlertaP360yMessageBox(Me, My.Resources.mensaje_errorEjecucionProceso, LeeExcepcion(ex), String.Empty, "Error")
-            ' Only non-SQL failures discard the pending brick edits. After a SqlException they
-            ' stay in DS_T_BRICK_DDD.
-            DS_T_BRICK_DDD.RejectChanges()
         Finally
             cerrarP360WaitForm()
         End Try
