@@ -233,7 +233,6 @@ Partial Public Class frmPharma360
         Catch ex As Exception
             cerrarP360WaitForm()
             despliegaAlertaP360yMessageBox(Me, My.Resources.mensaje_errorEjecucionProceso, LeeExcepcion(ex), String.Empty, "Error")
-            DS_T_TRAZANDO_METAS_PRESCRIPCIONES.RejectChanges()
         Finally
             cerrarP360WaitForm()
         End Try
@@ -317,7 +316,6 @@ Partial Public Class frmPharma360
         Catch ex As Exception
             cerrarP360WaitForm()
             despliegaAlertaP360yMessageBox(Me, My.Resources.mensaje_errorEjecucionProceso, LeeExcepcion(ex), String.Empty, "Error")
-            DS_T_CAMPANAS_PANELMEDICO.RejectChanges()
         Finally
             cerrarP360WaitForm()
         End Try
