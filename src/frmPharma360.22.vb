@@ -219,9 +219,6 @@ Partial Public Class frmPharma360
         Catch ex As Exception
             cerrarP360WaitForm()
             despliegaAlertaP360yMessageBox(Me, My.Resources.Resources.mensaje_errorEjecucionProceso, LeeExcepcion(ex), String.Empty, "Error")
-            ' Any non-SQL failure drops all unsaved client-to-distributor edits, so the grid
-            ' returns to the last loaded or saved state.
-            Me.DS_T_CORRESPONDENCIA_CLIENTE_X_DISTRIBUIDOR.RejectChanges()
         Finally
             cerrarP360WaitForm()
         End Try
