@@ -54,16 +54,13 @@ Partial Public Class frmPharma360
             End If
         Catch ex As SqlException
             cerrarP360WaitForm()
-            ' SQL errors skip RejectChanges, so the pending edits stay in the DataSet and can be
-            ' corrected and saved again.
+            ' After an SQL error, as after any other, the pending edits stay in the DataSet and
+            ' can be corrected and saved again.
             gestionaAlertasP360ExcepcionSQLSinPropagarExcepcion(Me, ex.Number, ex.Message, ex.Procedure)
 
         Catch ex As Exception
             cerrarP360WaitForm()
             despliegaAlertaP360yMessageBox(Me, My.Resources.mensaje_errorEjecucionProceso, LeeExcepcion(ex), String.Empty, "Error")
-            ' Update accepts each row as it is written, so this only reverts rows not yet sent.
-            ' Rows saved before the failure stay in the database.
-            DS_t_correspondencia_poblacion_x_distribuidor.RejectChanges()
         Finally
             ' This runs on every path, including the denied one where no wait form was opened.
             ' cerrarP360WaitForm must therefore tolerate being called with no form open, or twice.
@@ -90,9 +87,8 @@ Partial Public Class frmPharma360
 
                 If pregunta = 6 Then
                     T_POBLACIONTableAdapter.Update(DS_poblacion_ADM)
-                    ' These run only after Update returns without error. If they throw, the catch
-                    ' blocks still call RejectChanges, but the rows Update already wrote stay
-                    ' saved.
+                    ' These run only after Update returns without error. If they throw, the rows Update
+                    ' already wrote stay saved.
                     DB_CreaInformacionCatalogosCombosP360()
                     refrescarDatosPoblaciones()
 
@@ -119,12 +115,10 @@ Partial Public Class frmPharma360
             ' matching Catch. It shows errorP360Mensaje instead of the LeeExcepcion text.
             cerrarP360WaitForm()
             despliegaAlertaP360yMessageBox(Me, My.Resources.mensaje_errorEjecucionProceso, ex.errorP360Mensaje, String.Empty, "error")
-            DS_poblacion_ADM.RejectChanges()
 
         Catch ex As Exception
             cerrarP360WaitForm()
             despliegaAlertaP360yMessageBox(Me, My.Resources.mensaje_errorEjecucionProceso, LeeExcepcion(ex), String.Empty, "Error")
-            DS_poblacion_ADM.RejectChanges()
         Finally
             cerrarP360WaitForm()
         End Try
@@ -222,7 +216,6 @@ Partial Public Class frmPharma360
         Catch ex As Exception
             cerrarP360WaitForm()
             despliegaAlertaP360yMessageBox(Me, My.Resources.mensaje_errorEjecucionProceso, LeeExcepcion(ex), String.Empty, "Error")
-            DS_lineas_ADM.RejectChanges()
         Finally
             cerrarP360WaitForm()
         End Try
@@ -270,7 +263,6 @@ Partial Public Class frmPharma360
         Catch ex As Exception
             cerrarP360WaitForm()
             despliegaAlertaP360yMessageBox(Me, My.Resources.mensaje_errorEjecucionProceso, LeeExcepcion(ex), String.Empty, "Error")
-            DS_Segmentos_ADMIN.RejectChanges()
         Finally
             cerrarP360WaitForm()
         End Try
@@ -350,7 +342,6 @@ Partial Public Class frmPharma360
         Catch ex As Exception
             cerrarP360WaitForm()
             despliegaAlertaP360yMessageBox(Me, My.Resources.mensaje_errorEjecucionProceso, LeeExcepcion(ex), String.Empty, "Error")
-            DS_t_peso_productos.RejectChanges()
         Finally
             cerrarP360WaitForm()
         End Try
@@ -400,7 +391,6 @@ Partial Public Class frmPharma360
         Catch ex As Exception
             cerrarP360WaitForm()
             despliegaAlertaP360yMessageBox(Me, My.Resources.mensaje_errorEjecucionProceso, LeeExcepcion(ex), String.Empty, "Error")
-            DS_t_tabla_pagos_ADMIN.RejectChanges()
         Finally
             cerrarP360WaitForm()
         End Try
