@@ -231,13 +231,11 @@ Public Class frmPlanesComercialesApoyo
         Catch ex As BusinessP360Exception
             cerrarP360WaitForm()
             despliegaAlertaP360yMessageBox(Me, My.Resources.mensaje_errorEjecucionProceso, ex.errorP360Mensaje, String.Empty, "error")
-            ' Business and general failures discard all unsaved edits. The SQL branch above leaves
-            ' them in place, so the user can correct them and save again.
-            Me.DS_T_CONFIGURACION_SEGMENTOS_APOYO.RejectChanges()
+            ' Business and general failures keep all unsaved edits in place, as the SQL branch
+            ' above does, so the user can correct them and save again.
         Catch ex As Exception
             cerrarP360WaitForm()
             despliegaAlertaP360yMessageBox(Me, My.Resources.mensaje_errorEjecucionProceso, LeeExcepcion(ex), String.Empty, "Error")
-            Me.DS_T_CONFIGURACION_SEGMENTOS_APOYO.RejectChanges()
         Finally
             cerrarP360WaitForm()
         End Try
