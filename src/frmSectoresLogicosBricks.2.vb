@@ -123,14 +123,12 @@ Partial Class frmSectoresLogicosBricks
 
 
       Catch ex1 As SqlException
-         ' SQL errors keep the pending edits so the user can correct and save again. Any other
-         ' error discards them through RejectChanges.
+         ' Errors keep the pending edits so the user can correct and save again.
          cerrarP360WaitForm()
          gestionaAlertasP360ExcepcionSQLSinPropagarExcepcion(Me, ex1.Number, ex1.Message, ex1.Procedure)
       Catch ex As Exception
          cerrarP360WaitForm()
          despliegaAlertaP360yMessageBox(Me, My.Resources.mensaje_errorEjecucionProceso, LeeExcepcion(ex), "", "Error")
-         Me.DS_T_BRICKSXSECTOR.RejectChanges()
       Finally
          ' Runs on every path, including the denied-permission path where no wait form was opened.
          cerrarP360WaitForm()
