@@ -97,13 +97,11 @@ Partial Public Class frmSectoresLogicosBricks
         Catch exsql As SqlException
             cerrarP360WaitForm()
 
-            ' SQL errors keep the pending changes in the dataset; only other exceptions reject
-            ' them.
+            ' SQL errors, like any other, keep the pending changes in the dataset.
             gestionaAlertasP360ExcepcionSQLSinPropagarExcepcion(Me, CStr(exsql.Number), exsql.Message, exsql.Procedure)
         Catch ex As Exception
             cerrarP360WaitForm()
             despliegaAlertaP360yMessageBox(Me, My.Resources.mensaje_errorEjecucionProceso, LeeExcepcion(ex), String.Empty, "Error")
-            Me.DS_T_SECTOR_BRICK.RejectChanges()
         Finally
             cerrarP360WaitForm()
         End Try
