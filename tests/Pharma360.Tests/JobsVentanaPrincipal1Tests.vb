@@ -132,6 +132,25 @@ Public Class JobsVentanaPrincipal1Tests
         Assert.Equal(1D, CDec(Ejecutar("SELECT porc FROM dbo.T_RANGOS_PAGOS WHERE tipo = @p0", "E" & n)))
     End Sub
 
+    ' Grabar: con un rango editado y otro agregado sin tipo, el error (no SQL) se muestra y el rango editado sigue pendiente.
+    <Fact>
+    Public Sub RangosPagos_ErrorNoSqlConservaLaEdicion()
+        Ejecutar("INSERT INTO dbo.T_RANGOS_PAGOS (tipo, rangoinferior, rangosuperior, porc) VALUES (@p0, 0, 50, 1)", "N" & n)
+        Pulsar(f.btnRefrescaRangosPagos)
+        Dim r = f.DS_t_rangos_pagos_ADMIN.T_RANGOS_PAGOS.Select("tipo = 'N" & n & "'").Single()
+        r("porc") = 7.5D
+        Try
+            Responder(Sub() f.BindingNavigator10.AddNewItem.PerformClick())
+            Dim vistos = Responder(Sub() f.ToolStripbtnGrabaRangosPagos.PerformClick())
+            Assert.Contains(vistos, Function(v) v.Contains("'tipo'"))
+            Assert.Equal(DataRowState.Modified, r.RowState)
+            Assert.Equal(7.5D, CDec(r("porc")))
+        Finally
+            f.TRANGOSPAGOSBindingSource.CancelEdit()
+            f.DS_t_rangos_pagos_ADMIN.T_RANGOS_PAGOS.RejectChanges()
+        End Try
+    End Sub
+
     ' J31: el refresco trae las metas de prescripción y la meta editada se graba.
     <Fact>
     Public Sub MetasPrescripcion_RefrescaYGrabaLaMeta()
