@@ -1,4 +1,4 @@
-' Pesos de distribución y auditoría de zonas de visita (issue 37): la grabación de pesos corregida tras una rechazada y
+' Pesos de distribución y auditoría de zonas de visita: la grabación de pesos corregida tras una rechazada y
 ' la auditoría de zonas tras duplicar un plan de exclusión, por las pantallas del programa con el administrador
 ' conectado, contra el sustituto de SQL Server (catálogo de My.Settings), sobre filas propias de cada prueba.
 <Collection("VariablesGlobalesP360")>
@@ -36,7 +36,7 @@ Public Class JobsPesosAuditoriaTests
         Assert.Equal(100D, CDec(Ejecutar("SELECT PORCENTAJE_AJUSTADO FROM dbo.T_PORCENTAJESDISTRIBUCION_REPSXPOBLACION WHERE COD_COLAB = @p0", n)))
     End Sub
 
-    ' Pesos de distribución (issue 44): la sincronización da a las filas de dos representantes que visitan la población con un
+    ' Pesos de distribución: la sincronización da a las filas de dos representantes que visitan la población con un
     ' segmento y de uno con otro su línea y segmento de apoyo (los propios), su número de representantes y su parte (50 %, 50 %,
     ' 100 %); 70 + 50 se graba y la validación lo rechaza con su mensaje, sin otro cuadro; 50 + 50 se graba sin más cuadro que la pregunta.
     <Fact>
@@ -69,7 +69,7 @@ Public Class JobsPesosAuditoriaTests
         End Using
     End Sub
 
-    ' Pesos de distribución (issue 49): el navegador, el botón de refrescar y "Mostrar solo los registros con inconsistencias"
+    ' Pesos de distribución: el navegador, el botón de refrescar y "Mostrar solo los registros con inconsistencias"
     ' quedan en el panel de agrupación de la grilla, sobre sus encabezados: la primera fila de datos empieza debajo de ellos.
     <Fact>
     Public Sub PesosDistribucion_LaPrimeraFilaQuedaDebajoDelPanelDeAgrupacion()

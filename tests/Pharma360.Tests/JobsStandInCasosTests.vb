@@ -1,6 +1,6 @@
 Imports System.Windows.Forms
 
-' Trabajos de las pantallas que se apoyan en casos del sustituto de DevExpress (issue 34): la fila nueva del navegador
+' Trabajos de las pantallas que se apoyan en casos del sustituto de DevExpress: la fila nueva del navegador
 ' es la enfocada en InitNewRow, el historial de ausencias se recarga tras un clic derecho, el aviso de grabado no se
 ' lleva el foco, el combo de casillas sin ninguna marcada; hechos como el usuario con el administrador conectado,
 ' contra el sustituto de SQL Server, sobre filas propias de cada prueba.
