@@ -29,11 +29,11 @@ Partial Public Class frmPharma360
 
         Try
             If oRetrieveSecurity.CheckSecurityPermission2("OperadorGeneralSistemaFunc") Then
-                ' Style 4 is MsgBoxStyle.YesNo, so the answer is always Yes or No and exactly one
+                ' With MsgBoxStyle.YesNo the answer is always Yes or No and exactly one
                 ' branch below runs. The question comes before Validate and EndEdit, so the
                 ' current edit is committed to the DataSet whatever the answer; a No then throws
                 ' it away with RejectChanges.
-                Dim result As Integer = MsgBox(My.Resources.mensaje_consultaGrabarInformacion, 4, My.Resources.mensaje_grabarInformacion)
+                Dim result As Integer = MsgBox(My.Resources.mensaje_consultaGrabarInformacion, MsgBoxStyle.YesNo, My.Resources.mensaje_grabarInformacion)
                 ' Validate pushes the focused editor's pending value into its binding, and EndEdit
                 ' then commits the current row. Without both, the last typed cell would not reach
                 ' Update.
@@ -102,7 +102,7 @@ Partial Public Class frmPharma360
             If oRetrieveSecurity.CheckSecurityPermission2("OperadorGeneralSistemaFunc") Then
                 ' Same confirm, commit and then save or reject sequence as the payment versions
                 ' save. Here it applies to DS_t_rangos_pagos_ADMIN.
-                Dim result As Integer = MsgBox(My.Resources.mensaje_consultaGrabarInformacion, 4, My.Resources.mensaje_grabarInformacion)
+                Dim result As Integer = MsgBox(My.Resources.mensaje_consultaGrabarInformacion, MsgBoxStyle.YesNo, My.Resources.mensaje_grabarInformacion)
                 Me.Validate()
                 Module_rutinasGlobalesPharma360.abrirP360WaitForm(My.Resources.mensaje_procesandoInformacion)
                 Me.Focus()
@@ -138,7 +138,7 @@ Partial Public Class frmPharma360
             Module_CapaAccesoDatos.registraLogConeccionyAccion(vg_usuario, "Proceso generación info base de presupuesto")
             If oRetrieveSecurity.CheckSecurityPermission2("OperadorGeneralSistemaFunc") Then
 
-                Dim result As Integer = MsgBox("Esta acción generará el DISTRIBUTIVO del presupuesto de " + vg_plan_version + " para año " & vg_plan_anio_generado & ", desde los años base seleccionados. Este proceso puede tardar un tiempo considerable, desea proceder?", 4, My.Resources.mensaje_grabarInformacion)
+                Dim result As Integer = MsgBox("Esta acción generará el DISTRIBUTIVO del presupuesto de " + vg_plan_version + " para año " & vg_plan_anio_generado & ", desde los años base seleccionados. Este proceso puede tardar un tiempo considerable, desea proceder?", MsgBoxStyle.YesNo, My.Resources.mensaje_grabarInformacion)
 
                 If (result = MsgBoxResult.Yes) Then
 
@@ -215,7 +215,7 @@ Partial Public Class frmPharma360
     Private Sub ToolStripbtngrabarParametrosyBases_Click(sender As Object, e As EventArgs)
         Try
             If oRetrieveSecurity.CheckSecurityPermission2("OperadorGeneralSistemaFunc") Then
-                Dim result As Integer = MsgBox(My.Resources.mensaje_consultaGrabarInformacion, 4, My.Resources.mensaje_grabarInformacion)
+                Dim result As Integer = MsgBox(My.Resources.mensaje_consultaGrabarInformacion, MsgBoxStyle.YesNo, My.Resources.mensaje_grabarInformacion)
                 Me.Validate()
                 Module_rutinasGlobalesPharma360.abrirP360WaitForm(My.Resources.mensaje_procesandoInformacion)
                 Me.Focus()
@@ -297,7 +297,7 @@ Partial Public Class frmPharma360
             ' written even when nothing is saved.
             Module_CapaAccesoDatos.registraLogConeccionyAccion(vg_usuario, "Grabó colaboradores")
             If oRetrieveSecurity.CheckSecurityPermission2("OperadorGeneralSistemaFunc") Then
-                Dim result As Integer = MsgBox(My.Resources.mensaje_consultaGrabarInformacion, 4, "Grabar Información Colaboradores")
+                Dim result As Integer = MsgBox(My.Resources.mensaje_consultaGrabarInformacion, MsgBoxStyle.YesNo, "Grabar Información Colaboradores")
                 ' Here the wait form opens before Validate and EndEdit, unlike the other save
                 ' handlers. The confirmation has already been answered at this point.
                 Module_rutinasGlobalesPharma360.abrirP360WaitForm(My.Resources.mensaje_procesandoInformacion)

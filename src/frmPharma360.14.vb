@@ -50,9 +50,7 @@ Partial Public Class frmPharma360
                 abrirP360WaitForm(My.Resources.mensaje_procesandoInformacion)
                 Focus()
                 TCLIDISTRIBBindingSource.EndEdit()
-                ' 6 is MsgBoxResult.Yes and 7 is MsgBoxResult.No; any other result leaves the
-                ' dataset untouched.
-                If R = 6 Then
+                If R = MsgBoxResult.Yes Then
                     T_CLIDISTRIBTableAdapter.Update(DS_t_clidistrib_ADMIN)
                     ' The combo catalogues are rebuilt after the save so lists elsewhere pick up
                     ' new or renamed clients and distributors.
@@ -62,7 +60,7 @@ Partial Public Class frmPharma360
                     despliegaAlertaP360(Me, My.Resources.mensaje_informacionGrabadaexitosamente,
                                         My.Resources.mensaje_informacionGrabadaexitosamenteDetalle,
                                         String.Empty, My.Resources.DataGrabada_icon32)
-                ElseIf R = 7 Then
+                ElseIf R = MsgBoxResult.No Then
                     DS_t_clidistrib_ADMIN.RejectChanges()
                 End If
                 cerrarP360WaitForm()

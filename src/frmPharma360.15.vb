@@ -62,9 +62,9 @@ Partial Public Class frmPharma360
                 ' DataTable. Without it, the last edited row would be missed by Update and
                 ' RejectChanges.
                 Me.TMEDICOXCAMPANASBindingSource.EndEdit()
-                ' MsgBox returns a MsgBoxResult, where 6 is Yes and 7 is No. With YesNo buttons no
-                ' other value can come back, so every answer takes one of the two branches.
-                If Rpta = 6 Then
+                ' With YesNo buttons MsgBox returns only Yes or No, so every answer takes one of the
+                ' two branches.
+                If Rpta = MsgBoxResult.Yes Then
                     Me.T_MEDICOXCAMPANASTableAdapter.Update(Me.DS_T_MEDICOXCAMPANAS)
                     ' After Update, the table is refilled from the database so the grid shows the
                     ' rows as stored. V_MEDICOXCAMPANAS is refilled too, so its grid reflects the
@@ -75,7 +75,7 @@ Partial Public Class frmPharma360
                     ' renaming the method changes the logged entry.
                     registraLogConeccionyAccion(vg_usuario, "Ejecutó el proceso de registro de información: " + System.Reflection.MethodBase.GetCurrentMethod().Name)
                     despliegaAlertaP360(Me, My.Resources.mensaje_informacionGrabadaexitosamente, My.Resources.mensaje_informacionGrabadaexitosamenteDetalle, String.Empty, My.Resources.DataGrabada_icon32)
-                ElseIf Rpta = 7 Then
+                ElseIf Rpta = MsgBoxResult.No Then
                     ' RejectChanges acts on the whole dataset, so every unsaved insert, edit and
                     ' delete in it is dropped, not only the current row.
                     Me.DS_T_MEDICOXCAMPANAS.RejectChanges()
@@ -109,14 +109,14 @@ Partial Public Class frmPharma360
                 abrirP360WaitForm(My.Resources.mensaje_procesandoInformacion)
                 Me.Focus()
                 Me.TPRESENTACIONESXSEGMENTORXBindingSource.EndEdit()
-                If Rpta = 6 Then
+                If Rpta = MsgBoxResult.Yes Then
                     ' Update sends the dataset's inserts, updates and deletes. The Fill after it
                     ' reloads the table so the grid matches what was stored.
                     Me.T_PRESENTACIONESXSEGMENTO_RXTableAdapter.Update(Me.DS_T_PRESENTACIONESXSEGMENTO_RX)
                     Me.T_PRESENTACIONESXSEGMENTO_RXTableAdapter.Fill(Me.DS_T_PRESENTACIONESXSEGMENTO_RX.T_PRESENTACIONESXSEGMENTO_RX)
                     registraLogConeccionyAccion(vg_usuario, "Ejecutó el proceso de registro de información: " + System.Reflection.MethodBase.GetCurrentMethod().Name)
                     despliegaAlertaP360(Me, My.Resources.mensaje_informacionGrabadaexitosamente, My.Resources.mensaje_informacionGrabadaexitosamenteDetalle, String.Empty, My.Resources.DataGrabada_icon32)
-                ElseIf Rpta = 7 Then
+                ElseIf Rpta = MsgBoxResult.No Then
                     Me.DS_T_PRESENTACIONESXSEGMENTO_RX.RejectChanges()
                 End If
                 cerrarP360WaitForm()
@@ -168,7 +168,7 @@ Partial Public Class frmPharma360
                 abrirP360WaitForm(My.Resources.mensaje_procesandoInformacion)
                 Me.Focus()
                 Me.TPRESENTACIONESXSEGMENTOBindingSource.EndEdit()
-                If Rpta = 6 Then
+                If Rpta = MsgBoxResult.Yes Then
                     ' This follows the same flow as the RX save but uses
                     ' DS_T_PRESENTACIONESXSEGMENTO. The two datasets are saved and rejected
                     ' independently.
@@ -176,7 +176,7 @@ Partial Public Class frmPharma360
                     Me.T_PRESENTACIONESXSEGMENTOTableAdapter.Fill(Me.DS_T_PRESENTACIONESXSEGMENTO.T_PRESENTACIONESXSEGMENTO)
                     registraLogConeccionyAccion(vg_usuario, "Ejecutó el proceso de registro de información: " + System.Reflection.MethodBase.GetCurrentMethod().Name)
                     despliegaAlertaP360(Me, My.Resources.mensaje_informacionGrabadaexitosamente, My.Resources.mensaje_informacionGrabadaexitosamenteDetalle, String.Empty, My.Resources.DataGrabada_icon32)
-                ElseIf Rpta = 7 Then
+                ElseIf Rpta = MsgBoxResult.No Then
                     Me.DS_T_PRESENTACIONESXSEGMENTO.RejectChanges()
                 End If
                 cerrarP360WaitForm()
@@ -235,7 +235,7 @@ Partial Public Class frmPharma360
                 abrirP360WaitForm(My.Resources.mensaje_procesandoInformacion)
                 Me.Focus()
                 Me.UsersBindingSource.EndEdit()
-                If Rpta = 6 Then
+                If Rpta = MsgBoxResult.Yes Then
                     ' Only DS_Users is written here. Groups and group options have their own
                     ' buttons and datasets.
                     Me.UsersTableAdapter.Update(Me.DS_Users)
@@ -246,7 +246,7 @@ Partial Public Class frmPharma360
                     ' the call sits in this helper.
                     registraLogConeccionyAccion(vg_usuario, "Ejecutó el proceso de registro de información: " + System.Reflection.MethodBase.GetCurrentMethod().Name)
                     despliegaAlertaP360(Me, My.Resources.mensaje_informacionGrabadaexitosamente, My.Resources.mensaje_informacionGrabadaexitosamenteDetalle, String.Empty, My.Resources.DataGrabada_icon32)
-                ElseIf Rpta = 7 Then
+                ElseIf Rpta = MsgBoxResult.No Then
                     Me.DS_Users.RejectChanges()
                 End If
                 cerrarP360WaitForm()
@@ -297,14 +297,14 @@ Partial Public Class frmPharma360
                 abrirP360WaitForm(My.Resources.mensaje_procesandoInformacion)
                 Me.Focus()
                 Me.SecurityRightAssignBindingSource.EndEdit()
-                If Rpta = 6 Then
+                If Rpta = MsgBoxResult.Yes Then
                     Me.SecurityRightAssignTableAdapter.Update(Me.DS_SecurityRightAssign)
                     ' The group options save reuses the user security refresh rather than
                     ' refilling only DS_SecurityRightAssign.
                     refrescarInformacionSeguridadUsuarios()
                     registraLogConeccionyAccion(vg_usuario, "Ejecutó el proceso de registro de información: " + System.Reflection.MethodBase.GetCurrentMethod().Name)
                     despliegaAlertaP360(Me, My.Resources.mensaje_informacionGrabadaexitosamente, My.Resources.mensaje_informacionGrabadaexitosamenteDetalle, String.Empty, My.Resources.DataGrabada_icon32)
-                ElseIf Rpta = 7 Then
+                ElseIf Rpta = MsgBoxResult.No Then
                     ' Answering No drops every pending change in DS_SecurityRightAssign, including
                     ' the cell committed just before.
                     Me.DS_SecurityRightAssign.RejectChanges()
@@ -334,13 +334,13 @@ Partial Public Class frmPharma360
                 abrirP360WaitForm(My.Resources.mensaje_procesandoInformacion)
                 Me.Focus()
                 Me.SecurityGroupsBindingSource.EndEdit()
-                If Rpta = 6 Then
+                If Rpta = MsgBoxResult.Yes Then
                     Me.SecurityGroupsTableAdapter.Update(Me.DS_SecurityGroups)
                     ' Saving groups also reloads through the same user security refresh.
                     refrescarInformacionSeguridadUsuarios()
                     registraLogConeccionyAccion(vg_usuario, "Ejecutó el proceso de registro de información: " + System.Reflection.MethodBase.GetCurrentMethod().Name)
                     despliegaAlertaP360(Me, My.Resources.mensaje_informacionGrabadaexitosamente, My.Resources.mensaje_informacionGrabadaexitosamenteDetalle, String.Empty, My.Resources.DataGrabada_icon32)
-                ElseIf Rpta = 7 Then
+                ElseIf Rpta = MsgBoxResult.No Then
                     Me.DS_SecurityGroups.RejectChanges()
                 End If
                 cerrarP360WaitForm()

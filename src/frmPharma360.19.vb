@@ -81,10 +81,10 @@ Partial Public Class frmPharma360
                 Me.Focus()
                 Me.UsersBindingSource.EndEdit()
 
-                ' MsgBox returns 6 for Yes and 7 for No (the MsgBoxResult values). The YesNo style
+                ' MsgBox returns Yes or No: the YesNo style
                 ' allows no other result. Choosing No calls RejectChanges, which discards every
                 ' pending edit in DS_Users, not only the password change.
-                If valorRetornoMensajeOpcion = 6 Then
+                If valorRetornoMensajeOpcion = MsgBoxResult.Yes Then
 
                     ' The stored value is GenerateSHA512String applied to the default-password
                     ' resource. It is written into the password cell of the focused row only.
@@ -108,7 +108,7 @@ Partial Public Class frmPharma360
 
                     despliegaAlertaP360(Me, My.Resources.mensaje_informacionGrabadaexitosamente, My.Resources.mensaje_informacionGrabadaexitosamenteDetalle, String.Empty, My.Resources.DataGrabada_icon32)
 
-                ElseIf valorRetornoMensajeOpcion = 7 Then
+                ElseIf valorRetornoMensajeOpcion = MsgBoxResult.No Then
                     'no
                     DS_Users.RejectChanges()
                 End If
@@ -422,14 +422,14 @@ Partial Public Class frmPharma360
 
                 ' Yes sends all pending brick rows to the database through the adapter. There is
                 ' no reload afterwards, so the grid keeps the local rows as they were saved.
-                If valorRetornoMensajeOpcion = 6 Then
+                If valorRetornoMensajeOpcion = MsgBoxResult.Yes Then
                     'si
                     T_BRICK_DDDTableAdapter.Update(Me.DS_T_BRICK_DDD)
                     registraLogConeccionyAccion(vg_usuario, "Ejecutó el proceso de registro de información: " & System.Reflection.MethodBase.GetCurrentMethod().Name)
 
                     despliegaAlertaP360(Me, My.Resources.mensaje_informacionGrabadaexitosamente, My.Resources.mensaje_informacionGrabadaexitosamenteDetalle, String.Empty, My.Resources.DataGrabada_icon32)
 
-                ElseIf valorRetornoMensajeOpcion = 7 Then
+                ElseIf valorRetornoMensajeOpcion = MsgBoxResult.No Then
                     'no
                     DS_T_BRICK_DDD.RejectChanges()
                 End If

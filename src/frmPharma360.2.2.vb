@@ -213,7 +213,7 @@ Partial Public Class frmPharma360
             Dim R As Integer = MsgBox(My.Resources.mensaje_consultaGrabarInformacion, MsgBoxStyle.YesNo, My.Resources.mensaje_grabarInformacion)
             Validate()
             abrirP360WaitForm(My.Resources.mensaje_procesandoInformacion)
-            If R = 6 Then
+            If R = MsgBoxResult.Yes Then
                 Focus()
                 Me.T_TRAZANDO_METAS_PRESCRIPCIONESTableAdapter.Update(Me.DS_T_TRAZANDO_METAS_PRESCRIPCIONES)
                 ' Reloading after Update makes the grid show the rows as they are stored after the
@@ -224,7 +224,7 @@ Partial Public Class frmPharma360
                 despliegaAlertaP360(Me, My.Resources.mensaje_informacionGrabadaexitosamente,
                                     My.Resources.mensaje_informacionGrabadaexitosamenteDetalle,
                                      String.Empty, My.Resources.DataGrabada_icon32)
-            ElseIf R = 7 Then
+            ElseIf R = MsgBoxResult.No Then
                 DS_T_TRAZANDO_METAS_PRESCRIPCIONES.RejectChanges()
             End If
         Catch ex As SqlClient.SqlException
@@ -292,7 +292,7 @@ Partial Public Class frmPharma360
                 Focus()
                 ' EndEdit commits the row being edited in the binding source so Update sees it.
                 TCAMPANASPANELMEDICOBindingSource.EndEdit()
-                If R = 6 Then
+                If R = MsgBoxResult.Yes Then
                     Me.T_CAMPANAS_PANELMEDICOTableAdapter.Update(Me.DS_T_CAMPANAS_PANELMEDICO)
                     ' Dependent prescription-productivity data is rebuilt only after a successful
                     ' Update. A failure skips it and the log entry.
@@ -301,7 +301,7 @@ Partial Public Class frmPharma360
                     despliegaAlertaP360(Me, My.Resources.mensaje_informacionGrabadaexitosamente,
                                         My.Resources.mensaje_informacionGrabadaexitosamenteDetalle,
                                         String.Empty, My.Resources.DataGrabada_icon32)
-                ElseIf R = 7 Then
+                ElseIf R = MsgBoxResult.No Then
                     DS_T_CAMPANAS_PANELMEDICO.RejectChanges()
                 End If
                 cerrarP360WaitForm()

@@ -23,7 +23,6 @@ Partial Public Class frmPharma360
             If oRetrieveSecurity.CheckSecurityPermission2("OperadorGeneralSistemaFunc") Then
 
                 Dim pregunta As Integer
-                ' MsgBox returns a MsgBoxResult as an integer: 6 is Yes and 7 is No.
                 pregunta = MsgBox(My.Resources.mensaje_consultaGrabarInformacion, MsgBoxStyle.YesNo, My.Resources.mensaje_grabarInformacion)
 
                 Validate()
@@ -34,7 +33,7 @@ Partial Public Class frmPharma360
                 ' last change would be missing from Update.
                 Me.TCORRESPONDENCIAPOBLACIONXDISTRIBUIDORBindingSource.EndEdit()
 
-                If pregunta = 6 Then
+                If pregunta = MsgBoxResult.Yes Then
                     ' Actualiza usando el TableAdapter
                     T_CORRESPONDENCIA_POBLACION_X_DISTRIBUIDORTableAdapter.Update(DS_t_correspondencia_poblacion_x_distribuidor)
 
@@ -43,7 +42,7 @@ Partial Public Class frmPharma360
                     registraLogConeccionyAccion(vg_usuario, "Ejecutó el proceso de registro de información: " & System.Reflection.MethodBase.GetCurrentMethod().Name)
 
                     despliegaAlertaP360(Me, My.Resources.mensaje_informacionGrabadaexitosamente, My.Resources.mensaje_informacionGrabadaexitosamenteDetalle, String.Empty, My.Resources.DataGrabada_icon32)
-                ElseIf pregunta = 7 Then
+                ElseIf pregunta = MsgBoxResult.No Then
                     ' Discards every pending change in the DataSet, not only the current row. The
                     ' grid goes back to the last loaded or saved values.
                     DS_t_correspondencia_poblacion_x_distribuidor.RejectChanges()
@@ -85,7 +84,7 @@ Partial Public Class frmPharma360
 
                 Me.TPOBLACIONBindingSource1.EndEdit()
 
-                If pregunta = 6 Then
+                If pregunta = MsgBoxResult.Yes Then
                     T_POBLACIONTableAdapter.Update(DS_poblacion_ADM)
                     ' These run only after Update returns without error. If they throw, the rows Update
                     ' already wrote stay saved.
@@ -96,7 +95,7 @@ Partial Public Class frmPharma360
 
                     despliegaAlertaP360(Me, My.Resources.mensaje_informacionGrabadaexitosamente, My.Resources.mensaje_informacionGrabadaexitosamenteDetalle, String.Empty, My.Resources.DataGrabada_icon32)
 
-                ElseIf pregunta = 7 Then
+                ElseIf pregunta = MsgBoxResult.No Then
                     DS_poblacion_ADM.RejectChanges()
                 End If
 
@@ -188,7 +187,7 @@ Partial Public Class frmPharma360
 
                 Me.TLINEASBindingSource3.EndEdit()
 
-                If pregunta = 6 Then
+                If pregunta = MsgBoxResult.Yes Then
                     ' Actualiza usando el TableAdapter
                     T_LINEASTableAdapter1.Update(DS_lineas_ADM)
 
@@ -199,7 +198,7 @@ Partial Public Class frmPharma360
 
                     despliegaAlertaP360(Me, My.Resources.mensaje_informacionGrabadaexitosamente, My.Resources.mensaje_informacionGrabadaexitosamenteDetalle, String.Empty, My.Resources.DataGrabada_icon32)
 
-                ElseIf pregunta = 7 Then
+                ElseIf pregunta = MsgBoxResult.No Then
                     DS_lineas_ADM.RejectChanges()
                 End If
 
@@ -239,14 +238,14 @@ Partial Public Class frmPharma360
 
                 Me.TSEGMENTOSBindingSource.EndEdit()
 
-                If pregunta = 6 Then
+                If pregunta = MsgBoxResult.Yes Then
                     T_SEGMENTOSTableAdapter.Update(DS_Segmentos_ADMIN)
 
                     registraLogConeccionyAccion(vg_usuario, "Ejecutó el proceso de registro de información: " & System.Reflection.MethodBase.GetCurrentMethod().Name)
 
                     despliegaAlertaP360(Me, My.Resources.mensaje_informacionGrabadaexitosamente, My.Resources.mensaje_informacionGrabadaexitosamenteDetalle, String.Empty, My.Resources.DataGrabada_icon32)
 
-                ElseIf pregunta = 7 Then
+                ElseIf pregunta = MsgBoxResult.No Then
                     DS_Segmentos_ADMIN.RejectChanges()
                 End If
 
@@ -319,14 +318,14 @@ Partial Public Class frmPharma360
 
                 Me.TPESOPRODUCTOSBindingSource.EndEdit()
 
-                If pregunta = 6 Then
+                If pregunta = MsgBoxResult.Yes Then
                     T_PESO_PRODUCTOSTableAdapter.Update(DS_t_peso_productos)
 
                     registraLogConeccionyAccion(vg_usuario, "Ejecutó el proceso de registro de información: " & System.Reflection.MethodBase.GetCurrentMethod().Name)
 
                     despliegaAlertaP360(Me, My.Resources.mensaje_informacionGrabadaexitosamente, My.Resources.mensaje_informacionGrabadaexitosamenteDetalle, String.Empty, My.Resources.DataGrabada_icon32)
 
-                ElseIf pregunta = 7 Then
+                ElseIf pregunta = MsgBoxResult.No Then
                     DS_t_peso_productos.RejectChanges()
                 End If
 
@@ -366,7 +365,7 @@ Partial Public Class frmPharma360
 
                 Me.TTABLAPAGOSBindingSource1.EndEdit()
 
-                If pregunta = 6 Then
+                If pregunta = MsgBoxResult.Yes Then
                     ' Actualiza usando el TableAdapter
                     T_TABLA_PAGOSTableAdapter1.Update(DS_t_tabla_pagos_ADMIN)
 
@@ -374,7 +373,7 @@ Partial Public Class frmPharma360
 
                     despliegaAlertaP360(Me, My.Resources.mensaje_informacionGrabadaexitosamente, My.Resources.mensaje_informacionGrabadaexitosamenteDetalle, String.Empty, My.Resources.DataGrabada_icon32)
 
-                ElseIf pregunta = 7 Then
+                ElseIf pregunta = MsgBoxResult.No Then
                     DS_t_tabla_pagos_ADMIN.RejectChanges()
                 End If
 

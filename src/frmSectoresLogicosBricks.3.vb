@@ -70,7 +70,6 @@ Partial Public Class frmSectoresLogicosBricks
         Try
             If (oRetrieveSecurity.CheckSecurityPermission2("OperadorGeneralSistemaFunc")) Then
                 ' The answer is collected first; Validate and EndEdit then run whatever it is.
-                ' MsgBox returns 6 for Yes and 7 for No.
                 Dim resp As Integer = MsgBox(My.Resources.mensaje_consultaGrabarInformacion, MsgBoxStyle.YesNo, My.Resources.mensaje_grabarInformacion)
                 Validate()
                 abrirP360WaitForm(My.Resources.mensaje_procesandoInformacion)
@@ -79,14 +78,14 @@ Partial Public Class frmSectoresLogicosBricks
                 ' Commits the current grid edit into the dataset, so Update saves it or
                 ' RejectChanges discards it.
                 Me.TSECTORBRICKBindingSource.EndEdit()
-                If (resp = 6) Then '#Boton Yes
+                If (resp = MsgBoxResult.Yes) Then '#Boton Yes
                     Me.T_SECTOR_BRICKTableAdapter.Update(Me.DS_T_SECTOR_BRICK)
                     refrescarDatos()
                     ' The logged text includes the method name through reflection, so renaming
                     ' this handler changes the log entries.
                     registraLogConeccionyAccion(vg_usuario, "Ejecutó el proceso de registro de información: " + System.Reflection.MethodBase.GetCurrentMethod().Name)
                     despliegaAlertaP360(Me, My.Resources.mensaje_informacionGrabadaexitosamente, My.Resources.mensaje_informacionGrabadaexitosamenteDetalle, String.Empty, My.Resources.DataGrabada_icon32)
-                ElseIf (resp = 7) Then '#Boton No
+                ElseIf (resp = MsgBoxResult.No) Then '#Boton No
                     ' Discards every unsaved change in the dataset, not only the current row.
                     Me.DS_T_SECTOR_BRICK.RejectChanges()
                 End If
@@ -139,7 +138,7 @@ Partial Public Class frmSectoresLogicosBricks
                     Exit Sub
                 End If
                 Dim resp As Integer = MsgBox(My.Resources.mensaje_copiarBricksDesdePoblacionaSectorLogico, MsgBoxStyle.YesNo, My.Resources.mensaje_alertaEjecucionProceso)
-                If (resp = 6) Then '#Boton Yes
+                If (resp = MsgBoxResult.Yes) Then '#Boton Yes
 
                     abrirP360WaitForm(My.Resources.mensaje_recopilandoInformacion)
 
@@ -149,7 +148,7 @@ Partial Public Class frmSectoresLogicosBricks
                     refrescarDatos()
                     cerrarP360WaitForm()
 
-                ElseIf (resp = 7) Then '#Boton No
+                ElseIf (resp = MsgBoxResult.No) Then '#Boton No
                     ' Only DS_T_BRICKSXSECTOR is rolled back here; edits in DS_T_SECTOR_BRICK are
                     ' kept.
                     Me.DS_T_BRICKSXSECTOR.RejectChanges()
