@@ -187,7 +187,7 @@ Partial Public Class UserControlAnaliticsBIP360
     ''' Opens the management sales rotation report. Its preview and description resources are also
     ''' used by the productivity handler.
     ''' </summary>
-    Private Sub NavBar_Item_ReporteGerencialtasRot_LinkClicked(sender As Object, e As DevExpress.XtraNavBar.NavBarLinkEventArgs) Handles NavBar_Item_ReporteGerencialVentasRotacion.LinkClicked
+    Private Sub NavBar_Item_ReporteGerencialVentasRotacion_LinkClicked(sender As Object, e As DevExpress.XtraNavBar.NavBarLinkEventArgs) Handles NavBar_Item_ReporteGerencialVentasRotacion.LinkClicked
         Try
             'parametros de ejecución del reporte
             v_nombreReporteAnaliticsBI = My.Resources.recurso_reporte_Gerencial_nombre 'especifico del reporte para interface de usuario

@@ -94,8 +94,8 @@ Partial Public Class XtraReport_Cyritia2
 
             ' Carga de datos para sección de Evolución Ventas por Regional
             ' ----------------------------------------------------------------
-            Dim TablaFiltrosEspecificosDataSEerra As DataTable = ObtieneTabladeFiltrosSolodeCampoFiltrado(tablaFiltrosSeleccionadosenUserControlAnaliticsBIP360, "region", "SIERRA")
-            Me.SP_GetFactReporteSELLINPeriodosTableAdapter.Fill(Me.oDS_SP_GetFactReporteSELLINPeriodos_MAT_xRegionSierraProductoFecha.SP_GetFactReporteSELLINPeriodos, v_fechaCorteReporte, "MAT", String.Empty, "producto,fecha_ord", TablaFiltrosEspecificosDataSEerra)
+            Dim TablaFiltrosEspecificosDataSierra As DataTable = ObtieneTabladeFiltrosSolodeCampoFiltrado(tablaFiltrosSeleccionadosenUserControlAnaliticsBIP360, "region", "SIERRA")
+            Me.SP_GetFactReporteSELLINPeriodosTableAdapter.Fill(Me.oDS_SP_GetFactReporteSELLINPeriodos_MAT_xRegionSierraProductoFecha.SP_GetFactReporteSELLINPeriodos, v_fechaCorteReporte, "MAT", String.Empty, "producto,fecha_ord", TablaFiltrosEspecificosDataSierra)
 
             Dim TablaFiltrosEspecificosDataCosta As DataTable = ObtieneTabladeFiltrosSolodeCampoFiltrado(tablaFiltrosSeleccionadosenUserControlAnaliticsBIP360, "region", "COSTA")
             Me.SP_GetFactReporteSELLINPeriodosTableAdapter.Fill(Me.oDS_SP_GetFactReporteSELLINPeriodos_MAT_xRegionCostaProductoFecha.SP_GetFactReporteSELLINPeriodos, v_fechaCorteReporte, "MAT", String.Empty, "producto,fecha_ord", TablaFiltrosEspecificosDataCosta)
