@@ -12,7 +12,7 @@ Partial Public Class XtraReport_Gerencial
     ''' plan for the rows behind each cell. Subtotals and grand totals are therefore recomputed from
     ''' raw rows, not averaged from child percentages.
     ''' </summary>
-    Private Sub XrPivotGrid_VentaDirectaProducto_CustomSummary(sender As Object, e As DevExpress.XtraReports.UI.PivotGrid.PivotGridCustomSummaryEventArgs) Handles XrPivotGrid_VentaDirectaMes.CustomSummary
+    Private Sub XrPivotGrid_VentaDirectaMes_CustomSummary(sender As Object, e As DevExpress.XtraReports.UI.PivotGrid.PivotGridCustomSummaryEventArgs) Handles XrPivotGrid_VentaDirectaMes.CustomSummary
         Try
             ' Any other data field returns here and keeps its own summary.
             If Not (e.DataField Is calcCUMP_mesVTA Or e.DataField Is calcCUMPmes_mesVTA) Then
@@ -73,7 +73,7 @@ Partial Public Class XtraReport_Gerencial
     ''' Same compliance ratio for direct sales by product: year-to-date in calcCump_prodVTA, month
     ''' in calcCumpMES_prodVTA.
     ''' </summary>
-    Private Sub XrPivotGrid_VentaDirectaProducto_CustomSummary_1(sender As Object, e As DevExpress.XtraReports.UI.PivotGrid.PivotGridCustomSummaryEventArgs) Handles XrPivotGrid_VentaDirectaProducto.CustomSummary
+    Private Sub XrPivotGrid_VentaDirectaProducto_CustomSummary(sender As Object, e As DevExpress.XtraReports.UI.PivotGrid.PivotGridCustomSummaryEventArgs) Handles XrPivotGrid_VentaDirectaProducto.CustomSummary
         Try
             If Not (e.DataField Is calcCump_prodVTA Or e.DataField Is calcCumpMES_prodVTA) Then
                 Return

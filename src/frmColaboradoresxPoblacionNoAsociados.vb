@@ -60,7 +60,7 @@ Public Class frmColaboradoresxPoblacionNoAsociados
     End Sub
 
 
-    Private Sub GridControl1_Click(sender As Object, e As EventArgs) Handles GridControl_PoblacionesNoasociadas.Click
+    Private Sub GridControl_PoblacionesNoasociadas_Click(sender As Object, e As EventArgs) Handles GridControl_PoblacionesNoasociadas.Click
         Dim v_Data As DataRow = Me.GridViewPoblacionesNoasociadas.GetDataRow(Me.GridViewPoblacionesNoasociadas.FocusedRowHandle)
         If v_Data Is Nothing Then Exit Sub
         Dim v_cod_poblacion As String = v_Data.Item(0)
