@@ -31,9 +31,8 @@ Public Class frmActualizacionCodigosItems
 
                 Dim ressult As Integer = MsgBox("Esta acción actualizará el Item: " & Me.cmb_codigoItemActual.Text & ", con el código " & Me.TextBox_codigoItemNuevo.Text & " desea proceder?", vbYesNo, My.Resources.mensaje_grabarInformacion)
 
-                ' 6 is the Yes answer of a vbYesNo prompt. Any other answer leaves the data
-                ' untouched.
-                If ressult = 6 Then
+                ' Any other answer leaves the data untouched.
+                If ressult = vbYes Then
                     Dim contador As Integer = 0
 
                     ' The code sent is ITEM_COD (the ValueMember), not the DESCRIPCION_COMPLETA

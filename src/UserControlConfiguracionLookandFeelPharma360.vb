@@ -366,9 +366,8 @@ Public Class UserControlConfiguracionLookandFeelPharma360
                 End If
 
                 v_operadorDialogResult = MsgBox($"¿Desea establecer a la plantilla {v_plantillaLookAndFeelVigenteP360_Provisional} como el Look and Feel de la plataforma P360° para futuras sesiones?", MsgBoxStyle.YesNo, $"{My.Resources.mensaje_grabarInformacion}")
-                ' MsgBox returns MsgBoxResult, where 6 is Yes and 7 is No. With MsgBoxStyle.YesNo
-                ' these are the only two results, and No does nothing.
-                If v_operadorDialogResult = 6 Then
+                ' With MsgBoxStyle.YesNo, Yes and No are the only two results, and No does nothing.
+                If v_operadorDialogResult = MsgBoxResult.Yes Then
 
                     abrirP360WaitForm($"{My.Resources.mensaje_procesandoInformacion}")
 
@@ -397,7 +396,7 @@ Public Class UserControlConfiguracionLookandFeelPharma360
                                     My.Resources.appearance_icon_32)
 
                     End With
-                ElseIf v_operadorDialogResult = 7 Then
+                ElseIf v_operadorDialogResult = MsgBoxResult.No Then
 
 
                 End If
@@ -435,7 +434,7 @@ Public Class UserControlConfiguracionLookandFeelPharma360
 
                 v_operadorDialogResult = MsgBox($"¿Desea establecer esta configuración de colores para la generación de los dashboards?, esta configuración se establecerá como vigente en la plataforma P360°", MsgBoxStyle.YesNo, $"{My.Resources.mensaje_grabarInformacion}")
 
-                If v_operadorDialogResult = 6 Then
+                If v_operadorDialogResult = MsgBoxResult.Yes Then
 
                     ' The values come from the vg_ globals kept by the picker handlers, not from
                     ' the pickers themselves. A custom colour shown in a picker is therefore not
@@ -477,7 +476,7 @@ Public Class UserControlConfiguracionLookandFeelPharma360
                                 My.Resources.appearance_icon_32)
 
 
-                ElseIf v_operadorDialogResult = 7 Then
+                ElseIf v_operadorDialogResult = MsgBoxResult.No Then
 
 
                 End If

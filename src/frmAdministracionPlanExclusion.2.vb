@@ -95,7 +95,6 @@ Partial Public Class frmAdministracionPlanExclusion
     Private Sub btngrabarDetallePlanExclusion_Click(sender As Object, e As EventArgs) Handles btngrabarDetallePlanExclusion.Click
         Try
             Dim iResultado As Int32
-            ' MsgBox returns 6 for Yes and 7 for No, and those values are tested further down.
             iResultado = MsgBox(My.Resources.mensaje_consultaGrabarInformacion, MsgBoxStyle.YesNo, My.Resources.mensaje_grabarInformacion)
 
             ' Validation and ending the edit run whatever the answer. A row still being typed is
@@ -108,7 +107,7 @@ Partial Public Class frmAdministracionPlanExclusion
             ' source, and UpdateAll would not send it.
             T_PLANEXCLUSION_ITEMSBindingSource.EndEdit()
 
-            If iResultado = 6 Then
+            If iResultado = MsgBoxResult.Yes Then
                 ' The log entry and the success alert follow only if UpdateAll returns without an
                 ' exception.
                 Me.TableAdapterManager.UpdateAll(Me.MasterDetailExclusionesDataSet)
@@ -116,7 +115,7 @@ Partial Public Class frmAdministracionPlanExclusion
                 despliegaAlertaP360(Me, My.Resources.mensaje_informacionGrabadaexitosamente, My.Resources.mensaje_informacionGrabadaexitosamenteDetalle, String.Empty, My.Resources.DataGrabada_icon32)
             End If
 
-            If iResultado = 7 Then
+            If iResultado = MsgBoxResult.No Then
                 ' Answering No discards every pending change in both plans and items, not only the
                 ' current row.
                 Me.MasterDetailExclusionesDataSet.RejectChanges()

@@ -114,20 +114,19 @@ Public Class frmCyvetixCostosVentas
     Private Sub bnGrabarInformacionNURCostoVentas_Click(sender As Object, e As EventArgs) Handles bnGrabarInformacionNURCostoVentas.Click
         Dim vlv_mensajeConfirmacion As Integer
         Try
-            ' MsgBoxStyle.YesNo returns 6 for Yes and 7 for No. The answer is only evaluated after
-            ' the pending edit is committed below.
+            ' The answer is only evaluated after the pending edit is committed below.
             vlv_mensajeConfirmacion = MsgBox("¿Desea Grabar los cambios efectuados? ", MsgBoxStyle.YesNo, My.Resources.mensaje_grabarInformacion)
             Me.Validate()
             Call abrirP360WaitForm(My.Resources.mensaje_procesandoInformacion)
             ' Commits the cell being edited to the DataSet whatever the answer. On No,
             ' RejectChanges then discards it together with every other unsaved change.
             Me.TNURYCOSTOVENTASBindingSource.EndEdit()
-            If vlv_mensajeConfirmacion = 6 Then 'SÍ
+            If vlv_mensajeConfirmacion = MsgBoxResult.Yes Then 'SÍ
                 ' Sends all pending inserts, updates and deletes of the table in one Update call.
                 Me.T_NUR_Y_COSTO_VENTASTableAdapter.Update(Me.DS_CyvetixCostodeVentas)
                 Call Module_CapaAccesoDatos.registraLogConeccionyAccion(vg_usuario, "Ejecutó el proceso de registro de información: " & System.Reflection.MethodBase.GetCurrentMethod.Name)
                 Call despliegaAlertaP360(Me, My.Resources.mensaje_informacionGrabadaexitosamente, My.Resources.mensaje_informacionGrabadaexitosamenteDetalle, String.Empty, My.Resources.DataGrabada_icon32)
-            ElseIf vlv_mensajeConfirmacion = 7 Then 'NO
+            ElseIf vlv_mensajeConfirmacion = MsgBoxResult.No Then 'NO
                 Me.DS_CyvetixCostodeVentas.RejectChanges()
             End If
             Call cerrarP360WaitForm()
@@ -238,7 +237,7 @@ Public Class frmCyvetixCostosVentas
             vlv_mensajeConfirmacion = MsgBox(vlv_titulo, MsgBoxStyle.YesNoCancel, "Sincronizar SKUs.")
             ' The dialog is YesNoCancel. Anything other than Yes (6) leaves without changes, and
             ' the wait form is not opened in that case.
-            If vlv_mensajeConfirmacion <> 6 Then
+            If vlv_mensajeConfirmacion <> MsgBoxResult.Yes Then
                 Exit Sub
             Else
                 Call abrirP360WaitForm("Sincronización de los SKUs para determinar los costos de Venta y NUR...")
@@ -287,7 +286,7 @@ Public Class frmCyvetixCostosVentas
         Try
             If Not String.IsNullOrEmpty(v_anioBaseNURS) Then
                 Dim vlv_mensajeConfirmacion As Integer = MsgBox("Usted va a actualizar la información del " & vlv_Costo & ", para todo el año " & v_anioBaseNURS & ", tomando como base la información registrada en el campo '" & "NUR Sell IN ($)" & "'. ¿Este cambio es irreversible y actualizará la información manual, desea proceder?", MsgBoxStyle.YesNo, My.Resources.mensaje_grabarInformacion)
-                If vlv_mensajeConfirmacion = 6 Then 'SÍ
+                If vlv_mensajeConfirmacion = MsgBoxResult.Yes Then 'SÍ
                     Call abrirP360WaitForm(My.Resources.mensaje_procesandoInformacion)
                     Call Module_CapaAccesoDatos.registraLogConeccionyAccion(vg_usuario, "Actualizó la información de " & vlv_Costo & ", del año: " & v_anioBaseNURS & "tomando como base la información registrada en el campo '" & "Costo de ventas ($)" & "'")
                     ' The column name is passed as text. It must match a column that
@@ -296,7 +295,7 @@ Public Class frmCyvetixCostosVentas
                     Call preparaInformacion(v_anioBaseNURS)
                     Call cerrarP360WaitForm()
                     despliegaAlertaP360(Me, My.Resources.mensaje_procesamientoCorrecto, "Se ha actualizado satisfactoriamente la información del " & vlv_Costo, String.Empty, My.Resources.info_icon32)
-                ElseIf vlv_mensajeConfirmacion = 7 Then 'NO
+                ElseIf vlv_mensajeConfirmacion = MsgBoxResult.No Then 'NO
                 End If
             Else
                 despliegaAlertaP360yMessageBox(Me, My.Resources.mensaje_alertaEjecucionProceso, "No es posibe efectuar configuración, seleccione un periodo válida", String.Empty, "Informacion")
@@ -324,14 +323,14 @@ Public Class frmCyvetixCostosVentas
         Try
             If Not String.IsNullOrEmpty(v_anioBaseNURS) Then
                 Dim vlv_mensajeConfirmacion As Integer = MsgBox("Usted va a actualizar la información del " & vlv_NURPresupuesto & ", para todo el año " & v_anioBaseNURS & ", tomando como base la información registrada en el campo '" & "NUR Sell IN ($)" & "'. ¿Este cambio es irreversible y actualizará la información manual, desea proceder?", MsgBoxStyle.YesNo, My.Resources.mensaje_grabarInformacion)
-                If vlv_mensajeConfirmacion = 6 Then 'SÍ
+                If vlv_mensajeConfirmacion = MsgBoxResult.Yes Then 'SÍ
                     Call abrirP360WaitForm(My.Resources.mensaje_procesandoInformacion)
                     Call Module_CapaAccesoDatos.registraLogConeccionyAccion(vg_usuario, "Actualizó la información de " & vlv_NURPresupuesto & ", del año: " & v_anioBaseNURS & "tomando como base la información registrada en el campo '" & "Costo de ventas ($)" & "'")
                     Call DB_ActualizarValoresNURBasadoenNURSelIN(vlv_columnaÁctualizarNUR, Me.v_anioBaseNURS)
                     Call preparaInformacion(v_anioBaseNURS)
                     Call cerrarP360WaitForm()
                     despliegaAlertaP360(Me, My.Resources.mensaje_procesamientoCorrecto, "Se ha actualizado satisfactoriamente la información del " & vlv_NURPresupuesto, String.Empty, My.Resources.info_icon32)
-                ElseIf vlv_mensajeConfirmacion = 7 Then 'NO
+                ElseIf vlv_mensajeConfirmacion = MsgBoxResult.No Then 'NO
                 End If
             Else
                 despliegaAlertaP360yMessageBox(Me, My.Resources.mensaje_alertaEjecucionProceso, "No es posibe efectuar configuración, seleccione un periodo válida", String.Empty, "Informacion")
@@ -359,14 +358,14 @@ Public Class frmCyvetixCostosVentas
         Try
             If Not String.IsNullOrEmpty(v_anioBaseNURS) Then
                 Dim vlv_mensajeConfirmacion As Integer = MsgBox("Usted va a actualizar la información del " & vlv_NURSellOUTandStock & ", para todo el año " & v_anioBaseNURS & ", tomando como base la información registrada en el campo '" & "NUR Sell IN ($)" & "'. ¿Este cambio es irreversible y actualizará la información manual, desea proceder?", MsgBoxStyle.YesNo, My.Resources.mensaje_grabarInformacion)
-                If vlv_mensajeConfirmacion = 6 Then 'SÍ
+                If vlv_mensajeConfirmacion = MsgBoxResult.Yes Then 'SÍ
                     Call abrirP360WaitForm(My.Resources.mensaje_procesandoInformacion)
                     Call Module_CapaAccesoDatos.registraLogConeccionyAccion(vg_usuario, "Actualizó la información de " & vlv_NURSellOUTandStock & ", del año: " & v_anioBaseNURS & "tomando como base la información registrada en el campo '" & "Costo de ventas ($)" & "'")
                     Call DB_ActualizarValoresNURBasadoenNURSelIN(vlv_columnaÁctualizarNUR, Me.v_anioBaseNURS)
                     Call preparaInformacion(v_anioBaseNURS)
                     Call cerrarP360WaitForm()
                     despliegaAlertaP360(Me, My.Resources.mensaje_procesamientoCorrecto, "Se ha actualizado satisfactoriamente la información del " & vlv_NURSellOUTandStock, String.Empty, My.Resources.info_icon32)
-                ElseIf vlv_mensajeConfirmacion = 7 Then 'NO
+                ElseIf vlv_mensajeConfirmacion = MsgBoxResult.No Then 'NO
                 End If
             Else
                 despliegaAlertaP360yMessageBox(Me, My.Resources.mensaje_alertaEjecucionProceso, "No es posibe efectuar configuración, seleccione un periodo válida", String.Empty, "Informacion")

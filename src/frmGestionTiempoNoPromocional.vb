@@ -139,9 +139,8 @@ Public Class frmGestionTiempoNoPromocional
                 abrirP360WaitForm(My.Resources.mensaje_procesandoInformacion)
                 TDIASVACACIONESAUSENCIASBindingSource.EndEdit()
 
-                ' 6 and 7 are the MsgBoxResult values for Yes and No. Any other answer skips both
-                ' branches but still reloads the data.
-                If response = 6 Then
+                ' Any other answer skips both branches but still reloads the data.
+                If response = MsgBoxResult.Yes Then
 
 
                     ' Every added or modified row gets the current time and user as its approval
@@ -166,7 +165,7 @@ Public Class frmGestionTiempoNoPromocional
                                         My.Resources.mensaje_informacionGrabadaexitosamenteDetalle,
                                         String.Empty, My.Resources.DataGrabada_icon32)
 
-                ElseIf response = 7 Then
+                ElseIf response = MsgBoxResult.No Then
 
                     ' RejectChanges drops added rows, restores deleted ones and reverts edited
                     ' values across the whole dataset.

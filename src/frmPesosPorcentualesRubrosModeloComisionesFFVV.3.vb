@@ -114,13 +114,12 @@ Partial Public Class frmPesosPorcentualesRubrosModeloComisionesFFVV
                 Me.Validate()
                 abrirP360WaitForm(My.Resources.mensaje_procesandoInformacion)
                 Me.TPESOSRELATIVOSINCENTIVOSCOLABORADORXSEGMENTOBindingSource.EndEdit()
-                ' 6 and 7 are the Visual Basic MsgBoxResult values for Yes and No. Any other
-                ' result leaves the pending changes in the dataset untouched.
-                If msgBoxResult = 6 Then
+                ' Any other result leaves the pending changes in the dataset untouched.
+                If msgBoxResult = vbYes Then
                     Me.T_PESOS_RELATIVOS_INCENTIVOS_COLABORADORXSEGMENTOTableAdapter.Update(Me.DS_pesos_relativos_incentivos_colaboradorxsegmento)
                     registraLogConeccionyAccion(vg_usuario, "Ejecutó el proceso de registro de información: " & MethodBase.GetCurrentMethod.Name)
                     despliegaAlertaP360(Me, My.Resources.mensaje_informacionGrabadaexitosamente, My.Resources.mensaje_informacionGrabadaexitosamenteDetalle, String.Empty, My.Resources.DataGrabada_icon32)
-                ElseIf msgBoxResult = 7 Then
+                ElseIf msgBoxResult = vbNo Then
                     ' Answering No discards every unsaved change in the dataset, not just the
                     ' focused row.
                     Me.DS_pesos_relativos_incentivos_colaboradorxsegmento.RejectChanges()

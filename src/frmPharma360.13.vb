@@ -26,15 +26,13 @@ Partial Public Class frmPharma360
         Try
             'primero valida si tiene permisos para ejecutar el proceso.
             If oRetrieveSecurity.CheckSecurityPermission2("OperadorGeneralSistemaFunc") Then
-                ' MsgBox returns 6 when the user answers Yes (MsgBoxResult.Yes), which is what the
-                ' check below compares against.
                 Dim Result As Integer = MsgBox("Esta acción tomará los distributivos porcentuales de los Ítems espejo, y en base a estos generará el distributivo de los Ítems nuevos. Estos se incluirán en el distributivo del Presupuesto, para la versión " & vg_plan_version & " del año " & vg_plan_anio_generado & ". Este proceso no tarda en ejecutar pero es irreversible, desea proceder?", MsgBoxStyle.YesNo, My.Resources.mensaje_procesarInformacion)
                 ' EndEdit runs before the answer is checked, so the grid edit in progress reaches
                 ' the dataset either way: Yes sends it to the database with Update, and No throws
                 ' it away with RejectChanges.
                 TCOPIAESPEJOITEMSBindingSource.EndEdit()
                 'LOGICA---------------------------------------------------------
-                If Result = 6 Then
+                If Result = MsgBoxResult.Yes Then
                     ' This only checks that the selectors have text; the process itself works on
                     ' vg_plan_version and vg_plan_anio_generado.
                     If String.IsNullOrEmpty(ChkcmbBoxEdit_AniosDestinoSP_DistribuirPresupuesto.Text) Or String.IsNullOrEmpty(cmb_versionPLANBaseSP_DistribuirPresupuesto.Text) Or String.IsNullOrEmpty(cmb_versionPLANBaseSP_DistribuirPresupuesto.Text) Then
@@ -170,7 +168,7 @@ Partial Public Class frmPharma360
 
                 ' On No nothing is written and no message is shown.
                 Result = MsgBox(mensaje, MsgBoxStyle.YesNo, My.Resources.mensaje_grabarInformacion)
-                If Result = 6 Then
+                If Result = MsgBoxResult.Yes Then
 
                     'valida que el registro sea diferente
                     'controles NULOS
