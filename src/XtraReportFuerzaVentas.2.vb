@@ -245,15 +245,15 @@ Partial Public Class XtraReportFuerzaVentas
 
     Private Sub funcionRegistraseries()
         'Registro la función para el cumplimiento
-        Dim summaryArically1 As SummaryFunctionArgumentDescription = New SummaryFunctionArgumentDescription("Price", ScaleType.Numerical)
+        Dim summaryArgument1 As SummaryFunctionArgumentDescription = New SummaryFunctionArgumentDescription("Price", ScaleType.Numerical)
         ' The same two numeric arguments and the same function are registered on both charts.
         ' Series on either chart must supply both arguments in this order.
-        Dim summaryArically2 As SummaryFunctionArgumentDescription = New SummaryFunctionArgumentDescription("Count", ScaleType.Numerical)
+        Dim summaryArgument2 As SummaryFunctionArgumentDescription = New SummaryFunctionArgumentDescription("Count", ScaleType.Numerical)
         'Registro la función abierta de la gráfica de Venta
-        XrChart_Ventas.RegisterSummaryFunction("Funcion_cumplimiento", "Funcion_cumplimiento", 1, {summaryArically1, summaryArically2}, AddressOf Me.funcionCalculaCumplimiento_GraficaLineal)
+        XrChart_Ventas.RegisterSummaryFunction("Funcion_cumplimiento", "Funcion_cumplimiento", 1, {summaryArgument1, summaryArgument2}, AddressOf Me.funcionCalculaCumplimiento_GraficaLineal)
 
         'Registro la función abierta de la gráfica de Rotacion
-        XrChart_Rotacion.RegisterSummaryFunction("Funcion_cumplimiento", "Funcion_cumplimiento", 1, {summaryArically1, summaryArically2}, AddressOf Me.funcionCalculaCumplimiento_GraficaLineal)
+        XrChart_Rotacion.RegisterSummaryFunction("Funcion_cumplimiento", "Funcion_cumplimiento", 1, {summaryArgument1, summaryArgument2}, AddressOf Me.funcionCalculaCumplimiento_GraficaLineal)
 
     End Sub
 

@@ -155,14 +155,14 @@ Partial Public Class XtraReportProductividadRecetaria
                         Dim lanio_fecha_ord As Integer = CInt(Strings.Format(CDate(row("fecha_ord")), "yyyy"))
                         Dim lanio_fecha_corte As Integer = CInt(Strings.Format(v_fechaCorteReporte, "yyyy"))
                         Dim lmes_fecha_ord As Integer = CInt(Strings.Format(CDate(row("fecha_ord")), "MM"))
-                        Dim lmes_letra_infoximo As String = Strings.Format(CDate(row("fecha_ord")), "MMMM").ToLower
+                        Dim lmes_letra_fecha_ord As String = Strings.Format(CDate(row("fecha_ord")), "MMMM").ToLower
 
                         ' The month name comes from the current culture's "MMMM" format and is
                         ' uppercased. The fiscal start value must therefore be the uppercase month
                         ' name in that same language, or nothing is summed. The year is not
                         ' compared, so that month's rows from every year in the drill-down are
                         ' added together.
-                        If lmes_letra_infoximo.ToUpper().Equals(lmv_mesFiscalInicio) Then
+                        If lmes_letra_fecha_ord.ToUpper().Equals(lmv_mesFiscalInicio) Then
                             ' A DBNull count is treated as 0. A DBNull in fecha_ord makes CDate
                             ' throw, and that is caught at the end of this method.
                             lmvn_valor_total_mercado += If(IsDBNull(row("prescripciones_m0")), 0, CDec(row("prescripciones_m0")))
@@ -189,9 +189,9 @@ Partial Public Class XtraReportProductividadRecetaria
                         Dim lanio_fecha_ord As Integer = CInt(Strings.Format(CDate(row("fecha_ord")), "yyyy"))
                         Dim lanio_fecha_corte As Integer = CInt(Strings.Format(v_fechaCorteReporte, "yyyy"))
                         Dim lmes_fecha_ord As Integer = CInt(Strings.Format(CDate(row("fecha_ord")), "MM"))
-                        Dim lmes_letra_infoximo As String = Strings.Format(CDate(row("fecha_ord")), "MMMM").ToLower
+                        Dim lmes_letra_fecha_ord As String = Strings.Format(CDate(row("fecha_ord")), "MMMM").ToLower
 
-                        If lmes_letra_infoximo.ToUpper().Equals(lmv_mesFiscalInicio) Then
+                        If lmes_letra_fecha_ord.ToUpper().Equals(lmv_mesFiscalInicio) Then
                             lmvn_valor_total_laboratorio += If(IsDBNull(row("prescripciones_q0")), 0, CDec(row("prescripciones_q0")))
 
                         End If
@@ -219,9 +219,9 @@ Partial Public Class XtraReportProductividadRecetaria
                         Dim lanio_fecha_ord As Integer = CInt(Strings.Format(CDate(row("fecha_ord")), "yyyy"))
                         Dim lanio_fecha_corte As Integer = CInt(Strings.Format(v_fechaCorteReporte, "yyyy"))
                         Dim lmes_fecha_ord As Integer = CInt(Strings.Format(CDate(row("fecha_ord")), "MM"))
-                        Dim lmes_letra_infoximo As String = Strings.Format(CDate(row("fecha_ord")), "MMMM").ToLower
+                        Dim lmes_letra_fecha_ord As String = Strings.Format(CDate(row("fecha_ord")), "MMMM").ToLower
 
-                        If lmes_letra_infoximo.ToUpper().Equals(lmv_mesFiscalInicio) Then
+                        If lmes_letra_fecha_ord.ToUpper().Equals(lmv_mesFiscalInicio) Then
                             lmvn_valor_total_laboratorio += If(IsDBNull(row("prescripciones_q0")), 0, CDec(row("prescripciones_q0")))
                             lmvn_valor_total_mercado += If(IsDBNull(row("prescripciones_m0")), 0, CDec(row("prescripciones_m0")))
 

@@ -372,7 +372,7 @@ Partial Public Class frmPharma360
         Dim local_controlprocesamientocargareportes As UserControlFiltrosGenerales
 
         Dim p_procesoaEjecutar As String = "DASHBOARDS_GERENCIALES"
-        Dim p_tipodashboardificoformpa360 As String = Nothing
+        Dim p_tipoDashboardP360 As String = Nothing
         Dim p_opcionComparacion As String = Nothing
         Dim p_agruparCuboGerencial As Boolean = False
 
@@ -406,24 +406,24 @@ Partial Public Class frmPharma360
                     p_procesoaEjecutar = local_controlprocesamientocargareportes.myProcesoaEjecutar
                 End If
 
-                p_tipodashboardificoformpa360 = local_controlprocesamientocargareportes.UserControlSliderDashboardsP360.myTipoDashboard
+                p_tipoDashboardP360 = local_controlprocesamientocargareportes.UserControlSliderDashboardsP360.myTipoDashboard
 
                 '/No necesita filtro de consulta y puede ejecutar sin solicitar filtro. Por tal razon no lo solicita
                 If p_procesoaEjecutar = "DASHBOARDS_GERENCIALES" Then
                     '(1)Invocamos el Dashboard
-                    If p_tipodashboardificoformpa360 = "P360_DASHBOARD" Then
+                    If p_tipoDashboardP360 = "P360_DASHBOARD" Then
                         Dim frmlocal_DashboardsP360 As frmDashboardsP360 = New frmDashboardsP360
                         frmlocal_DashboardsP360.Show(vg_URIDashboardaEjecutar)
 
-                    ElseIf p_tipodashboardificoformpa360 = "P360_DASHBOARD_DESIGNER" Then
+                    ElseIf p_tipoDashboardP360 = "P360_DASHBOARD_DESIGNER" Then
                         Dim frmlocal_DashboardDesignerP360 As frmDashboardDesignerP360 = New frmDashboardDesignerP360
                         frmlocal_DashboardDesignerP360.Show()
 
-                    ElseIf p_tipodashboardificoformpa360 = "P360_REPORT" Then
+                    ElseIf p_tipoDashboardP360 = "P360_REPORT" Then
                         Dim frmlocal_BIAnaliticoP360 As frmAnalyticBI = New frmAnalyticBI
                         frmlocal_BIAnaliticoP360.Show()
 
-                    ElseIf p_tipodashboardificoformpa360 = "P360_FORMULARIO" Then
+                    ElseIf p_tipoDashboardP360 = "P360_FORMULARIO" Then
                         ' For a form type, vg_URIDashboardaEjecutar holds the form name rather
                         ' than a dashboard address.
                         ShowFormByName(vg_URIDashboardaEjecutar)

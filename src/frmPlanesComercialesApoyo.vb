@@ -76,15 +76,15 @@ Public Class frmPlanesComercialesApoyo
             ' These settings replace the scroll bar style set in the designer on every refresh.
             ' The thicker bar sits at the far side of the X axis.
             Dim diagram As XYDiagram = CType(ChartControl_VentasvsProductoxValores.Diagram, XYDiagram)
-            Dim barBarth As ScrollBarOptions = CType(diagram.DefaultPane, XYDiagramPane).ScrollBarOptions
-            barBarth.BackColor = Color.White
-            barBarth.BarColor = Color.Blue
-            barBarth.BorderColor = Color.Navy
-            barBarth.BarThickness = 15
-            barBarth.XAxisScrollBarAlignment = ScrollBarAlignment.Far
-            barBarth.XAxisScrollBarVisible = True
+            Dim opcionesScroll As ScrollBarOptions = CType(diagram.DefaultPane, XYDiagramPane).ScrollBarOptions
+            opcionesScroll.BackColor = Color.White
+            opcionesScroll.BarColor = Color.Blue
+            opcionesScroll.BorderColor = Color.Navy
+            opcionesScroll.BarThickness = 15
+            opcionesScroll.XAxisScrollBarAlignment = ScrollBarAlignment.Far
+            opcionesScroll.XAxisScrollBarVisible = True
 
-            Dim fraggleDataFilter As String = "-MinValueInternal-" + CType(CType(ChartControl_VentasvsProductoxValores.Diagram, XYDiagram).AxisX, Axis2D).Range.MinValueInternal.ToString() +
+            Dim rangoEjeX As String = "-MinValueInternal-" + CType(CType(ChartControl_VentasvsProductoxValores.Diagram, XYDiagram).AxisX, Axis2D).Range.MinValueInternal.ToString() +
              "-MaxValueInternal-" + CType(CType(ChartControl_VentasvsProductoxValores.Diagram, XYDiagram).AxisX, Axis2D).Range.MaxValueInternal.ToString()
 
         Catch ex As Exception

@@ -36,8 +36,8 @@ Namespace My
                 ' GetValue returns Nothing when either the key or the value is absent, so only a
                 ' first run writes the key. Any existing value, even an empty one, counts as a
                 ' normal startup.
-                Dim registryValueructuraP360 As Object = My.Computer.Registry.GetValue(REGISTRY_EVENTLOG_PATH, REGISTRY_EVENTMESSAGEFILE_NAME, Nothing)
-                If registryValueructuraP360 Is Nothing Then
+                Dim registryValueP360 As Object = My.Computer.Registry.GetValue(REGISTRY_EVENTLOG_PATH, REGISTRY_EVENTMESSAGEFILE_NAME, Nothing)
+                If registryValueP360 Is Nothing Then
                     ' Writing under HKEY_LOCAL_MACHINE needs administrator rights; without them
                     ' this throws and the catch branch asks the user to run as administrator.
                     My.Computer.Registry.SetValue(REGISTRY_EVENTLOG_PATH, REGISTRY_EVENTMESSAGEFILE_NAME, REGISTRY_EVENTMESSAGEFILE_VALUE)
