@@ -8,7 +8,7 @@ Partial Public Class XtraReportFuerzaVentas
     '-------------------------------------------
     'RESUMEN ARBOL DE DECISION POR AGREGADO 
     '-------------------------------------------
-    Private Sub XrPivotGrid_DDD_CustomSummary(sender As Object, e As DevExpress.XtraReports.UI.PivotGrid.PivotGridCustomSummaryEventArgs) Handles XrPivotGrid_MERCADO.CustomSummary
+    Private Sub XrPivotGrid_MERCADO_CustomSummary(sender As Object, e As DevExpress.XtraReports.UI.PivotGrid.PivotGridCustomSummaryEventArgs) Handles XrPivotGrid_MERCADO.CustomSummary
         Dim ds = e.CreateDrillDownDataSource()
 
         Try

@@ -1023,7 +1023,7 @@ Public Class frmCargaInformacionProcesos
         End Try
     End Sub
 
-    Private Sub GridView1_CustomColumnDisplayText(sender As Object, e As CustomColumnDisplayTextEventArgs) Handles GridViewPrevisualizaCargas.CustomColumnDisplayText
+    Private Sub GridViewPrevisualizaCargas_CustomColumnDisplayText(sender As Object, e As CustomColumnDisplayTextEventArgs) Handles GridViewPrevisualizaCargas.CustomColumnDisplayText
         ' Columns without a field name show the group row handle instead of data.
         If e.Column.FieldName = [String].Empty Then
             e.DisplayText = e.GroupRowHandle.ToString()

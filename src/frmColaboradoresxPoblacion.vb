@@ -387,7 +387,7 @@ Public Class frmColaboradoresxPoblacion
     ''' permission only the alert is shown and nothing is defaulted. With no collaborator selected,
     ''' the row stays empty and ValidateRow rejects it.
     ''' </summary>
-    Private Sub DataGridView_planescomerciales_tabla_InitNewRow(sender As Object, e As InitNewRowEventArgs) Handles GridViewAsignacionPoblacionesFuerzaVentas.InitNewRow
+    Private Sub GridViewAsignacionPoblacionesFuerzaVentas_InitNewRow(sender As Object, e As InitNewRowEventArgs) Handles GridViewAsignacionPoblacionesFuerzaVentas.InitNewRow
         Try
 
             If oRetrieveSecurity.CheckSecurityPermission2("OperadorGeneralSistemaFunc") Then
@@ -433,7 +433,7 @@ Public Class frmColaboradoresxPoblacion
     ''' All four checks run, so every missing field is flagged in one pass. Setting e.Valid to False
     ''' keeps the row open for correction.
     ''' </summary>
-    Private Sub DataGridView_repsxpoblaciones_tabla_ValidateRow(sender As Object, e As DevExpress.XtraGrid.Views.Base.ValidateRowEventArgs) Handles GridViewAsignacionPoblacionesFuerzaVentas.ValidateRow
+    Private Sub GridViewAsignacionPoblacionesFuerzaVentas_ValidateRow(sender As Object, e As DevExpress.XtraGrid.Views.Base.ValidateRowEventArgs) Handles GridViewAsignacionPoblacionesFuerzaVentas.ValidateRow
 
         Dim view As GridView = CType(sender, GridView)
         Dim MyColumn As DevExpress.XtraGrid.Columns.GridColumn = Nothing

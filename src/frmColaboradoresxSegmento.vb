@@ -314,7 +314,7 @@ Public Class frmColaboradoresxSegmento
     ''' <summary>
     ''' ANIO and MES cannot be edited in the grid, so new rows take them from the selected version.
     ''' </summary>
-    Private Sub T_SEGMENTOSXCOLABORADORDataGridView_InitNewRow(sender As Object, e As DevExpress.XtraGrid.Views.Grid.InitNewRowEventArgs) Handles GridViewAsignacionSegmentosFuerzaVentas.InitNewRow
+    Private Sub GridViewAsignacionSegmentosFuerzaVentas_InitNewRow(sender As Object, e As DevExpress.XtraGrid.Views.Grid.InitNewRowEventArgs) Handles GridViewAsignacionSegmentosFuerzaVentas.InitNewRow
         Try
             ' Without the permission only the alert is shown, and ANIO and MES are not filled.
             If oRetrieveSecurity.CheckSecurityPermission2("OperadorGeneralSistemaFunc") Then

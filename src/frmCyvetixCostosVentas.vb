@@ -56,7 +56,7 @@ Public Class frmCyvetixCostosVentas
     ''' Fills defaults for a new grid row. The user column cannot be edited in the grid, so this is
     ''' the only place it gets a value.
     ''' </summary>
-    Private Sub DataGridView_repsxpoblaciones_tabla_InitNewRow(sender As Object, e As DevExpress.XtraGrid.Views.Grid.InitNewRowEventArgs) Handles DataGridView_CyveTixCostoVentas_tabla.InitNewRow
+    Private Sub DataGridView_CyveTixCostoVentas_tabla_InitNewRow(sender As Object, e As DevExpress.XtraGrid.Views.Grid.InitNewRowEventArgs) Handles DataGridView_CyveTixCostoVentas_tabla.InitNewRow
         Try
             If oRetrieveSecurity.CheckSecurityPermission2("OperadorGeneralSistemaFunc") = True Then
                 ' Uses today's year, not the year selected in v_anioBaseNURS. A row meant for

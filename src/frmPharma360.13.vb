@@ -250,7 +250,7 @@ Partial Public Class frmPharma360
     ''' Fills anio and PLAN on each new mirror row with the year and version being generated, so new
     ''' rows belong to the same plan the copy process uses.
     ''' </summary>
-    Private Sub GridView20_InitNewRow(sender As Object, e As DevExpress.XtraGrid.Views.Grid.InitNewRowEventArgs) Handles GridView_ItemsEspejo.InitNewRow
+    Private Sub GridView_ItemsEspejo_InitNewRow(sender As Object, e As DevExpress.XtraGrid.Views.Grid.InitNewRowEventArgs) Handles GridView_ItemsEspejo.InitNewRow
         Try
             'valida el que el usuario tenga permisos
             If oRetrieveSecurity.CheckSecurityPermission2("OperadorGeneralSistemaFunc") Then

@@ -95,7 +95,7 @@ Public Class frmPlanesComercialesApoyo
         End Try
     End Sub
 
-    Private Sub DataGridView_Porcentajes_tabla_InitNewRow(sender As Object, e As DevExpress.XtraGrid.Views.Grid.InitNewRowEventArgs) Handles DataGridView_planescomerciales_tabla.InitNewRow
+    Private Sub DataGridView_planescomerciales_tabla_InitNewRow(sender As Object, e As DevExpress.XtraGrid.Views.Grid.InitNewRowEventArgs) Handles DataGridView_planescomerciales_tabla.InitNewRow
         Try
             ' Without permission the new row is still created, but USUARIO stays empty.
             ' ValidateRow then rejects the row, so it cannot be committed.
