@@ -443,8 +443,7 @@ Partial Module Module_CapaAccesoDatos
                     ' This returns the first column of the first row, or Nothing when no row
                     ' matches. There is no ORDER BY, so when several rows match, which one is
                     ' returned is not fixed.
-                    Dim vl_resultado As Object = vl_comando.ExecuteScalar()
-                    Return vl_resultado
+                    Return vl_comando.ExecuteScalar()
                 End Using
             End Using
         Catch ex As SqlException
@@ -476,8 +475,7 @@ Partial Module Module_CapaAccesoDatos
             inner = inner.Trim()
             If inner.Length > 0 Then
                 ' tomamos el primer carácter como delimitador
-                Dim ch As Char = inner(0)
-                Return ch
+                Return inner(0)
             End If
         End If
         ' fallback: coma

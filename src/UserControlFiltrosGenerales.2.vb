@@ -527,7 +527,7 @@ Partial Public Class UserControlFiltrosGenerales
             ' The row is written only when consolidation is on; when it is off, no row with 0 is
             ' written.
             If v_agruparCuboGerencial Then
-                registraCampoenTablaFiltroReportesDesdeCampo(id_cubo, v_tablaFiltros, "agrupar_cubo_gerencial", CInt(1))
+                registraCampoenTablaFiltroReportesDesdeCampo(id_cubo, v_tablaFiltros, "agrupar_cubo_gerencial", 1)
             End If
 
             If listaAlertas.Count > 0 Then
