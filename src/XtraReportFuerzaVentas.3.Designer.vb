@@ -1,4 +1,0 @@
-Partial Class XtraReportFuerzaVentas
-    Inherits DevExpress.XtraReports.UI.XtraReport
-
-End Class

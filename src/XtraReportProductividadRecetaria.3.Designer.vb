@@ -1,4 +1,0 @@
-Partial Class XtraReportProductividadRecetaria
-    Inherits DevExpress.XtraReports.UI.XtraReport
-
-End Class
