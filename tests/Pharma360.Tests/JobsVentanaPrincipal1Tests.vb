@@ -80,7 +80,7 @@ Public Class JobsVentanaPrincipal1Tests
         Assert.False(f.btnVisualiza.Enabled)
     End Sub
 
-    ' Líneas y segmentos (manejadores unidos desde src/Jalneren): el refresco trae lo de la base y la edición se graba.
+    ' Líneas y segmentos (manejadores en src/frmPharma360.VistasConfiguracionSistema.vb): el refresco trae lo de la base y la edición se graba.
     <Fact>
     Public Sub LineasYSegmentos_RefrescanYGraban()
         Pulsar(f.btnRefreshLineas)
