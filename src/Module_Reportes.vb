@@ -67,6 +67,12 @@ Module Module_Reportes
                     Return
                 End If
             End If
+            ' The staff-member reports loop over vg_array_colaboradoresaenviarmail even when enviaMail
+            ' is False, so for them a Nothing array is checked whether or not mail is sent.
+            If vg_array_colaboradoresaenviarmail Is Nothing AndAlso {My.Resources.recurso_reporte_FuerzaVentasPanelProductos_nombre, My.Resources.recurso_reporte_FuerzaVentasPanelProductos_sinDDD_nombre, My.Resources.recurso_reporte_ProductividadRecetaria_nombre}.Contains(reporte) Then
+                MsgBox("Seleccione los colaboradores", MsgBoxStyle.Information)
+                Return
+            End If
 
             ' thisDate is captured once per run, so every report built in this call shows the
             ' same creation stamp.
@@ -192,13 +198,8 @@ Module Module_Reportes
             '*******************************************************
             If reporte.ToString() = My.Resources.recurso_reporte_FuerzaVentasPanelProductos_nombre Then
                 ' These staff-member reports loop over vg_array_colaboradoresaenviarmail even
-                ' when enviaMail is False, so a Nothing array is checked here as well. The
-                ' Nothing check above only runs when mail is sent. With n rows,
+                ' when enviaMail is False; a Nothing array is checked at the top. With n rows,
                 ' GetUpperBound(0) is n-1, so one report is built per row.
-                If vg_array_colaboradoresaenviarmail Is Nothing Then
-                    MsgBox("Seleccione los colaboradores", MsgBoxStyle.Information)
-                    Return
-                End If
                 For i = 0 To vg_array_colaboradoresaenviarmail.GetUpperBound(0)
                     Dim msg As String = "Enviando email de: " & reporte & "  para: " & vg_array_colaboradoresaenviarmail(i).Item("NOMBRE").ToString & "..."
                     establecertituloP360WaitForm(msg)
@@ -238,10 +239,6 @@ Module Module_Reportes
             '*****Reporte Devexpress Fuerza de Ventas sin DDD *****
             '*******************************************************
             If reporte.ToString() = My.Resources.recurso_reporte_FuerzaVentasPanelProductos_sinDDD_nombre Then
-                If vg_array_colaboradoresaenviarmail Is Nothing Then
-                    MsgBox("Seleccione los colaboradores", MsgBoxStyle.Information)
-                    Return
-                End If
                 For i = 0 To vg_array_colaboradoresaenviarmail.GetUpperBound(0)
                     Dim msg As String = "Enviando email de: " & reporte & " para: " & vg_array_colaboradoresaenviarmail(i).Item("NOMBRE").ToString & "..."
                     establecertituloP360WaitForm(msg)
@@ -278,10 +275,6 @@ Module Module_Reportes
             If reporte.ToString() = My.Resources.recurso_reporte_ProductividadRecetaria_nombre Then
                 ' Unlike the other staff reports, this one sets no p_periodo, so only the
                 ' cut-off date and the staff code reach it.
-                If vg_array_colaboradoresaenviarmail Is Nothing Then
-                    MsgBox("Seleccione los colaboradores", MsgBoxStyle.Information)
-                    Return
-                End If
                 For i = 0 To vg_array_colaboradoresaenviarmail.GetUpperBound(0)
                     Dim msg As String = "Enviando email de: " & reporte & " para: " & vg_array_colaboradoresaenviarmail(i).Item("NOMBRE").ToString & "..."
                     establecertituloP360WaitForm(msg)
