@@ -50,9 +50,12 @@ Friend Module AyudasComunes
                   End Sub)
     End Sub
 
-    ' Un número propio de cada prueba, para sus códigos y nombres únicos.
+    ' Un número propio de cada prueba, para sus códigos y nombres únicos: distinto en cada llamada de la corrida, con n + 1 y
+    ' n + 2 libres para la misma prueba, y con un punto de partida al azar por si la base de una corrida anterior sigue en uso.
+    Private siguienteNumero As Integer = 100000 + New Random().Next(70000) * 10
+
     Friend Function NumeroUnico() As Integer
-        Return 100000 + Math.Abs(Guid.NewGuid().GetHashCode() Mod 800000)
+        Return Threading.Interlocked.Add(siguienteNumero, 10)
     End Function
 
     ' El administrador entra por frmLogin al ambiente indicado (productivo si no se dice), como el usuario.
