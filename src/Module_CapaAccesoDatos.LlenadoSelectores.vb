@@ -84,7 +84,7 @@ Partial Module Module_CapaAccesoDatos
 #Region "Llenado de Selectores ·Compartidos·"
 
     ''' <summary>
-    ''' Fills the checked combo with the distinct names from T_LINEAS, all unchecked.
+    ''' Fills the checked combo with the distinct names from T_COLABORADOR, all unchecked.
     ''' </summary>
     Public Sub LLenaSelector_XtraCheckedComboBoxEdit_Colaboradores(oCheckedComboBox As CheckedComboBoxEdit)
         Try
@@ -101,13 +101,13 @@ Partial Module Module_CapaAccesoDatos
             Using connection As New SqlClient.SqlConnection(vg_connectionStringP360)
                 connection.Open()
 
-                Using sqlCommand As New SqlClient.SqlCommand("SELECT distinct nombre as linea FROM T_LINEAS order by nombre asc", connection)
+                Using sqlCommand As New SqlClient.SqlCommand("SELECT distinct nombre as colaborador FROM T_COLABORADOR order by nombre asc", connection)
                     sqlCommand.CommandTimeout = 600
 
                     Using reader As SqlClient.SqlDataReader = sqlCommand.ExecuteReader()
                         While reader.Read()
-                            ' Each line is added unchecked and enabled.
-                            oCheckedComboBox.Properties.Items.Add(reader("linea").ToString(), CheckState.Unchecked, True)
+                            ' Each collaborator is added unchecked and enabled.
+                            oCheckedComboBox.Properties.Items.Add(reader("colaborador").ToString(), CheckState.Unchecked, True)
                         End While
                     End Using
                 End Using

@@ -315,4 +315,17 @@ Public Class Procedimientos19Tests
         Assert.Equal(1D, Numero("SELECT COUNT(*) FROM dbo.T_POBLACIONXREPRESXVISITA_AUDIT WHERE ANIO = @p0 AND COD_COLAB = @p1 AND OPERACION = 'INSERTADO'", b, rep1))
     End Sub
 
+    ' El selector de colaboradores se llena con los nombres de T_COLABORADOR, sin marcar, y no con los de las líneas.
+    <Fact>
+    Public Sub SelectorColaboradores_ListaLosColaboradoresYNoLasLineas()
+        Ejecutar("INSERT INTO dbo.T_LINEAS (COD_LINEA, NOMBRE) VALUES (@p0, @p1)", lin, "LINEA " & n)
+        Ejecutar("INSERT INTO dbo.T_COLABORADOR (COD_COLAB, NOMBRE, COD_TIPO) VALUES (@p0, @p1, 1)", rep1, "COLABORADOR " & n)
+        Dim combo As New DevExpress.XtraEditors.CheckedComboBoxEdit()
+        Pharma360.LLenaSelector_XtraCheckedComboBoxEdit_Colaboradores(combo)
+        Dim nombres = combo.Properties.Items.Select(Function(i) CStr(i.Value)).ToList()
+        Assert.Contains("COLABORADOR " & n, nombres)
+        Assert.DoesNotContain("LINEA " & n, nombres)
+        Assert.True(combo.Properties.Items.All(Function(i) i.CheckState = System.Windows.Forms.CheckState.Unchecked))
+    End Sub
+
 End Class
