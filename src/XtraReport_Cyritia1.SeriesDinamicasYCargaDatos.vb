@@ -306,6 +306,10 @@ Partial Public Class XtraReport_Cyritia1
                 fieldvalorventanetoMAT_P9.Caption = "VENTA " & p_periodo
                 fieldvalorventanetoanteriorMAT_P9.Caption = "VENTA " & p_periodo & " ANT "
 
+                fieldvalorplanMAT_P10.Caption = "PLAN " & p_periodo
+                fieldvalorventanetoMAT_P10.Caption = "VENTA " & p_periodo
+                fieldvalorventanetoanteriorMAT_P10.Caption = "VENTA " & p_periodo & " ANT "
+
                 XrRichTextTituloReporte.Text = vg_reporte_reportes_p360
 
                 XrPictureLogoEmpresaImplementacion.Image = vg_imagen_mediana_logo_empresarial_laboratorio_implementacion

@@ -172,4 +172,22 @@ Public Class JobsImpresionTests
         Assert.Matches("\|SEG " & lin & "\|50\|200\|100\|50[.,]00 ?%\|100[.,]00 ?%\|", textos)
     End Sub
 
+    ' Táctico 1 desde la plataforma de reportes con las 10 líneas que admite, cada una con venta en la región propia: las
+    ' columnas de la tabla de la décima línea llevan el período (PLAN MAT, VENTA MAT), no el nombre de su campo.
+    <Fact>
+    Public Sub HubTactico1_LaDecimaLineaTitulaSusColumnasConElPeriodo()
+        Dim pob = "UP" & n, lineas = Enumerable.Range(n, 10).Select(Function(i) i.ToString("X5")).ToList()
+        v.VentaDeLinea(lineas(0), "UI" & n, pob)
+        For i = 1 To 9
+            Dim seg = CInt(Ejecutar("INSERT INTO dbo.T_LINEAS (COD_LINEA, NOMBRE) VALUES (@p0, 'LINEA ' + @p0); INSERT INTO ddd.T_SEGMENTOS (CORE, APOYO, DES_SEGMENTO, COD_LINEA) VALUES (1, 0, 'SEG ' + @p0, @p0); SELECT CAST(SCOPE_IDENTITY() AS int)", lineas(i)))
+            Ejecutar("INSERT INTO dbo.T_ITEMS (ITEM_COD, ITEM_ID, ITEM, DES_COD, COD_PRODUCTO) VALUES (@p0, @p0, 'ITEM ' + @p0, 'D', @p1); INSERT INTO dbo.T_VENTASREAL (fecha_ord, ANIO, MES, COD_ITEM, COD_CLIDISTRIB, POBL_COD, UNIDADES, VALOR_VENTA_NETO) VALUES (@p2, 2031, 'Marzo', @p0, @p3, @p4, 10, 100)", "U" & i & n, seg, #3/1/2031#, "C" & pob, pob)
+        Next
+        Dim uc = principal.Ventana.UserControlAnaliticsBIP3601
+        Dim texto = String.Join(vbLf, v.EjecutarEnHub(uc.NavBar_Item_ReporteCyritia_Cyritia1, Sub()
+                                                                                                 lineas.ForEach(Sub(lin) Marcar(uc.ListBox_LineasNegocio_Reportes, "COD_LINEA", lin))
+                                                                                                 Marcar(uc.ListBox_Regiones_Reportes, "REGION", "REGION " & pob)
+                                                                                             End Sub))
+        Assert.Matches("(?m)^GeneracionPresupuesto_Linea_P10 +ciudad_P10 +VENTA MAT +VENTA MAT ANT +PLAN MAT ", texto)
+    End Sub
+
 End Class
