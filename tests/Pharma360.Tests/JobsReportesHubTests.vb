@@ -38,6 +38,34 @@ Public Class JobsReportesHubTests
         Assert.Contains(vistas, Function(t) t.Contains("Regiones: REGION " & pob))
     End Sub
 
+    ' Reporte gerencial desde la plataforma de reportes, con la línea y la región marcadas y el envío por correo, por un
+    ' usuario sin el permiso de operador: ve que no tiene permiso y ningún aviso de reporte generado o enviado.
+    <Fact>
+    Public Sub Hub_SinPermisoDeOperadorNoSeAnunciaElReporteEnviado()
+        Dim lin = n.ToString("X5"), pob = "HN" & n
+        v.VentaDeLinea(lin, "HN" & n, pob)
+        Ejecutar("INSERT INTO prescr.T_FICHERO (nombre, descripcion, valido_desde, valido_hasta, vigente) VALUES (@p0, 'F', @p1, @p1, 1)", "Fichero " & n, #3/1/2031#)
+        Dim uc = P.UserControlAnaliticsBIP3601
+        MostrarPagina(uc)
+        Responder(Sub() uc.ButtonRefresh.PerformClick())
+        Responder(Sub() Call New DevExpress.XtraNavBar.NavBarItemLink(uc.NavBar_Item_ReporteGerencialVentasRotacion).PerformClick())
+        uc.ComboBox_fechaCorteInicio_Reportes.Text = #3/20/2031#.ToShortDateString()
+        Marcar(uc.ListBox_LineasNegocio_Reportes, "COD_LINEA", lin)
+        Marcar(uc.ListBox_Regiones_Reportes, "REGION", "REGION " & pob)
+        Marcar(uc.ListBox_ColaboradoresContactosNotificaciones, "CODIGO", n)
+        uc.CheckBox_enviaMail_Reportes.Checked = True
+        Dim admin = Seguridad.RetrieveSecurity.SecurityPrincipal.PrincipalActual, vistos As List(Of String)
+        Seguridad.RetrieveSecurity.SecurityPrincipal.PrincipalActual = New Seguridad.RetrieveSecurity.SecurityPrincipal("sinoperador" & n, Nothing, Nothing)
+        Try
+            vistos = Responder(Sub() uc.btnCentralEjecucionReportes.PerformClick())
+        Finally
+            Seguridad.RetrieveSecurity.SecurityPrincipal.PrincipalActual = admin
+            uc.ListBox_ColaboradoresContactosNotificaciones.UnCheckAll()
+        End Try
+        Assert.Contains(vistos, Function(t) t.Contains("No tiene Permiso"))
+        Assert.DoesNotContain(vistos, Function(t) t.Contains(Pharma360.My.Resources.mensaje_mensaje_informacionEnviadaexitosamenteDetalle))
+    End Sub
+
     ' Comisiones por colaborador (Crystal) desde la plataforma de reportes: el reporte de ventas del colaborador se carga
     ' de su archivo, muestra su nombre y los parámetros que le da el programa y llega en PDF.
     <Fact>
