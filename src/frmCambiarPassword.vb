@@ -66,6 +66,12 @@ Public Class frmCambiarPassword
 
 
                 Seguridad.RetrieveSecurity.DataLayer.UpdateUserNamePassword(vg_usuario, p_ClaveNueva, lError)
+                ' lError is not 0 when the new password was not stored.
+                If lError <> 0 Then
+                    despliegaAlertaP360yMessageBox(Me.Container, DataLayer.GetString("Mensaje Informativo"),
+                                                   DataLayer.GetString("No fue posible cambiar la clave, intente nuevamente"), String.Empty, "Error")
+                    Exit Sub
+                End If
                 despliegaAlertaP360yMessageBox(Me.Container, DataLayer.GetString("Mensaje Informativo"),
                                                   DataLayer.GetString("Clave cambiada satisfactoriamente, por favor conectese a la aplicación"), String.Empty, "Alerta")
 

@@ -265,6 +265,33 @@ Public Class JobsGrillasTests
         cambio(0).Close()
     End Sub
 
+    ' Cambio de clave: la clave nueva que no se guarda (la cuenta cambió de nombre en otra sesión justo antes de grabarla)
+    ' se avisa como error y el diálogo queda abierto. El registro "Login cambio clave", escrito aquí en la base de
+    ' seguridad, cambia el nombre entre la comprobación de la clave actual y la grabación de la nueva.
+    <Fact>
+    Public Sub CambioDeClave_LaClaveQueNoSeGuardaNoSeDaPorCambiada()
+        Dim seguridad = CStr(Pharma360.My.MySettings.Default("Pharma360SeguridadConnectionString")), usuario = "k" & n
+        Dim info = Pharma360.vg_user_info_hash_table, cadena = Pharma360.vg_connectionStringP360
+        EjecutarEn(seguridad, "INSERT INTO dbo.Users (UserName, Password, FirstName, LastName, CodigoEmpresa) VALUES (@p0, @p1, 'K', 'K', 'LOCAL'); INSERT INTO dbo.SecurityGroupAssigns (UserId, SecurityGroupId) SELECT SCOPE_IDENTITY(), SecurityGroupID FROM dbo.SecurityGroups WHERE Name = 'Administradores'", usuario, Pharma360.GenerateSHA512String("Actual" & n))
+        EjecutarEn(seguridad, "IF OBJECT_ID('dbo.T_LOG_CONECCIONYACCIONES') IS NULL CREATE TABLE dbo.T_LOG_CONECCIONYACCIONES (USUARIO varchar(50), IP varchar(200), ACCION varchar(2000), FUENTE varchar(20), ORIGEN varchar(400))")
+        EjecutarEn(seguridad, "CREATE OR ALTER TRIGGER dbo.TR_LOG_RENOMBRA ON dbo.T_LOG_CONECCIONYACCIONES AFTER INSERT AS UPDATE dbo.Users SET UserName = UserName + '_' WHERE UserName IN (SELECT USUARIO FROM inserted WHERE ACCION = 'Login cambio clave')")
+        Pharma360.vg_usuario = usuario
+        Pharma360.vg_connectionStringP360 = seguridad
+        Try
+            Using f = Abrir(New Pharma360.frmCambiarPassword())
+                f.TextBoxClaveAnterior.Text = "Actual" & n
+                f.TextBoxClaveNueva.Text = "Nueva" & n
+                f.TextBoxClaveNuevaConfirmacion.Text = "Nueva" & n
+                Dim vistos = Responder(Sub() f.btnCambiarClave.PerformClick())
+                Assert.True(f.Visible AndAlso vistos.Any(Function(m) m.Contains("No fue posible cambiar la clave")), String.Join(" | ", vistos))
+            End Using
+        Finally
+            Pharma360.vg_usuario = "admin"
+            Pharma360.vg_user_info_hash_table = info
+            Pharma360.vg_connectionStringP360 = cadena
+        End Try
+    End Sub
+
     ' Segmentos por colaborador: las columnas de colaborador y segmento muestran sus nombres, no los códigos.
     <Fact>
     Public Sub ColaboradoresxSegmento_LaGrillaMuestraLosNombres()
