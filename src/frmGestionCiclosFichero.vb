@@ -191,14 +191,15 @@ Public Class frmGestionCiclosFichero
                     ' The wait form opens only after the confirmation, so the dialog is not hidden
                     ' behind it.
                     abrirP360WaitForm(My.Resources.mensaje_procesandoInformacion)
+                    ' Pending edits on other rows are written first, without the vigente
+                    ' recalculation done in Grabar. One the database rejects stops here, before the
+                    ' assignments are removed for good.
+                    Me.T_FICHEROTableAdapter.Update(Me.DS_T_FICHERO.T_FICHERO)
                     ' Eliminar cruces primero, luego la fila del ciclo
                     If bTieneCruce Then DB_EliminarCrucesxFichero(nCodFich)
                     Me.GridViewGestionarCiclosFichero.DeleteSelectedRows()
                     ' EndEdit commits the row removal to the DataSet before Update reads it.
                     Me.T_FICHEROBindingSource.EndEdit()
-                    ' Update sends every pending change in the table, not only this deletion.
-                    ' Unsaved edits on other rows are written too, without the vigente
-                    ' recalculation done in Grabar.
                     Me.T_FICHEROTableAdapter.Update(Me.DS_T_FICHERO.T_FICHERO)
                     ' Reloading picks up server-side values and drops the deleted row from the
                     ' table.

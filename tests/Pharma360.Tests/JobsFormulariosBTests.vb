@@ -87,6 +87,28 @@ Public Class JobsFormulariosBTests
         Assert.Equal(0, CInt(Sql("SELECT COUNT(*) FROM prescr.T_CRUCE_FICHERO WHERE cod_fichero = @p0", cod)))
     End Sub
 
+    ' Un ciclo futuro con asignaciones se elimina mientras otro ciclo tiene un cambio sin grabar que la base rechaza
+    ' (otro usuario cambió ese ciclo entretanto): el ciclo a eliminar y sus asignaciones quedan, también en la grilla.
+    <Fact>
+    Public Sub CiclosFichero_UnCambioRechazadoNoBorraLasAsignacionesDelCicloAEliminar()
+        Dim otro = CInt(Sql("INSERT INTO prescr.T_FICHERO (nombre, descripcion, valido_desde, valido_hasta, vigente) VALUES (@p0, 'd', @p1, @p2, 0); SELECT SCOPE_IDENTITY()", "OTRO" & n, Date.Today.AddYears(3), Date.Today.AddYears(4)))
+        Dim cod = CInt(Sql("INSERT INTO prescr.T_FICHERO (nombre, descripcion, valido_desde, valido_hasta, vigente) VALUES (@p0, 'd', @p1, @p2, 0); SELECT SCOPE_IDENTITY()", "FUTURO" & n, Date.Today.AddYears(5), Date.Today.AddYears(6)))
+        Sql("INSERT INTO prescr.T_CRUCE_FICHERO (cod_fichero, cod_visitado, tipo_visitado, cod_colab) VALUES (@p0, 'M1', 'MEDICO', 1)", cod)
+        Using f As New Pharma360.frmGestionCiclosFichero()
+            f.Show()
+            Dim v = f.GridViewGestionarCiclosFichero
+            Dim fila = Function(c As Integer) Enumerable.Range(0, v.RowCount).First(Function(h) CInt(v.GetRowCellValue(h, "cod_fichero")) = c)
+            v.SetRowCellValue(fila(otro), "descripcion", "Editado")
+            Sql("UPDATE prescr.T_FICHERO SET descripcion = 'Cambiado' WHERE cod_fichero = @p0", otro)
+            v.FocusedRowHandle = fila(cod)
+            Dim msj = Responde(Sub() f.BarButtonItemEliminarCiclo.PerformClick())
+            Assert.True(1 = CInt(Sql("SELECT COUNT(*) FROM prescr.T_CRUCE_FICHERO WHERE cod_fichero = @p0", cod)) AndAlso
+                        1 = f.DS_T_FICHERO.T_FICHERO.Select("cod_fichero = " & cod).Length, String.Join(" | ", msj))
+            f.DS_T_FICHERO.RejectChanges()
+        End Using
+        Assert.Equal(1, CInt(Sql("SELECT COUNT(*) FROM prescr.T_FICHERO WHERE cod_fichero = @p0", cod)))
+    End Sub
+
     <Fact>
     Public Sub CiclosFichero_UnCicloEnCursoNoSeElimina()
         Dim cod = CInt(Sql("INSERT INTO prescr.T_FICHERO (nombre, descripcion, valido_desde, valido_hasta, vigente) VALUES (@p0, 'd', @p1, @p2, 0); SELECT SCOPE_IDENTITY()", "ENCURSO" & n, Date.Today.AddDays(-3), Date.Today.AddDays(3)))
