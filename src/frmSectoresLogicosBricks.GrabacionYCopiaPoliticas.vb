@@ -147,11 +147,6 @@ Partial Public Class frmSectoresLogicosBricks
                     DB_CopiaBricksdePoblacionABricksxSector(cod_sector, pobl_cod, vg_usuario)
                     refrescarDatos()
                     cerrarP360WaitForm()
-
-                ElseIf (resp = MsgBoxResult.No) Then '#Boton No
-                    ' Only DS_T_BRICKSXSECTOR is rolled back here; edits in DS_T_SECTOR_BRICK are
-                    ' kept.
-                    Me.DS_T_BRICKSXSECTOR.RejectChanges()
                 End If
 
             Else

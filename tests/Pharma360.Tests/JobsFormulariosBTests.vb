@@ -287,6 +287,29 @@ Public Class JobsFormulariosBTests
         End Using
         Assert.Equal(2, CInt(Sql("SELECT COUNT(*) FROM ddd.T_BRICKSXSECTOR WHERE cod_sector = @p0", cod)))
     End Sub
+    <Fact>
+    Public Sub SectoresLogicos_NoCopiarLosBricksConservaLoQueFaltaGrabar()
+        Dim pobl As String = "P" & n
+        Dim cod = CInt(Sql("INSERT INTO ddd.T_SECTOR_BRICK (pobl_cod, sector) VALUES (@p0, @p1); SELECT SCOPE_IDENTITY()", pobl, "SECTOR" & n))
+        Sql("INSERT INTO ddd.T_BRICK_DDD (cod_brick, brick, pobl_cod) VALUES (@p0, 'BRICK', @p1)", "B" & n, pobl)
+        Using f As New Pharma360.frmSectoresLogicosBricks()
+            f.Show()
+            Dim v = f.GridViewBricksxSectoresLogicos
+            v.AddNewRow()
+            v.SetRowCellValue(v.FocusedRowHandle, "cod_sector", cod)
+            v.SetRowCellValue(v.FocusedRowHandle, "cod_brick", "B" & n)
+            Assert.True(v.UpdateCurrentRow())
+            Dim bs = f.TSECTORBRICKBindingSource
+            bs.Position = bs.Find("cod_sector", cod)
+            Dim boton = f.RepositoryItemButtonEditCopiaBloquesTerrotorialesDesdeZonaLogica
+            Dim lanza = boton.GetType().GetMethod("RaiseButtonClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+            Responde(Sub() lanza.Invoke(boton, {boton, New DevExpress.XtraEditors.Controls.ButtonPressedEventArgs(boton.Buttons(0))}), DialogResult.No)
+            ' el brick agregado sin grabar sigue pendiente de grabar
+            Assert.Single(f.DS_T_BRICKSXSECTOR.T_BRICKSXSECTOR.Select("cod_sector = " & cod))
+            Assert.True(f.DS_T_BRICKSXSECTOR.HasChanges())
+        End Using
+        Assert.Equal(0, CInt(Sql("SELECT COUNT(*) FROM ddd.T_BRICKSXSECTOR WHERE cod_sector = @p0", cod)))
+    End Sub
 #End Region
 
 #Region "frmCreacionCampoAnaliticoBIPivots"
