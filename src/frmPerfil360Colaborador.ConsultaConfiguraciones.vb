@@ -232,9 +232,8 @@ Partial Public Class frmPerfil360Colaborador
     ''' <summary>
     ''' Reloads the segments grid for the selected month-year version. The origin and destination
     ''' version strings both take the combo text before the split, so they change even when the
-    ''' split throws. The query is chosen by v_CodFuncionColaboradoroSupervisorOrigen (1
-    ''' collaborator, 2 supervisor), not by the type code Show uses. Any other value reloads
-    ''' nothing.
+    ''' split throws. The query is chosen by the type code, as in Show (1 collaborator, 2
+    ''' supervisor), whatever the function code.
     ''' </summary>
     Private Sub cmbversionSegmentosCompetitivos_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbversionSegmentosCompetitivos.SelectedIndexChanged
         Try
@@ -247,9 +246,9 @@ Partial Public Class frmPerfil360Colaborador
             'anio vigente establecido al combo status
             v_mesSegmentosCompetitivos = cmbversionSegmentosCompetitivos.Text.Substring(0, v_IndexSeparador)
             v_anioSegmentosCompetitivos = cmbversionSegmentosCompetitivos.Text.Substring(v_IndexSeparador + 1)
-            If v_CodFuncionColaboradoroSupervisorOrigen = 1 Then 'colaborador operativo
+            If v_CodTipoColaboradoroSupervisorOrigen = 1 Then 'colaborador operativo
                 Me.V_APP_COLABORADOR360_SEGMENTOSTableAdapter.FillByColab(Me.DS_V_APP_COLABORADOR360_SEGMENTOS.V_APP_COLABORADOR360_SEGMENTOS, v_CodColaboradoroSupervisorOrigen, v_anioSegmentosCompetitivos, v_mesSegmentosCompetitivos)
-            ElseIf v_CodFuncionColaboradoroSupervisorOrigen = 2 Then 'supervisor
+            ElseIf v_CodTipoColaboradoroSupervisorOrigen = 2 Then 'supervisor
                 Me.V_APP_COLABORADOR360_SEGMENTOSTableAdapter.FillBySup(Me.DS_V_APP_COLABORADOR360_SEGMENTOS.V_APP_COLABORADOR360_SEGMENTOS, v_CodColaboradoroSupervisorOrigen, v_anioSegmentosCompetitivos, v_mesSegmentosCompetitivos)
             End If
         Catch ex As Exception
@@ -272,10 +271,10 @@ Partial Public Class frmPerfil360Colaborador
             'anio vigente establecido al combo status
             v_mesPesosRepresentacion = cmbversionPesosRepresentacion.Text.Substring(0, v_IndexSeparador)
             v_anioPesosRepresentacion = cmbversionPesosRepresentacion.Text.Substring(v_IndexSeparador + 1)
-            If v_CodFuncionColaboradoroSupervisorOrigen = 1 Then 'colaborador operativo
+            If v_CodTipoColaboradoroSupervisorOrigen = 1 Then 'colaborador operativo
                 V_APP_COLABORADOR360_PESOSREPRESENTACIONTableAdapter.FillByColab(Me.DS_V_APP_COLABORADOR360_PESOSREPRESENTACION.V_APP_COLABORADOR360_PESOSREPRESENTACION,
                                                        v_CodColaboradoroSupervisorOrigen, v_anioPesosRepresentacion, v_mesPesosRepresentacion)
-            ElseIf v_CodFuncionColaboradoroSupervisorOrigen = 2 Then 'supervisor
+            ElseIf v_CodTipoColaboradoroSupervisorOrigen = 2 Then 'supervisor
                 V_APP_COLABORADOR360_PESOSREPRESENTACIONTableAdapter.FillBySup(Me.DS_V_APP_COLABORADOR360_PESOSREPRESENTACION.V_APP_COLABORADOR360_PESOSREPRESENTACION,
                                                        v_CodColaboradoroSupervisorOrigen, v_anioPesosRepresentacion, v_mesPesosRepresentacion)
             End If
@@ -299,10 +298,10 @@ Partial Public Class frmPerfil360Colaborador
             'anio vigente establecido al combo status
             v_mesPesosComisiones = cmbversionPesosComisiones.Text.Substring(0, v_IndexSeparador)
             v_anioPesosComisiones = cmbversionPesosComisiones.Text.Substring(v_IndexSeparador + 1)
-            If v_CodFuncionColaboradoroSupervisorOrigen = 1 Then 'colaborador operativo
+            If v_CodTipoColaboradoroSupervisorOrigen = 1 Then 'colaborador operativo
                 V_APP_COLABORADOR360_PESOSCOMISIONESTableAdapter.FillByColab(Me.DS_V_APP_COLABORADOR360_PESOSCOMISIONES.V_APP_COLABORADOR360_PESOSCOMISIONES,
                                                        v_CodColaboradoroSupervisorOrigen, v_anioPesosComisiones, v_mesPesosComisiones)
-            ElseIf v_CodFuncionColaboradoroSupervisorOrigen = 2 Then 'supervisor
+            ElseIf v_CodTipoColaboradoroSupervisorOrigen = 2 Then 'supervisor
                 V_APP_COLABORADOR360_PESOSCOMISIONESTableAdapter.FillBySup(Me.DS_V_APP_COLABORADOR360_PESOSCOMISIONES.V_APP_COLABORADOR360_PESOSCOMISIONES,
                                                        v_CodColaboradoroSupervisorOrigen, v_anioPesosComisiones, v_mesPesosComisiones)
             End If
@@ -326,10 +325,10 @@ Partial Public Class frmPerfil360Colaborador
             'anio vigente establecido al combo status
             v_mesBricks = cmbversionBricks.Text.Substring(0, v_IndexSeparador)
             v_anioBricks = cmbversionBricks.Text.Substring(v_IndexSeparador + 1)
-            If v_CodFuncionColaboradoroSupervisorOrigen = 1 Then 'colaborador operativo
+            If v_CodTipoColaboradoroSupervisorOrigen = 1 Then 'colaborador operativo
                 V_APP_COLABORADOR360_BRICKSTableAdapter.FillByColab(Me.DS_V_APP_COLABORADOR360_BRICKS.V_APP_COLABORADOR360_BRICKS,
                                                        v_CodColaboradoroSupervisorOrigen, v_anioBricks, v_mesBricks)
-            ElseIf v_CodFuncionColaboradoroSupervisorOrigen = 2 Then 'supervisor
+            ElseIf v_CodTipoColaboradoroSupervisorOrigen = 2 Then 'supervisor
                 V_APP_COLABORADOR360_BRICKSTableAdapter.FillBySup(Me.DS_V_APP_COLABORADOR360_BRICKS.V_APP_COLABORADOR360_BRICKS,
                                                        v_CodColaboradoroSupervisorOrigen, v_anioBricks, v_mesBricks)
             End If

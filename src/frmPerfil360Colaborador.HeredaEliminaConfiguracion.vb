@@ -221,12 +221,11 @@ Partial Public Class frmPerfil360Colaborador
             v_mesZonasVisita = cmbversionZonasVisita.Text.Substring(0, v_indexoEnString)
             v_anioZonasVisita = cmbversionZonasVisita.Text.Substring(v_indexoEnString + 1)
 
-            ' Function code 1 loads by collaborator and 2 by supervisor; any other code leaves the
-            ' grid as it was.
-            If v_CodFuncionColaboradoroSupervisorOrigen = 1 Then
+            ' Type code 1 loads by collaborator and 2 by supervisor, as in Show.
+            If v_CodTipoColaboradoroSupervisorOrigen = 1 Then
                 V_APP_COLABORADOR360_POBLACIONESTableAdapter.FillByColab(DS_V_APP_COLABORADOR360_POBLACIONES.V_APP_COLABORADOR360_POBLACIONES,
                                                              v_CodColaboradoroSupervisorOrigen, v_anioZonasVisita, v_mesZonasVisita)
-            ElseIf v_CodFuncionColaboradoroSupervisorOrigen = 2 Then
+            ElseIf v_CodTipoColaboradoroSupervisorOrigen = 2 Then
                 V_APP_COLABORADOR360_POBLACIONESTableAdapter.FillBySup(DS_V_APP_COLABORADOR360_POBLACIONES.V_APP_COLABORADOR360_POBLACIONES,
                                                              v_CodColaboradoroSupervisorOrigen, v_anioZonasVisita, v_mesZonasVisita)
             End If
@@ -259,9 +258,9 @@ Partial Public Class frmPerfil360Colaborador
             ' are cleared here.
             v_mesFicheroMedico = ""
             v_anioFicheroMedico = 0
-            If v_CodFuncionColaboradoroSupervisorOrigen = 1 Then
+            If v_CodTipoColaboradoroSupervisorOrigen = 1 Then
                 V_APP_COLABORADOR360_FICHEROMEDICOTableAdapter.FillByColab(DS_V_APP_COLABORADOR360_FICHEROMEDICO.V_APP_COLABORADOR360_FICHEROMEDICO, v_CodColaboradoroSupervisorOrigen, v_idConfigFicheroMedico)
-            ElseIf v_CodFuncionColaboradoroSupervisorOrigen = 2 Then
+            ElseIf v_CodTipoColaboradoroSupervisorOrigen = 2 Then
                 V_APP_COLABORADOR360_FICHEROMEDICOTableAdapter.FillBySup(DS_V_APP_COLABORADOR360_FICHEROMEDICO.V_APP_COLABORADOR360_FICHEROMEDICO, v_CodColaboradoroSupervisorOrigen, v_idConfigFicheroMedico)
             End If
         Catch ex As Exception

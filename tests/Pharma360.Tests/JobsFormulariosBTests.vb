@@ -477,6 +477,49 @@ Public Class JobsFormulariosBTests
             Assert.Equal("SEG" & n, f.DS_V_APP_COLABORADOR360_SEGMENTOS.V_APP_COLABORADOR360_SEGMENTOS.Single()("SEGMENTO"))
         End Using
     End Sub
+    ' Otra versión en el combo recarga la grilla según el tipo (colaborador o supervisor), sea cual sea la función del colaborador.
+    <Fact>
+    Public Sub Perfil360_OtraVersionDeSegmentosRecargaLaGrillaConCualquierFuncion()
+        Dim anio As Integer = 5000 + n Mod 2000
+        Sql("INSERT INTO dbo.T_COLABORADOR (COD_COLAB, T_C_COD_COLAB, NOMBRE, COD_TIPO, COD_FUNCION) VALUES (@p0, @p0, 'GERENTE 360', 1, 7)", n)
+        Sql("INSERT INTO ddd.T_SEGMENTOS (COD_SEG, CORE, APOYO, DES_SEGMENTO) VALUES (@p0, 1, 0, @p1)", n, "SEG" & n)
+        Sql("INSERT INTO ddd.T_SEGMENTOSXCOLABORADOR (COD_SEG, COD_COLAB, ANIO, MES) VALUES (@p0, @p0, @p1, 'Marzo')", n, anio)
+        Dim colaboradores As New DataTable()
+        For Each c In {"COD_COLAB", "COD_FUNCION", "NOMBRE"} : colaboradores.Columns.Add(c) : Next
+        colaboradores.Rows.Add(n, 7, "GERENTE 360")
+        Using f As New Pharma360.frmPerfil360Colaborador()
+            Responde(Sub() f.Show(colaboradores.Rows(0), "VISUALIZAR PERFIL"))
+            Dim segmentos = f.DS_V_APP_COLABORADOR360_SEGMENTOS.V_APP_COLABORADOR360_SEGMENTOS
+            Assert.Empty(segmentos)
+            Dim cmb = f.cmbversionSegmentosCompetitivos
+            Dim i = Enumerable.Range(0, cmb.Items.Count).First(Function(k) cmb.GetItemText(cmb.Items(k)) = "Marzo-" & anio)
+            Assert.Empty(Responde(Sub() cmb.SelectedIndex = i))
+            Assert.Equal("SEG" & n, segmentos.Single()("SEGMENTO"))
+        End Using
+    End Sub
+    ' Al heredar, un origen con colaboradores a cargo muestra los segmentos de su equipo, sea cual sea su función,
+    ' y no los del origen elegido antes.
+    <Fact>
+    Public Sub Perfil360_OrigenSupervisorMuestraLosSegmentosDeSuEquipo()
+        Dim mes = CStr(Sql("SELECT valor FROM dbo.T_PARAMETROS WHERE parametro = 'MES_SEGMENTOS_X_COLABORADOR_VIGENTE'"))
+        Dim anio = CInt(Sql("SELECT valor FROM dbo.T_PARAMETROS WHERE parametro = 'ANIO_SEGMENTOS_X_COLABORADOR_VIGENTE'"))
+        Const colaborador = "INSERT INTO dbo.T_COLABORADOR (COD_COLAB, T_C_COD_COLAB, NOMBRE, COD_TIPO, COD_FUNCION) VALUES (@p0, @p1, @p2, 1, @p3)"
+        Sql(colaborador, n, n, "REP " & n, 1)
+        Sql(colaborador, n + 1, n + 1, "JEFE " & n, 5)
+        Sql(colaborador, n + 2, n + 1, "REP " & (n + 2), 1)
+        For Each c In {n, n + 2}
+            Sql("INSERT INTO ddd.T_SEGMENTOS (COD_SEG, CORE, APOYO, DES_SEGMENTO) VALUES (@p0, 1, 0, @p1)", c, "SEG" & c)
+            Sql("INSERT INTO ddd.T_SEGMENTOSXCOLABORADOR (COD_SEG, COD_COLAB, ANIO, MES) VALUES (@p0, @p0, @p1, @p2)", c, anio, mes)
+        Next
+        Using f As New Pharma360.frmPerfil360Colaborador()
+            Responde(Sub() f.Show("HEREDAR CONFIGURACION"))
+            Dim segmentos = f.DS_V_APP_COLABORADOR360_SEGMENTOS.V_APP_COLABORADOR360_SEGMENTOS
+            Responde(Sub() f.GridLookUpEditColaboradorOrigen.EditValue = n)
+            Assert.Equal("SEG" & n, segmentos.Single()("SEGMENTO"))
+            Assert.Empty(Responde(Sub() f.GridLookUpEditColaboradorOrigen.EditValue = n + 1))
+            Assert.Equal("SEG" & (n + 2), segmentos.Single()("SEGMENTO"))
+        End Using
+    End Sub
     <Fact>
     Public Sub Perfil360_HeredaLosSegmentosDelColaboradorBaseAlDestino()
         Dim mes = CStr(Sql("SELECT valor FROM dbo.T_PARAMETROS WHERE parametro = 'MES_SEGMENTOS_X_COLABORADOR_VIGENTE'"))
