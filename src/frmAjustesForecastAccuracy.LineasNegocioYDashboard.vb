@@ -122,6 +122,7 @@ Partial Public Class frmAjustesForecastAccuracy
             ' Muestra mensaje de confirmación con timer para auto close
             despliegaAlertaP360(Me, My.Resources.mensaje_informacionGrabadaexitosamente, mensaje, "", My.Resources.info_icon32)
         Catch ex As Exception
+            despliegaAlertaP360yMessageBox(Me, My.Resources.mensaje_errorEjecucionProceso, LeeExcepcion(ex), String.Empty, "Error")
         End Try
     End Sub
     Private Sub ResetBotonesLineasNegocio()

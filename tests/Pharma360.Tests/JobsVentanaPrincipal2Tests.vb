@@ -252,6 +252,22 @@ Public Class JobsVentanaPrincipal2Tests
         Assert.Equal(0.3D, CDec(Ejecutar(String.Format(metrica, "forecast_diferencial_del_ajustado"), id, item, #3/1/2027#)))
     End Sub
 
+    ' Línea de negocio elegida cuya carga falla (su código no es un número): se avisa del error en vez de callarlo.
+    <Fact>
+    Public Sub AjustesForecast_LineaQueNoSeCargaAvisaElError()
+        Dim item = ForecastVigente()
+        Dim lin = "L" & (n Mod 10000).ToString("0000")
+        Dim seg = CInt(Ejecutar("INSERT INTO dbo.T_LINEAS (COD_LINEA, NOMBRE) VALUES (@p0, 'LINEA ' + @p0); INSERT INTO ddd.T_SEGMENTOS (CORE, APOYO, DES_SEGMENTO, COD_LINEA) VALUES (1, 0, 'SEG ' + @p0, @p0); SELECT CAST(SCOPE_IDENTITY() AS int)", lin))
+        Ejecutar("UPDATE dbo.T_ITEMS SET COD_PRODUCTO = @p0 WHERE ITEM_ID = @p1", seg, item)
+        Dim f As Pharma360.frmAjustesForecastAccuracy = Nothing
+        Assert.Empty(Responder(Sub() f = Abrir(New Pharma360.frmAjustesForecastAccuracy())))
+        Using f
+            Dim boton = f.AccordionControlElementLineasNegocio.Elements.Single(Function(el) Equals(el.Tag, lin))
+            Dim vistos = Responder(Sub() boton.PerformClick())
+            Assert.Contains(vistos, Function(t) t.StartsWith(Pharma360.My.Resources.mensaje_errorEjecucionProceso))
+        End Using
+    End Sub
+
     ' Ajustes por ítems elegidos: con una lista de más de 1024 caracteres el último ítem también se carga en ambas vistas.
     <Fact>
     Public Sub AjustesForecast_ListaLargaDeItemsCargaElUltimo()
