@@ -83,7 +83,7 @@ Partial Public Class frmAjustesForecastAccuracy
     ''' <summary>
     ''' Only the two forecast tables are refilled here. The item list keeps its previous contents.
     ''' </summary>
-    Private Sub cargaDatosformularioByCodLinea(codLinea As Integer)
+    Private Sub cargaDatosformularioByCodLinea(codLinea As String)
         Try
             abrirP360WaitForm(My.Resources.mensaje_procesandoInformacion)
 

@@ -106,7 +106,7 @@ Partial Public Class frmAjustesForecastAccuracy
             clickedElement.Appearance.Normal.BackColor = Color.LightBlue
             clickedElement.Appearance.Normal.BorderColor = Color.CadetBlue
             Dim v_lineaNegocio As String = clickedElement.Text
-            ' Tag holds cod_linea. CInt below requires it to be numeric.
+            ' Tag holds cod_linea, a text code of up to five characters that is passed on as it is.
             v_modalidadActualConsultaCodigo = clickedElement.Tag.ToString()
             ' The mode and code are set before loading so that later tab switches refill the same
             ' line.
@@ -114,7 +114,7 @@ Partial Public Class frmAjustesForecastAccuracy
             Dim mensaje = "Se presenta la información para la línea " & v_lineaNegocio
 
             ' Cargar datos para la línea de negocio seleccionada
-            cargaDatosformularioByCodLinea(CInt(v_modalidadActualConsultaCodigo))
+            cargaDatosformularioByCodLinea(v_modalidadActualConsultaCodigo)
 
             ' Procesar datos y actualizar SpreadsheetControl
             ProcessDataAndBindSpreadsheetControl()

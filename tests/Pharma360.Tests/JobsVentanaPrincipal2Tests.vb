@@ -252,9 +252,9 @@ Public Class JobsVentanaPrincipal2Tests
         Assert.Equal(0.3D, CDec(Ejecutar(String.Format(metrica, "forecast_diferencial_del_ajustado"), id, item, #3/1/2027#)))
     End Sub
 
-    ' Línea de negocio elegida cuya carga falla (su código no es un número): se avisa del error en vez de callarlo.
+    ' Línea de negocio elegida cuyo código no es un número: se presentan sus ítems, sin error.
     <Fact>
-    Public Sub AjustesForecast_LineaQueNoSeCargaAvisaElError()
+    Public Sub AjustesForecast_LineaDeCodigoNoNumericoPresentaSusItems()
         Dim item = ForecastVigente()
         Dim lin = "L" & (n Mod 10000).ToString("0000")
         Dim seg = CInt(Ejecutar("INSERT INTO dbo.T_LINEAS (COD_LINEA, NOMBRE) VALUES (@p0, 'LINEA ' + @p0); INSERT INTO ddd.T_SEGMENTOS (CORE, APOYO, DES_SEGMENTO, COD_LINEA) VALUES (1, 0, 'SEG ' + @p0, @p0); SELECT CAST(SCOPE_IDENTITY() AS int)", lin))
@@ -264,7 +264,8 @@ Public Class JobsVentanaPrincipal2Tests
         Using f
             Dim boton = f.AccordionControlElementLineasNegocio.Elements.Single(Function(el) Equals(el.Tag, lin))
             Dim vistos = Responder(Sub() boton.PerformClick())
-            Assert.Contains(vistos, Function(t) t.StartsWith(Pharma360.My.Resources.mensaje_errorEjecucionProceso))
+            Assert.DoesNotContain(vistos, Function(t) t.StartsWith(Pharma360.My.Resources.mensaje_errorEjecucionProceso))
+            Assert.Equal({item}, f.DS_V_FORECAST_ACCURACY_METRICS.V_FORECAST_ACCURACY_METRICS.Select(Function(r) r.item_id).Distinct())
         End Using
     End Sub
 
