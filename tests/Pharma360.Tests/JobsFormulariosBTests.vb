@@ -49,6 +49,20 @@ Public Class JobsFormulariosBTests
         Return vistos
     End Function
 
+    ' La fila de la grilla de ciclos que muestra el ciclo cod.
+    Private Shared Function FilaDelCiclo(v As DevExpress.XtraGrid.Views.Grid.GridView, cod As Integer) As Integer
+        Return Enumerable.Range(0, v.RowCount).First(Function(h) CInt(v.GetRowCellValue(h, "cod_fichero")) = cod)
+    End Function
+
+    ' Pulsa el botón "Copiar Bloques Territoriales" de la fila del sector cod, respondiendo a sus mensajes como Responde.
+    Private Shared Sub CopiaBloques(f As Pharma360.frmSectoresLogicosBricks, cod As Integer, ParamArray respuestas As DialogResult())
+        Dim bs = f.TSECTORBRICKBindingSource
+        bs.Position = bs.Find("cod_sector", cod)
+        Dim boton = f.RepositoryItemButtonEditCopiaBloquesTerrotorialesDesdeZonaLogica
+        Dim lanza = boton.GetType().GetMethod("RaiseButtonClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        Responde(Sub() lanza.Invoke(boton, {boton, New DevExpress.XtraEditors.Controls.ButtonPressedEventArgs(boton.Buttons(0))}), respuestas)
+    End Sub
+
     ''' <summary>Títulos de las alertas P360° (no modales) abiertas.</summary>
     Private Shared Function Alertas() As List(Of String)
         Return Application.OpenForms.Cast(Of Form)().Where(Function(f) f.FormBorderStyle = FormBorderStyle.FixedToolWindow).Select(Function(f) f.Text).ToList()
@@ -79,7 +93,7 @@ Public Class JobsFormulariosBTests
         Using f As New Pharma360.frmGestionCiclosFichero()
             f.Show()
             Dim v = f.GridViewGestionarCiclosFichero
-            v.FocusedRowHandle = Enumerable.Range(0, v.RowCount).First(Function(h) CInt(v.GetRowCellValue(h, "cod_fichero")) = cod)
+            v.FocusedRowHandle = FilaDelCiclo(v, cod)
             Dim msj = Responde(Sub() f.BarButtonItemEliminarCiclo.PerformClick())
             Assert.Contains(msj, Function(m) m.Contains("Ciclo con asignaciones activas"))
         End Using
@@ -97,10 +111,9 @@ Public Class JobsFormulariosBTests
         Using f As New Pharma360.frmGestionCiclosFichero()
             f.Show()
             Dim v = f.GridViewGestionarCiclosFichero
-            Dim fila = Function(c As Integer) Enumerable.Range(0, v.RowCount).First(Function(h) CInt(v.GetRowCellValue(h, "cod_fichero")) = c)
-            v.SetRowCellValue(fila(otro), "descripcion", "Editado")
+            v.SetRowCellValue(FilaDelCiclo(v, otro), "descripcion", "Editado")
             Sql("UPDATE prescr.T_FICHERO SET descripcion = 'Cambiado' WHERE cod_fichero = @p0", otro)
-            v.FocusedRowHandle = fila(cod)
+            v.FocusedRowHandle = FilaDelCiclo(v, cod)
             Dim msj = Responde(Sub() f.BarButtonItemEliminarCiclo.PerformClick())
             Assert.True(1 = CInt(Sql("SELECT COUNT(*) FROM prescr.T_CRUCE_FICHERO WHERE cod_fichero = @p0", cod)) AndAlso
                         1 = f.DS_T_FICHERO.T_FICHERO.Select("cod_fichero = " & cod).Length, String.Join(" | ", msj))
@@ -115,7 +128,7 @@ Public Class JobsFormulariosBTests
         Using f As New Pharma360.frmGestionCiclosFichero()
             f.Show()
             Dim v = f.GridViewGestionarCiclosFichero
-            v.FocusedRowHandle = Enumerable.Range(0, v.RowCount).First(Function(h) CInt(v.GetRowCellValue(h, "cod_fichero")) = cod)
+            v.FocusedRowHandle = FilaDelCiclo(v, cod)
             Dim msj = Responde(Sub() f.BarButtonItemEliminarCiclo.PerformClick())
             Assert.Contains(msj, Function(m) m.Contains("está activo en este momento"))
         End Using
@@ -142,7 +155,7 @@ Public Class JobsFormulariosBTests
         Using f As New Pharma360.frmGestionCiclosFichero()
             f.Show()
             Dim v = f.GridViewGestionarCiclosFichero
-            v.SetRowCellValue(Enumerable.Range(0, v.RowCount).First(Function(h) CInt(v.GetRowCellValue(h, "cod_fichero")) = cod), "descripcion", "Editado")
+            v.SetRowCellValue(FilaDelCiclo(v, cod), "descripcion", "Editado")
             f.BarButtonItemCrearNuevoCiclo.PerformClick()
             v.SetRowCellValue(v.FocusedRowHandle, "nombre", "SINFECHAS" & n)
             Dim msj = Responde(Sub() f.BarButtonItemGrabarInformacion.PerformClick())
@@ -278,11 +291,7 @@ Public Class JobsFormulariosBTests
         Next
         Using f As New Pharma360.frmSectoresLogicosBricks()
             f.Show()
-            Dim bs = f.TSECTORBRICKBindingSource
-            bs.Position = bs.Find("cod_sector", cod)
-            Dim boton = f.RepositoryItemButtonEditCopiaBloquesTerrotorialesDesdeZonaLogica
-            Dim lanza = boton.GetType().GetMethod("RaiseButtonClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-            Responde(Sub() lanza.Invoke(boton, {boton, New DevExpress.XtraEditors.Controls.ButtonPressedEventArgs(boton.Buttons(0))}))
+            CopiaBloques(f, cod)
             Assert.Equal(2, f.DS_T_BRICKSXSECTOR.T_BRICKSXSECTOR.Select("cod_sector = " & cod).Length)
         End Using
         Assert.Equal(2, CInt(Sql("SELECT COUNT(*) FROM ddd.T_BRICKSXSECTOR WHERE cod_sector = @p0", cod)))
@@ -299,11 +308,7 @@ Public Class JobsFormulariosBTests
             v.SetRowCellValue(v.FocusedRowHandle, "cod_sector", cod)
             v.SetRowCellValue(v.FocusedRowHandle, "cod_brick", "B" & n)
             Assert.True(v.UpdateCurrentRow())
-            Dim bs = f.TSECTORBRICKBindingSource
-            bs.Position = bs.Find("cod_sector", cod)
-            Dim boton = f.RepositoryItemButtonEditCopiaBloquesTerrotorialesDesdeZonaLogica
-            Dim lanza = boton.GetType().GetMethod("RaiseButtonClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-            Responde(Sub() lanza.Invoke(boton, {boton, New DevExpress.XtraEditors.Controls.ButtonPressedEventArgs(boton.Buttons(0))}), DialogResult.No)
+            CopiaBloques(f, cod, DialogResult.No)
             ' el brick agregado sin grabar sigue pendiente de grabar
             Assert.Single(f.DS_T_BRICKSXSECTOR.T_BRICKSXSECTOR.Select("cod_sector = " & cod))
             Assert.True(f.DS_T_BRICKSXSECTOR.HasChanges())

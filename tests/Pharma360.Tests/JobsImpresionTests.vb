@@ -179,7 +179,7 @@ Public Class JobsImpresionTests
         Dim pob = "UP" & n, lineas = Enumerable.Range(n, 10).Select(Function(i) i.ToString("X5")).ToList()
         v.VentaDeLinea(lineas(0), "UI" & n, pob)
         For i = 1 To 9
-            Dim seg = CInt(Ejecutar("INSERT INTO dbo.T_LINEAS (COD_LINEA, NOMBRE) VALUES (@p0, 'LINEA ' + @p0); INSERT INTO ddd.T_SEGMENTOS (CORE, APOYO, DES_SEGMENTO, COD_LINEA) VALUES (1, 0, 'SEG ' + @p0, @p0); SELECT CAST(SCOPE_IDENTITY() AS int)", lineas(i)))
+            Dim seg = v.LineaConSegmento(lineas(i))
             Ejecutar("INSERT INTO dbo.T_ITEMS (ITEM_COD, ITEM_ID, ITEM, DES_COD, COD_PRODUCTO) VALUES (@p0, @p0, 'ITEM ' + @p0, 'D', @p1); INSERT INTO dbo.T_VENTASREAL (fecha_ord, ANIO, MES, COD_ITEM, COD_CLIDISTRIB, POBL_COD, UNIDADES, VALOR_VENTA_NETO) VALUES (@p2, 2031, 'Marzo', @p0, @p3, @p4, 10, 100)", "U" & i & n, seg, #3/1/2031#, "C" & pob, pob)
         Next
         Dim uc = principal.Ventana.UserControlAnaliticsBIP3601

@@ -257,7 +257,7 @@ Public Class JobsVentanaPrincipal2Tests
     Public Sub AjustesForecast_LineaDeCodigoNoNumericoPresentaSusItems()
         Dim item = ForecastVigente()
         Dim lin = "L" & (n Mod 10000).ToString("0000")
-        Dim seg = CInt(Ejecutar("INSERT INTO dbo.T_LINEAS (COD_LINEA, NOMBRE) VALUES (@p0, 'LINEA ' + @p0); INSERT INTO ddd.T_SEGMENTOS (CORE, APOYO, DES_SEGMENTO, COD_LINEA) VALUES (1, 0, 'SEG ' + @p0, @p0); SELECT CAST(SCOPE_IDENTITY() AS int)", lin))
+        Dim seg = LineaConSegmento(lin)
         Ejecutar("UPDATE dbo.T_ITEMS SET COD_PRODUCTO = @p0 WHERE ITEM_ID = @p1", seg, item)
         Dim f As Pharma360.frmAjustesForecastAccuracy = Nothing
         Assert.Empty(Responder(Sub() f = Abrir(New Pharma360.frmAjustesForecastAccuracy())))
@@ -300,13 +300,18 @@ Public Class JobsVentanaPrincipal2Tests
     ' Venta propia de la prueba: línea (LINEA lin), su segmento, el ítem, la población (región REGION pob, ciudad CIU pob) con
     ' un cliente y una venta de marzo de 2031, y el colaborador n (reporte<n>@localhost); devuelve el segmento.
     Friend Function VentaDeLinea(lin As String, item As String, pob As String) As Integer
-        Dim seg = CInt(Ejecutar("INSERT INTO dbo.T_LINEAS (COD_LINEA, NOMBRE) VALUES (@p0, 'LINEA ' + @p0); INSERT INTO ddd.T_SEGMENTOS (CORE, APOYO, DES_SEGMENTO, COD_LINEA) VALUES (1, 0, 'SEG ' + @p0, @p0); SELECT CAST(SCOPE_IDENTITY() AS int)", lin))
+        Dim seg = LineaConSegmento(lin)
         Ejecutar("INSERT INTO dbo.T_ITEMS (ITEM_COD, ITEM_ID, ITEM, DES_COD, COD_PRODUCTO) VALUES (@p0, @p0, 'ITEM ' + @p0, 'D', @p1)", item, seg)
         Ejecutar("INSERT INTO dbo.T_POBLACION (POBL_COD, POBLACION, PAIS, REGION, PROV_COD, PROVINCIA, CIUDAD, DISTRITO) VALUES (@p0, 'POB ' + @p0, 'PAIS', 'REGION ' + @p0, 'PV', 'PROV', 'CIU ' + @p0, 'D')", pob)
         Ejecutar("INSERT INTO dbo.T_CLIDISTRIB (COD_CLIDISTRIB, CODIGO, NOMBRE, TIPO, COD_NEGOCIO, POBL_COD) VALUES (@p0, @p0, 'CLI ' + @p0, 'F', 1, @p1)", "C" & pob, pob)
         Ejecutar("INSERT INTO dbo.T_VENTASREAL (fecha_ord, ANIO, MES, COD_ITEM, COD_CLIDISTRIB, POBL_COD, UNIDADES, VALOR_VENTA_NETO) VALUES (@p0, 2031, 'Marzo', @p1, @p2, @p3, 10, 100)", #3/1/2031#, item, "C" & pob, pob)
         Ejecutar("INSERT INTO dbo.T_COLABORADOR (COD_COLAB, T_C_COD_COLAB, NOMBRE, COD_TIPO, email) VALUES (@p0, @p0, @p1, 1, @p2)", n, "Gerente " & n, "reporte" & n & "@localhost")
         Return seg
+    End Function
+
+    ' La línea lin (LINEA lin) con su segmento (SEG lin); devuelve el segmento.
+    Friend Function LineaConSegmento(lin As String) As Integer
+        Return CInt(Ejecutar("INSERT INTO dbo.T_LINEAS (COD_LINEA, NOMBRE) VALUES (@p0, 'LINEA ' + @p0); INSERT INTO ddd.T_SEGMENTOS (CORE, APOYO, DES_SEGMENTO, COD_LINEA) VALUES (1, 0, 'SEG ' + @p0, @p0); SELECT CAST(SCOPE_IDENTITY() AS int)", lin))
     End Function
 
     ' El texto que muestra un control, con el de sus controles hijos.
